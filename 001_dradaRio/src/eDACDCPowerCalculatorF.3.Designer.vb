@@ -1,0 +1,5 @@
+Partial Class eDACDCPowerCalculatorF
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+
+End Class

@@ -1,0 +1,5 @@
+Partial Public Class eDBatterySizingBackUpF
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+
+End Class

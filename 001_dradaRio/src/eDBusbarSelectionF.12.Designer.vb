@@ -1,0 +1,4 @@
+Partial Class eDBusbarSelectionF
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+End Class

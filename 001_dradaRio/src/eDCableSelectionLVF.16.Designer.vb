@@ -1,0 +1,76 @@
+Partial Class eDCableSelectionLVF
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Friend WithEvents ComboItem19 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem20 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem21 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem22 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem23 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem24 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem25 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem26 As DevComponents.Editors.ComboItem
+    Private WithEvents RevisionDateT As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents eDKLRevisionDate As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents SavedDataGridT As DevComponents.DotNetBar.Controls.DataGridViewX
+    Private WithEvents eDHarmonicFlyout As DevComponents.DotNetBar.Controls.Flyout
+    Private WithEvents eDCalculationOptionsFlyout As DevComponents.DotNetBar.Controls.Flyout
+
+    Friend WithEvents CableConfigurationGP As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+    Friend WithEvents CableLVImageTTT As System.Windows.Forms.PictureBox
+    Friend WithEvents Label135 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label131 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label129 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label134 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label128 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label127 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label133 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label132 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label125 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label130 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents PhaseConductorMaterialTTT As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents ComboItem12 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem13 As DevComponents.Editors.ComboItem
+    Friend WithEvents PhaseConductorShapeTTT As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents ComboItem14 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem15 As DevComponents.Editors.ComboItem
+    Friend WithEvents InsulationTypeTTT As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents ComboItem27 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem28 As DevComponents.Editors.ComboItem
+    Friend WithEvents PhaseConductorStrandsTTT As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents ComboItem29 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem30 As DevComponents.Editors.ComboItem
+    Friend WithEvents CoreTTT As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents ComboItem31 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem32 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem33 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem34 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem35 As DevComponents.Editors.ComboItem
+    Friend WithEvents FillersTTT As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents ComboItem36 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem37 As DevComponents.Editors.ComboItem
+    Friend WithEvents InnerSheathTTT As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents ComboItem38 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem39 As DevComponents.Editors.ComboItem
+    Friend WithEvents ArmourTypeTTT As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents ComboItem40 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem41 As DevComponents.Editors.ComboItem
+    Friend WithEvents ArmourMaterialTTT As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents ComboItem42 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem43 As DevComponents.Editors.ComboItem
+    Friend WithEvents OuterSheathTTT As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents ComboItem44 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem45 As DevComponents.Editors.ComboItem
+    Friend WithEvents FillersCheckTTT As System.Windows.Forms.CheckBox
+    Friend WithEvents ArmourCheckTTT As System.Windows.Forms.CheckBox
+    Friend WithEvents OuterSheathCheckTTT As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboItem46 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem47 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem48 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDImageList As System.Windows.Forms.ImageList
+    Private WithEvents eDCableDataFlyout As DevComponents.DotNetBar.Controls.Flyout
+    Friend WithEvents eDCalculatedParameters As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+    Friend WithEvents ExportToExcelB As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents ProjectDetailsG As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+
+    Friend WithEvents SaveB As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+End Class

@@ -1,0 +1,4 @@
+Partial Class eDCapacitorSizingF
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+End Class

@@ -1,0 +1,563 @@
+Partial Class eDDGCostManagerF
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+	<System.Diagnostics.DebuggerStepThrough()> _
+	Private Sub InitializeComponentPart2()
+		Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(eDDGCostManagerF))
+		eDHighlighter.SetHighlightOnFocus(Me.ManDayCostT, True)
+		Me.ManDayCostT.Increment = 1.0R
+		Me.ManDayCostT.Location = New System.Drawing.Point(140, 70)
+		Me.ManDayCostT.MaxValue = 10000R
+		Me.ManDayCostT.MinValue = 1R
+		Me.ManDayCostT.Name = "ManDayCostT"
+		Me.ManDayCostT.Size = New System.Drawing.Size(80, 22)
+		eDSuperTooltip.SetSuperTooltip(Me.ManDayCostT, New DevComponents.DotNetBar.SuperTooltipInfo("Labour Cost", "dradaRio", "Range : 1 Rs/M To 10000 Rs/M", Nothing, CType(resources.GetObject("ManDayCostT.SuperTooltip"), System.Drawing.Image), DevComponents.DotNetBar.eTooltipColor.Lemon))
+		Me.ManDayCostT.TabIndex = 19
+		Me.ManDayCostT.Value = 1500.0R
+		Me.ManDayCostT.WatermarkText = "Labour Cost"
+		Me.Label15.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label15.ForeColor = System.Drawing.Color.Maroon
+		Me.Label15.Location = New System.Drawing.Point(10, 70)
+		Me.Label15.Name = "Label15"
+		Me.Label15.Size = New System.Drawing.Size(130, 18)
+		Me.Label15.StateCommon.ShortText.Color1 = System.Drawing.Color.Maroon
+		Me.Label15.StateCommon.ShortText.Color2 = System.Drawing.Color.Maroon
+		Me.Label15.StateCommon.ShortText.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label15.TabIndex = 382
+		Me.Label15.Values.Text = "Man-Day Cost/Service"
+		Me.LubOilCostT.BackgroundStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+		Me.LubOilCostT.BackgroundStyle.Class = "DateTimeInputBackground"
+		Me.LubOilCostT.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+		Me.LubOilCostT.DisabledBackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+		Me.LubOilCostT.DisplayFormat = "##0.##"
+		Me.LubOilCostT.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.LubOilCostT.ForeColor = System.Drawing.Color.Blue
+		eDHighlighter.SetHighlightOnFocus(Me.LubOilCostT, True)
+		Me.LubOilCostT.Increment = 1.0R
+		Me.LubOilCostT.Location = New System.Drawing.Point(140, 40)
+		Me.LubOilCostT.MaxValue = 1000R
+		Me.LubOilCostT.MinValue = 1R
+		Me.LubOilCostT.Name = "LubOilCostT"
+		Me.LubOilCostT.Size = New System.Drawing.Size(80, 22)
+		eDSuperTooltip.SetSuperTooltip(Me.LubOilCostT, New DevComponents.DotNetBar.SuperTooltipInfo("Lub. Oil Cost (Rs./Ltr)", "dradaRio", "Range : 1 Rs. to 1000 Rs.", Nothing, CType(resources.GetObject("LubOilCostT.SuperTooltip"), System.Drawing.Image), DevComponents.DotNetBar.eTooltipColor.Lemon))
+		Me.LubOilCostT.TabIndex = 17
+		Me.LubOilCostT.Value = 200.0R
+		Me.LubOilCostT.WatermarkText = "Lub. Oil Cost Rs./Ltr"
+		Me.Label14.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label14.ForeColor = System.Drawing.Color.Maroon
+		Me.Label14.Location = New System.Drawing.Point(10, 40)
+		Me.Label14.Name = "Label14"
+		Me.Label14.Size = New System.Drawing.Size(80, 18)
+		Me.Label14.StateCommon.ShortText.Color1 = System.Drawing.Color.Maroon
+		Me.Label14.StateCommon.ShortText.Color2 = System.Drawing.Color.Maroon
+		Me.Label14.StateCommon.ShortText.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label14.TabIndex = 380
+		Me.Label14.Values.Text = "Lub. Oil Cost"
+		Me.DieselCostT.BackgroundStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+		Me.DieselCostT.BackgroundStyle.Class = "DateTimeInputBackground"
+		Me.DieselCostT.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+		Me.DieselCostT.DisabledBackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+		Me.DieselCostT.DisplayFormat = "##0.##"
+		Me.DieselCostT.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.DieselCostT.ForeColor = System.Drawing.Color.Blue
+		eDHighlighter.SetHighlightOnFocus(Me.DieselCostT, True)
+		Me.DieselCostT.Increment = 1.0R
+		Me.DieselCostT.Location = New System.Drawing.Point(440, 10)
+		Me.DieselCostT.MaxValue = 200R
+		Me.DieselCostT.MinValue = 1R
+		Me.DieselCostT.Name = "DieselCostT"
+		Me.DieselCostT.Size = New System.Drawing.Size(80, 22)
+		eDSuperTooltip.SetSuperTooltip(Me.DieselCostT, New DevComponents.DotNetBar.SuperTooltipInfo("Diesel Cost (Rs./Ltr)", "dradaRio", "Range : 1 Rs. To 200 Rs.", Nothing, CType(resources.GetObject("DieselCostT.SuperTooltip"), System.Drawing.Image), DevComponents.DotNetBar.eTooltipColor.Lemon))
+		Me.DieselCostT.TabIndex = 15
+		Me.DieselCostT.Value = 70.0R
+		Me.DieselCostT.WatermarkText = "Diesel Cost Rs./Ltr"
+		Me.Label13.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label13.ForeColor = System.Drawing.Color.Maroon
+		Me.Label13.Location = New System.Drawing.Point(280, 10)
+		Me.Label13.Name = "Label13"
+		Me.Label13.Size = New System.Drawing.Size(120, 18)
+		Me.Label13.StateCommon.ShortText.Color1 = System.Drawing.Color.Maroon
+		Me.Label13.StateCommon.ShortText.Color2 = System.Drawing.Color.Maroon
+		Me.Label13.StateCommon.ShortText.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label13.TabIndex = 378
+		Me.Label13.Values.Text = "Diesel Cost (Rs./Ltr)"
+		Me.AverageOperatingLoadT.BackgroundStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+		Me.AverageOperatingLoadT.BackgroundStyle.Class = "DateTimeInputBackground"
+		Me.AverageOperatingLoadT.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+		Me.AverageOperatingLoadT.DisabledBackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+		Me.AverageOperatingLoadT.DisplayFormat = "0.##"
+		Me.AverageOperatingLoadT.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.AverageOperatingLoadT.ForeColor = System.Drawing.Color.Blue
+		eDHighlighter.SetHighlightOnFocus(Me.AverageOperatingLoadT, True)
+		Me.AverageOperatingLoadT.Increment = 1.0R
+		Me.AverageOperatingLoadT.Location = New System.Drawing.Point(140, 40)
+		Me.AverageOperatingLoadT.MaxValue = 100R
+		Me.AverageOperatingLoadT.MinValue = 0.01R
+		Me.AverageOperatingLoadT.Name = "AverageOperatingLoadT"
+		Me.AverageOperatingLoadT.Size = New System.Drawing.Size(80, 22)
+		eDSuperTooltip.SetSuperTooltip(Me.AverageOperatingLoadT, New DevComponents.DotNetBar.SuperTooltipInfo("Average Operating Load", "dradaRio", "Range : 0.01 %  To 0.99 %", Nothing, CType(resources.GetObject("AverageOperatingLoadT.SuperTooltip"), System.Drawing.Image), DevComponents.DotNetBar.eTooltipColor.Lemon))
+		Me.AverageOperatingLoadT.TabIndex = 13
+		Me.AverageOperatingLoadT.Value = 70.0R
+		Me.AverageOperatingLoadT.WatermarkText = "Average Operating Load"
+		Me.Label12.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label12.ForeColor = System.Drawing.Color.Maroon
+		Me.Label12.Location = New System.Drawing.Point(10, 40)
+		Me.Label12.Name = "Label12"
+		Me.Label12.Size = New System.Drawing.Size(112, 33)
+		Me.Label12.StateCommon.ShortText.Color1 = System.Drawing.Color.Maroon
+		Me.Label12.StateCommon.ShortText.Color2 = System.Drawing.Color.Maroon
+		Me.Label12.StateCommon.ShortText.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label12.TabIndex = 376
+		Me.Label12.Values.Text = "Average Operating" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Load"
+		Me.AvgOpHoursperyearT.BackgroundStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+		Me.AvgOpHoursperyearT.BackgroundStyle.Class = "DateTimeInputBackground"
+		Me.AvgOpHoursperyearT.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+		Me.AvgOpHoursperyearT.DisabledBackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+		Me.AvgOpHoursperyearT.DisplayFormat = "###0.##"
+		Me.AvgOpHoursperyearT.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.AvgOpHoursperyearT.ForeColor = System.Drawing.Color.Blue
+		eDHighlighter.SetHighlightOnFocus(Me.AvgOpHoursperyearT, True)
+		Me.AvgOpHoursperyearT.Increment = 1.0R
+		Me.AvgOpHoursperyearT.Location = New System.Drawing.Point(440, 40)
+		Me.AvgOpHoursperyearT.MaxValue = 8760R
+		Me.AvgOpHoursperyearT.MinValue = 1R
+		Me.AvgOpHoursperyearT.Name = "AvgOpHoursperyearT"
+		Me.AvgOpHoursperyearT.Size = New System.Drawing.Size(80, 22)
+		eDSuperTooltip.SetSuperTooltip(Me.AvgOpHoursperyearT, New DevComponents.DotNetBar.SuperTooltipInfo("Average Op. Hours / Year", "dradaRio", "Range : 1 Hrs. To 8760 Hrs.", Nothing, CType(resources.GetObject("AvgOpHoursperyearT.SuperTooltip"), System.Drawing.Image), DevComponents.DotNetBar.eTooltipColor.Lemon))
+		Me.AvgOpHoursperyearT.TabIndex = 11
+		Me.AvgOpHoursperyearT.Value = 8400.0R
+		Me.AvgOpHoursperyearT.WatermarkText = "Average Op. Hours / Year"
+		Me.Label1.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label1.ForeColor = System.Drawing.Color.Maroon
+		Me.Label1.Location = New System.Drawing.Point(280, 70)
+		Me.Label1.Name = "Label1"
+		Me.Label1.Size = New System.Drawing.Size(139, 18)
+		Me.Label1.StateCommon.ShortText.Color1 = System.Drawing.Color.Maroon
+		Me.Label1.StateCommon.ShortText.Color2 = System.Drawing.Color.Maroon
+		Me.Label1.StateCommon.ShortText.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label1.TabIndex = 292
+		Me.Label1.Values.Text = "Fan HP (Radiator Type)"
+		Me.Label4.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label4.ForeColor = System.Drawing.Color.Maroon
+		Me.Label4.Location = New System.Drawing.Point(280, 40)
+		Me.Label4.Name = "Label4"
+		Me.Label4.Size = New System.Drawing.Size(151, 18)
+		Me.Label4.StateCommon.ShortText.Color1 = System.Drawing.Color.Maroon
+		Me.Label4.StateCommon.ShortText.Color2 = System.Drawing.Color.Maroon
+		Me.Label4.StateCommon.ShortText.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label4.TabIndex = 289
+		Me.Label4.Values.Text = "Average Op. Hours / Year"
+		Me.Label8.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label8.ForeColor = System.Drawing.Color.Maroon
+		Me.Label8.Location = New System.Drawing.Point(10, 10)
+		Me.Label8.Name = "Label8"
+		Me.Label8.Size = New System.Drawing.Size(130, 18)
+		Me.Label8.StateCommon.ShortText.Color1 = System.Drawing.Color.Maroon
+		Me.Label8.StateCommon.ShortText.Color2 = System.Drawing.Color.Maroon
+		Me.Label8.StateCommon.ShortText.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label8.TabIndex = 258
+		Me.Label8.Values.Text = "Sp. Fuel Consumption"
+		Me.Label9.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label9.ForeColor = System.Drawing.Color.Maroon
+		Me.Label9.Location = New System.Drawing.Point(10, 70)
+		Me.Label9.Name = "Label9"
+		Me.Label9.Size = New System.Drawing.Size(120, 18)
+		Me.Label9.StateCommon.ShortText.Color1 = System.Drawing.Color.Maroon
+		Me.Label9.StateCommon.ShortText.Color2 = System.Drawing.Color.Maroon
+		Me.Label9.StateCommon.ShortText.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label9.TabIndex = 254
+		Me.Label9.Values.Text = "Alternator Efficiency"
+		Me.OperatingCostG.GroupBackStyle = CType(10, ComponentFactory.Krypton.Toolkit.PaletteBackStyle)
+		Me.OperatingCostG.HeaderVisibleSecondary = False
+		Me.OperatingCostG.Location = New System.Drawing.Point(10, 120)
+		Me.OperatingCostG.Name = "OperatingCostG"
+		Me.OperatingCostG.Panel.Controls.Add(Me.Line8)
+		Me.OperatingCostG.Panel.Controls.Add(Me.Label53)
+		Me.OperatingCostG.Panel.Controls.Add(Me.Label41)
+		Me.OperatingCostG.Panel.Controls.Add(Me.OperatingCostPerUnitTT)
+		Me.OperatingCostG.Panel.Controls.Add(Me.Label46)
+		Me.OperatingCostG.Panel.Controls.Add(Me.Label51)
+		Me.OperatingCostG.Panel.Controls.Add(Me.PerHourDieselCosnumptionTT)
+		Me.OperatingCostG.Panel.Controls.Add(Me.Label45)
+		Me.OperatingCostG.Panel.Controls.Add(Me.Line9)
+		Me.OperatingCostG.Panel.Controls.Add(Me.PerHourDieselCostTT)
+		Me.OperatingCostG.Panel.Controls.Add(Me.Line7)
+		Me.OperatingCostG.Panel.Controls.Add(Me.Line6)
+		Me.OperatingCostG.Panel.Controls.Add(Me.Line5)
+		Me.OperatingCostG.Panel.Controls.Add(Me.Line4)
+		Me.OperatingCostG.Panel.Controls.Add(Me.Label48)
+		Me.OperatingCostG.Panel.Controls.Add(Me.Line3)
+		Me.OperatingCostG.Panel.Controls.Add(Me.PerHourLubOilCostTT)
+		Me.OperatingCostG.Panel.Controls.Add(Me.Line2)
+		Me.OperatingCostG.Panel.Controls.Add(Me.Label50)
+		Me.OperatingCostG.Panel.Controls.Add(Me.Line1)
+		Me.OperatingCostG.Panel.Controls.Add(Me.PerHourServiceCostTT)
+		Me.OperatingCostG.Panel.Controls.Add(Me.Label54)
+		Me.OperatingCostG.Panel.Controls.Add(Me.PerHourTotalAverageOpCostTT)
+		Me.OperatingCostG.Panel.Controls.Add(Me.PerMonthDieselCosnumptionTT)
+		Me.OperatingCostG.Panel.Controls.Add(Me.PerMonthDieselCostTT)
+		Me.OperatingCostG.Panel.Controls.Add(Me.PerMonthLubOilCostTT)
+		Me.OperatingCostG.Panel.Controls.Add(Me.Label47)
+		Me.OperatingCostG.Panel.Controls.Add(Me.PerMonthServiceCostTT)
+		Me.OperatingCostG.Panel.Controls.Add(Me.PerYearTotalAverageOpCostTT)
+		Me.OperatingCostG.Panel.Controls.Add(Me.PerMonthTotalAverageOpCostTT)
+		Me.OperatingCostG.Panel.Controls.Add(Me.PerYearServiceCostTT)
+		Me.OperatingCostG.Panel.Controls.Add(Me.Label43)
+		Me.OperatingCostG.Panel.Controls.Add(Me.PerYearLubOilCostTT)
+		Me.OperatingCostG.Panel.Controls.Add(Me.PerYearDieselCosnumptionTT)
+		Me.OperatingCostG.Panel.Controls.Add(Me.PerYearDieselCostTT)
+		Me.OperatingCostG.Size = New System.Drawing.Size(580, 300)
+		Me.OperatingCostG.StateNormal.HeaderPrimary.Border.DrawBorders = CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
+			Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
+			Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
+		Me.OperatingCostG.StateNormal.HeaderPrimary.Border.Rounding = 0
+		Me.OperatingCostG.StateNormal.HeaderPrimary.Border.Width = 1
+		Me.OperatingCostG.StateNormal.HeaderPrimary.Content.LongText.Color1 = System.Drawing.Color.Blue
+		Me.OperatingCostG.StateNormal.HeaderPrimary.Content.LongText.Color2 = System.Drawing.Color.Blue
+		Me.OperatingCostG.StateNormal.HeaderPrimary.Content.LongText.Font = New System.Drawing.Font("Tahoma", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.OperatingCostG.StateNormal.HeaderPrimary.Content.ShortText.Color1 = System.Drawing.Color.Blue
+		Me.OperatingCostG.StateNormal.HeaderPrimary.Content.ShortText.Color2 = System.Drawing.Color.Blue
+		Me.OperatingCostG.StateNormal.HeaderPrimary.Content.ShortText.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.OperatingCostG.TabIndex = 567
+		Me.OperatingCostG.Tag = ""
+		Me.OperatingCostG.ValuesPrimary.Heading = "Operating Cost"
+		Me.OperatingCostG.ValuesPrimary.Image = Nothing
+		Me.OperatingCostG.ValuesSecondary.Heading = "Room Air Change Requirement"
+		Me.Line8.Location = New System.Drawing.Point(10, 10)
+		Me.Line8.Name = "Line8"
+		Me.Line8.Size = New System.Drawing.Size(1, 210)
+		Me.Line8.TabIndex = 453
+		Me.Line8.Text = "Line8"
+		Me.Line8.UseWaitCursor = True
+		Me.Line8.VerticalLine = True
+		Me.Label53.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label53.ForeColor = System.Drawing.Color.Black
+		Me.Label53.Location = New System.Drawing.Point(380, 230)
+		Me.Label53.Name = "Label53"
+		Me.Label53.Size = New System.Drawing.Size(62, 18)
+		Me.Label53.StateCommon.ShortText.Color1 = System.Drawing.Color.Maroon
+		Me.Label53.StateCommon.ShortText.Color2 = System.Drawing.Color.Maroon
+		Me.Label53.StateCommon.ShortText.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label53.TabIndex = 452
+		Me.Label53.Values.Text = "Rs. / Unit"
+		Me.Label41.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label41.ForeColor = System.Drawing.Color.Maroon
+		Me.Label41.Location = New System.Drawing.Point(290, 20)
+		Me.Label41.Name = "Label41"
+		Me.Label41.Size = New System.Drawing.Size(59, 18)
+		Me.Label41.StateCommon.ShortText.Color1 = System.Drawing.Color.Maroon
+		Me.Label41.StateCommon.ShortText.Color2 = System.Drawing.Color.Maroon
+		Me.Label41.StateCommon.ShortText.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label41.TabIndex = 412
+		Me.Label41.Values.Text = "Per Hour"
+		Me.OperatingCostPerUnitTT.BackgroundStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+		Me.OperatingCostPerUnitTT.BackgroundStyle.Class = "DateTimeInputBackground"
+		Me.OperatingCostPerUnitTT.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+		Me.OperatingCostPerUnitTT.DisabledBackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+		Me.OperatingCostPerUnitTT.DisabledForeColor = System.Drawing.Color.Blue
+		Me.OperatingCostPerUnitTT.DisplayFormat = "#######0.##"
+		Me.OperatingCostPerUnitTT.Enabled = False
+		Me.OperatingCostPerUnitTT.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.OperatingCostPerUnitTT.ForeColor = System.Drawing.Color.Blue
+		Me.OperatingCostPerUnitTT.Increment = 1.0R
+		Me.OperatingCostPerUnitTT.Location = New System.Drawing.Point(280, 230)
+		Me.OperatingCostPerUnitTT.Name = "OperatingCostPerUnitTT"
+		Me.OperatingCostPerUnitTT.Size = New System.Drawing.Size(80, 22)
+		Me.OperatingCostPerUnitTT.TabIndex = 451
+		Me.Label46.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label46.ForeColor = System.Drawing.Color.Maroon
+		Me.Label46.Location = New System.Drawing.Point(20, 50)
+		Me.Label46.Name = "Label46"
+		Me.Label46.Size = New System.Drawing.Size(150, 18)
+		Me.Label46.StateCommon.ShortText.Color1 = System.Drawing.Color.Maroon
+		Me.Label46.StateCommon.ShortText.Color2 = System.Drawing.Color.Maroon
+		Me.Label46.StateCommon.ShortText.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label46.TabIndex = 369
+		Me.Label46.Values.Text = "Diesel Cosnumption (Ltr.)"
+		Me.Label51.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label51.ForeColor = System.Drawing.Color.Maroon
+		Me.Label51.Location = New System.Drawing.Point(130, 230)
+		Me.Label51.Name = "Label51"
+		Me.Label51.Size = New System.Drawing.Size(130, 18)
+		Me.Label51.StateCommon.ShortText.Color1 = System.Drawing.Color.Maroon
+		Me.Label51.StateCommon.ShortText.Color2 = System.Drawing.Color.Maroon
+		Me.Label51.StateCommon.ShortText.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label51.TabIndex = 450
+		Me.Label51.Values.Text = "Operating Cost  / Unit"
+		Me.PerHourDieselCosnumptionTT.BackgroundStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+		Me.PerHourDieselCosnumptionTT.BackgroundStyle.Class = "DateTimeInputBackground"
+		Me.PerHourDieselCosnumptionTT.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+		Me.PerHourDieselCosnumptionTT.DisabledBackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+		Me.PerHourDieselCosnumptionTT.DisabledForeColor = System.Drawing.Color.Blue
+		Me.PerHourDieselCosnumptionTT.DisplayFormat = "#######0.##"
+		Me.PerHourDieselCosnumptionTT.Enabled = False
+		Me.PerHourDieselCosnumptionTT.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.PerHourDieselCosnumptionTT.ForeColor = System.Drawing.Color.Blue
+		Me.PerHourDieselCosnumptionTT.Increment = 1.0R
+		Me.PerHourDieselCosnumptionTT.Location = New System.Drawing.Point(280, 50)
+		Me.PerHourDieselCosnumptionTT.MaxValue = 1.0E+308R
+		Me.PerHourDieselCosnumptionTT.MinValue = 0R
+		Me.PerHourDieselCosnumptionTT.Name = "PerHourDieselCosnumptionTT"
+		Me.PerHourDieselCosnumptionTT.Size = New System.Drawing.Size(80, 22)
+		Me.PerHourDieselCosnumptionTT.TabIndex = 370
+		Me.Label45.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label45.ForeColor = System.Drawing.Color.Maroon
+		Me.Label45.Location = New System.Drawing.Point(20, 80)
+		Me.Label45.Name = "Label45"
+		Me.Label45.Size = New System.Drawing.Size(115, 18)
+		Me.Label45.StateCommon.ShortText.Color1 = System.Drawing.Color.Maroon
+		Me.Label45.StateCommon.ShortText.Color2 = System.Drawing.Color.Maroon
+		Me.Label45.StateCommon.ShortText.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label45.TabIndex = 371
+		Me.Label45.Values.Text = "Cost of Diesel (Rs.)"
+		Me.Line9.Location = New System.Drawing.Point(10, 10)
+		Me.Line9.Name = "Line9"
+		Me.Line9.Size = New System.Drawing.Size(560, 1)
+		Me.Line9.TabIndex = 448
+		Me.Line9.Text = "Line9"
+		Me.PerHourDieselCostTT.BackgroundStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+		Me.PerHourDieselCostTT.BackgroundStyle.Class = "DateTimeInputBackground"
+		Me.PerHourDieselCostTT.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+		Me.PerHourDieselCostTT.DisabledBackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+		Me.PerHourDieselCostTT.DisabledForeColor = System.Drawing.Color.Blue
+		Me.PerHourDieselCostTT.DisplayFormat = "#######0.##"
+		Me.PerHourDieselCostTT.Enabled = False
+		Me.PerHourDieselCostTT.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.PerHourDieselCostTT.ForeColor = System.Drawing.Color.Blue
+		Me.PerHourDieselCostTT.Increment = 1.0R
+		Me.PerHourDieselCostTT.Location = New System.Drawing.Point(280, 80)
+		Me.PerHourDieselCostTT.MaxValue = 1.0E+308R
+		Me.PerHourDieselCostTT.MinValue = 0R
+		Me.PerHourDieselCostTT.Name = "PerHourDieselCostTT"
+		Me.PerHourDieselCostTT.Size = New System.Drawing.Size(80, 22)
+		Me.PerHourDieselCostTT.TabIndex = 372
+		Me.Line7.Location = New System.Drawing.Point(570, 10)
+		Me.Line7.Name = "Line7"
+		Me.Line7.Size = New System.Drawing.Size(1, 210)
+		Me.Line7.TabIndex = 446
+		Me.Line7.Text = "Line7"
+		Me.Line7.UseWaitCursor = True
+		Me.Line7.VerticalLine = True
+		Me.Line6.Location = New System.Drawing.Point(470, 10)
+		Me.Line6.Name = "Line6"
+		Me.Line6.Size = New System.Drawing.Size(1, 210)
+		Me.Line6.TabIndex = 445
+		Me.Line6.Text = "Line6"
+		Me.Line6.UseWaitCursor = True
+		Me.Line6.VerticalLine = True
+		Me.Line5.Location = New System.Drawing.Point(370, 10)
+		Me.Line5.Name = "Line5"
+		Me.Line5.Size = New System.Drawing.Size(1, 210)
+		Me.Line5.TabIndex = 444
+		Me.Line5.Text = "Line5"
+		Me.Line5.UseWaitCursor = True
+		Me.Line5.VerticalLine = True
+		Me.Line4.Location = New System.Drawing.Point(270, 10)
+		Me.Line4.Name = "Line4"
+		Me.Line4.Size = New System.Drawing.Size(1, 210)
+		Me.Line4.TabIndex = 443
+		Me.Line4.Text = "Line4"
+		Me.Line4.UseWaitCursor = True
+		Me.Line4.VerticalLine = True
+		Me.Label48.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label48.ForeColor = System.Drawing.Color.Maroon
+		Me.Label48.Location = New System.Drawing.Point(20, 110)
+		Me.Label48.Name = "Label48"
+		Me.Label48.Size = New System.Drawing.Size(107, 18)
+		Me.Label48.StateCommon.ShortText.Color1 = System.Drawing.Color.Maroon
+		Me.Label48.StateCommon.ShortText.Color2 = System.Drawing.Color.Maroon
+		Me.Label48.StateCommon.ShortText.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label48.TabIndex = 401
+		Me.Label48.Values.Text = "Lub. Oil Cost (Rs)"
+		Me.Line3.Location = New System.Drawing.Point(10, 180)
+		Me.Line3.Name = "Line3"
+		Me.Line3.Size = New System.Drawing.Size(560, 1)
+		Me.Line3.TabIndex = 442
+		Me.Line3.Text = "Line3"
+		Me.PerHourLubOilCostTT.BackgroundStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+		Me.PerHourLubOilCostTT.BackgroundStyle.Class = "DateTimeInputBackground"
+		Me.PerHourLubOilCostTT.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+		Me.PerHourLubOilCostTT.DisabledBackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+		Me.PerHourLubOilCostTT.DisabledForeColor = System.Drawing.Color.Blue
+		Me.PerHourLubOilCostTT.DisplayFormat = "#######0.##"
+		Me.PerHourLubOilCostTT.Enabled = False
+		Me.PerHourLubOilCostTT.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.PerHourLubOilCostTT.ForeColor = System.Drawing.Color.Blue
+		Me.PerHourLubOilCostTT.Increment = 1.0R
+		Me.PerHourLubOilCostTT.Location = New System.Drawing.Point(280, 110)
+		Me.PerHourLubOilCostTT.MaxValue = 1.0E+308R
+		Me.PerHourLubOilCostTT.MinValue = 0R
+		Me.PerHourLubOilCostTT.Name = "PerHourLubOilCostTT"
+		Me.PerHourLubOilCostTT.Size = New System.Drawing.Size(80, 22)
+		Me.PerHourLubOilCostTT.TabIndex = 402
+		Me.Line2.Location = New System.Drawing.Point(10, 220)
+		Me.Line2.Name = "Line2"
+		Me.Line2.Size = New System.Drawing.Size(560, 1)
+		Me.Line2.TabIndex = 441
+		Me.Line2.Text = "Line2"
+		Me.Label50.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label50.ForeColor = System.Drawing.Color.Maroon
+		Me.Label50.Location = New System.Drawing.Point(20, 140)
+		Me.Label50.Name = "Label50"
+		Me.Label50.Size = New System.Drawing.Size(107, 18)
+		Me.Label50.StateCommon.ShortText.Color1 = System.Drawing.Color.Maroon
+		Me.Label50.StateCommon.ShortText.Color2 = System.Drawing.Color.Maroon
+		Me.Label50.StateCommon.ShortText.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label50.TabIndex = 404
+		Me.Label50.Values.Text = "Service Cost (Rs.)"
+		Me.Line1.Location = New System.Drawing.Point(10, 40)
+		Me.Line1.Name = "Line1"
+		Me.Line1.Size = New System.Drawing.Size(560, 1)
+		Me.Line1.TabIndex = 440
+		Me.Line1.Text = "Line1"
+		Me.PerHourServiceCostTT.BackgroundStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+		Me.PerHourServiceCostTT.BackgroundStyle.Class = "DateTimeInputBackground"
+		Me.PerHourServiceCostTT.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+		Me.PerHourServiceCostTT.DisabledBackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+		Me.PerHourServiceCostTT.DisabledForeColor = System.Drawing.Color.Blue
+		Me.PerHourServiceCostTT.DisplayFormat = "#######0.##"
+		Me.PerHourServiceCostTT.Enabled = False
+		Me.PerHourServiceCostTT.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.PerHourServiceCostTT.ForeColor = System.Drawing.Color.Blue
+		Me.PerHourServiceCostTT.Increment = 1.0R
+		Me.PerHourServiceCostTT.Location = New System.Drawing.Point(280, 140)
+		Me.PerHourServiceCostTT.MaxValue = 1.0E+308R
+		Me.PerHourServiceCostTT.MinValue = 0R
+		Me.PerHourServiceCostTT.Name = "PerHourServiceCostTT"
+		Me.PerHourServiceCostTT.Size = New System.Drawing.Size(80, 22)
+		Me.PerHourServiceCostTT.TabIndex = 405
+		Me.Label54.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label54.ForeColor = System.Drawing.Color.Maroon
+		Me.Label54.Location = New System.Drawing.Point(20, 190)
+		Me.Label54.Name = "Label54"
+		Me.Label54.Size = New System.Drawing.Size(167, 18)
+		Me.Label54.StateCommon.ShortText.Color1 = System.Drawing.Color.Maroon
+		Me.Label54.StateCommon.ShortText.Color2 = System.Drawing.Color.Maroon
+		Me.Label54.StateCommon.ShortText.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label54.TabIndex = 410
+		Me.Label54.Values.Text = "Total Average Op. Cost (Rs.)"
+		Me.PerHourTotalAverageOpCostTT.BackgroundStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+		Me.PerHourTotalAverageOpCostTT.BackgroundStyle.Class = "DateTimeInputBackground"
+		Me.PerHourTotalAverageOpCostTT.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+		Me.PerHourTotalAverageOpCostTT.DisabledBackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+		Me.PerHourTotalAverageOpCostTT.DisabledForeColor = System.Drawing.Color.Blue
+		Me.PerHourTotalAverageOpCostTT.DisplayFormat = "#######0.##"
+		Me.PerHourTotalAverageOpCostTT.Enabled = False
+		Me.PerHourTotalAverageOpCostTT.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.PerHourTotalAverageOpCostTT.ForeColor = System.Drawing.Color.Blue
+		Me.PerHourTotalAverageOpCostTT.Increment = 1.0R
+		Me.PerHourTotalAverageOpCostTT.Location = New System.Drawing.Point(280, 190)
+		Me.PerHourTotalAverageOpCostTT.MaxValue = 1.0E+308R
+		Me.PerHourTotalAverageOpCostTT.MinValue = 0R
+		Me.PerHourTotalAverageOpCostTT.Name = "PerHourTotalAverageOpCostTT"
+		Me.PerHourTotalAverageOpCostTT.Size = New System.Drawing.Size(80, 22)
+		Me.PerHourTotalAverageOpCostTT.TabIndex = 411
+		Me.PerMonthDieselCosnumptionTT.BackgroundStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+		Me.PerMonthDieselCosnumptionTT.BackgroundStyle.Class = "DateTimeInputBackground"
+		Me.PerMonthDieselCosnumptionTT.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+		Me.PerMonthDieselCosnumptionTT.DisabledBackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+		Me.PerMonthDieselCosnumptionTT.DisabledForeColor = System.Drawing.Color.Blue
+		Me.PerMonthDieselCosnumptionTT.DisplayFormat = "#######0.##"
+		Me.PerMonthDieselCosnumptionTT.Enabled = False
+		Me.PerMonthDieselCosnumptionTT.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.PerMonthDieselCosnumptionTT.ForeColor = System.Drawing.Color.Blue
+		Me.PerMonthDieselCosnumptionTT.Increment = 1.0R
+		Me.PerMonthDieselCosnumptionTT.Location = New System.Drawing.Point(380, 50)
+		Me.PerMonthDieselCosnumptionTT.MaxValue = 1.0E+308R
+		Me.PerMonthDieselCosnumptionTT.MinValue = 0R
+		Me.PerMonthDieselCosnumptionTT.Name = "PerMonthDieselCosnumptionTT"
+		Me.PerMonthDieselCosnumptionTT.Size = New System.Drawing.Size(80, 22)
+		Me.PerMonthDieselCosnumptionTT.TabIndex = 413
+		Me.PerMonthDieselCostTT.BackgroundStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+		Me.PerMonthDieselCostTT.BackgroundStyle.Class = "DateTimeInputBackground"
+		Me.PerMonthDieselCostTT.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+		Me.PerMonthDieselCostTT.DisabledBackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+		Me.PerMonthDieselCostTT.DisabledForeColor = System.Drawing.Color.Blue
+		Me.PerMonthDieselCostTT.DisplayFormat = "#######0.##"
+		Me.PerMonthDieselCostTT.Enabled = False
+		Me.PerMonthDieselCostTT.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.PerMonthDieselCostTT.ForeColor = System.Drawing.Color.Blue
+		Me.PerMonthDieselCostTT.Increment = 1.0R
+		Me.PerMonthDieselCostTT.Location = New System.Drawing.Point(380, 80)
+		Me.PerMonthDieselCostTT.MaxValue = 1.0E+308R
+		Me.PerMonthDieselCostTT.MinValue = 0R
+		Me.PerMonthDieselCostTT.Name = "PerMonthDieselCostTT"
+		Me.PerMonthDieselCostTT.Size = New System.Drawing.Size(80, 22)
+		Me.PerMonthDieselCostTT.TabIndex = 414
+		Me.PerMonthLubOilCostTT.BackgroundStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+		Me.PerMonthLubOilCostTT.BackgroundStyle.Class = "DateTimeInputBackground"
+		Me.PerMonthLubOilCostTT.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+		Me.PerMonthLubOilCostTT.DisabledBackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+		Me.PerMonthLubOilCostTT.DisabledForeColor = System.Drawing.Color.Blue
+		Me.PerMonthLubOilCostTT.DisplayFormat = "#######0.##"
+		Me.PerMonthLubOilCostTT.Enabled = False
+		Me.PerMonthLubOilCostTT.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.PerMonthLubOilCostTT.ForeColor = System.Drawing.Color.Blue
+		Me.PerMonthLubOilCostTT.Increment = 1.0R
+		Me.PerMonthLubOilCostTT.Location = New System.Drawing.Point(380, 110)
+		Me.PerMonthLubOilCostTT.MaxValue = 1.0E+308R
+		Me.PerMonthLubOilCostTT.MinValue = 0R
+		Me.PerMonthLubOilCostTT.Name = "PerMonthLubOilCostTT"
+		Me.PerMonthLubOilCostTT.Size = New System.Drawing.Size(80, 22)
+		Me.PerMonthLubOilCostTT.TabIndex = 417
+		Me.Label47.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label47.ForeColor = System.Drawing.Color.Maroon
+		Me.Label47.Location = New System.Drawing.Point(490, 20)
+		Me.Label47.Name = "Label47"
+		Me.Label47.Size = New System.Drawing.Size(57, 18)
+		Me.Label47.StateCommon.ShortText.Color1 = System.Drawing.Color.Maroon
+		Me.Label47.StateCommon.ShortText.Color2 = System.Drawing.Color.Maroon
+		Me.Label47.StateCommon.ShortText.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Label47.TabIndex = 430
+		Me.Label47.Values.Text = "Per Year"
+		Me.PerMonthServiceCostTT.BackgroundStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+		Me.PerMonthServiceCostTT.BackgroundStyle.Class = "DateTimeInputBackground"
+		Me.PerMonthServiceCostTT.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+		Me.PerMonthServiceCostTT.DisabledBackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+		Me.PerMonthServiceCostTT.DisabledForeColor = System.Drawing.Color.Blue
+		Me.PerMonthServiceCostTT.DisplayFormat = "#######0.##"
+		Me.PerMonthServiceCostTT.Enabled = False
+		Me.PerMonthServiceCostTT.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.PerMonthServiceCostTT.ForeColor = System.Drawing.Color.Blue
+		Me.PerMonthServiceCostTT.Increment = 1.0R
+		Me.PerMonthServiceCostTT.Location = New System.Drawing.Point(380, 140)
+		Me.PerMonthServiceCostTT.MaxValue = 1.0E+308R
+		Me.PerMonthServiceCostTT.MinValue = 0R
+		Me.PerMonthServiceCostTT.Name = "PerMonthServiceCostTT"
+		Me.PerMonthServiceCostTT.Size = New System.Drawing.Size(80, 22)
+		Me.PerMonthServiceCostTT.TabIndex = 418
+		Me.PerYearTotalAverageOpCostTT.BackgroundStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+		Me.PerYearTotalAverageOpCostTT.BackgroundStyle.Class = "DateTimeInputBackground"
+		Me.PerYearTotalAverageOpCostTT.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+		Me.PerYearTotalAverageOpCostTT.DisabledBackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+		Me.PerYearTotalAverageOpCostTT.DisabledForeColor = System.Drawing.Color.Blue
+		Me.PerYearTotalAverageOpCostTT.DisplayFormat = "#######0.##"
+		Me.PerYearTotalAverageOpCostTT.Enabled = False
+		Me.PerYearTotalAverageOpCostTT.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.PerYearTotalAverageOpCostTT.ForeColor = System.Drawing.Color.Blue
+		Me.PerYearTotalAverageOpCostTT.Increment = 1.0R
+		Me.PerYearTotalAverageOpCostTT.Location = New System.Drawing.Point(480, 190)
+		Me.PerYearTotalAverageOpCostTT.MaxValue = 1.0E+308R
+		Me.PerYearTotalAverageOpCostTT.MinValue = 0R
+		Me.PerYearTotalAverageOpCostTT.Name = "PerYearTotalAverageOpCostTT"
+		Me.PerYearTotalAverageOpCostTT.Size = New System.Drawing.Size(80, 22)
+		Me.PerYearTotalAverageOpCostTT.TabIndex = 429
+		Me.PerMonthTotalAverageOpCostTT.BackgroundStyle.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+		Me.PerMonthTotalAverageOpCostTT.BackgroundStyle.Class = "DateTimeInputBackground"
+		Me.PerMonthTotalAverageOpCostTT.BackgroundStyle.CornerType = DevComponents.DotNetBar.eCornerType.Square
+		Me.PerMonthTotalAverageOpCostTT.DisabledBackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+		Me.PerMonthTotalAverageOpCostTT.DisabledForeColor = System.Drawing.Color.Blue
+		Me.PerMonthTotalAverageOpCostTT.DisplayFormat = "#######0.##"
+		Me.PerMonthTotalAverageOpCostTT.Enabled = False
+		Me.PerMonthTotalAverageOpCostTT.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.PerMonthTotalAverageOpCostTT.ForeColor = System.Drawing.Color.Blue
+		Me.PerMonthTotalAverageOpCostTT.Increment = 1.0R
+		Me.PerMonthTotalAverageOpCostTT.Location = New System.Drawing.Point(380, 190)
+		Me.PerMonthTotalAverageOpCostTT.MaxValue = 1.0E+308R
+		Me.PerMonthTotalAverageOpCostTT.MinValue = 0R
+		Me.PerMonthTotalAverageOpCostTT.Name = "PerMonthTotalAverageOpCostTT"
+		Me.PerMonthTotalAverageOpCostTT.Size = New System.Drawing.Size(80, 22)
+		Me.PerMonthTotalAverageOpCostTT.TabIndex = 420
+	End Sub
+
+End Class

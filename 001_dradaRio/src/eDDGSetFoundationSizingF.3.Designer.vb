@@ -1,0 +1,4 @@
+Partial Class eDDGSetFoundationSizingF
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+End Class

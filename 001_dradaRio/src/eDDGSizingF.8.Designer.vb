@@ -1,0 +1,57 @@
+Partial Class eDDGSizingF
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Friend WithEvents KryptonLabel13 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonHeaderGroup2 As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+    Friend WithEvents EncloserMT As DevComponents.Editors.DoubleInput
+    Friend WithEvents AltitudeMT As DevComponents.Editors.DoubleInput
+    Friend WithEvents AmbientTempMT As DevComponents.Editors.DoubleInput
+    Friend WithEvents KryptonLabel22 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents ALTEfficiencyMT As DevComponents.Editors.DoubleInput
+    Friend WithEvents KryptonLabel23 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents EngineAmbientTempDFMT As DevComponents.Editors.DoubleInput
+    Friend WithEvents EngineOverallDFMT As DevComponents.Editors.DoubleInput
+    Friend WithEvents KryptonLabel16 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents EngineAltitudeDFMT As DevComponents.Editors.DoubleInput
+    Friend WithEvents EngineEnclosureDFMT As DevComponents.Editors.DoubleInput
+    Friend WithEvents KryptonLabel17 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel18 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel19 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel20 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel21 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel14 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents MechanicalkWMT As DevComponents.Editors.DoubleInput
+    Friend WithEvents KryptonLabel15 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonHeaderGroup1 As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+    Friend WithEvents eDSpreadSheet As unvell.ReoGrid.ReoGridControl
+    Friend WithEvents SpreadSheetBS As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents LoadTypeOp4 As DevComponents.Editors.ComboItem
+    Friend WithEvents UnitExpO4 As DevComponents.Editors.ComboItem
+    Friend WithEvents QuantityExpT As DevComponents.Editors.DoubleInput
+    Friend WithEvents KryptonLabel10 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel26 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents LoadFactorExpT As DevComponents.Editors.DoubleInput
+    Friend WithEvents LoadNameGT As DataGridViewTextBoxColumn
+    Friend WithEvents LoadTypeGT As DataGridViewTextBoxColumn
+    Friend WithEvents RatingGT As DataGridViewTextBoxColumn
+    Friend WithEvents UnitGT As DataGridViewTextBoxColumn
+    Friend WithEvents FullLoadPFGT As DataGridViewTextBoxColumn
+    Friend WithEvents QuantityGT As DataGridViewTextBoxColumn
+    Friend WithEvents LoadFactorGT As DataGridViewTextBoxColumn
+    Friend WithEvents RatedOutputkVAGT As DataGridViewTextBoxColumn
+    Friend WithEvents FullLoadCurrentGT As DataGridViewTextBoxColumn
+    Friend WithEvents VDPerGT As DataGridViewTextBoxColumn
+    Friend WithEvents StarterGT As DataGridViewTextBoxColumn
+    Friend WithEvents EfficiencyPerGT As DataGridViewTextBoxColumn
+    Friend WithEvents StartingCurrentnIflGT As DataGridViewTextBoxColumn
+    Friend WithEvents RatedInputkVAGT As DataGridViewTextBoxColumn
+    Friend WithEvents StartingCurrentGT As DataGridViewTextBoxColumn
+    Friend WithEvents StartingkVAGT As DataGridViewTextBoxColumn
+    Friend WithEvents XddGT As DataGridViewTextBoxColumn
+    Friend WithEvents XddPUGT As DataGridViewTextBoxColumn
+    Friend WithEvents FullLoadVDGT As DataGridViewTextBoxColumn
+    Friend WithEvents FullLoadVDPercGT As DataGridViewTextBoxColumn
+    Friend WithEvents StartingVDPercGT As DataGridViewTextBoxColumn
+    Friend WithEvents StartingVDGT As DataGridViewTextBoxColumn
+    Friend WithEvents RecordNoGT As DataGridViewTextBoxColumn
+End Class

@@ -1,0 +1,52 @@
+Partial Class eDDeviceLibrarySpreadSheetF
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Private WithEvents eDTSBSLeft As System.Windows.Forms.ToolStripSplitButton
+    Private WithEvents eDTSBSLeftSolid As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents eDTSBSLeftBold As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents eDTSBSLeftDotted As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents eDTSBSLeftDash As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents eDTSBSRight As System.Windows.Forms.ToolStripSplitButton
+    Private WithEvents eDTSBSRightSolid As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents eDTSBSRightBold As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents eDTSBSRightDot As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents eDTSBSRightDash As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents eDTSBS6 As System.Windows.Forms.ToolStripSeparator
+    Private WithEvents eDTSBSFSlash As System.Windows.Forms.ToolStripSplitButton
+    Private WithEvents eDTSBSFSlashSolid As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents eDTSBSFSlashBold As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents eDTSBSFSlashDotted As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents eDTSBSFSlashDash As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents eDTSBSBSlash As System.Windows.Forms.ToolStripSplitButton
+    Private WithEvents eDTSBSBSlashSolid As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents eDTSBSBSlashBold As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents eDTSBSBSlashDotted As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents eDTSBSBSlashDash As System.Windows.Forms.ToolStripMenuItem
+    Private WithEvents eDTSBS7 As System.Windows.Forms.ToolStripSeparator
+    Private WithEvents eDTSBMerge As System.Windows.Forms.ToolStripButton
+    Private WithEvents eDTSBUnMerge As System.Windows.Forms.ToolStripButton
+    Private WithEvents eDTSBS8 As System.Windows.Forms.ToolStripSeparator
+    Private WithEvents eDTSBSForeColor As System.Windows.Forms.ToolStripButton
+    Private WithEvents eDStatusStrip As System.Windows.Forms.StatusStrip
+    Private WithEvents eDSSLabel As System.Windows.Forms.ToolStripStatusLabel
+    Private WithEvents eDSSRangeInfo As System.Windows.Forms.ToolStripStatusLabel
+    Private WithEvents eDToolStripSecond As System.Windows.Forms.ToolStrip
+    Private WithEvents eDTSBTextSize As System.Windows.Forms.ToolStripComboBox
+    Private WithEvents eDTSBTextEnlarge As System.Windows.Forms.ToolStripButton
+    Private WithEvents eDTSBTextSmall As System.Windows.Forms.ToolStripButton
+    Private WithEvents eDTSBTextBold As System.Windows.Forms.ToolStripButton
+    Private WithEvents eDTSBTextItalic As System.Windows.Forms.ToolStripButton
+    Private WithEvents eDTSBTextUnderLine As System.Windows.Forms.ToolStripButton
+    Private WithEvents eDTSBTextStrikeThrough As System.Windows.Forms.ToolStripButton
+    Private WithEvents eDTSBS9 As System.Windows.Forms.ToolStripSeparator
+    Private WithEvents eDTSBTextWrap As System.Windows.Forms.ToolStripButton
+    Private WithEvents eDTSBS10 As System.Windows.Forms.ToolStripSeparator
+    Private WithEvents eDTSBTextAlignLeft As System.Windows.Forms.ToolStripButton
+    Private WithEvents eDTSBTextAlignCenter As System.Windows.Forms.ToolStripButton
+    Private WithEvents eDTSBTextAlignRight As System.Windows.Forms.ToolStripButton
+    Private WithEvents eDTSBTextAlignJustify As System.Windows.Forms.ToolStripButton
+    Private WithEvents eDTSBS11 As System.Windows.Forms.ToolStripSeparator
+    Private WithEvents eDTSBTextAlignTop As System.Windows.Forms.ToolStripButton
+    Private WithEvents eDTSBTextAlignMiddle As System.Windows.Forms.ToolStripButton
+    Private WithEvents eDTSBTextAlignBottom As System.Windows.Forms.ToolStripButton
+End Class

@@ -1,0 +1,4 @@
+Partial Class eDEquipmentFoundationSizingF
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+End Class

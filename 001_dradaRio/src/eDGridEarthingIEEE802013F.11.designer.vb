@@ -1,0 +1,65 @@
+Partial Class eDGridEarthingIEEE802013F
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Friend WithEvents eDRevisionR5 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDRevisionR6 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDRevisionR7 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDRevisionR8 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDRevisionR9 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDRevisionR10 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDKLRevisionDate As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents StoredCalculationG As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+    Friend WithEvents OpenB As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents ReportB As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents DeleteB As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents CreateCopyB As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents SavedDataGridT As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents ProjectName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DesignID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents RevisionNo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents RevisionDate As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents eDSaveProject As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
+    Friend WithEvents eDOpenProject As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
+    Friend WithEvents KryptonPage1 As ComponentFactory.Krypton.Navigator.KryptonPage
+    'RISER CALCULATION
+    Friend WithEvents eDRiserCalculationFlyPanel As ComponentFactory.Krypton.Toolkit.KryptonSplitContainer
+    Friend WithEvents eDRiserCalculationFlyCalB As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents eDRiserCalculationFlyCloseB As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonLabel51 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RiserCalculationG As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+    Friend WithEvents KryptonLabel13 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RiserMaterialT As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents KryptonLabel58 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RiserConductorSizeT As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents RiserConductorShapeT As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents KryptonLabel57 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RiserConductorWeightTT As DevComponents.Editors.DoubleInput
+    Friend WithEvents KryptonLabel55 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RiserConductorQtyTT As DevComponents.Editors.DoubleInput
+    Friend WithEvents KryptonLabel52 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents AvgPedestalHeightT As DevComponents.Editors.DoubleInput
+    Friend WithEvents KryptonLabel60 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents NoofPedestalsT As DevComponents.Editors.DoubleInput
+    Friend WithEvents KryptonLabel65 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel66 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel69 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents eDMaterialFlyPanel As ComponentFactory.Krypton.Toolkit.KryptonSplitContainer
+    Friend WithEvents eDMaterialFlyClose As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents eDFlyHeaderText As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents MaterialG As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+    Friend WithEvents KryptonLabel54 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel53 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents MTCAPT As DevComponents.Editors.DoubleInput
+    Friend WithEvents Label1 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label50 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label40 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label51 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label59 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label64 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents MMAxMaterialTempT As DevComponents.Editors.DoubleInput
+    Friend WithEvents MThermalCoEffOfResiT As DevComponents.Editors.DoubleInput
+    Friend WithEvents MResistivityT As DevComponents.Editors.DoubleInput
+    Friend WithEvents Label68 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents MTypeOfJointT As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents ComboItem22 As DevComponents.Editors.ComboItem
+End Class

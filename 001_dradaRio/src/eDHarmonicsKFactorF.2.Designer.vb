@@ -1,0 +1,7 @@
+Imports ComponentFactory.Krypton.Toolkit
+Imports ComponentFactory.Krypton.Navigator
+
+Partial Class eDHarmonicsKFactorF
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+End Class

@@ -1,0 +1,126 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class eDHarmonicsKFactorF
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents eDHighlighter As DevComponents.DotNetBar.Validator.Highlighter
+    Friend WithEvents FactorKRB As System.Windows.Forms.RadioButton
+    Friend WithEvents KFactorRB As System.Windows.Forms.RadioButton
+    Friend WithEvents OutputG As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+    Friend WithEvents SystemHarmonicsCurrentDetailsG As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+    Friend WithEvents CalculationMethodG As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+    Friend WithEvents eDTabControl As ComponentFactory.Krypton.Navigator.KryptonNavigator
+    Friend WithEvents ResultB As ComponentFactory.Krypton.Navigator.ButtonSpecNavigator
+    Friend WithEvents InputTabT As ComponentFactory.Krypton.Navigator.KryptonPage
+    Friend WithEvents ResultsTabT As ComponentFactory.Krypton.Navigator.KryptonPage
+    Friend WithEvents SavedTabT As ComponentFactory.Krypton.Navigator.KryptonPage
+    Friend WithEvents RetrieveTabT As ComponentFactory.Krypton.Navigator.KryptonPage
+    Friend WithEvents HOrderData As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents CalculationsParametersG As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+    Friend WithEvents KT As DevComponents.Editors.DoubleInput
+    Friend WithEvents L2 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RMSCurrentT As DevComponents.Editors.DoubleInput
+    Friend WithEvents L1 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents ProjectNameDGVC As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DesignIDDGVC As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents RevisionNoDGVC As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents RevisionDateDGVC As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents LabelX1 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents DataGridViewComboBoxExColumn2 As DevComponents.DotNetBar.Controls.DataGridViewComboBoxExColumn
+    Friend WithEvents DataGridViewDoubleInputColumn2 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn8 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn10 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SampleDataB As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents EddyE As DevComponents.Editors.DoubleInput
+    Friend WithEvents e As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents DataGridViewDoubleInputColumn1 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents DataGridViewDoubleInputColumn3 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents DataGridViewDoubleInputColumn4 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents DataGridViewDoubleInputColumn5 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents DataGridViewDoubleInputColumn6 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents DataGridViewDoubleInputColumn7 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents DataGridViewDoubleInputColumn8 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents DataGridViewComboBoxExColumn1 As DevComponents.DotNetBar.Controls.DataGridViewComboBoxExColumn
+    Friend WithEvents DataGridViewDoubleInputColumn9 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents DeratedToT As DevComponents.Editors.DoubleInput
+    Friend WithEvents L3 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label1 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents eDSuperTooltip As DevComponents.DotNetBar.SuperTooltip
+    Friend WithEvents IThDDataGridInput As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents IThDDataGridOutput As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents EddyQ As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents ComboItem2 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem1 As DevComponents.Editors.ComboItem
+    Friend WithEvents SelectedKRatingT As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents ComboItem3 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem6 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem7 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem8 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem4 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem9 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem5 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDSuperToolTipB As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
+    Friend WithEvents eDSupportB As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
+    Friend WithEvents HOrderGD As DevComponents.DotNetBar.Controls.DataGridViewComboBoxExColumn
+    Friend WithEvents HMagnitudeGD As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents HOrderGDOutput As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents HMagnitudeGDOutput As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents InSquare As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents InByI1 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents InByI1Square As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents InByISquare As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents C1 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents C2 As DevComponents.DotNetBar.Controls.DataGridViewDoubleInputColumn
+    Friend WithEvents ProjectDetailsG As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+    Friend WithEvents SaveB As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents ProjectNameT As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents EquipmentIDT As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents eDKLProjectName As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents eDKLRemarks As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RemarksT As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents eDKLEquipmentID As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents DesignIDT As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents DesignByT As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents eDKLDesignedID As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents eDKLDesignedBy As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents eDKLRevisionNo As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RevisionDateT As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents RevisionNoT As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents eDRevisionR0 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDRevisionR1 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDRevisionR2 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDRevisionR3 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDRevisionR4 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDRevisionR5 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDRevisionR6 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDRevisionR7 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDRevisionR8 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDRevisionR9 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDRevisionR10 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDKLRevisionDate As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents StoredCalculationG As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+    Friend WithEvents OpenB As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents ReportB As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents DeleteB As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents CreateCopyB As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents SavedDataGridT As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents ProjectName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DesignID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents RevisionNo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents RevisionDate As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents eDSaveProject As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
+    Friend WithEvents eDOpenProject As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
+
+    Private eDProjectData As DataTable
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class eDLightningProtectionIECF
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+End Class

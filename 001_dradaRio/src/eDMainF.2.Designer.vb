@@ -1,0 +1,55 @@
+Partial Class eDMainF
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Friend WithEvents eDKRGBCalculatorShow As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents eDKRGBPowerCalculatorShow As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents eDActivityTimer As System.Windows.Forms.Timer
+    Friend WithEvents eDLibraryImgList As System.Windows.Forms.ImageList
+    Friend WithEvents eDMainNavigator As ComponentFactory.Krypton.Navigator.KryptonNavigator
+    Friend WithEvents eDMainPanel As ComponentFactory.Krypton.Navigator.KryptonPage
+    Friend WithEvents eDKCMNOpenProject As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents eDKOpenTools As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents eDKOpenSLD As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents eDKOpenPanelGA As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents eDKCMNewProject As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents eDKNewTools As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents eDKNewSLD As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents eDKNewPanelGA As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents eDKLWhatsNew As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents eDKLVelmeNia As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents eDKLdradaRio As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents eDKLRecentProjects As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents eDKCMTray As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents eDTrayAbout As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents eDTrayShow As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents eDTrayExit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents eDTrayS1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents eDTrayS2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents eDKRGToolsOptions As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+    Friend WithEvents eDKRGBSetting4 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines
+    Friend WithEvents eDTabSelectionT As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupComboBox
+    Friend WithEvents eDTabControlTextT As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupComboBox
+    Friend WithEvents eDProcessTimer As System.Windows.Forms.Timer
+    Friend WithEvents eDImageList As System.Windows.Forms.ImageList
+    Friend WithEvents eDKRGBSetting5 As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupLines
+    Friend WithEvents eDKRGBShowToolTip As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents eDKRGSaveSettings As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroup
+    Friend WithEvents eDKRGT As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupTriple
+    Friend WithEvents eDKRGBSaveSetting As ComponentFactory.Krypton.Ribbon.KryptonRibbonGroupButton
+    Friend WithEvents eDBarStatus As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents eDSpentTime As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents eDDeviceLibraryLoading As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents eDSBLogInDate As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents eDSBUserType As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents eDSBReady As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents eDSBProgress As DevComponents.DotNetBar.Controls.ProgressBarX
+    Friend WithEvents eDSBUser As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents eDSBLogInTime As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents eDLibraryLoading As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents eDProjectLoading As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents eDINetAvailable As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents eDWeb As System.Windows.Forms.WebBrowser
+    Friend WithEvents eDFlyHeaderText As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Public WithEvents eDFlyPanel As System.Windows.Forms.Panel
+    Public WithEvents eDTabImageList As System.Windows.Forms.ImageList
+End Class

@@ -1,0 +1,54 @@
+Imports System.IO
+Imports System.Xml
+Partial Public Class eDPECS_IEC603645542011F
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    ''' <summary>
+    ''' Loads only the first row, and only when the file's first table has this calculation's name.
+    ''' </summary>
+    Private Sub eDOpenProject_Click(ByVal sender As Object, ByVal e As EventArgs) Handles eDOpenProject.Click
+        Dim eDDataSet As New DataSet
+        ' An empty result means no file was chosen; otherwise the path is taken from
+        ' eDMainF.eDOpenDlg.Tag.
+        If dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "" Then Exit Sub
+        Try
+            Dim rdr As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+            ' With no resolver, the reader fetches no external DTDs or entities named in the file.
+            rdr.XmlResolver = Nothing
+            eDDataSet.ReadXml(rdr)
+            rdr.Close()
+            If (eDDataSet.Tables(0).TableName = "Protective Earthing Conductor Sizing IEC:60364") Then
+                eDOpenProjectParameters(eDDataSet.Tables(0).Rows(0))
+            Else
+                dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
+                Exit Sub
+            End If
+
+        Catch ex As Exception
+            dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
+            Exit Sub
+        End Try
+        dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
+        eDTabControl.SelectedIndex = 0
+    End Sub
+
+    ''' <summary>
+    ''' Adds the current inputs as a new row to the shared table and writes that table to the chosen
+    ''' file.
+    ''' </summary>
+    Private Sub eDSaveProject_Click(ByVal sender As Object, ByVal e As EventArgs) Handles eDSaveProject.Click
+        If dradaRioOpenSaveDLG("*.eDx", "New", "dradaRio Project (Scratch Work) Files |", "dradaRio - Save Scratch Work Calculation") = "" Then Exit Sub
+        If File.Exists(eDMainF.eDOpenDlg.Tag) Then
+            File.Delete(eDMainF.eDOpenDlg.Tag)
+            File.Create(eDMainF.eDOpenDlg.Tag).Close()
+        Else
+            File.Create(eDMainF.eDOpenDlg.Tag).Close()
+        End If
+        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEC:60364").Rows.Add()
+        eDSaveProjectParameters(dradaRioRecordRow(0))
+        dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEC:60364").WriteXml(eDMainF.eDOpenDlg.Tag)
+        Me.TextExtra = ""
+        Me.Tag = "Data Modified"
+        dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
+    End Sub
+End Class

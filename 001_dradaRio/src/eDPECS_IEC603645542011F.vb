@@ -1,0 +1,8 @@
+#Region "Imports"
+Imports ComponentFactory.Krypton.Toolkit
+#End Region
+
+Partial Public Class eDPECS_IEC603645542011F
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class eDPECS_IEEE802000F
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+End Class

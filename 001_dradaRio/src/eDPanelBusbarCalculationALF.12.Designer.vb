@@ -1,0 +1,4 @@
+Partial Class eDPanelBusbarCalculationALF
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+End Class

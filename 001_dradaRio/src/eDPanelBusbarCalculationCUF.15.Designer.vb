@@ -1,0 +1,4 @@
+Partial Class eDPanelBusbarCalculationCUF
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class eDRelaySettingCalculationF
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+End Class

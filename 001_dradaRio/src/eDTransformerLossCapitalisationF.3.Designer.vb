@@ -1,0 +1,56 @@
+Partial Class eDTransformerLossCapitalisationF
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Friend WithEvents Factor2T As DevComponents.Editors.DoubleInput
+    Friend WithEvents Factor1T As DevComponents.Editors.DoubleInput
+    Friend WithEvents AlfT As DevComponents.Editors.DoubleInput
+    Friend WithEvents ProjectDetailsG As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+    Friend WithEvents SaveB As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents ProjectNameT As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents EquipmentIDT As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents eDKLProjectName As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents eDKLRemarks As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RemarksT As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents eDKLEquipmentID As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents DesignIDT As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents DesignByT As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents eDKLDesignedID As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents eDKLDesignedBy As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents eDKLRevisionNo As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents RevisionDateT As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents RevisionNoT As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents eDRevisionR0 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDRevisionR1 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDRevisionR2 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDRevisionR3 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDRevisionR4 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDRevisionR5 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDRevisionR6 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDRevisionR7 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDRevisionR8 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDRevisionR9 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDRevisionR10 As DevComponents.Editors.ComboItem
+    Friend WithEvents eDKLRevisionDate As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents StoredCalculationG As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+    Friend WithEvents OpenB As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents ReportB As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents DeleteB As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents CreateCopyB As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents SavedDataGridT As DevComponents.DotNetBar.Controls.DataGridViewX
+    Friend WithEvents ProjectName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DesignID As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents RevisionNo As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents RevisionDate As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AddLoadB As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents InsertLoadB As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents ChangeLoadB As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents TrIDGT As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents IronLossGT As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CuLossGT As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AuxLossGT As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents QuotedPriceGT As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CapCostGT As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents eDSaveProject As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
+    Friend WithEvents eDOpenProject As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
+    Friend WithEvents KryptonLabel13 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+End Class

@@ -1,0 +1,4 @@
+Partial Class eDeExcel
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+End Class
