@@ -403,7 +403,7 @@ Module cytaVikGlobal
     Public Sub dradaRioEncryptFile(eDFileName As String, eDTempFileName As String)
         Try
             eDEnCryptDecrypt = New eDCrypt.eDCrypt()
-            eDEnCryptDecrypt.eDEncryptFile(eDFileName, eDTempFileName, "YOUR_FILE_PASSWORD_HERE")
+            eDEnCryptDecrypt.eDEncryptFile(eDFileName, eDTempFileName, "<ENCRYPTION-PASSWORD>")
             File.Delete(eDFileName)
             File.Copy(eDTempFileName, eDFileName)
             File.Delete(eDTempFileName)
@@ -417,7 +417,7 @@ Module cytaVikGlobal
     Public Sub dradaRioDecryptFile(eDFileName As String, eDTempFileName As String)
         Try
             eDEnCryptDecrypt = New eDCrypt.eDCrypt()
-            eDEnCryptDecrypt.eDDecryptFile(eDFileName, eDTempFileName, "YOUR_FILE_PASSWORD_HERE")
+            eDEnCryptDecrypt.eDDecryptFile(eDFileName, eDTempFileName, "<ENCRYPTION-PASSWORD>")
             File.Delete(eDFileName)
             File.Copy(eDTempFileName, eDFileName)
             File.Delete(eDTempFileName)
