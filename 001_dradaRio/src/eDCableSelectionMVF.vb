@@ -36,7 +36,6 @@ Partial Public Class eDCableSelectionMVF
     Private eDDataTable As System.Data.DataTable
     Private eDDataTableView As System.Data.DataView
     Private eDRowNo As Integer
-    Private eDCellNo As Integer
     ''' <summary>
     ''' This field stays Nothing until it is assigned. Any member access before then throws
     ''' NullReferenceException.

@@ -381,4 +381,15 @@ Partial Public Class eDDeviceLibrarySpreadSheetF
         End Select
     End Sub
 
+    ''' <summary>
+    ''' Freezes the rows above and the columns left of the selection's top-left cell.
+    ''' </summary>
+    Private Sub eDTSBFreezePan_Click(sender As Object, e As EventArgs) Handles eDTSBFreezePan.Click
+        eDWorkSheet.FreezeToCell(eDWorkSheet.SelectionRange.Row, eDWorkSheet.SelectionRange.Col)
+    End Sub
+
+    Private Sub eDTSBUnFreezePan_Click(sender As Object, e As EventArgs) Handles eDTSBUnFreezePan.Click
+        eDWorkSheet.Unfreeze()
+    End Sub
+
 End Class

@@ -16,7 +16,7 @@ Partial Class eDMainF
     Friend WithEvents eDKNewSLD As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents eDKNewPanelGA As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents eDKLWhatsNew As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
-    Friend WithEvents eDKLVelmeNia As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents eDKLJPBelnoNix As ComponentFactory.Krypton.Toolkit.KryptonLabel
     Friend WithEvents eDKLdradaRio As ComponentFactory.Krypton.Toolkit.KryptonLabel
     Friend WithEvents eDKLRecentProjects As ComponentFactory.Krypton.Toolkit.KryptonLabel
     Friend WithEvents eDKCMTray As System.Windows.Forms.ContextMenuStrip

@@ -442,7 +442,7 @@ Partial Public Class eDMainF
 							Call dradaRioTaskDLG(dradaRioErrorMsgHeader(1), "Library Is Open", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "", "www.vendor.example", MessageBoxIcon.Information)
 						Else
 							eDItem.Checked = True
-							eDKForm = New eDLibraryF
+							eDKForm = New eDeExcel
 							' The form gets the DataTable named by the menu item text through its
 							' Tag.
 							eDKForm.Tag = dradaRioLibraryDataSet.Tables(eDItem.Text)
@@ -463,7 +463,7 @@ Partial Public Class eDMainF
 							Call dradaRioTaskDLG(dradaRioErrorMsgHeader(1), "Library Is Open", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "", "www.vendor.example", MessageBoxIcon.Information)
 						Else
 							eDItem.Checked = True
-							eDKForm = New eDLibraryF
+							eDKForm = New eDeExcel
 							eDKForm.Tag = dradaRioDeviceLibraryDataSet.Tables(eDItem.Text)
 							eDKForm.Show(Me)
 							AddHandler eDKForm.Disposed, AddressOf eDDeviceLibraryF_Disposed

@@ -104,20 +104,12 @@ Partial Public Class eDMainF
     Private eDItem As KryptonListItem
     Private eDKForm As KryptonForm
 
-    Private eDKGroup As KryptonRibbonGroup
-    Private eDKGroupTripple As KryptonRibbonGroupTriple
-    Private eDKGroupButton As KryptonRibbonGroupButton
-
-    Private eDContextMenuStrip As System.Windows.Forms.ContextMenuStrip
-
-    Private eDListItem As DevComponents.DotNetBar.ListBoxItem
     ''' <summary>
     ''' Boolean fields start False and numeric fields start 0 until code assigns them. Any test made
     ''' before assignment sees those defaults.
     ''' </summary>
     Private eDMDBCompareAuthenticated As Boolean
     Private eDProjectUpgraded As Boolean
-    Private eDProjectRecDocI As Long
     Private eDMRUPath As String
 
 

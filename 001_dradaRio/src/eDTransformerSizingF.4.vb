@@ -4,7 +4,7 @@ Imports System.Drawing.Drawing2D
 Imports System.Drawing.Imaging
 Imports System.Drawing.Printing
 Imports System.Runtime.Serialization.Formatters.Binary
-Imports dradaRio.eDControlTreeView
+Imports eDControlTreeView
 
 Partial Public Class eDTransformerSizingF
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm

@@ -22,7 +22,7 @@ Partial Public Class eDeExcel
     ''' table the caller stored in Tag, and then fills the sheet. LoadDatabase comes last, so both
     ''' fields are already set when it runs.
     ''' </summary>
-    Private Sub eDeExcel_Load(sender As Object, e As EventArgs)
+    Private Sub eDeExcel_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' This keeps whichever worksheet is current at load time. If the active sheet in the
         ' control changes later, this field is not updated.
         eDWorksheet = eDSpreadSheet.CurrentWorksheet
@@ -35,5 +35,21 @@ Partial Public Class eDeExcel
         LoadDatabase()
     End Sub
 
+    ''' <summary>
+    ''' Fills the sheet from the library table: one sheet column per table column, headed by the
+    ''' column name, and one sheet row per table row.
+    ''' </summary>
+    Private Sub LoadDatabase()
+        eDWorksheet.SetRows(Math.Max(eDLibraryTable.Rows.Count, 1))
+        eDWorksheet.SetCols(Math.Max(eDLibraryTable.Columns.Count, 1))
+        For j As Integer = 0 To eDLibraryTable.Columns.Count - 1
+            eDWorksheet.ColumnHeaders.Item(j).Text = eDLibraryTable.Columns(j).ColumnName
+        Next
+        For i As Integer = 0 To eDLibraryTable.Rows.Count - 1
+            For j As Integer = 0 To eDLibraryTable.Columns.Count - 1
+                eDWorksheet(i, j) = eDLibraryTable.Rows(i)(j)
+            Next
+        Next
+    End Sub
 
 End Class
