@@ -11,13 +11,13 @@ Namespace Global.System.Data.OleDb
 
         Friend Const ExternalAlias As String = "eDJetExternal"
 
-        ' Jet (and .NET DataType.Name) column types that SQLite or Mono.Data.Sqlite would read as another type.
+        ' Jet column types, and the DataType.Name that dradaRioAlterTable writes as a type, that SQLite or
+        ' Mono.Data.Sqlite would read as another type (Mono.Data.Sqlite matches a type by its first letters, so
+        ' Int64 would come back as INT, Int32; SQLite gives STRING numeric affinity, turning "1.0" into 1).
         ' COUNTER is the table's key, so that a command builder can update its rows.
         Private Shared ReadOnly eDTypeMap As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {
             {"COUNTER", "INTEGER PRIMARY KEY AUTOINCREMENT"},
-            {"AUTOINCREMENT", "INTEGER PRIMARY KEY AUTOINCREMENT"},
             {"STRING", "TEXT"},
-            {"MEMO", "TEXT"},
             {"INT64", "BIGINT"},
             {"INT16", "SMALLINT"},
             {"SINGLE", "REAL"},
