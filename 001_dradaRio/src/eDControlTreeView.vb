@@ -252,6 +252,8 @@ Namespace Global.eDControlTreeView
             End If
             Dim eDOrigin = eDSlots(eDNodes(0))
             Dim eDLevel = eDLevelHeight()
+            ' Scrolled content moves up and left by the scroll bars' values.
+            Dim eDScroll = If(AutoScroll, New Point(HorizontalScroll.Value, VerticalScroll.Value), Point.Empty)
             For Each eDPair In eDSlots
                 Dim eDControl = eDPair.Key.Control
                 If eDControl Is Nothing Then Continue For
@@ -261,7 +263,7 @@ Namespace Global.eDControlTreeView
                     eDDepth += 1
                     eDUp = eDUp.Parent
                 End While
-                eDControl.Location = New Point(CInt(Padding.Left + (eDPair.Value - eDOrigin) * IndentWidth) + AutoScrollPosition.X, Padding.Top + 10 + eDDepth * eDLevel + AutoScrollPosition.Y)
+                eDControl.Location = New Point(CInt(Padding.Left + (eDPair.Value - eDOrigin) * IndentWidth) - eDScroll.X, Padding.Top + 10 + eDDepth * eDLevel - eDScroll.Y)
             Next
             Invalidate()
         End Sub
