@@ -1,0 +1,53 @@
+-- Air Changes: air changes per hour (minimum, maximum) by room, as the usual ventilation tables
+-- (NBC Part 8 / IS 3103 practice) give them. Area Exhaust Fan Calculation takes Min and Application Area.
+CREATE TABLE [Air Changes] (
+    [PID] INTEGER PRIMARY KEY AUTOINCREMENT,
+    [ID] LONG,
+    [VNo] TEXT(255),
+    [VDate] DATETIME,
+    [Application Area] TEXT(255),
+    [Min] DOUBLE,
+    [Max] DOUBLE,
+    [Database Owner] TEXT(255)
+);
+INSERT INTO [Air Changes] ([PID], [ID], [VNo], [VDate], [Application Area], [Min], [Max], [Database Owner]) VALUES
+    (1, 1, '1.0.1.5', '2024-03-25 00:00:00', 'Assembly Hall / Auditorium', 4, 8, 'dradaRio'),
+    (2, 2, '1.0.1.5', '2024-03-25 00:00:00', 'Bakery', 20, 30, 'dradaRio'),
+    (3, 3, '1.0.1.5', '2024-03-25 00:00:00', 'Bank / Office', 6, 10, 'dradaRio'),
+    (4, 4, '1.0.1.5', '2024-03-25 00:00:00', 'Bathroom', 6, 10, 'dradaRio'),
+    (5, 5, '1.0.1.5', '2024-03-25 00:00:00', 'Battery Room', 10, 15, 'dradaRio'),
+    (6, 6, '1.0.1.5', '2024-03-25 00:00:00', 'Boiler Room', 15, 20, 'dradaRio'),
+    (7, 7, '1.0.1.5', '2024-03-25 00:00:00', 'Canteen / Cafeteria', 12, 15, 'dradaRio'),
+    (8, 8, '1.0.1.5', '2024-03-25 00:00:00', 'Class Room', 3, 4, 'dradaRio'),
+    (9, 9, '1.0.1.5', '2024-03-25 00:00:00', 'Compressor Room', 10, 15, 'dradaRio'),
+    (10, 10, '1.0.1.5', '2024-03-25 00:00:00', 'Conference Room', 8, 12, 'dradaRio'),
+    (11, 11, '1.0.1.5', '2024-03-25 00:00:00', 'Control Room', 6, 10, 'dradaRio'),
+    (12, 12, '1.0.1.5', '2024-03-25 00:00:00', 'Diesel Generator Room', 20, 30, 'dradaRio'),
+    (13, 13, '1.0.1.5', '2024-03-25 00:00:00', 'Dining Hall', 12, 15, 'dradaRio'),
+    (14, 14, '1.0.1.5', '2024-03-25 00:00:00', 'Electrical Switchgear Room', 10, 15, 'dradaRio'),
+    (15, 15, '1.0.1.5', '2024-03-25 00:00:00', 'Factory / Workshop', 8, 12, 'dradaRio'),
+    (16, 16, '1.0.1.5', '2024-03-25 00:00:00', 'Foundry', 15, 30, 'dradaRio'),
+    (17, 17, '1.0.1.5', '2024-03-25 00:00:00', 'Garage / Car Parking', 6, 8, 'dradaRio'),
+    (18, 18, '1.0.1.5', '2024-03-25 00:00:00', 'Hospital Ward', 6, 8, 'dradaRio'),
+    (19, 19, '1.0.1.5', '2024-03-25 00:00:00', 'Kitchen (Commercial)', 20, 30, 'dradaRio'),
+    (20, 20, '1.0.1.5', '2024-03-25 00:00:00', 'Laboratory', 6, 12, 'dradaRio'),
+    (21, 21, '1.0.1.5', '2024-03-25 00:00:00', 'Laundry', 10, 15, 'dradaRio'),
+    (22, 22, '1.0.1.5', '2024-03-25 00:00:00', 'Library', 3, 4, 'dradaRio'),
+    (23, 23, '1.0.1.5', '2024-03-25 00:00:00', 'Locker Room', 4, 6, 'dradaRio'),
+    (24, 24, '1.0.1.5', '2024-03-25 00:00:00', 'Paint Shop', 20, 30, 'dradaRio'),
+    (25, 25, '1.0.1.5', '2024-03-25 00:00:00', 'Pump Room', 10, 15, 'dradaRio'),
+    (26, 26, '1.0.1.5', '2024-03-25 00:00:00', 'Restaurant', 8, 12, 'dradaRio'),
+    (27, 27, '1.0.1.5', '2024-03-25 00:00:00', 'Shop / Retail', 6, 10, 'dradaRio'),
+    (28, 28, '1.0.1.5', '2024-03-25 00:00:00', 'Store / Godown', 2, 4, 'dradaRio'),
+    (29, 29, '1.0.1.5', '2024-03-25 00:00:00', 'Toilet (Public)', 10, 15, 'dradaRio'),
+    (30, 30, '1.0.1.5', '2024-03-25 00:00:00', 'Transformer Room', 15, 20, 'dradaRio'),
+    (31, 31, '1.0.1.5', '2024-03-25 00:00:00', 'Warehouse', 2, 4, 'dradaRio');
+INSERT INTO [Library Master Table] ([ID], [VNo], [VDate], [Group Name], [Database], [Database Columns], [Columns Weightage]) VALUES
+    (1, '1.0.1.5', '2024-03-25 00:00:00', 'HVAC', 'Air Changes', 'PID', 'VIMP'),
+    (2, '1.0.1.5', '2024-03-25 00:00:00', 'HVAC', 'Air Changes', 'ID', 'VIMP'),
+    (3, '1.0.1.5', '2024-03-25 00:00:00', 'HVAC', 'Air Changes', 'VNo', 'VIMP'),
+    (4, '1.0.1.5', '2024-03-25 00:00:00', 'HVAC', 'Air Changes', 'VDate', 'VIMP'),
+    (5, '1.0.1.5', '2024-03-25 00:00:00', 'HVAC', 'Air Changes', 'Application Area', 'IMP'),
+    (6, '1.0.1.5', '2024-03-25 00:00:00', 'HVAC', 'Air Changes', 'Min', 'IMP'),
+    (7, '1.0.1.5', '2024-03-25 00:00:00', 'HVAC', 'Air Changes', 'Max', 'IMP'),
+    (8, '1.0.1.5', '2024-03-25 00:00:00', 'HVAC', 'Air Changes', 'Database Owner', 'VIMP');
