@@ -1,6 +1,8 @@
 ' Stand-in for the Windows Script runtime's "Scripting.FileSystemObject" and its Drive, as the
 ' programs make them with CreateObject. There is no COM here: Mono's Visual Basic CreateObject
-' makes the class of the program's folder whose ProgId attribute is the name asked for (checked).
+' looks through the .dll and .exe files of the program's folder and of the calling assembly's
+' folder and makes the class whose ProgId attribute is the name asked for (checked under Mono 6.8),
+' so this class is found in stubs.dll beside the program.
 ' A drive is the Linux filesystem mount that holds a path. Its SerialNumber is read from that
 ' filesystem, never fixed: the filesystem ID that statvfs(3) gives (f_fsid, which ext4 and most
 ' disk filesystems derive from their UUID), its two 32-bit halves joined by exclusive or; where
@@ -12,7 +14,6 @@ Imports System.Runtime.InteropServices
 Namespace Scripting
 
     <ProgId("Scripting.FileSystemObject")>
-    <ComVisible(True)>
     Public Class FileSystemObject
 
         ''' <summary>

@@ -1,6 +1,6 @@
 ' Stand-in for the Windows Script Host's "WScript.Shell" object and the shortcut it makes, as the
 ' setup makes them with CreateObject (Mono's Visual Basic CreateObject finds the class by its
-' ProgId attribute). Save writes a Windows shortcut file in the Shell Link (.lnk) binary format:
+' ProgId attribute in the assemblies of the program's folder). Save writes a Windows shortcut file in the Shell Link (.lnk) binary format:
 ' header, link info with the target's local path, then the description and working folder.
 ' Written from this project's calls only.
 Imports System.IO
@@ -10,7 +10,6 @@ Imports System.Text
 Namespace WScript
 
     <ProgId("WScript.Shell")>
-    <ComVisible(True)>
     Public Class Shell
 
         Public Function CreateShortcut(ByVal PathLink As String) As Shortcut
