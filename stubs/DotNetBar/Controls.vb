@@ -172,11 +172,13 @@ Namespace DevComponents.DotNetBar.Controls
         Public ReadOnly Property BackgroundStyle As New ElementStyle
         Public Property DisplayFormat As String = ""
         Public Property Increment As Double = 1
+        Public Property MinValue As Double = Double.MinValue
 
         Public Overrides Function Clone() As Object
             Dim c As DataGridViewDoubleInputColumn = CType(MyBase.Clone(), DataGridViewDoubleInputColumn)
             c.DisplayFormat = DisplayFormat
             c.Increment = Increment
+            c.MinValue = MinValue
             Return c
         End Function
     End Class
@@ -245,10 +247,30 @@ Namespace DevComponents.DotNetBar.Controls
         End Sub
     End Class
 
-    ''' <summary>Progress bar that also holds a status text.</summary>
+    ''' <summary>Progress bar that also holds a status text, drawn on the bar while TextVisible.</summary>
     Public Class ProgressBarX
         Inherits ProgressBar
+        Private _textVisible As Boolean
         Public ReadOnly Property BackgroundStyle As New ElementStyle
+
+        Public Property TextVisible As Boolean
+            Get
+                Return _textVisible
+            End Get
+            Set(value As Boolean)
+                _textVisible = value
+                Invalidate()
+            End Set
+        End Property
+
+        Protected Overrides Sub WndProc(ByRef m As Message)
+            MyBase.WndProc(m)
+            If m.Msg = &HF AndAlso _textVisible AndAlso Not String.IsNullOrEmpty(Text) AndAlso IsHandleCreated Then
+                Using g As Graphics = CreateGraphics()
+                    TextRenderer.DrawText(g, Text, Font, ClientRectangle, ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis)
+                End Using
+            End If
+        End Sub
 
         <Browsable(True)>
         Public Overrides Property Text As String
@@ -257,6 +279,7 @@ Namespace DevComponents.DotNetBar.Controls
             End Get
             Set(value As String)
                 MyBase.Text = value
+                Invalidate()
             End Set
         End Property
     End Class
