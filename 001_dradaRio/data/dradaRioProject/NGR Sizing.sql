@@ -1,0 +1,28 @@
+-- Project table of "NGR Sizing" (eDNGRSizingCalculationF): the columns its save writes, in save order.
+CREATE TABLE [NGR Sizing] (
+    [PID] INTEGER PRIMARY KEY AUTOINCREMENT,
+    [ID] LONG,
+    [VNo] TEXT(255),
+    [VDate] DATETIME,
+    [Project Name] TEXT(255),
+    [Design ID] TEXT(255),
+    [Revision No] TEXT(255),
+    [Revision Date] TEXT(255),
+    [Design By] TEXT(255),
+    [Equipment ID] TEXT(255),
+    [Device] TEXT(255),
+    [Rating] DOUBLE,
+    [VoltageHV] DOUBLE,
+    [VoltageLV] DOUBLE,
+    [Allowed Fault CurrentHV(IFL)] DOUBLE,
+    [Allowed Fault CurrentLV(IFL)] DOUBLE,
+    [Allowed Fault CurrentHV(A)] DOUBLE,
+    [Allowed Fault CurrentLV(A)] DOUBLE,
+    [Full Load Current(A)1] DOUBLE,
+    [Full Load Current(A)2] DOUBLE,
+    [Wdg UnProtected(%)1] DOUBLE,
+    [Wdg UnProtected(%)2] DOUBLE,
+    [NGR Value(Ohm)1] DOUBLE,
+    [NGR Value(Ohm)2] DOUBLE,
+    [Remarks] TEXT(255)
+);

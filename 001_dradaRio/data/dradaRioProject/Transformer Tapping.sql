@@ -1,0 +1,28 @@
+-- Project table of "Transformer Tapping" (eDTransformerTappingsF): the columns its save writes, in save order.
+CREATE TABLE [Transformer Tapping] (
+    [PID] INTEGER PRIMARY KEY AUTOINCREMENT,
+    [ID] LONG,
+    [VNo] TEXT(255),
+    [VDate] DATETIME,
+    [Project Name] TEXT(255),
+    [Design ID] TEXT(255),
+    [Revision No] TEXT(255),
+    [Revision Date] TEXT(255),
+    [Design By] TEXT(255),
+    [Equipment ID] TEXT(255),
+    [Transformer Rating] DOUBLE,
+    [Primary voltage] DOUBLE,
+    [Primary voltage Unit] TEXT(255),
+    [Tapping Start Range] DOUBLE,
+    [Tapping Step Range] DOUBLE,
+    [No Of Tappings] DOUBLE,
+    [Secondory voltage] DOUBLE,
+    [Tapping End Range] DOUBLE,
+    [Tapping on] TEXT(255),
+    [Grid Sr No] TEXT(255),
+    [Grid Tappings] TEXT(255),
+    [Grid Primary Voltage] TEXT(255),
+    [Grid Secondary Voltage] TEXT(255),
+    [Grid Primary Current] TEXT(255),
+    [Remarks] TEXT(255)
+);
