@@ -414,6 +414,9 @@ Namespace unvell.ReoGrid
             If mCurrent Is Nothing Then Return
             Dim g As Graphics = e.Graphics
             Dim area As Rectangle = GridArea
+            Using b As New SolidBrush(BackColor)
+                g.FillRectangle(b, ClientRectangle)
+            End Using
             g.SetClip(area)
             g.ScaleTransform(mCurrent.ScaleFactor, mCurrent.ScaleFactor)
             Dim l As GridLayout = CurrentLayout()
@@ -865,6 +868,8 @@ Namespace unvell.ReoGrid
 
         Private Sub MoveSelection(dr As Integer, dc As Integer, extend As Boolean)
             Dim s As RangePosition = mCurrent.SelectionRange
+            ' A selection set by code moves from its own first cell.
+            If Not s.Contains(mAnchor.Row, mAnchor.Col) OrElse Not extend Then mAnchor = New CellPosition(s.Row, s.Col)
             Dim r As Integer = If(extend, If(dr <> 0, If(s.Row < mAnchor.Row OrElse (dr < 0 AndAlso s.Rows = 1), s.Row, s.EndRow), s.EndRow), mAnchor.Row)
             Dim c As Integer = If(extend, If(dc <> 0, If(s.Col < mAnchor.Col OrElse (dc < 0 AndAlso s.Cols = 1), s.Col, s.EndCol), s.EndCol), mAnchor.Col)
             If Not extend Then
