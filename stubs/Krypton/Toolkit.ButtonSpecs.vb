@@ -1,0 +1,398 @@
+' Stand-in for Krypton's ComponentFactory.Krypton.Toolkit (button specs, context menus and the
+' collections that hold them), written from this project's calls. A button spec shows as a small
+' button on its owner's header; a context menu shows its items as a Windows Forms context menu.
+Imports System.Collections.ObjectModel
+Imports System.ComponentModel
+
+Namespace ComponentFactory.Krypton.Toolkit
+
+    ''' <summary>A list of components that tells its owner when it changes.</summary>
+    Public Class KryptonCollection(Of T)
+        Inherits Collection(Of T)
+        Friend Changed As Action
+
+        Public Sub AddRange(values As IEnumerable(Of T))
+            For Each value In values
+                Add(value)
+            Next
+        End Sub
+
+        Protected Overrides Sub InsertItem(index As Integer, item As T)
+            MyBase.InsertItem(index, item)
+            OnChanged()
+        End Sub
+
+        Protected Overrides Sub RemoveItem(index As Integer)
+            MyBase.RemoveItem(index)
+            OnChanged()
+        End Sub
+
+        Protected Overrides Sub SetItem(index As Integer, item As T)
+            MyBase.SetItem(index, item)
+            OnChanged()
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            OnChanged()
+        End Sub
+
+        Protected Sub OnChanged()
+            If Changed IsNot Nothing Then Changed.Invoke()
+        End Sub
+    End Class
+
+    Public Enum HeaderLocation
+        PrimaryHeader
+        SecondaryHeader
+    End Enum
+
+    ''' <summary>A button on the header of a form, header group or navigator.</summary>
+    Public Class ButtonSpec
+        Inherits Component
+        Private _button As Button
+        Private _text As String = ""
+        Private _image As Image
+        Private _visible As Boolean = True
+        Private _enabled As ButtonEnabled = ButtonEnabled.Container
+        Private _checked As ButtonCheckState = ButtonCheckState.NotCheckButton
+
+        Public Event Click As EventHandler
+
+        Public Property Text As String
+            Get
+                Return _text
+            End Get
+            Set(value As String)
+                _text = If(value, "")
+                UpdateButton()
+            End Set
+        End Property
+
+        Public Property ExtraText As String = ""
+
+        Public Property Image As Image
+            Get
+                Return _image
+            End Get
+            Set(value As Image)
+                _image = value
+                UpdateButton()
+            End Set
+        End Property
+
+        Public Property Visible As Boolean
+            Get
+                Return _visible
+            End Get
+            Set(value As Boolean)
+                _visible = value
+                UpdateButton()
+            End Set
+        End Property
+
+        Public Property Enabled As ButtonEnabled
+            Get
+                Return _enabled
+            End Get
+            Set(value As ButtonEnabled)
+                _enabled = value
+                UpdateButton()
+            End Set
+        End Property
+
+        Public Property Checked As ButtonCheckState
+            Get
+                Return _checked
+            End Get
+            Set(value As ButtonCheckState)
+                _checked = value
+                UpdateButton()
+            End Set
+        End Property
+
+        Public Property UniqueName As String = ""
+        Public Property ToolTipTitle As String = ""
+        Public Property ToolTipBody As String = ""
+        Public Property ToolTipImage As Image
+        Public Property ToolTipStyle As LabelStyle = LabelStyle.ToolTip
+        Public Property Style As PaletteButtonStyle = PaletteButtonStyle.Inherit
+        Public Property Type As PaletteButtonSpecStyle = PaletteButtonSpecStyle.Generic
+        Public Property Orientation As PaletteButtonOrientation = PaletteButtonOrientation.Inherit
+        Public Property Edge As PaletteRelativeEdgeAlign = PaletteRelativeEdgeAlign.Inherit
+        Public Property ImageTransparentColor As Color = Color.Empty
+        Public Property KryptonContextMenu As KryptonContextMenu
+        Public Property Tag As Object
+        Public Property ContextMenuStrip As ContextMenuStrip
+        Public ReadOnly Property ImageStates As New ImageStates()
+
+        ''' <summary>The owner of the spec (its page or control), set when the spec is shown.</summary>
+        Public Property Owner As Object
+
+        Public Sub PerformClick()
+            OnClick(EventArgs.Empty)
+        End Sub
+
+        Protected Overridable Sub OnClick(e As EventArgs)
+            RaiseEvent Click(Me, e)
+            If KryptonContextMenu IsNot Nothing AndAlso _button IsNot Nothing Then
+                KryptonContextMenu.Show(_button, New Point(0, _button.Height))
+            End If
+        End Sub
+
+        ''' <summary>The button that shows this spec on its owner's header.</summary>
+        Friend Function CreateButton() As Button
+            _button = New Button() With {.AutoSize = True, .FlatStyle = FlatStyle.Flat, .Margin = New Padding(1)}
+            _button.FlatAppearance.BorderSize = 0
+            AddHandler _button.Click, Sub() PerformClick()
+            UpdateButton()
+            Return _button
+        End Function
+
+        Private Sub UpdateButton()
+            If _button Is Nothing Then Return
+            _button.Text = Join(_text, ExtraText)
+            _button.Image = _image
+            _button.Visible = _visible
+            _button.Enabled = _enabled <> ButtonEnabled.False
+            _button.FlatAppearance.BorderSize = If(_checked = ButtonCheckState.Checked, 1, 0)
+        End Sub
+    End Class
+
+    Public Class ButtonSpecAny
+        Inherits ButtonSpec
+    End Class
+
+    Public Class ButtonSpecHeaderGroup
+        Inherits ButtonSpec
+        Public Property HeaderLocation As HeaderLocation = HeaderLocation.PrimaryHeader
+    End Class
+
+    ''' <summary>Base of the items of a Krypton context menu.</summary>
+    Public MustInherit Class KryptonContextMenuItemBase
+        Inherits Component
+        Public Property Visible As Boolean = True
+        Public Property Tag As Object
+
+        ''' <summary>The Windows Forms items that show this item.</summary>
+        Friend MustOverride Function CreateItems() As IEnumerable(Of ToolStripItem)
+    End Class
+
+    Public Class KryptonContextMenu
+        Inherits Component
+        Private _strip As ContextMenuStrip
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(container As IContainer)
+            container.Add(Me)
+        End Sub
+
+        Public ReadOnly Property Items As New KryptonCollection(Of KryptonContextMenuItemBase)
+        Public Property Tag As Object
+        Public Property Font As Font
+
+        Public Event Opening As CancelEventHandler
+        Public Event Closed As ToolStripDropDownClosedEventHandler
+
+        Public Function Show(caller As Object, screenPt As Point) As Boolean
+            Dim ce As New CancelEventArgs()
+            RaiseEvent Opening(Me, ce)
+            If ce.Cancel Then Return False
+            _strip = New ContextMenuStrip()
+            If Font IsNot Nothing Then _strip.Font = Font
+            For Each item In Items
+                If item.Visible Then _strip.Items.AddRange(item.CreateItems().ToArray())
+            Next
+            AddHandler _strip.Closed, Sub(s, e) RaiseEvent Closed(Me, e)
+            Dim c = TryCast(caller, Control)
+            If c IsNot Nothing Then
+                _strip.Show(c, screenPt)
+            Else
+                _strip.Show(screenPt)
+            End If
+            Return True
+        End Function
+
+        Public Function Show(caller As Object) As Boolean
+            Return Show(caller, Cursor.Position)
+        End Function
+
+        Public Sub Close()
+            If _strip IsNot Nothing Then _strip.Close()
+        End Sub
+    End Class
+
+    ''' <summary>A group of items of a context menu.</summary>
+    Public Class KryptonContextMenuItems
+        Inherits KryptonContextMenuItemBase
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(children As KryptonContextMenuItemBase())
+            Items.AddRange(children)
+        End Sub
+
+        Public ReadOnly Property Items As New KryptonCollection(Of KryptonContextMenuItemBase)
+        Public Property ImageColumn As Boolean = True
+        Public Property StandardStyle As Boolean = True
+
+        Friend Overrides Function CreateItems() As IEnumerable(Of ToolStripItem)
+            Dim list As New List(Of ToolStripItem)
+            For Each item In Items
+                If item.Visible Then list.AddRange(item.CreateItems())
+            Next
+            Return list
+        End Function
+    End Class
+
+    Public Class KryptonContextMenuItem
+        Inherits KryptonContextMenuItemBase
+        Private _checked As Boolean
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(text As String)
+            Me.Text = text
+        End Sub
+
+        Public Property Text As String = ""
+        Public Property ExtraText As String = ""
+        Public Property Image As Image
+        Public Property ImageTransparentColor As Color = Color.Empty
+        Public Property Enabled As Boolean = True
+        Public Property ShortcutKeys As Keys = Keys.None
+        Public Property ShortcutKeyDisplayString As String = ""
+        Public Property SplitSubMenu As Boolean
+        Public Property CheckOnClick As Boolean
+        Public Property AutoClose As Boolean = True
+        Public Property KryptonCommand As Object
+        Public ReadOnly Property Items As New KryptonCollection(Of KryptonContextMenuItemBase)
+
+        Public Property Checked As Boolean
+            Get
+                Return _checked
+            End Get
+            Set(value As Boolean)
+                If _checked = value Then Return
+                _checked = value
+                RaiseEvent CheckedChanged(Me, EventArgs.Empty)
+            End Set
+        End Property
+
+        Public Property CheckState As CheckState
+            Get
+                Return If(_checked, CheckState.Checked, CheckState.Unchecked)
+            End Get
+            Set(value As CheckState)
+                Checked = value <> CheckState.Unchecked
+            End Set
+        End Property
+
+        Public Event Click As EventHandler
+        Public Event CheckedChanged As EventHandler
+
+        Public Sub PerformClick()
+            If CheckOnClick Then Checked = Not Checked
+            RaiseEvent Click(Me, EventArgs.Empty)
+        End Sub
+
+        Friend Overrides Function CreateItems() As IEnumerable(Of ToolStripItem)
+            Dim mi As New ToolStripMenuItem(Join(Text, ExtraText), Image)
+            mi.Enabled = Enabled
+            mi.Checked = _checked
+            If ShortcutKeys <> Keys.None Then
+                Try
+                    mi.ShortcutKeys = ShortcutKeys
+                Catch ex As InvalidEnumArgumentException
+                End Try
+            End If
+            For Each child In Items
+                If child.Visible Then mi.DropDownItems.AddRange(child.CreateItems().ToArray())
+            Next
+            AddHandler mi.Click, Sub() PerformClick()
+            Return {mi}
+        End Function
+    End Class
+
+    Public Class KryptonContextMenuSeparator
+        Inherits KryptonContextMenuItemBase
+
+        Friend Overrides Function CreateItems() As IEnumerable(Of ToolStripItem)
+            Return {New ToolStripSeparator()}
+        End Function
+    End Class
+
+    Public Class KryptonContextMenuHeading
+        Inherits KryptonContextMenuItemBase
+        Public Property Text As String = ""
+        Public Property ExtraText As String = ""
+        Public Property Image As Image
+
+        Friend Overrides Function CreateItems() As IEnumerable(Of ToolStripItem)
+            Dim l As New ToolStripLabel(Join(Text, ExtraText), Image)
+            l.Font = New Font(l.Font, FontStyle.Bold)
+            Return {l}
+        End Function
+    End Class
+
+    Public Class KryptonContextMenuLinkLabel
+        Inherits KryptonContextMenuItemBase
+        Public Property Text As String = ""
+        Public Property ExtraText As String = ""
+        Public Property Image As Image
+        Public Event Click As EventHandler
+
+        Friend Overrides Function CreateItems() As IEnumerable(Of ToolStripItem)
+            Dim l As New ToolStripLabel(Join(Text, ExtraText), Image) With {.IsLink = True}
+            AddHandler l.Click, Sub() RaiseEvent Click(Me, EventArgs.Empty)
+            Return {l}
+        End Function
+    End Class
+
+    Public Class KryptonContextMenuCheckBox
+        Inherits KryptonContextMenuItemBase
+        Private _checked As Boolean
+
+        Public Property Text As String = ""
+        Public Property ExtraText As String = ""
+        Public Property Image As Image
+        Public Property Enabled As Boolean = True
+        Public Property AutoCheck As Boolean = True
+        Public Event CheckedChanged As EventHandler
+        Public Event Click As EventHandler
+
+        Public Property Checked As Boolean
+            Get
+                Return _checked
+            End Get
+            Set(value As Boolean)
+                If _checked = value Then Return
+                _checked = value
+                RaiseEvent CheckedChanged(Me, EventArgs.Empty)
+            End Set
+        End Property
+
+        Public Property CheckState As CheckState
+            Get
+                Return If(_checked, CheckState.Checked, CheckState.Unchecked)
+            End Get
+            Set(value As CheckState)
+                Checked = value <> CheckState.Unchecked
+            End Set
+        End Property
+
+        Friend Overrides Function CreateItems() As IEnumerable(Of ToolStripItem)
+            Dim mi As New ToolStripMenuItem(Join(Text, ExtraText), Image) With {.Checked = _checked, .Enabled = Enabled}
+            AddHandler mi.Click, Sub()
+                                     If AutoCheck Then Checked = Not Checked
+                                     RaiseEvent Click(Me, EventArgs.Empty)
+                                 End Sub
+            Return {mi}
+        End Function
+    End Class
+
+End Namespace
