@@ -62,7 +62,7 @@ Namespace Global.dradaRioAnimations
         End Sub
 
         ''' <summary>Covers control with a picture of its present look until EndUpdate.</summary>
-        Public Sub BeginUpdate(ByVal control As Control, ByVal parallel As Boolean, ByVal animation As Animation, ByVal clipRectangle As Rectangle)
+        Public Sub BeginUpdate(ByVal control As Control, Optional ByVal parallel As Boolean = False, Optional ByVal animation As Animation = Nothing, Optional ByVal clipRectangle As Rectangle = Nothing)
             If eDCovers.ContainsKey(control) OrElse control.Width <= 0 OrElse control.Height <= 0 Then Exit Sub
             Dim eDPicture As New Bitmap(control.Width, control.Height)
             control.DrawToBitmap(eDPicture, New Rectangle(0, 0, control.Width, control.Height))

@@ -512,7 +512,7 @@ Module dradaRioGlobals
     '<!-- eDGL-Error Message Sub Header Initialisation-->
 
     '<!-- eDGL-dradaRio Task Dialog Box - S T A R T - -->
-    Public Function dradaRioTaskDLG(ByVal eDMSGHeader As String, ByVal eDPMSG As String, ByVal eDIcon As MessageBoxIcon, ByVal eDOkB As String, ByVal eDYesB As String, ByVal eDNoB As String, ByVal eDCancelB As String, ByVal eDCloseB As String, ByVal eDRetryB As String, ByVal eDRadioB As String, ByVal eDCommandButton As String, ByVal eDChBoxText As String, ByVal eDChBoxState As Boolean, ByVal eDFooterText As String, ByVal eDFooterTextHL As String, ByVal eDFooterIcon As MessageBoxIcon) As DialogResult
+    Public Function dradaRioTaskDLG(ByVal eDMSGHeader As String, ByVal eDPMSG As String, Optional ByVal eDIcon As MessageBoxIcon = MessageBoxIcon.Information, Optional ByVal eDOkB As String = "Ok", Optional ByVal eDYesB As String = "NoYes", Optional ByVal eDNoB As String = "NoNo", Optional ByVal eDCancelB As String = "NoCancel", Optional ByVal eDCloseB As String = "NoClose", Optional ByVal eDRetryB As String = "NoRetry", Optional ByVal eDRadioB As String = "NoRadioButton", Optional ByVal eDCommandButton As String = "NoCommandButton", Optional ByVal eDChBoxText As String = "NoCheckBox", Optional ByVal eDChBoxState As Boolean = False, Optional ByVal eDFooterText As String = Nothing, Optional ByVal eDFooterTextHL As String = Nothing, Optional ByVal eDFooterIcon As MessageBoxIcon = MessageBoxIcon.None) As DialogResult
         'DevComponent Based Dialog Box
         Dim eDTaskDLG As TaskDialogInfo = New TaskDialogInfo
         Dim eDMSGButton As eTaskDialogButton

@@ -1,5 +1,4 @@
 Imports System.Threading
-Imports System.IO.File
 Imports System.Xml
 Imports System.Data.OleDb
 Partial Public Class eDDGCostManagerF
@@ -90,7 +89,7 @@ Partial Public Class eDDGCostManagerF
         ' An existing file is deleted so the template is always copied fresh and no old report
         ' cells remain. The pause gives the delete time to finish before the same path is written
         ' again.
-        If Exists(eDMainF.eDOpenDlg.Tag) = True Then
+        If System.IO.File.Exists(eDMainF.eDOpenDlg.Tag) = True Then
             System.IO.File.Delete(eDMainF.eDOpenDlg.Tag)
             Thread.Sleep(500)
             If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-DG Cost Manager.xls", eDMainF.eDOpenDlg.Tag) = False Then Exit Sub

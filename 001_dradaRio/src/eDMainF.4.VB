@@ -288,7 +288,7 @@ Partial Public Class eDMainF
 
     End Sub
 
-    Private Function eDAssignImages(ByVal eDImageName As String, ByVal eDImageList As ImageList) As Image
+    Private Function eDAssignImages(ByVal eDImageName As String, ByVal eDImageList As ImageList) As System.Drawing.Image
         For i As Integer = 0 To eDImageList.Images.Count - 1
             If eDImageName = eDImageList.Images.Keys(i) Then
                 Return eDImageList.Images(i)

@@ -21,9 +21,9 @@ Partial Public Class eDNGRSizingCalculationF
         End If
 
         ' Each save appends a fresh row instead of reusing one.
-        dradaRioRecordRow.Item(0) = dradaRioProjectToolsDataSet.tables("NGR Sizing").rows.Add
+        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.tables("NGR Sizing").rows.Add
 
-        eDSaveProjectParameters(dradaRioRecordRow.Item(0))
+        eDSaveProjectParameters(dradaRioRecordRow(0))
 
         ' Writes every row in the table, so rows added by earlier saves land in this file too.
         dradaRioProjectToolsDataSet.tables("NGR Sizing").WriteXml(eDMainF.eDOpenDlg.Tag)

@@ -26,7 +26,7 @@ Partial Public Class eDStreetLightCableSizingF
 
                 ' A calculation can span several rows that share one Design ID, so every row with
                 ' that ID is copied.
-                For Each Rows In eCopySelect
+                For Each Rows As DataRow In eCopySelect
                     dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Street Light Cable Selection").Rows.Add()
                     ' ItemArray copies every column, including the old Design ID, so the ID must
                     ' be overwritten after this line.
