@@ -143,7 +143,7 @@ Namespace unvell.ReoGrid
             mDropdown.Visible = False
             mDropdown.DropDownStyle = ComboBoxStyle.DropDownList
             AddHandler mDropdown.SelectionChangeCommitted, Sub() CommitEdit(False)
-            AddHandler mDropdown.Leave, Sub() CancelEdit()
+            AddHandler mDropdown.Leave, Sub() If Not mDropdown.DroppedDown Then CancelEdit()
             Controls.Add(mHScroll)
             Controls.Add(mVScroll)
             Controls.Add(mEditor)
@@ -972,6 +972,11 @@ Namespace unvell.ReoGrid
             If cell Is Nothing Then Return
             Dim newData As Object
             If mDropdown.Visible Then
+                ' A list closed without a choice leaves the cell as it was.
+                If mDropdown.SelectedIndex < 0 Then
+                    HideEditors()
+                    Return
+                End If
                 newData = mDropdown.SelectedItem
             Else
                 newData = Worksheet.ParseInput(mEditor.Text)
