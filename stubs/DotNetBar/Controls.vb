@@ -139,15 +139,9 @@ Namespace DevComponents.DotNetBar.Controls
         Inherits DataGridView
     End Class
 
-    ''' <summary>Grid cell holding a Double, shown in its column's display format.</summary>
+    ''' <summary>Grid cell whose numeric value is shown in its column's display format.</summary>
     Public Class DataGridViewDoubleInputCell
         Inherits DataGridViewTextBoxCell
-
-        Public Overrides ReadOnly Property ValueType As Type
-            Get
-                Return GetType(Double)
-            End Get
-        End Property
 
         Protected Overrides Function GetFormattedValue(value As Object, rowIndex As Integer, ByRef cellStyle As DataGridViewCellStyle, valueTypeConverter As TypeConverter, formattedValueTypeConverter As TypeConverter, context As DataGridViewDataErrorContexts) As Object
             Dim column As DataGridViewDoubleInputColumn = TryCast(OwningColumn, DataGridViewDoubleInputColumn)

@@ -18,6 +18,13 @@ Namespace DevComponents.Editors.DateTimeAdv
     ''' <summary>Date input: a date picker whose Text is the short date.</summary>
     Public Class DateTimeInput
         Inherits DateTimePicker
+        Implements ISupportInitialize
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
 
         Public Sub New()
             Format = DateTimePickerFormat.Short

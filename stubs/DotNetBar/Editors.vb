@@ -136,6 +136,7 @@ Namespace DevComponents.Editors
     ''' <summary>Base of the editors: a text box with a watermark shown while it is empty.</summary>
     Public Class VisualControlBase
         Inherits TextBox
+        Implements ISupportInitialize
         Friend ReadOnly Decorations As TextBoxDecorations
         Private _disabledBackColor As Color = Color.Empty
         Private _disabledForeColor As Color = Color.Empty
@@ -260,6 +261,17 @@ Namespace DevComponents.Editors
             MyBase.OnForeColorChanged(e)
         End Sub
 
+        ''' <summary>True between BeginInit and EndInit, while the designer sets the properties.</summary>
+        Protected Initializing As Boolean
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            Initializing = True
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            Initializing = False
+        End Sub
+
         ''' <summary>The text the control shows; empty when it holds no value.</summary>
         Public Overrides Function ToString() As String
             Return Text
@@ -326,7 +338,7 @@ Namespace DevComponents.Editors
             _hasValue = hasValue
             _value = If(hasValue, value, 0)
             ShowValue()
-            If changed Then OnValueChanged(EventArgs.Empty)
+            If changed AndAlso Not Initializing Then OnValueChanged(EventArgs.Empty)
         End Sub
 
         Private Sub ShowValue()
@@ -399,7 +411,18 @@ Namespace DevComponents.Editors
                 Return MyBase.Text
             End Get
             Set(value As String)
-                ValueObject = value
+                Dim parsed As Double
+                If String.IsNullOrEmpty(value) OrElse value.Trim() = "" Then
+                    SetValue(False, 0)
+                ElseIf Double.TryParse(value, NumberStyles.Float, CultureInfo.CurrentCulture, parsed) Then
+                    SetValue(True, parsed)
+                Else
+                    ' Text that is not a number is shown as it is; the control then holds no value.
+                    SetValue(False, 0)
+                    _settingText = True
+                    MyBase.Text = value
+                    _settingText = False
+                End If
             End Set
         End Property
     End Class

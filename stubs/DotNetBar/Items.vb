@@ -276,6 +276,7 @@ Namespace DevComponents.DotNetBar
     ''' <summary>Tab control: a strip of tabs and buttons; clicking a tab shows its page, clicking a button raises its Click.</summary>
     Public Class SuperTabControl
         Inherits Control
+        Implements ISupportInitialize
         Private ReadOnly _strip As New FlowLayoutPanel
         Private _selectedTabIndex As Integer = -1
 
@@ -346,6 +347,14 @@ Namespace DevComponents.DotNetBar
                 End If
                 If i < _strip.Controls.Count Then _strip.Controls(i).Font = If(i = _selectedTabIndex AndAlso SelectedTabFont IsNot Nothing, SelectedTabFont, If(TabFont, Font))
             Next
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        ''' <summary>After the designer has set the tabs and pages, the selected page is shown.</summary>
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            ShowSelectedPage()
         End Sub
 
         Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
