@@ -431,11 +431,6 @@ Namespace DevComponents.Editors
     <ToolboxItem(False), DesignTimeVisible(False)>
     Public Class ComboItem
         Inherits Component
-        Public Sub New()
-        End Sub
-        Public Sub New(text As String)
-            Me.Text = text
-        End Sub
         Public Property Text As String = ""
         Public Property Value As Object
         Public Property FontName As String = ""

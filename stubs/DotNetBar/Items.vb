@@ -62,7 +62,7 @@ Namespace DevComponents.DotNetBar
         End Property
 
         ''' <summary>Raises Click, as a click on the item does.</summary>
-        Public Sub RaiseClick()
+        Friend Sub RaiseClick()
             RaiseEvent Click(Me, EventArgs.Empty)
         End Sub
 
@@ -306,13 +306,6 @@ Namespace DevComponents.DotNetBar
                 ShowSelectedPage()
                 RaiseEvent SelectedTabChanged(Me, New SuperTabStripSelectedTabChangedEventArgs)
             End Set
-        End Property
-
-        Public ReadOnly Property SelectedTab As SuperTabItem
-            Get
-                If _selectedTabIndex >= 0 AndAlso _selectedTabIndex < Tabs.Count Then Return TryCast(Tabs(_selectedTabIndex), SuperTabItem)
-                Return Nothing
-            End Get
         End Property
 
         Private Sub BuildStrip()

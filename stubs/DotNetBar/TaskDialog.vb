@@ -15,7 +15,7 @@ Namespace DevComponents.DotNetBar
         Public Property Checked As Boolean
 
         ''' <summary>Runs the command's Executed handlers.</summary>
-        Public Sub Execute()
+        Friend Sub Execute()
             RaiseEvent Executed(Me, EventArgs.Empty)
         End Sub
     End Class
