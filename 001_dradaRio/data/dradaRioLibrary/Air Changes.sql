@@ -43,11 +43,11 @@ INSERT INTO [Air Changes] ([PID], [ID], [VNo], [VDate], [Application Area], [Min
     (30, 30, '1.0.1.5', '2024-03-25 00:00:00', 'Transformer Room', 15, 20, 'dradaRio'),
     (31, 31, '1.0.1.5', '2024-03-25 00:00:00', 'Warehouse', 2, 4, 'dradaRio');
 INSERT INTO [Library Master Table] ([ID], [VNo], [VDate], [Group Name], [Database], [Database Columns], [Columns Weightage]) VALUES
-    (1, '1.0.1.5', '2024-03-25 00:00:00', 'HVAC', 'Air Changes', 'PID', 'VIMP'),
-    (2, '1.0.1.5', '2024-03-25 00:00:00', 'HVAC', 'Air Changes', 'ID', 'VIMP'),
-    (3, '1.0.1.5', '2024-03-25 00:00:00', 'HVAC', 'Air Changes', 'VNo', 'VIMP'),
-    (4, '1.0.1.5', '2024-03-25 00:00:00', 'HVAC', 'Air Changes', 'VDate', 'VIMP'),
-    (5, '1.0.1.5', '2024-03-25 00:00:00', 'HVAC', 'Air Changes', 'Application Area', 'IMP'),
-    (6, '1.0.1.5', '2024-03-25 00:00:00', 'HVAC', 'Air Changes', 'Min', 'IMP'),
-    (7, '1.0.1.5', '2024-03-25 00:00:00', 'HVAC', 'Air Changes', 'Max', 'IMP'),
-    (8, '1.0.1.5', '2024-03-25 00:00:00', 'HVAC', 'Air Changes', 'Database Owner', 'VIMP');
+    (1, '1.0.1.5', '2024-03-25 00:00:00', 'Miscelleneous', 'Air Changes', 'PID', 'VIMP'),
+    (2, '1.0.1.5', '2024-03-25 00:00:00', 'Miscelleneous', 'Air Changes', 'ID', 'VIMP'),
+    (3, '1.0.1.5', '2024-03-25 00:00:00', 'Miscelleneous', 'Air Changes', 'VNo', 'VIMP'),
+    (4, '1.0.1.5', '2024-03-25 00:00:00', 'Miscelleneous', 'Air Changes', 'VDate', 'VIMP'),
+    (5, '1.0.1.5', '2024-03-25 00:00:00', 'Miscelleneous', 'Air Changes', 'Application Area', 'IMP'),
+    (6, '1.0.1.5', '2024-03-25 00:00:00', 'Miscelleneous', 'Air Changes', 'Min', 'IMP'),
+    (7, '1.0.1.5', '2024-03-25 00:00:00', 'Miscelleneous', 'Air Changes', 'Max', 'IMP'),
+    (8, '1.0.1.5', '2024-03-25 00:00:00', 'Miscelleneous', 'Air Changes', 'Database Owner', 'VIMP');

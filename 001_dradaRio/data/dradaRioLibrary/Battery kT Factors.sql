@@ -29,12 +29,12 @@ INSERT INTO [Battery kT Factors] ([PID], [ID], [VNo], [VDate], [Minutes], [V169]
     (15, 15, '1.0.1.5', '2024-03-25 00:00:00', 720, 10.42, 11.2, 12.42, 'dradaRio'),
     (16, 16, '1.0.1.5', '2024-03-25 00:00:00', 1440, 19.5, 21.0, 23.2, 'dradaRio');
 INSERT INTO [Library Master Table] ([ID], [VNo], [VDate], [Group Name], [Database], [Database Columns], [Columns Weightage]) VALUES
-    (1, '1.0.1.5', '2024-03-25 00:00:00', 'Battery', 'Battery kT Factors', 'PID', 'VIMP'),
-    (2, '1.0.1.5', '2024-03-25 00:00:00', 'Battery', 'Battery kT Factors', 'ID', 'VIMP'),
-    (3, '1.0.1.5', '2024-03-25 00:00:00', 'Battery', 'Battery kT Factors', 'VNo', 'VIMP'),
-    (4, '1.0.1.5', '2024-03-25 00:00:00', 'Battery', 'Battery kT Factors', 'VDate', 'VIMP'),
-    (5, '1.0.1.5', '2024-03-25 00:00:00', 'Battery', 'Battery kT Factors', 'Minutes', 'IMP'),
-    (6, '1.0.1.5', '2024-03-25 00:00:00', 'Battery', 'Battery kT Factors', 'V169', 'IMP'),
-    (7, '1.0.1.5', '2024-03-25 00:00:00', 'Battery', 'Battery kT Factors', 'V175', 'IMP'),
-    (8, '1.0.1.5', '2024-03-25 00:00:00', 'Battery', 'Battery kT Factors', 'V181', 'IMP'),
-    (9, '1.0.1.5', '2024-03-25 00:00:00', 'Battery', 'Battery kT Factors', 'Database Owner', 'VIMP');
+    (1, '1.0.1.5', '2024-03-25 00:00:00', 'Power Device Data', 'Battery kT Factors', 'PID', 'VIMP'),
+    (2, '1.0.1.5', '2024-03-25 00:00:00', 'Power Device Data', 'Battery kT Factors', 'ID', 'VIMP'),
+    (3, '1.0.1.5', '2024-03-25 00:00:00', 'Power Device Data', 'Battery kT Factors', 'VNo', 'VIMP'),
+    (4, '1.0.1.5', '2024-03-25 00:00:00', 'Power Device Data', 'Battery kT Factors', 'VDate', 'VIMP'),
+    (5, '1.0.1.5', '2024-03-25 00:00:00', 'Power Device Data', 'Battery kT Factors', 'Minutes', 'IMP'),
+    (6, '1.0.1.5', '2024-03-25 00:00:00', 'Power Device Data', 'Battery kT Factors', 'V169', 'IMP'),
+    (7, '1.0.1.5', '2024-03-25 00:00:00', 'Power Device Data', 'Battery kT Factors', 'V175', 'IMP'),
+    (8, '1.0.1.5', '2024-03-25 00:00:00', 'Power Device Data', 'Battery kT Factors', 'V181', 'IMP'),
+    (9, '1.0.1.5', '2024-03-25 00:00:00', 'Power Device Data', 'Battery kT Factors', 'Database Owner', 'VIMP');

@@ -33,10 +33,10 @@ INSERT INTO [Batttery Temperature] ([PID], [ID], [VNo], [VDate], [TEMP], [CF], [
     (21, 21, '1.0.1.5', '2024-03-25 00:00:00', 48.9, 0.9, 'dradaRio'),
     (22, 22, '1.0.1.5', '2024-03-25 00:00:00', 51.7, 0.89, 'dradaRio');
 INSERT INTO [Library Master Table] ([ID], [VNo], [VDate], [Group Name], [Database], [Database Columns], [Columns Weightage]) VALUES
-    (1, '1.0.1.5', '2024-03-25 00:00:00', 'Battery', 'Batttery Temperature', 'PID', 'VIMP'),
-    (2, '1.0.1.5', '2024-03-25 00:00:00', 'Battery', 'Batttery Temperature', 'ID', 'VIMP'),
-    (3, '1.0.1.5', '2024-03-25 00:00:00', 'Battery', 'Batttery Temperature', 'VNo', 'VIMP'),
-    (4, '1.0.1.5', '2024-03-25 00:00:00', 'Battery', 'Batttery Temperature', 'VDate', 'VIMP'),
-    (5, '1.0.1.5', '2024-03-25 00:00:00', 'Battery', 'Batttery Temperature', 'TEMP', 'IMP'),
-    (6, '1.0.1.5', '2024-03-25 00:00:00', 'Battery', 'Batttery Temperature', 'CF', 'IMP'),
-    (7, '1.0.1.5', '2024-03-25 00:00:00', 'Battery', 'Batttery Temperature', 'Database Owner', 'VIMP');
+    (1, '1.0.1.5', '2024-03-25 00:00:00', 'Power Device Data', 'Batttery Temperature', 'PID', 'VIMP'),
+    (2, '1.0.1.5', '2024-03-25 00:00:00', 'Power Device Data', 'Batttery Temperature', 'ID', 'VIMP'),
+    (3, '1.0.1.5', '2024-03-25 00:00:00', 'Power Device Data', 'Batttery Temperature', 'VNo', 'VIMP'),
+    (4, '1.0.1.5', '2024-03-25 00:00:00', 'Power Device Data', 'Batttery Temperature', 'VDate', 'VIMP'),
+    (5, '1.0.1.5', '2024-03-25 00:00:00', 'Power Device Data', 'Batttery Temperature', 'TEMP', 'IMP'),
+    (6, '1.0.1.5', '2024-03-25 00:00:00', 'Power Device Data', 'Batttery Temperature', 'CF', 'IMP'),
+    (7, '1.0.1.5', '2024-03-25 00:00:00', 'Power Device Data', 'Batttery Temperature', 'Database Owner', 'VIMP');

@@ -42,11 +42,11 @@ INSERT INTO [DG Data] ([PID], [ID], [VNo], [VDate], [Rating (kVA)], [XD'' (pu)],
     (29, 29, '1.0.1.5', '2024-03-25 00:00:00', 2250.0, 0.16, 2681.0, 'dradaRio'),
     (30, 30, '1.0.1.5', '2024-03-25 00:00:00', 2500.0, 0.16, 2979.0, 'dradaRio');
 INSERT INTO [Library Master Table] ([ID], [VNo], [VDate], [Group Name], [Database], [Database Columns], [Columns Weightage]) VALUES
-    (1, '1.0.1.5', '2024-03-25 00:00:00', 'DG Set', 'DG Data', 'PID', 'VIMP'),
-    (2, '1.0.1.5', '2024-03-25 00:00:00', 'DG Set', 'DG Data', 'ID', 'VIMP'),
-    (3, '1.0.1.5', '2024-03-25 00:00:00', 'DG Set', 'DG Data', 'VNo', 'VIMP'),
-    (4, '1.0.1.5', '2024-03-25 00:00:00', 'DG Set', 'DG Data', 'VDate', 'VIMP'),
-    (5, '1.0.1.5', '2024-03-25 00:00:00', 'DG Set', 'DG Data', 'Rating (kVA)', 'IMP'),
-    (6, '1.0.1.5', '2024-03-25 00:00:00', 'DG Set', 'DG Data', 'XD'''' (pu)', 'IMP'),
-    (7, '1.0.1.5', '2024-03-25 00:00:00', 'DG Set', 'DG Data', 'Engine BHP', 'IMP'),
-    (8, '1.0.1.5', '2024-03-25 00:00:00', 'DG Set', 'DG Data', 'Database Owner', 'VIMP');
+    (1, '1.0.1.5', '2024-03-25 00:00:00', 'Power Device Data', 'DG Data', 'PID', 'VIMP'),
+    (2, '1.0.1.5', '2024-03-25 00:00:00', 'Power Device Data', 'DG Data', 'ID', 'VIMP'),
+    (3, '1.0.1.5', '2024-03-25 00:00:00', 'Power Device Data', 'DG Data', 'VNo', 'VIMP'),
+    (4, '1.0.1.5', '2024-03-25 00:00:00', 'Power Device Data', 'DG Data', 'VDate', 'VIMP'),
+    (5, '1.0.1.5', '2024-03-25 00:00:00', 'Power Device Data', 'DG Data', 'Rating (kVA)', 'IMP'),
+    (6, '1.0.1.5', '2024-03-25 00:00:00', 'Power Device Data', 'DG Data', 'XD'''' (pu)', 'IMP'),
+    (7, '1.0.1.5', '2024-03-25 00:00:00', 'Power Device Data', 'DG Data', 'Engine BHP', 'IMP'),
+    (8, '1.0.1.5', '2024-03-25 00:00:00', 'Power Device Data', 'DG Data', 'Database Owner', 'VIMP');

@@ -1,0 +1,56 @@
+-- Cable DF Group: grouping factors by number of cables/circuits. T1: single-core circuits in trefoil/touching, T2:
+-- multicore cables in horizontal formation (IEC 60364-5-52 B.52.18/B.52.19, DF1..DF5 = touching, one cable diameter,
+-- 0.125 m, 0.25 m, 0.5 m apart); T3: multicore cables in tier formation on perforated trays, touching (B.52.20, DF1..DF5 =
+-- 1, 2, 3, 4, 6 tiers).
+CREATE TABLE [Cable DF Group] (
+    [PID] INTEGER PRIMARY KEY AUTOINCREMENT,
+    [ID] LONG,
+    [VNo] TEXT(255),
+    [VDate] DATETIME,
+    [No Of Cables] DOUBLE,
+    [T1DF1] DOUBLE,
+    [T1DF2] DOUBLE,
+    [T1DF3] DOUBLE,
+    [T1DF4] DOUBLE,
+    [T1DF5] DOUBLE,
+    [T2DF1] DOUBLE,
+    [T2DF2] DOUBLE,
+    [T2DF3] DOUBLE,
+    [T2DF4] DOUBLE,
+    [T2DF5] DOUBLE,
+    [T3DF1] DOUBLE,
+    [T3DF2] DOUBLE,
+    [T3DF3] DOUBLE,
+    [T3DF4] DOUBLE,
+    [T3DF5] DOUBLE,
+    [Database Owner] TEXT(255)
+);
+INSERT INTO [Cable DF Group] ([PID], [ID], [VNo], [VDate], [No Of Cables], [T1DF1], [T1DF2], [T1DF3], [T1DF4], [T1DF5], [T2DF1], [T2DF2], [T2DF3], [T2DF4], [T2DF5], [T3DF1], [T3DF2], [T3DF3], [T3DF4], [T3DF5], [Database Owner]) VALUES
+    (1, 1, '1.0.1.5', '2024-03-25 00:00:00', 1.0, 1.0, 1.0, 1.0, 1.0, 1.0, 1.0, 1.0, 1.0, 1.0, 1.0, 1.0, 1.0, 1.0, 1.0, 1.0, 'dradaRio'),
+    (2, 2, '1.0.1.5', '2024-03-25 00:00:00', 2.0, 0.75, 0.8, 0.85, 0.9, 0.9, 0.75, 0.8, 0.85, 0.9, 0.9, 0.88, 0.87, 0.86, 0.85, 0.84, 'dradaRio'),
+    (3, 3, '1.0.1.5', '2024-03-25 00:00:00', 3.0, 0.65, 0.7, 0.75, 0.8, 0.85, 0.65, 0.7, 0.75, 0.8, 0.85, 0.82, 0.8, 0.79, 0.78, 0.77, 'dradaRio'),
+    (4, 4, '1.0.1.5', '2024-03-25 00:00:00', 4.0, 0.6, 0.6, 0.7, 0.75, 0.8, 0.6, 0.6, 0.7, 0.75, 0.8, 0.79, 0.77, 0.76, 0.75, 0.73, 'dradaRio'),
+    (5, 5, '1.0.1.5', '2024-03-25 00:00:00', 5.0, 0.55, 0.55, 0.65, 0.7, 0.8, 0.55, 0.55, 0.65, 0.7, 0.8, 0.77, 0.75, 0.73, 0.72, 0.7, 'dradaRio'),
+    (6, 6, '1.0.1.5', '2024-03-25 00:00:00', 6.0, 0.5, 0.55, 0.6, 0.7, 0.8, 0.5, 0.55, 0.6, 0.7, 0.8, 0.76, 0.73, 0.71, 0.7, 0.68, 'dradaRio');
+INSERT INTO [Library Master Table] ([ID], [VNo], [VDate], [Group Name], [Database], [Database Columns], [Columns Weightage]) VALUES
+    (1, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable DF Group', 'PID', 'VIMP'),
+    (2, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable DF Group', 'ID', 'VIMP'),
+    (3, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable DF Group', 'VNo', 'VIMP'),
+    (4, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable DF Group', 'VDate', 'VIMP'),
+    (5, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable DF Group', 'No Of Cables', 'IMP'),
+    (6, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable DF Group', 'T1DF1', 'IMP'),
+    (7, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable DF Group', 'T1DF2', 'IMP'),
+    (8, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable DF Group', 'T1DF3', 'IMP'),
+    (9, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable DF Group', 'T1DF4', 'IMP'),
+    (10, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable DF Group', 'T1DF5', 'IMP'),
+    (11, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable DF Group', 'T2DF1', 'IMP'),
+    (12, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable DF Group', 'T2DF2', 'IMP'),
+    (13, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable DF Group', 'T2DF3', 'IMP'),
+    (14, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable DF Group', 'T2DF4', 'IMP'),
+    (15, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable DF Group', 'T2DF5', 'IMP'),
+    (16, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable DF Group', 'T3DF1', 'IMP'),
+    (17, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable DF Group', 'T3DF2', 'IMP'),
+    (18, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable DF Group', 'T3DF3', 'IMP'),
+    (19, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable DF Group', 'T3DF4', 'IMP'),
+    (20, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable DF Group', 'T3DF5', 'IMP'),
+    (21, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable DF Group', 'Database Owner', 'VIMP');

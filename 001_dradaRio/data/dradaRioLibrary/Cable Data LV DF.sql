@@ -1,0 +1,56 @@
+-- Cable Data LV DF: rating factors of 1.1 kV cables (IS 3961-2 / IS 1554 / IS 7098 basis): air temperature (base 40 C) and
+-- ground temperature (base 30 C) as sqrt((Tmax - T)/(Tmax - Tbase)), Tmax 70 C PVC / 90 C XLPE; soil thermal resistivity
+-- (K.cm/W, base 150) and laying depth (mm, base 750). Each column pair is looked up on its own.
+CREATE TABLE [Cable Data LV DF] (
+    [PID] INTEGER PRIMARY KEY AUTOINCREMENT,
+    [ID] LONG,
+    [VNo] TEXT(255),
+    [VDate] DATETIME,
+    [Insulation Type] TEXT(255),
+    [Ambient Temperature (°C)] DOUBLE,
+    [Ambient Temperature DF] DOUBLE,
+    [Ground Temperature] DOUBLE,
+    [Ground Temperature DF] DOUBLE,
+    [Resistivity of Soil] DOUBLE,
+    [Resistivity of Soil DF] DOUBLE,
+    [Cable Laying Depth (mm)] DOUBLE,
+    [Cable Laying Depth DF] DOUBLE,
+    [Database Owner] TEXT(255)
+);
+INSERT INTO [Cable Data LV DF] ([PID], [ID], [VNo], [VDate], [Insulation Type], [Ambient Temperature (°C)], [Ambient Temperature DF], [Ground Temperature], [Ground Temperature DF], [Resistivity of Soil], [Resistivity of Soil DF], [Cable Laying Depth (mm)], [Cable Laying Depth DF], [Database Owner]) VALUES
+    (1, 1, '1.0.1.5', '2024-03-25 00:00:00', 'PVC', 25.0, 1.22, 15.0, 1.17, 100.0, 1.13, 600.0, 1.02, 'dradaRio'),
+    (2, 2, '1.0.1.5', '2024-03-25 00:00:00', 'PVC', 30.0, 1.15, 20.0, 1.12, 120.0, 1.07, 750.0, 1.0, 'dradaRio'),
+    (3, 3, '1.0.1.5', '2024-03-25 00:00:00', 'PVC', 35.0, 1.08, 25.0, 1.06, 150.0, 1.0, 900.0, 0.99, 'dradaRio'),
+    (4, 4, '1.0.1.5', '2024-03-25 00:00:00', 'PVC', 40.0, 1.0, 30.0, 1.0, 200.0, 0.91, 1050.0, 0.98, 'dradaRio'),
+    (5, 5, '1.0.1.5', '2024-03-25 00:00:00', 'PVC', 45.0, 0.91, 35.0, 0.94, 250.0, 0.84, 1200.0, 0.97, 'dradaRio'),
+    (6, 6, '1.0.1.5', '2024-03-25 00:00:00', 'PVC', 50.0, 0.82, 40.0, 0.87, 300.0, 0.78, 1500.0, 0.96, 'dradaRio'),
+    (7, 7, '1.0.1.5', '2024-03-25 00:00:00', 'PVC', 55.0, 0.71, 45.0, 0.79, 350.0, 0.73, 1800.0, 0.95, 'dradaRio'),
+    (8, 8, '1.0.1.5', '2024-03-25 00:00:00', 'FRLS PVC', 25.0, 1.22, 15.0, 1.17, 100.0, 1.13, 600.0, 1.02, 'dradaRio'),
+    (9, 9, '1.0.1.5', '2024-03-25 00:00:00', 'FRLS PVC', 30.0, 1.15, 20.0, 1.12, 120.0, 1.07, 750.0, 1.0, 'dradaRio'),
+    (10, 10, '1.0.1.5', '2024-03-25 00:00:00', 'FRLS PVC', 35.0, 1.08, 25.0, 1.06, 150.0, 1.0, 900.0, 0.99, 'dradaRio'),
+    (11, 11, '1.0.1.5', '2024-03-25 00:00:00', 'FRLS PVC', 40.0, 1.0, 30.0, 1.0, 200.0, 0.91, 1050.0, 0.98, 'dradaRio'),
+    (12, 12, '1.0.1.5', '2024-03-25 00:00:00', 'FRLS PVC', 45.0, 0.91, 35.0, 0.94, 250.0, 0.84, 1200.0, 0.97, 'dradaRio'),
+    (13, 13, '1.0.1.5', '2024-03-25 00:00:00', 'FRLS PVC', 50.0, 0.82, 40.0, 0.87, 300.0, 0.78, 1500.0, 0.96, 'dradaRio'),
+    (14, 14, '1.0.1.5', '2024-03-25 00:00:00', 'FRLS PVC', 55.0, 0.71, 45.0, 0.79, 350.0, 0.73, 1800.0, 0.95, 'dradaRio'),
+    (15, 15, '1.0.1.5', '2024-03-25 00:00:00', 'XLPE', 25.0, 1.14, 15.0, 1.12, 100.0, 1.13, 600.0, 1.02, 'dradaRio'),
+    (16, 16, '1.0.1.5', '2024-03-25 00:00:00', 'XLPE', 30.0, 1.1, 20.0, 1.08, 120.0, 1.07, 750.0, 1.0, 'dradaRio'),
+    (17, 17, '1.0.1.5', '2024-03-25 00:00:00', 'XLPE', 35.0, 1.05, 25.0, 1.04, 150.0, 1.0, 900.0, 0.99, 'dradaRio'),
+    (18, 18, '1.0.1.5', '2024-03-25 00:00:00', 'XLPE', 40.0, 1.0, 30.0, 1.0, 200.0, 0.91, 1050.0, 0.98, 'dradaRio'),
+    (19, 19, '1.0.1.5', '2024-03-25 00:00:00', 'XLPE', 45.0, 0.95, 35.0, 0.96, 250.0, 0.84, 1200.0, 0.97, 'dradaRio'),
+    (20, 20, '1.0.1.5', '2024-03-25 00:00:00', 'XLPE', 50.0, 0.89, 40.0, 0.91, 300.0, 0.78, 1500.0, 0.96, 'dradaRio'),
+    (21, 21, '1.0.1.5', '2024-03-25 00:00:00', 'XLPE', 55.0, 0.84, 45.0, 0.87, 350.0, 0.73, 1800.0, 0.95, 'dradaRio');
+INSERT INTO [Library Master Table] ([ID], [VNo], [VDate], [Group Name], [Database], [Database Columns], [Columns Weightage]) VALUES
+    (1, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable Data LV DF', 'PID', 'VIMP'),
+    (2, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable Data LV DF', 'ID', 'VIMP'),
+    (3, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable Data LV DF', 'VNo', 'VIMP'),
+    (4, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable Data LV DF', 'VDate', 'VIMP'),
+    (5, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable Data LV DF', 'Insulation Type', 'IMP'),
+    (6, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable Data LV DF', 'Ambient Temperature (°C)', 'IMP'),
+    (7, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable Data LV DF', 'Ambient Temperature DF', 'IMP'),
+    (8, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable Data LV DF', 'Ground Temperature', 'IMP'),
+    (9, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable Data LV DF', 'Ground Temperature DF', 'IMP'),
+    (10, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable Data LV DF', 'Resistivity of Soil', 'IMP'),
+    (11, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable Data LV DF', 'Resistivity of Soil DF', 'IMP'),
+    (12, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable Data LV DF', 'Cable Laying Depth (mm)', 'IMP'),
+    (13, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable Data LV DF', 'Cable Laying Depth DF', 'IMP'),
+    (14, '1.0.1.5', '2024-03-25 00:00:00', 'Conductor Data', 'Cable Data LV DF', 'Database Owner', 'VIMP');
