@@ -17,6 +17,13 @@ Namespace ComponentFactory.Krypton.Docking
     Public Class KryptonDockingManager
         Inherits Component
         Public Property DefaultCloseRequest As DockingCloseRequest = DockingCloseRequest.HidePage
+
+        Private _floatingOwner As Form
+
+        ''' <summary>Takes the form that would own floating windows; no floating windows are made here.</summary>
+        Public Sub ManageFloating(owner As Form)
+            _floatingOwner = owner
+        End Sub
     End Class
 
     Public Class KryptonDockableWorkspace

@@ -76,8 +76,9 @@ Namespace ComponentFactory.Krypton.Navigator
         All = 65534
     End Enum
 
+    ''' <summary>A button spec of a navigator; the project also uses it as any button spec.</summary>
     Public Class ButtonSpecNavigator
-        Inherits ButtonSpec
+        Inherits ButtonSpecAny
         Public Property TypeRestricted As PaletteNavButtonSpecStyle = PaletteNavButtonSpecStyle.ArrowLeft
     End Class
 
@@ -104,13 +105,8 @@ Namespace ComponentFactory.Krypton.Navigator
         Friend Navigator As KryptonNavigator
 
         Public Sub New()
-            ButtonSpecs = New KryptonCollection(Of ButtonSpec)
-            ButtonSpecs.Changed = Sub()
-                                      For Each b In ButtonSpecs
-                                          b.Owner = Me
-                                      Next
-                                      Changed()
-                                  End Sub
+            ButtonSpecs = New KryptonCollection(Of ButtonSpec)(Me)
+            ButtonSpecs.Changed = AddressOf Changed
         End Sub
 
         Public ReadOnly Property ButtonSpecs As KryptonCollection(Of ButtonSpec)
@@ -217,8 +213,8 @@ Namespace ComponentFactory.Krypton.Navigator
     Public Class NavigatorButton
         Friend Owner As Action
 
-        Public Sub New()
-            ButtonSpecs = New KryptonCollection(Of ButtonSpecNavigator)
+        Public Sub New(owner As Object)
+            ButtonSpecs = New KryptonCollection(Of ButtonSpecNavigator)(owner)
             ButtonSpecs.Changed = Sub()
                                       If Owner IsNot Nothing Then Owner.Invoke()
                                   End Sub
@@ -288,7 +284,7 @@ Namespace ComponentFactory.Krypton.Navigator
         Public Sub New()
             Pages = New KryptonCollection(Of KryptonPage)
             Pages.Changed = AddressOf SyncPages
-            Button = New NavigatorButton() With {.Owner = AddressOf RefreshBar}
+            Button = New NavigatorButton(Me) With {.Owner = AddressOf RefreshBar}
             _strip.Dock = DockStyle.Top
             _strip.AutoSize = True
             _strip.WrapContents = True

@@ -452,6 +452,8 @@ Namespace ComponentFactory.Krypton.Ribbon
         Public ReadOnly Property Items As New KryptonCollection(Of KryptonRibbonGroupContainer)
         Public Property Image As Image
         Public Property AllowCollapsed As Boolean = True
+        Public Property MinimumWidth As Integer = -1
+        Public Property MaximumWidth As Integer = -1
         Public Property DialogBoxLauncher As Boolean = True
         Public Property KeyTipDialogLauncher As String = ""
         Public Property KeyTipGroup As String = ""
@@ -643,7 +645,7 @@ Namespace ComponentFactory.Krypton.Ribbon
             RibbonTabs.Changed = AddressOf RefreshRibbon
             QATButtons = New KryptonCollection(Of KryptonRibbonQATButton)
             QATButtons.Changed = AddressOf RefreshRibbon
-            ButtonSpecs = New KryptonCollection(Of ButtonSpecAny)
+            ButtonSpecs = New KryptonCollection(Of ButtonSpecAny)(Me)
             _appButton.ShowDropDownArrow = False
             _appButton.Font = New Font(_appButton.Font, FontStyle.Bold)
             AddHandler _appButton.DropDownOpening, AddressOf FillAppMenu

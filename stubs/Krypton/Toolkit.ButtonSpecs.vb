@@ -6,10 +6,18 @@ Imports System.ComponentModel
 
 Namespace ComponentFactory.Krypton.Toolkit
 
-    ''' <summary>A list of components that tells its owner when it changes.</summary>
+    ''' <summary>A list of components that tells its owner when it changes; a button spec put in it gets its Owner.</summary>
     Public Class KryptonCollection(Of T)
         Inherits Collection(Of T)
         Friend Changed As Action
+        Private ReadOnly _owner As Object
+
+        Public Sub New()
+        End Sub
+
+        Friend Sub New(owner As Object)
+            _owner = owner
+        End Sub
 
         Public Sub AddRange(values As IEnumerable(Of T))
             For Each value In values
@@ -18,6 +26,8 @@ Namespace ComponentFactory.Krypton.Toolkit
         End Sub
 
         Protected Overrides Sub InsertItem(index As Integer, item As T)
+            Dim spec = TryCast(item, ButtonSpec)
+            If spec IsNot Nothing AndAlso _owner IsNot Nothing Then spec.Owner = _owner
             MyBase.InsertItem(index, item)
             OnChanged()
         End Sub
@@ -163,8 +173,9 @@ Namespace ComponentFactory.Krypton.Toolkit
         Inherits ButtonSpec
     End Class
 
+    ''' <summary>A button spec of a header group; the project also uses it as any button spec (a form's, a page's).</summary>
     Public Class ButtonSpecHeaderGroup
-        Inherits ButtonSpec
+        Inherits ButtonSpecAny
         Public Property HeaderLocation As HeaderLocation = HeaderLocation.PrimaryHeader
     End Class
 

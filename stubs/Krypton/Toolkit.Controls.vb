@@ -143,7 +143,7 @@ Namespace ComponentFactory.Krypton.Toolkit
 
     Public Class KryptonForm
         Inherits Form
-        Private ReadOnly _buttonSpecs As New KryptonCollection(Of ButtonSpecAny)
+        Private ReadOnly _buttonSpecs As New KryptonCollection(Of ButtonSpecAny)(Me)
 
         Public ReadOnly Property StateCommon As PaletteStates = NewStates(AddressOf ApplyStates)
         Public ReadOnly Property StateActive As PaletteStates = NewStates(AddressOf ApplyStates)
@@ -155,11 +155,28 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public Property GroupBackStyle As PaletteBackStyle = PaletteBackStyle.FormMain
         Public Property HeaderStyle As HeaderStyle = HeaderStyle.Form
 
+        Private _specStrip As FlowLayoutPanel
+
         Public ReadOnly Property ButtonSpecs As KryptonCollection(Of ButtonSpecAny)
             Get
                 Return _buttonSpecs
             End Get
         End Property
+
+        ''' <summary>The form's button specs show as small buttons at its top right corner.</summary>
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            If _buttonSpecs.Count > 0 Then
+                _specStrip = New FlowLayoutPanel() With {.AutoSize = True, .WrapContents = False,
+                    .FlowDirection = FlowDirection.RightToLeft, .Anchor = AnchorStyles.Top Or AnchorStyles.Right}
+                For Each spec In _buttonSpecs
+                    _specStrip.Controls.Add(spec.CreateButton())
+                Next
+                Controls.Add(_specStrip)
+                _specStrip.Location = New Point(ClientSize.Width - _specStrip.PreferredSize.Width, 0)
+                _specStrip.BringToFront()
+            End If
+            MyBase.OnLoad(e)
+        End Sub
 
         Private Sub ApplyStates()
             If StateCommon.Back.Color1 <> Color.Empty Then BackColor = StateCommon.Back.Color1
@@ -373,7 +390,7 @@ Namespace ComponentFactory.Krypton.Toolkit
 
     Public Class KryptonTextBox
         Inherits TextBox
-        Private ReadOnly _buttonSpecs As New KryptonCollection(Of ButtonSpecAny)
+        Private ReadOnly _buttonSpecs As New KryptonCollection(Of ButtonSpecAny)(Me)
 
         Public ReadOnly Property StateCommon As PaletteStates = NewStates(AddressOf ApplyStates)
         Public ReadOnly Property StateNormal As PaletteStates = NewStates(AddressOf ApplyStates)
@@ -430,7 +447,7 @@ Namespace ComponentFactory.Krypton.Toolkit
     Public Class KryptonComboBox
         Inherits ComboBox
         Implements ISupportInitialize
-        Private ReadOnly _buttonSpecs As New KryptonCollection(Of ButtonSpecAny)
+        Private ReadOnly _buttonSpecs As New KryptonCollection(Of ButtonSpecAny)(Me)
 
         Public ReadOnly Property StateCommon As PaletteStates = NewStates(AddressOf ApplyStates)
         Public ReadOnly Property StateNormal As PaletteStates = NewStates(AddressOf ApplyStates)
@@ -491,7 +508,7 @@ Namespace ComponentFactory.Krypton.Toolkit
             _strip.Dock = DockStyle.Fill
             Controls.Add(_strip)
             Values = New HeaderValuesBase() With {.Owner = AddressOf ShowValues}
-            ButtonSpecs = New KryptonCollection(Of ButtonSpecAny)
+            ButtonSpecs = New KryptonCollection(Of ButtonSpecAny)(Me)
             ButtonSpecs.Changed = Sub() _strip.SetButtons(ButtonSpecs)
             Height = 28
         End Sub
@@ -584,7 +601,7 @@ Namespace ComponentFactory.Krypton.Toolkit
             ValuesSecondary = New HeaderValuesBase() With {.Owner = Sub() _secondary.Show(ValuesSecondary)}
             ValuesPrimary.Heading = "Heading"
             ValuesSecondary.Description = "Description"
-            ButtonSpecs = New KryptonCollection(Of ButtonSpecHeaderGroup)
+            ButtonSpecs = New KryptonCollection(Of ButtonSpecHeaderGroup)(Me)
             ButtonSpecs.Changed = AddressOf ShowButtons
             Size = New Size(200, 150)
         End Sub
