@@ -32,7 +32,7 @@ Module dradaRioGlobals
     Public dradaRioDefaultReportDir As String
     Public dradaRioDefaultBackUpDir As String
     Public dradaRioVersionNo As String = "1.0.1.5"
-    Public dradaRioVersionDate As Date = Date.Parse("25-03-2024")
+    Public dradaRioVersionDate As Date = New Date(2024, 3, 25)
     Public dradaRioMDBConnection As OleDbConnection
     Public dradaRioLibraryMDBConnection As OleDbConnection
     Public dradaRioProjectMDBConnection As OleDbConnection

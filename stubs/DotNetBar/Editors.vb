@@ -278,15 +278,22 @@ Namespace DevComponents.Editors
         End Function
     End Class
 
+    ''' <summary>Base of the numeric inputs: raises ValueChanged when the value changes.</summary>
+    Public Class NumericInputBase
+        Inherits VisualControlBase
+        Public Event ValueChanged As EventHandler
+        Protected Sub OnValueChanged(ByVal e As EventArgs)
+            RaiseEvent ValueChanged(Me, e)
+        End Sub
+    End Class
+
     ''' <summary>Numeric input of a Double: Value, range, display format, ValueChanged when the value changes.</summary>
     Public Class DoubleInput
-        Inherits VisualControlBase
+        Inherits NumericInputBase
         Private _value As Double
         Private _hasValue As Boolean
         Private _displayFormat As String = ""
         Private _settingText As Boolean
-
-        Public Event ValueChanged As EventHandler
 
         Public Sub New()
             TextAlign = HorizontalAlignment.Right
@@ -351,10 +358,6 @@ Namespace DevComponents.Editors
                 MyBase.Text = _value.ToString(CultureInfo.CurrentCulture)
             End If
             _settingText = False
-        End Sub
-
-        Protected Overridable Sub OnValueChanged(e As EventArgs)
-            RaiseEvent ValueChanged(Me, e)
         End Sub
 
         ''' <summary>Typing updates the value as soon as the text is a number in range.</summary>

@@ -1,0 +1,23 @@
+''' <summary>
+''' The program's start: one instance only; the welcome window shows while the globals are read
+''' and the licence is checked; then the main window runs with the sign-in over it. A project file
+''' given on the command line goes into the main window's Tag, which its Load opens.
+''' </summary>
+Module dradaRioStart
+    <STAThread()>
+    Public Sub Main(ByVal eDArguments() As String)
+        Application.EnableVisualStyles()
+        Application.SetCompatibleTextRenderingDefault(False)
+        dradaRioErrorMsgHeaderInitialisation()
+        If dradaRioInstanceCheck() Then End
+
+        eDWelcomeF.Show()
+        Application.DoEvents()
+        dradaRioGlobalsInitialisation()
+        eDWelcomeF.Hide()
+
+        If eDArguments.Length > 0 Then eDMainF.Tag = eDArguments(0)
+        eDLoginF.Show(eDMainF)
+        Application.Run(eDMainF)
+    End Sub
+End Module
