@@ -1,6 +1,7 @@
 ' Stand-in for Krypton's ComponentFactory.Krypton.Docking, written from this project's calls.
 ' The dockable workspace and navigator are the workspace and navigator of this stand-in; the
 ' docking manager holds its settings (no floating or auto-hidden windows are made).
+Option Strict On
 Imports System.ComponentModel
 Imports ComponentFactory.Krypton.Navigator
 Imports ComponentFactory.Krypton.Workspace

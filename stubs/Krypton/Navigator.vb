@@ -2,6 +2,7 @@
 ' A navigator holds KryptonPage panels and shows the selected one; in its bar modes a strip of
 ' check buttons switches the pages, and the selected page's button specs and a close button sit
 ' at the strip's end. Changing the page raises SelectedPageChanged.
+Option Strict On
 Imports System.ComponentModel
 Imports ComponentFactory.Krypton.Toolkit
 
@@ -98,6 +99,7 @@ Namespace ComponentFactory.Krypton.Navigator
 
     Public Class KryptonPage
         Inherits Panel
+        Implements ISupportInitialize
         Private _pageVisible As Boolean = True
         Private _text As String = ""
         Private _textTitle As String = ""
@@ -175,6 +177,12 @@ Namespace ComponentFactory.Krypton.Navigator
             End Set
         End Property
 
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+
         Public Sub ClearFlags(flags As KryptonPageFlags)
             Me.Flags = Me.Flags And Not CInt(flags)
         End Sub
@@ -213,8 +221,8 @@ Namespace ComponentFactory.Krypton.Navigator
     Public Class NavigatorButton
         Friend Owner As Action
 
-        Public Sub New(owner As Object)
-            ButtonSpecs = New KryptonCollection(Of ButtonSpecNavigator)(owner)
+        Public Sub New(navigator As Object)
+            ButtonSpecs = New KryptonCollection(Of ButtonSpecNavigator)(navigator)
             ButtonSpecs.Changed = Sub()
                                       If Owner IsNot Nothing Then Owner.Invoke()
                                   End Sub

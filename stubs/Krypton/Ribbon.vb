@@ -2,6 +2,7 @@
 ' The ribbon shows a top strip (application menu, quick-access buttons, one button a tab) and a
 ' strip with the groups of the selected tab; each ribbon item owns the tool-strip item that shows
 ' it, so its text, image, check state and enabled state show, and its Click event fires.
+Option Strict On
 Imports System.ComponentModel
 Imports ComponentFactory.Krypton.Toolkit
 

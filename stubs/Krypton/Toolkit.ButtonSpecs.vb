@@ -1,6 +1,7 @@
 ' Stand-in for Krypton's ComponentFactory.Krypton.Toolkit (button specs, context menus and the
 ' collections that hold them), written from this project's calls. A button spec shows as a small
 ' button on its owner's header; a context menu shows its items as a Windows Forms context menu.
+Option Strict On
 Imports System.Collections.ObjectModel
 Imports System.ComponentModel
 
@@ -19,9 +20,10 @@ Namespace ComponentFactory.Krypton.Toolkit
             _owner = owner
         End Sub
 
-        Public Sub AddRange(values As IEnumerable(Of T))
+        ''' <summary>Adds the items of an array of any element type (the designer passes Component()).</summary>
+        Public Sub AddRange(values As IEnumerable)
             For Each value In values
-                Add(value)
+                Add(DirectCast(value, T))
             Next
         End Sub
 

@@ -1,6 +1,7 @@
 ' Stand-in for Krypton's ComponentFactory.Krypton.Toolkit (form and controls), written from this
 ' project's calls. Each control derives from the nearest Windows Forms control and shows its text,
 ' values, images and fonts; palette states hold their values (Toolkit.Palette.vb).
+Option Strict On
 Imports System.ComponentModel
 
 Namespace ComponentFactory.Krypton.Toolkit
@@ -476,6 +477,13 @@ Namespace ComponentFactory.Krypton.Toolkit
 
     Public Class KryptonPanel
         Inherits Panel
+        Implements ISupportInitialize
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
 
         Public ReadOnly Property StateCommon As PaletteStates = NewStates(AddressOf ApplyStates)
         Public ReadOnly Property StateNormal As PaletteStates = NewStates(AddressOf ApplyStates)
@@ -686,6 +694,19 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public ReadOnly Property StateCommon As PaletteStates = NewStates(Nothing)
         Public ReadOnly Property StateNormal As PaletteStates = NewStates(Nothing)
         Public Property ContainerBackStyle As PaletteBackStyle = PaletteBackStyle.PanelClient
+        Private _splitterWidth As Integer = 5
+
+        ''' <summary>The splitter's width; 0 (no splitter to drag) shows as a fixed one-pixel splitter.</summary>
+        Public Shadows Property SplitterWidth As Integer
+            Get
+                Return _splitterWidth
+            End Get
+            Set(value As Integer)
+                _splitterWidth = value
+                MyBase.SplitterWidth = Math.Max(1, value)
+                IsSplitterFixed = value <= 0
+            End Set
+        End Property
         Public Property SeparatorStyle As Integer
 
         Public Shadows Sub BeginInit() Implements ISupportInitialize.BeginInit

@@ -1,6 +1,7 @@
 ' Stand-in for Krypton's ComponentFactory.Krypton.Toolkit (palette values, styles and enums),
 ' written from this project's calls. Palette and style properties hold their values; the controls
 ' apply the fonts and colours they show (see Toolkit.Controls.vb).
+Option Strict On
 Imports System.ComponentModel
 
 Namespace ComponentFactory.Krypton.Toolkit

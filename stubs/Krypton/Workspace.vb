@@ -1,6 +1,7 @@
 ' Stand-in for Krypton's ComponentFactory.Krypton.Workspace, written from this project's calls.
 ' A workspace lays its cells (navigators) side by side, each taking the share of the width that
 ' its StarSize gives ("200*" a share, "200" fixed pixels), with SplitterWidth between them.
+Option Strict On
 Imports System.ComponentModel
 Imports ComponentFactory.Krypton.Navigator
 Imports ComponentFactory.Krypton.Toolkit
