@@ -299,7 +299,7 @@ Partial Public Class dradaRioMainSetup
         Me.eDLogInPTExitB.Location = New System.Drawing.Point(490, 240)
         Me.eDLogInPTExitB.Name = "eDLogInPTExitB"
         Me.eDLogInPTExitB.Size = New System.Drawing.Size(80, 23)
-        Me.eDLogInPTExitB.StateCommon.Border.DrawBorders = CType(((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
+        Me.eDLogInPTExitB.StateCommon.Border.DrawBorders = CType(CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
             Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
             Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
         Me.eDLogInPTExitB.StateCommon.Border.Rounding = 0
@@ -313,7 +313,7 @@ Partial Public Class dradaRioMainSetup
         Me.eDReturnKey.Location = New System.Drawing.Point(401, 240)
         Me.eDReturnKey.Name = "eDReturnKey"
         Me.eDReturnKey.Size = New System.Drawing.Size(80, 23)
-        Me.eDReturnKey.StateCommon.Border.DrawBorders = CType(((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
+        Me.eDReturnKey.StateCommon.Border.DrawBorders = CType(CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
             Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
             Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
         Me.eDReturnKey.StateCommon.Border.Rounding = 0
@@ -863,7 +863,7 @@ Partial Public Class dradaRioMainSetup
         Me.eDReInstallB.Location = New System.Drawing.Point(400, 240)
         Me.eDReInstallB.Name = "eDReInstallB"
         Me.eDReInstallB.Size = New System.Drawing.Size(80, 23)
-        Me.eDReInstallB.StateCommon.Border.DrawBorders = CType(((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
+        Me.eDReInstallB.StateCommon.Border.DrawBorders = CType(CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
             Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
             Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
         Me.eDReInstallB.StateCommon.Border.Rounding = 0
@@ -886,7 +886,7 @@ Partial Public Class dradaRioMainSetup
         Me.eDInstallB.Location = New System.Drawing.Point(400, 240)
         Me.eDInstallB.Name = "eDInstallB"
         Me.eDInstallB.Size = New System.Drawing.Size(80, 23)
-        Me.eDInstallB.StateCommon.Border.DrawBorders = CType(((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
+        Me.eDInstallB.StateCommon.Border.DrawBorders = CType(CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
             Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
             Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
         Me.eDInstallB.StateCommon.Border.Rounding = 0
@@ -900,7 +900,7 @@ Partial Public Class dradaRioMainSetup
         Me.eDInstallationPTExitB.Location = New System.Drawing.Point(490, 240)
         Me.eDInstallationPTExitB.Name = "eDInstallationPTExitB"
         Me.eDInstallationPTExitB.Size = New System.Drawing.Size(80, 23)
-        Me.eDInstallationPTExitB.StateCommon.Border.DrawBorders = CType(((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
+        Me.eDInstallationPTExitB.StateCommon.Border.DrawBorders = CType(CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
             Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
             Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
         Me.eDInstallationPTExitB.StateCommon.Border.Rounding = 0
@@ -993,7 +993,7 @@ Partial Public Class dradaRioMainSetup
         Me.MaximizeBox = False
         Me.Name = "dradaRioMainSetup"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.StateCommon.Border.DrawBorders = CType(((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
+        Me.StateCommon.Border.DrawBorders = CType(CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
             Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
             Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
         Me.StateCommon.Border.Rounding = 0

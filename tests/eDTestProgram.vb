@@ -1,0 +1,83 @@
+Imports System.IO
+Imports System.Reflection
+Imports DevComponents.DotNetBar
+
+''' <summary>
+''' What the tests share: the program folder set back to the shipped data, this machine's licence
+''' written into the test's own copy of that data, and a user who answers the programs' task
+''' dialogs (through the dialog's own Close) while noting what each one said.
+''' </summary>
+Public Module eDTestProgram
+    Public ReadOnly eDDialogTexts As New List(Of String)
+    Private eDAnswerTimer As Timer
+
+    Public Function eDProgramDir() As String
+        Return Path.GetDirectoryName(GetType(dradaRio.eDMainF).Assembly.Location)
+    End Function
+
+    ''' <summary>A connection of the program's own OleDb classes (each program compiles its own).</summary>
+    Public Function eDConnection(ByVal eDProgram As Assembly, ByVal eDFile As String) As Object
+        Return Activator.CreateInstance(eDProgram.GetType("System.Data.OleDb.OleDbConnection"), "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDFile)
+    End Function
+
+    ''' <summary>Puts the shipped data files back into the program folder: a fresh, unlicensed install.</summary>
+    Public Sub eDFreshInstall()
+        Dim eDDir As String = eDProgramDir()
+        For Each eDFile In {"dradaRio.eDB", "dradaRio.eDB.1", "dradaRio.eDB.2", "dradaRioProject.eDB", "dradaRioLibrary.eDB", "dradaRioDeviceLibrary.eDB"}
+            File.Delete(Path.Combine(eDDir, eDFile))
+        Next
+        For Each eDFile In Directory.GetFiles(Path.Combine(eDDir, "shipped"))
+            File.Copy(eDFile, Path.Combine(eDDir, Path.GetFileName(eDFile)), True)
+        Next
+    End Sub
+
+    ''' <summary>Writes this machine's drive serial (and a run after the first) into the test's copy of the Licensee row.</summary>
+    Public Sub eDLicenseThisMachine()
+        Dim eDDir As String = eDProgramDir()
+        dradaRio.dradaRioGlobals.dradaRioDefaultProgramDir = eDDir
+        dradaRio.dradaRioGlobals.dradaRioJoinDataBase()
+        dradaRio.dradaRioGlobals.dradaRioMDBConnection = eDConnection(GetType(dradaRio.eDMainF).Assembly, eDDir & "\dradaRio.eDB")
+        Dim eDLicensee As DataTable = dradaRio.dradaRioGlobals.dradaRioDataTableRead("Licensee", dradaRio.dradaRioGlobals.dradaRioMDBConnection)
+        Dim eDDrives As Object = CreateObject("Scripting.FileSystemObject")
+        eDLicensee.Rows(0)("Installation Drive Sr No") = eDDrives.GetDrive(eDDrives.GetDriveName(eDDir)).SerialNumber.ToString
+        eDLicensee.Rows(0)("FirstRun") = False
+        dradaRio.dradaRioGlobals.dradaRioDataTableStore(eDLicensee, dradaRio.dradaRioGlobals.dradaRioMDBConnection)
+        dradaRio.dradaRioGlobals.dradaRioSplitDataBase()
+    End Sub
+
+    ''' <summary>Answers every task dialog that opens with the given button, noting its header and text.</summary>
+    Public Sub eDAnswerDialogs(ByVal eDAnswer As eTaskDialogResult)
+        eDDialogTexts.Clear()
+        If eDAnswerTimer Is Nothing Then
+            eDAnswerTimer = New Timer With {.Interval = 50}
+            AddHandler eDAnswerTimer.Tick, AddressOf eDAnswerOpenDialog
+        End If
+        eDAnswerTimer.Tag = eDAnswer
+        eDAnswerTimer.Start()
+    End Sub
+
+    Private Sub eDAnswerOpenDialog(sender As Object, e As EventArgs)
+        For Each eDForm As Form In Application.OpenForms
+            If eDForm.GetType().Name = "TaskDialogForm" AndAlso eDForm.Visible Then
+                Dim eDText As String = ""
+                For Each eDName In {"Header", "Text"}
+                    For Each eDLabel In eDForm.Controls.Find(eDName, True)
+                        eDText &= eDLabel.Text & vbLf
+                    Next
+                Next
+                eDDialogTexts.Add(eDText)
+                TaskDialog.Close(CType(eDAnswerTimer.Tag, eTaskDialogResult))
+                Exit For
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Lets the window messages run for a while, as the user waits.</summary>
+    Public Sub eDWait(ByVal eDMilliseconds As Integer)
+        Dim eDUntil As Date = Date.Now.AddMilliseconds(eDMilliseconds)
+        Do While Date.Now < eDUntil
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+End Module
