@@ -45,6 +45,24 @@ Public Module eDTestProgram
         dradaRio.dradaRioGlobals.dradaRioSplitDataBase()
     End Sub
 
+    ''' <summary>
+    ''' Starts the program as its Sub Main does, on this machine's licensed copy of the data: the
+    ''' initialisation reads its data and passes the licence checks, then the main window shows with
+    ''' the sign-in over it. Dialogs are answered with the given button.
+    ''' </summary>
+    Public Sub eDStartBehindLicence()
+        eDFreshInstall()
+        eDLicenseThisMachine()
+        eDAnswerDialogs(eTaskDialogResult.Ok)
+        dradaRio.dradaRioGlobals.dradaRioGlobalsInitialisation()
+        Do Until dradaRio.dradaRioGlobals.dradaRioProjectToolsTablesLoaded AndAlso dradaRio.dradaRioGlobals.dradaRioLibraryTablesLoaded AndAlso dradaRio.dradaRioGlobals.dradaRioDeviceLibraryTablesLoaded
+            eDWait(20)
+        Loop
+        dradaRio.My.MyProject.Forms.eDLoginF.Show(dradaRio.My.MyProject.Forms.eDMainF)
+        dradaRio.My.MyProject.Forms.eDMainF.Show()
+        eDWait(200)
+    End Sub
+
     ''' <summary>Answers every task dialog that opens with the given button, noting its header and text.</summary>
     Public Sub eDAnswerDialogs(ByVal eDAnswer As eTaskDialogResult)
         eDDialogTexts.Clear()
