@@ -3,7 +3,7 @@ Imports dradaRio.dradaRioGlobals
 Partial Public Class eDBatterySizingBackUpF
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
-    Private Sub Me_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Me_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Text = "dradaRio - Battery Sizing Calculations For BackUp Application (" & dradaRioProjectName & ")"
         ' The main form's AccessibleName acts as a mode flag: opened as "Tools ShortCut", the form
@@ -84,7 +84,7 @@ Partial Public Class eDBatterySizingBackUpF
         ' sender.owner is late-bound and needs a sender exposing Owner.
         Help.ShowHelp(sender.owner, dradaRioDefaultProjectDir & "\dradaRio Support.chm", HelpNavigator.Topic, Name & ".htm")
     End Sub
-    Private Sub MyBase_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub MyBase_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         ' Chr(27) is Escape, which closes the form.
         If e.KeyChar = Chr(27) Then Close()
     End Sub
