@@ -12,7 +12,7 @@ Partial Public Class eDBatterySizingSubstationF
         Help.ShowHelp(sender.owner, dradaRioDefaultProjectDir + "\dradaRio Support.chm", HelpNavigator.Topic, Me.Name + ".htm")
     End Sub
 
-    Private Sub MyBase_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub MyBase_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         ' Escape closes the window.
         If e.KeyChar = Chr(Keys.Escape) Then
             Me.Close()
@@ -32,7 +32,7 @@ Partial Public Class eDBatterySizingSubstationF
         End If
     End Sub
 
-    Private Sub eDBatterySizingF_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub eDBatterySizingF_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' The "*" is set by eDFromChanged whenever an input changes, so it marks unsaved edits.
         If Me.TextExtra = "*" Then
