@@ -181,7 +181,7 @@ Partial Public Class eDBusbarTrunkCalculationF
         End If
     End Sub
 
-    Private Sub eDResultantParametersFlyCloseB_Click(sender As Object, e As EventArgs)
+    Private Sub eDResultantParametersFlyCloseB_Click(sender As Object, e As EventArgs) Handles eDResultantParametersFlyCloseB.Click
         eDBusbarParametersFlyout.Close()
     End Sub
 
