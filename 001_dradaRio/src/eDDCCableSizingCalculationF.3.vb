@@ -73,7 +73,7 @@ Partial Public Class eDDCCableSizingCalculationF
     ''' Widens the drop-down to fit its widest item. Scrollbar width is added only when the items
     ''' exceed MaxDropDownItems, and the width is never reduced.
     ''' </summary>
-    Private Sub AllCombo_DropDown(ByVal Sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AllCombo_DropDown(ByVal Sender As System.Object, ByVal e As System.EventArgs) Handles InsulationTypeT.DropDown, CoreT.DropDown, InstalationMethodT.DropDown, UnitT.DropDown
         dradaRioComboBox = DirectCast(Sender, DevComponents.DotNetBar.Controls.ComboBoxEx)
         dradaRioComboWdth = dradaRioComboBox.DropDownWidth
         dradaRioComboGraphics = dradaRioComboBox.CreateGraphics()
