@@ -1,7 +1,7 @@
 Partial Public Class eDDGCostManagerF
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
-    Private Sub eDDGCostManagerF_Load(sender As Object, e As EventArgs)
+    Private Sub eDDGCostManagerF_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = "dradaRio - DG Cost Manager (" & dradaRioGlobals.dradaRioProjectName & ")"
 
         'Checking From Where This Form Has Been Started
@@ -102,7 +102,7 @@ Partial Public Class eDDGCostManagerF
         Help.ShowHelp(sender.owner, dradaRioDefaultProjectDir & "\dradaRio Support.chm", HelpNavigator.Topic, Me.Name & ".htm")
     End Sub
 
-    Private Sub MyBase_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub MyBase_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles Me.KeyPress
         ' Escape goes through Close, so the unsaved-changes prompt in FormClosing still applies.
         If e.KeyChar = Chr(Keys.Escape) Then
             Me.Close()
@@ -121,7 +121,7 @@ Partial Public Class eDDGCostManagerF
         End If
     End Sub
 
-    Private Sub eDDGCostManagerF_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub eDDGCostManagerF_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' "*" in TextExtra means the form has unsaved changes. Tag records how the close went:
         ' "Close Without Saving", "Wait for Saving", "Modified" or "Not Modified".
         If Me.TextExtra = "*" Then
