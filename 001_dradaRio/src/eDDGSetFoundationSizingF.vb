@@ -1,7 +1,7 @@
 Partial Public Class eDDGSetFoundationSizingF
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
-    Private Sub eDEquipmentFoundationSizeF_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub eDEquipmentFoundationSizeF_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Text = "dradaRio - DG Set Foundation Sizing (" & dradaRioGlobals.dradaRioProjectName & ")"
 
@@ -116,7 +116,7 @@ Partial Public Class eDDGSetFoundationSizingF
                       HelpNavigator.Topic, Me.Name & ".htm")
 
     End Sub
-    Private Sub MyBase_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub MyBase_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
 
         ' Esc arrives here as character code 27, the same value as Keys.Escape, and closes the
         ' window through the normal closing path with its unsaved-changes prompt.
@@ -147,7 +147,7 @@ Partial Public Class eDDGSetFoundationSizingF
     ''' for Saving" when the close is cancelled, otherwise "Modified" if Tag held "Data Modified" on
     ''' entry, else "Not Modified".
     ''' </summary>
-    Private Sub eDEquipmentFoundationSizingF_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub eDEquipmentFoundationSizingF_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' A "*" in TextExtra marks unsaved changes in this window.
         If Me.TextExtra = "*" Then
             ' Only a Yes answer lets the window close; any other result, including dismissing the
