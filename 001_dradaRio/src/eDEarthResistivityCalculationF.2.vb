@@ -25,7 +25,7 @@ Partial Public Class eDEarthResistivityCalculationF
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
 
-    Private Sub eDEarthResistivityCalculationF_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub eDEarthResistivityCalculationF_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Text = "dradaRio - Earth Resistivity Calculation (" + dradaRioProjectName + ")"
         ' When opened as a tools shortcut, saving goes through eDSaveProject instead of the Saved
@@ -125,7 +125,7 @@ Partial Public Class eDEarthResistivityCalculationF
 
     End Sub
 
-    Private Sub MyBase_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub MyBase_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
 
 
         ' Closing this way still runs the unsaved-changes prompt.
@@ -151,7 +151,7 @@ Partial Public Class eDEarthResistivityCalculationF
     End Sub
 
 
-    Private Sub eDEarthResistivityCalculationF_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub eDEarthResistivityCalculationF_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' A "*" in TextExtra marks unsaved input. Any answer but Yes cancels the close, so Escape
         ' or the close box never discards edits silently.
