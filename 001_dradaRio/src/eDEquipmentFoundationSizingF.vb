@@ -7,7 +7,7 @@ Imports dradaRio.dradaRioGlobals
 Partial Public Class eDEquipmentFoundationSizingF
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
-    Private Sub eDEquipmentFoundationSizeF_Load(sender As Object, e As EventArgs)
+    Private Sub eDEquipmentFoundationSizeF_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = "dradaRio - Equipment Foundation Size (" & dradaRioProjectName & ")"
         ' When opened as a tools shortcut, the save and retrieve tabs are hidden and eDSaveProject
         ' is shown in their place.
@@ -85,7 +85,7 @@ Partial Public Class eDEquipmentFoundationSizingF
         Help.ShowHelp(sender.owner, dradaRioDefaultProjectDir & "\" & "dradaRio Support.chm", HelpNavigator.Topic, Me.Name & ".htm")
     End Sub
 
-    Private Sub MyBase_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub MyBase_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         If e.KeyChar = ChrW(Keys.Escape) Then
             Me.Close()
         End If
@@ -109,7 +109,7 @@ Partial Public Class eDEquipmentFoundationSizingF
     ''' the user confirms, or "Wait for Saving" if the close is cancelled. Otherwise it becomes
     ''' "Modified" if a save happened, else "Not Modified".
     ''' </summary>
-    Private Sub eDEquipmentFoundationSizingF_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub eDEquipmentFoundationSizingF_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         If Me.TextExtra = "*" Then
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(4), "Close Calculation Window Without Saving?", MessageBoxIcon.Question, "NoOk", "Yes", "No", _
                               "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = DialogResult.Yes Then
