@@ -5,7 +5,7 @@ Partial Public Class eDHarmonicsKFactorF
         Help.ShowHelp(sender.owner, dradaRioDefaultProjectDir & "\dradaRio Support.chm", HelpNavigator.Topic, Me.Name & ".htm")
     End Sub
 
-    Private Sub MyBase_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub MyBase_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         If e.KeyChar = ChrW(Keys.Escape) Then Me.Close()
     End Sub
 
@@ -40,7 +40,7 @@ Partial Public Class eDHarmonicsKFactorF
 
     End Sub
 
-    Private Sub eDHarmonicsKFactorF_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub eDHarmonicsKFactorF_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         If Me.TextExtra = "*" Then
 
             ' Only a Yes lets the form close. Any other answer cancels the close so the work can

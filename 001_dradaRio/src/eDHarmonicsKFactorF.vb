@@ -5,7 +5,7 @@ Imports eDCylindricalPackages
 Partial Public Class eDHarmonicsKFactorF
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
-    Private Sub eDHarmonicsKFactorF_Load(sender As Object, e As System.EventArgs)
+    Private Sub eDHarmonicsKFactorF_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
 
         Me.Text = "dradaRio - Factor K (" & dradaRioGlobals.dradaRioProjectName & ")"
         '' if tools menu is used
