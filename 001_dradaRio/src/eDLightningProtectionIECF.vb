@@ -1,7 +1,7 @@
 Partial Public Class eDLightningProtectionIECF
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
-    Private Sub eDLightningProtectionIECF_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub eDLightningProtectionIECF_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Text = "dradaRio - Lightning Protection IEC (" & dradaRioProjectName & ")"
         ' When opened as a tools shortcut, the form shows a save button in place of the Saved and
@@ -170,14 +170,14 @@ Partial Public Class eDLightningProtectionIECF
 
     End Sub
 
-    Private Sub MyBase_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub MyBase_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         ' Escape closes through Close, so the unsaved-changes prompt in FormClosing still applies.
         If e.KeyChar = Chr(27) Then
             Me.Close()
         End If
     End Sub
 
-    Private Sub eDLightningProtectionIECF_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub eDLightningProtectionIECF_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' TextExtra "*" marks unsaved changes. Any answer other than Yes cancels the close. Tag is
         ' left as a status string for whoever opened the form.
