@@ -17,7 +17,7 @@ Imports unvell.ReoGrid
 Partial Public Class eDPECS_BS74301991F
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
-    Private Sub eDPECS_IEC603645542011F_Load(sender As Object, e As EventArgs)
+    Private Sub eDPECS_IEC603645542011F_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = "dradaRio - Protective Earthing Conductor Sizing (BS 7430:2011) (" & dradaRioProjectName & ")"
         'Show Save Tab if File is called from Tools
         If eDMainF.AccessibleName = "Tools ShortCut" Then
@@ -93,7 +93,7 @@ Partial Public Class eDPECS_BS74301991F
         System.Windows.Forms.Help.ShowHelp(sender.owner, dradaRioDefaultProjectDir & "\dradaRio Support.chm", HelpNavigator.Topic, Me.Name & ".htm")
     End Sub
 
-    Private Sub MyBase_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub MyBase_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         ' Escape goes through Close, so the unsaved-work prompt in FormClosing still applies.
         If e.KeyChar = Chr(Keys.Escape) Then Me.Close()
     End Sub
@@ -121,7 +121,7 @@ Partial Public Class eDPECS_BS74301991F
     ''' Tag tells the caller how the window closed. Declining the prompt cancels the close and
     ''' leaves "Wait for Saving"; without a pending "*", "Data Modified" becomes "Modified".
     ''' </summary>
-    Private Sub eDPECS_IEC603645542011F_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub eDPECS_IEC603645542011F_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Me.TextExtra = "*" Then
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(4), "Close Calculation Window Without Saving?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then
                 Me.Tag = "Close Without Saving"
