@@ -5,7 +5,7 @@ Partial Public Class eDPanelBusbarCalculationALF
 #Enable Warning BC40000
     Public WithEvents eDImageType As DevComponents.DotNetBar.Controls.ComboBoxEx
 
-    Private Sub eDPanelBusbarCalculationRalreLixF_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub eDPanelBusbarCalculationRalreLixF_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = "dradaRio - Panel Busbar Calculation - AL BUSBAR ( " & dradaRioProjectName & " )"
         ' In Tools ShortCut mode saving is done through the save button instead of the saved and
         ' retrieve tabs.
@@ -109,7 +109,7 @@ Partial Public Class eDPanelBusbarCalculationALF
         ' The help topic file is named after the form's Name.
         Help.ShowHelp(sender.owner, dradaRioDefaultProjectDir & "\dradaRio Support.chm", HelpNavigator.Topic, Me.Name & ".htm")
     End Sub
-    Private Sub MyBase_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub MyBase_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         'KeyPress 27 = Esc
         If e.KeyChar = Chr(27) Then Me.Close()
     End Sub
@@ -125,7 +125,7 @@ Partial Public Class eDPanelBusbarCalculationALF
             Me.ResultB.Visible = False
         End If
     End Sub
-    Private Sub eDPanelBusbarCalculationRalreLixF_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub eDPanelBusbarCalculationRalreLixF_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         If Me.TextExtra = "*" Then
             Dim DR = dradaRioTaskDLG(dradaRioErrorMsgHeader(4), "Close Calculation Window Without Saving?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
             ' Only Yes closes; any other answer cancels the close and keeps the form open for
