@@ -193,7 +193,7 @@ Partial Public Class eDParallelOperationOfCablesF
 
     End Sub
 
-    Private Sub AllComboBox_DropDown(sender As Object, e As EventArgs)
+    Private Sub AllComboBox_DropDown(sender As Object, e As EventArgs) Handles PhaseConductorT.DropDown, OperatingVoltageT.DropDown, InsulationTypeT.DropDown, CoreT.DropDown, InstalationMethodT.DropDown, UnitT.DropDown, PhaseT.DropDown
 
         dradaRioComboBox = sender
         dradaRioComboWdth = dradaRioComboBox.DropDownWidth
