@@ -12,7 +12,7 @@ Partial Public Class eDPumpMotorSizingF
 
     'Main Form Loading Events
     Private Sub eDPumpMotorSizingCalculationF_Load(ByVal sender As System.Object, _
-                                                        ByVal e As System.EventArgs)
+                                                        ByVal e As System.EventArgs) Handles MyBase.Load
 
         'Form Name
         Me.Text = "dradaRio - Pump Motor Sizing (" & dradaRioProjectName & ")"
@@ -139,7 +139,7 @@ Partial Public Class eDPumpMotorSizingF
     End Sub
 
     Private Sub MyBase_KeyPress(ByVal sender As System.Object, _
-                                ByVal e As System.Windows.Forms.KeyPressEventArgs)
+                                ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
 
         'Close Calculation Form when Escape key pressed:
         If e.KeyChar = Chr(Keys.Escape) Then
@@ -168,7 +168,7 @@ Partial Public Class eDPumpMotorSizingF
 
     'Check Changes
     Private Sub eDPumpMotorSizingCalculationF_FormClosing(ByVal sender As Object, _
-                                                         ByVal e As System.Windows.Forms.FormClosingEventArgs)
+                                                         ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' "*" means there are unsaved inputs or results. Answering No cancels the close and keeps
         ' the form open.
