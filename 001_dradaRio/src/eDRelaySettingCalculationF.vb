@@ -2,7 +2,7 @@ Option Explicit On
 Partial Public Class eDRelaySettingCalculationF
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
-    Private Sub eDRelaySettingCalculationF_Load(sender As Object, e As EventArgs)
+    Private Sub eDRelaySettingCalculationF_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = "dradaRio - Relay Setting" & " " & "(" & dradaRioProjectName & ")"
 
         ' The main window's AccessibleName acts as a mode switch. In "Tools ShortCut" mode only
@@ -99,7 +99,7 @@ Partial Public Class eDRelaySettingCalculationF
 
     End Sub
 
-    Private Sub MyBase_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub MyBase_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         If e.KeyChar = ChrW(Keys.Escape) Then
             Me.Close()
         End If
@@ -118,7 +118,7 @@ Partial Public Class eDRelaySettingCalculationF
         End If
     End Sub
 
-    Private Sub eDRelaySettingCalculationF_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub eDRelaySettingCalculationF_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' "*" in TextExtra is the unsaved-changes flag, set by input edits and by each
         ' calculation.
         If Me.TextExtra = "*" Then
