@@ -42,7 +42,7 @@ Partial Public Class eDTransformerSizingF
     ''' example, a widest item of 120 px in a list that scrolls gives 120 plus the system scrollbar
     ''' width.
     ''' </summary>
-    Private Sub AllCombo_DropDown(sender As Object, e As EventArgs)
+    Private Sub AllCombo_DropDown(sender As Object, e As EventArgs) Handles UnitT.DropDown, LoadTypeT.DropDown, StarterTypeT.DropDown
 
         Dim x As Integer
 
