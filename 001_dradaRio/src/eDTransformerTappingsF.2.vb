@@ -5,7 +5,7 @@ Imports DevComponents.DotNetBar.Controls
 Partial Public Class eDTransformerTappingsF
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
-    Private Sub eDTransformerTappingsF_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub eDTransformerTappingsF_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = "dradaRio - Transformer Tappings Calculator (" + dradaRioGlobals.dradaRioProjectName + ")"
         ' When the form is opened from the tools shortcut, saving is done through the header
         ' button, and the Saved and Retrieve tabs are hidden.
@@ -74,7 +74,7 @@ Partial Public Class eDTransformerTappingsF
         Help.ShowHelp(sender.owner, dradaRioGlobals.dradaRioDefaultProjectDir + "\dradaRio Support.chm", HelpNavigator.Topic, Me.Name + ".htm")
     End Sub
 
-    Private Sub MyBase_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub MyBase_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         ' Esc (character 27) closes through FormClosing, so the unsaved-changes prompt still
         ' applies.
         If e.KeyChar = Convert.ToChar(27) Then
@@ -97,7 +97,7 @@ Partial Public Class eDTransformerTappingsF
     End Sub
 
 
-    Private Sub eDTransformerTappingsF_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub eDTransformerTappingsF_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' A "*" in TextExtra means unsaved changes. Answering anything but Yes cancels the close.
         ' Tag records which path the close took.
         If Me.TextExtra = "*" Then
