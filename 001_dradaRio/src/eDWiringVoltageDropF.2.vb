@@ -126,7 +126,7 @@ Partial Public Class eDWiringVoltageDropF
         End If
     End Sub
 
-    Private Sub eDTabControl_SelectedTabChanged(ByVal sender As System.Object, ByVal e As DevComponents.DotNetBar.SuperTabStripSelectedTabChangedEventArgs)
+    Private Sub eDTabControl_SelectedTabChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles eDTabControl.SelectedPageChanged
         If eDTabControl.SelectedPage.Name = "RetrieveTabT" Then
             ResultB.Visible = False
         ElseIf eDTabControl.SelectedPage.Name = "InputTabT" Then
