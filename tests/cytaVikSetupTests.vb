@@ -5,6 +5,7 @@ Imports Xunit
 Public Class cytaVikSetupTests
     <Fact>
     Public Sub NextWithTheLicenceKeyLeftBlankAsksForTheKeyAndNoWebService()
+        eDOnUIThread(Sub()
         Dim eDSetup As New cytaVik.dradaRioMainSetup()
         Try
             eDAnswerDialogs(eTaskDialogResult.Ok)
@@ -18,5 +19,6 @@ Public Class cytaVikSetupTests
         Finally
             eDSetup.Dispose()
         End Try
+                     End Sub)
     End Sub
 End Class

@@ -1,5 +1,8 @@
+Imports System.Collections.Concurrent
 Imports System.IO
 Imports System.Reflection
+Imports System.Runtime.ExceptionServices
+Imports System.Threading
 Imports DevComponents.DotNetBar
 
 ''' <summary>
@@ -9,7 +12,54 @@ Imports DevComponents.DotNetBar
 ''' </summary>
 Public Module eDTestProgram
     Public ReadOnly eDDialogTexts As New List(Of String)
-    Private eDAnswerTimer As Timer
+    Private eDAnswerTimer As Windows.Forms.Timer
+    Private ReadOnly eDWork As New BlockingCollection(Of Action)
+    Private eDUIThread As Thread
+    Private eDStarted As Boolean
+
+    ''' <summary>
+    ''' Runs a test's steps on the one thread that owns every window of the program, as its message
+    ''' loop would; an assertion that fails there fails the test.
+    ''' </summary>
+    Public Sub eDOnUIThread(ByVal eDSteps As Action)
+        SyncLock eDWork
+            If eDUIThread Is Nothing Then
+                eDUIThread = New Thread(Sub()
+                                            For Each eDStep In eDWork.GetConsumingEnumerable()
+                                                eDStep()
+                                            Next
+                                        End Sub) With {.IsBackground = True}
+                eDUIThread.SetApartmentState(ApartmentState.STA)
+                eDUIThread.Start()
+            End If
+        End SyncLock
+        Dim eDDone As New ManualResetEventSlim(False)
+        Dim eDFault As Exception = Nothing
+        eDWork.Add(Sub()
+                       Try
+                           eDSteps()
+                       Catch ex As Exception
+                           eDFault = ex
+                       Finally
+                           eDDone.Set()
+                       End Try
+                   End Sub)
+        eDDone.Wait()
+        If eDFault IsNot Nothing Then ExceptionDispatchInfo.Capture(eDFault).Throw()
+    End Sub
+
+    ''' <summary>
+    ''' Opens a tool as the tools list does (eDKProjectToolsF.eDProjectToolsOpen), with the tool
+    ''' permitted in the test's own copy of the project data; gives the tool's form.
+    ''' </summary>
+    Public Function eDOpenTool(ByVal eDTool As String) As Form
+        eDStartBehindLicence()
+        Dim eDRow As DataRow = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Project Master Table").Select("[Tools]='" & eDTool & "'")(0)
+        eDRow("Tools Permission Status") = True
+        dradaRio.My.MyProject.Forms.eDKProjectToolsF.eDProjectToolsOpen(eDTool)
+        eDWait(100)
+        Return dradaRio.My.MyProject.Forms.eDKProjectToolsF.eDCreateFormObjectInstance(eDRow("Form Name"))
+    End Function
 
     Public Function eDProgramDir() As String
         Return Path.GetDirectoryName(GetType(dradaRio.eDMainF).Assembly.Location)
@@ -51,6 +101,8 @@ Public Module eDTestProgram
     ''' the sign-in over it. Dialogs are answered with the given button.
     ''' </summary>
     Public Sub eDStartBehindLicence()
+        If eDStarted Then Return
+        eDStarted = True
         eDFreshInstall()
         eDLicenseThisMachine()
         eDAnswerDialogs(eTaskDialogResult.Ok)
@@ -67,7 +119,7 @@ Public Module eDTestProgram
     Public Sub eDAnswerDialogs(ByVal eDAnswer As eTaskDialogResult)
         eDDialogTexts.Clear()
         If eDAnswerTimer Is Nothing Then
-            eDAnswerTimer = New Timer With {.Interval = 50}
+            eDAnswerTimer = New Windows.Forms.Timer With {.Interval = 50}
             AddHandler eDAnswerTimer.Tick, AddressOf eDAnswerOpenDialog
         End If
         eDAnswerTimer.Tag = eDAnswer
