@@ -15,6 +15,7 @@ Namespace DevComponents.DotNetBar.Controls
 
         Public Sub New()
             _decorations = New TextBoxDecorations(Me, ButtonCustom, Sub(s, e) RaiseEvent ButtonCustomClick(Me, EventArgs.Empty))
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
         End Sub
 
         Public ReadOnly Property Border As New ElementStyle

@@ -145,6 +145,7 @@ Namespace DevComponents.Editors
 
         Public Sub New()
             Decorations = New TextBoxDecorations(Me, ButtonCustom, Sub(s, e) RaiseEvent ButtonCustomClick(Me, EventArgs.Empty))
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
         End Sub
 
         Public ReadOnly Property BackgroundStyle As New ElementStyle
