@@ -113,6 +113,17 @@ Public Module eDTestProgram
         dradaRio.My.MyProject.Forms.eDLoginF.Show(dradaRio.My.MyProject.Forms.eDMainF)
         dradaRio.My.MyProject.Forms.eDMainF.Show()
         eDWait(200)
+        eDSignIn(0, "eDAdmin2024")
+    End Sub
+
+    ''' <summary>Signs in on the sign-in window as a user does: picks the user, types the password, clicks OK.</summary>
+    Public Sub eDSignIn(ByVal eDUserIndex As Integer, ByVal eDPassword As String)
+        Dim eDLogin As dradaRio.eDLoginF = dradaRio.My.MyProject.Forms.eDLoginF
+        If Not eDLogin.Visible Then eDLogin.Show(dradaRio.My.MyProject.Forms.eDMainF)
+        eDLogin.eDUserID.SelectedIndex = eDUserIndex
+        eDLogin.eDPW.Text = eDPassword
+        eDLogin.eDKBOk.PerformClick()
+        eDWait(100)
     End Sub
 
     ''' <summary>Answers every task dialog that opens with the given button, noting its header and text.</summary>

@@ -1,0 +1,60 @@
+Imports Xunit
+
+''' <summary>The power calculator panel of the main window, worked through its own controls.</summary>
+Public Class eDACDCPowerCalculatorTests
+    Private Shared Function eDPanel() As dradaRio.eDACDCPowerCalculatorF
+        eDStartBehindLicence()
+        Return dradaRio.My.MyProject.Forms.eDACDCPowerCalculatorF
+    End Function
+
+    Private Shared Function eDPick(ByVal eDCombo As ComboBox, ByVal eDText As String) As Integer
+        For eDIndex As Integer = 0 To eDCombo.Items.Count - 1
+            If eDCombo.Items(eDIndex).ToString() = eDText Then eDCombo.SelectedIndex = eDIndex : Return eDIndex
+        Next
+        Throw New ArgumentException(eDText & " is not offered")
+    End Function
+
+    <Fact>
+    Public Sub ThreePhaseCurrentAndDCPowerFollowTheHandCalculation()
+        eDOnUIThread(Sub()
+                         Dim eDCalc = eDPanel()
+                         Assert.Same(dradaRio.My.MyProject.Forms.eDMainF.eDKNPowerCalculator.SelectedPage, eDCalc.eDKNPowerCalculator.Parent)
+                         eDCalc.eDKNACDCPowerCalculator.SelectedPage = eDCalc.eDKPACPower
+                         eDCalc.eDKNACPower.SelectedPage = eDCalc.eDKPACCurentT
+                         eDCalc.ACI_V.Value = 415 : eDPick(eDCalc.ACI_V_Unit, "Volt")
+                         eDCalc.ACI_P.Value = 10 : eDPick(eDCalc.ACI_P_Unit, "kW")
+                         eDPick(eDCalc.ACI_PH, "3") : eDCalc.ACI_PF.Value = 0.8
+                         eDCalc.eDCalculateB.PerformClick()
+                         ' 10 kW / (sqrt(3) x 415 V x 0.8) = 17.390 A
+                         Assert.Equal(17.39, CDbl(eDCalc.eDKP.Text), 3)
+                         Assert.Equal("AC Current (Amp) = ", eDCalc.eDAnswerT.Text)
+
+                         eDCalc.eDKNACDCPowerCalculator.SelectedPage = eDCalc.eDKPDCPower
+                         eDCalc.eDKNDCPower.SelectedPage = eDCalc.eDKPDCVoltageTT
+                         eDCalc.DCP_V.Value = 110 : eDPick(eDCalc.DCP_V_Unit, "Volt") : eDCalc.DCP_I.Value = 20
+                         eDCalc.eDCalculateB.PerformClick()
+                         Assert.Equal(2200, CDbl(eDCalc.eDKP.Text), 3)
+                         Assert.Equal("DC Power (Watt) = ", eDCalc.eDAnswerT.Text)
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub KilovoltAndKilowattUnitsScaleAndAZeroInputIsRefused()
+        eDOnUIThread(Sub()
+                         Dim eDCalc = eDPanel()
+                         eDCalc.eDKNACDCPowerCalculator.SelectedPage = eDCalc.eDKPACPower
+                         eDCalc.eDKNACPower.SelectedPage = eDCalc.eDACPowerTT
+                         eDCalc.ACP_V.Value = 11 : eDPick(eDCalc.ACP_V_Unit, "kV")
+                         eDCalc.ACP_I.Value = 100 : eDPick(eDCalc.ACP_PH, "3") : eDCalc.ACP_PF.Value = 0.9
+                         eDCalc.eDCalculateB.PerformClick()
+                         ' sqrt(3) x 11000 V x 100 A x 0.9 = 1714.73 kW
+                         Assert.Equal(1714.73, CDbl(eDCalc.eDKP.Text), 2)
+                         Assert.Equal("AC Power (KW) = ", eDCalc.eDAnswerT.Text)
+
+                         eDCalc.ACP_I.Value = 0
+                         eDCalc.eDCalculateB.PerformClick()
+                         Assert.Equal("#Input Error", eDCalc.eDAnswerT.Text)
+                         Assert.Equal("0", eDCalc.eDKP.Text)
+                     End Sub)
+    End Sub
+End Class
