@@ -342,6 +342,16 @@ Module cytaVikGlobal
                         PropagationFlags.NoPropagateInherit, AccessControlType.Allow))
             ePdinfo.SetAccessControl(eDsecurity)
             Return True
+        Catch ex As PlatformNotSupportedException
+            ' Mono on Unix keeps no Windows access lists: everyone gets full access through the
+            ' folder's mode bits instead.
+            Try
+                Dim eDUnixFolder As New Mono.Unix.UnixDirectoryInfo(eDFolderLocation.Replace("\"c, IO.Path.DirectorySeparatorChar))
+                eDUnixFolder.FileAccessPermissions = Mono.Unix.FileAccessPermissions.AllPermissions
+                Return True
+            Catch eDUnixEx As Exception
+                Return False
+            End Try
         Catch ex As Exception
             Return False
         End Try

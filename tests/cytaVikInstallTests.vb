@@ -1,0 +1,83 @@
+Imports System.IO
+Imports System.Reflection
+Imports DevComponents.DotNetBar
+Imports Xunit
+
+''' <summary>
+''' The setup's licence check, which refuses here (the vendor's web service is not reachable), and
+''' behind it the install steps the setup runs after a registered key.
+''' </summary>
+Public Class cytaVikInstallTests
+    <Fact>
+    Public Sub ATypedKeyIsRefusedWhenTheLicenceServiceCannotBeReachedAndTheSetupStaysOnItsFirstPage()
+        eDOnUIThread(Sub()
+        Dim eDSetup As New cytaVik.dradaRioMainSetup()
+        Try
+            eDAnswerDialogs(eTaskDialogResult.Ok)
+            eDSetup.Show()
+            eDWait(300)
+            eDSetup.LicenseKeyT.Text = "ABCD-EFGH-IJKL-MNOP-QRST"
+            eDSetup.NextB.PerformClick()
+            eDWait(300)
+            Assert.Contains(eDDialogTexts, Function(t) t.Contains("License Information Retrieval Error"))
+            Assert.True(CType(eDSetup.LoginPT, Control).Visible)
+            Assert.False(CType(eDSetup.LicenseeDetailsPT, Control).Visible)
+        Finally
+            eDSetup.Dispose()
+        End Try
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AnInstallUnpacksTheProgramAndWritesTheLicenseeThatDradaRioReadsBack()
+        eDOnUIThread(Sub()
+        Dim eDSetup As New cytaVik.dradaRioMainSetup()
+        Dim eDFolder As String = Path.Combine(Path.GetTempPath(), "cytaVik" & Guid.NewGuid().ToString("N"))
+        Dim eDProgramDir As String = dradaRio.dradaRioGlobals.dradaRioDefaultProgramDir
+        Try
+            eDAnswerDialogs(eTaskDialogResult.Yes)
+            eDSetup.Show()
+            eDWait(300)
+            eDSetupControl(eDSetup, "eDInstallLocationT").Text = eDFolder
+            eDSetupControl(eDSetup, "eDBackUpLocationT").Text = eDFolder & "\BackUp"
+            eDSetupControl(eDSetup, "eDLicenseToT").Text = "Velmenia Test Licensee"
+            eDSetupControl(eDSetup, "eDCityT").Text = "Pune"
+            eDSetup.eDKToolsTree.Nodes(0).Checked = True
+            ' Install (its page lies behind the licence) unpacks the program, then the registration
+            ' with the web service is refused.
+            eDSetupStep(eDSetup, "eDInstallB_Click", eDSetup.eDInstallB, EventArgs.Empty)
+            Assert.Contains(eDDialogTexts, Function(t) t.Contains("License Information Retrieval Error"))
+            Assert.True(File.Exists(eDFolder & "/dradaRio/dradaRio.exe"))
+            Assert.False(File.Exists(eDFolder & "/dradaRio/cytaVik.eDZ"))
+            ' Behind the registration: the licensee, options and tool permissions.
+            Assert.True(CBool(eDSetupStep(eDSetup, "eDLicenseInformation")))
+            Assert.False(File.Exists(eDFolder & "/dradaRio/dradaRio.eDB"))
+            dradaRio.dradaRioGlobals.dradaRioDefaultProgramDir = eDFolder & "\dradaRio"
+            dradaRio.dradaRioGlobals.dradaRioJoinDataBase()
+            Dim eDData As Object = eDConnection(GetType(dradaRio.eDMainF).Assembly, eDFolder & "\dradaRio\dradaRio.eDB")
+            Dim eDLicensee As DataRow = dradaRio.dradaRioGlobals.dradaRioDataTableRead("Licensee", eDData).Rows(0)
+            Assert.Equal("Velmenia Test Licensee", eDLicensee("Licensee"))
+            Assert.Equal("Pune", eDLicensee("City"))
+            Assert.Equal(Date.Today, eDLicensee("Installation Date"))
+            Assert.Equal(eDFolder & "\BackUp\dradaRio", dradaRio.dradaRioGlobals.dradaRioDataTableRead("Options", eDData).Rows(0)("UserBackupDirectory"))
+            Dim eDTools As DataTable = dradaRio.dradaRioGlobals.dradaRioDataTableRead("Project Master Table", eDConnection(GetType(dradaRio.eDMainF).Assembly, eDFolder & "\dradaRio\dradaRioProject.eDB"))
+            Assert.All(eDTools.Select("ModuleName='" & eDSetup.eDKToolsTree.Nodes(0).Text & "'"), Sub(r) Assert.True(CBool(r("Tools Permission Status"))))
+            Assert.All(eDTools.Select("ModuleName='" & eDSetup.eDKToolsTree.Nodes(1).Text & "'"), Sub(r) Assert.False(CBool(r("Tools Permission Status"))))
+        Finally
+            dradaRio.dradaRioGlobals.dradaRioDefaultProgramDir = eDProgramDir
+            eDSetup.Dispose()
+            If Directory.Exists(eDFolder) Then Directory.Delete(eDFolder, True)
+        End Try
+                     End Sub)
+    End Sub
+
+    ''' <summary>Runs a Private step of the setup form.</summary>
+    Private Shared Function eDSetupStep(ByVal eDSetup As cytaVik.dradaRioMainSetup, ByVal eDName As String, ParamArray eDArguments() As Object) As Object
+        Return GetType(cytaVik.dradaRioMainSetup).GetMethod(eDName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(eDSetup, eDArguments)
+    End Function
+
+    ''' <summary>A control of the setup form that its designer keeps Private.</summary>
+    Private Shared Function eDSetupControl(ByVal eDSetup As cytaVik.dradaRioMainSetup, ByVal eDName As String) As Control
+        Return CType(GetType(cytaVik.dradaRioMainSetup).GetProperty(eDName, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(eDSetup), Control)
+    End Function
+End Class
