@@ -437,13 +437,22 @@ Namespace ComponentFactory.Krypton.Navigator
             _strip.Controls.Clear()
             _tabs.Clear()
             _strip.Visible = _mode <> NavigatorMode.Panel AndAlso _mode <> NavigatorMode.Group
+            Dim vertical = Bar.BarOrientation = VisualOrientation.Left OrElse Bar.BarOrientation = VisualOrientation.Right
+            Select Case Bar.BarOrientation
+                Case VisualOrientation.Left : _strip.Dock = DockStyle.Left
+                Case VisualOrientation.Right : _strip.Dock = DockStyle.Right
+                Case VisualOrientation.Bottom : _strip.Dock = DockStyle.Bottom
+                Case Else : _strip.Dock = DockStyle.Top
+            End Select
+            _strip.FlowDirection = If(vertical, FlowDirection.TopDown, FlowDirection.LeftToRight)
+            Dim minimum = If(vertical, New Size(Bar.BarMinimumHeight, 0), New Size(0, Bar.BarMinimumHeight))
             For Each p In Pages
                 If Not p.Visible Then Continue For
                 Dim page = p
                 Dim tab As New CheckBox() With {
                     .Appearance = Appearance.Button, .AutoSize = True, .Text = TabText(p), .Image = p.ImageSmall,
                     .TextImageRelation = TextImageRelation.ImageBeforeText, .Checked = p Is _selected,
-                    .AutoCheck = False, .Margin = New Padding(1, 1, 0, 0), .Tag = p}
+                    .AutoCheck = False, .Margin = New Padding(1, 1, 0, 0), .Tag = p, .MinimumSize = minimum}
                 AddHandler tab.Click, Sub() SelectedPage = page
                 _tabs(p) = tab
                 _strip.Controls.Add(tab)
