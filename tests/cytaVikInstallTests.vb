@@ -52,6 +52,15 @@ Public Class cytaVikInstallTests
             ' Behind the registration: the licensee, options and tool permissions.
             Assert.True(CBool(eDSetupStep(eDSetup, "eDLicenseInformation")))
             Assert.False(File.Exists(eDFolder & "/dradaRio/dradaRio.eDB"))
+            ' Then the shortcut on the desktop, the .eDTool registration and the backup.
+            Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", eDFolder)
+            CType(eDSetupControl(eDSetup, "CBStartMenuPrograms"), CheckBox).Checked = False
+            Assert.True(CBool(eDSetupStep(eDSetup, "eDCreateShortCuts")))
+            Assert.True(File.Exists(eDFolder & "/dradaRio.lnk"))
+            Assert.True(cytaVik.cytaVikGlobal.dradaRioFileExtensionRegister(eDFolder))
+            Assert.Equal("dradaRio Project Tools", cytaVik.cytaVikGlobal.dradaRioFileExtensionRegistryCheck(".eDTool"))
+            Assert.True(cytaVik.cytaVikGlobal.dradaRioCreateBackUp(eDFolder, eDFolder & "\BackUp"))
+            Assert.True(File.Exists(eDFolder & "/BackUp/dradaRio/dradaRio.eDB.1.bak"))
             dradaRio.dradaRioGlobals.dradaRioDefaultProgramDir = eDFolder & "\dradaRio"
             dradaRio.dradaRioGlobals.dradaRioJoinDataBase()
             Dim eDData As Object = eDConnection(GetType(dradaRio.eDMainF).Assembly, eDFolder & "\dradaRio\dradaRio.eDB")

@@ -363,7 +363,7 @@ Module cytaVikGlobal
         Dim eDKeyValue As String
         For Each eDKeyValue In Microsoft.Win32.Registry.ClassesRoot.GetSubKeyNames()
             If String.IsNullOrEmpty(eDKeyValue) Then
-            ElseIf eDKeyValue.CompareTo("." + eDfileExtension) = 0 Then
+            ElseIf String.Compare(eDKeyValue, eDfileExtension, True) = 0 Then
                 If Microsoft.Win32.Registry.ClassesRoot.OpenSubKey(eDKeyValue).GetValue("").ToString.Length = 0 Then
                     Exit For
                 ElseIf eDRegistryKey.Length = 0 Then
