@@ -227,9 +227,16 @@ Namespace ComponentFactory.Krypton.Toolkit
                 Image = _values.Image
                 ImageAlign = ContentAlignment.MiddleLeft
                 TextAlign = ContentAlignment.MiddleRight
-                If Image IsNot Nothing AndAlso AutoSize Then Padding = New Padding(Image.Width + 2, 0, 0, 0)
+                If AutoSize Then Size = PreferredSize
             End If
         End Sub
+
+        ''' <summary>Room for the image at the left of the text.</summary>
+        Public Overrides Function GetPreferredSize(proposedSize As Size) As Size
+            Dim s = MyBase.GetPreferredSize(proposedSize)
+            If Image Is Nothing Then Return s
+            Return New Size(s.Width + Image.Width + 2, Math.Max(s.Height, Image.Height))
+        End Function
 
         Private Sub ApplyStates()
             If StateCommon Is Nothing OrElse StateNormal Is Nothing Then Return
@@ -607,8 +614,6 @@ Namespace ComponentFactory.Krypton.Toolkit
             Controls.Add(_primary)
             ValuesPrimary = New HeaderValuesBase() With {.Owner = Sub() _primary.Show(ValuesPrimary)}
             ValuesSecondary = New HeaderValuesBase() With {.Owner = Sub() _secondary.Show(ValuesSecondary)}
-            ValuesPrimary.Heading = "Heading"
-            ValuesSecondary.Description = "Description"
             ButtonSpecs = New KryptonCollection(Of ButtonSpecHeaderGroup)(Me)
             ButtonSpecs.Changed = AddressOf ShowButtons
             Size = New Size(200, 150)
