@@ -80,6 +80,67 @@ Public Class cytaVikInstallTests
                      End Sub)
     End Sub
 
+    <Fact>
+    Public Sub BehindTheLicenceNextAndPreviousWalkThePagesAndNextChecksTheInstallLocation()
+        eDOnUIThread(Sub()
+        Dim eDSetup As New cytaVik.dradaRioMainSetup()
+        Try
+            eDAnswerDialogs(eTaskDialogResult.Ok)
+            eDSetup.Show()
+            eDWait(300)
+            Dim eDPages As Object = GetType(cytaVik.dradaRioMainSetup).GetProperty("eDPages", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(eDSetup)
+            eDPages.SelectedPage = eDSetup.LicenseeDetailsPT
+            ' The licensee's verification with the web service is refused: the page stays.
+            eDSetup.NextB.PerformClick()
+            Assert.Contains(eDDialogTexts, Function(t) t.Contains("License Information Retrieval Error"))
+            Assert.Same(eDSetup.LicenseeDetailsPT, eDPages.SelectedPage)
+            eDPages.SelectedPage = eDSetup.ModuleSelectPT
+            eDSetup.NextB.PerformClick()
+            Assert.Same(eDSetup.SelectInstallDirPT, eDPages.SelectedPage)
+            eDSetupControl(eDSetup, "eDInstallLocationT").Text = ""
+            eDSetup.NextB.PerformClick()
+            Assert.Contains(eDDialogTexts, Function(t) t.Contains("Select Installation Location"))
+            Assert.Same(eDSetup.SelectInstallDirPT, eDPages.SelectedPage)
+            eDSetupControl(eDSetup, "eDInstallLocationT").Text = Path.GetTempPath()
+            eDSetup.NextB.PerformClick()
+            Assert.Same(eDSetup.InstallationPT, eDPages.SelectedPage)
+            Assert.True(eDSetup.eDInstallB.Visible AndAlso Not eDSetup.NextB.Visible)
+            eDSetup.PreviousB.PerformClick()
+            eDSetup.PreviousB.PerformClick()
+            Assert.Same(eDSetup.ModuleSelectPT, eDPages.SelectedPage)
+            Assert.True(eDSetup.NextB.Visible)
+        Finally
+            eDSetup.Dispose()
+        End Try
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheModuleTreeFromCytaVikEDBIsCheckedAndExpandedAllAtOnce()
+        eDOnUIThread(Sub()
+        Dim eDSetup As New cytaVik.dradaRioMainSetup()
+        Try
+            eDSetup.Show()
+            eDWait(300)
+            Dim eDTree As TreeView = eDSetup.eDKToolsTree
+            Assert.Equal(12, eDTree.Nodes.Count)
+            Assert.Equal(45, eDTree.Nodes.Cast(Of TreeNode)().Sum(Function(n) n.Nodes.Count))
+            eDSetup.eDCheckAll.Checked = False
+            eDSetup.eDCheckAll.Checked = True
+            Assert.True(eDTree.Nodes.Cast(Of TreeNode)().All(Function(n) n.Checked AndAlso n.Nodes.Cast(Of TreeNode)().All(Function(c) c.Checked)))
+            eDSetup.eDCheckAll.Checked = False
+            Assert.False(eDTree.Nodes(0).Checked OrElse eDTree.Nodes(0).Nodes(0).Checked)
+            eDTree.Nodes(11).Collapse()
+            eDSetup.eDExpandCollapse.Checked = True
+            Assert.True(eDTree.Nodes(0).IsExpanded AndAlso eDTree.Nodes(11).IsExpanded)
+            eDSetup.eDExpandCollapse.Checked = False
+            Assert.False(eDTree.Nodes(0).IsExpanded OrElse eDTree.Nodes(11).IsExpanded)
+        Finally
+            eDSetup.Dispose()
+        End Try
+                     End Sub)
+    End Sub
+
     ''' <summary>Runs a Private step of the setup form.</summary>
     Private Shared Function eDSetupStep(ByVal eDSetup As cytaVik.dradaRioMainSetup, ByVal eDName As String, ParamArray eDArguments() As Object) As Object
         Return GetType(cytaVik.dradaRioMainSetup).GetMethod(eDName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(eDSetup, eDArguments)
