@@ -104,7 +104,18 @@ Namespace ComponentFactory.Krypton.Ribbon
         Public Event DropDown As EventHandler
 
         Public Property KryptonContextMenu As KryptonContextMenu
+        Private _contextMenuStrip As ContextMenuStrip
+
+        ''' <summary>The menu a drop-down or split button opens (when no Krypton context menu is set).</summary>
         Public Property ContextMenuStrip As ContextMenuStrip
+            Get
+                Return _contextMenuStrip
+            End Get
+            Set(value As ContextMenuStrip)
+                _contextMenuStrip = value
+                UpdateItem()
+            End Set
+        End Property
         Public Property ToolTipTitle As String = ""
         Public Property ToolTipBody As String = ""
         Public Property ToolTipImage As Image
@@ -170,22 +181,22 @@ Namespace ComponentFactory.Krypton.Ribbon
             End Set
         End Property
 
-        ''' <summary>Does what a click on the button does: a check button toggles, then Click is raised.</summary>
+        ''' <summary>Does what a click on the button does: a check button toggles, then Click is raised; a drop-down button opens its menu.</summary>
         Public Sub PerformClick()
             If Not _enabled Then Return
             If _type = GroupButtonType.Check Then Checked = Not Checked
             RaiseEvent Click(Me, EventArgs.Empty)
-            If _type = GroupButtonType.DropDown Then ShowMenu()
+            Dim dd = TryCast(_item, ToolStripDropDownButton)
+            If _type = GroupButtonType.DropDown AndAlso dd IsNot Nothing AndAlso dd.Owner IsNot Nothing Then dd.ShowDropDown()
         End Sub
 
-        Private Sub ShowMenu()
+        ''' <summary>Fills the drop-down from the Krypton context menu as it opens.</summary>
+        Private Sub FillDropDown(sender As Object, e As EventArgs)
             RaiseEvent DropDown(Me, EventArgs.Empty)
-            Dim owner As Control = If(_item IsNot Nothing, _item.Owner, Nothing)
-            Dim pt = If(_item IsNot Nothing, New Point(_item.Bounds.Left, _item.Bounds.Bottom), Point.Empty)
-            If KryptonContextMenu IsNot Nothing Then
-                KryptonContextMenu.Show(owner, pt)
-            ElseIf ContextMenuStrip IsNot Nothing AndAlso owner IsNot Nothing Then
-                ContextMenuStrip.Show(owner, pt)
+            Dim dd = DirectCast(_item, ToolStripDropDownItem)
+            If _contextMenuStrip Is Nothing AndAlso KryptonContextMenu IsNot Nothing Then
+                dd.DropDownItems.Clear()
+                KryptonContextMenu.FillItems(dd.DropDownItems)
             End If
         End Sub
 
@@ -198,6 +209,14 @@ Namespace ComponentFactory.Krypton.Ribbon
             _item.ToolTipText = If(ToolTipBody <> "", ToolTipTitle & vbCrLf & ToolTipBody, ToolTipTitle)
             Dim b = TryCast(_item, ToolStripButton)
             If b IsNot Nothing Then b.Checked = _checked
+            Dim dd = TryCast(_item, ToolStripDropDownItem)
+            If dd IsNot Nothing Then
+                If _contextMenuStrip IsNot Nothing Then
+                    dd.DropDown = _contextMenuStrip
+                ElseIf dd.DropDownItems.Count = 0 Then
+                    dd.DropDownItems.Add(New ToolStripSeparator())
+                End If
+            End If
         End Sub
 
         Friend Overrides Function CreateItems() As IEnumerable(Of ToolStripItem)
@@ -206,8 +225,15 @@ Namespace ComponentFactory.Krypton.Ribbon
                     Case GroupButtonType.Split
                         Dim s As New ToolStripSplitButton()
                         AddHandler s.ButtonClick, Sub() PerformClick()
-                        AddHandler s.DropDownOpening, Sub() ShowMenu()
+                        AddHandler s.DropDownOpening, AddressOf FillDropDown
                         _item = s
+                    Case GroupButtonType.DropDown
+                        Dim d As New ToolStripDropDownButton()
+                        AddHandler d.Click, Sub()
+                                                If _type = GroupButtonType.DropDown AndAlso _enabled Then RaiseEvent Click(Me, EventArgs.Empty)
+                                            End Sub
+                        AddHandler d.DropDownOpening, AddressOf FillDropDown
+                        _item = d
                     Case Else
                         Dim b As New ToolStripButton()
                         AddHandler b.Click, Sub() PerformClick()

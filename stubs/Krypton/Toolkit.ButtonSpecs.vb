@@ -209,15 +209,21 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public Event Opening As CancelEventHandler
         Public Event Closed As ToolStripDropDownClosedEventHandler
 
-        Public Function Show(caller As Object, screenPt As Point) As Boolean
+        ''' <summary>Raises Opening, then puts the menu's visible items into target; False when Opening cancels.</summary>
+        Friend Function FillItems(target As ToolStripItemCollection) As Boolean
             Dim ce As New CancelEventArgs()
             RaiseEvent Opening(Me, ce)
             If ce.Cancel Then Return False
+            For Each item In Items
+                If item.Visible Then target.AddRange(item.CreateItems().ToArray())
+            Next
+            Return True
+        End Function
+
+        Public Function Show(caller As Object, screenPt As Point) As Boolean
             _strip = New ContextMenuStrip()
             If Font IsNot Nothing Then _strip.Font = Font
-            For Each item In Items
-                If item.Visible Then _strip.Items.AddRange(item.CreateItems().ToArray())
-            Next
+            If Not FillItems(_strip.Items) Then Return False
             AddHandler _strip.Closed, Sub(s, e) RaiseEvent Closed(Me, e)
             Dim c = TryCast(caller, Control)
             If c IsNot Nothing Then
