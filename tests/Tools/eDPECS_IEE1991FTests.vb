@@ -1,0 +1,88 @@
+Imports System.IO
+Imports DevComponents.DotNetBar
+Imports NPOI.HSSF.UserModel
+Imports Xunit
+
+Public Class eDPECS_IEE1991FTests
+    ''' <summary>Opens a tool as the tools list does, with the tools workspace in the main window as an open project puts it, so its Load runs.</summary>
+    Friend Shared Function eDOpenShown(ByVal eDTool As String) As Form
+        eDStartBehindLicence()
+        Dim eDTools = dradaRio.My.MyProject.Forms.eDKProjectToolsF
+        If eDTools.eDKDWTools.Parent IsNot dradaRio.My.MyProject.Forms.eDMainF.eDMainPanel Then dradaRio.My.MyProject.Forms.eDMainF.eDMainPanel.Controls.Add(eDTools.eDKDWTools)
+        eDTools.eDKDWTools.Visible = True
+        eDTools.eDKDWTools.BringToFront()
+        Return eDOpenTool(eDTool)
+    End Function
+
+    ''' <summary>Answers the program's save-file dialog as a user would: types the name, clicks Save.</summary>
+    Friend Shared Sub eDAnswerSaveDialog(ByVal eDFile As String)
+        Dim eDTimer As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler eDTimer.Tick, Sub()
+                                     For Each eDForm As Form In Application.OpenForms
+                                         If eDForm.Visible AndAlso eDForm.Text.StartsWith("dradaRio - Save") Then
+                                             eDTimer.Stop()
+                                             Dim eDAll As New List(Of Control)(dradaRio.dradaRioGlobals.dradaRioPopulateChildControlList(eDForm))
+                                             eDAll.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = eDFile
+                                             eDAll.OfType(Of Button)().First(Function(b) b.Text.Contains("Save")).PerformClick()
+                                             Exit For
+                                         End If
+                                     Next
+                                 End Sub
+        eDTimer.Start()
+    End Sub
+
+    Private Shared Function eDOpenCalculated() As dradaRio.eDPECS_IEE1991F
+        Dim f = CType(eDOpenShown("Protective Earthing Conductor Sizing IEE"), dradaRio.eDPECS_IEE1991F)
+        f.ShortCircuitCurrentT.Value = 10 : f.ShortCircuitClearingTimeT.Value = 1 : f.FactorOfSafetyT.Value = 1.5
+        f.ResultB.PerformClick()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub CalculatePicksTheSmallestStripAboveTheAdiabaticArea()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         ' Bare copper, visible and restricted: k = 228 (30 -> 500 °C); S = 10000 A × √1 s / 228 × 1.5 = 65.79 mm².
+                         Assert.Equal("STRIP", f.PECShapeT.Text)
+                         Assert.Equal(228.0, f.KFactorTT.Value, 6)
+                         Assert.Equal(10000 / 228 * 1.5, f.PECAreaReqdTT.Value, 6)
+                         Assert.Equal("25 x 3", f.PECSizeTT.Text)
+                         Assert.Equal(75.0, f.PECAreaTT.Value, 6)
+                         Assert.Equal(1.0, f.PECQtyTT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RefusesEmptyInputAndSavesCopiesReportsDeletes()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         f.ShortCircuitCurrentT.Text = ""
+                         f.ResultB.PerformClick()
+                         Assert.Equal("Null Paramter Is Not Allowed", dradaRio.My.MyProject.Forms.eDMainF.eDFlyTextBody.Text)
+                         Assert.False(f.SavedTabT.Enabled)
+                         f.ShortCircuitCurrentT.Value = 10
+                         f.ResultB.PerformClick()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "iee1" : f.EquipmentIDT.Text = "PCC"
+                         f.SaveB.PerformClick()
+                         Assert.Equal(75.0, CDbl(eDTable.Select("[Design ID]='IEE1'")(0)("Cross Section of Selection Size")), 6)
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "IEE1").Cells(0)
+                         f.CreateCopyB.PerformClick()
+                         Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'IEE1%'").Length)
+                         Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDPECSIEE" & Date.Now.Ticks & ".xls")
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "IEE1").Cells(0)
+                         eDAnswerSaveDialog(eDFile)
+                         f.ReportB.PerformClick()
+                         Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
+                             Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("EarthSizingIEE1991")
+                             Assert.Equal("25 x 3", eDSheet.GetRow(24).GetCell(1).ToString)
+                             Assert.Equal("65.79", eDSheet.GetRow(20).GetCell(1).ToString)
+                         End Using
+                         f.DeleteB.PerformClick()
+                         Assert.Equal(0, eDTable.Select("[Design ID]='IEE1'").Length)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+End Class
