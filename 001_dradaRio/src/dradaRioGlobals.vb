@@ -1051,9 +1051,9 @@ Module dradaRioGlobals
         eDExcelWorkbook.Save()
         CType(eDExcelWorkbook, Microsoft.Office.Interop.Excel._Workbook).Close()
 
-        System.Runtime.InteropServices.Marshal.ReleaseComObject(xlWorksheets)
-        System.Runtime.InteropServices.Marshal.ReleaseComObject(eDExcelWorkbook)
-        System.Runtime.InteropServices.Marshal.ReleaseComObject(eDExcelApp)
+        If System.Runtime.InteropServices.Marshal.IsComObject(xlWorksheets) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(xlWorksheets)
+        If System.Runtime.InteropServices.Marshal.IsComObject(eDExcelWorkbook) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(eDExcelWorkbook)
+        If System.Runtime.InteropServices.Marshal.IsComObject(eDExcelApp) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(eDExcelApp)
         eDMainF.Cursor = System.Windows.Forms.Cursors.Default
     End Sub
     '<!-- eDGL-Form Control Creation Read-Write DataTable-BackUp etc- E N D   - - -->
@@ -1305,8 +1305,8 @@ Module dradaRioGlobals
         eDDGV.DataSource = eDBindingSource
         eDDGV.Columns("PID").Visible = False
         eDDGV.Columns("ID").Visible = False
-        eDDGV.Columns("VNO").Visible = False
-        eDDGV.Columns("VDATE").Visible = False
+        eDDGV.Columns("VNo").Visible = False
+        eDDGV.Columns("VDate").Visible = False
         eDDGV.Columns("Database Owner").Visible = False
 
         AddHandler eDDGV.FilterStringChanged, AddressOf dradaRioDGVRowFilterString
@@ -1395,7 +1395,7 @@ Module dradaRioGlobals
         For Each KeyClass In Registry.ClassesRoot.GetSubKeyNames
             If String.IsNullOrEmpty(KeyClass) Then
                 Continue For
-            ElseIf KeyClass.CompareTo("." + eDfileExtension) = 0 Then
+            ElseIf String.Compare(KeyClass, "." + eDfileExtension, True) = 0 Then
                 If (Registry.ClassesRoot.OpenSubKey(KeyClass).GetValue("").ToString.Length) = 0 Then
                     Exit For
                 End If
