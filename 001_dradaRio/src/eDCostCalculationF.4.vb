@@ -177,8 +177,8 @@ Partial Public Class eDCostCalculationF
             File.Create(eDMainF.eDOpenDlg.Tag).Close()
         End If
 
-        For r = 0 To Math.Max(eMemberDataGrid.Rows.Count, eMemberDataGrid.Rows.Count)
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Earthing Network Calculation").Rows.Add()
+        For r = 0 To eMemberDataGrid.Rows.Count - 1
+            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Earthing Conductor Costing").Rows.Add()
             eDSaveProjectParameters(dradaRioRecordRow(0), r)
         Next
 

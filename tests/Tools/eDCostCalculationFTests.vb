@@ -1,0 +1,130 @@
+Imports System.IO
+Imports System.Reflection
+Imports DevComponents.DotNetBar
+Imports NPOI.HSSF.UserModel
+Imports Xunit
+
+''' <summary>Earthing Conductor Costing, as a user works it.</summary>
+Public Class eDCostCalculationFTests
+    Private Shared Function eDOpen() As dradaRio.eDCostCalculationF
+        eDStartBehindLicence()
+        eDAnswerDialogs(eTaskDialogResult.Ok)
+        Return CType(eDOpenInWindow("Earthing Conductor Costing"), dradaRio.eDCostCalculationF)
+    End Function
+
+    Private Shared Sub eDMember(ByVal f As dradaRio.eDCostCalculationF, ByVal eDShape As String, ByVal eDSize As String, ByVal eDMaterial As String)
+        eDPick(f.ShapeT, eDShape) : eDPick(f.DesignationT, eDSize) : eDPick(f.MaterialT, eDMaterial)
+        f.LengthT.Value = 10 : f.QtyT.Value = 2
+        f.SGAdd.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub SteelStripAndAluminiumAngleWeighAsTheLibrarySays()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpen()
+                         Assert.Equal("", String.Join("|", eDDialogTexts))
+                         eDMember(f, "STRIP", "20 x 3", "STEEL")
+                         ' 60 sq mm x 1e-6 x 7850 kg/m3 = 0.471 kg/m; x 10 m x 2 = 9.42 kg
+                         Assert.Equal("", String.Join("|", eDDialogTexts))
+                         Assert.Equal(0.471, f.WeightT.Value, 6)
+                         Assert.Equal(9.42, f.GrossWeightT.Value, 6)
+                         eDMember(f, "ANGLE", "ISA 25x25x3", "AL")
+                         ' 1.1 kg/m of steel x 2710 / 7850 = 0.37975 kg/m; x 20 = 7.5949 kg
+                         Assert.Equal(1.1 * 2710 / 7850, f.WeightT.Value, 6)
+                         f.ResultB.PerformClick()
+                         Assert.Equal(9.42 + 22 * 2710 / 7850, f.TotalWeightT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SaveReportCopyAndDeleteReachTheProjectTableAndEmptyInputsAreRefused()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpen()
+                         f.LengthT.Value = 0
+                         f.SGAdd.PerformClick()
+                         Assert.Equal(0, f.eMemberDataGrid.Rows.Count)
+                         Assert.Equal("Null Paramter Is Not Allowed", dradaRio.My.MyProject.Forms.eDMainF.eDFlyTextBody.Text)
+                         eDMember(f, "STRIP", "20 x 3", "STEEL")
+                         f.ResultB.PerformClick()
+                         f.SaveB.PerformClick()
+                         Assert.Equal("Enter Valid Project Details", dradaRio.My.MyProject.Forms.eDMainF.eDFlyTextBody.Text)
+                         f.DesignIDT.Text = "ec1" : f.EquipmentIDT.Text = "EQ-1"
+                         f.SaveB.PerformClick()
+                         Dim eDTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Earthing Conductor Costing")
+                         Assert.Equal(9.42, CDbl(eDTable.Select("[Design ID]='EC1'").Single()("Total Cost")), 6)
+                         eDSelectSaved(f.SavedDataGridT, "EC1")
+                         Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDCost" & Guid.NewGuid().ToString("N") & ".xls")
+                         eDAnswerSaveDialog(eDFile)
+                         f.ReportB.PerformClick()
+                         Dim eDSheet = eDReportSheet(eDFile, "Calculation")
+                         Assert.Equal("STEEL", eDSheet.GetRow(11).GetCell(0).ToString())
+                         Assert.Equal(9.42, CDbl(eDSheet.GetRow(11).GetCell(7).ToString()), 6)
+                         Assert.Equal("Design ID : EC1", eDSheet.GetRow(4).GetCell(0).ToString())
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.CreateCopyB.PerformClick()
+                         Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'EC1*'").Length)
+                         eDSelectSaved(f.SavedDataGridT, "EC1")
+                         f.DeleteB.PerformClick()
+                         Assert.Empty(eDTable.Select("[Design ID]='EC1'"))
+                         Assert.Single(eDTable.Select("[Design ID] LIKE 'EC1*'"))
+                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDCost" & Guid.NewGuid().ToString("N") & ".eDx")
+                         eDAnswerSaveDialog(eDScratch)
+                         f.eDSaveProject.PerformClick()
+                         Dim eDSaved As New DataSet
+                         eDSaved.ReadXml(eDScratch)
+                         Assert.Equal("STRIP", eDSaved.Tables("Earthing Conductor Costing").Select("[Design ID]='EC1'").Single()("PEC Shape"))
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+End Class
+
+''' <summary>Answers the program's Save dialog with a file name, as a user types it and clicks Save.</summary>
+Friend Module eDEarthingTestDialogs
+    ''' <summary>Opens a tool with the user's option "Open Tools In New Window" (no project page is open to hold a tab).</summary>
+    Friend Function eDOpenInWindow(ByVal eDTool As String) As Form
+        eDStartBehindLicence()
+        dradaRio.My.MyProject.Forms.eDMainF.eDTabSelectionT.Text = "Open Tools In New Window"
+        Return eDOpenTool(eDTool)
+    End Function
+
+    Friend Sub eDAnswerSaveDialog(ByVal eDFile As String)
+        Dim eDTimer As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler eDTimer.Tick, Sub()
+                                     Dim eDDialog = dradaRio.My.MyProject.Forms.eDMainF.eDSaveDlg
+                                     Dim eDFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+                                     Dim eDButton = CType(GetType(FileDialog).GetField("openSaveButton", eDFlags).GetValue(eDDialog), Button)
+                                     If eDButton Is Nothing OrElse eDButton.FindForm() Is Nothing OrElse Not eDButton.FindForm().Visible Then Return
+                                     eDTimer.Stop()
+                                     CType(GetType(FileDialog).GetField("fileNameComboBox", eDFlags).GetValue(eDDialog), ComboBox).Text = eDFile
+                                     eDButton.PerformClick()
+                                 End Sub
+        eDTimer.Start()
+    End Sub
+
+    Friend Sub eDPick(ByVal eDCombo As ComboBox, ByVal eDText As String)
+        For eDIndex As Integer = 0 To eDCombo.Items.Count - 1
+            If eDCombo.Items(eDIndex).ToString() = eDText Then eDCombo.SelectedIndex = eDIndex : Return
+        Next
+        Throw New ArgumentException(eDText & " is not offered")
+    End Sub
+
+    ''' <summary>Selects the saved calculation of that Design ID in a Saved tab's grid, as a click on its row does.</summary>
+    Friend Sub eDSelectSaved(ByVal eDGrid As DataGridView, ByVal eDDesignID As String)
+        For Each eDRow As DataGridViewRow In eDGrid.Rows
+            If Convert.ToString(eDRow.Cells("DesignID").Value) = eDDesignID Then
+                eDGrid.ClearSelection()
+                eDGrid.CurrentCell = eDRow.Cells("DesignID")
+                eDRow.Selected = True
+                Return
+            End If
+        Next
+        Throw New ArgumentException(eDDesignID & " is not saved")
+    End Sub
+
+    Friend Function eDReportSheet(ByVal eDFile As String, ByVal eDSheet As String) As NPOI.SS.UserModel.ISheet
+        Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
+            Return New HSSFWorkbook(eDStream).GetSheet(eDSheet)
+        End Using
+    End Function
+End Module
