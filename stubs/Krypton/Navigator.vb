@@ -199,6 +199,11 @@ Namespace ComponentFactory.Krypton.Navigator
             MyBase.Visible = selected
         End Sub
 
+        Protected Overrides Sub OnEnabledChanged(e As EventArgs)
+            MyBase.OnEnabledChanged(e)
+            Changed()
+        End Sub
+
         Private Sub Changed()
             If Navigator IsNot Nothing Then Navigator.RefreshBar()
         End Sub
@@ -452,7 +457,7 @@ Namespace ComponentFactory.Krypton.Navigator
                 Dim tab As New CheckBox() With {
                     .Appearance = Appearance.Button, .AutoSize = True, .Text = TabText(p), .Image = p.ImageSmall,
                     .TextImageRelation = TextImageRelation.ImageBeforeText, .Checked = p Is _selected,
-                    .AutoCheck = False, .Margin = New Padding(1, 1, 0, 0), .Tag = p, .MinimumSize = minimum}
+                    .AutoCheck = False, .Margin = New Padding(1, 1, 0, 0), .Tag = p, .MinimumSize = minimum, .Enabled = p.Enabled}
                 AddHandler tab.Click, Sub() SelectedPage = page
                 _tabs(p) = tab
                 _strip.Controls.Add(tab)

@@ -141,7 +141,13 @@ Namespace ComponentFactory.Krypton.Toolkit
         ''' <summary>The owner of the spec (its page or control), set when the spec is shown.</summary>
         Public Property Owner As Object
 
+        ''' <summary>A click: a check button spec (Checked or Unchecked) changes its state first, then Click is raised.</summary>
         Public Sub PerformClick()
+            If _enabled = ButtonEnabled.False Then Return
+            Select Case _checked
+                Case ButtonCheckState.Checked : Checked = ButtonCheckState.Unchecked
+                Case ButtonCheckState.Unchecked : Checked = ButtonCheckState.Checked
+            End Select
             OnClick(EventArgs.Empty)
         End Sub
 
