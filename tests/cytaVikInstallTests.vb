@@ -34,6 +34,7 @@ Public Class cytaVikInstallTests
         Dim eDSetup As New cytaVik.dradaRioMainSetup()
         Dim eDFolder As String = Path.Combine(Path.GetTempPath(), "cytaVik" & Guid.NewGuid().ToString("N"))
         Dim eDProgramDir As String = dradaRio.dradaRioGlobals.dradaRioDefaultProgramDir
+        Dim eDDesktop As String = Environment.GetEnvironmentVariable("XDG_DESKTOP_DIR")
         Try
             eDAnswerDialogs(eTaskDialogResult.Yes)
             eDSetup.Show()
@@ -74,6 +75,7 @@ Public Class cytaVikInstallTests
             Assert.All(eDTools.Select("ModuleName='" & eDSetup.eDKToolsTree.Nodes(1).Text & "'"), Sub(r) Assert.False(CBool(r("Tools Permission Status"))))
         Finally
             dradaRio.dradaRioGlobals.dradaRioDefaultProgramDir = eDProgramDir
+            Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", eDDesktop)
             eDSetup.Dispose()
             If Directory.Exists(eDFolder) Then Directory.Delete(eDFolder, True)
         End Try
