@@ -1,0 +1,63 @@
+Imports System.IO
+Imports DevComponents.DotNetBar
+Imports NPOI.HSSF.UserModel
+Imports Xunit
+
+Public Class eDPECS_IEEE802000FTests
+    Private Shared Function eDOpenCalculated() As dradaRio.eDPECS_IEEE802000F
+        Dim f = CType(eDPECS_IEE1991FTests.eDOpenShown("Protective Earthing Conductor Sizing IEEE:80"), dradaRio.eDPECS_IEEE802000F)
+        f.SymmetricalSCCurrentT.Value = 25 : f.SCCurrentClearingTimeT.Value = 1 : f.AmbientTempT.Value = 50 : f.CorrosionAllowanceT.Value = 10
+        f.ResultB.PerformClick()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub CalculateSizesTheConductorByTheFusingEquation()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         ' Hard-drawn copper (TCAP 3.4, αr 0.00381, ρr 1.78, K0 242, Tm 1084):
+                         ' A = 25 kA / √(3.4e-4 / (1 s × 0.00381 × 1.78) × ln((242 + 1084) / (242 + 50))) × 1.10 = 99.84 mm².
+                         Dim eDArea As Double = 25 / Math.Sqrt(0.00034 / (0.00381 * 1.78) * Math.Log(1326 / 292)) * 1.1
+                         Assert.Equal("Copper, commercial hard-drawn", f.PECMaterialTypeT.Text)
+                         Assert.Equal(eDArea, f.PECAreaReqdTT.Value, 6)
+                         ' Manual selection of the first strip, 20 x 3 (60 mm²): two conductors, 120 mm².
+                         Assert.Equal("20 x 3", f.PECSizeTT.Text)
+                         Assert.Equal(2.0, f.PECQtyTT.Value, 6)
+                         Assert.Equal(120.0, f.PECAreaTT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RefusesEmptyInputAndSavesCopiesReportsDeletes()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         f.AmbientTempT.Text = ""
+                         f.ResultB.PerformClick()
+                         Assert.Equal("Null Paramter Is Not Allowed", dradaRio.My.MyProject.Forms.eDMainF.eDFlyTextBody.Text)
+                         Assert.False(f.SavedTabT.Enabled)
+                         f.AmbientTempT.Value = 50
+                         f.ResultB.PerformClick()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "ieee1" : f.EquipmentIDT.Text = "GIS"
+                         f.SaveB.PerformClick()
+                         Assert.Equal(2.0, CDbl(eDTable.Select("[Design ID]='IEEE1'")(0)("Quentity")), 6)
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "IEEE1").Cells(0)
+                         f.CreateCopyB.PerformClick()
+                         Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'IEEE1%'").Length)
+                         Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDPECSIEEE" & Date.Now.Ticks & ".xls")
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "IEEE1").Cells(0)
+                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDFile)
+                         f.ReportB.PerformClick()
+                         Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
+                             Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("PECSIEEE80")
+                             Assert.Equal("99.84", eDSheet.GetRow(26).GetCell(1).ToString)
+                             Assert.Equal("20 x 3", eDSheet.GetRow(28).GetCell(1).ToString)
+                         End Using
+                         f.DeleteB.PerformClick()
+                         Assert.Equal(0, eDTable.Select("[Design ID]='IEEE1'").Length)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+End Class
