@@ -16,7 +16,7 @@ Public Class cytaVikInstallTests
             eDAnswerDialogs(eTaskDialogResult.Ok)
             eDSetup.Show()
             eDWait(300)
-            eDSetup.LicenseKeyT.Text = "ABCD-EFGH-IJKL-MNOP-QRST"
+            eDSetup.LicenseKeyT.Text = "1234-5678-9012-3456-7890"
             eDSetup.NextB.PerformClick()
             eDWait(300)
             Assert.Contains(eDDialogTexts, Function(t) t.Contains("License Information Retrieval Error"))
