@@ -210,7 +210,7 @@ Partial Public Class eDAssortedEarthingCalculationF
         End If
         If ConductingConcreteB.Checked = ButtonCheckState.Unchecked Then
             eDRow.Item("ConductingConcreteSelect") = True
-            eDSpreadSheet.CurrentWorksheet = eDSpreadSheet.Worksheets(3)
+            eDSpreadSheet.CurrentWorksheet = eDSpreadSheet.Worksheets(4)
             eDCurrentWorkSheet = eDSpreadSheet.CurrentWorksheet
             For eDCellNo = 10 To 13
                 eDRow.Item("4B" & eDCellNo.ToString) = IIf(IsDBNull(eDCurrentWorkSheet.Cells("B" & eDCellNo.ToString).Data), 0, eDCurrentWorkSheet.Cells("B" & eDCellNo.ToString).Data)
