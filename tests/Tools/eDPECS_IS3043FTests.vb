@@ -1,0 +1,63 @@
+Imports System.IO
+Imports DevComponents.DotNetBar
+Imports NPOI.HSSF.UserModel
+Imports Xunit
+
+Public Class eDPECS_IS3043FTests
+    Private Shared Function eDOpenCalculated() As dradaRio.eDPECS_IS3043F
+        Dim f = CType(eDPECS_IEE1991FTests.eDOpenShown("Protective Earthing Conductor Sizing IS:3043"), dradaRio.eDPECS_IS3043F)
+        f.ShortCircuitCurrentT.Value = 10 : f.ShortCircuitClearingTimeT.Value = 1 : f.CorrosionAllowanceT.Value = 10
+        f.ResultB.PerformClick()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub CalculateSizesTheBareAluminiumStripWithCorrosionAllowance()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         ' Bare aluminium, no fire risk: 40 -> 325 °C, k = 148.1 × √ln((325 + 228) / (40 + 228)) = 126.05;
+                         ' S = 10000 A × √1 s / k × 1.10 = 87.27 mm²: the first strip above is 25 x 6 (150 mm²).
+                         Dim eDK As Double = 148.1 * Math.Sqrt(Math.Log(553 / 268))
+                         Assert.Equal("AL", f.PECMaterialT.Text)
+                         Assert.Equal(eDK, f.KFactorTT.Value, 6)
+                         Assert.Equal(10000 / eDK * 1.1, f.PECAreaReqdTT.Value, 6)
+                         Assert.Equal(10000 / f.PECAreaReqdTT.Value, f.CurrentDensityTT.Value, 6)
+                         Assert.Equal("25 x 6", f.PECSizeTT.Text)
+                         Assert.Equal(150.0, f.PECAreaTT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RefusesEmptyInputAndSavesCopiesReportsDeletes()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         f.ShortCircuitCurrentT.Text = ""
+                         f.ResultB.PerformClick()
+                         Assert.Equal("Null Paramter Is Not Allowed", dradaRio.My.MyProject.Forms.eDMainF.eDFlyTextBody.Text)
+                         Assert.False(f.SavedTabT.Enabled)
+                         f.ShortCircuitCurrentT.Value = 10
+                         f.ResultB.PerformClick()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IS:3043")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "is1" : f.EquipmentIDT.Text = "MCC"
+                         f.SaveB.PerformClick()
+                         Assert.Equal(150.0, CDbl(eDTable.Select("[Design ID]='IS1'")(0)("Resulting Cross Section Area")), 6)
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "IS1").Cells(0)
+                         f.CreateCopyB.PerformClick()
+                         Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'IS1%'").Length)
+                         Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDPECSIS" & Date.Now.Ticks & ".xls")
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "IS1").Cells(0)
+                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDFile)
+                         f.ReportB.PerformClick()
+                         Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
+                             Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("EarthSizingIS3043")
+                             Assert.Equal("Design ID : IS1", eDSheet.GetRow(4).GetCell(0).StringCellValue)
+                             Assert.Equal("25 x 6", eDSheet.GetRow(29).GetCell(1).ToString)
+                         End Using
+                         f.DeleteB.PerformClick()
+                         Assert.Equal(0, eDTable.Select("[Design ID]='IS1'").Length)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+End Class
