@@ -187,14 +187,6 @@ Namespace ComponentFactory.Krypton.Navigator
             Me.Flags = Me.Flags And Not CInt(flags)
         End Sub
 
-        Public Sub SetFlags(flags As KryptonPageFlags)
-            Me.Flags = Me.Flags Or CInt(flags)
-        End Sub
-
-        Public Function AreFlagsSet(flags As KryptonPageFlags) As Boolean
-            Return (Me.Flags And CInt(flags)) = CInt(flags)
-        End Function
-
         Friend Sub ShowAsSelected(selected As Boolean)
             MyBase.Visible = selected
         End Sub
@@ -255,7 +247,6 @@ Namespace ComponentFactory.Krypton.Navigator
 
     Public Class NavigatorHeader
         Public ReadOnly Property HeaderValuesPrimary As New HeaderValuesBase()
-        Public ReadOnly Property HeaderValuesSecondary As New HeaderValuesBase()
         Public Property HeaderVisiblePrimary As Boolean = True
         Public Property HeaderVisibleSecondary As Boolean = True
         Public Property HeaderStyleBar As HeaderStyle = HeaderStyle.Secondary

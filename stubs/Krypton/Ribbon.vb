@@ -315,7 +315,6 @@ Namespace ComponentFactory.Krypton.Ribbon
         Private _imageSmall As Image
 
         Public Event Click As EventHandler
-        Public Event SelectedColorChanged As EventHandler
 
         Public Property Text As String = ""
         Public Property RecentColors As Color() = {}
@@ -340,9 +339,7 @@ Namespace ComponentFactory.Krypton.Ribbon
                 Return _selectedColor
             End Get
             Set(value As Color)
-                If value = _selectedColor Then Return
                 _selectedColor = value
-                RaiseEvent SelectedColorChanged(Me, EventArgs.Empty)
             End Set
         End Property
 
@@ -536,7 +533,6 @@ Namespace ComponentFactory.Krypton.Ribbon
 
         Public ReadOnly Property Groups As KryptonCollection(Of KryptonRibbonGroup)
         Public Property KeyTip As String = ""
-        Public Property ContextName As String = ""
         Public Property Tag As Object
 
         Public Property Text As String
@@ -650,7 +646,6 @@ Namespace ComponentFactory.Krypton.Ribbon
         Public Property AppButtonMinRecentSize As Size = New Size(250, 250)
         Public Property AppButtonBaseColorDark As Color = Color.Empty
         Public Property AppButtonBaseColorLight As Color = Color.Empty
-        Public Property AppButtonVisible As Boolean = True
     End Class
 
     Public Class RibbonStrings
@@ -692,9 +687,6 @@ Namespace ComponentFactory.Krypton.Ribbon
         Public Property AllowFormIntegrate As Boolean
         Public Property InDesignHelperMode As Boolean
         Public Property PaletteMode As PaletteMode
-        Public Property MinimizedMode As Boolean
-
-        Public Event SelectedTabChanged As EventHandler
 
         Public Property SelectedTab As KryptonRibbonTab
             Get
@@ -704,7 +696,6 @@ Namespace ComponentFactory.Krypton.Ribbon
                 If value Is _selectedTab Then Return
                 _selectedTab = value
                 RefreshRibbon()
-                If Not _initializing Then RaiseEvent SelectedTabChanged(Me, EventArgs.Empty)
             End Set
         End Property
 

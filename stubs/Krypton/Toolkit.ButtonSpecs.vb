@@ -54,11 +54,6 @@ Namespace ComponentFactory.Krypton.Toolkit
         End Sub
     End Class
 
-    Public Enum HeaderLocation
-        PrimaryHeader
-        SecondaryHeader
-    End Enum
-
     ''' <summary>A button on the header of a form, header group or navigator.</summary>
     Public Class ButtonSpec
         Inherits Component
@@ -184,7 +179,6 @@ Namespace ComponentFactory.Krypton.Toolkit
     ''' <summary>A button spec of a header group; the project also uses it as any button spec (a form's, a page's).</summary>
     Public Class ButtonSpecHeaderGroup
         Inherits ButtonSpecAny
-        Public Property HeaderLocation As HeaderLocation = HeaderLocation.PrimaryHeader
     End Class
 
     ''' <summary>Base of the items of a Krypton context menu.</summary>
@@ -290,11 +284,8 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public Property ImageTransparentColor As Color = Color.Empty
         Public Property Enabled As Boolean = True
         Public Property ShortcutKeys As Keys = Keys.None
-        Public Property ShortcutKeyDisplayString As String = ""
         Public Property SplitSubMenu As Boolean
         Public Property CheckOnClick As Boolean
-        Public Property AutoClose As Boolean = True
-        Public Property KryptonCommand As Object
         Public ReadOnly Property Items As New KryptonCollection(Of KryptonContextMenuItemBase)
 
         Public Property Checked As Boolean
@@ -386,7 +377,6 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public Property ExtraText As String = ""
         Public Property Image As Image
         Public Property Enabled As Boolean = True
-        Public Property AutoCheck As Boolean = True
         Public Event CheckedChanged As EventHandler
         Public Event Click As EventHandler
 
@@ -413,7 +403,7 @@ Namespace ComponentFactory.Krypton.Toolkit
         Friend Overrides Function CreateItems() As IEnumerable(Of ToolStripItem)
             Dim mi As New ToolStripMenuItem(Join(Text, ExtraText), Image) With {.Checked = _checked, .Enabled = Enabled}
             AddHandler mi.Click, Sub()
-                                     If AutoCheck Then Checked = Not Checked
+                                     Checked = Not Checked
                                      RaiseEvent Click(Me, EventArgs.Empty)
                                  End Sub
             Return {mi}

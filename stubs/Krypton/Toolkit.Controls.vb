@@ -52,7 +52,6 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public Property ImageNormal As Image
         Public Property ImageTracking As Image
         Public Property ImagePressed As Image
-        Public Property ImageDisabled As Image
         Public Property ImageCheckedNormal As Image
         Public Property ImageCheckedTracking As Image
         Public Property ImageCheckedPressed As Image
@@ -151,7 +150,6 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public ReadOnly Property StateInactive As PaletteStates = NewStates(AddressOf ApplyStates)
         Public Property TextExtra As String = ""
         Public Property AllowButtonSpecToolTips As Boolean
-        Public Property AllowFormChrome As Boolean = True
         Public Property PaletteMode As PaletteMode
         Public Property GroupBackStyle As PaletteBackStyle = PaletteBackStyle.FormMain
         Public Property HeaderStyle As HeaderStyle = HeaderStyle.Form
@@ -261,10 +259,6 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public ReadOnly Property StateCommon As PaletteStates = NewStates(AddressOf ApplyStates)
         Public ReadOnly Property StateNormal As PaletteStates = NewStates(AddressOf ApplyStates)
         Public ReadOnly Property StateDisabled As PaletteStates = NewStates(AddressOf ApplyStates)
-        Public ReadOnly Property StateTracking As PaletteStates = NewStates(Nothing)
-        Public ReadOnly Property StatePressed As PaletteStates = NewStates(Nothing)
-        Public ReadOnly Property OverrideDefault As PaletteStates = NewStates(Nothing)
-        Public ReadOnly Property OverrideFocus As PaletteStates = NewStates(Nothing)
         Public Property ButtonStyle As ButtonStyle = ButtonStyle.Standalone
         Public Property Orientation As VisualOrientation = VisualOrientation.Top
         Public Property PaletteMode As PaletteMode
@@ -404,8 +398,6 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public ReadOnly Property StateNormal As PaletteStates = NewStates(AddressOf ApplyStates)
         Public ReadOnly Property StateActive As PaletteStates = NewStates(Nothing)
         Public ReadOnly Property StateDisabled As PaletteStates = NewStates(Nothing)
-        Public Property InputControlStyle As PaletteBackStyle = PaletteBackStyle.ControlClient
-        Public Property AlwaysActive As Boolean = True
 
         Public ReadOnly Property ButtonSpecs As KryptonCollection(Of ButtonSpecAny)
             Get
@@ -427,7 +419,6 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public ReadOnly Property StateNormal As PaletteStates = NewStates(AddressOf ApplyStates)
         Public ReadOnly Property StateActive As PaletteStates = NewStates(Nothing)
         Public ReadOnly Property StateDisabled As PaletteStates = NewStates(Nothing)
-        Public Property AlwaysActive As Boolean = True
 
         Private Sub ApplyStates()
             If StateCommon Is Nothing OrElse StateNormal Is Nothing Then Return
@@ -442,8 +433,6 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public ReadOnly Property StateNormal As PaletteStates = NewStates(AddressOf ApplyStates)
         Public ReadOnly Property StateActive As PaletteStates = NewStates(Nothing)
         Public ReadOnly Property StateDisabled As PaletteStates = NewStates(Nothing)
-        Public Property InputControlStyle As PaletteBackStyle = PaletteBackStyle.ControlClient
-        Public Property AlwaysActive As Boolean = True
 
         Private Sub ApplyStates()
             If StateCommon Is Nothing OrElse StateNormal Is Nothing Then Return
@@ -461,8 +450,6 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public ReadOnly Property StateNormal As PaletteStates = NewStates(AddressOf ApplyStates)
         Public ReadOnly Property StateActive As PaletteStates = NewStates(Nothing)
         Public ReadOnly Property StateDisabled As PaletteStates = NewStates(Nothing)
-        Public Property InputControlStyle As PaletteBackStyle = PaletteBackStyle.ControlClient
-        Public Property AlwaysActive As Boolean = True
 
         Public ReadOnly Property ButtonSpecs As KryptonCollection(Of ButtonSpecAny)
             Get
@@ -495,7 +482,6 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public ReadOnly Property StateCommon As PaletteStates = NewStates(AddressOf ApplyStates)
         Public ReadOnly Property StateNormal As PaletteStates = NewStates(AddressOf ApplyStates)
         Public ReadOnly Property StateDisabled As PaletteStates = NewStates(Nothing)
-        Public Property PanelBackStyle As PaletteBackStyle = PaletteBackStyle.PanelClient
         Public Property PaletteMode As PaletteMode
 
         Private Sub ApplyStates()
@@ -627,12 +613,7 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public ReadOnly Property StateNormal As PaletteStates = NewStates(AddressOf ApplyStates)
         Public ReadOnly Property StateDisabled As PaletteStates = NewStates(Nothing)
         Public Property GroupBackStyle As PaletteBackStyle = PaletteBackStyle.ControlClient
-        Public Property HeaderStylePrimary As HeaderStyle = HeaderStyle.Primary
-        Public Property HeaderStyleSecondary As HeaderStyle = HeaderStyle.Secondary
-        Public Property HeaderPositionPrimary As VisualOrientation = VisualOrientation.Top
-        Public Property HeaderPositionSecondary As VisualOrientation = VisualOrientation.Bottom
         Public Property AllowButtonSpecToolTips As Boolean
-        Public Property AutoCollapseArrow As Boolean = True
         Public Property PaletteMode As PaletteMode
 
         Public Property HeaderVisiblePrimary As Boolean
@@ -654,8 +635,7 @@ Namespace ComponentFactory.Krypton.Toolkit
         End Property
 
         Private Sub ShowButtons()
-            _primary.SetButtons(ButtonSpecs.Where(Function(b) b.HeaderLocation = HeaderLocation.PrimaryHeader))
-            _secondary.SetButtons(ButtonSpecs.Where(Function(b) b.HeaderLocation = HeaderLocation.SecondaryHeader))
+            _primary.SetButtons(ButtonSpecs)
         End Sub
 
         Private Sub ApplyStates()
@@ -698,7 +678,6 @@ Namespace ComponentFactory.Krypton.Toolkit
 
         Public ReadOnly Property StateCommon As PaletteStates = NewStates(Nothing)
         Public ReadOnly Property StateNormal As PaletteStates = NewStates(Nothing)
-        Public Property ContainerBackStyle As PaletteBackStyle = PaletteBackStyle.PanelClient
         Private _splitterWidth As Integer = 5
 
         ''' <summary>The splitter's width; 0 (no splitter to drag) shows as a fixed one-pixel splitter.</summary>
@@ -712,7 +691,6 @@ Namespace ComponentFactory.Krypton.Toolkit
                 IsSplitterFixed = value <= 0
             End Set
         End Property
-        Public Property SeparatorStyle As Integer
 
         Public Shadows Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -728,7 +706,6 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public ReadOnly Property StateCommon As PaletteStates = NewStates(AddressOf ApplyStates)
         Public ReadOnly Property StateNormal As PaletteStates = NewStates(AddressOf ApplyStates)
         Public ReadOnly Property StateDisabled As PaletteStates = NewStates(Nothing)
-        Public Property HideOuterBorders As Boolean
         Public Property PaletteMode As PaletteMode
 
         Private Sub ApplyStates()
@@ -744,8 +721,6 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public ReadOnly Property StateCommon As PaletteStates = NewStates(Nothing)
         Public ReadOnly Property StateNormal As PaletteStates = NewStates(Nothing)
         Public ReadOnly Property StateDisabled As PaletteStates = NewStates(Nothing)
-        Public Property BackStyle As PaletteBackStyle = PaletteBackStyle.ControlClient
-        Public Property ItemStyle As ButtonStyle = ButtonStyle.ButtonSpec
         Public Property PaletteMode As PaletteMode
     End Class
 
@@ -782,7 +757,6 @@ Namespace ComponentFactory.Krypton.Toolkit
         End Sub
 
         Public Property GlobalPaletteMode As PaletteModeManager = PaletteModeManager.Office2010Silver
-        Public Property GlobalAllowFormChrome As Boolean = True
     End Class
 
     ''' <summary>The Krypton message box: the Windows Forms message box with the same answer.</summary>

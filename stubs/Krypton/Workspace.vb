@@ -65,7 +65,6 @@ Namespace ComponentFactory.Krypton.Workspace
         Public ReadOnly Property Root As KryptonWorkspaceSequence
         Public Property CompactFlags As CompactFlags = CompactFlags.RemoveEmptyCells Or CompactFlags.RemoveEmptySequences Or CompactFlags.PromoteLeafs
         Public Property ShowMaximizeButton As Boolean = True
-        Public Property ContainerBackStyle As PaletteBackStyle = PaletteBackStyle.PanelClient
 
         Public Property SplitterWidth As Integer
             Get
