@@ -84,6 +84,7 @@ Friend Module eDEarthingTestDialogs
     ''' <summary>Opens a tool with the user's option "Open Tools In New Window" (no project page is open to hold a tab).</summary>
     Friend Function eDOpenInWindow(ByVal eDTool As String) As Form
         eDStartBehindLicence()
+        eDDialogTexts.Clear()
         dradaRio.My.MyProject.Forms.eDMainF.eDTabSelectionT.Text = "Open Tools In New Window"
         Return eDOpenTool(eDTool)
     End Function

@@ -1,5 +1,5 @@
 -- ES Earthing Data: earthing conductor sizes: round rods (IS 3043 / IS 2062 mild steel), GI wires by SWG, flats (IS 1730 / IS 3043
--- strips), stranded copper cables. Width holds the diameter of rods, wires and cables; weight per metre of steel (7850 kg/m3)
+-- strips), stranded copper cables. Width and thickness hold the diameter of rods, wires and cables; weight per metre of steel (7850 kg/m3)
 -- for rods, wires and strips, of copper for cables.
 CREATE TABLE [ES Earthing Data] (
     [PID] INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -15,18 +15,18 @@ CREATE TABLE [ES Earthing Data] (
     [Database Owner] TEXT(255)
 );
 INSERT INTO [ES Earthing Data] ([PID], [ID], [VNo], [VDate], [Conductor Shape], [Conductor Size], [Width Of Conductor (mm)], [Thickness Of Conductor (mm)], [Cross Section Area (sq mm)], [Weight per Metre (kG)], [Database Owner]) VALUES
-    (1, 1, '1.0.1.5', '2024-03-25 00:00:00', 'ROD', '8 mm Dia', 8.0, NULL, 50.3, 0.395, 'dradaRio'),
-    (2, 2, '1.0.1.5', '2024-03-25 00:00:00', 'ROD', '10 mm Dia', 10.0, NULL, 78.5, 0.617, 'dradaRio'),
-    (3, 3, '1.0.1.5', '2024-03-25 00:00:00', 'ROD', '12 mm Dia', 12.0, NULL, 113.1, 0.888, 'dradaRio'),
-    (4, 4, '1.0.1.5', '2024-03-25 00:00:00', 'ROD', '16 mm Dia', 16.0, NULL, 201.1, 1.578, 'dradaRio'),
-    (5, 5, '1.0.1.5', '2024-03-25 00:00:00', 'ROD', '20 mm Dia', 20.0, NULL, 314.2, 2.466, 'dradaRio'),
-    (6, 6, '1.0.1.5', '2024-03-25 00:00:00', 'ROD', '25 mm Dia', 25.0, NULL, 490.9, 3.853, 'dradaRio'),
-    (7, 7, '1.0.1.5', '2024-03-25 00:00:00', 'ROD', '32 mm Dia', 32.0, NULL, 804.2, 6.313, 'dradaRio'),
-    (8, 8, '1.0.1.5', '2024-03-25 00:00:00', 'ROD', '40 mm Dia', 40.0, NULL, 1256.6, 9.865, 'dradaRio'),
-    (9, 9, '1.0.1.5', '2024-03-25 00:00:00', 'WIRE', '10 SWG', 3.25, NULL, 8.3, 0.065, 'dradaRio'),
-    (10, 10, '1.0.1.5', '2024-03-25 00:00:00', 'WIRE', '8 SWG', 4.06, NULL, 12.95, 0.102, 'dradaRio'),
-    (11, 11, '1.0.1.5', '2024-03-25 00:00:00', 'WIRE', '6 SWG', 4.88, NULL, 18.7, 0.147, 'dradaRio'),
-    (12, 12, '1.0.1.5', '2024-03-25 00:00:00', 'WIRE', '4 SWG', 5.89, NULL, 27.25, 0.214, 'dradaRio'),
+    (1, 1, '1.0.1.5', '2024-03-25 00:00:00', 'ROD', '8 mm Dia', 8.0, 8.0, 50.3, 0.395, 'dradaRio'),
+    (2, 2, '1.0.1.5', '2024-03-25 00:00:00', 'ROD', '10 mm Dia', 10.0, 10.0, 78.5, 0.617, 'dradaRio'),
+    (3, 3, '1.0.1.5', '2024-03-25 00:00:00', 'ROD', '12 mm Dia', 12.0, 12.0, 113.1, 0.888, 'dradaRio'),
+    (4, 4, '1.0.1.5', '2024-03-25 00:00:00', 'ROD', '16 mm Dia', 16.0, 16.0, 201.1, 1.578, 'dradaRio'),
+    (5, 5, '1.0.1.5', '2024-03-25 00:00:00', 'ROD', '20 mm Dia', 20.0, 20.0, 314.2, 2.466, 'dradaRio'),
+    (6, 6, '1.0.1.5', '2024-03-25 00:00:00', 'ROD', '25 mm Dia', 25.0, 25.0, 490.9, 3.853, 'dradaRio'),
+    (7, 7, '1.0.1.5', '2024-03-25 00:00:00', 'ROD', '32 mm Dia', 32.0, 32.0, 804.2, 6.313, 'dradaRio'),
+    (8, 8, '1.0.1.5', '2024-03-25 00:00:00', 'ROD', '40 mm Dia', 40.0, 40.0, 1256.6, 9.865, 'dradaRio'),
+    (9, 9, '1.0.1.5', '2024-03-25 00:00:00', 'WIRE', '10 SWG', 3.25, 3.25, 8.3, 0.065, 'dradaRio'),
+    (10, 10, '1.0.1.5', '2024-03-25 00:00:00', 'WIRE', '8 SWG', 4.06, 4.06, 12.95, 0.102, 'dradaRio'),
+    (11, 11, '1.0.1.5', '2024-03-25 00:00:00', 'WIRE', '6 SWG', 4.88, 4.88, 18.7, 0.147, 'dradaRio'),
+    (12, 12, '1.0.1.5', '2024-03-25 00:00:00', 'WIRE', '4 SWG', 5.89, 5.89, 27.25, 0.214, 'dradaRio'),
     (13, 13, '1.0.1.5', '2024-03-25 00:00:00', 'STRIP', '20 x 3', 20.0, 3.0, 60.0, 0.471, 'dradaRio'),
     (14, 14, '1.0.1.5', '2024-03-25 00:00:00', 'STRIP', '25 x 3', 25.0, 3.0, 75.0, 0.589, 'dradaRio'),
     (15, 15, '1.0.1.5', '2024-03-25 00:00:00', 'STRIP', '25 x 6', 25.0, 6.0, 150.0, 1.177, 'dradaRio'),
@@ -38,17 +38,17 @@ INSERT INTO [ES Earthing Data] ([PID], [ID], [VNo], [VDate], [Conductor Shape], 
     (21, 21, '1.0.1.5', '2024-03-25 00:00:00', 'STRIP', '65 x 8', 65.0, 8.0, 520.0, 4.082, 'dradaRio'),
     (22, 22, '1.0.1.5', '2024-03-25 00:00:00', 'STRIP', '75 x 10', 75.0, 10.0, 750.0, 5.887, 'dradaRio'),
     (23, 23, '1.0.1.5', '2024-03-25 00:00:00', 'STRIP', '100 x 10', 100.0, 10.0, 1000.0, 7.85, 'dradaRio'),
-    (24, 24, '1.0.1.5', '2024-03-25 00:00:00', 'CABLE', '16 sq mm', 5.0, NULL, 16.0, 0.142, 'dradaRio'),
-    (25, 25, '1.0.1.5', '2024-03-25 00:00:00', 'CABLE', '25 sq mm', 6.2, NULL, 25.0, 0.222, 'dradaRio'),
-    (26, 26, '1.0.1.5', '2024-03-25 00:00:00', 'CABLE', '35 sq mm', 7.4, NULL, 35.0, 0.311, 'dradaRio'),
-    (27, 27, '1.0.1.5', '2024-03-25 00:00:00', 'CABLE', '50 sq mm', 8.8, NULL, 50.0, 0.445, 'dradaRio'),
-    (28, 28, '1.0.1.5', '2024-03-25 00:00:00', 'CABLE', '70 sq mm', 10.4, NULL, 70.0, 0.622, 'dradaRio'),
-    (29, 29, '1.0.1.5', '2024-03-25 00:00:00', 'CABLE', '95 sq mm', 12.1, NULL, 95.0, 0.845, 'dradaRio'),
-    (30, 30, '1.0.1.5', '2024-03-25 00:00:00', 'CABLE', '120 sq mm', 13.6, NULL, 120.0, 1.067, 'dradaRio'),
-    (31, 31, '1.0.1.5', '2024-03-25 00:00:00', 'CABLE', '150 sq mm', 15.2, NULL, 150.0, 1.334, 'dradaRio'),
-    (32, 32, '1.0.1.5', '2024-03-25 00:00:00', 'CABLE', '185 sq mm', 16.9, NULL, 185.0, 1.645, 'dradaRio'),
-    (33, 33, '1.0.1.5', '2024-03-25 00:00:00', 'CABLE', '240 sq mm', 19.3, NULL, 240.0, 2.134, 'dradaRio'),
-    (34, 34, '1.0.1.5', '2024-03-25 00:00:00', 'CABLE', '300 sq mm', 21.5, NULL, 300.0, 2.667, 'dradaRio');
+    (24, 24, '1.0.1.5', '2024-03-25 00:00:00', 'CABLE', '16 sq mm', 5.0, 5.0, 16.0, 0.142, 'dradaRio'),
+    (25, 25, '1.0.1.5', '2024-03-25 00:00:00', 'CABLE', '25 sq mm', 6.2, 6.2, 25.0, 0.222, 'dradaRio'),
+    (26, 26, '1.0.1.5', '2024-03-25 00:00:00', 'CABLE', '35 sq mm', 7.4, 7.4, 35.0, 0.311, 'dradaRio'),
+    (27, 27, '1.0.1.5', '2024-03-25 00:00:00', 'CABLE', '50 sq mm', 8.8, 8.8, 50.0, 0.445, 'dradaRio'),
+    (28, 28, '1.0.1.5', '2024-03-25 00:00:00', 'CABLE', '70 sq mm', 10.4, 10.4, 70.0, 0.622, 'dradaRio'),
+    (29, 29, '1.0.1.5', '2024-03-25 00:00:00', 'CABLE', '95 sq mm', 12.1, 12.1, 95.0, 0.845, 'dradaRio'),
+    (30, 30, '1.0.1.5', '2024-03-25 00:00:00', 'CABLE', '120 sq mm', 13.6, 13.6, 120.0, 1.067, 'dradaRio'),
+    (31, 31, '1.0.1.5', '2024-03-25 00:00:00', 'CABLE', '150 sq mm', 15.2, 15.2, 150.0, 1.334, 'dradaRio'),
+    (32, 32, '1.0.1.5', '2024-03-25 00:00:00', 'CABLE', '185 sq mm', 16.9, 16.9, 185.0, 1.645, 'dradaRio'),
+    (33, 33, '1.0.1.5', '2024-03-25 00:00:00', 'CABLE', '240 sq mm', 19.3, 19.3, 240.0, 2.134, 'dradaRio'),
+    (34, 34, '1.0.1.5', '2024-03-25 00:00:00', 'CABLE', '300 sq mm', 21.5, 21.5, 300.0, 2.667, 'dradaRio');
 INSERT INTO [Library Master Table] ([ID], [VNo], [VDate], [Group Name], [Database], [Database Columns], [Columns Weightage]) VALUES
     (1, '1.0.1.5', '2024-03-25 00:00:00', 'Earthing Data', 'ES Earthing Data', 'PID', 'VIMP'),
     (2, '1.0.1.5', '2024-03-25 00:00:00', 'Earthing Data', 'ES Earthing Data', 'ID', 'VIMP'),

@@ -1,0 +1,68 @@
+Imports System.IO
+Imports DevComponents.DotNetBar
+Imports Xunit
+
+''' <summary>Grid Earthing Design IEEE:80, as a user works it.</summary>
+Public Class eDGridEarthingIEEE802013FTests
+    Private Shared Function eDOpen() As dradaRio.eDGridEarthingIEEE802013F
+        eDAnswerDialogs(eTaskDialogResult.Ok)
+        Return CType(eDOpenInWindow("Grid Earthing Design IEEE:80"), dradaRio.eDGridEarthingIEEE802013F)
+    End Function
+
+    <Fact>
+    Public Sub GridOfFiveMetreSpacingFollowsTheHandCalculation()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpen()
+                         Assert.Equal("", String.Join("|", eDDialogTexts))
+                         f.ManualCondSpacingB.Checked = True
+                         f.OConductorSpacingT.Value = 5
+                         f.ResultB.PerformClick()
+                         ' IEEE 80 with zinc-coated steel: 40 kA / sqrt(TCAP 1e-4 / (tc ar rr) ln((K0 + Tm) / (K0 + Ta))) = 601.085 sq mm; rod 32 mm (804.2)
+                         Assert.Equal(601.085073, f.ConductorAreaReqdTT.Value, 5)
+                         Assert.Equal(804.2, f.GridConductorAreaTT.Value, 9)
+                         ' Rg = 50 (1/LT + 1/sqrt(20A) (1 + 1/(1 + h sqrt(20/A)))), LT = 21 x 50 + 10 x 100 + 300 + 40 x 3
+                         Assert.Equal(0.331108, f.GridResistanceT.Value, 5)
+                         Assert.Equal(734.749217, f.TouchTolerableVoltageT.Value, 5)
+                         Assert.Equal(1296.219526, f.TouchVoltageT.Value, 4)
+                         Assert.Equal(1258.907346, f.StepVoltageT.Value, 4)
+                         ' mesh voltage above the tolerable touch voltage: the tool says so
+                         Assert.Contains(eDDialogTexts, Function(t) t.Contains("Design Couldn't Set"))
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AutomaticSpacingSavesReportsCopiesDeletesAndAnEmptyInputIsRefused()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpen()
+                         f.SoilResistivityT.Text = ""
+                         f.ResultB.PerformClick()
+                         Assert.Equal("Null Paramter Is Not Allowed", dradaRio.My.MyProject.Forms.eDMainF.eDFlyTextBody.Text)
+                         Assert.False(f.ResultsTabT.Enabled)
+                         f.SoilResistivityT.Value = 50
+                         f.ResultB.PerformClick()
+                         ' the spacing steps down by 0.5 m from the grid width until both voltages are tolerable
+                         Assert.DoesNotContain(eDDialogTexts, Function(t) t.Contains("Design Couldn't Set"))
+                         Assert.True(f.TouchVoltageT.Value < f.TouchTolerableVoltageT.Value AndAlso f.StepVoltageT.Value < f.StepTolerableVoltageT.Value)
+                         Dim eDSpacing As Double = f.GridConductorSpacingT.Value
+                         f.DesignIDT.Text = "ge1" : f.EquipmentIDT.Text = "SS-1"
+                         f.SaveB.PerformClick()
+                         Dim eDTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Grid Earthing Design IEEE:80")
+                         Assert.Equal(eDSpacing, CDbl(eDTable.Select("[Design ID]='GE1'").Single()("Grid Conductor Spacing")), 9)
+                         eDSelectSaved(f.SavedDataGridT, "GE1")
+                         Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDGrid" & Guid.NewGuid().ToString("N") & ".xls")
+                         eDAnswerSaveDialog(eDFile)
+                         f.ReportB.PerformClick()
+                         Dim eDSheet = eDReportSheet(eDFile, "GE-IEEE80")
+                         Assert.Equal(eDSpacing, CDbl(eDSheet.GetRow(42).GetCell(4).ToString()), 9)
+                         Assert.Equal("Design ID : GE1", eDSheet.GetRow(4).GetCell(0).ToString())
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.CreateCopyB.PerformClick()
+                         Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'GE1*'").Length)
+                         eDSelectSaved(f.SavedDataGridT, "GE1")
+                         f.DeleteB.PerformClick()
+                         Assert.Empty(eDTable.Select("[Design ID]='GE1'"))
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+End Class
