@@ -50,6 +50,7 @@ Partial Public Class eDPECS_IEC603645542011F
         ' Auto Check is stored as a Boolean taken from the check-box state.
         If eDAutoCB.Checked = ButtonCheckState.Checked Then eDRow("Auto Check") = True Else eDRow("Auto Check") = False
         eDRow("Resulting Size") = PECSizeTT.Text
+        eDRow("Resulting Shape") = PECShapeT.Text
         eDRow("Resulting No Of Earth Conductor") = PECQtyTT.Value
         eDRow("Resulting Cross Section Area") = PECAreaTT.Value
         eDRow("Remarks") = RemarksT.Text

@@ -27,6 +27,7 @@ CREATE TABLE [Protective Earthing Conductor Sizing IEC:60364] (
     [Resulting Cross Section Area Required] DOUBLE,
     [Auto Check] YESNO,
     [Resulting Size] TEXT(255),
+    [Resulting Shape] TEXT(255),
     [Resulting No Of Earth Conductor] DOUBLE,
     [Resulting Cross Section Area] DOUBLE,
     [Remarks] TEXT(255)

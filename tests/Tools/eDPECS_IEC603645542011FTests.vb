@@ -1,0 +1,71 @@
+Imports System.IO
+Imports DevComponents.DotNetBar
+Imports NPOI.HSSF.UserModel
+Imports Xunit
+
+Public Class eDPECS_IEC603645542011FTests
+    Private Shared Function eDOpenCalculated() As dradaRio.eDPECS_IEC603645542011F
+        Dim f = CType(eDPECS_IEE1991FTests.eDOpenShown("Protective Earthing Conductor Sizing IEC:60364"), dradaRio.eDPECS_IEC603645542011F)
+        f.PECMaterialT.SelectedIndex = 2 : f.eDAutoCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked
+        f.ShortCircuitCurrentT.Value = 25 : f.ShortCircuitClearingTimeT.SelectedIndex = 0 : f.CorrosionAllowanceT.Value = 10
+        f.InitialTemperatureT.Value = 40 : f.FinalTemperatureT.Value = 395 : f.PhaseConductorCossSectionT.Value = 95
+        f.ResultB.PerformClick()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub CalculatePicksTheSmallestCopperStripAboveTheAdiabaticArea()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         ' Bare copper 40 -> 395 °C: k = 226 × √ln((395 + 234.5) / (40 + 234.5)) = 205.9;
+                         ' S = 25000 A × √1 s / k × 1.10 = 133.6 mm²: the first strip above is 25 x 6 (150 mm²).
+                         Dim eDK As Double = 226 * Math.Sqrt(Math.Log(629.5 / 274.5))
+                         Assert.Equal("CU", f.PECMaterialT.Text)
+                         Assert.Equal(eDK, f.KFactorTT.Value, 6)
+                         Assert.Equal(25000 / eDK * 1.1, f.PECAreaReqdTT.Value, 6)
+                         Assert.Equal(25000 / f.PECAreaReqdTT.Value, f.CurrentDensityTT.Value, 6)
+                         Assert.Equal("25 x 6", f.PECSizeTT.Text)
+                         Assert.Equal(150.0, f.PECAreaTT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RefusesOutOfRangeAndEmptyInputAndSavesCopiesReportsDeletes()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         eDAnswerDialogs(eTaskDialogResult.Ok)
+                         f.FinalTemperatureT.Value = 400
+                         f.ResultB.PerformClick()
+                         eDWait(300)
+                         Assert.Contains(eDDialogTexts, Function(t) t.Contains("Final Temperature Must Be Less Than 395 Deg Cen"))
+                         f.FinalTemperatureT.Value = 395
+                         f.ShortCircuitCurrentT.Text = ""
+                         f.ResultB.PerformClick()
+                         Assert.Equal("Null Paramter Is Not Allowed", dradaRio.My.MyProject.Forms.eDMainF.eDFlyTextBody.Text)
+                         Assert.False(f.SavedTabT.Enabled)
+                         f.ShortCircuitCurrentT.Value = 25
+                         f.ResultB.PerformClick()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEC:60364")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "iec1" : f.EquipmentIDT.Text = "PDB"
+                         f.SaveB.PerformClick()
+                         Assert.True(CBool(eDTable.Select("[Design ID]='IEC1'")(0)("Auto Check")))
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "IEC1").Cells(0)
+                         f.CreateCopyB.PerformClick()
+                         Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'IEC1%'").Length)
+                         Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDPECSIEC" & Date.Now.Ticks & ".xls")
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "IEC1").Cells(0)
+                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDFile)
+                         f.ReportB.PerformClick()
+                         Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
+                             Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("EarthSizing-IEC 60364")
+                             Assert.Equal("25 x 6", eDSheet.GetRow(27).GetCell(1).ToString)
+                             Assert.Equal("STRIP", eDSheet.GetRow(28).GetCell(1).ToString)
+                         End Using
+                         f.DeleteB.PerformClick()
+                         Assert.Equal(0, eDTable.Select("[Design ID]='IEC1'").Length)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+End Class
