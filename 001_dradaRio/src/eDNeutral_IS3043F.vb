@@ -48,9 +48,9 @@ Partial Public Class eDNeutral_IS3043F
     ''' </summary>
     Private eDDataTableView As DataView
     ''' <summary>
-    ''' Like the DataView field above, this is Private and not WithEvents. It is Nothing until
-    ''' assigned, so code that uses it must create or check the instance first.
+    ''' Like the DataView field above, this is Private and not WithEvents. It is the pop-up window
+    ''' that the Load fills with the transformer neutral-current panel.
     ''' </summary>
-    Private eDPopUpForm As eDPopUpF
+    Private eDPopUpForm As New eDPopUpF
 
 End Class

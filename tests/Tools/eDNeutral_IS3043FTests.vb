@@ -1,0 +1,69 @@
+Imports System.IO
+Imports DevComponents.DotNetBar
+Imports NPOI.HSSF.UserModel
+Imports Xunit
+
+Public Class eDNeutral_IS3043FTests
+    Private Shared Function eDOpenCalculated() As dradaRio.eDNeutral_IS3043F
+        Dim f = CType(eDPECS_IEE1991FTests.eDOpenShown("Neutral Earthing Conductor Sizing IS:3043"), dradaRio.eDNeutral_IS3043F)
+        f.TrkVARatingT.Value = 2000 : f.PercentageimpedanceT.Value = 6.25 : f.PrimaryvoltageT.Value = 11 : f.SecondaryvoltageT.Value = 0.433
+        f.UnbalancedAllowedT.Value = 100 : f.NeutralLoadOnT.SelectedIndex = 1
+        f.CalculateBS.PerformClick()
+        f.NeutralCurrentTM.PerformClick()
+        f.ShortCircuitClearingTimeT.Value = 1 : f.CorrosionAllowanceT.Value = 10
+        f.ResultB.PerformClick()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub CalculateSizesThePENConductorForTheTransformerNeutralCurrent()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         ' 2000 kVA, 6.25 %, 0.433 kV: fault 2000 × 100 / (√3 × 6.25) / 0.433 / 1000 = 42.67 kA;
+                         ' neutral (100 % unbalance) 2000 / (√3 × 0.433) / 1000 = 2.667 kA, taken as the current.
+                         Dim eDNeutral As Double = 2000 / (Math.Sqrt(3) * 0.433) / 1000
+                         Assert.Equal(2000 * 100 / (Math.Sqrt(3) * 6.25) / 0.433 / 1000, f.SCCurrentT.Value, 6)
+                         Assert.Equal(eDNeutral, f.ShortCircuitCurrentT.Value, 6)
+                         ' Bare aluminium 40 -> 325 °C: k = 148.1 × √ln(553 / 268); S = I × √1 s / k × 1.10 = 23.3 mm²: strip 20 x 3.
+                         Dim eDK As Double = 148.1 * Math.Sqrt(Math.Log(553 / 268))
+                         Assert.Equal(eDK, f.KFactorTT.Value, 6)
+                         Assert.Equal(eDNeutral * 1000 / eDK * 1.1, f.PECAreaReqdTT.Value, 6)
+                         Assert.Equal("20 x 3", f.PECSizeTT.Text)
+                         Assert.Equal(60.0, f.PECAreaTT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RefusesEmptyInputAndSavesCopiesReportsDeletes()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         f.ShortCircuitCurrentT.Text = ""
+                         f.ResultB.PerformClick()
+                         Assert.Equal("Null Paramter Is Not Allowed", dradaRio.My.MyProject.Forms.eDMainF.eDFlyTextBody.Text)
+                         Assert.False(f.SavedTabT.Enabled)
+                         f.NeutralCurrentTM.PerformClick()
+                         f.ResultB.PerformClick()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Neutral Earthing Conductor Sizing IS:3043")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "pen1" : f.EquipmentIDT.Text = "TR-1"
+                         f.SaveB.PerformClick()
+                         Assert.True(CBool(eDTable.Select("[Design ID]='PEN1'")(0)("Is Neutral Current")))
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "PEN1").Cells(0)
+                         f.CreateCopyB.PerformClick()
+                         Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'PEN1%'").Length)
+                         Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDPEN" & Date.Now.Ticks & ".xls")
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "PEN1").Cells(0)
+                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDFile)
+                         f.ReportB.PerformClick()
+                         Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
+                             Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("EarthSizingIS3043")
+                             Assert.Equal("Neutral Current", eDSheet.GetRow(14).GetCell(0).StringCellValue)
+                             Assert.Equal("20 x 3", eDSheet.GetRow(29).GetCell(1).ToString)
+                         End Using
+                         f.DeleteB.PerformClick()
+                         Assert.Equal(0, eDTable.Select("[Design ID]='PEN1'").Length)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+End Class
