@@ -56,7 +56,7 @@ Partial Public Class eDCableSelectionLVF
         DFT_ValueChanged(sender, e)
     End Sub
 
-    Private Sub DFT_ValueChanged(sender As Object, e As System.EventArgs)
+    Private Sub DFT_ValueChanged(sender As Object, e As System.EventArgs) Handles AmbientTempDFT.ValueChanged, LayingDFT.ValueChanged, GroundDFT.ValueChanged, SoilDFT.ValueChanged
         ' The overall derating factor is the product of the five factors. For example, 0.9 ambient
         ' × 1.0 laying × 1.0 ground × 0.8 group × 1.0 soil gives 0.72. A factor left at 1.0 drops
         ' out, and any factor at zero makes the whole product zero.

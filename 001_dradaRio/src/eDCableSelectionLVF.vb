@@ -47,9 +47,9 @@ Partial Public Class eDCableSelectionLVF
     Dim eDDataTableView As DataView
     ''' <summary>
     ''' This field is not WithEvents, so a Handles clause cannot target its events and any handler
-    ''' must be attached with AddHandler. It is Nothing until an instance is assigned.
+    ''' must be attached with AddHandler.
     ''' </summary>
-    Dim eDSelectedDFLVPopUP As eDPopUpF
+    Dim eDSelectedDFLVPopUP As New eDPopUpF
     ''' <summary>
     ''' Integer fields start at 0, which is also a valid record, row and cell index. Before anything
     ''' is assigned, these read as the first entry rather than as "not set".

@@ -5,8 +5,8 @@
 CREATE TABLE [Cable Data LV] (
     [PID] INTEGER PRIMARY KEY AUTOINCREMENT,
     [ID] LONG,
-    [VNo] TEXT(255),
-    [VDate] DATETIME,
+    [VNO] TEXT(255),
+    [VDATE] DATETIME,
     [Supplier] TEXT(255),
     [Voltage Rating (kV)] DOUBLE,
     [Phase Conductor Material] TEXT(255),
@@ -29,7 +29,8 @@ CREATE TABLE [Cable Data LV] (
     [Nominal Thickness of Outer Sheath (mm)] DOUBLE,
     [Overall Diameter (mm)] DOUBLE,
     [Overall Weight (kG/Mtr)] DOUBLE,
-    [Database Owner] TEXT(255)
+    [Database Owner] TEXT(255),
+    [Remarks] TEXT(255)
 );
 INSERT INTO [Cable Data LV] ([PID], [ID], [VNo], [VDate], [Supplier], [Voltage Rating (kV)], [Phase Conductor Material], [Insulation Type], [Cores], [Armour], [Armour Type], [Phase Conductor Size (sq mm)], [Neutral Conductor Size (sq mm)], [Phase Conductor DC Resistance (Ohm/Mtr at 20°C)], [Neutral Conductor DC Resistance (Ohm/Mtr at 20°C)], [Resistance At PVC-70 °C XLPE-90 °C (Ohm/km)], [Reactance At PVC-70 °C XLPE-90 °C (Ohm/km)], [Impedance (Ohm/km at PVC-70°C XLPE-90°C)], [Capacitance (microF/Km)], [Current Rating In Ground (Amp)], [Current Rating In Duct (Amp)], [Current Rating In Air (Amp)], [Short Circuit Withstand Capacity (kA)], [Nominal Thickness of Outer Sheath (mm)], [Overall Diameter (mm)], [Overall Weight (kG/Mtr)], [Database Owner]) VALUES
     (1, 1, '1.0.1.5', '2024-03-25 00:00:00', 'Generic', 1.1, 'CU', 'PVC', '1C', 'UNARMOURED', 'N.A.', 16.0, NULL, 1.15, NULL, 1.376, 0.0918, 1.379, 0.79, 95.0, 80.0, 102.0, 1.84, 1.24, 9.2, 0.181, 'dradaRio'),

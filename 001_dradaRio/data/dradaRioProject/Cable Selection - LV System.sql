@@ -1,4 +1,5 @@
--- Project table of "Cable Selection - LV System" (eDCableSelectionLVF): the columns its save writes, in save order.
+-- Project table of "Cable Selection - LV System" (eDCableSelectionLVF): the columns its save writes, in save order;
+-- [System] and [Resulting System] are read by its reports only (an LV design has no earthing system input).
 CREATE TABLE [Cable Selection - LV System] (
     [PID] INTEGER PRIMARY KEY AUTOINCREMENT,
     [ID] LONG,
@@ -92,5 +93,7 @@ CREATE TABLE [Cable Selection - LV System] (
     [Resulting Nominal Thickness of Outer Sheath] DOUBLE,
     [Resulting Protective Device Rating] DOUBLE,
     [Resulting Supplier] TEXT(255),
-    [Remarks] TEXT(255)
+    [Remarks] TEXT(255),
+    [System] TEXT(255),
+    [Resulting System] TEXT(255)
 );

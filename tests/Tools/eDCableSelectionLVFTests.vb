@@ -1,0 +1,144 @@
+Imports System.IO
+Imports DevComponents.DotNetBar
+Imports NPOI.HSSF.UserModel
+Imports Xunit
+
+''' <summary>Cable Selection - LV System, as a user works it from the tools list.</summary>
+Public Class eDCableSelectionLVFTests
+    ''' <summary>Opens the tool as the tools list does and enters a 100 kW, 415 V, 0.8 PF three-phase feeder on 3C Cu XLPE unarmoured cable laid in ground.</summary>
+    Friend Shared Function eDOpenWithOrdinaryInput(ByVal eDLength As Double) As dradaRio.eDCableSelectionLVF
+        eDStartBehindLicence()
+        eDAnswerDialogs(eTaskDialogResult.Ok)
+        Dim f = CType(eDOpenTool("Cable Selection - LV System"), dradaRio.eDCableSelectionLVF)
+        f.OperatingVoltageT.Text = "415" : f.PhaseT.Text = "3" : f.CoreT.Text = "3C" : f.UnitT.Text = "KW"
+        f.OperatingLoadT.Value = 100 : f.OperatingPFT.Value = 0.8 : f.CableLengthT.Value = eDLength
+        f.AmbientTempDFT.Value = 1
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub CalculatesTheSmallestCableWithinRatingAndVoltageDrop()
+        eDOnUIThread(Sub()
+        Dim f = eDOpenWithOrdinaryInput(200)
+        f.ResultB.PerformClick()
+        Assert.Empty(eDDialogTexts)
+        ' I = P / (√3 V pf) = 100000 / (√3 × 415 × 0.8) = 173.90 A: 50 mm² (185 A in ground) carries it, but its
+        ' drop (about √3 I (R cosφ + X sinφ) L / V = 6.40 %) is over 5 %, so 70 mm² (0.342 + j0.075 ohm/km) is
+        ' selected. The tool's drop per metre is √3 (V + a - √(V² - b²)) with a = I (R cosφ + X sinφ) and
+        ' b = I (X cosφ - R sinφ), times 200 m, as a percent of 415 V: 4.62 %.
+        Dim eDCurrent As Double = 100000 / (Math.Sqrt(3) * 415 * 0.8)
+        Dim eDA As Double = eDCurrent * (0.342 * 0.8 + 0.075 * 0.6) / 1000, eDB As Double = eDCurrent * (0.075 * 0.8 - 0.342 * 0.6) / 1000
+        Assert.Equal(173.9, f.FullLoadCurrentTT.Value, 2)
+        Assert.Equal("1 No. X 70 mm²", f.NoOfCablesSelectedTT.WatermarkText)
+        Assert.Equal(Math.Sqrt(3) * (415 + eDA - Math.Sqrt(415 ^ 2 - eDB ^ 2)) * 200 / 415 * 100, f.NominalVoltageDropTT.Value, 6)
+        Assert.Equal(4.62, f.NominalVoltageDropTT.Value, 2)
+        ' Loss 3 I² Z L = 3 × 173.9² × 0.35 × 0.2 / 1000 kW, as a percent of 100 kW.
+        Assert.Equal(3 * eDCurrent ^ 2 * 0.35 * 0.2 / 1000, CType(f.Controls.Find("I2RLOSS", True)(0), DevComponents.Editors.DoubleInput).Value, 6)
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DeratingRaisesTheCurrentAndWrongOrEmptyInputIsRefused()
+        eDOnUIThread(Sub()
+        Dim f = eDOpenWithOrdinaryInput(10)
+        ' A factor typed in recomputes the overall factor, and the cable must carry I / 0.8 = 217.4 A: 70 mm².
+        f.AmbientTempDFT.Value = 0.8
+        Assert.Equal(0.8, f.SelectedDFT.Value, 6)
+        f.ResultB.PerformClick()
+        Assert.Equal(173.9 / 0.8, f.OverAllDeratedCurrentTT.Value, 1)
+        Assert.Equal("1 No. X 70 mm²", f.NoOfCablesSelectedTT.WatermarkText)
+        f.CoreT.Text = "2C"
+        f.ResultB.PerformClick()
+        Assert.Contains(eDDialogTexts, Function(t) t.Contains("Not Suitable For Three Phase System"))
+        f.CoreT.Text = "3C"
+        f.OperatingLoadT.Text = ""
+        f.ResultB.PerformClick()
+        Assert.Equal("Null Paramter Is Not Allowed", dradaRio.My.MyProject.Forms.eDMainF.eDFlyTextBody.Text)
+        Assert.False(f.ResultsTabT.Enabled)
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SaveCopyAndDeleteReachTheProjectTable()
+        eDOnUIThread(Sub()
+        Dim f = eDOpenWithOrdinaryInput(200)
+        f.ResultB.PerformClick()
+        eDSaveDesign(f, f.SaveB, "lv-save")
+        Dim eDStored As DataTable = dradaRio.dradaRioGlobals.dradaRioDataTableRead("Cable Selection - LV System", dradaRio.dradaRioGlobals.dradaRioProjectMDBConnection)
+        Dim eDRow As DataRow = eDStored.Select("[Design ID]='LV-SAVE'").Single()
+        Assert.Equal(70.0, CDbl(eDRow("Resulting Cable Size (Selection)")))
+        Assert.Equal("PCC-1", eDRow("From Location"))
+        Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Cable Selection - LV System")
+        Dim eDCount As Integer = eDTable.Select().Length
+        eDAnswerDialogs(eTaskDialogResult.Yes)
+        f.SavedDataGridT.CurrentCell = eDGridRow(f.SavedDataGridT, "LV-SAVE").Cells("DesignID")
+        f.CreateCopyB.PerformClick()
+        Assert.Equal(eDCount + 1, eDTable.Select().Length)
+        Assert.Single(eDTable.Select("[Design ID] LIKE 'LV-SAVE*' AND [Design ID] <> 'LV-SAVE' AND [From Location]='PCC-1'"))
+        f.SavedDataGridT.CurrentCell = eDGridRow(f.SavedDataGridT, "LV-SAVE").Cells("DesignID")
+        f.DeleteB.PerformClick()
+        Assert.Equal(eDCount, eDTable.Select().Length)
+        Assert.Empty(eDTable.Select("[Design ID]='LV-SAVE'"))
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ReportsFillTheSheetsOfTheirTemplates()
+        eDOnUIThread(Sub()
+        Dim f = eDOpenWithOrdinaryInput(200)
+        f.ResultB.PerformClick()
+        eDSaveDesign(f, f.SaveB, "lv-report")
+        f.SavedDataGridT.CurrentCell = eDGridRow(f.SavedDataGridT, "LV-REPORT").Cells("DesignID")
+        f.eDSpreadSheet.CurrentWorksheet.Item("D9") = 2.5
+        Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDCableLV" & Guid.NewGuid().ToString("N") & ".xls")
+        Dim eDReports As New List(Of Tuple(Of Action, String, String, String)) From {
+            Tuple.Create(Of Action, String, String, String)(Sub() f.eDKReportPresentation.PerformClick(), "CableSizing", "B55", "173.9"),
+            Tuple.Create(Of Action, String, String, String)(Sub() f.eDKReportSummary.PerformClick(), "CableSummary-Technical", "AC9", "mm²"),
+            Tuple.Create(Of Action, String, String, String)(Sub() f.ExportToExcelB.PerformClick(), "LVDataSheet", "A5", "Designed By"),
+            Tuple.Create(Of Action, String, String, String)(Sub() f.ExportExcelB.PerformClick(), "CableCompare", "D9", "2.5")}
+        For Each eDReport In eDReports
+            File.Delete(eDFile)
+            eDAnswerDialogs(eTaskDialogResult.Ok)
+            eDSaveAs(eDFile)
+            eDReport.Item1.Invoke()
+            Assert.Contains(eDDialogTexts, Function(t) t.Contains("Sucessfully"))
+            Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
+                Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet(eDReport.Item2)
+                Dim eDCell = New NPOI.SS.Util.CellReference(eDReport.Item3)
+                Assert.Contains(eDReport.Item4, eDSheet.GetRow(eDCell.Row).GetCell(eDCell.Col).ToString())
+            End Using
+        Next
+        File.Delete(eDFile)
+                     End Sub)
+    End Sub
+
+    Friend Shared Sub eDSaveDesign(ByVal eDForm As Form, ByVal eDSave As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup, ByVal eDDesignID As String)
+        eDForm.Controls.Find("DesignIDT", True)(0).Text = eDDesignID
+        eDForm.Controls.Find("FromLocationT", True)(0).Text = "PCC-1"
+        eDForm.Controls.Find("ToLocationT", True)(0).Text = "MCC-2"
+        eDAnswerDialogs(eTaskDialogResult.Yes)
+        eDSave.PerformClick()
+        Assert.Contains(eDDialogTexts, Function(t) t.Contains("Project Calculation Saved Successfully"))
+    End Sub
+
+    Friend Shared Function eDGridRow(ByVal eDGrid As DataGridView, ByVal eDDesignID As String) As DataGridViewRow
+        Return eDGrid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("DesignID").Value) = eDDesignID)
+    End Function
+
+    ''' <summary>Answers the next save-file dialog as a user does: types the path into "File name:" and clicks Save.</summary>
+    Friend Shared Sub eDSaveAs(ByVal eDPath As String)
+        Dim eDTimer As New Timer With {.Interval = 50}
+        AddHandler eDTimer.Tick, Sub()
+                                     For Each eDForm As Form In Application.OpenForms
+                                         If eDForm.Visible AndAlso eDForm.GetType().Name = "DialogForm" Then
+                                             eDTimer.Dispose()
+                                             Dim eDLabel = eDForm.Controls.OfType(Of Label)().First(Function(l) l.Text = "File name:")
+                                             eDForm.Controls.OfType(Of ComboBox)().OrderBy(Function(c) Math.Abs(c.Top - eDLabel.Top)).First().Text = eDPath
+                                             eDForm.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
+                                             Exit For
+                                         End If
+                                     Next
+                                 End Sub
+        eDTimer.Start()
+    End Sub
+End Class
