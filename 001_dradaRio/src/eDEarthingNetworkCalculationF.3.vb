@@ -13,7 +13,7 @@ Partial Public Class eDEarthingNetworkCalculationF
     Private Sub ResultB_Click(sender As Object, e As EventArgs) Handles ResultB.Click
         'Reqd HDA Calculation 
 
-        If PlateIncludeCB.Checked = 0 And PipeIncludeCB.Checked = 0 And RodIncludeCB.Checked = 0 And PECBGDataGrid.Rows.Count <= 0 Then
+        If PlateIncludeCB.Checked <> 1 And PipeIncludeCB.Checked <> 1 And RodIncludeCB.Checked <> 1 And PECBGDataGrid.Rows.Count <= 0 Then
             dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "No Data To Calculate", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Information : Included Atlist one Element", Nothing, MessageBoxIcon.Asterisk)
             Exit Sub
         End If

@@ -245,7 +245,7 @@ Partial Public Class eDEarthingNetworkCalculationF
         For eDRowIx As Integer = 0 To dradaRioRecordRow.Count - 1
             If dradaRioRecordRow(eDRowIx)("Non Burial Type") = "Null" Then
             Else
-                dradaRioReportExcelCellWrite("NON-BURIED", "A" & eDCellNo.ToString, dradaRioRecordRow(eDRowIx)("Non Brial Type"))
+                dradaRioReportExcelCellWrite("NON-BURIED", "A" & eDCellNo.ToString, dradaRioRecordRow(eDRowIx)("Non Burial Type"))
                 dradaRioReportExcelCellWrite("NON-BURIED", "B" & eDCellNo.ToString, dradaRioRecordRow(eDRowIx)("Non Burial Material"))
                 dradaRioReportExcelCellWrite("NON-BURIED", "C" & eDCellNo.ToString, dradaRioRecordRow(eDRowIx)("Non Burial Size"))
                 dradaRioReportExcelCellWrite("NON-BURIED", "D" & eDCellNo.ToString, dradaRioRecordRow(eDRowIx)("Non Burial No of Conductor"))

@@ -84,7 +84,7 @@ Partial Public Class eDEarthingNetworkCalculationF
     ''' This field holds Nothing until a form instance is assigned. Any member access before that
     ''' throws.
     ''' </summary>
-    Dim eDPopUpForm As eDPopUpF
+    Dim eDPopUpForm As New eDPopUpF
     ''' <summary>
     ''' A String field starts as Nothing, not as an empty string. Calling a member on it before it
     ''' is assigned throws a NullReferenceException.

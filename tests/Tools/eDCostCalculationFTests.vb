@@ -85,6 +85,8 @@ Friend Module eDEarthingTestDialogs
     Friend Function eDOpenInWindow(ByVal eDTool As String) As Form
         eDStartBehindLicence()
         eDDialogTexts.Clear()
+        ' Lists in library order, as after a fresh start (the IS 3043 conductor tools sort this view by shape and area).
+        dradaRio.dradaRioGlobals.dradaRioLibraryDataSet.Tables("ES Earthing Data").DefaultView.Sort = ""
         dradaRio.My.MyProject.Forms.eDMainF.eDTabSelectionT.Text = "Open Tools In New Window"
         Return eDOpenTool(eDTool)
     End Function
@@ -122,6 +124,11 @@ Friend Module eDEarthingTestDialogs
         Next
         Throw New ArgumentException(eDDesignID & " is not saved")
     End Sub
+
+    ''' <summary>A control of a form by its name (for the controls a form keeps Private).</summary>
+    Friend Function eDFind(ByVal eDForm As Form, ByVal eDName As String) As Object
+        Return eDForm.Controls.Find(eDName, True).Single()
+    End Function
 
     Friend Function eDReportSheet(ByVal eDFile As String, ByVal eDSheet As String) As NPOI.SS.UserModel.ISheet
         Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)

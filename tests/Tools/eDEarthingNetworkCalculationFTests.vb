@@ -1,0 +1,71 @@
+Imports System.IO
+Imports DevComponents.DotNetBar
+Imports Xunit
+
+''' <summary>Earthing Network Calculation (IS 3043), as a user works it.</summary>
+Public Class eDEarthingNetworkCalculationFTests
+    Private Shared Function eDOpen() As dradaRio.eDEarthingNetworkCalculationF
+        eDAnswerDialogs(eTaskDialogResult.Ok)
+        Return CType(eDOpenInWindow("Earthing Network Calculation"), dradaRio.eDEarthingNetworkCalculationF)
+    End Function
+
+    <Fact>
+    Public Sub PipeStationsFollowTheHandCalculation()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpen()
+                         Assert.Equal("", String.Join("|", eDDialogTexts))
+                         f.ResultB.PerformClick()
+                         ' one pipe (IS 3043 14.2.2): 100 x 25 / (2 pi x 300 cm) x ln(2 x 3000 / 40) = 6.64556 ohm; two in parallel 3.32278
+                         Assert.Equal(3.322781, eDFind(f, "EarthingSystemResiTT").Value, 5)
+                         ' 7570 / sqrt(25 x 1 s) = 1514 A/m2; 10 kA needs 6.605 m2; a pipe gives pi x 40 x 3000 x 0.95 mm2 = 0.358142 m2
+                         Assert.Equal(10000 / 1514, eDFind(f, "ReqdHDATT").Value, 9)
+                         Assert.Equal(0.716283, eDFind(f, "EarthingSystemHDATT").Value, 5)
+                         Assert.Contains("NOT Acceptable", eDFind(f, "EarthingSchemeTT").WatermarkText)
+                         ' the pipe fly-out offers max(ceil(6.64556 / 1 ohm), ceil(6.605 / 0.358142)) = 19 pipes
+                         f.PipeSB.PerformClick()
+                         f.ResultB.PerformClick()
+                         Assert.Equal(19, eDFind(f, "PipeNoOfPitsT").Value)
+                         Assert.Equal(6.645561 / 19, eDFind(f, "EarthingSystemResiTT").Value, 6)
+                         Assert.Equal("Overall Earthing Scheme Is Acceptable", eDFind(f, "EarthingSchemeTT").WatermarkText)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BuriedConductorsSaveReportCopyDeleteAndNothingToCalculateIsRefused()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpen()
+                         f.PipeIncludeCB.PerformClick()
+                         f.ResultB.PerformClick()
+                         Assert.Contains(eDDialogTexts, Function(t) t.Contains("No Data To Calculate"))
+                         f.PECBGAdd.PerformClick()
+                         f.PECBGAddB.PerformClick()
+                         ' 8 mm rod (50.3 sq mm, d = 8.0027 mm), 100 m, two conductors:
+                         ' 100 x 25 / (2 pi x 10000 cm) x ln(4 x 10000 / (2 x 0.80027)) / 2 = 0.201456 ohm
+                         Assert.Equal(0.201456, CDbl(f.PECBGDataGrid.Rows(0).Cells("PECBGResistanceGT").Value), 6)
+                         f.ResultB.PerformClick()
+                         Assert.Equal(0.201456, eDFind(f, "EarthingSystemResiTT").Value, 6)
+                         f.DesignIDT.Text = "EN1" : f.EquipmentIDT.Text = "SS-1"
+                         f.SaveB.PerformClick()
+                         Dim eDTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Earthing Network Calculation")
+                         Dim eDRows = eDTable.Select("[Design ID]='EN1'")
+                         ' one row a buried conductor, and one more with no conductor, as the save writes them
+                         Assert.Equal(2, eDRows.Length)
+                         Assert.Equal(0.201456, CDbl(eDRows(0)("Ground Resistance")), 6)
+                         eDSelectSaved(f.SavedDataGridT, "EN1")
+                         Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDNetwork" & Guid.NewGuid().ToString("N") & ".xls")
+                         eDAnswerSaveDialog(eDFile)
+                         f.ReportB.PerformClick()
+                         Dim eDSheet = eDReportSheet(eDFile, "BURIED")
+                         Assert.Equal("ROD", eDSheet.GetRow(11).GetCell(0).ToString())
+                         Assert.Equal(0.201456, CDbl(eDSheet.GetRow(11).GetCell(6).ToString()), 6)
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.CreateCopyB.PerformClick()
+                         Assert.Single(eDTable.Select("[Design ID] LIKE 'EN1*' AND [Design ID] <> 'EN1'"))
+                         eDSelectSaved(f.SavedDataGridT, "EN1")
+                         f.DeleteB.PerformClick()
+                         Assert.Empty(eDTable.Select("[Design ID]='EN1'"))
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+End Class
