@@ -165,7 +165,7 @@ Namespace ComponentFactory.Krypton.Toolkit
         ''' <summary>The form's button specs show as small buttons at its top right corner.</summary>
         Protected Overrides Sub OnLoad(e As EventArgs)
             If _buttonSpecs.Count > 0 Then
-                _specStrip = New FlowLayoutPanel() With {.AutoSize = True, .WrapContents = False,
+                _specStrip = New FlowLayoutPanel() With {.AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .WrapContents = False,
                     .FlowDirection = FlowDirection.RightToLeft, .Anchor = AnchorStyles.Top Or AnchorStyles.Right}
                 For Each spec In _buttonSpecs
                     _specStrip.Controls.Add(spec.CreateButton())
@@ -643,6 +643,15 @@ Namespace ComponentFactory.Krypton.Toolkit
             _primary.ApplyStates(StateNormal.HeaderPrimary, StateCommon.HeaderPrimary)
             _secondary.ApplyStates(StateNormal.HeaderSecondary, StateCommon.HeaderSecondary)
             If StateCommon.Back.Color1 <> Color.Empty Then Panel.BackColor = StateCommon.Back.Color1
+        End Sub
+
+        ''' <summary>
+        ''' Lays out the headers and the panel when the group is first shown: a designer that sizes the
+        ''' group after adding it to its parent, with layout suspended, leaves that layout undone.
+        ''' </summary>
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            PerformLayout()
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
