@@ -38,6 +38,16 @@ Namespace DevComponents.Editors.DateTimeAdv
         Public Property WatermarkColor As Color = SystemColors.GrayText
         Public Property WatermarkText As String = ""
 
+        ''' <summary>The short date, also while the picker has not been shown yet (Mono's picker gives "" until then).</summary>
+        Public Overrides Property Text As String
+            Get
+                Return If(IsHandleCreated, MyBase.Text, Value.ToShortDateString())
+            End Get
+            Set(value As String)
+                MyBase.Text = value
+            End Set
+        End Property
+
         Private _popupOpen As Boolean
         ''' <summary>True while the calendar is dropped down.</summary>
         Public Property IsPopupCalendarOpen As Boolean
