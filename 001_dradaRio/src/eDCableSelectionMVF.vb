@@ -36,11 +36,7 @@ Partial Public Class eDCableSelectionMVF
     Private eDDataTable As System.Data.DataTable
     Private eDDataTableView As System.Data.DataView
     Private eDRowNo As Integer
-    ''' <summary>
-    ''' This field stays Nothing until it is assigned. Any member access before then throws
-    ''' NullReferenceException.
-    ''' </summary>
-    Private eDSelectDFMVPopUP As eDPopUpF
+    Private eDSelectDFMVPopUP As New eDPopUpF
     ''' <summary>
     ''' The CableSize...T strings start as Nothing. In Visual Basic, Nothing compares equal to ""
     ''' under = and joins as empty text with &amp;. Calling a String method such as Trim or Length

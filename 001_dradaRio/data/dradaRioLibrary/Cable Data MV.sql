@@ -6,8 +6,8 @@
 CREATE TABLE [Cable Data MV] (
     [PID] INTEGER PRIMARY KEY AUTOINCREMENT,
     [ID] LONG,
-    [VNo] TEXT(255),
-    [VDate] DATETIME,
+    [VNO] TEXT(255),
+    [VDATE] DATETIME,
     [Supplier] TEXT(255),
     [Voltage Rating-Earthed (kV)] DOUBLE,
     [Voltage Rating-Un Earthed (kV)] DOUBLE,
@@ -30,7 +30,8 @@ CREATE TABLE [Cable Data MV] (
     [Nominal Thickness of Outer Sheath (mm)] DOUBLE,
     [Overall Diameter (mm)] DOUBLE,
     [Overall Weight (kG/kM)] DOUBLE,
-    [Database Owner] TEXT(255)
+    [Database Owner] TEXT(255),
+    [Remarks] TEXT(255)
 );
 INSERT INTO [Cable Data MV] ([PID], [ID], [VNo], [VDate], [Supplier], [Voltage Rating-Earthed (kV)], [Voltage Rating-Un Earthed (kV)], [Phase Conductor Material], [Insulation Type], [Screened/Unscreened], [Cores], [Armour], [Armour Type], [Phase Conductor Size (sq mm)], [Phase Conductor DC Resistance (Ohm/Mtr at 20°C)], [Resistance At PVC-70 °C XLPE-90 °C (Ohm/km)], [Reactance At PVC-70 °C XLPE-90 °C (Ohm/km)], [Impedance (Ohm/km at XLPE-90°C)], [Capacitance (microF/Km)], [Current Rating In Ground (Amp)], [Current Rating In Duct (Amp)], [Current Rating In Air (Amp)], [Short Circuit Withstand Capacity (kA)], [Nominal Thickness of Outer Sheath (mm)], [Overall Diameter (mm)], [Overall Weight (kG/kM)], [Database Owner]) VALUES
     (1, 1, '1.0.1.5', '2024-03-25 00:00:00', 'Generic', 3.3, 3.3, 'CU', 'XLPE', 'SCREENED', '1C', 'UNARMOURED', 'N.A.', 35.0, 0.524, 0.668, 0.114, 0.678, 0.286, 169.0, 138.0, 195.0, 5.0, 1.8, 17.0, 449.0, 'dradaRio'),

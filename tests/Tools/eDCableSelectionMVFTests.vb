@@ -1,0 +1,97 @@
+Imports System.IO
+Imports DevComponents.DotNetBar
+Imports NPOI.HSSF.UserModel
+Imports Xunit
+
+''' <summary>Cable Selection - MV System, as a user works it from the tools list.</summary>
+Public Class eDCableSelectionMVFTests
+    ''' <summary>Opens the tool as the tools list does and enters a 1000 kW, 11 kV, 0.8 PF feeder of 500 m on 3C Al XLPE armoured cable in ground, 5 kA cleared in 0.25 s.</summary>
+    Private Shared Function eDOpenWithOrdinaryInput() As dradaRio.eDCableSelectionMVF
+        eDStartBehindLicence()
+        eDAnswerDialogs(eTaskDialogResult.Ok)
+        Dim f = CType(eDOpenTool("Cable Selection - MV System"), dradaRio.eDCableSelectionMVF)
+        f.OperatingVoltageT.Text = "11000" : f.PhaseT.Text = "3" : f.CoreT.Text = "3C" : f.UnitT.Text = "KW" : f.SystemT.Text = "Earthed"
+        f.OperatingLoadT.Value = 1000 : f.OperatingPFT.Value = 0.8 : f.CableLengthT.Value = 500
+        f.SCCurrentT.Value = 5 : f.TripTimeT.Value = 0.25
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub CalculatesTheCableAndTheFaultCurrentDecidesItsSize()
+        eDOnUIThread(Sub()
+        Dim f = eDOpenWithOrdinaryInput()
+        f.ResultB.PerformClick()
+        Assert.Empty(eDDialogTexts)
+        ' I = 1000 kW / (√3 × 11 kV × 0.8) = 65.61 A; the cable must withstand 5 kA × √0.25 = 2.5 kA: 35 mm² Al
+        ' (94 × 35 = 3.29 kA, 118 A in ground). Its drop: √3 (V + a - √(V² - b²)) per metre, a = I (R cosφ + X sinφ),
+        ' b = I (X cosφ - R sinφ), with 1.113 + j0.122 ohm/km, times 500 m, as a percent of 11 kV.
+        Dim eDCurrent As Double = 1000000 / (Math.Sqrt(3) * 11000 * 0.8)
+        Dim eDA As Double = eDCurrent * (1.113 * 0.8 + 0.122 * 0.6) / 1000, eDB As Double = eDCurrent * (0.122 * 0.8 - 1.113 * 0.6) / 1000
+        Assert.Equal(65.61, f.FullLoadCurrentTT.Value, 2)
+        Assert.Equal(2.5, f.ActualSCCurrentTT.Value, 9)
+        Assert.Equal("1 No. X 35 mm²", f.NoOfCablesSelectedTT.WatermarkText)
+        Assert.Equal(Math.Sqrt(3) * (11000 + eDA - Math.Sqrt(11000 ^ 2 - eDB ^ 2)) * 500 / 11000 * 100, f.NominalVoltageDropTT.Value, 9)
+        ' Cleared in 1 s the fault needs 5 kA: 50 mm² (4.7 kA) falls short, 70 mm² (6.58 kA) is taken.
+        f.TripTimeT.Value = 1
+        f.ResultB.PerformClick()
+        Assert.Equal("1 No. X 70 mm²", f.NoOfCablesSelectedTT.WatermarkText)
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AnUnearthedVoltageWithNoCableAThreeCoreCableOnSinglePhaseAndAnEmptyLoadAreRefused()
+        eDOnUIThread(Sub()
+        Dim f = eDOpenWithOrdinaryInput()
+        ' The library holds no 33 kV cable for an unearthed system.
+        f.OperatingVoltageT.Text = "33000" : f.SystemT.Text = "UnEarthed"
+        f.ResultB.PerformClick()
+        Assert.Contains(eDDialogTexts, Function(t) t.Contains("Selected Cable Voltage Rating (kV) Is Not Available In Library"))
+        f.OperatingVoltageT.Text = "11000" : f.SystemT.Text = "Earthed" : f.PhaseT.Text = "1"
+        f.ResultB.PerformClick()
+        Assert.Contains(eDDialogTexts, Function(t) t.Contains("Not Suitable For Single Phase System"))
+        f.PhaseT.Text = "3" : f.OperatingLoadT.Text = ""
+        f.ResultB.PerformClick()
+        Assert.Equal("Null Paramter Is Not Allowed", dradaRio.My.MyProject.Forms.eDMainF.eDFlyTextBody.Text)
+        Assert.False(f.ResultsTabT.Enabled)
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SaveCopyDeleteAndReportsReachTheProjectTableAndTheTemplates()
+        eDOnUIThread(Sub()
+        Dim f = eDOpenWithOrdinaryInput()
+        f.ResultB.PerformClick()
+        eDCableSelectionLVFTests.eDSaveDesign(f, f.SaveB, "mv-save")
+        Dim eDRow As DataRow = dradaRio.dradaRioGlobals.dradaRioDataTableRead("Cable Selection - MV System", dradaRio.dradaRioGlobals.dradaRioProjectMDBConnection).Select("[Design ID]='MV-SAVE'").Single()
+        Assert.Equal(35.0, CDbl(eDRow("Resulting Cable Size (Selection)")))
+        Assert.Equal(Date.Today.ToShortDateString(), eDRow("Revision Date"))
+        f.SavedDataGridT.CurrentCell = eDCableSelectionLVFTests.eDGridRow(f.SavedDataGridT, "MV-SAVE").Cells("DesignID")
+        Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDCableMV" & Guid.NewGuid().ToString("N") & ".xls")
+        Dim eDReports As New List(Of Tuple(Of Action, String, String, String)) From {
+            Tuple.Create(Of Action, String, String, String)(Sub() f.eDKReportPresentation.PerformClick(), "CableSizingMV", "B56", "65.61"),
+            Tuple.Create(Of Action, String, String, String)(Sub() f.eDKReportSummary.PerformClick(), "CableSummary-Technical", "Z9", "35 mm²"),
+            Tuple.Create(Of Action, String, String, String)(Sub() f.ExportToDataSheetB.PerformClick(), "MVDataSheet", "A5", "Designed By")}
+        For Each eDReport In eDReports
+            File.Delete(eDFile)
+            eDAnswerDialogs(eTaskDialogResult.Ok)
+            eDCableSelectionLVFTests.eDSaveAs(eDFile)
+            eDReport.Item1.Invoke()
+            Assert.Contains(eDDialogTexts, Function(t) t.Contains("Sucessfully"))
+            Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
+                Dim eDCell = New NPOI.SS.Util.CellReference(eDReport.Item3)
+                Assert.Contains(eDReport.Item4, New HSSFWorkbook(eDStream).GetSheet(eDReport.Item2).GetRow(eDCell.Row).GetCell(eDCell.Col).ToString())
+            End Using
+        Next
+        File.Delete(eDFile)
+        Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Cable Selection - MV System")
+        Dim eDCount As Integer = eDTable.Select().Length
+        eDAnswerDialogs(eTaskDialogResult.Yes)
+        f.CreateCopyB.PerformClick()
+        Assert.Single(eDTable.Select("[Design ID] LIKE 'MV-SAVE*' AND [Design ID] <> 'MV-SAVE' AND [From Location]='PCC-1'"))
+        f.SavedDataGridT.CurrentCell = eDCableSelectionLVFTests.eDGridRow(f.SavedDataGridT, "MV-SAVE").Cells("DesignID")
+        f.DeleteB.PerformClick()
+        Assert.Equal(eDCount, eDTable.Select().Length)
+        Assert.Empty(eDTable.Select("[Design ID]='MV-SAVE'"))
+                     End Sub)
+    End Sub
+End Class
