@@ -159,7 +159,7 @@ Partial Public Class eDEarthResistivityCalculationF
     ''' </summary>
     Private Sub DeleteB_Click(sender As Object, e As EventArgs) Handles DeleteB.Click
         If SavedDataGridT.SelectedRows.Count = 1 Then
-            If dradaRioTaskDLG(dradaRioErrorMsgHeader(8), "Delete Calculation?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Permanently Deletes Calculation", Nothing, MessageBoxIcon.Asterisk) Then
+            If dradaRioTaskDLG(dradaRioErrorMsgHeader(8), "Delete Calculation?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Permanently Deletes Calculation", Nothing, MessageBoxIcon.Asterisk) = DialogResult.Yes Then
                 ' Here the design ID comes from SelectedRows(0); Open, Report and Copy read
                 ' CurrentRow.
                 dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Earth Resistivity Measurement Method").Select("[Design ID]='" & SavedDataGridT.SelectedRows(0).Cells("DesignID").Value & "'")

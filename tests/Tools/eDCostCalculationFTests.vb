@@ -125,9 +125,9 @@ Friend Module eDEarthingTestDialogs
         Throw New ArgumentException(eDDesignID & " is not saved")
     End Sub
 
-    ''' <summary>A control of a form by its name (for the controls a form keeps Private).</summary>
+    ''' <summary>A control of a form by its name (for the controls a form keeps Private, wherever they are shown).</summary>
     Friend Function eDFind(ByVal eDForm As Form, ByVal eDName As String) As Object
-        Return eDForm.Controls.Find(eDName, True).Single()
+        Return eDForm.GetType().GetProperty(eDName, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(eDForm)
     End Function
 
     Friend Function eDReportSheet(ByVal eDFile As String, ByVal eDSheet As String) As NPOI.SS.UserModel.ISheet
