@@ -79,6 +79,13 @@ Public Class eDPECS_BS74301991FTests
                          End Using
                          f.DeleteB.PerformClick()
                          Assert.Equal(0, eDTable.Select("[Design ID]='BS1'").Length)
+                         ' The special calculation exports to its own template, sheet BS7430.
+                         Dim eDSpecial As String = Path.Combine(Path.GetTempPath(), "eDBS7430Special" & Date.Now.Ticks & ".xls")
+                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDSpecial)
+                         f.ExportExcelB.PerformClick()
+                         Using eDStream As New FileStream(eDSpecial, FileMode.Open, FileAccess.Read)
+                             Assert.NotNull(New HSSFWorkbook(eDStream).GetSheet("BS7430"))
+                         End Using
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub

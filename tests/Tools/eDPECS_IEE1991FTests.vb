@@ -14,16 +14,16 @@ Public Class eDPECS_IEE1991FTests
         Return eDOpenTool(eDTool)
     End Function
 
-    ''' <summary>Answers the program's save-file dialog as a user would: types the name, clicks Save.</summary>
-    Friend Shared Sub eDAnswerSaveDialog(ByVal eDFile As String)
+    ''' <summary>Answers the program's save-file (or open-file) dialog as a user would: types the name, clicks Save (Open).</summary>
+    Friend Shared Sub eDAnswerSaveDialog(ByVal eDFile As String, Optional ByVal eDTitle As String = "dradaRio - Save", Optional ByVal eDButton As String = "Save")
         Dim eDTimer As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler eDTimer.Tick, Sub()
                                      For Each eDForm As Form In Application.OpenForms
-                                         If eDForm.Visible AndAlso eDForm.Text.StartsWith("dradaRio - Save") Then
+                                         If eDForm.Visible AndAlso eDForm.Text.StartsWith(eDTitle) Then
                                              eDTimer.Stop()
                                              Dim eDAll As New List(Of Control)(dradaRio.dradaRioGlobals.dradaRioPopulateChildControlList(eDForm))
                                              eDAll.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = eDFile
-                                             eDAll.OfType(Of Button)().First(Function(b) b.Text.Contains("Save")).PerformClick()
+                                             eDAll.OfType(Of Button)().First(Function(b) b.Text.Contains(eDButton)).PerformClick()
                                              Exit For
                                          End If
                                      Next

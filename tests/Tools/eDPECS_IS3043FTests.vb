@@ -57,6 +57,16 @@ Public Class eDPECS_IS3043FTests
                          End Using
                          f.DeleteB.PerformClick()
                          Assert.Equal(0, eDTable.Select("[Design ID]='IS1'").Length)
+                         ' Scratch work: the calculation saved to a file of its own and opened from it again.
+                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDPECSIS" & Date.Now.Ticks & ".eDx")
+                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDScratch)
+                         f.eDSaveProject.PerformClick()
+                         Assert.True(New FileInfo(eDScratch).Length > 0)
+                         f.ShortCircuitCurrentT.Value = 20
+                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDScratch, "dradaRio - Open", "Open")
+                         f.eDOpenProject.PerformClick()
+                         Assert.Equal(10.0, f.ShortCircuitCurrentT.Value, 6)
+                         Assert.Contains(eDDialogTexts, Function(t) t.Contains("Project Calculation Opened Successfully"))
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
