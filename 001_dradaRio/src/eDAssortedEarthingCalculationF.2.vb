@@ -242,7 +242,7 @@ Partial Public Class eDAssortedEarthingCalculationF
 
 #Region "dradaRio Com Boxes DropDown Event"
     '   To Resize the Width of the Dropdown lists according to the Maximum String width (Automatic)
-    Private Sub AllCombo_DropDown(sender As Object, e As EventArgs)
+    Private Sub AllCombo_DropDown(sender As Object, e As EventArgs) Handles RevisionNoT.DropDown
 
         ' The drop-down is only ever widened, never narrowed below its current width.
         dradaRioComboBox = DirectCast(sender, ComboBoxEx)

@@ -61,6 +61,11 @@ Public Class eDAssortedEarthingCalculationFTests
                          Assert.Equal("Touch Voltage Is Within Limits", eDRow("1B21"))
                          Assert.False(CBool(eDRow("MeshElectrodesSelect")))
                          eDSelectSaved(f.SavedDataGridT, "AE1")
+                         f.DesignIDT.Text = ""
+                         f.eDSpreadSheet.Worksheets(4).Cells("B10").Data = 1.0
+                         f.OpenB.PerformClick()
+                         Assert.Equal("AE1", f.DesignIDT.Text)
+                         Assert.Equal(10.0, CDbl(f.eDSpreadSheet.Worksheets(4).Cells("B10").Data))
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDAssorted" & Guid.NewGuid().ToString("N") & ".xls")
                          eDAnswerSaveDialog(eDFile)
                          f.ReportB.PerformClick()

@@ -64,6 +64,11 @@ Public Class eDEarthResistivityCalculationFTests
                          Assert.Equal(125.134338, CDbl(eDRows(0)("Resistance")), 5)
                          Assert.Equal((125.134338 + 476.702239) / 2, CDbl(eDRows(1)("Average Value of Resistance")), 4)
                          eDSelectSaved(f.SavedDataGridT, "ER1")
+                         f.DesignIDT.Text = ""
+                         f.DirectionDataGridIP.Rows.Clear()
+                         f.OpenB.PerformClick()
+                         Assert.Equal("ER1", f.DesignIDT.Text)
+                         Assert.Equal(2, f.DirectionDataGridIP.Rows.Count)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDSoil" & Guid.NewGuid().ToString("N") & ".xls")
                          eDAnswerSaveDialog(eDFile)
                          f.ReportB.PerformClick()

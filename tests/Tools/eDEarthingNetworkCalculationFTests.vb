@@ -53,6 +53,11 @@ Public Class eDEarthingNetworkCalculationFTests
                          Assert.Equal(2, eDRows.Length)
                          Assert.Equal(0.201456, CDbl(eDRows(0)("Ground Resistance")), 6)
                          eDSelectSaved(f.SavedDataGridT, "EN1")
+                         f.DesignIDT.Text = ""
+                         eDFind(f, "SoilResistivityT").Value = 60
+                         f.OpenB.PerformClick()
+                         Assert.Equal("EN1", f.DesignIDT.Text)
+                         Assert.Equal(25, eDFind(f, "SoilResistivityT").Value)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDNetwork" & Guid.NewGuid().ToString("N") & ".xls")
                          eDAnswerSaveDialog(eDFile)
                          f.ReportB.PerformClick()

@@ -50,6 +50,11 @@ Public Class eDGridEarthingIEEE802013FTests
                          Dim eDTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Grid Earthing Design IEEE:80")
                          Assert.Equal(eDSpacing, CDbl(eDTable.Select("[Design ID]='GE1'").Single()("Grid Conductor Spacing")), 9)
                          eDSelectSaved(f.SavedDataGridT, "GE1")
+                         f.DesignIDT.Text = ""
+                         f.SoilResistivityT.Value = 60
+                         f.OpenB.PerformClick()
+                         Assert.Equal("GE1", f.DesignIDT.Text)
+                         Assert.Equal(50, f.SoilResistivityT.Value)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDGrid" & Guid.NewGuid().ToString("N") & ".xls")
                          eDAnswerSaveDialog(eDFile)
                          f.ReportB.PerformClick()
