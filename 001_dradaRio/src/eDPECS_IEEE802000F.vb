@@ -404,8 +404,8 @@ itemfound:
         eDRow.Item("PEC Size") = PECSizeTT.Text
         eDRow.Item("Quentity") = PECQtyTT.Value
         eDRow.Item("Size") = PECSizeTT.Text
-        eDRow.Item("Shape") = PECShapeT.WatermarkText
-        eDRow.Item("Cross Section Area") = PECAreaTT.WatermarkText
+        eDRow.Item("Shape") = PECShapeT.Text
+        eDRow.Item("Cross Section Area") = PECAreaTT.Value
         eDRow.Item("Remarks") = RemarksT.Text
 
     End Sub

@@ -54,6 +54,8 @@ Public Class eDPECS_IEEE802000FTests
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("PECSIEEE80")
                              Assert.Equal("99.84", eDSheet.GetRow(26).GetCell(1).ToString)
                              Assert.Equal("20 x 3", eDSheet.GetRow(28).GetCell(1).ToString)
+                             Assert.Equal("STRIP", eDSheet.GetRow(29).GetCell(1).ToString)
+                             Assert.Equal("120", eDSheet.GetRow(30).GetCell(1).ToString)
                          End Using
                          f.DeleteB.PerformClick()
                          Assert.Equal(0, eDTable.Select("[Design ID]='IEEE1'").Length)
