@@ -1,7 +1,7 @@
 Partial Public Class eDPanelHeatLoadCalculationF
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
-    Private Sub eDSelectB_Click() Handles eDSelectB.Click
+    Private Sub eDSelectB_Click()
 
         If (DeviceHeatLoadGD.SelectedRows.Count > 0) Then
 
@@ -45,7 +45,7 @@ Partial Public Class eDPanelHeatLoadCalculationF
 
             Else
 
-                eDDeviceDataTable.Rows(DevicePowerLossCalculationGD.SelectedCells(0).RowIndex).Item("Total Heat Dissipated (Watts)") = (eDDeviceDataTable.Rows(DevicePowerLossCalculationGD.SelectedCells(0).RowIndex).Item("Quantity") * eDDeviceDataTable.Rows(DevicePowerLossCalculationGD.SelectedCells(0).RowIndex).Item("Power Loss / Phase (Watts)") * eDDeviceDataTable.Rows(DevicePowerLossCalculationGD.SelectedCells(0).RowIndex).Item("Phase"))
+                eDDeviceDataTable.Rows(DevicePowerLossCalculationGD.SelectedCells(0).RowIndex).Item("Total Heat Dissipated (Watt)") = (eDDeviceDataTable.Rows(DevicePowerLossCalculationGD.SelectedCells(0).RowIndex).Item("Quantity") * eDDeviceDataTable.Rows(DevicePowerLossCalculationGD.SelectedCells(0).RowIndex).Item("Power Loss / Phase (Watt)") * eDDeviceDataTable.Rows(DevicePowerLossCalculationGD.SelectedCells(0).RowIndex).Item("Phase"))
 
                 ' Committing the edit keeps the row states in step with the grid before the total
                 ' is summed again.
@@ -54,7 +54,7 @@ Partial Public Class eDPanelHeatLoadCalculationF
                 TotalPowerDissipatedInsidePanelT.Value = 0
 
                 For eDDeviceIndex = 0 To DevicePowerLossCalculationGD.RowCount - 1
-                    TotalPowerDissipatedInsidePanelT.Value += DevicePowerLossCalculationGD.Rows(eDDeviceIndex).Cells("Total Heat Dissipated (Watts)").Value
+                    TotalPowerDissipatedInsidePanelT.Value += DevicePowerLossCalculationGD.Rows(eDDeviceIndex).Cells("Total Heat Dissipated (Watt)").Value
                 Next
 
             End If
@@ -87,7 +87,7 @@ Partial Public Class eDPanelHeatLoadCalculationF
             TotalPowerDissipatedInsidePanelT.Value = 0
 
             For eDDeviceIndex = 0 To eDDeviceDataTable.Rows.Count - 1
-                TotalPowerDissipatedInsidePanelT.Value += DevicePowerLossCalculationGD.Rows(eDDeviceIndex).Cells("Total Heat Dissipated (Watts)").Value
+                TotalPowerDissipatedInsidePanelT.Value += DevicePowerLossCalculationGD.Rows(eDDeviceIndex).Cells("Total Heat Dissipated (Watt)").Value
             Next
 
         End If

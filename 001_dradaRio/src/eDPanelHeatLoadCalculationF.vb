@@ -33,5 +33,5 @@ Partial Public Class eDPanelHeatLoadCalculationF
     ''' range.
     ''' </summary>
     Private eDCellNo As Long
-    Private eDPowerLossPopUp As eDPopUpF
+    Private eDPowerLossPopUp As New eDPopUpF
 End Class

@@ -1,0 +1,72 @@
+Imports System.IO
+Imports DevComponents.DotNetBar
+Imports NPOI.HSSF.UserModel
+Imports Xunit
+
+Public Class eDPanelHeatLoadCalculationFTests
+    ''' <summary>Opens the tool, picks 10 × MCCB 250 A (15 W a phase, 3 phases) from the device list and enters a 2 × 0.8 × 0.6 m panel.</summary>
+    Private Shared Function eDOpenWithDevices() As dradaRio.eDPanelHeatLoadCalculationF
+        Dim f = CType(eDPECS_IEE1991FTests.eDOpenShown("Panel Heat Load Calculations"), dradaRio.eDPanelHeatLoadCalculationF)
+        f.DeviceHeatLoadGD.CurrentCell = f.DeviceHeatLoadGD.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("PID").Value = 8).Cells("Device Type")
+        f.QuantityT.Value = 10
+        f.eDSelectB.PerformClick()
+        f.PanelHeightT.Value = 2 : f.PanelWidthT.Value = 0.8 : f.PanelDepthT.Value = 0.6
+        f.AmbienttemperatureT.Value = 35 : f.DesiredMaximumtemperatureinsidetheenclosureT.Value = 45 : f.ConstantforPanelMaterialT.Value = 5.5
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub CalculateGivesTheFanAirflowForThePanelsHeat()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithDevices()
+                         Assert.Equal(1, f.DevicePowerLossCalculationGD.Rows.Count)
+                         Assert.Equal(450.0, f.TotalPowerDissipatedInsidePanelT.Value, 6)
+                         f.ResultB.PerformClick()
+                         ' Free standing: A = 1.8 × 2 × (0.8 + 0.6) + 1.4 × 0.8 × 0.6 = 5.712 m²; 0 to 1000 m: 3.1.
+                         Assert.Equal(5.712, f.OpenSurfaceAreaPanelTT.Value, 6)
+                         Assert.Equal(35 + 450 / (5.712 * 5.5), f.PanelTemperatureRiseTT.Value, 6)
+                         Assert.Equal(3.1 * (450 - 5.5 * 5.712 * 10) / 10, f.AirflowrateRequiredMtrTT.Value, 6)
+                         Assert.Equal(3.1 * (450 - 5.5 * 5.712 * 10) / 10 * 0.59, f.AirflowrateRequiredCFMTT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RefusesEmptyInputAndSavesCopiesReportsDeletes()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithDevices()
+                         f.PanelWidthT.Text = ""
+                         f.ResultB.PerformClick()
+                         Assert.Equal("Null Paramter Is Not Allowed", dradaRio.My.MyProject.Forms.eDMainF.eDFlyTextBody.Text)
+                         Assert.False(f.ResultsTabT.Enabled)
+                         f.PanelWidthT.Value = 0.8
+                         f.ResultB.PerformClick()
+                         ' 42.11 m³/h over a 105 m³/h fan: one fan.
+                         f.ExhaustFanGD.CurrentCell = f.ExhaustFanGD.Rows(1).Cells("Fan Shape")
+                         Assert.Equal(1.0, f.NoOfFansRequiredT.Value, 6)
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Panel Heat Load Calculations")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "phl1" : f.PanelIDT.Text = "MCC-1"
+                         f.SaveB.PerformClick()
+                         Dim eDSaved = eDTable.Select("[Design ID]='PHL1'")
+                         Assert.Equal(450.0, CDbl(eDSaved(0)("Total Heat Dissipated (Watts)")), 6)
+                         Assert.Equal("150x150", eDSaved(0)("Fan Size LxH(mmxmm) OR Dia (mm)"))
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "PHL1").Cells("DesignID")
+                         f.CreateCopyB.PerformClick()
+                         Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'PHL1*'").Length)
+                         Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDPanelHeat" & Date.Now.Ticks & ".xls")
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "PHL1").Cells("DesignID")
+                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDFile)
+                         f.ReportB.PerformClick()
+                         Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
+                             Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("PANEL EXHAUST FAN")
+                             Assert.Equal("5.712", eDSheet.GetRow(22).GetCell(2).ToString)
+                             Assert.Equal("MCCB", eDSheet.GetRow(10).GetCell(8).ToString)
+                             Assert.Equal("450", eDSheet.GetRow(10).GetCell(17).ToString)
+                         End Using
+                         f.DeleteB.PerformClick()
+                         Assert.Equal(0, eDTable.Select("[Design ID]='PHL1'").Length)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+End Class
