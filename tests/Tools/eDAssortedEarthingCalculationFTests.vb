@@ -36,6 +36,11 @@ Public Class eDAssortedEarthingCalculationFTests
                          Assert.Equal(4.387449, CDbl(eDWork.Cells("B20").Data), 5)
                          Assert.Equal(5.46, CDbl(eDWork.Cells("B28").Data), 9)
                          Assert.Equal(446.99299, CDbl(eDWork.Cells("B29").Data), 4)
+                         eDWork = eDSheet(f, 2, "B10", 0.1, "B11", 0.08, "B12", 3.0, "B13", 100.0, "B14", 100.0, "B15", 2.0, "B16", 4.0, "B20", 4.0)
+                         ' Rc of 4 is 0.0241: (0.08 - 0.1) ln(1 + 100 / 0.0241) / (6 pi) + 0.1 ln(6 / 0.0241) = 0.542891; Ka of 4 is 5.46
+                         Assert.Equal(0.0241, CDbl(eDWork.Cells("B17").Data), 9)
+                         Assert.Equal(0.542891, CDbl(eDWork.Cells("B18").Data), 5)
+                         Assert.Equal(0.1465850, CDbl(eDWork.Cells("B23").Data), 6)
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub

@@ -45,6 +45,13 @@ Public Class eDEarthingNetworkCalculationFTests
                          Assert.Equal(0.201456, CDbl(f.PECBGDataGrid.Rows(0).Cells("PECBGResistanceGT").Value), 6)
                          f.ResultB.PerformClick()
                          Assert.Equal(0.201456, eDFind(f, "EarthingSystemResiTT").Value, 6)
+                         eDFind(f, "PECNBResiAt20T").Value = 1.724
+                         f.AddPECNB.PerformClick()
+                         f.CalculatePECNB.PerformClick()
+                         f.ResultB.PerformClick()
+                         ' above ground: 1.724 x 100 / 1e6 x 100 m / 50.3 sq mm / 2 = 1.71372e-4 ohm, in series with the buried rod
+                         Assert.Equal(0.000171372, eDFind(f, "PECNBOverAllResistanceTT").Value, 9)
+                         Assert.Equal(0.201456 + 0.000171372, eDFind(f, "EarthingSystemResiTT").Value, 6)
                          f.DesignIDT.Text = "EN1" : f.EquipmentIDT.Text = "SS-1"
                          f.SaveB.PerformClick()
                          Dim eDTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Earthing Network Calculation")
@@ -64,6 +71,7 @@ Public Class eDEarthingNetworkCalculationFTests
                          Dim eDSheet = eDReportSheet(eDFile, "BURIED")
                          Assert.Equal("ROD", eDSheet.GetRow(11).GetCell(0).ToString())
                          Assert.Equal(0.201456, CDbl(eDSheet.GetRow(11).GetCell(6).ToString()), 6)
+                         Assert.Equal("ROD", eDReportSheet(eDFile, "NON-BURIED").GetRow(11).GetCell(0).ToString())
                          eDAnswerDialogs(eTaskDialogResult.Yes)
                          f.CreateCopyB.PerformClick()
                          Assert.Single(eDTable.Select("[Design ID] LIKE 'EN1*' AND [Design ID] <> 'EN1'"))
