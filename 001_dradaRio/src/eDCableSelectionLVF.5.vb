@@ -50,7 +50,7 @@ Partial Public Class eDCableSelectionLVF
             Me.CableSizeLVVDT = "0"
             Me.NoOfCablesLVVDT = Me.MinNoCablesPermittedT.Value
 
-            If MotorisedCB.Checked = ButtonCheckState.Checked Then
+            If MotorisedCB.Checked = ButtonCheckState.Unchecked Then
                 Me.CableSizeLVSVDT = "0"
                 Me.NoOfCablesLVSVDT = Me.MinNoCablesPermittedT.Value
             End If
@@ -125,7 +125,7 @@ Partial Public Class eDCableSelectionLVF
                     Exit Sub
                 End If
             Loop
-            If MotorisedCB.Checked = ButtonCheckState.Checked Then
+            If MotorisedCB.Checked = ButtonCheckState.Unchecked Then
                 'Starting VoltageDropT 
                 Me.NoOfCablesLVSVDT = Me.MinNoCablesPermittedT.Value
                 Do
@@ -188,7 +188,7 @@ Partial Public Class eDCableSelectionLVF
             End Select
             Me.kAWithStand.Value = dradaRioSCThroughConductor(Me.SCCurrentT.Value, Me.ImpedanceTT.Value, Me.NoOfCablesSelectedLVT, Me.CableLengthT.Value, Convert.ToDouble(Me.OperatingVoltageT.Text))
             'Motorised Load
-            If MotorisedCB.Checked = ButtonCheckState.Checked Then
+            If MotorisedCB.Checked = ButtonCheckState.Unchecked Then
                 Me.CableSizeLVSVDT = eDDataTableView(eDRecordNo)("Phase Conductor Size (sq mm)")
                 Me.NoOfCablesSVDTT.WatermarkText = Me.NoOfCablesLVSVDT & " No. X " & Me.CableSizeLVSVDT & " mm²"
                 ' Starting drop can only raise the selected count, never lower it.
@@ -202,7 +202,7 @@ Partial Public Class eDCableSelectionLVF
             ' With star-delta on the motor side, each end of the winding has its own feeder, so
             ' the run count doubles. The selected watermark above keeps the undoubled count, while
             ' the description below shows the doubled one.
-            If MotorisedCB.Checked = ButtonCheckState.Checked And Me.StarterT.Text = "STAR - DELTA (MOTOR SIDE)" Then
+            If MotorisedCB.Checked = ButtonCheckState.Unchecked And Me.StarterT.Text = "STAR - DELTA (MOTOR SIDE)" Then
                 Me.NoOfCablesSelectedLVT *= 2
             End If
             Me.ResultantParametersG.ValuesPrimary.Description = Me.NoOfCablesSelectedLVT & " Nos. x " & eDDataTableView(eDRecordNo)("Cores") & " x " & eDDataTableView(eDRecordNo)("Phase Conductor Size (sq mm)") & " mm² " & eDDataTableView(eDRecordNo)("Phase Conductor Material") & "(" & eDDataTableView(eDRecordNo)("Insulation Type") & ") (" & eDDataTableView(eDRecordNo)("Voltage Rating (kV)") & "kV" & ") (" & eDDataTableView(eDRecordNo)("Armour") & ")"

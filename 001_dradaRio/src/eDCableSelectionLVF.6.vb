@@ -159,8 +159,8 @@ Partial Public Class eDCableSelectionLVF
         eDRow("Cable Length") = CableLengthT.Value
         eDRow("Short Circuit Current") = SCCurrentT.Value
         eDRow("Trip Time for Switchgear") = TripTimeT.Value
-        ' Anything other than Checked is saved as False.
-        If SwitchgearCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked Then
+        ' Unchecked is the option taken, as the calculation and eDOpenProjectParameters read it; it is saved as True.
+        If SwitchgearCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
             eDRow("Switchgear") = True
         Else
             eDRow("Switchgear") = False
@@ -182,13 +182,13 @@ Partial Public Class eDCableSelectionLVF
         eDRow("Soil Thermal Resistivity DF") = SoilDFT.Value
         eDRow("Over All DF") = OverAllDFT.Value
         eDRow("Selected DF") = SelectedDFT.Value
-        If HarmonicsCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked Then
+        If HarmonicsCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
             eDRow("% 3rd Harmonic") = True
         Else
             eDRow("% 3rd Harmonic") = False
         End If
         eDRow("% 3rd Harmonic Current") = ThirdHarmonicPT.Value
-        If MotorisedCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked Then
+        If MotorisedCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
             eDRow("Motorised") = True
         Else
             eDRow("Motorised") = False

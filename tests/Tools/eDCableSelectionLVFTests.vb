@@ -68,6 +68,8 @@ Public Class eDCableSelectionLVFTests
         Dim eDRow As DataRow = eDStored.Select("[Design ID]='LV-SAVE'").Single()
         Assert.Equal(70.0, CDbl(eDRow("Resulting Cable Size (Selection)")))
         Assert.Equal("PCC-1", eDRow("From Location"))
+        ' Switchgear and motor options are off (unchecked buttons are the options taken): saved as False.
+        Assert.False(CBool(eDRow("Switchgear")) Or CBool(eDRow("Motorised")))
         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Cable Selection - LV System")
         Dim eDCount As Integer = eDTable.Select().Length
         eDAnswerDialogs(eTaskDialogResult.Yes)
