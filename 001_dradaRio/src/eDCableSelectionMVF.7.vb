@@ -43,7 +43,7 @@ Partial Public Class eDCableSelectionMVF
         eDRow.Item("Short Circuit Current") = SCCurrentT.Value
         eDRow.Item("Trip Time for Switchgear") = TripTimeT.Value
         'LVButtons
-        If (SwitchgearCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked) Then
+        If (SwitchgearCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked) Then
             eDRow.Item("Switchgear") = True
         Else
             eDRow.Item("Switchgear") = False
@@ -64,8 +64,8 @@ Partial Public Class eDCableSelectionMVF
         eDRow.Item("Selected DF") = SelectedDFT.Value
 
 
-        ' The same inverted mapping applies here: Unchecked stores True.
-        If (HarmonicsCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked) Then
+        ' As for the switchgear: Checked, the option taken as the calculation reads it, stores True.
+        If (HarmonicsCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked) Then
             eDRow.Item("% 3rd Harmonic") = True
         Else
             eDRow.Item("% 3rd Harmonic") = False
@@ -74,7 +74,7 @@ Partial Public Class eDCableSelectionMVF
         ' a False flag.
         eDRow.Item("% 3rd Harmonic Current") = ThirdHarmonicPT.Value
         'HRButtons
-        If (MotorisedCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked) Then
+        If (MotorisedCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked) Then
             eDRow.Item("Motorised") = True
         Else
             eDRow.Item("Motorised") = False

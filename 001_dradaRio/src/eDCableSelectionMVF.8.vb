@@ -51,14 +51,13 @@ Partial Public Class eDCableSelectionMVF
         TripTimeT.Value = eDRow.Item("Trip Time for Switchgear")
 
 
-        ' The stored flag is inverted on the way in: True sets Unchecked with the right-tick
-        ' image, and False sets Checked with the wrong-tick image. Code reading
-        ' SwitchgearCB.Checked has to apply the same inversion.
+        ' True sets Checked with the right-tick image, the option taken as the calculation reads
+        ' it; False sets Unchecked with the wrong-tick image.
         If eDRow("Switchgear") = True Then
-            SwitchgearCB.Checked = ButtonCheckState.Unchecked
+            SwitchgearCB.Checked = ButtonCheckState.Checked
             SwitchgearCB.Image = eDMainF.eDCheckImageList.Images("eDTick-Right.ico")
         Else
-            SwitchgearCB.Checked = ButtonCheckState.Checked
+            SwitchgearCB.Checked = ButtonCheckState.Unchecked
             SwitchgearCB.Image = eDMainF.eDCheckImageList.Images("eDTick-Wrong.ico")
         End If
         SwitchGearT.Text = eDRow.Item("Switchgear Type")
@@ -76,23 +75,23 @@ Partial Public Class eDCableSelectionMVF
         OverAllDFT.Value = eDRow.Item("Over All DF")
         SelectedDFT.Value = eDRow.Item("Selected DF")
         ' "% 3rd Harmonic" is the yes/no flag, and "% 3rd Harmonic Current" is the percentage. The
-        ' check state is inverted as it is for Switchgear.
+        ' check state follows it as for Switchgear.
         If eDRow("% 3rd Harmonic") = True Then
-            HarmonicsCB.Checked = ButtonCheckState.Unchecked
+            HarmonicsCB.Checked = ButtonCheckState.Checked
             HarmonicsCB.Image = eDMainF.eDCheckImageList.Images("eDTick-Right.ico")
         Else
-            HarmonicsCB.Checked = ButtonCheckState.Checked
+            HarmonicsCB.Checked = ButtonCheckState.Unchecked
             HarmonicsCB.Image = eDMainF.eDCheckImageList.Images("eDTick-Wrong.ico")
         End If
 
         ThirdHarmonicPT.Value = eDRow.Item("% 3rd Harmonic Current")
-        ' The Motorised flag is inverted the same way. It is read again below to decide whether
+        ' The Motorised flag sets the check state the same way. It is read again below to decide whether
         ' the starting voltage drop result applies.
         If eDRow("Motorised") = True Then
-            MotorisedCB.Checked = ButtonCheckState.Unchecked
+            MotorisedCB.Checked = ButtonCheckState.Checked
             MotorisedCB.Image = eDMainF.eDCheckImageList.Images("eDTick-Right.ico")
         Else
-            MotorisedCB.Checked = ButtonCheckState.Checked
+            MotorisedCB.Checked = ButtonCheckState.Unchecked
             MotorisedCB.Image = eDMainF.eDCheckImageList.Images("eDTick-Wrong.ico")
         End If
         MotorEfficiencyT.Value = eDRow.Item("Motor Efficiency")
