@@ -181,9 +181,9 @@ Partial Public Class eDNeutral_IS3043F
         DesignIDT.Text = DesignIDT.Text.ToUpper()
         ' Single quotes are doubled for the DataTable filter. For example, AB'1 becomes 'AB''1'.
         If dradaRioProjectToolsDataSet.Tables("Neutral Earthing Conductor Sizing IS:3043").Select("[Design ID]='" & DesignIDT.Text.Replace("'", "''") & "'").Length > 0 Then
-            ' Overwrite goes ahead for any dialog result other than DialogResult.None. Otherwise
-            ' the save is abandoned and the existing row is left unchanged.
-            If dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Design ID  [" & DesignIDT.Text & "]  Already Exists !!! Overwrite Design?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Overwrite Will Replace Old Calculation", Nothing, MessageBoxIcon.Information) <> DialogResult.None Then
+            ' Overwrite goes ahead only when the user answers Yes. Otherwise the save is abandoned
+            ' and the existing row is left unchanged.
+            If dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Design ID  [" & DesignIDT.Text & "]  Already Exists !!! Overwrite Design?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Overwrite Will Replace Old Calculation", Nothing, MessageBoxIcon.Information) = DialogResult.Yes Then
                 ' The existing row is rewritten in place. Only the first match is used, which
                 ' relies on Design ID being unique.
                 dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Neutral Earthing Conductor Sizing IS:3043").Select("[Design ID]='" & DesignIDT.Text.Replace("'", "''") & "'")

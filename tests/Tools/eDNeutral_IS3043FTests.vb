@@ -49,6 +49,11 @@ Public Class eDNeutral_IS3043FTests
                          f.DesignIDT.Text = "pen1" : f.EquipmentIDT.Text = "TR-1"
                          f.SaveB.PerformClick()
                          Assert.True(CBool(eDTable.Select("[Design ID]='PEN1'")(0)("Is Neutral Current")))
+                         ' Answering No to "Overwrite Design?" leaves the saved design as it was.
+                         eDAnswerDialogs(eTaskDialogResult.No)
+                         f.EquipmentIDT.Text = "TR-1-2" : f.SaveB.PerformClick()
+                         Assert.Equal("TR-1", eDTable.Select("[Design ID]='PEN1'")(0)("Equipment ID"))
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
                          f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "PEN1").Cells(0)
                          f.CreateCopyB.PerformClick()
                          Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'PEN1%'").Length)

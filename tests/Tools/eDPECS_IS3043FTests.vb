@@ -43,6 +43,11 @@ Public Class eDPECS_IS3043FTests
                          f.DesignIDT.Text = "is1" : f.EquipmentIDT.Text = "MCC"
                          f.SaveB.PerformClick()
                          Assert.Equal(150.0, CDbl(eDTable.Select("[Design ID]='IS1'")(0)("Resulting Cross Section Area")), 6)
+                         ' Answering No to "Overwrite Design?" leaves the saved design as it was.
+                         eDAnswerDialogs(eTaskDialogResult.No)
+                         f.EquipmentIDT.Text = "MCC-2" : f.SaveB.PerformClick()
+                         Assert.Equal("MCC", eDTable.Select("[Design ID]='IS1'")(0)("Equipment ID"))
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
                          f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "IS1").Cells(0)
                          f.CreateCopyB.PerformClick()
                          Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'IS1%'").Length)
