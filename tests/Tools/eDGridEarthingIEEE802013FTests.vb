@@ -27,6 +27,14 @@ Public Class eDGridEarthingIEEE802013FTests
                          Assert.Equal(1258.907346, f.StepVoltageT.Value, 4)
                          ' mesh voltage above the tolerable touch voltage: the tool says so
                          Assert.Contains(eDDialogTexts, Function(t) t.Contains("Design Couldn't Set"))
+                         ' risers: 10 pedestals x 1.5 m x 2 = 30 m of 20 x 3 strip; 60 sq mm x 8.15 g/cm3 = 0.489 kg/m
+                         eDFind(f, "NoofPedestalsT").Value = 10 : eDFind(f, "AvgPedestalHeightT").Value = 1.5
+                         f.eDRiserCalculationFlyOut.Show()
+                         f.eDRiserCalculationFlyCalB.PerformClick()
+                         Assert.Equal("20 x 3", eDFind(f, "RiserConductorSizeT").Text)
+                         Assert.Equal(30, eDFind(f, "RiserConductorQtyTT").Value, 9)
+                         Assert.Equal(0.489, eDFind(f, "RiserConductorWeightTT").Value, 9)
+                         f.eDRiserCalculationFlyCloseB.PerformClick()
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
