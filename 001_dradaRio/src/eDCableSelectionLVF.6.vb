@@ -79,9 +79,9 @@ Partial Public Class eDCableSelectionLVF
 
     Private Sub CalculateB_Click_1(sender As System.Object, e As System.EventArgs) Handles CalculateB.Click
 
-        ' Without a selected switchgear neither check is evaluated. Both compliance watermarks
-        ' keep whatever they showed before.
-        If SwitchgearCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
+        ' Without a selected switchgear (a checked button here, as the calculation reads it) neither
+        ' check is evaluated. Both compliance watermarks keep whatever they showed before.
+        If SwitchgearCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked Then
             dradaRioGlobals.dradaRioTaskDLG(dradaRioGlobals.dradaRioErrorMsgHeader(3), "Select Switchgear", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Information : Important Parameter For Calculation", Nothing, MessageBoxIcon.Information)
             eDIS732ComplianceFlyout.Close()
             Exit Sub

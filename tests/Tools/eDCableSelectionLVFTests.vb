@@ -59,6 +59,26 @@ Public Class eDCableSelectionLVFTests
     End Sub
 
     <Fact>
+    Public Sub TheSwitchgearIsRatedAboveTheLoadAndCheckedAgainstTheCableAsIS732Says()
+        eDOnUIThread(Sub()
+        Dim f = eDOpenWithOrdinaryInput(200)
+        f.SwitchgearCB.PerformClick()
+        f.SwitchGearT.Text = "MCCB" : f.SwitchGearDFT.Value = 1
+        f.ResultB.PerformClick()
+        ' The smallest MCCB above 173.9 A / 1 is 200 A; the 70 mm² cable carries 230 A in ground:
+        ' Ib 173.9 < In 200 < Iz 230, and 1.0 × 200 < 1.45 × 230.
+        Assert.Equal(200, CType(f.Controls.Find("ProtectiveSwitchgearRatingTT", True)(0), DevComponents.Editors.DoubleInput).Value)
+        f.IS732ComplianceB.PerformClick()
+        Assert.Empty(eDDialogTexts)
+        Assert.Equal("Complied", f.ComplianceIS1.WatermarkText)
+        Assert.Equal("Complied", f.ComplianceIS2.WatermarkText)
+        f.SwitchgearCB.PerformClick()
+        f.CalculateB.PerformClick()
+        Assert.Contains(eDDialogTexts, Function(t) t.Contains("Select Switchgear"))
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SaveCopyAndDeleteReachTheProjectTable()
         eDOnUIThread(Sub()
         Dim f = eDOpenWithOrdinaryInput(200)
