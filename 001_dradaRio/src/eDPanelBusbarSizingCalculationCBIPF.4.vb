@@ -89,6 +89,7 @@ Partial Public Class eDPanelBusbarSizingCalculationCBIPF
         ' The column name is spelled "Bubar" and must match the library table column exactly, here
         ' and in every filter below.
         dradaRioGetDistinctTableColumnData(FinalTempT, dradaRioRecordRow.CopyToDataTable, "Bubar Final Temperature (°C)")
+        eDDataTable = dradaRioLibraryDataSet.Tables("Busbar Data-AL & CU Bare Conductors")
         eDDataTable.DefaultView.RowFilter = "[Busbar Paint] >= " & "' Bare Conductor'"
 
         dradaRioGetDistinctTableColumnData(BusbarSizeT, eDDataTable, "Size (mm x mm)")

@@ -194,6 +194,7 @@ Partial Public Class eDPanelBusbarSizingCalculationCBIPF
         ' picked.
         For i = 1 To 4
             For iRow = 0 To eDDataTable.Rows.Count - 1
+                If eDDataTable.Rows(iRow)("Material") <> MaterialT.Text Then Continue For
                 Select Case NoofBB
                     Case 1
                         BBCurrentRatingActualTT.Value = eDDataTable.Rows(iRow)("Current Rating BAR1 (Amp)")

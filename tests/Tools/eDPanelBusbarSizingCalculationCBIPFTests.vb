@@ -1,0 +1,72 @@
+Imports System.IO
+Imports System.Reflection
+Imports DevComponents.DotNetBar
+Imports NPOI.HSSF.UserModel
+Imports Xunit
+
+Public Class eDPanelBusbarSizingCalculationCBIPFTests
+    ''' <summary>Picks an item of a list as a user does: the selection, then the commit the list raises for a user's pick.</summary>
+    Friend Shared Sub eDPick(ByVal eDCombo As ComboBox, ByVal eDText As String)
+        eDCombo.SelectedIndex = eDCombo.FindStringExact(eDText)
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(eDCombo, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Opens the tool for 300 A on aluminium at 40 °C ambient, 65 °C final, in a 400 × 300 mm chamber, poorly ventilated, PVC sleeves.</summary>
+    Private Shared Function eDOpenWithInput() As dradaRio.eDPanelBusbarSizingCalculationCBIPF
+        Dim f = CType(eDPECS_IEE1991FTests.eDOpenShown("Panel Busbar Sizing Calculations - CBIP"), dradaRio.eDPanelBusbarSizingCalculationCBIPF)
+        eDPick(f.MaterialT, "AL") : eDPick(f.AmbientTempT, "40")
+        f.UnitT.Text = "AMP" : f.LoadT.Value = 300 : f.VoltageT.Value = 415 : f.PFT.Value = 0.8
+        f.BBCHeightT.Value = 400 : f.BBCDepthT.Value = 300
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub AutoPicksTheFirstAluminiumBarAboveTheDeratedCurrent()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithInput()
+                         f.ResultB.PerformClick()
+                         ' K1 (AL, 40 → 65 °C) 0.89; busbar/chamber < 1 %: K2 0.85; PVC: K3 1. 300 A needs 300 / 0.7565 = 396.6 A of table
+                         ' rating: the first AL bar above is 30 × 10 (441 A).
+                         Assert.Equal(0.89, f.K1TT.Value, 6)
+                         Assert.Equal(0.85, f.K2TT.Value, 6)
+                         Assert.Equal("30 x 10", f.BusbarSizeT.Text)
+                         Assert.Equal("1", f.NoofBBT.Text)
+                         Assert.Equal(441 * 0.89 * 0.85, f.BBCurrentRatingActualTT.Value, 6)
+                         Assert.Equal(441 * 0.89 * 0.85 / 300, f.CurrentDensityTT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RefusesEmptyInputAndSavesCopiesReportsDeletes()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithInput()
+                         f.BBCDepthT.Text = ""
+                         f.ResultB.PerformClick()
+                         Assert.Equal("Null Paramter Is Not Allowed", dradaRio.My.MyProject.Forms.eDMainF.eDFlyTextBody.Text)
+                         Assert.False(f.ResultsTabT.Enabled)
+                         f.BBCDepthT.Value = 300
+                         f.ResultB.PerformClick()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - CBIP")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "cbip1" : f.EquipmentIDT.Text = "PCC-1"
+                         f.SaveB.PerformClick()
+                         Assert.Equal("30 x 10", eDTable.Select("[Design ID]='CBIP1'")(0)("Busbar Size"))
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "CBIP1").Cells("DesignID")
+                         f.CreateCopyB.PerformClick()
+                         Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'CBIP1*'").Length)
+                         Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDCBIP" & Date.Now.Ticks & ".xls")
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "CBIP1").Cells("DesignID")
+                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDFile)
+                         f.ReportB.PerformClick()
+                         Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
+                             Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("Panel Busbar-CBIP")
+                             Assert.Equal("30 x 10", eDSheet.GetRow(33).GetCell(1).ToString)
+                             Assert.Equal("AL", eDSheet.GetRow(34).GetCell(1).ToString)
+                         End Using
+                         f.DeleteB.PerformClick()
+                         Assert.Equal(0, eDTable.Select("[Design ID]='CBIP1'").Length)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+End Class
