@@ -58,6 +58,30 @@ Public Class eDCableSelectionMVFTests
     End Sub
 
     <Fact>
+    Public Sub AGroupFactorPickedFromThePopUpDeratesTheLoad()
+        eDOnUIThread(Sub()
+        Dim f = eDOpenWithOrdinaryInput()
+        ' The user opens the group-factor window, picks three cables in tier formation (T2DF2: 0.7) and clicks Select.
+        Dim eDPick As New Timer With {.Interval = 50}
+        AddHandler eDPick.Tick, Sub()
+                                    Dim eDPopUp = Application.OpenForms.OfType(Of dradaRio.eDPopUpF)().FirstOrDefault(Function(p) p.Visible)
+                                    If eDPopUp Is Nothing Then Return
+                                    eDPick.Dispose()
+                                    f.eDSelectDataGrid.CurrentCell = f.eDSelectDataGrid.Rows(2).Cells("T2DF2")
+                                    eDPopUp.eDSelectB.PerformClick()
+                                End Sub
+        eDPick.Start()
+        f.eDTabControl.SelectedIndex = 0
+        f.GroupFactorDFT.Controls.OfType(Of Button)().First().PerformClick()
+        Assert.Equal(0.7, f.GroupFactorDFT.Value, 9)
+        Assert.Equal(0.7, f.SelectedDFT.Value, 9)
+        f.ResultB.PerformClick()
+        Assert.Equal(1000000 / (Math.Sqrt(3) * 11000 * 0.8) / 0.7, f.OverAllDeratedCurrentTT.Value, 6)
+        f.GroupFactorDFT.Value = 1
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SaveCopyDeleteAndReportsReachTheProjectTableAndTheTemplates()
         eDOnUIThread(Sub()
         Dim f = eDOpenWithOrdinaryInput()
