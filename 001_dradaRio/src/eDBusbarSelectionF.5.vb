@@ -94,8 +94,8 @@ Partial Public Class eDBusbarSelectionF
                 dradaRioReportExcelCellWrite("BusbarSizing", "B33", (dradaRioRecordRow(0)("Derating Factor")))
 
                 If dradaRioRecordRow(0)("HarmonicsCB") = True Then
-                    dradaRioReportExcelCellWrite("BusbarSizing", "B35", (dradaRioRecordRow(0)("THD")))
-                    dradaRioReportExcelCellWrite("BusbarSizing", "B36", (dradaRioRecordRow(0)("THD DF")))
+                    dradaRioReportExcelCellWrite("BusbarSizing", "B35", (dradaRioRecordRow(0)("% THD")))
+                    dradaRioReportExcelCellWrite("BusbarSizing", "B36", (dradaRioRecordRow(0)("% THD DF")))
                 Else
                     dradaRioReportExcelCellWrite("BusbarSizing", "B35", "Not Applicable")
                     dradaRioReportExcelCellWrite("BusbarSizing", "B36", "Not Applicable")
@@ -103,10 +103,10 @@ Partial Public Class eDBusbarSelectionF
                 If dradaRioRecordRow(0)("MotorisedCB") = True Then
                     dradaRioReportExcelCellWrite("BusbarSizing", "B38", (dradaRioRecordRow(0)("Motor Efficiency")))
                     dradaRioReportExcelCellWrite("BusbarSizing", "B39", (dradaRioRecordRow(0)("Starter")))
-                    dradaRioReportExcelCellWrite("BusbarSizing", "B40", (dradaRioRecordRow(0)("St PF")))
-                    dradaRioReportExcelCellWrite("BusbarSizing", "B41", (dradaRioRecordRow(0)("St Volt Drop")))
-                    dradaRioReportExcelCellWrite("BusbarSizing", "B42", (dradaRioRecordRow(0)("Inrush Amp")))
-                    dradaRioReportExcelCellWrite("BusbarSizing", "B43", (dradaRioRecordRow(0)("LF")))
+                    dradaRioReportExcelCellWrite("BusbarSizing", "B40", (dradaRioRecordRow(0)("Starting Power Factor")))
+                    dradaRioReportExcelCellWrite("BusbarSizing", "B41", (dradaRioRecordRow(0)("Starting Voltage Drop Limit")))
+                    dradaRioReportExcelCellWrite("BusbarSizing", "B42", (dradaRioRecordRow(0)("Inrush Current")))
+                    dradaRioReportExcelCellWrite("BusbarSizing", "B43", (dradaRioRecordRow(0)("Load Factor")))
                 Else
                     dradaRioReportExcelCellWrite("BusbarSizing", "B38", "Not Applicable")
                     dradaRioReportExcelCellWrite("BusbarSizing", "B39", "Not Applicable")

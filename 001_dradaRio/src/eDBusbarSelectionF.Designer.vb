@@ -266,6 +266,6 @@ Partial Class eDBusbarSelectionF
 
     Dim eDDataTable As System.Data.DataTable
 
-    Dim eDPopUpForm As eDPopUpF
+    Dim eDPopUpForm As New eDPopUpF
 
 End Class

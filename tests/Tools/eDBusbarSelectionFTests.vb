@@ -1,0 +1,77 @@
+Imports System.IO
+Imports DevComponents.DotNetBar
+Imports NPOI.HSSF.UserModel
+Imports Xunit
+
+Public Class eDBusbarSelectionFTests
+    ''' <summary>Opens the tool for 500 kW, 3 phase, 415 V, PF 0.8, copper TP+N+E, 40 °C ambient, 65 °C busbar, 50 m, 2.5 % drop limit.</summary>
+    Private Shared Function eDOpenWithInput() As dradaRio.eDBusbarSelectionF
+        Dim f = CType(eDPECS_IEE1991FTests.eDOpenShown("Busbar Selection"), dradaRio.eDBusbarSelectionF)
+        eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.PhaseT, "3")
+        eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.OperatingVoltageT, "415")
+        eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.PhaseConductorMaterialT, "CU")
+        eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.AmbientTempT, "40")
+        eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.FinalTempT, "65")
+        eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.THDT, "Up to 15%")
+        f.OperatingLoadT.Value = 500 : f.OperatingPFT.Value = 0.8 : f.BusbarLengthT.Value = 50 : f.NominalVoltageDropLimitT.Value = 2.5
+        f.StartingVoltageDropLimitT.Value = 10 : f.StartingPFT.Value = 0.3 : f.MotorEfficiencyT.Value = 95 : f.LoadFactorT.Value = 1
+        f.InrushCurrentT.Value = 6 : f.SwitchGearDFT.Value = 0.8
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub CalculatePicksTheFirstTrunkingAboveTheDeratedCurrent()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithInput()
+                         f.ResultB.PerformClick()
+                         ' I = 500 kW / (√3 × 415 V × 0.8) = 869.5 A; / 0.89 (40 → 65 °C) = 977 A: the first copper TP+N+E above is 1000 A
+                         ' (R 37.1, X 12 µΩ/m); drop ≈ √3 I (R cosφ + X sinφ) × 50/100, in % of 415 V.
+                         Dim eDI As Double = 500000 / (Math.Sqrt(3) * 415 * 0.8)
+                         Assert.Equal(eDI, f.FullLoadCurrentTT.Value, 6)
+                         Assert.Equal(eDI / 0.89, f.OverallDeratedCurrentTT.Value, 6)
+                         Assert.Equal(1000.0, f.CurrentRatingTT.Value, 6)
+                         Assert.Equal(Math.Sqrt(3) * eDI * (37.1 * 0.8 + 12 * 0.6) * 0.000001 * 0.5 / 415 * 100, f.NominalVoltageDropTT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RefusesEmptyOrUnservedLoadAndSavesCopiesReportsDeletes()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithInput()
+                         f.OperatingLoadT.Text = ""
+                         f.ResultB.PerformClick()
+                         Assert.Equal("Null Paramter Is Not Allowed", dradaRio.My.MyProject.Forms.eDMainF.eDFlyTextBody.Text)
+                         eDAnswerDialogs(eTaskDialogResult.Ok)
+                         f.OperatingLoadT.Value = 5000
+                         f.ResultB.PerformClick()
+                         eDWait(300)
+                         Assert.Contains("Selected Busbar Configuration Is Not Available In Library", eDDialogTexts(0))
+                         Assert.False(f.ResultsTabT.Enabled)
+                         ' With harmonics and the motor counted (÷ 0.95 efficiency: 1028 A), the report writes their inputs.
+                         f.OperatingLoadT.Value = 500 : f.HarmonicsCB.PerformClick() : f.MotorisedCB.PerformClick()
+                         f.ResultB.PerformClick()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Busbar Selection")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "bs1" : f.FromLocationT.Text = "PCC" : f.ToLocationT.Text = "MCC"
+                         f.SaveB.PerformClick()
+                         Assert.Equal(1250.0, CDbl(eDTable.Select("[Design ID]='BS1'")(0)("Current Rating (Amp)")), 6)
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "BS1").Cells("DesignID")
+                         f.CreateCopyB.PerformClick()
+                         Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'BS1*'").Length)
+                         Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDBusbarSel" & Date.Now.Ticks & ".xls")
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "BS1").Cells("DesignID")
+                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDFile)
+                         f.ReportB.PerformClick()
+                         Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
+                             Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("BusbarSizing")
+                             Assert.Equal("1250", eDSheet.GetRow(52).GetCell(1).ToString)
+                             Assert.Equal("Up to 15%", eDSheet.GetRow(34).GetCell(1).ToString)
+                             Assert.Equal("6", eDSheet.GetRow(41).GetCell(1).ToString)
+                         End Using
+                         f.DeleteB.PerformClick()
+                         Assert.Equal(0, eDTable.Select("[Design ID]='BS1'").Length)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+End Class
