@@ -125,6 +125,37 @@ Namespace Global.eDGridViewFilterControl
             If disposing Then eDFilterMenu.Dispose()
             MyBase.Dispose(disposing)
         End Sub
+
+        ''' <summary>The columns, found by name whatever its case (the code names VNo and VNO alike; Mono's own lookup matches case).</summary>
+        Public Shadows ReadOnly Property Columns As eDColumnCollection
+            Get
+                Return CType(MyBase.Columns, eDColumnCollection)
+            End Get
+        End Property
+
+        Protected Overrides Function CreateColumnsInstance() As DataGridViewColumnCollection
+            Return New eDColumnCollection(Me)
+        End Function
+    End Class
+
+    Public Class eDColumnCollection
+        Inherits DataGridViewColumnCollection
+
+        Public Sub New(ByVal eDGrid As DataGridView)
+            MyBase.New(eDGrid)
+        End Sub
+
+        Default Public Shadows ReadOnly Property Item(ByVal index As Integer) As DataGridViewColumn
+            Get
+                Return MyBase.Item(index)
+            End Get
+        End Property
+
+        Default Public Shadows ReadOnly Property Item(ByVal columnName As String) As DataGridViewColumn
+            Get
+                Return If(MyBase.Item(columnName), Cast(Of DataGridViewColumn)().FirstOrDefault(Function(c) String.Equals(c.Name, columnName, StringComparison.OrdinalIgnoreCase)))
+            End Get
+        End Property
     End Class
 
 End Namespace

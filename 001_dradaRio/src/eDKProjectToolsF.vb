@@ -501,6 +501,7 @@ eDStop:
                     eDKForm.Location = New System.Drawing.Point(5, 5)
                     eDKNavigatorMain.SelectedPage = eDKPage
                     eDKForm.ResumeLayout()
+                    eDKForm.Show()
                 ElseIf eDMainF.eDTabSelectionT.Text = "Open Tools In New Window" Then
                     eDKForm.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedSingle
                     eDMainF.Controls.Add(eDKForm)

@@ -385,7 +385,7 @@ Partial Public Class eDParallelOperationOfCablesF
         eDDataTable = eDRow.DefaultView.ToTable(True, "Design ID", "Project Name", "Revision No", "Revision Date", "From Location", "To Location", "Phase Conductor Material", "Insulation Type")
 
         'Add software data for retrieve grid
-        For i As Integer = 0 To eDRow.Rows.Count - 1
+        For i As Integer = 0 To eDDataTable.Rows.Count - 1
             SavedDataGridT.Rows.Add()
             ' Row headers are numbered from 1.
             SavedDataGridT.Rows(i).HeaderCell.Value = Convert.ToString((i + 1))

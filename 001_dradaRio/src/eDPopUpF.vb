@@ -9,6 +9,13 @@ Public Class eDPopUpF
 
     End Sub
 
+    ' A modal pop-up that its caller hides ends as a close does, so the windows it disabled come
+    ' back (Mono leaves them disabled after a Hide).
+    Protected Overrides Sub OnVisibleChanged(e As EventArgs)
+        MyBase.OnVisibleChanged(e)
+        If Me.Modal AndAlso Not Me.Visible Then Me.DialogResult = Windows.Forms.DialogResult.Cancel
+    End Sub
+
     Private Sub Me_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         Me.Tag = ""
