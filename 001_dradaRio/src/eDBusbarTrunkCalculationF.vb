@@ -45,7 +45,7 @@ Partial Public Class eDBusbarTrunkCalculationF
     ''' This holds a form reference that is Nothing until it is assigned. Calling a member on it
     ''' before then throws a NullReferenceException.
     ''' </summary>
-    Dim eDPopUpForm As eDPopUpF
+    Dim eDPopUpForm As New eDPopUpF
     ''' <summary>
     ''' The array is declared without bounds, so it is Nothing until ReDim or an assignment sizes
     ''' it. Its elements are Object, so each value is boxed and has to be converted before numeric
