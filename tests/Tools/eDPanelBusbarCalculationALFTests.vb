@@ -1,0 +1,68 @@
+Imports System.IO
+Imports DevComponents.DotNetBar
+Imports NPOI.HSSF.UserModel
+Imports Xunit
+
+Public Class eDPanelBusbarCalculationALFTests
+    ''' <summary>Opens the tool for 1000 A at 90 % minimum voltage on 2 × 100 × 10 mm aluminium (6063) a phase, 1 neutral bar, 40 → 65 °C, poorly ventilated 400 × 1200 mm cabinet.</summary>
+    Private Shared Function eDOpenWithInput() As dradaRio.eDPanelBusbarCalculationALF
+        Dim f = CType(eDPECS_IEE1991FTests.eDOpenShown("Panel Busbar Sizing Calculations - AL"), dradaRio.eDPanelBusbarCalculationALF)
+        For Each eDChoice In {({f.UnitT, "AMP"}), ({f.BusbarSizeMMT, "100 x 10"}), ({f.NeutralBusbarMMT, "100 x 10"}), ({f.QuantityT, "2"}), ({f.NeutralBusT, "1"}),
+                            ({f.BusbarInterleavingT, "Without Interleaving"}), ({f.AmbientTempT, "40"}), ({f.FinalTempT, "65"}), ({f.GradeT, "6063"}),
+                            ({f.InstallationT, "Indoor with poorly ventilated"}), ({f.InsulatingMaterialT, "PVC Sleeves"})}
+            eDPanelBusbarSizingCalculationCBIPFTests.eDPick(eDChoice(0), eDChoice(1))
+        Next
+        f.LoadT.Value = 1000 : f.MinOpVoltT.Value = 90 : f.AltitudeT.Value = 1000 : f.HeightT.Value = 400 : f.DepthT.Value = 1200
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub CalculateDeratesTheBarsRatingByEachFactor()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithInput()
+                         f.ResultB.PerformClick()
+                         ' 1000 A × (1 + 10 %) = 1100 A. D1 0.89 (40 → 65 °C), D2 1 (below 2000 m), D3 0.93 (6063), D4 0.8 (bars 3 × 2000 +
+                         ' 1000 mm² over 400 × 1200 mm: 1 %), D6 0.95 (below 1601 A), D7 1 (PVC); two bars rate 1910 A.
+                         Dim eDDF As Double = 0.89 * 0.93 * 0.8 * 0.95
+                         Assert.Equal(1100.0, f.ActualCurrentTT.Value, 6)
+                         Assert.Equal(eDDF, f.OverallDFTT.Value, 6)
+                         Assert.Equal(1910 * eDDF, f.ActualAmpCapacityTT.Value, 6)
+                         Assert.Equal(1910 * eDDF - 1100, f.AmpacityMarginTT.Value, 6)
+                         Assert.Equal(1910 * eDDF / 2000, f.AmpereDensityTT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RefusesEmptyInputAndSavesCopiesReportsDeletes()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithInput()
+                         f.LengthT.Text = ""
+                         f.ResultB.PerformClick()
+                         Assert.Equal("Null Paramter Is Not Allowed", dradaRio.My.MyProject.Forms.eDMainF.eDFlyTextBody.Text)
+                         Assert.False(f.ResultsTabT.Enabled)
+                         f.LengthT.Value = 5
+                         f.ResultB.PerformClick()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - AL")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "pal1" : f.EquipmentIDT.Text = "PCC-1"
+                         f.SaveB.PerformClick()
+                         Assert.Equal(1100.0, CDbl(eDTable.Select("[Design ID]='PAL1'")(0)("Actual Current")), 6)
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "PAL1").Cells("DesignID")
+                         f.CreateCopyB.PerformClick()
+                         Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'PAL1*'").Length)
+                         Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDPanelAL" & Date.Now.Ticks & ".xls")
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "PAL1").Cells("DesignID")
+                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDFile)
+                         f.ReportB.PerformClick()
+                         Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
+                             Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("BusbarAL")
+                             Assert.Equal("1000", eDSheet.GetRow(14).GetCell(4).ToString)
+                             Assert.Equal("1100", eDSheet.GetRow(19).GetCell(4).ToString)
+                         End Using
+                         f.DeleteB.PerformClick()
+                         Assert.Equal(0, eDTable.Select("[Design ID]='PAL1'").Length)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+End Class
