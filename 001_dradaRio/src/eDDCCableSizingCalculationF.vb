@@ -84,7 +84,7 @@ Partial Public Class eDDCCableSizingCalculationF
     ''' </summary>
     Dim eDCableCurrentRating As Double
 
-    Dim eDDataPopUpF As eDPopUpF
+    Dim eDDataPopUpF As New eDPopUpF
     ''' <summary>
     ''' A stream kept in a field stays open across method calls until Close or Dispose is called on
     ''' it. It is Nothing until a stream is assigned.

@@ -1,0 +1,73 @@
+Imports System.IO
+Imports DevComponents.DotNetBar
+Imports NPOI.HSSF.UserModel
+Imports Xunit
+
+Public Class eDDCCableSizingCalculationFTests
+    ''' <summary>10 kW at 220 V (45.45 A), 1C XLPE cables in air, 100 m, 70 °C, 5 % drop allowed, 1 kA for 0.01 s.</summary>
+    Private Shared Function eDOpenCalculated() As dradaRio.eDDCCableSizingCalculationF
+        Dim f = CType(eDParallelOperationOfCablesFTests.eDOpenShown("Cable Selection - DC Cable"), dradaRio.eDDCCableSizingCalculationF)
+        f.OperatingLoadT.Value = 10 : f.UnitT.Text = "KW" : f.OperatingVoltageT.Value = 220
+        f.CoreT.Text = "1C" : f.InsulationTypeT.Text = "XLPE" : f.InstalationMethodT.Text = "Air"
+        f.CableLengthT.Value = 100 : f.FinalCableTempT.Value = 70 : f.NominalVoltageDropLimitT.Value = 5
+        f.SCCurrentT.Value = 1 : f.TripTimeT.Value = 0.01
+        f.ResultB.PerformClick()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub CalculateFindsTheSmallestCablesWithinTheDropLimit()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         ' 4 mm² (49 A) gives 22.9 %, so two cables; 6 mm² pair gives 7.7 %, so three;
+                         ' three 10 mm² (1.83 ohm/km at 20 °C): R70 = 1.83e-3 × (1 + 0.004041 × 50) / 3 ohm/m.
+                         Dim eDCurrent As Double = 10000 / 220.0
+                         Dim eDDrop As Double = eDCurrent * (0.00183 * (1 + 0.004041 * 50) / 3) * 2 * 100
+                         Assert.Equal(eDCurrent, f.DCCurrentTT.Value, 6)
+                         Assert.Equal(0.1, f.SCCurrentTT.Value, 6)
+                         Assert.Equal(10.0, f.CableSizeTT.Value)
+                         Assert.Equal(3.0, f.NoOfCableTT.Value)
+                         Assert.Equal(eDDrop, f.VoltageDropTT.Value, 6)
+                         Assert.Equal(eDDrop / 220 * 100, f.VoltageDropPTT.Value, 6)
+                         Assert.Equal(eDCurrent * eDDrop / 1000 / 10 * 100, f.PowerLossPTT.Value, 6)
+                         Assert.True(f.SavedTabT.Enabled)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RefusesEmptyInputAndSavesCopiesReportsDeletes()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         f.CableLengthT.Text = ""
+                         f.ResultB.PerformClick()
+                         Assert.Equal("Null Paramter Is Not Allowed", dradaRio.My.MyProject.Forms.eDMainF.eDFlyTextBody.Text)
+                         Assert.False(f.SavedTabT.Enabled)
+                         f.CableLengthT.Value = 100
+                         f.ResultB.PerformClick()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("DC Cable Sizing Calculation")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.Controls.Find("DesignIDT", True)(0).Text = "dc1" : f.Controls.Find("EquipmentIDT", True)(0).Text = "UPS DB"
+                         f.SaveB.PerformClick()
+                         Dim eDRow As DataRow = eDTable.Select("[Design ID]='DC1'")(0)
+                         Assert.Equal(3.0, CDbl(eDRow("No Of Cables")))
+                         Assert.Equal(f.VoltageDropTT.Value, CDbl(eDRow("Voltage Drop")), 9)
+                         Dim eDGrid As DataGridView = f.SavedDataGridT
+                         eDGrid.CurrentCell = eDGrid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "DC1").Cells(0)
+                         f.CreateCopyB.PerformClick()
+                         Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'DC1%'").Length)
+                         eDGrid.CurrentCell = eDGrid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "DC1").Cells(0)
+                         Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDDCCable" & Date.Now.Ticks & ".xls")
+                         eDParallelOperationOfCablesFTests.eDAnswerSaveDialog(eDFile)
+                         f.ReportB.PerformClick()
+                         Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
+                             Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("DC System")
+                             Assert.Equal("Design ID : DC1", eDSheet.GetRow(4).GetCell(0).StringCellValue)
+                             Assert.Equal("3 No. 1C x 10 sqmm CU XLPE UNARMOURED Cable", eDSheet.GetRow(23).GetCell(1).StringCellValue)
+                         End Using
+                         f.DeleteB.PerformClick()
+                         Assert.Equal(0, eDTable.Select("[Design ID]='DC1'").Length)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+End Class
