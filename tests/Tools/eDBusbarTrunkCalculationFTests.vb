@@ -1,0 +1,102 @@
+Imports System.IO
+Imports DevComponents.DotNetBar
+Imports NPOI.HSSF.UserModel
+Imports Xunit
+
+Public Class eDBusbarTrunkCalculationFTests
+    ''' <summary>
+    ''' Opens the tool, picks the 630 A copper TP+N+E trunking in the library pop-up as a user does
+    ''' (row, then Select), and adds tap-offs of 100 kW at 20 m and 50 kW at 30 m on 415 V, 3 phase, PF 0.85.
+    ''' </summary>
+    Private Shared Function eDOpenWithLoads() As dradaRio.eDBusbarTrunkCalculationF
+        Dim f = CType(eDPECS_IEE1991FTests.eDOpenShown("Busbar Trunking Calculations"), dradaRio.eDBusbarTrunkCalculationF)
+        f.PhaseT.SelectedIndex = 1 : f.VoltageT.Value = 415 : f.PFT.Value = 0.85 : f.LengthT.Value = 100
+        Dim eDTimer As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler eDTimer.Tick, Sub()
+                                     Dim eDPopUp = Application.OpenForms.OfType(Of dradaRio.eDPopUpF)().FirstOrDefault(Function(p) p.Visible)
+                                     If eDPopUp Is Nothing Then Return
+                                     eDTimer.Stop()
+                                     f.eDSelectBusbarDGT.CurrentCell = f.eDSelectBusbarDGT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("PID").Value = 14).Cells("Supplier")
+                                     eDPopUp.eDSelectB.PerformClick()
+                                 End Sub
+        eDTimer.Start()
+        f.eDSelectBusbarB.PerformClick()
+        For Each eDLoad In {({100.0, 20.0}), ({50.0, 30.0})}
+            f.LoadT.Value = eDLoad(0) : f.DistanceT.Value = eDLoad(1)
+            f.AddLoadB.PerformClick()
+        Next
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub CalculateGivesEachSectionsCurrentAndDrop()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithLoads()
+                         Assert.Equal(630.0, f.CurrentRatingTT.Value, 6)
+                         f.ResultB.PerformClick()
+                         ' I = P / (√3 V cosφ); drop ≈ √3 I (R cosφ + X sinφ) L with R 57.1, X 12 µΩ/m; the next section starts from the lower voltage.
+                         Dim eDSin As Double = Math.Sqrt(1 - 0.85 ^ 2)
+                         Dim eDI1 As Double = 150000 / (Math.Sqrt(3) * 415 * 0.85)
+                         Dim eDDrop1 As Double = Math.Sqrt(3) * eDI1 * (57.1 * 0.85 + 12 * eDSin) * 0.000001 * 20
+                         Dim eDI2 As Double = 50000 / (Math.Sqrt(3) * (415 - eDDrop1) * 0.85)
+                         Dim eDDrop2 As Double = Math.Sqrt(3) * eDI2 * (57.1 * 0.85 + 12 * eDSin) * 0.000001 * 30
+                         Assert.Equal(150.0, f.TotalLoadTT.Value, 6)
+                         Assert.Equal(eDI1, CDbl(f.LoadDataGridT.Rows(0).Cells("AmpGT").Value), 6)
+                         Assert.Equal(eDDrop1, CDbl(f.LoadDataGridT.Rows(0).Cells("DropVGT").Value), 5)
+                         Assert.Equal(eDI2, CDbl(f.LoadDataGridT.Rows(1).Cells("AmpGT").Value), 5)
+                         Assert.Equal(eDDrop2, CDbl(f.LoadDataGridT.Rows(1).Cells("DropVGT").Value), 5)
+                         Assert.Equal(eDDrop2 / (415 - eDDrop1) * 100, CDbl(f.LoadDataGridT.Rows(1).Cells("DropPerGT").Value), 5)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RefusesTapOffsBeyondTheLengthOrTheRating()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithLoads()
+                         eDAnswerDialogs(eTaskDialogResult.Ok)
+                         f.LengthT.Value = 40
+                         f.ResultB.PerformClick()
+                         f.LengthT.Value = 100 : f.LoadT.Value = 300 : f.DistanceT.Value = 10
+                         f.AddLoadB.PerformClick()
+                         f.ResultB.PerformClick()
+                         eDWait(300)
+                         Assert.Contains("Busbar Segregated Length Is More Than Total Length", eDDialogTexts(0))
+                         Assert.Contains("Busbar Ampere Rating is not Suitable", eDDialogTexts(1))
+                         Assert.False(f.SavedTabT.Enabled)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SavesCopiesReportsAndDeletesEachTapOff()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithLoads()
+                         f.ResultB.PerformClick()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Busbar Trunking Calculations")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "bt1" : f.EquipmentIDT.Text = "BD-1"
+                         f.SaveB.PerformClick()
+                         Dim eDSaved = eDTable.Select("[Design ID]='BT1'", "[Grid Load No]")
+                         Assert.Equal(2, eDSaved.Length)
+                         Assert.Equal(50.0, CDbl(eDSaved(1)("Grid kW")), 6)
+                         Assert.Equal("TP+N+E", eDSaved(0)("Busbar Type"))
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "BT1").Cells("DesignID")
+                         f.CreateCopyB.PerformClick()
+                         Assert.Equal(4, eDTable.Select("[Design ID] LIKE 'BT1*'").Length)
+                         Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDBusbarTrunk" & Date.Now.Ticks & ".xls")
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "BT1").Cells("DesignID")
+                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDFile)
+                         f.ReportB.PerformClick()
+                         Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
+                             Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("Busbar Trunk")
+                             Assert.Equal("630", eDSheet.GetRow(15).GetCell(1).ToString)
+                             Assert.Equal("2", eDSheet.GetRow(9).GetCell(3).ToString)
+                             Assert.Equal("30", eDSheet.GetRow(9).GetCell(5).ToString)
+                         End Using
+                         f.DeleteB.PerformClick()
+                         Assert.Equal(0, eDTable.Select("[Design ID]='BT1'").Length)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+End Class
