@@ -38,6 +38,27 @@ Public Class eDPanelBusbarSizingCalculationCBIPFTests
     End Sub
 
     <Fact>
+    Public Sub ManualChecksTheChosenBarsAgainstTheDeratedCurrent()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithInput()
+                         f.AutoManualCBT.PerformClick()
+                         eDAnswerDialogs(eTaskDialogResult.Ok)
+                         eDPick(f.BusbarSizeT, "12 x 2")
+                         f.ResultB.PerformClick()
+                         eDWait(300)
+                         Assert.Contains("Busbar Data Not Found In Library !!!", eDDialogTexts(0))
+                         ' One 20 × 10 aluminium bar: 329 A × 0.89 × 0.85 = 248.9 A, short of 300 A; 40 × 10: 551 A × 0.7565 = 416.8 A.
+                         eDPick(f.BusbarSizeT, "20 x 10")
+                         f.ResultB.PerformClick()
+                         Assert.Equal(329 * 0.89 * 0.85, f.BBCurrentRatingActualTT.Value, 6)
+                         eDPick(f.BusbarSizeT, "40 x 10")
+                         f.ResultB.PerformClick()
+                         Assert.Equal(551 * 0.89 * 0.85, f.BBCurrentRatingActualTT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RefusesEmptyInputAndSavesCopiesReportsDeletes()
         eDOnUIThread(Sub()
                          Dim f = eDOpenWithInput()
