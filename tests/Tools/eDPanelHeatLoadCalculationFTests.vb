@@ -32,6 +32,18 @@ Public Class eDPanelHeatLoadCalculationFTests
     End Sub
 
     <Fact>
+    Public Sub EditingAQuantityRetotalsTheDevicesHeat()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithDevices()
+                         f.DevicePowerLossCalculationGD.CurrentCell = f.DevicePowerLossCalculationGD.Rows(0).Cells("Quantity")
+                         f.DevicePowerLossCalculationGD.CurrentCell.Value = 4
+                         ' 4 × 15 W × 3 phases.
+                         Assert.Equal(180.0, f.TotalPowerDissipatedInsidePanelT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RefusesEmptyInputAndSavesCopiesReportsDeletes()
         eDOnUIThread(Sub()
                          Dim f = eDOpenWithDevices()
