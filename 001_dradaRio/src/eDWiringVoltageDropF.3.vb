@@ -203,7 +203,7 @@ Partial Public Class eDWiringVoltageDropF
 #End Region
 
 #Region "Auto Generated Code - Refresh If Any Control Is Added Or Removed"
-    Private Sub eDSelectWireG_Click(sender As Object, e As EventArgs) Handles SelectWireG.Click
+    Private Sub eDSelectWireG_Click(sender As Object, e As EventArgs) Handles SelectWireG.Click, eDSelectWireG.Click
         If dradaRioInputValidityCheck(dradaRioErrorMsgHeader(3), "Null Paramter Is Not Allowed", _
            UnitT, CircuitLoadT, PowerFactorT, PhaseT, VoltageT, DeratedFactorT) Then
         Else : Exit Sub

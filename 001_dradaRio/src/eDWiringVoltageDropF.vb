@@ -22,7 +22,7 @@ Partial Public Class eDWiringVoltageDropF
     Private eDDataTable As DataTable
 
     'eDDialogPopUpForm
-    Private eDPopUpForm As eDPopUpF
+    Private eDPopUpForm As New eDPopUpF
 
 #End Region
 
