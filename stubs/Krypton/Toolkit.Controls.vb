@@ -155,6 +155,11 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public Property HeaderStyle As HeaderStyle = HeaderStyle.Form
 
         Private _specStrip As FlowLayoutPanel
+        Private _loaded As Boolean
+
+        Public Sub New()
+            _buttonSpecs.Changed = AddressOf ShowSpecs
+        End Sub
 
         Public ReadOnly Property ButtonSpecs As KryptonCollection(Of ButtonSpecAny)
             Get
@@ -164,17 +169,26 @@ Namespace ComponentFactory.Krypton.Toolkit
 
         ''' <summary>The form's button specs show as small buttons at its top right corner.</summary>
         Protected Overrides Sub OnLoad(e As EventArgs)
-            If _buttonSpecs.Count > 0 Then
-                _specStrip = New FlowLayoutPanel() With {.AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .WrapContents = False,
-                    .FlowDirection = FlowDirection.RightToLeft, .Anchor = AnchorStyles.Top Or AnchorStyles.Right}
-                For Each spec In _buttonSpecs
-                    _specStrip.Controls.Add(spec.CreateButton())
-                Next
-                Controls.Add(_specStrip)
-                _specStrip.Location = New Point(ClientSize.Width - _specStrip.PreferredSize.Width, 0)
-                _specStrip.BringToFront()
-            End If
+            _loaded = True
+            ShowSpecs()
             MyBase.OnLoad(e)
+        End Sub
+
+        Private Sub ShowSpecs()
+            If Not _loaded Then Return
+            If _specStrip Is Nothing Then
+                If _buttonSpecs.Count = 0 Then Return
+                _specStrip = New FlowLayoutPanel() With {.WrapContents = False,
+                    .FlowDirection = FlowDirection.RightToLeft, .Anchor = AnchorStyles.Top Or AnchorStyles.Right}
+                Controls.Add(_specStrip)
+            End If
+            _specStrip.Controls.Clear()
+            For Each spec In _buttonSpecs
+                _specStrip.Controls.Add(spec.CreateButton())
+            Next
+            _specStrip.Size = _specStrip.GetPreferredSize(Size.Empty)
+            _specStrip.Location = New Point(ClientSize.Width - _specStrip.Width, 0)
+            _specStrip.BringToFront()
         End Sub
 
         Private Sub ApplyStates()
