@@ -33,7 +33,7 @@ Partial Public Class eDStreetLightCableSizingF
     ''' Only one popup reference is held. Assigning a new instance drops the form's reference to the
     ''' earlier one without closing it.
     ''' </summary>
-    Dim eDSelectCablePopUp As eDPopUpF
+    Dim eDSelectCablePopUp As New eDPopUpF
     '
     Dim TOTALPOLES As Long
     ''' <summary>

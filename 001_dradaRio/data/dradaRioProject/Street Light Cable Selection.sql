@@ -1,4 +1,4 @@
--- Project table of "Cable Selection - Street Light" (eDStreetLightCableSizingF): the columns its save writes, in save order.
+-- Project table of "Cable Selection - Street Light" (eDStreetLightCableSizingF): the columns its save writes, in save order, and the Cable System its report reads.
 CREATE TABLE [Street Light Cable Selection] (
     [PID] INTEGER PRIMARY KEY AUTOINCREMENT,
     [ID] LONG,
@@ -44,5 +44,6 @@ CREATE TABLE [Street Light Cable Selection] (
     [Grid Voltage (%)] TEXT(255),
     [Grid Drop (V)] TEXT(255),
     [Grid Drop (%)] TEXT(255),
-    [Remarks] TEXT(255)
+    [Remarks] TEXT(255),
+    [Cable System] TEXT(255)
 );
