@@ -83,6 +83,8 @@ Partial Public Class eDPanelHeatLoadCalculationF
         ExhaustFanGD.Columns("ID").Visible = False
         ExhaustFanGD.Columns("VDate").Visible = False
         ExhaustFanGD.Columns("VNo").Visible = False
+        ExhaustFanGD.ContextMenuStrip = eDExhaustFanDataCM
+        dradaRioAddColumnName(ExhaustFanGD, eDExhaustFanDataCM, "Exhaust Fan Data")
 
         dradaRioDataGridViewSetup(DeviceHeatLoadGD, dradaRioLibraryDataSet.Tables("Device Heat Load Data"))
         DeviceHeatLoadGD.Columns("PID").Visible = False
