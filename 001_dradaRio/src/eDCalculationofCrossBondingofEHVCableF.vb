@@ -30,7 +30,7 @@ Partial Public Class eDCalculationofCrossBondingofEHVCableF
     '-------------------------------------------------------------------
     'DataTable 
     '-------------------------------------------------------------------
-    Private eDPopUpForm As eDPopUpF
+    Private eDPopUpForm As New eDPopUpF
     ''' <summary>
     ''' This table is not WithEvents either, so row and column change events need AddHandler.
     ''' Because it is Private, only this class can replace or fill it.

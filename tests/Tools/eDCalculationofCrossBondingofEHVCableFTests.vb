@@ -1,0 +1,77 @@
+Imports System.IO
+Imports DevComponents.DotNetBar
+Imports NPOI.HSSF.UserModel
+Imports Xunit
+
+Public Class eDCalculationofCrossBondingofEHVCableFTests
+    ''' <summary>The first library cable (66 kV, 240 mm², 65.4 mm overall, 4 mm sheath), 1000 A, 300 mm spacing, 2 km, bonded at 50 %.</summary>
+    Private Shared Function eDOpenCalculated() As dradaRio.eDCalculationofCrossBondingofEHVCableF
+        Dim f = CType(eDParallelOperationOfCablesFTests.eDOpenShown("Cable Selection - EHV System IEC:60287"), dradaRio.eDCalculationofCrossBondingofEHVCableF)
+        Dim eDTimer As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler eDTimer.Tick, Sub()
+                                     Dim eDPopUp = Application.OpenForms.OfType(Of dradaRio.eDPopUpF)().FirstOrDefault(Function(p) p.Visible)
+                                     If eDPopUp Is Nothing Then Return
+                                     eDTimer.Stop()
+                                     f.eDSelectEHVDGT.Rows(0).Selected = True
+                                     eDPopUp.eDSelectB.PerformClick()
+                                 End Sub
+        eDTimer.Start()
+        f.eDSelectEHVConfigurationB.PerformClick()
+        f.LoadCurrentT.Value = 1000 : f.CableRunT.Value = 1 : f.PhaseSpacingT.Value = 300 : f.CableLayingLengthT.Value = 2000
+        f.DrumLengthT.Value = 500 : f.FactorT.Value = 1 : f.BondingAtUnitT.Text = "%" : f.BondingAtT.Value = 50
+        f.ResultB.PerformClick()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub CalculateGivesTheInducedSheathVoltage()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         Assert.Equal(66.0, f.SystemVoltageT.Value)
+                         Assert.Equal(240.0, f.CableSizeT.Value)
+                         ' d = 65.4 − 4 = 61.4 mm; E = I × 2ω × 1e-7 × log10(2S/d) V/m.
+                         Dim eDPerMetre As Double = 1000 * 2 * (2 * Math.PI * 50) * 0.0000001 * Math.Log10(600 / 61.4)
+                         Assert.Equal(61.4, f.SheathDiaTT.Value, 9)
+                         Assert.Equal(eDPerMetre, f.InducedSheathVoltagePerMtrTT.Value, 9)
+                         Assert.Equal(eDPerMetre * 2000, f.TotalInducedSheathVoltageTT.Value, 6)
+                         Assert.Equal(eDPerMetre * 2000 * 0.5, f.InducedSheathVoltageAtMidPointTT.Value, 6)
+                         Assert.True(f.SavedTabT.Enabled)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RefusesEmptyInputAndSavesCopiesReportsDeletes()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         f.PhaseSpacingT.Text = ""
+                         f.ResultB.PerformClick()
+                         Assert.Equal("Null Paramter Is Not Allowed", dradaRio.My.MyProject.Forms.eDMainF.eDFlyTextBody.Text)
+                         Assert.False(f.SavedTabT.Enabled)
+                         f.PhaseSpacingT.Value = 300
+                         f.ResultB.PerformClick()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Cross Bonding of EHV Cable IEC:60287")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "ehv1" : f.EquipmentIDT.Text = "GIS Bay 2"
+                         f.SaveB.PerformClick()
+                         Dim eDRow As DataRow = eDTable.Select("[Design ID]='EHV1'")(0)
+                         Assert.Equal(f.InducedSheathVoltageAtMidPointTT.Value, CDbl(eDRow("Induced Sheath Voltage At Mid Point")), 9)
+                         Dim eDGrid As DataGridView = f.SavedDataGridT
+                         eDGrid.CurrentCell = eDGrid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "EHV1").Cells(0)
+                         f.CreateCopyB.PerformClick()
+                         Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'EHV1%'").Length)
+                         eDGrid.CurrentCell = eDGrid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "EHV1").Cells(0)
+                         Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDCrossBonding" & Date.Now.Ticks & ".xls")
+                         eDParallelOperationOfCablesFTests.eDAnswerSaveDialog(eDFile)
+                         f.ReportB.PerformClick()
+                         Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
+                             Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("CrossBonding")
+                             Assert.Equal("Equipment ID : GIS Bay 2", eDSheet.GetRow(5).GetCell(0).StringCellValue)
+                             Assert.Equal("66", eDSheet.GetRow(9).GetCell(1).ToString)
+                         End Using
+                         f.DeleteB.PerformClick()
+                         Assert.Equal(0, eDTable.Select("[Design ID]='EHV1'").Length)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+End Class
