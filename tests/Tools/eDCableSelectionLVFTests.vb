@@ -79,6 +79,19 @@ Public Class eDCableSelectionLVFTests
     End Sub
 
     <Fact>
+    Public Sub AMotorCablePickedInTheResultGridIsCheckedForTheStartingDropToo()
+        eDOnUIThread(Sub()
+        Dim f = eDOpenWithOrdinaryInput(200)
+        f.MotorisedCB.PerformClick()
+        f.ResultB.PerformClick()
+        f.SelectCableDataGridTT.CurrentCell = f.SelectCableDataGridTT.Rows.Cast(Of DataGridViewRow)().First(Function(r) CDbl(r.Cells("Phase Conductor Size (sq mm)").Value) = 95).Cells(5)
+        f.MotorisedCB.PerformClick()
+        Assert.Equal("1 No. X 95 mm²", f.NoOfCablesSVDTT.WatermarkText)
+        Assert.True(f.StartingVoltageDropTT.Value > 0)
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SaveCopyAndDeleteReachTheProjectTable()
         eDOnUIThread(Sub()
         Dim f = eDOpenWithOrdinaryInput(200)
