@@ -15,6 +15,7 @@ Public Module eDTestProgram
     Private eDAnswerTimer As Windows.Forms.Timer
     Private ReadOnly eDWork As New BlockingCollection(Of Action)
     Private eDUIThread As Thread
+    Private eDUIControl As Control
     Private eDStarted As Boolean
 
     ''' <summary>
@@ -25,6 +26,8 @@ Public Module eDTestProgram
         SyncLock eDWork
             If eDUIThread Is Nothing Then
                 eDUIThread = New Thread(Sub()
+                                            eDUIControl = New Control()
+                                            eDUIControl.CreateControl()
                                             For Each eDStep In eDWork.GetConsumingEnumerable()
                                                 eDStep()
                                             Next
@@ -44,7 +47,17 @@ Public Module eDTestProgram
                            eDDone.Set()
                        End Try
                    End Sub)
-        eDDone.Wait()
+        If Not eDDone.Wait(TimeSpan.FromSeconds(120)) Then
+            ' A window nobody answers would hold every later test: close the modal ones, as a user
+            ' giving up would, and fail this test.
+            eDUIControl.BeginInvoke(New Action(Sub()
+                                                   For Each eDForm In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                                                       eDForm.Close()
+                                                   Next
+                                               End Sub))
+            eDDone.Wait(TimeSpan.FromSeconds(30))
+            Throw New TimeoutException("The test's steps did not finish: a window waited for an answer.")
+        End If
         If eDFault IsNot Nothing Then ExceptionDispatchInfo.Capture(eDFault).Throw()
     End Sub
 
@@ -54,6 +67,11 @@ Public Module eDTestProgram
     ''' </summary>
     Public Function eDOpenTool(ByVal eDTool As String) As Form
         eDStartBehindLicence()
+        ' The tools workspace sits in the main window as an open project puts it, so the tool's Load runs.
+        Dim eDTools = dradaRio.My.MyProject.Forms.eDKProjectToolsF
+        If eDTools.eDKDWTools.Parent IsNot dradaRio.My.MyProject.Forms.eDMainF.eDMainPanel Then dradaRio.My.MyProject.Forms.eDMainF.eDMainPanel.Controls.Add(eDTools.eDKDWTools)
+        eDTools.eDKDWTools.Visible = True
+        eDTools.eDKDWTools.BringToFront()
         Dim eDRow As DataRow = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Project Master Table").Select("[Tools]='" & eDTool & "'")(0)
         eDRow("Tools Permission Status") = True
         dradaRio.My.MyProject.Forms.eDKProjectToolsF.eDProjectToolsOpen(eDTool)
@@ -151,6 +169,23 @@ Public Module eDTestProgram
                 Exit For
             End If
         Next
+    End Sub
+
+    ''' <summary>Answers the program's next save-file (or open-file) dialog as a user would: types the name, clicks Save (Open).</summary>
+    Public Sub eDAnswerFileDialog(ByVal eDFile As String, Optional ByVal eDTitle As String = "dradaRio - Save", Optional ByVal eDButton As String = "Save")
+        Dim eDTimer As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler eDTimer.Tick, Sub()
+                                     For Each eDForm As Form In Application.OpenForms
+                                         If eDForm.Visible AndAlso eDForm.Text.StartsWith(eDTitle) Then
+                                             eDTimer.Stop()
+                                             Dim eDAll As New List(Of Control)(dradaRio.dradaRioGlobals.dradaRioPopulateChildControlList(eDForm))
+                                             eDAll.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = eDFile
+                                             eDAll.OfType(Of Button)().First(Function(b) b.Text.Contains(eDButton)).PerformClick()
+                                             Exit For
+                                         End If
+                                     Next
+                                 End Sub
+        eDTimer.Start()
     End Sub
 
     ''' <summary>Lets the window messages run for a while, as the user waits.</summary>
