@@ -33,10 +33,11 @@ Partial Public Class eDBatterySizingSubstationF
 
         Call DutyTime()
 
-        Dim eDDutyAMP(DutyDataGrid.Rows.Count - 1) As Double
-        Dim eDDutyMinute(DutyDataGrid.Rows.Count - 1) As Double
+        ' Periods are numbered from 1, as the section sums below count them.
+        Dim eDDutyAMP(DutyDataGrid.Rows.Count) As Double
+        Dim eDDutyMinute(DutyDataGrid.Rows.Count) As Double
 
-        Dim eDTotal As Double = DutyDataGrid.Rows.Count - 1
+        Dim eDTotal As Double = DutyDataGrid.Rows.Count
         Dim eDArea(eDTotal) As Object
         Dim eDDutyTime(eDTotal) As Object
         Dim CapacityTotal(eDTotal) As Object
@@ -44,8 +45,8 @@ Partial Public Class eDBatterySizingSubstationF
         Dim eDi As Integer
         For eDi = 0 To DutyDataGrid.Rows.Count - 1
 
-            eDDutyAMP(eDi) = DutyDataGrid.Rows(eDi).Cells("AMP").Value
-            eDDutyMinute(eDi) = DutyDataGrid.Rows(eDi).Cells("DURATION").Value
+            eDDutyAMP(eDi + 1) = DutyDataGrid.Rows(eDi).Cells("AMP").Value
+            eDDutyMinute(eDi + 1) = DutyDataGrid.Rows(eDi).Cells("DURATION").Value
 
         Next
 

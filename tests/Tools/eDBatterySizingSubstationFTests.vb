@@ -1,0 +1,66 @@
+Imports System.IO
+Imports DevComponents.DotNetBar
+Imports NPOI.HSSF.UserModel
+Imports Xunit
+
+Public Class eDBatterySizingSubstationFTests
+    ''' <summary>Opens the tool, enters a 100 A base load for 60 min, a 400 A load in its second minute and a 100 A random load for 10 min, and calculates.</summary>
+    Private Shared Function eDOpenCalculated() As dradaRio.eDBatterySizingSubstationF
+        Dim f = CType(eDPECS_IEE1991FTests.eDOpenShown("Battery Sizing-Substation"), dradaRio.eDBatterySizingSubstationF)
+        f.BLCapacityT.Value = 100 : f.BLFromT.Value = 0 : f.BLToT.Value = 60
+        f.eDBaseLoadAddB.PerformClick()
+        f.NLLoadIDT.Text = "Breaker trip" : f.NLCurrentT.Value = 400 : f.NLFromT.Value = 1 : f.NLToT.Value = 2
+        f.eDNewLoadAddB.PerformClick()
+        f.RandomCapacityT.Value = 100 : f.RandomDurationT.Value = 10 : f.EndofCellVoltT.SelectedIndex = 1 : f.DesignFactorT.Value = 1.1 : f.AgingFactorT.Value = 1.25 : f.RoomTempT.Value = 25
+        f.ResultB.PerformClick()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub CalculateSizesTheCellByTheLargestDutySection()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         ' Duty cycle: 100 A 1 min, 500 A 1 min, 100 A 58 min. To 1.75 V per cell, IEEE 485 sections:
+                         ' S1 = 100 × kT(1) 0.60 = 60; S2 = 100 × kT(2 -> 5) 0.72 + 400 × kT(1) 0.60 = 312;
+                         ' S3 = 100 × 1.85 + 400 × 1.85 − 400 × kT(58 -> 60) 1.85 = 185.
+                         ' Largest 312 Ah + random 100 A × kT(10) 0.85 = 397 Ah, × design 1.1 × ageing 1.25 × temperature 1.00 (25 °C) = 545.875 Ah.
+                         Assert.Equal(3, f.DutyDataGrid.Rows.Count)
+                         Assert.Equal(500.0, CDbl(f.DutyDataGrid.Rows(1).Cells("AMP").Value), 6)
+                         Assert.Equal(58.0, CDbl(f.DutyDataGrid.Rows(2).Cells("DURATION").Value), 6)
+                         Assert.Equal(545.875, f.BatterySizeT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RefusesMissingLoadsAndSavesCopiesReportsDeletes()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         eDAnswerDialogs(eTaskDialogResult.Ok)
+                         f.NLLoadIDT.Text = "Breaker trip"
+                         f.eDNewLoadAddB.PerformClick()
+                         eDWait(300)
+                         Assert.Contains("Duplicate Load ID", String.Join("", eDDialogTexts))
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Battery Sizing-Substation")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "dc1" : f.BatteryIDT.Text = "220V DC"
+                         f.SaveB.PerformClick()
+                         Assert.Equal(545.875, CDbl(eDTable.Select("[Design ID]='DC1'")(0)("Battery Size")), 6)
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "DC1").Cells(0)
+                         f.CreateCopyB.PerformClick()
+                         Assert.Equal(6, eDTable.Select("[Design ID] LIKE 'DC1%'").Length)
+                         Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDBatterySubstation" & Date.Now.Ticks & ".xls")
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "DC1").Cells(0)
+                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDFile)
+                         f.ReportB.PerformClick()
+                         Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
+                             Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("Battery")
+                             Assert.Equal("545.875", eDSheet.GetRow(97).GetCell(1).ToString)
+                             Assert.Equal("Breaker trip", eDSheet.GetRow(38).GetCell(0).ToString)
+                         End Using
+                         f.DeleteB.PerformClick()
+                         Assert.Equal(0, eDTable.Select("[Design ID]='DC1'").Length)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+End Class
