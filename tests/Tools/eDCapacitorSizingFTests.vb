@@ -1,0 +1,72 @@
+Imports System.IO
+Imports DevComponents.DotNetBar
+Imports NPOI.HSSF.UserModel
+Imports Xunit
+
+Public Class eDCapacitorSizingFTests
+    ''' <summary>Opens the tool, corrects 100 kW from PF 0.8 to 0.95 at 415 V with a 7 % detuned bank (clicked on), and calculates.</summary>
+    Private Shared Function eDOpenCalculated() As dradaRio.eDCapacitorSizingF
+        Dim f = CType(eDOpenTool("Capacitor Sizing"), dradaRio.eDCapacitorSizingF)
+        f.SchemeT.SelectedIndex = 0 : f.ProtectiveDeviceT.Text = "MCCB"
+        f.AvgDemandForLoadT.Value = 100 : f.LoadOperatingPFT.Value = 0.8 : f.DesiredPFT.Value = 0.95 : f.RoundedToT.Value = 5
+        f.OperatingVoltageT.Value = 415 : f.OperatingFrequencyT.Value = 50 : f.ShortCircuitRatingT.Value = 15 : f.CapacitorInputChargingCurrentT.Value = 1.5
+        f.DetunedSeriesFactorCB.PerformClick()
+        f.OperatingVoltageToleranceT.Value = 5 : f.DetuningFactorT.Value = 7 : f.CapacitorVoltageRatingT.Value = 480
+        f.ResultB.PerformClick()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub CalculateRatesTheDetunedBankAndItsSwitchgear()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         ' 100 × (0.75 − 0.3287) = 42.13 kVAR -> 43, to the next step of 5: 45 kVAR.
+                         ' Detuned: 415 × 1.05 / 0.93 = 468.5 V < 480 V; 45 × (480/415)² = 60.20 kVAR;
+                         ' 60.20 kVAR × 1.5 / (√3 × 415 V) = 125.6 A -> MCCB 160 A; resonance 50 × √(100/7) = 189 Hz, order 4.
+                         Dim eDBank As Double = 45 * (480 / 415) ^ 2
+                         Dim eDCurrent As Double = eDBank * 1000 * 1.5 / (Math.Sqrt(3) * 415)
+                         Assert.Equal(45.0, f.CapacitorBankRatingBankTT.Value, 6)
+                         Assert.Equal(415 * 1.05 / 0.93, f.CapacitorVoltageRatingRequiredTT.Value, 6)
+                         Assert.Equal(eDBank, f.CapacitorBankRatingFinalTT.Value, 6)
+                         Assert.Equal(4.0, f.HarmonicsOrderTT.Value, 6)
+                         Assert.Equal(eDCurrent, f.CapacitorBankInputCurrentTT.Value, 6)
+                         Assert.Equal(160.0, f.SwitchgearRatingTT.Value, 6)
+                         Assert.Equal(Math.Sqrt(2) * Math.Sqrt(15000 * eDCurrent), f.InrushCurrentTT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RefusesLowCapacitorVoltageAndSavesCopiesReportsDeletes()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         eDAnswerDialogs(eTaskDialogResult.Ok)
+                         f.CapacitorVoltageRatingT.Value = 460
+                         f.ResultB.PerformClick()
+                         Assert.Equal("Enter Capacitor Voltage Rating More Than :469 Volts", dradaRio.My.MyProject.Forms.eDMainF.eDFlyTextBody.Text)
+                         Assert.False(f.SavedTabT.Enabled)
+                         f.CapacitorVoltageRatingT.Value = 480
+                         f.ResultB.PerformClick()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Capacitor Sizing")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "apfc1" : f.EquipmentIDT.Text = "PCC-1"
+                         f.SaveB.PerformClick()
+                         Assert.Equal(160.0, CDbl(eDTable.Select("[Design ID]='APFC1'")(0)("Switchgear Rating Required")), 6)
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "APFC1").Cells(0)
+                         f.CreateCopyB.PerformClick()
+                         Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'APFC1%'").Length)
+                         Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDCapacitor" & Date.Now.Ticks & ".xls")
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "APFC1").Cells(0)
+                         eDAnswerFileDialog(eDFile)
+                         f.ReportB.PerformClick()
+                         Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
+                             Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("Capacitor-Load")
+                             Assert.Equal("Demand Load", eDSheet.GetRow(9).GetCell(1).ToString)
+                             Assert.Equal("160", eDSheet.GetRow(36).GetCell(1).ToString)
+                         End Using
+                         f.DeleteB.PerformClick()
+                         Assert.Equal(0, eDTable.Select("[Design ID]='APFC1'").Length)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+End Class
