@@ -6,7 +6,7 @@ Imports Xunit
 Public Class eDBatterySizingBackUpFTests
     ''' <summary>Opens the tool, adds 4 x 500 W of load through the load fly-out, enters the battery data and calculates.</summary>
     Private Shared Function eDOpenCalculated() As dradaRio.eDBatterySizingBackUpF
-        Dim f = CType(eDPECS_IEE1991FTests.eDOpenShown("Battery Sizing-BackUp"), dradaRio.eDBatterySizingBackUpF)
+        Dim f = CType(eDOpenTool("Battery Sizing-BackUp"), dradaRio.eDBatterySizingBackUpF)
         f.AddDataBS.PerformClick()
         f.DeviceNameT.Text = "Workstation" : f.DeviceUnitT.SelectedIndex = 0 : f.DeviceLoadT.Value = 500 : f.DeviceQtyT.Value = 4
         f.AddLoadB.PerformClick()
@@ -59,7 +59,7 @@ Public Class eDBatterySizingBackUpFTests
                          Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'UPS1%'").Length)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDBatteryBackUp" & Date.Now.Ticks & ".xls")
                          f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "UPS1").Cells(0)
-                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDFile)
+                         eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
                              Dim eDBook = New HSSFWorkbook(eDStream)

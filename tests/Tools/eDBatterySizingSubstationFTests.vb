@@ -6,7 +6,7 @@ Imports Xunit
 Public Class eDBatterySizingSubstationFTests
     ''' <summary>Opens the tool, enters a 100 A base load for 60 min, a 400 A load in its second minute and a 100 A random load for 10 min, and calculates.</summary>
     Private Shared Function eDOpenCalculated() As dradaRio.eDBatterySizingSubstationF
-        Dim f = CType(eDPECS_IEE1991FTests.eDOpenShown("Battery Sizing-Substation"), dradaRio.eDBatterySizingSubstationF)
+        Dim f = CType(eDOpenTool("Battery Sizing-Substation"), dradaRio.eDBatterySizingSubstationF)
         f.BLCapacityT.Value = 100 : f.BLFromT.Value = 0 : f.BLToT.Value = 60
         f.eDBaseLoadAddB.PerformClick()
         f.NLLoadIDT.Text = "Breaker trip" : f.NLCurrentT.Value = 400 : f.NLFromT.Value = 1 : f.NLToT.Value = 2
@@ -51,7 +51,7 @@ Public Class eDBatterySizingSubstationFTests
                          Assert.Equal(6, eDTable.Select("[Design ID] LIKE 'DC1%'").Length)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDBatterySubstation" & Date.Now.Ticks & ".xls")
                          f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "DC1").Cells(0)
-                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDFile)
+                         eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("Battery")

@@ -5,7 +5,7 @@ Imports Xunit
 
 Public Class eDReactorSizingFTests
     Private Shared Function eDOpenCalculated() As dradaRio.eDReactorSizingF
-        Dim f = CType(eDPECS_IEE1991FTests.eDOpenShown("Reactor Sizing"), dradaRio.eDReactorSizingF)
+        Dim f = CType(eDOpenTool("Reactor Sizing"), dradaRio.eDReactorSizingF)
         f.SystemVoltageT.Value = 11 : f.LoadCurrentT.Value = 600 : f.OperatingPFT.Value = 0.8
         f.ExistingShortCircuitLevelT.Value = 600 : f.RestrictedShortCircuitLevelT.Value = 100
         f.ResultB.PerformClick()
@@ -46,7 +46,7 @@ Public Class eDReactorSizingFTests
                          Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'RX1%'").Length)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDReactor" & Date.Now.Ticks & ".xls")
                          f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "RX1").Cells(0)
-                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDFile)
+                         eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("ReactorSizing")
