@@ -1,0 +1,56 @@
+Imports System.IO
+Imports DevComponents.DotNetBar
+Imports NPOI.HSSF.UserModel
+Imports Xunit
+
+Public Class eDHarmonicsKFactorFTests
+    ''' <summary>Opens the tool, loads its sample harmonic spectrum (orders 1 to 11) and calculates by the K-factor method.</summary>
+    Private Shared Function eDOpenCalculated() As dradaRio.eDHarmonicsKFactorF
+        Dim f = CType(eDOpenTool("Harmonics K Factor Calculations"), dradaRio.eDHarmonicsKFactorF)
+        f.SampleDataB.PerformClick()
+        f.KFactorRB.Checked = True
+        f.ResultB.PerformClick()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub CalculateRatesTheTransformerKFactor()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         ' Σ In² = 1 + 0.82² + 0.58² + 0.38² + 0.18² + 0.045² = 2.187625 (RMS 1.479 pu);
+                         ' K = Σ In² n² / Σ In² = 25.406625 / 2.187625 = 11.61 -> K-13.
+                         Assert.Equal(Math.Sqrt(2.187625), f.RMSCurrentT.Value, 6)
+                         Assert.Equal(25.406625 / 2.187625, f.KT.Value, 6)
+                         Assert.Equal("K-13", f.SelectedKRatingT.Text)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SavesCopiesReportsDeletes()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Harmonics K Factor Calculations")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "kf1" : f.EquipmentIDT.Text = "TR-1"
+                         f.SaveB.PerformClick()
+                         Dim eDSaved = eDTable.Select("[Design ID]='KF1'")
+                         Assert.True(eDSaved.Length >= 6)
+                         Assert.Equal("K-13", eDSaved(0)("Selected K Rated"))
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "KF1").Cells(0)
+                         f.CreateCopyB.PerformClick()
+                         Assert.Equal(2 * eDSaved.Length, eDTable.Select("[Design ID] LIKE 'KF1%'").Length)
+                         Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDKFactor" & Date.Now.Ticks & ".xls")
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "KF1").Cells(0)
+                         eDAnswerFileDialog(eDFile)
+                         f.ReportB.PerformClick()
+                         Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
+                             Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("K-Factor")
+                             Assert.Equal("K-13", eDSheet.GetRow(14).GetCell(1).ToString)
+                         End Using
+                         f.DeleteB.PerformClick()
+                         Assert.Equal(0, eDTable.Select("[Design ID]='KF1'").Length)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+End Class
