@@ -138,6 +138,19 @@ Namespace DevComponents.DotNetBar.Controls
     ''' <summary>The project's data grid.</summary>
     Public Class DataGridViewX
         Inherits DataGridView
+
+        Public Sub New()
+            RowTemplate.HeaderCell = New DataGridViewXRowHeaderCell
+        End Sub
+    End Class
+
+    ''' <summary>Row header cell that takes any value as its text (Mono's own takes only strings).</summary>
+    Public Class DataGridViewXRowHeaderCell
+        Inherits DataGridViewRowHeaderCell
+
+        Protected Overrides Function SetValue(rowIndex As Integer, value As Object) As Boolean
+            Return MyBase.SetValue(rowIndex, If(value Is Nothing OrElse TypeOf value Is String, value, Convert.ToString(value, CultureInfo.CurrentCulture)))
+        End Function
     End Class
 
     ''' <summary>Grid cell whose numeric value is shown in its column's display format.</summary>
