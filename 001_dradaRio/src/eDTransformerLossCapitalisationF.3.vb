@@ -242,9 +242,10 @@ Partial Public Class eDTransformerLossCapitalisationF
     ''' </summary>
     Private Sub TRDataGrid_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles TRDataGrid.CellClick
         If TRDataGrid.SelectedRows.Count > 0 Then
-            ' A DBNull library value becomes 0, so the DoubleInput always receives a number.
-            IronLossT.Value = IIf(IsDBNull(TRDataGrid.SelectedRows(0).Cells("No Load Loss (Watt)").Value) = True, 0, TRDataGrid.SelectedRows(0).Cells("No Load Loss (Watt)").Value)
-            CuLossT.Value = IIf(IsDBNull(TRDataGrid.SelectedRows(0).Cells("Full Load Loss (Watt)").Value) = True, 0, TRDataGrid.SelectedRows(0).Cells("Full Load Loss (Watt)").Value)
+            ' A DBNull library value becomes 0, so the DoubleInput always receives a number. The
+            ' library gives watts; the offer losses are in kW.
+            IronLossT.Value = IIf(IsDBNull(TRDataGrid.SelectedRows(0).Cells("No Load Loss (Watt)").Value) = True, 0, TRDataGrid.SelectedRows(0).Cells("No Load Loss (Watt)").Value) / 1000
+            CuLossT.Value = IIf(IsDBNull(TRDataGrid.SelectedRows(0).Cells("Full Load Loss (Watt)").Value) = True, 0, TRDataGrid.SelectedRows(0).Cells("Full Load Loss (Watt)").Value) / 1000
         End If
 
     End Sub

@@ -20,10 +20,10 @@ Partial Public Class eDTransformerLossCapitalisationF
     ''' </summary>
     Dim eDProjectData As DataTable
     ''' <summary>
-    ''' eDPopUpForm is also Nothing until it is created. A single field means only one popup
+    ''' eDPopUpForm is created with the form and holds the offer pop-up. A single field means only one popup
     ''' instance is referenced at a time.
     ''' </summary>
-    Dim eDPopUpForm As eDPopUpF
+    Dim eDPopUpForm As New eDPopUpF
 
     ''' <summary>
     ''' eDCellNo starts at 0 when the form is constructed. Because it is a field and not a local, it
