@@ -65,8 +65,8 @@ Partial Public Class eDTransformerSizingF
                 ' Connected load is the plain sum of kW × quantity, with no load or diversity
                 ' factor.
                 PConnectedLoadkW.Value = (eDLDKW * DR.Cells("DGVQuantity").Value) + PConnectedLoadkW.Value
-                PDemandLoadkW.Value = (((eDLDKW * DR.Cells("DGVQuantity").Value) * DR.Cells("DGVLoadFactor").Value) + PDemandLoadkW.Value) * PDF.Value
-                PDemandLoadkVA.Value = (((eDLDKVA * DR.Cells("DGVQuantity").Value) * DR.Cells("DGVLoadFactor").Value) + PDemandLoadkVA.Value) * PDF.Value
+                PDemandLoadkW.Value = (((eDLDKW * DR.Cells("DGVQuantity").Value) * DR.Cells("DGVLoadFactor").Value) * PDF.Value) + PDemandLoadkW.Value
+                PDemandLoadkVA.Value = (((eDLDKVA * DR.Cells("DGVQuantity").Value) * DR.Cells("DGVLoadFactor").Value) * PDF.Value) + PDemandLoadkVA.Value
             Next
             ' Three-phase current from demand kVA: A = kVA × 1000 / (√3 × V). For example, 100 kVA
             ' at 400 V gives about 144.3 A.
