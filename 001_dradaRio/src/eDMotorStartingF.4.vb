@@ -79,10 +79,10 @@ Partial Public Class eDMotorStartingF
         ' MV or LV table.
         If CType(HTLTCableT, Global.ComponentFactory.Krypton.Toolkit.ButtonSpecAny).Checked = Global.ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
             dradaRioDataGridViewSetup(CableGrid, dradaRioLibraryDataSet.Tables("Cable Data MV"))
-            dradaRioAddColumnName(CableGrid, eDTransformerPopUpF.eDColumnNameCM, "Cable Data MV")
+            dradaRioAddColumnName(CableGrid, eDCablePopUpF.eDColumnNameCM, "Cable Data MV")
         Else
             dradaRioDataGridViewSetup(CableGrid, dradaRioLibraryDataSet.Tables("Cable Data LV"))
-            dradaRioAddColumnName(CableGrid, eDTransformerPopUpF.eDColumnNameCM, "Cable Data LV")
+            dradaRioAddColumnName(CableGrid, eDCablePopUpF.eDColumnNameCM, "Cable Data LV")
         End If
         eDCablePopUpF.ShowDialog(Me)
     End Sub

@@ -17,8 +17,8 @@ Partial Public Class eDMotorStartingF
     ''' These pop-up form fields are Private and declared without WithEvents, so their events cannot
     ''' be handled with a Handles clause. Subscribing needs AddHandler.
     ''' </summary>
-    Private eDTransformerPopUpF As eDPopUpF
-    Private eDCablePopUpF As eDPopUpF
+    Private eDTransformerPopUpF As New eDPopUpF
+    Private eDCablePopUpF As New eDPopUpF
     ''' <summary>
     ''' The Windows Forms designer uses this field name for the container of non-visual components
     ''' it creates, so keep the name and declaration as they are.
