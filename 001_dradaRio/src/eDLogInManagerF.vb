@@ -13,7 +13,11 @@ Public Class eDLogInManagerF
 
     Private Sub eDSaveB_Click(sender As Object, e As EventArgs) Handles eDSaveB.Click
         eDUsersDGV.EndEdit()
-        If dradaRioDataTableStore(dradaRioPWTable, dradaRioMDBConnection) Then DialogResult = DialogResult.OK
+        ' The program database stays split between runs; it is joined only to store the users.
+        dradaRioJoinDataBase()
+        Dim eDStored As Boolean = dradaRioDataTableStore(dradaRioPWTable, dradaRioMDBConnection)
+        dradaRioSplitDataBase()
+        If eDStored Then DialogResult = DialogResult.OK
     End Sub
 
     Private Sub eDCancelB_Click(sender As Object, e As EventArgs) Handles eDCancelB.Click

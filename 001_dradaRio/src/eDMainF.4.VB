@@ -271,6 +271,8 @@ Partial Public Class eDMainF
                 eDKGroup.Items.Add(eDKGroupTripple)
                 eDKGroupButton.ContextMenuStrip = eDContextMenuStrip
                 AddHandler eDContextMenuStrip.ItemClicked, AddressOf eDOpenRibbonButton
+                ' The split button itself (not its list of device tables) opens the device library spreadsheet.
+                AddHandler eDKGroupButton.Click, Sub() eDDeviceLibrarySpreadSheetF.Show(Me)
             End If
             eDDataTable = dradaRioDeviceLibraryDataSet.Tables("Device Library Master Table").DefaultView.ToTable(True, "Device Category", "Device Name")
             For j As Integer = 0 To eDDataTable.Rows.Count - 1
@@ -369,6 +371,10 @@ Partial Public Class eDMainF
 
             dradaRioMainSettingTable.Rows(0)("Add Form") = eDTabSelectionT.Text
             dradaRioMainSettingTable.Rows(0)("Add Icon") = eDTabControlTextT.Text
+            ' The program database stays split between runs; it is joined only to store the settings.
+            dradaRioJoinDataBase()
+            dradaRioDataTableStore(dradaRioMainSettingTable, dradaRioMDBConnection)
+            dradaRioSplitDataBase()
 
             dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Settings Saved Succesfully", MessageBoxIcon.Question, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.Information)
         End If

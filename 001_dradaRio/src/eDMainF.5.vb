@@ -27,7 +27,7 @@ Partial Public Class eDMainF
     Private Sub eDKRGBFileRegistryB_Click(sender As Object, e As EventArgs) Handles eDKRGBFileRegistryB.Click
         ' An empty result means no association exists for .eDTool; only then is registration
         ' tried.
-        If dradaRioFileExtensionRegistryCheck(".eDTool") = "" Then
+        If dradaRioFileExtensionRegistryCheck("eDTool") = "" Then
             'Initiate File Extension Association
             If dradaRioFileExtensionRegister() = True Then
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "File Extension Registered Successfully", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.Information)

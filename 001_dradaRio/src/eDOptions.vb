@@ -22,7 +22,11 @@ Public Class eDOptions
         dradaRioDirectoryTable.Rows(0)("DefaultProjectDirectory") = eDProjectDirT.Text
         dradaRioDirectoryTable.Rows(0)("DefaultReportDirectory") = eDReportDirT.Text
         dradaRioDirectoryTable.Rows(0)("UserBackupDirectory") = eDBackUpDirT.Text
-        If Not dradaRioDataTableStore(dradaRioDirectoryTable, dradaRioMDBConnection) Then Exit Sub
+        ' The program database stays split between runs; it is joined only to store the folders.
+        dradaRioJoinDataBase()
+        Dim eDStored As Boolean = dradaRioDataTableStore(dradaRioDirectoryTable, dradaRioMDBConnection)
+        dradaRioSplitDataBase()
+        If Not eDStored Then Exit Sub
         dradaRioDefaultLibraryDir = If(eDLibraryDirT.Text = "", dradaRioDefaultProgramDir, eDLibraryDirT.Text)
         dradaRioDefaultProjectDir = If(eDProjectDirT.Text = "", dradaRioDefaultProgramDir, eDProjectDirT.Text)
         dradaRioDefaultReportDir = If(eDReportDirT.Text = "", dradaRioDefaultProgramDir, eDReportDirT.Text)
