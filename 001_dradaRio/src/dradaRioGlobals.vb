@@ -861,6 +861,8 @@ Module dradaRioGlobals
         Dim eDDataTableCounter As Integer
         For eDDataTableCounter = 0 To eDDataset.Tables.Count - 1
             If Not dradaRioDataTableStore(eDDataset.Tables(eDDataTableCounter), eDDBConnection) Then Return False
+            ' The tables are read without a key, so the stored rows are read back in place of those held.
+            eDDataset.Tables(eDDataTableCounter).Clear()
             dradaRioDataAdapter.Fill(eDDataset.Tables(eDDataTableCounter))
         Next
         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Is Saved", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Success", "www.velmenia.com", MessageBoxIcon.Information)

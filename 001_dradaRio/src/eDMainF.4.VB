@@ -90,20 +90,6 @@ Partial Public Class eDMainF
         'Enable drawing: user is now allowed to make changes.
         Me.ResumeLayout()
 
-        'Open the project passed to the form
-        If Me.Tag <> "" Then
-            dradaRioProjectName = Me.Tag
-
-            Select Case Path.GetExtension(Me.Tag)
-                Case ".eDTool"
-                    eDOpenProject("Tools")
-                Case ".eDSLD"
-                    eDOpenProject("SLD")
-                Case ".eDPanel"
-                    eDOpenProject("PanelGA")
-            End Select
-        End If
-
     End Sub
 
     Private Sub eDProcessTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles eDProcessTimer.Tick
@@ -140,6 +126,19 @@ Partial Public Class eDMainF
             Next
             eDRecentProjectInitialise()
             eDLoadTrayCalculationMenu()
+            'Open the project passed to the form, once the project data it is compared with is read
+            If Me.Tag <> "" Then
+                dradaRioProjectName = Me.Tag
+
+                Select Case Path.GetExtension(Me.Tag)
+                    Case ".eDTool"
+                        eDOpenProject("Tools")
+                    Case ".eDSLD"
+                        eDOpenProject("SLD")
+                    Case ".eDPanel"
+                        eDOpenProject("PanelGA")
+                End Select
+            End If
 
         End If
 

@@ -253,13 +253,14 @@ Partial Public Class eDMainF
                     "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & dradaRioProjectName)
                 dradaRioDataSetRead(dradaRioProjectMDBConnection, "eDProjectTemp.eD",
                                    dradaRioProjectToolsDataSet, True)
-                ' A Nothing dataset means the read failed. The connection is pointed back at the
+                ' A Nothing dataset means the read failed. The connection and the dataset are pointed back at the
                 ' default project and the screen is reset. Exit Sub skips the MRU and title
                 ' update, and eDCloseProjectScene sets the name to "New Project".
                 If dradaRioProjectToolsDataSet Is Nothing Then
                     dradaRioProjectMDBConnection = New OleDbConnection(
                         "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" &
                         dradaRioDefaultProjectDir & "\" & "dradaRioProject.eDB")
+                    dradaRioProjectToolsDataSet = dradaRioProjectToolsNativeDataSet
                     eDCloseProjectScene()
                     eDSBProgress.Value = 0
                     dradaRioDeskTopNotification("Ready", eDSBProgress.Tag, "Request Completed", 0, eDSBProgress)
@@ -274,6 +275,7 @@ Partial Public Class eDMainF
                     dradaRioProjectMDBConnection = New OleDbConnection(
                         "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" &
                         dradaRioDefaultProjectDir & "\" & "dradaRioProject.eDB")
+                    dradaRioProjectToolsDataSet = dradaRioProjectToolsNativeDataSet
                     eDCloseProjectScene()
                     eDSBProgress.Value = 0
                     dradaRioDeskTopNotification("Ready", eDSBProgress.Tag, "Request Completed", 0, eDSBProgress)
