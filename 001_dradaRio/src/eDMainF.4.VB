@@ -74,7 +74,7 @@ Partial Public Class eDMainF
         End If
         eDKNPowerCalculator.SelectedPage.Controls.Add(eDACDCPowerCalculatorF.eDKNPowerCalculator)
 
-        If dradaRioMainSettingTable.Rows(0)("Add Form") = "Open Tool In New Tab" Then eDTabSelectionT.SelectedIndex = 0 Else eDTabSelectionT.SelectedIndex = 1
+        If dradaRioMainSettingTable.Rows(0)("Add Form") = "Open Tools In New Tab" Then eDTabSelectionT.SelectedIndex = 0 Else eDTabSelectionT.SelectedIndex = 1
 
         If dradaRioMainSettingTable.Rows(0)("Add Icon") = "Text" Then eDTabControlTextT.SelectedIndex = 0 Else eDTabControlTextT.SelectedIndex = 1
 
