@@ -82,6 +82,9 @@ Partial Public Class eDAreaExhaustFanCalculationF
         dradaRioDataGridViewSetup(Me.ExhaustFanDataGridT, dradaRioLibraryDataSet.Tables("Exhaust Fan Data"))
         dradaRioDataGridViewSetup(Me.ExhaustFanDataGridTT, dradaRioLibraryDataSet.Tables("Exhaust Fan Data"))
         dradaRioDataGridViewSetup(Me.AirChangeDataGridT, dradaRioLibraryDataSet.Tables("Air Changes"))
+        ' The results grid makes its handle now: made later, when the results page first shows, it would
+        ' reselect its first row and drop the fan that Calculate selected.
+        Dim eDFanGridHandle As IntPtr = Me.ExhaustFanDataGridTT.Handle
 
         eDDataPopUp.Text = "dradaRio - Air Change Library"
         ' Adding the grid here moves it into the pop-up, because a control has only one parent.

@@ -83,8 +83,8 @@ Partial Public Class eDAreaExhaustFanCalculationF
     ''' </summary>
     Dim eDPowerRating() As Double
     ''' <summary>
-    ''' This field is Nothing until an instance is assigned. It is not created or disposed alongside
+    ''' The air change library pop-up, created with the form. It is not created or disposed alongside
     ''' the designer controls in the components container.
     ''' </summary>
-    Dim eDDataPopUp As eDPopUpF
+    Dim eDDataPopUp As New eDPopUpF
 End Class
