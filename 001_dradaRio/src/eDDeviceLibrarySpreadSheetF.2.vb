@@ -38,7 +38,7 @@ Partial Public Class eDDeviceLibrarySpreadSheetF
     ''' Runs once when the form loads: it caches the current worksheet, fills the font and size
     ''' lists, hooks the cell-edit event and shows 100% zoom.
     ''' </summary>
-    Private Sub eDDeviceLibrarySpreadSheetF_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub eDDeviceLibrarySpreadSheetF_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' This must run before the AddHandler below, because eDWorkSheet is the object the handler
         ' is attached to, and attaching to Nothing throws a NullReferenceException.
         eDWorkSheet = eDSpreadSheet.CurrentWorksheet
@@ -62,5 +62,7 @@ Partial Public Class eDDeviceLibrarySpreadSheetF
         Me.eDTSBTextSize.Items.AddRange(unvell.Common.Toolkit.FontSizeList.Select(Function(f) CObj(f)).ToArray())
         ' Select default zoom level to 100%.
         Me.eDTSBZoom.Text = "100%"
+        ' The sheet is ready only now, so the library table is read into it last.
+        LoadDataTable()
     End Sub
 End Class

@@ -101,7 +101,7 @@ Partial Public Class eDDeviceLibrarySpreadSheetF
         End Select
     End Sub
 
-    Private Sub eDTSMEdit_DropDownItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) Handles eDTSMEdit.DropDownItemClicked
+    Private Sub eDTSMEdit_DropDownItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) Handles eDTSMEdit.DropDownItemClicked, eDTSMSelect.DropDownItemClicked, eDTSMSelectStyle.DropDownItemClicked, eDTSMSelectMode.DropDownItemClicked, eDTSMMove.DropDownItemClicked
         Select Case e.ClickedItem.Name
             Case "eDTSMUnDo"
                 eDTSBUnDo_Click(sender, e)
@@ -214,7 +214,7 @@ Partial Public Class eDDeviceLibrarySpreadSheetF
         End Select
     End Sub
 
-    Private Sub eDTSMSheet_DropDownItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) Handles eDTSMSheet.DropDownItemClicked
+    Private Sub eDTSMSheet_DropDownItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) Handles eDTSMSheet.DropDownItemClicked, eDTSMGroup.DropDownItemClicked, eDTSMUnGroup.DropDownItemClicked, eDTSMSetBody.DropDownItemClicked
         Select Case e.ClickedItem.Name
             Case "eDTSMCellBodyButton"
 
@@ -366,7 +366,7 @@ Partial Public Class eDDeviceLibrarySpreadSheetF
     ''' This uses the same Tag dispatch as the outside borders, applied to both inner directions of
     ''' the selection at once. The outer edges of the selection are left as they are.
     ''' </summary>
-    Private Sub eDTSBInSideLine_Click(sender As Object, e As EventArgs) Handles eDTSBInSideLine.Click, eDTSBInSideLineDashed.Click, eDTSBInSideLineDotted.Click, eDTSBInSideLineSolid.Click
+    Private Sub eDTSBInSideLine_Click(sender As Object, e As EventArgs) Handles eDTSBInSideLine.Click, eDTSBInSideLineBold.Click, eDTSBInSideLineDashed.Click, eDTSBInSideLineDotted.Click, eDTSBInSideLineSolid.Click
         Select Case sender.tag
             Case "Main"
                 eDWorkSheet.SetRangeBorders(eDWorkSheet.SelectionRange, BorderPositions.InsideVertical Or BorderPositions.InsideHorizontal, RangeBorderStyle.BlackSolid)
