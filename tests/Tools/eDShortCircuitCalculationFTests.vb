@@ -108,4 +108,64 @@ Public Class eDShortCircuitCalculationFTests
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub SourcesInParallelGiveTheSourceLevelAndTheirReport()
+        eDOnUIThread(Sub()
+                         Dim f = CType(eDOpenTool("Distribution Network Short Circuit Calculations"), dradaRio.eDShortCircuitCalculationF)
+                         Dim eDInput = Function(eDName As String) CType(f.Controls.Find(eDName, True)(0), DevComponents.Editors.DoubleInput)
+                         f.BaseMVAT.Value = 100 : f.UnitT.Text = "MVA"
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         Do While f.SourceDG.Rows.Count > 0
+                             f.SourceDG.Rows(0).Selected = True
+                             f.DeleteSourceB.PerformClick()
+                         Loop
+                         f.SourceTypeTT.SelectedIndex = 0
+                         For Each eDSource In {("G1", 500.0), ("G2", 250.0)}
+                             f.SourceNameTT.Text = eDSource.Item1 : eDInput("SCLevelTT").Value = eDSource.Item2
+                             f.AddSourceB.PerformClick()
+                         Next
+                         f.CalculateSourceB.PerformClick()
+                         ' 100/500 = 0.2 pu in parallel with 100/250 = 0.4 pu: 0.1333 pu, 750 MVA, 750 / (√3 × 11) kA.
+                         Assert.Equal(750.0, eDInput("TotalSourceSCMVATT").Value, 6)
+                         Assert.Equal(750 / (Math.Sqrt(3) * 11), eDInput("TotalSourceSCkATT").Value, 6)
+                         f.SelectSourceB.PerformClick()
+                         Assert.Equal(750.0, f.SourceSCLevelT.Value, 6)
+                         Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDSource" & Date.Now.Ticks & ".xls")
+                         f.SourceDG.Rows(0).Selected = True
+                         eDAnswerFileDialog(eDFile)
+                         f.ReportSourceB.PerformClick()
+                         Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
+                             Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("Source")
+                             Assert.Equal(750.0, CDbl(eDSheet.GetRow(8).GetCell(5).ToString), 6)
+                             Assert.Equal("G2", eDSheet.GetRow(13).GetCell(1).ToString)
+                         End Using
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EachBranchElementAddsItsLibraryImpedanceInSeries()
+        eDOnUIThread(Sub()
+                         Dim f = CType(eDOpenTool("Distribution Network Short Circuit Calculations"), dradaRio.eDShortCircuitCalculationF)
+                         f.BaseMVAT.Value = 100 : f.SourceSCLevelT.Value = 500
+                         f.ResultB.PerformClick()
+                         ' 10 m of the first library entry: Z × 10 / 1000 over kV² / 100, in series with the 0.2 pu source
+                         ' (at 11 kV), or with the source and the 5 pu transformer (the LV busbar, at 0.433 kV).
+                         For Each eDItem In {(f.eDKAddMVCable, "MV Cable", 11.0, 0.2), (f.eDKAddOHC, "Overhead Conductor", 11.0, 0.2), (f.EHVCableToolStripMenuItem, "EHV Cable", 11.0, 0.2), (f.eDKAddBusbar, "Busbar", 0.433, 5.2)}
+                             eDTree(f).SelectedNode = eDTree(f).AllNodes(0)
+                             If eDItem.Item2 = "Busbar" Then
+                                 eDAddElement(f, f.eDKAddTR, Function(r) CDbl(r.Cells("Rated Output (kVA)").Value) = 1000)
+                                 eDTree(f).SelectedNode = eDTree(f).AllNodes(0).Children.Last()
+                             End If
+                             eDAddElement(f, eDItem.Item1, Function(r) True)
+                             Dim eDAdded = CType(eDTree(f).SelectedNode.Children.Last().Tag, dradaRio.eDElements)
+                             Assert.Equal(eDItem.Item2, eDAdded.eDElementType)
+                             Assert.True(eDAdded.eDElementImpedanceOhm > 0)
+                             Dim eDPU As Double = eDAdded.eDElementImpedanceOhm * 10 / 1000 / (eDItem.Item3 ^ 2 / 100)
+                             Assert.Equal(100 / (eDItem.Item4 + eDPU), eDAdded.eDElementMVAsc, 2)
+                         Next
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
 End Class
