@@ -31,7 +31,7 @@ Partial Public Class eDDGSizingF
     ''' </summary>
     Dim eDFileStream As Stream
     Dim eDWorkSheet As Worksheet
-    Dim eDDataPopUpF As eDPopUpF
+    Dim eDDataPopUpF As New eDPopUpF
     ''' <summary>
     ''' The array is declared with no bounds, so it is Nothing until ReDim or assignment. Indexing
     ''' it or reading Length before then throws NullReferenceException.
