@@ -50,6 +50,7 @@ Public Class eDeExcelTests
                              Assert.False(eDSheet.Cells("F4").Style.Bold)
                              eDViewer.fontBold.PerformClick()
                              Assert.False(eDSheet.Cells("E2").Style.Bold)
+                             Assert.False(eDViewer.basicTextStyleBold.Checked)
                              eDViewer.fontGrowFont.PerformClick()
                              Assert.Equal(11.0F, eDSheet.Cells("E3").Style.FontSize)
                              eDViewer.basicTextAlignCenter.PerformClick()

@@ -65,7 +65,7 @@ Partial Public Class eDeExcel
 
     ''' <summary>
     ''' Bold, italic, underline and strikethrough each turn over the state of the selection's first
-    ''' cell and give it to every selected cell.
+    ''' cell and give it to every selected cell, from the Basic Text and the Format Text buttons alike.
     ''' </summary>
     Private Sub eDFontStyle_Click(sender As Object, e As EventArgs) Handles basicTextStyleBold.Click, fontBold.Click, basicTextStyleItalic.Click, fontItalic.Click, basicTextStyleUnderline.Click, fontUnderline.Click, fontStrikethrough.Click
         Dim eDFirst As CellStyle = eDWorksheet.Cells(eDWorksheet.SelectionRange.Row, eDWorksheet.SelectionRange.Col).Style
@@ -75,6 +75,8 @@ Partial Public Class eDeExcel
         If sender Is basicTextStyleUnderline OrElse sender Is fontUnderline Then eDStyle.Underline = Not eDFirst.Underline
         If sender Is fontStrikethrough Then eDStyle.Strikethrough = Not eDFirst.Strikethrough
         eDWorksheet.SetRangeStyles(eDWorksheet.SelectionRange, eDStyle)
+        ' The check buttons show the style the selection now has.
+        basicTextStyleBold.Checked = eDFirst.Bold : basicTextStyleItalic.Checked = eDFirst.Italic : basicTextStyleUnderline.Checked = eDFirst.Underline
     End Sub
 
     ''' <summary>Each selected cell's font grows or shrinks by one point, down to one point.</summary>
