@@ -11,14 +11,14 @@ Public Class dradaRioProjectTests
     Private Shared Function eDNewProject() As String
         eDStartBehindLicence()
         Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDProject" & Date.Now.Ticks & ".eDTool")
-        eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDFile, "dradaRio - Create New Project")
+        eDAnswerFileDialog(eDFile, "dradaRio - Create New Project")
         dradaRio.My.MyProject.Forms.eDMainF.eDKQANew.PerformClick()
         Return eDFile
     End Function
 
     ''' <summary>Opens a project with the Open button, answering its file dialog.</summary>
     Private Shared Sub eDOpenProject(ByVal eDFile As String)
-        eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDFile, "dradaRio - Open Project", "Open")
+        eDAnswerFileDialog(eDFile, "dradaRio - Open Project", "Open")
         dradaRio.My.MyProject.Forms.eDMainF.eDKQAOpen.PerformClick()
     End Sub
 
@@ -103,7 +103,7 @@ Public Class dradaRioProjectTests
                          Dim eDCopy As String = eDFile.Replace(".eDTool", "-copy.eDTool")
                          Dim eDSaveAs As Object = GetType(dradaRio.eDMainF).GetProperty("eDKRGBSaveAs", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(m)
                          eDAnswerDialogs(eTaskDialogResult.Ok)
-                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDCopy, "dradaRio - Create New Project")
+                         eDAnswerFileDialog(eDCopy, "dradaRio - Create New Project")
                          eDSaveAs.PerformClick()
                          Assert.True(File.Exists(eDCopy))
                          eDAnswerDialogs(eTaskDialogResult.Yes)
@@ -115,7 +115,7 @@ Public Class dradaRioProjectTests
                              Activator.CreateInstance(eDProgram.GetType("System.Data.OleDb.OleDbCommand"), eDSql, eDConnection).ExecuteNonQuery()
                          Next
                          eDConnection.Close()
-                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDCopy, "dradaRio - Open Project", "Open")
+                         eDAnswerFileDialog(eDCopy, "dradaRio - Open Project", "Open")
                          m.eDKRGBUpgradeProject.PerformClick()
                          Assert.Contains(eDDialogTexts, Function(t) t.Contains("Upgrade Project..From: 1.0.0.3 To: " & dradaRioProjectToolsNativeDataSet.Tables("Project Master Table").Rows(0)("VNo")))
                          Assert.Contains(eDDialogTexts, Function(t) t.Contains("Project Is Upgraded"))

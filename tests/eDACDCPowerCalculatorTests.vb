@@ -7,12 +7,6 @@ Public Class eDACDCPowerCalculatorTests
         Return dradaRio.My.MyProject.Forms.eDACDCPowerCalculatorF
     End Function
 
-    Private Shared Function eDPick(ByVal eDCombo As ComboBox, ByVal eDText As String) As Integer
-        For eDIndex As Integer = 0 To eDCombo.Items.Count - 1
-            If eDCombo.Items(eDIndex).ToString() = eDText Then eDCombo.SelectedIndex = eDIndex : Return eDIndex
-        Next
-        Throw New ArgumentException(eDText & " is not offered")
-    End Function
 
     <Fact>
     Public Sub ThreePhaseCurrentAndDCPowerFollowTheHandCalculation()

@@ -72,7 +72,7 @@ Public Class eDAssortedEarthingCalculationFTests
                          Assert.Equal("AE1", f.DesignIDT.Text)
                          Assert.Equal(10.0, CDbl(f.eDSpreadSheet.Worksheets(4).Cells("B10").Data))
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDAssorted" & Guid.NewGuid().ToString("N") & ".xls")
-                         eDAnswerSaveDialog(eDFile)
+                         eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
                          Assert.Contains(eDDialogTexts, Function(t) t.Contains("Report Generated"))
                          Assert.Equal("Touch Voltage Is Within Limits", eDReportSheet(eDFile, "STEP-TOUCH").GetRow(20).GetCell(1).ToString())

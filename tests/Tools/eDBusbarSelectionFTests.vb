@@ -6,7 +6,7 @@ Imports Xunit
 Public Class eDBusbarSelectionFTests
     ''' <summary>Opens the tool for 500 kW, 3 phase, 415 V, PF 0.8, copper TP+N+E, 40 °C ambient, 65 °C busbar, 50 m, 2.5 % drop limit.</summary>
     Private Shared Function eDOpenWithInput() As dradaRio.eDBusbarSelectionF
-        Dim f = CType(eDPECS_IEE1991FTests.eDOpenShown("Busbar Selection"), dradaRio.eDBusbarSelectionF)
+        Dim f = CType(eDOpenTool("Busbar Selection"), dradaRio.eDBusbarSelectionF)
         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.PhaseT, "3")
         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.OperatingVoltageT, "415")
         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.PhaseConductorMaterialT, "CU")
@@ -61,7 +61,7 @@ Public Class eDBusbarSelectionFTests
                          Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'BS1*'").Length)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDBusbarSel" & Date.Now.Ticks & ".xls")
                          f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "BS1").Cells("DesignID")
-                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDFile)
+                         eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("BusbarSizing")

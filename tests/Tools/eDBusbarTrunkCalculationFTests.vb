@@ -9,7 +9,7 @@ Public Class eDBusbarTrunkCalculationFTests
     ''' (row, then Select), and adds tap-offs of 100 kW at 20 m and 50 kW at 30 m on 415 V, 3 phase, PF 0.85.
     ''' </summary>
     Private Shared Function eDOpenWithLoads() As dradaRio.eDBusbarTrunkCalculationF
-        Dim f = CType(eDPECS_IEE1991FTests.eDOpenShown("Busbar Trunking Calculations"), dradaRio.eDBusbarTrunkCalculationF)
+        Dim f = CType(eDOpenTool("Busbar Trunking Calculations"), dradaRio.eDBusbarTrunkCalculationF)
         f.PhaseT.SelectedIndex = 1 : f.VoltageT.Value = 415 : f.PFT.Value = 0.85 : f.LengthT.Value = 100
         Dim eDTimer As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler eDTimer.Tick, Sub()
@@ -86,7 +86,7 @@ Public Class eDBusbarTrunkCalculationFTests
                          Assert.Equal(4, eDTable.Select("[Design ID] LIKE 'BT1*'").Length)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDBusbarTrunk" & Date.Now.Ticks & ".xls")
                          f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "BT1").Cells("DesignID")
-                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDFile)
+                         eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("Busbar Trunk")

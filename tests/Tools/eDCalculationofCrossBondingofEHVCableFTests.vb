@@ -6,7 +6,7 @@ Imports Xunit
 Public Class eDCalculationofCrossBondingofEHVCableFTests
     ''' <summary>The first library cable (66 kV, 240 mm², 65.4 mm overall, 4 mm sheath), 1000 A, 300 mm spacing, 2 km, bonded at 50 %.</summary>
     Private Shared Function eDOpenCalculated() As dradaRio.eDCalculationofCrossBondingofEHVCableF
-        Dim f = CType(eDParallelOperationOfCablesFTests.eDOpenShown("Cable Selection - EHV System IEC:60287"), dradaRio.eDCalculationofCrossBondingofEHVCableF)
+        Dim f = CType(eDOpenTool("Cable Selection - EHV System IEC:60287"), dradaRio.eDCalculationofCrossBondingofEHVCableF)
         Dim eDTimer As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler eDTimer.Tick, Sub()
                                      Dim eDPopUp = Application.OpenForms.OfType(Of dradaRio.eDPopUpF)().FirstOrDefault(Function(p) p.Visible)
@@ -62,7 +62,7 @@ Public Class eDCalculationofCrossBondingofEHVCableFTests
                          Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'EHV1%'").Length)
                          eDGrid.CurrentCell = eDGrid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "EHV1").Cells(0)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDCrossBonding" & Date.Now.Ticks & ".xls")
-                         eDParallelOperationOfCablesFTests.eDAnswerSaveDialog(eDFile)
+                         eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("CrossBonding")

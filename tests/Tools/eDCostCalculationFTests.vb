@@ -59,7 +59,7 @@ Public Class eDCostCalculationFTests
                          Assert.Equal("EC1", f.DesignIDT.Text)
                          Assert.Equal("20 x 3", f.eMemberDataGrid.Rows.Cast(Of DataGridViewRow)().Single().Cells("SDesignationGT").Value)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDCost" & Guid.NewGuid().ToString("N") & ".xls")
-                         eDAnswerSaveDialog(eDFile)
+                         eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
                          Dim eDSheet = eDReportSheet(eDFile, "Calculation")
                          Assert.Equal("STEEL", eDSheet.GetRow(11).GetCell(0).ToString())
@@ -73,7 +73,7 @@ Public Class eDCostCalculationFTests
                          Assert.Empty(eDTable.Select("[Design ID]='EC1'"))
                          Assert.Single(eDTable.Select("[Design ID] LIKE 'EC1*'"))
                          Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDCost" & Guid.NewGuid().ToString("N") & ".eDx")
-                         eDAnswerSaveDialog(eDScratch)
+                         eDAnswerFileDialog(eDScratch)
                          f.eDSaveProject.PerformClick()
                          Dim eDSaved As New DataSet
                          eDSaved.ReadXml(eDScratch)
@@ -95,19 +95,6 @@ Friend Module eDEarthingTestDialogs
         Return eDOpenTool(eDTool)
     End Function
 
-    Friend Sub eDAnswerSaveDialog(ByVal eDFile As String)
-        Dim eDTimer As New Windows.Forms.Timer With {.Interval = 100}
-        AddHandler eDTimer.Tick, Sub()
-                                     Dim eDDialog = dradaRio.My.MyProject.Forms.eDMainF.eDSaveDlg
-                                     Dim eDFlags = BindingFlags.NonPublic Or BindingFlags.Instance
-                                     Dim eDButton = CType(GetType(FileDialog).GetField("openSaveButton", eDFlags).GetValue(eDDialog), Button)
-                                     If eDButton Is Nothing OrElse eDButton.FindForm() Is Nothing OrElse Not eDButton.FindForm().Visible Then Return
-                                     eDTimer.Stop()
-                                     CType(GetType(FileDialog).GetField("fileNameComboBox", eDFlags).GetValue(eDDialog), ComboBox).Text = eDFile
-                                     eDButton.PerformClick()
-                                 End Sub
-        eDTimer.Start()
-    End Sub
 
     Friend Sub eDPick(ByVal eDCombo As ComboBox, ByVal eDText As String)
         For eDIndex As Integer = 0 To eDCombo.Items.Count - 1

@@ -6,7 +6,7 @@ Imports Xunit
 Public Class eDDCCableSizingCalculationFTests
     ''' <summary>10 kW at 220 V (45.45 A), 1C XLPE cables in air, 100 m, 70 °C, 5 % drop allowed, 1 kA for 0.01 s.</summary>
     Private Shared Function eDOpenCalculated() As dradaRio.eDDCCableSizingCalculationF
-        Dim f = CType(eDParallelOperationOfCablesFTests.eDOpenShown("Cable Selection - DC Cable"), dradaRio.eDDCCableSizingCalculationF)
+        Dim f = CType(eDOpenTool("Cable Selection - DC Cable"), dradaRio.eDDCCableSizingCalculationF)
         f.OperatingLoadT.Value = 10 : f.UnitT.Text = "KW" : f.OperatingVoltageT.Value = 220
         f.CoreT.Text = "1C" : f.InsulationTypeT.Text = "XLPE" : f.InstalationMethodT.Text = "Air"
         f.CableLengthT.Value = 100 : f.FinalCableTempT.Value = 70 : f.NominalVoltageDropLimitT.Value = 5
@@ -58,7 +58,7 @@ Public Class eDDCCableSizingCalculationFTests
                          Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'DC1%'").Length)
                          eDGrid.CurrentCell = eDGrid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "DC1").Cells(0)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDDCCable" & Date.Now.Ticks & ".xls")
-                         eDParallelOperationOfCablesFTests.eDAnswerSaveDialog(eDFile)
+                         eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("DC System")

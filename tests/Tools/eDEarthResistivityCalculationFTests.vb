@@ -70,7 +70,7 @@ Public Class eDEarthResistivityCalculationFTests
                          Assert.Equal("ER1", f.DesignIDT.Text)
                          Assert.Equal(2, f.DirectionDataGridIP.Rows.Count)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDSoil" & Guid.NewGuid().ToString("N") & ".xls")
-                         eDAnswerSaveDialog(eDFile)
+                         eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
                          Dim eDSheet = eDReportSheet(eDFile, "SOIL RESISTIVITY")
                          Assert.Equal(12, CDbl(eDSheet.GetRow(11).GetCell(2).ToString()))

@@ -66,7 +66,7 @@ Public Class eDEarthingNetworkCalculationFTests
                          Assert.Equal("EN1", f.DesignIDT.Text)
                          Assert.Equal(25, eDFind(f, "SoilResistivityT").Value)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDNetwork" & Guid.NewGuid().ToString("N") & ".xls")
-                         eDAnswerSaveDialog(eDFile)
+                         eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
                          Dim eDSheet = eDReportSheet(eDFile, "BURIED")
                          Assert.Equal("ROD", eDSheet.GetRow(11).GetCell(0).ToString())

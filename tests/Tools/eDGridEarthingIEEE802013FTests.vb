@@ -64,7 +64,7 @@ Public Class eDGridEarthingIEEE802013FTests
                          Assert.Equal("GE1", f.DesignIDT.Text)
                          Assert.Equal(50, f.SoilResistivityT.Value)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDGrid" & Guid.NewGuid().ToString("N") & ".xls")
-                         eDAnswerSaveDialog(eDFile)
+                         eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
                          Dim eDSheet = eDReportSheet(eDFile, "GE-IEEE80")
                          Assert.Equal(eDSpacing, CDbl(eDSheet.GetRow(42).GetCell(4).ToString()), 9)

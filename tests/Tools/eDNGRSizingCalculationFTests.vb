@@ -5,7 +5,7 @@ Imports Xunit
 
 Public Class eDNGRSizingCalculationFTests
     Private Shared Function eDOpenCalculated() As dradaRio.eDNGRSizingCalculationF
-        Dim f = CType(eDPECS_IEE1991FTests.eDOpenShown("NGR Sizing"), dradaRio.eDNGRSizingCalculationF)
+        Dim f = CType(eDOpenTool("NGR Sizing"), dradaRio.eDNGRSizingCalculationF)
         f.RatingT.Value = 2000 : f.VoltageHVT.Value = 11 : f.VoltageLVT.Value = 0.433
         f.AllowedFaultCurrentHVT.Value = 100 : f.AllowedFaultCurrentLVT.Value = 50
         f.ResultB.PerformClick()
@@ -56,7 +56,7 @@ Public Class eDNGRSizingCalculationFTests
                          Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'NGR1%'").Length)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDNGR" & Date.Now.Ticks & ".xls")
                          f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "NGR1").Cells(0)
-                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDFile)
+                         eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("NGR")

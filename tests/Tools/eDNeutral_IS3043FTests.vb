@@ -5,7 +5,7 @@ Imports Xunit
 
 Public Class eDNeutral_IS3043FTests
     Private Shared Function eDOpenCalculated() As dradaRio.eDNeutral_IS3043F
-        Dim f = CType(eDPECS_IEE1991FTests.eDOpenShown("Neutral Earthing Conductor Sizing IS:3043"), dradaRio.eDNeutral_IS3043F)
+        Dim f = CType(eDOpenTool("Neutral Earthing Conductor Sizing IS:3043"), dradaRio.eDNeutral_IS3043F)
         f.TrkVARatingT.Value = 2000 : f.PercentageimpedanceT.Value = 6.25 : f.PrimaryvoltageT.Value = 11 : f.SecondaryvoltageT.Value = 0.433
         f.UnbalancedAllowedT.Value = 100 : f.NeutralLoadOnT.SelectedIndex = 1
         f.CalculateBS.PerformClick()
@@ -59,7 +59,7 @@ Public Class eDNeutral_IS3043FTests
                          Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'PEN1%'").Length)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDPEN" & Date.Now.Ticks & ".xls")
                          f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "PEN1").Cells(0)
-                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDFile)
+                         eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("EarthSizingIS3043")

@@ -5,7 +5,7 @@ Imports Xunit
 
 Public Class eDPECS_BS74301991FTests
     Private Shared Function eDOpenCalculated() As dradaRio.eDPECS_BS74301991F
-        Dim f = CType(eDPECS_IEE1991FTests.eDOpenShown("Protective Earthing Conductor Sizing BS:7430"), dradaRio.eDPECS_BS74301991F)
+        Dim f = CType(eDOpenTool("Protective Earthing Conductor Sizing BS:7430"), dradaRio.eDPECS_BS74301991F)
         f.ShortCircuitCurrentT.Value = 10 : f.ShortCircuitClearingTimeT.SelectedIndex = 0 : f.CorrosionAllowanceT.Value = 10
         f.InitialTemperatureT.Value = 40 : f.FinalTemperatureT.Value = 500 : f.PhaseConductorCossSectionT.Value = 100
         f.ResultB.PerformClick()
@@ -71,7 +71,7 @@ Public Class eDPECS_BS74301991FTests
                          Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'BS1%'").Length)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDPECSBS" & Date.Now.Ticks & ".xls")
                          f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "BS1").Cells(0)
-                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDFile)
+                         eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("EarthSizingBS7430")
@@ -81,7 +81,7 @@ Public Class eDPECS_BS74301991FTests
                          Assert.Equal(0, eDTable.Select("[Design ID]='BS1'").Length)
                          ' The special calculation exports to its own template, sheet BS7430.
                          Dim eDSpecial As String = Path.Combine(Path.GetTempPath(), "eDBS7430Special" & Date.Now.Ticks & ".xls")
-                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDSpecial)
+                         eDAnswerFileDialog(eDSpecial)
                          f.ExportExcelB.PerformClick()
                          Using eDStream As New FileStream(eDSpecial, FileMode.Open, FileAccess.Read)
                              Assert.NotNull(New HSSFWorkbook(eDStream).GetSheet("BS7430"))

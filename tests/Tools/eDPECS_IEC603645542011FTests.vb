@@ -5,7 +5,7 @@ Imports Xunit
 
 Public Class eDPECS_IEC603645542011FTests
     Private Shared Function eDOpenCalculated() As dradaRio.eDPECS_IEC603645542011F
-        Dim f = CType(eDPECS_IEE1991FTests.eDOpenShown("Protective Earthing Conductor Sizing IEC:60364"), dradaRio.eDPECS_IEC603645542011F)
+        Dim f = CType(eDOpenTool("Protective Earthing Conductor Sizing IEC:60364"), dradaRio.eDPECS_IEC603645542011F)
         f.PECMaterialT.SelectedIndex = 2 : f.eDAutoCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked
         f.ShortCircuitCurrentT.Value = 25 : f.ShortCircuitClearingTimeT.SelectedIndex = 0 : f.CorrosionAllowanceT.Value = 10
         f.InitialTemperatureT.Value = 40 : f.FinalTemperatureT.Value = 395 : f.PhaseConductorCossSectionT.Value = 95
@@ -56,7 +56,7 @@ Public Class eDPECS_IEC603645542011FTests
                          Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'IEC1%'").Length)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDPECSIEC" & Date.Now.Ticks & ".xls")
                          f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "IEC1").Cells(0)
-                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDFile)
+                         eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("EarthSizing-IEC 60364")

@@ -4,35 +4,10 @@ Imports NPOI.HSSF.UserModel
 Imports Xunit
 
 Public Class eDPECS_IEE1991FTests
-    ''' <summary>Opens a tool as the tools list does, with the tools workspace in the main window as an open project puts it, so its Load runs.</summary>
-    Friend Shared Function eDOpenShown(ByVal eDTool As String) As Form
-        eDStartBehindLicence()
-        Dim eDTools = dradaRio.My.MyProject.Forms.eDKProjectToolsF
-        If eDTools.eDKDWTools.Parent IsNot dradaRio.My.MyProject.Forms.eDMainF.eDMainPanel Then dradaRio.My.MyProject.Forms.eDMainF.eDMainPanel.Controls.Add(eDTools.eDKDWTools)
-        eDTools.eDKDWTools.Visible = True
-        eDTools.eDKDWTools.BringToFront()
-        Return eDOpenTool(eDTool)
-    End Function
 
-    ''' <summary>Answers the program's save-file (or open-file) dialog as a user would: types the name, clicks Save (Open).</summary>
-    Friend Shared Sub eDAnswerSaveDialog(ByVal eDFile As String, Optional ByVal eDTitle As String = "dradaRio - Save", Optional ByVal eDButton As String = "Save")
-        Dim eDTimer As New Windows.Forms.Timer With {.Interval = 100}
-        AddHandler eDTimer.Tick, Sub()
-                                     For Each eDForm As Form In Application.OpenForms
-                                         If eDForm.Visible AndAlso eDForm.Text.StartsWith(eDTitle) Then
-                                             eDTimer.Stop()
-                                             Dim eDAll As New List(Of Control)(dradaRio.dradaRioGlobals.dradaRioPopulateChildControlList(eDForm))
-                                             eDAll.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = eDFile
-                                             eDAll.OfType(Of Button)().First(Function(b) b.Text.Contains(eDButton)).PerformClick()
-                                             Exit For
-                                         End If
-                                     Next
-                                 End Sub
-        eDTimer.Start()
-    End Sub
 
     Private Shared Function eDOpenCalculated() As dradaRio.eDPECS_IEE1991F
-        Dim f = CType(eDOpenShown("Protective Earthing Conductor Sizing IEE"), dradaRio.eDPECS_IEE1991F)
+        Dim f = CType(eDOpenTool("Protective Earthing Conductor Sizing IEE"), dradaRio.eDPECS_IEE1991F)
         f.ShortCircuitCurrentT.Value = 10 : f.ShortCircuitClearingTimeT.Value = 1 : f.FactorOfSafetyT.Value = 1.5
         f.ResultB.PerformClick()
         Return f
@@ -73,7 +48,7 @@ Public Class eDPECS_IEE1991FTests
                          Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'IEE1%'").Length)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDPECSIEE" & Date.Now.Ticks & ".xls")
                          f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "IEE1").Cells(0)
-                         eDAnswerSaveDialog(eDFile)
+                         eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("EarthSizingIEE1991")

@@ -5,7 +5,7 @@ Imports Xunit
 
 Public Class eDPECS_IEEE802000FTests
     Private Shared Function eDOpenCalculated() As dradaRio.eDPECS_IEEE802000F
-        Dim f = CType(eDPECS_IEE1991FTests.eDOpenShown("Protective Earthing Conductor Sizing IEEE:80"), dradaRio.eDPECS_IEEE802000F)
+        Dim f = CType(eDOpenTool("Protective Earthing Conductor Sizing IEEE:80"), dradaRio.eDPECS_IEEE802000F)
         f.SymmetricalSCCurrentT.Value = 25 : f.SCCurrentClearingTimeT.Value = 1 : f.AmbientTempT.Value = 50 : f.CorrosionAllowanceT.Value = 10
         f.ResultB.PerformClick()
         Return f
@@ -48,7 +48,7 @@ Public Class eDPECS_IEEE802000FTests
                          Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'IEEE1%'").Length)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDPECSIEEE" & Date.Now.Ticks & ".xls")
                          f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "IEEE1").Cells(0)
-                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDFile)
+                         eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("PECSIEEE80")

@@ -5,7 +5,7 @@ Imports Xunit
 
 Public Class eDPECS_IS3043FTests
     Private Shared Function eDOpenCalculated() As dradaRio.eDPECS_IS3043F
-        Dim f = CType(eDPECS_IEE1991FTests.eDOpenShown("Protective Earthing Conductor Sizing IS:3043"), dradaRio.eDPECS_IS3043F)
+        Dim f = CType(eDOpenTool("Protective Earthing Conductor Sizing IS:3043"), dradaRio.eDPECS_IS3043F)
         f.ShortCircuitCurrentT.Value = 10 : f.ShortCircuitClearingTimeT.Value = 1 : f.CorrosionAllowanceT.Value = 10
         f.ResultB.PerformClick()
         Return f
@@ -53,7 +53,7 @@ Public Class eDPECS_IS3043FTests
                          Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'IS1%'").Length)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDPECSIS" & Date.Now.Ticks & ".xls")
                          f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "IS1").Cells(0)
-                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDFile)
+                         eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("EarthSizingIS3043")
@@ -64,11 +64,11 @@ Public Class eDPECS_IS3043FTests
                          Assert.Equal(0, eDTable.Select("[Design ID]='IS1'").Length)
                          ' Scratch work: the calculation saved to a file of its own and opened from it again.
                          Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDPECSIS" & Date.Now.Ticks & ".eDx")
-                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDScratch)
+                         eDAnswerFileDialog(eDScratch)
                          f.eDSaveProject.PerformClick()
                          Assert.True(New FileInfo(eDScratch).Length > 0)
                          f.ShortCircuitCurrentT.Value = 20
-                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDScratch, "dradaRio - Open", "Open")
+                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
                          f.eDOpenProject.PerformClick()
                          Assert.Equal(10.0, f.ShortCircuitCurrentT.Value, 6)
                          Assert.Contains(eDDialogTexts, Function(t) t.Contains("Project Calculation Opened Successfully"))

@@ -6,7 +6,7 @@ Imports Xunit
 Public Class eDPanelBusbarCalculationCUFTests
     ''' <summary>Opens the tool for 2000 A at 90 % minimum voltage on 2 × 100 × 10 mm bare copper a phase, 1 neutral bar, 40 → 65 °C, poorly ventilated 400 × 1200 mm cabinet, phases 182 mm apart, 254 mm high.</summary>
     Private Shared Function eDOpenWithInput() As dradaRio.eDPanelBusbarCalculationCUF
-        Dim f = CType(eDPECS_IEE1991FTests.eDOpenShown("Panel Busbar Sizing Calculations - CU"), dradaRio.eDPanelBusbarCalculationCUF)
+        Dim f = CType(eDOpenTool("Panel Busbar Sizing Calculations - CU"), dradaRio.eDPanelBusbarCalculationCUF)
         For Each eDChoice In {({f.UnitT, "AMP"}), ({f.BusbarSizeMMT, "100 x 10"}), ({f.NeutralBusbarMMT, "100 x 10"}), ({f.QuantityT, "2"}), ({f.NeutralBusT, "1"}),
                             ({f.BusbarInterleavingT, "Without Interleaving"}), ({f.AmbientTempT, "40"}), ({f.FinalTempT, "65"}),                             ({f.InstallationT, "Indoor with poorly ventilated"}), ({f.InsulatingMaterialT, "Bare Conductor"})}
             eDPanelBusbarSizingCalculationCBIPFTests.eDPick(eDChoice(0), eDChoice(1))
@@ -53,7 +53,7 @@ Public Class eDPanelBusbarCalculationCUFTests
                          Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'PCU1*'").Length)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDPanelCU" & Date.Now.Ticks & ".xls")
                          f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "PCU1").Cells("DesignID")
-                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDFile)
+                         eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("BusbarCU")

@@ -13,7 +13,7 @@ Public Class eDPanelBusbarSizingCalculationCBIPFTests
 
     ''' <summary>Opens the tool for 300 A on aluminium at 40 °C ambient, 65 °C final, in a 400 × 300 mm chamber, poorly ventilated, PVC sleeves.</summary>
     Private Shared Function eDOpenWithInput() As dradaRio.eDPanelBusbarSizingCalculationCBIPF
-        Dim f = CType(eDPECS_IEE1991FTests.eDOpenShown("Panel Busbar Sizing Calculations - CBIP"), dradaRio.eDPanelBusbarSizingCalculationCBIPF)
+        Dim f = CType(eDOpenTool("Panel Busbar Sizing Calculations - CBIP"), dradaRio.eDPanelBusbarSizingCalculationCBIPF)
         eDPick(f.MaterialT, "AL") : eDPick(f.AmbientTempT, "40")
         f.UnitT.Text = "AMP" : f.LoadT.Value = 300 : f.VoltageT.Value = 415 : f.PFT.Value = 0.8
         f.BBCHeightT.Value = 400 : f.BBCDepthT.Value = 300
@@ -78,7 +78,7 @@ Public Class eDPanelBusbarSizingCalculationCBIPFTests
                          Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'CBIP1*'").Length)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDCBIP" & Date.Now.Ticks & ".xls")
                          f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "CBIP1").Cells("DesignID")
-                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDFile)
+                         eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("Panel Busbar-CBIP")

@@ -6,7 +6,7 @@ Imports Xunit
 Public Class eDPanelHeatLoadCalculationFTests
     ''' <summary>Opens the tool, picks 10 × MCCB 250 A (15 W a phase, 3 phases) from the device list and enters a 2 × 0.8 × 0.6 m panel.</summary>
     Private Shared Function eDOpenWithDevices() As dradaRio.eDPanelHeatLoadCalculationF
-        Dim f = CType(eDPECS_IEE1991FTests.eDOpenShown("Panel Heat Load Calculations"), dradaRio.eDPanelHeatLoadCalculationF)
+        Dim f = CType(eDOpenTool("Panel Heat Load Calculations"), dradaRio.eDPanelHeatLoadCalculationF)
         f.DeviceHeatLoadGD.CurrentCell = f.DeviceHeatLoadGD.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("PID").Value = 8).Cells("Device Type")
         f.QuantityT.Value = 10
         f.eDSelectB.PerformClick()
@@ -68,7 +68,7 @@ Public Class eDPanelHeatLoadCalculationFTests
                          Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'PHL1*'").Length)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDPanelHeat" & Date.Now.Ticks & ".xls")
                          f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "PHL1").Cells("DesignID")
-                         eDPECS_IEE1991FTests.eDAnswerSaveDialog(eDFile)
+                         eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("PANEL EXHAUST FAN")

@@ -5,7 +5,7 @@ Imports Xunit
 
 Public Class eDParallelOperationOfCablesFTests
     Private Shared Function eDOpenCalculated() As dradaRio.eDParallelOperationOfCablesF
-        Return eDCalculate(CType(eDOpenShown("Parallel Operation Of Cables"), dradaRio.eDParallelOperationOfCablesF))
+        Return eDCalculate(CType(eDOpenTool("Parallel Operation Of Cables"), dradaRio.eDParallelOperationOfCablesF))
     End Function
 
     Private Shared Function eDCalculate(ByVal f As dradaRio.eDParallelOperationOfCablesF) As dradaRio.eDParallelOperationOfCablesF
@@ -16,41 +16,12 @@ Public Class eDParallelOperationOfCablesFTests
         Return f
     End Function
 
-    ''' <summary>
-    ''' Opens the tool as the tools list does, with the tools workspace in the main window as an
-    ''' open project puts it (eDMainF.5.vb), so the tool's page shows and its Load runs.
-    ''' </summary>
-    Friend Shared Function eDOpenShown(ByVal eDTool As String) As Form
-        eDStartBehindLicence()
-        Dim eDMain = dradaRio.My.MyProject.Forms.eDMainF
-        Dim eDTools = dradaRio.My.MyProject.Forms.eDKProjectToolsF
-        If eDTools.eDKDWTools.Parent IsNot eDMain.eDMainPanel Then eDMain.eDMainPanel.Controls.Add(eDTools.eDKDWTools)
-        eDTools.eDKDWTools.Visible = True
-        eDTools.eDKDWTools.BringToFront()
-        Return eDOpenTool(eDTool)
-    End Function
 
-    ''' <summary>Answers the program's save-file dialog as a user would: types the name, clicks Save.</summary>
-    Friend Shared Sub eDAnswerSaveDialog(ByVal eDFile As String)
-        Dim eDTimer As New Windows.Forms.Timer With {.Interval = 100}
-        AddHandler eDTimer.Tick, Sub()
-                                     For Each eDForm As Form In Application.OpenForms
-                                         If eDForm.Visible AndAlso eDForm.Text.StartsWith("dradaRio - Save") Then
-                                             eDTimer.Stop()
-                                             Dim eDAll As New List(Of Control)(dradaRio.dradaRioGlobals.dradaRioPopulateChildControlList(eDForm))
-                                             eDAll.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = eDFile
-                                             eDAll.OfType(Of Button)().First(Function(b) b.Text.Contains("Save")).PerformClick()
-                                             Exit For
-                                         End If
-                                     Next
-                                 End Sub
-        eDTimer.Start()
-    End Sub
 
     <Fact>
     Public Sub CalculateSharesTheLoadByImpedance()
         eDOnUIThread(Sub()
-                         Dim f = CType(eDOpenShown("Parallel Operation Of Cables"), dradaRio.eDParallelOperationOfCablesF)
+                         Dim f = CType(eDOpenTool("Parallel Operation Of Cables"), dradaRio.eDParallelOperationOfCablesF)
                          ' Cable 1 picked from the library: the first 415 V cable of the filtered list.
                          Dim eDPicked As New List(Of Double)
                          Dim eDTimer As New Windows.Forms.Timer With {.Interval = 100}
@@ -106,7 +77,7 @@ Public Class eDParallelOperationOfCablesFTests
                          Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'POC1%'").Length)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDParallel" & Date.Now.Ticks & ".xls")
                          f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "POC1").Cells(0)
-                         eDAnswerSaveDialog(eDFile)
+                         eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("ParallelCable")

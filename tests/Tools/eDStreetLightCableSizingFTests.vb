@@ -6,7 +6,7 @@ Imports Xunit
 Public Class eDStreetLightCableSizingFTests
     ''' <summary>230 V, PF 0.9, 150 W fittings with 15 W choke loss every 30 m along 1 km, on the first cable of the LV library.</summary>
     Private Shared Function eDOpenCalculated() As dradaRio.eDStreetLightCableSizingF
-        Dim f = CType(eDParallelOperationOfCablesFTests.eDOpenShown("Cable Selection - Street Light"), dradaRio.eDStreetLightCableSizingF)
+        Dim f = CType(eDOpenTool("Cable Selection - Street Light"), dradaRio.eDStreetLightCableSizingF)
         f.VoltageT.Value = 230 : f.PowerFactorT.Value = 0.9 : f.FittingTypeT.Text = "LED 150 W"
         f.FixtureWattT.Value = 150 : f.ChockLossT.Value = 15 : f.SpanT.Value = 30 : f.PreLoadT.Value = 0
         f.VoltageDropRoadLengthRB.Checked = True : f.VoltDropForRoadLengthTT.Value = 1
@@ -67,7 +67,7 @@ Public Class eDStreetLightCableSizingFTests
                          Assert.Equal(68, eDTable.Select("[Design ID] LIKE 'SL1%'").Length)
                          eDGrid.CurrentCell = eDGrid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "SL1").Cells(0)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDStreetLight" & Date.Now.Ticks & ".xls")
-                         eDParallelOperationOfCablesFTests.eDAnswerSaveDialog(eDFile)
+                         eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("Main")

@@ -6,7 +6,7 @@ Imports Xunit
 Public Class eDWiringVoltageDropFTests
     ''' <summary>1000 W at 230 V single phase, PF 0.85, 10 m of 2.5 mm² single-core copper wire picked from the library.</summary>
     Private Shared Function eDOpenCalculated() As dradaRio.eDWiringVoltageDropF
-        Dim f = CType(eDParallelOperationOfCablesFTests.eDOpenShown("Circuit Wiring Loading And Voltage Drop"), dradaRio.eDWiringVoltageDropF)
+        Dim f = CType(eDOpenTool("Circuit Wiring Loading And Voltage Drop"), dradaRio.eDWiringVoltageDropF)
         f.CircuitLoadT.Value = 1000 : f.UnitT.Text = "WATT" : f.VoltageT.Value = 230 : f.PhaseT.Text = "1" : f.CoreT.Text = "1"
         f.PowerFactorT.Value = 0.85 : f.DeratedFactorT.Value = 1 : f.CircuitLengthT.Value = 10 : f.PermittedVoltDropT.Value = 3
         f.ConductorMaterialT.Text = "CU" : f.WireSizeT.SelectedItem = 2.5
@@ -68,7 +68,7 @@ Public Class eDWiringVoltageDropFTests
                          Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'CKT1%'").Length)
                          eDGrid.CurrentCell = eDGrid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "CKT1").Cells(0)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDWiring" & Date.Now.Ticks & ".xls")
-                         eDParallelOperationOfCablesFTests.eDAnswerSaveDialog(eDFile)
+                         eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("ckt loading")
