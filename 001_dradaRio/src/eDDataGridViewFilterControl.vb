@@ -45,6 +45,19 @@ Namespace Global.eDGridViewFilterControl
 
         Public Event FilterStringChanged As EventHandler
 
+        ''' <summary>
+        ''' A row selected from code leaves it the only selected row while MultiSelect is off, as the
+        ''' callers expect (Mono's grid keeps the earlier row selected too).
+        ''' </summary>
+        Protected Overrides Sub SetSelectedRowCore(ByVal rowIndex As Integer, ByVal selected As Boolean)
+            If selected AndAlso Not MultiSelect Then
+                For Each eDRow As DataGridViewRow In SelectedRows.Cast(Of DataGridViewRow)().ToList()
+                    If eDRow.Index <> rowIndex Then MyBase.SetSelectedRowCore(eDRow.Index, False)
+                Next
+            End If
+            MyBase.SetSelectedRowCore(rowIndex, selected)
+        End Sub
+
         Public Property DefaultCellBehavior As ADGVColumnHeaderCellBehavior = ADGVColumnHeaderCellBehavior.SortAndFilterMenu
         Public Property DefaultDateTimeGrouping As eDDGVFilterMenuDateTimeGrouping = eDDGVFilterMenuDateTimeGrouping.None
 

@@ -36,6 +36,20 @@ Public Class eDBusbarSelectionFTests
     End Sub
 
     <Fact>
+    Public Sub ARowPickedInTheResultsGridIsTheOneShown()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithInput()
+                         f.ResultB.PerformClick()
+                         Dim eDGrid = f.eDSelectBusbarDGTT
+                         Assert.True(eDGrid.Rows.Count > 1)
+                         eDGrid.Rows(eDGrid.Rows.Count - 1).Selected = True
+                         Assert.Equal(1, eDGrid.SelectedRows.Count)
+                         Assert.Equal(CDbl(eDGrid.Rows(eDGrid.Rows.Count - 1).Cells("Current Rating (Amp)").Value), f.CurrentRatingTT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RefusesEmptyOrUnservedLoadAndSavesCopiesReportsDeletes()
         eDOnUIThread(Sub()
                          Dim f = eDOpenWithInput()
