@@ -432,7 +432,8 @@ Namespace ComponentFactory.Krypton.Navigator
             _strip.SuspendLayout()
             _strip.Controls.Clear()
             _tabs.Clear()
-            _strip.Visible = _mode <> NavigatorMode.Panel AndAlso _mode <> NavigatorMode.Group
+            ' A mode the project names by number only (the setup's pages, reached through Next and Previous) shows no bar.
+            _strip.Visible = [Enum].IsDefined(GetType(NavigatorMode), _mode) AndAlso _mode <> NavigatorMode.Panel AndAlso _mode <> NavigatorMode.Group
             Dim vertical = Bar.BarOrientation = VisualOrientation.Left OrElse Bar.BarOrientation = VisualOrientation.Right
             Select Case Bar.BarOrientation
                 Case VisualOrientation.Left : _strip.Dock = DockStyle.Left
