@@ -74,6 +74,8 @@ Public Module eDTestProgram
         eDTools.eDKDWTools.BringToFront()
         Dim eDRow As DataRow = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Project Master Table").Select("[Tools]='" & eDTool & "'")(0)
         eDRow("Tools Permission Status") = True
+        ' The user's choice of the Add Form setting: each tool in a window of its own.
+        dradaRio.My.MyProject.Forms.eDMainF.eDTabSelectionT.Text = "Open Tools In New Window"
         dradaRio.My.MyProject.Forms.eDKProjectToolsF.eDProjectToolsOpen(eDTool)
         eDWait(100)
         Return dradaRio.My.MyProject.Forms.eDKProjectToolsF.eDCreateFormObjectInstance(eDRow("Form Name"))

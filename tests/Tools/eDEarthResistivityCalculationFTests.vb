@@ -17,11 +17,7 @@ Public Class eDEarthResistivityCalculationFTests
         For eDIndex As Integer = 0 To 7
             eDFind(f, eDNames(eDIndex)).Value = eDReadings(eDIndex)
         Next
-        Try
-            f.DirectionADDB.PerformClick()
-        Catch ex As NotImplementedException
-            ' Mono's chart cannot add a series (its named-element collections are not implemented): the graph stays empty
-        End Try
+        f.DirectionADDB.PerformClick()
     End Sub
 
     <Fact>
