@@ -13,7 +13,7 @@ Partial Class eDPanelBusbarCalculationCUF
     Private Sub ResultB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResultB.Click
         ' Saving stays disabled unless every lookup succeeds and 232 is reached.
         SavedTabT.Enabled = False
-        If dradaRioInputValidityCheck(dradaRioErrorMsgHeader(3), "Null Paramter Is Not Allowed", WidthPerPhaseT, VoltageT, ThiknessT, SupportIntervalT, SpacingT, ShearingStengthT, ShearingStengthOfInsulatorT, PFT, PermissibleFinalTempAtEndOfFualtT, NoofSupportsT, MinOpVoltT, LoadT, HeightT, HeightPerPhaseT, GrooveDepthT, FaultLevelT, DistanceT, DepthT, AltitudeT) = False Then Exit Sub
+        If dradaRioInputValidityCheck(dradaRioErrorMsgHeader(3), "Null Paramter Is Not Allowed", WidthPerPhaseT, VoltageT, ThiknessT, SupportIntervalT, SpacingT, ShearingStengthT, ShearingStengthOfInsulatorT, PFT, PermissibleFinalTempAtEndOfFualtT, NoofSupportsT, MinOpVoltT, LoadT, LengthT, HeightT, HeightPerPhaseT, GrooveDepthT, FaultLevelT, DistanceT, DepthT, AltitudeT) = False Then Exit Sub
         ' This clears the earlier design message. A later failing check overwrites an earlier one,
         ' so the support interval message wins over the ampacity message.
         DesignCT.WatermarkText = ""

@@ -37,11 +37,15 @@ Public Class eDPanelBusbarCalculationCUFTests
     Public Sub RefusesEmptyInputAndSavesCopiesReportsDeletes()
         eDOnUIThread(Sub()
                          Dim f = eDOpenWithInput()
-                         f.HeightT.Text = ""
+                         Dim eDLength As Double = f.LengthT.Value
+                         f.HeightT.Text = "" : f.LengthT.Text = ""
                          f.ResultB.PerformClick()
                          Assert.Equal("Null Paramter Is Not Allowed", dradaRio.My.MyProject.Forms.eDMainF.eDFlyTextBody.Text)
                          Assert.False(f.ResultsTabT.Enabled)
                          f.HeightT.Value = 400
+                         f.ResultB.PerformClick()
+                         Assert.Equal("Null Paramter Is Not Allowed", dradaRio.My.MyProject.Forms.eDMainF.eDFlyTextBody.Text)
+                         f.LengthT.Value = eDLength
                          f.ResultB.PerformClick()
                          Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - CU")
                          eDAnswerDialogs(eTaskDialogResult.Yes)
