@@ -327,9 +327,6 @@ Namespace ComponentFactory.Krypton.Toolkit
 
         Public ReadOnly Property StateCommon As PaletteStates = NewStates(AddressOf ApplyStates)
         Public ReadOnly Property StateNormal As PaletteStates = NewStates(AddressOf ApplyStates)
-        Public ReadOnly Property StateDisabled As PaletteStates = NewStates(AddressOf ApplyStates)
-        Public Property LabelStyle As LabelStyle = LabelStyle.NormalControl
-        Public Property Orientation As VisualOrientation = VisualOrientation.Top
 
         <Browsable(True)>
         Public Overrides Property Text As String
@@ -374,9 +371,6 @@ Namespace ComponentFactory.Krypton.Toolkit
 
         Public ReadOnly Property StateCommon As PaletteStates = NewStates(AddressOf ApplyStates)
         Public ReadOnly Property StateNormal As PaletteStates = NewStates(AddressOf ApplyStates)
-        Public ReadOnly Property StateDisabled As PaletteStates = NewStates(AddressOf ApplyStates)
-        Public Property LabelStyle As LabelStyle = LabelStyle.NormalControl
-        Public Property Orientation As VisualOrientation = VisualOrientation.Top
 
         <Browsable(True)>
         Public Overrides Property Text As String
