@@ -280,6 +280,7 @@ Namespace ComponentFactory.Krypton.Navigator
         Implements ISupportInitialize
         Private ReadOnly _strip As New FlowLayoutPanel()
         Private ReadOnly _client As New Panel()
+        Private ReadOnly _primary As HeaderStrip
         Private ReadOnly _tabs As New Dictionary(Of KryptonPage, CheckBox)
         Private _selected As KryptonPage
         Private _mode As NavigatorMode = NavigatorMode.BarTabGroup
@@ -296,6 +297,8 @@ Namespace ComponentFactory.Krypton.Navigator
             _client.Dock = DockStyle.Fill
             Controls.Add(_client)
             Controls.Add(_strip)
+            _primary = New HeaderStrip(Me) With {.Dock = DockStyle.Top, .Visible = False}
+            Controls.Add(_primary)
             Size = New Size(250, 150)
         End Sub
 
@@ -432,8 +435,15 @@ Namespace ComponentFactory.Krypton.Navigator
             _strip.SuspendLayout()
             _strip.Controls.Clear()
             _tabs.Clear()
-            ' A mode the project names by number only (the setup's pages, reached through Next and Previous) shows no bar.
-            _strip.Visible = [Enum].IsDefined(GetType(NavigatorMode), _mode) AndAlso _mode <> NavigatorMode.Panel AndAlso _mode <> NavigatorMode.Group
+            ' A mode the project names by number only (the setup's pages, reached through Next and Previous) shows no
+            ' page tabs: a primary header shows the selected page's title and the navigator's buttons instead.
+            Dim numbered = Not [Enum].IsDefined(GetType(NavigatorMode), _mode)
+            _strip.Visible = Not numbered AndAlso _mode <> NavigatorMode.Panel AndAlso _mode <> NavigatorMode.Group
+            _primary.Visible = numbered AndAlso Header.HeaderVisiblePrimary
+            If numbered Then
+                _primary.Heading.Text = If(_selected Is Nothing, "", _selected.TextTitle)
+                _primary.SetButtons(Button.ButtonSpecs)
+            End If
             Dim vertical = Bar.BarOrientation = VisualOrientation.Left OrElse Bar.BarOrientation = VisualOrientation.Right
             Select Case Bar.BarOrientation
                 Case VisualOrientation.Left : _strip.Dock = DockStyle.Left
@@ -460,7 +470,7 @@ Namespace ComponentFactory.Krypton.Navigator
                 Next
             End If
             For Each spec In Button.ButtonSpecs
-                If spec.Visible Then _strip.Controls.Add(spec.CreateButton())
+                If spec.Visible AndAlso Not numbered Then _strip.Controls.Add(spec.CreateButton())
             Next
             If Button.CloseButtonDisplay <> ButtonDisplay.Hide AndAlso _selected IsNot Nothing Then
                 Dim close As New System.Windows.Forms.Button() With {.Text = "X", .AutoSize = True, .Margin = New Padding(1),
