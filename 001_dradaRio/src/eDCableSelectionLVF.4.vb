@@ -454,9 +454,9 @@ NosLVAV:
                 ' conductors for single phase or 3 for three phase, then /1000 for kW. Example:
                 ' three phase, 100 A, 1 cable, 100 m at 0.2 Ohm/km gives 3 × 10000 × 0.02 = 600 W,
                 ' or 0.6 kW.
-                I2RLOSS.Value = 2 * ((FullLoadCurrentTT.Value / NoOfCablesSelectedLVT) * (FullLoadCurrentTT.Value / NoOfCablesSelectedLVT)) * (CableLengthT.Value * ImpedanceTT.Value / 1000 * NoOfCablesSelectedLVT) / 1000
+                I2RLOSS.Value = 2 * ((FullLoadCurrentTT.Value / NoOfCablesSelectedLVT) * (FullLoadCurrentTT.Value / NoOfCablesSelectedLVT)) * (CableLengthT.Value * ResistanceTT.Value / 1000 * NoOfCablesSelectedLVT) / 1000
             Else
-                I2RLOSS.Value = 3 * ((FullLoadCurrentTT.Value / NoOfCablesSelectedLVT) * (FullLoadCurrentTT.Value / NoOfCablesSelectedLVT)) * (CableLengthT.Value * ImpedanceTT.Value / 1000 * NoOfCablesSelectedLVT) / 1000
+                I2RLOSS.Value = 3 * ((FullLoadCurrentTT.Value / NoOfCablesSelectedLVT) * (FullLoadCurrentTT.Value / NoOfCablesSelectedLVT)) * (CableLengthT.Value * ResistanceTT.Value / 1000 * NoOfCablesSelectedLVT) / 1000
             End If
 
             ' Loss is expressed as a percent of active load in kW. KVA is multiplied by power

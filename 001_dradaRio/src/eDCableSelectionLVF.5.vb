@@ -160,13 +160,13 @@ Partial Public Class eDCableSelectionLVF
             Me.NoOfCablesSelectedLVT = Math.Max(Me.NoOfCablesLoadLVT, Me.NoOfCablesLVVDT)
             Me.NoOfCablesSelectedTT.WatermarkText = Me.NoOfCablesSelectedLVT & " No. X " & Me.CableSizeSelectedLVT & " mm²"
             If PhaseT.Text = "1" Then
-                ' Loss is conductors x (I/N)² x per-run impedance x N, in kW. It uses 2 conductors
+                ' Loss is conductors x (I/N)² x per-run resistance x N, in kW. It uses 2 conductors
                 ' for single-phase and 3 otherwise. For example, 100 A over 2 runs of 100 m at 0.5
                 ' Ohm/km: 3 x 2500 x 0.05 x 2 / 1000 = 0.75 kW. The loss and kA withstand use the
                 ' count before the starting-drop and star-delta adjustments.
-                Me.I2RLOSS.Value = 2 * ((Me.FullLoadCurrentTT.Value / Me.NoOfCablesSelectedLVT) * (Me.FullLoadCurrentTT.Value / Me.NoOfCablesSelectedLVT)) * ((Me.CableLengthT.Value * Me.ImpedanceTT.Value / 1000) * Me.NoOfCablesSelectedLVT) / 1000
+                Me.I2RLOSS.Value = 2 * ((Me.FullLoadCurrentTT.Value / Me.NoOfCablesSelectedLVT) * (Me.FullLoadCurrentTT.Value / Me.NoOfCablesSelectedLVT)) * ((Me.CableLengthT.Value * Me.ResistanceTT.Value / 1000) * Me.NoOfCablesSelectedLVT) / 1000
             Else
-                Me.I2RLOSS.Value = 3 * ((Me.FullLoadCurrentTT.Value / Me.NoOfCablesSelectedLVT) * (Me.FullLoadCurrentTT.Value / Me.NoOfCablesSelectedLVT)) * ((Me.CableLengthT.Value * Me.ImpedanceTT.Value / 1000) * Me.NoOfCablesSelectedLVT) / 1000
+                Me.I2RLOSS.Value = 3 * ((Me.FullLoadCurrentTT.Value / Me.NoOfCablesSelectedLVT) * (Me.FullLoadCurrentTT.Value / Me.NoOfCablesSelectedLVT)) * ((Me.CableLengthT.Value * Me.ResistanceTT.Value / 1000) * Me.NoOfCablesSelectedLVT) / 1000
             End If
             ' Each case turns the operating load into kW before taking the percentage. KVA is
             ' multiplied by the power factor, HP by 0.746 kW per HP, and AMP goes through

@@ -335,7 +335,7 @@ Partial Public Class eDCableSelectionMVF
       ' for the grid selection.
       eDRowNo = eDRecordNo
 
-      ' ImpedanceTT, which the loss and withstand steps below read, is not assigned in this
+      ' ImpedanceTT, which the withstand step below reads, is not assigned in this
       ' method.
       eDCableDataGridUpdate()
 
@@ -344,10 +344,10 @@ Partial Public Class eDCableSelectionMVF
       If PhaseT.Text = "1" Then
          ' There are 2 loaded conductors for single phase and 3 for three phase. (I/n)² times the
          ' resistance of n runs equals I²·R/n. Example: three phase, 200 A, 2 cables, length 500,
-         ' impedance 0.1 gives 3 × 100² × 0.1 / 1000 = 3.
-         I2RLOSS.Value = ((2 * ((FullLoadCurrentTT.Value / NoOfCablesSelectedMVT) * (FullLoadCurrentTT.Value / NoOfCablesSelectedMVT)) * (((CableLengthT.Value * ImpedanceTT.Value / 1000) * NoOfCablesSelectedMVT)) / 1000))
+         ' resistance 0.1 gives 3 × 100² × 0.1 / 1000 = 3.
+         I2RLOSS.Value = ((2 * ((FullLoadCurrentTT.Value / NoOfCablesSelectedMVT) * (FullLoadCurrentTT.Value / NoOfCablesSelectedMVT)) * (((CableLengthT.Value * ResistanceTT.Value / 1000) * NoOfCablesSelectedMVT)) / 1000))
       Else
-         I2RLOSS.Value = ((3 * ((FullLoadCurrentTT.Value / NoOfCablesSelectedMVT) * (FullLoadCurrentTT.Value / NoOfCablesSelectedMVT)) * (((CableLengthT.Value * ImpedanceTT.Value / 1000) * NoOfCablesSelectedMVT)) / 1000))
+         I2RLOSS.Value = ((3 * ((FullLoadCurrentTT.Value / NoOfCablesSelectedMVT) * (FullLoadCurrentTT.Value / NoOfCablesSelectedMVT)) * (((CableLengthT.Value * ResistanceTT.Value / 1000) * NoOfCablesSelectedMVT)) / 1000))
       End If
       ' The loss is given as a percent of active load in kW. KVA is multiplied by the power
       ' factor, HP by 0.746, and AMP uses the computed power / 1000. KVAR has no active term and

@@ -134,8 +134,8 @@ Partial Public Class eDCableSelectionMVF
                 End If
             Loop
         End If
-        ' The grid update reads eDRowNo and fills ImpedanceTT. It must run before the loss and
-        ' withstand figures, which use that impedance.
+        ' The grid update reads eDRowNo and fills ResistanceTT and ImpedanceTT. It must run
+        ' before the loss and withstand figures, which use them.
         eDRowNo = eDRecordNo
         eDCableDataGridUpdate()
         CableSizeSCRT = eDDataTableView.Item(eDRecordNo).Item("Phase Conductor Size (sq mm)")
@@ -151,13 +151,13 @@ Partial Public Class eDCableSelectionMVF
         NoOfCablesSelectedMVT = Math.Max(NoOfCablesLoadT, NoOfCablesVDT)
         NoOfCablesSelectedTT.WatermarkText = NoOfCablesSelectedMVT & " No. X " & CableSizeSelectedT & " mm²"
         If PhaseT.Text = "1" Then
-            ' The loss per run is (I/n)² times the run impedance, then multiplied by n runs and
+            ' The loss per run is (I/n)² times the run resistance, then multiplied by n runs and
             ' divided by 1000 to give kW. Single phase uses 2 conductors and three phase uses 3.
             ' For example, three phase with 200 A, 2 runs, 500 m and 0.2 Ω/km gives 3 × 100² × 0.1
             ' Ω × 2 / 1000 = 6 kW.
-            I2RLOSS.Value = 2 * ((FullLoadCurrentTT.Value / NoOfCablesSelectedMVT) * (FullLoadCurrentTT.Value / NoOfCablesSelectedMVT)) * ((CableLengthT.Value * ImpedanceTT.Value) / 1000 * NoOfCablesSelectedMVT) / 1000
+            I2RLOSS.Value = 2 * ((FullLoadCurrentTT.Value / NoOfCablesSelectedMVT) * (FullLoadCurrentTT.Value / NoOfCablesSelectedMVT)) * ((CableLengthT.Value * ResistanceTT.Value) / 1000 * NoOfCablesSelectedMVT) / 1000
         Else
-            I2RLOSS.Value = 3 * ((FullLoadCurrentTT.Value / NoOfCablesSelectedMVT) * (FullLoadCurrentTT.Value / NoOfCablesSelectedMVT)) * ((CableLengthT.Value * ImpedanceTT.Value) / 1000 * NoOfCablesSelectedMVT) / 1000
+            I2RLOSS.Value = 3 * ((FullLoadCurrentTT.Value / NoOfCablesSelectedMVT) * (FullLoadCurrentTT.Value / NoOfCablesSelectedMVT)) * ((CableLengthT.Value * ResistanceTT.Value) / 1000 * NoOfCablesSelectedMVT) / 1000
         End If
         ' The loss is shown as a percent of the load, converted to kW. KVA is multiplied by the
         ' power factor and HP by 0.746. For AMP the power is rebuilt from voltage, current and

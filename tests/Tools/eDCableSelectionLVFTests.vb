@@ -32,8 +32,26 @@ Public Class eDCableSelectionLVFTests
         Assert.Equal("1 No. X 70 mm²", f.NoOfCablesSelectedTT.WatermarkText)
         Assert.Equal(Math.Sqrt(3) * (415 + eDA - Math.Sqrt(415 ^ 2 - eDB ^ 2)) * 200 / 415 * 100, f.NominalVoltageDropTT.Value, 6)
         Assert.Equal(4.62, f.NominalVoltageDropTT.Value, 2)
-        ' Loss 3 I² Z L = 3 × 173.9² × 0.35 × 0.2 / 1000 kW, as a percent of 100 kW.
-        Assert.Equal(3 * eDCurrent ^ 2 * 0.35 * 0.2 / 1000, CType(f.Controls.Find("I2RLOSS", True)(0), DevComponents.Editors.DoubleInput).Value, 6)
+        ' Loss 3 I² R L = 3 × 173.9² × 0.342 × 0.2 / 1000 kW.
+        Assert.Equal(3 * eDCurrent ^ 2 * 0.342 * 0.2 / 1000, CType(f.Controls.Find("I2RLOSS", True)(0), DevComponents.Editors.DoubleInput).Value, 6)
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheCopperLossIsI2RWithTheCableResistance()
+        eDOnUIThread(Sub()
+        Dim f = eDOpenWithOrdinaryInput(120)
+        f.OperatingLoadT.Value = 75 : f.OperatingPFT.Value = 0.85 : f.NominalVoltageDropLimitT.Value = 3
+        f.ResultB.PerformClick()
+        ' I = 75000 / (√3 × 415 × 0.85) = 122.75 A; 35 mm² drops 3.74 % over 120 m, so 50 mm² (R 0.493, Z 0.499 ohm/km):
+        ' 3 I² R L = 3 × 122.75² × 0.493 × 0.12 / 1000 = 2.6743 kW (the impedance gave 2.7069 kW).
+        Dim eDLoss = CType(f.Controls.Find("I2RLOSS", True)(0), DevComponents.Editors.DoubleInput)
+        Assert.Equal("1 No. X 50 mm²", f.NoOfCablesSelectedTT.WatermarkText)
+        Assert.Equal(2.6743, eDLoss.Value, 4)
+        ' 70 mm² picked in the result grid: 3 × 122.75² × 0.342 × 0.12 / 1000 = 1.8552 kW.
+        f.SelectCableDataGridTT.CurrentCell = f.SelectCableDataGridTT.Rows.Cast(Of DataGridViewRow)().First(Function(r) CDbl(r.Cells("Phase Conductor Size (sq mm)").Value) = 70).Cells(5)
+        Assert.Equal(1.8552, eDLoss.Value, 4)
+        f.NominalVoltageDropLimitT.Value = 5
                      End Sub)
     End Sub
 

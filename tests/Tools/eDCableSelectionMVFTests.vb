@@ -40,6 +40,25 @@ Public Class eDCableSelectionMVFTests
     End Sub
 
     <Fact>
+    Public Sub TheCopperLossIsI2RWithTheCableResistance()
+        eDOnUIThread(Sub()
+        Dim f = eDOpenWithOrdinaryInput()
+        f.UnitT.Text = "KVA" : f.OperatingLoadT.Value = 5000 : f.PhaseConductorT.Text = "CU" : f.CableLengthT.Value = 3000
+        f.SCCurrentT.Value = 25 : f.TripTimeT.Value = 1
+        f.ResultB.PerformClick()
+        ' I = 5000 kVA / (√3 × 11 kV) = 262.43 A; 25 kA for 1 s needs 185 mm² Cu (26.45 kA; R 0.128, Z 0.159 ohm/km):
+        ' 3 I² R L = 3 × 262.43² × 0.128 × 3 / 1000 = 79.34 kW (the impedance gave 98.55 kW).
+        Dim eDLoss = CType(f.Controls.Find("I2RLOSS", True)(0), DevComponents.Editors.DoubleInput)
+        Assert.Equal("1 No. X 185 mm²", f.NoOfCablesSelectedTT.WatermarkText)
+        Assert.Equal(79.34, eDLoss.Value, 2)
+        ' 240 mm² picked in the result grid: 3 × 262.43² × 0.0981 × 3 / 1000 = 60.81 kW.
+        f.SelectCableDataGridTT.CurrentCell = f.SelectCableDataGridTT.Rows.Cast(Of DataGridViewRow)().First(Function(r) CDbl(r.Cells("Phase Conductor Size (sq mm)").Value) = 240).Cells(5)
+        Assert.Equal(60.81, eDLoss.Value, 2)
+        f.PhaseConductorT.Text = "AL"
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AnUnearthedVoltageWithNoCableAThreeCoreCableOnSinglePhaseAndAnEmptyLoadAreRefused()
         eDOnUIThread(Sub()
         Dim f = eDOpenWithOrdinaryInput()
