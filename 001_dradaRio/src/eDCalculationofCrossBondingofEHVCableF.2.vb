@@ -231,15 +231,15 @@ Partial Public Class eDCalculationofCrossBondingofEHVCableF
         ' Sheath diameter is the overall diameter less one sheath thickness. Example: 120 − 3 =
         ' 117. Overall diameter must exceed the thickness for the logarithm below to be defined.
         SheathDiaTT.Value = CableOverallDiaT.Value - CableSheathThicknessT.Value
-        ' Per-metre induced sheath voltage at a fixed 50 Hz: I × 2 × ω × 1e-7 × log10(2S / d),
+        ' Per-metre induced sheath voltage at a fixed 50 Hz: I × 2 × ω × 1e-7 × ln(2S / d),
         ' with ω = 2π × 50 ≈ 314.16. Only the ratio of phase spacing to sheath diameter enters, so
-        ' both must be in the same unit. Example: I = 1000 A, S = 300, d = 100 gives log10(6) ≈
-        ' 0.778 and about 0.0489 V/m. A sheath diameter of zero or below, or a non-positive ratio,
+        ' both must be in the same unit. Example: I = 1000 A, S = 300, d = 100 gives ln(6) ≈
+        ' 1.792 and about 0.1126 V/m. A sheath diameter of zero or below, or a non-positive ratio,
         ' gives a non-finite result.
-        InducedSheathVoltagePerMtrTT.Value = LoadCurrentT.Value * 2.0 * (2.0 * Math.PI * 50.0) * 0.0000001 * Math.Log10(2.0 * PhaseSpacingT.Value / SheathDiaTT.Value)
+        InducedSheathVoltagePerMtrTT.Value = LoadCurrentT.Value * 2.0 * (2.0 * Math.PI * 50.0) * 0.0000001 * Math.Log(2.0 * PhaseSpacingT.Value / SheathDiaTT.Value)
         InducedSheathVoltagePerKmtrTT.Value = InducedSheathVoltagePerMtrTT.Value * 1000.0
-        ' The per-km value is converted back to metres of route. Example: 48.9 V/km × 2000 m /
-        ' 1000 = 97.8 V.
+        ' The per-km value is converted back to metres of route. Example: 112.6 V/km × 2000 m /
+        ' 1000 = 225.2 V.
         TotalInducedSheathVoltageTT.Value = InducedSheathVoltagePerKmtrTT.Value * CableLayingLengthT.Value / 1000.0
         TotalInducedSheathVoltageFactorTT.Value = TotalInducedSheathVoltageTT.Value * FactorT.Value
         ' Either rule yields the voltage at the bonding point including the factor. "Mtr" scales

@@ -29,12 +29,14 @@ Public Class eDCalculationofCrossBondingofEHVCableFTests
                          Dim f = eDOpenCalculated()
                          Assert.Equal(66.0, f.SystemVoltageT.Value)
                          Assert.Equal(240.0, f.CableSizeT.Value)
-                         ' d = 65.4 − 4 = 61.4 mm; E = I × 2ω × 1e-7 × log10(2S/d) V/m.
-                         Dim eDPerMetre As Double = 1000 * 2 * (2 * Math.PI * 50) * 0.0000001 * Math.Log10(600 / 61.4)
-                         Assert.Equal(61.4, f.SheathDiaTT.Value, 9)
-                         Assert.Equal(eDPerMetre, f.InducedSheathVoltagePerMtrTT.Value, 9)
-                         Assert.Equal(eDPerMetre * 2000, f.TotalInducedSheathVoltageTT.Value, 6)
-                         Assert.Equal(eDPerMetre * 2000 * 0.5, f.InducedSheathVoltageAtMidPointTT.Value, 6)
+                         ' A cable of 120 mm with a 3 mm sheath over 1500 m: d = 117 mm;
+                         ' E = I × 2ω × 1e-7 × ln(2S/d) = 1000 × 2 × 314.16 × 1e-7 × ln(600 / 117) = 0.10271 V/m; × 1500 = 154.07 V.
+                         f.CableOverallDiaT.Value = 120 : f.CableSheathThicknessT.Value = 3 : f.CableLayingLengthT.Value = 1500
+                         f.ResultB.PerformClick()
+                         Assert.Equal(117.0, f.SheathDiaTT.Value, 9)
+                         Assert.Equal(0.10271, f.InducedSheathVoltagePerMtrTT.Value, 5)
+                         Assert.Equal(154.07, f.TotalInducedSheathVoltageTT.Value, 2)
+                         Assert.Equal(77.04, f.InducedSheathVoltageAtMidPointTT.Value, 2)
                          Assert.True(f.SavedTabT.Enabled)
                          f.TextExtra = "" : f.Close()
                      End Sub)
