@@ -86,6 +86,12 @@ Namespace Global.eDGridViewFilterControl
             eDSetFilter("", fireEvent)
         End Sub
 
+        ''' <summary>The filter stays across a new data source: the owner is told again, so it applies it to the new one.</summary>
+        Protected Overrides Sub OnDataSourceChanged(ByVal e As EventArgs)
+            MyBase.OnDataSourceChanged(e)
+            If eDFilterString <> "" Then RaiseEvent FilterStringChanged(Me, EventArgs.Empty)
+        End Sub
+
         Private Sub eDSetFilter(ByVal eDFilter As String, ByVal eDFireEvent As Boolean)
             eDFilterString = eDFilter
             If eDFireEvent Then RaiseEvent FilterStringChanged(Me, EventArgs.Empty)

@@ -36,6 +36,25 @@ Public Class eDDCCableSizingCalculationFTests
     End Sub
 
     <Fact>
+    Public Sub MoreParametersShowsThePickFromTheFilteredCables()
+        eDOnUIThread(Sub()
+                         Dim f = CType(eDOpenTool("Cable Selection - DC Cable"), dradaRio.eDDCCableSizingCalculationF)
+                         f.OperatingLoadT.Value = 10 : f.OperatingVoltageT.Value = 220 : f.CoreT.Text = "2C" : f.CableLengthT.Value = 50
+                         f.ResultB.PerformClick()
+                         ' 45.45 A on 2C XLPE in air (70 °C, 5 % as shown): one 4 mm² (49 A) drops 45.45 × 4.61e-3 × 1.202 × 100
+                         ' / 220 = 11.45 %, two 6 mm² drop 3.82 %. The grid lists the eleven 2C XLPE cables, the pick selected.
+                         Assert.Equal(6.0, f.CableSizeTT.Value)
+                         Assert.Equal(2.0, f.NoOfCableTT.Value)
+                         Assert.Equal(11, f.eDDCCableDataGDTT.Rows.Count)
+                         f.MoreParaBS.PerformClick()
+                         Dim eDShown = Function(n As String) CType(f.eDFlyOut.Content.Controls.Find(n, True)(0), DevComponents.Editors.DoubleInput).WatermarkText
+                         Assert.Equal("2C", eDShown("CoreTT"))
+                         Assert.Equal("6", eDShown("ConductorSizeTT"))
+                         f.eDFlyOut.Close() : f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RefusesEmptyInputAndSavesCopiesReportsDeletes()
         eDOnUIThread(Sub()
                          Dim f = eDOpenCalculated()
