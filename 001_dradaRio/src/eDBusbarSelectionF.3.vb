@@ -166,21 +166,21 @@ aYP:
         ' *** Voltage Drop Calculation *** '
         If MotorisedCB.Checked = ButtonCheckState.Unchecked Then
             NominalVoltageDropTT.Value = dradaRioGlobals.dradaRioACVoltageDrop(OperatingVoltageT.Text, FullLoadCurrentTT.Value, BusbarResistanceTT.Value, OperatingPFT.Value, BusbarReactanceTT.Value, Convert.ToDouble(PhaseT.Text))
-            ' The drop scales with BusbarLengthT / 100 and splits evenly across parallel runs,
-            ' e.g. 2 V at length 50 with two runs gives 0.5 V.
-            NominalVoltageDropTT.Value = NominalVoltageDropTT.Value * (BusbarLengthT.Value / 100) / eDBusbarQty
+            ' The drop per metre scales with BusbarLengthT in metres and splits evenly across
+            ' parallel runs, e.g. 0.02 V/m at 50 m with two runs gives 0.5 V.
+            NominalVoltageDropTT.Value = NominalVoltageDropTT.Value * BusbarLengthT.Value / eDBusbarQty
             ' This gives the percent of operating voltage: 0.5 V at 415 V is 0.12 %.
             NominalVoltageDropTT.Value = NominalVoltageDropTT.Value / OperatingVoltageT.Text * 100
 
             StartingVoltageDropTT.Value = dradaRioGlobals.dradaRioACVoltageDrop(OperatingVoltageT.Text, StartingCurrentTT.Value, BusbarResistanceTT.Value, StartingPFT.Value, BusbarReactanceTT.Value, Convert.ToDouble(PhaseT.Text))
-            StartingVoltageDropTT.Value = StartingVoltageDropTT.Value * (BusbarLengthT.Value / 100) / eDBusbarQty
+            StartingVoltageDropTT.Value = StartingVoltageDropTT.Value * BusbarLengthT.Value / eDBusbarQty
             StartingVoltageDropTT.Value = StartingVoltageDropTT.Value / OperatingVoltageT.Text * 100
 
             ' A drop equal to its limit still passes.
             If NominalVoltageDropTT.Value > NominalVoltageDropLimitT.Value Or StartingVoltageDropTT.Value > StartingVoltageDropLimitT.Value Then Return False
         Else
             NominalVoltageDropTT.Value = dradaRioGlobals.dradaRioACVoltageDrop(OperatingVoltageT.Text, FullLoadCurrentTT.Value, BusbarResistanceTT.Value, OperatingPFT.Value, BusbarReactanceTT.Value, Convert.ToDouble(PhaseT.Text))
-            NominalVoltageDropTT.Value = NominalVoltageDropTT.Value * (BusbarLengthT.Value / 100) / eDBusbarQty
+            NominalVoltageDropTT.Value = NominalVoltageDropTT.Value * BusbarLengthT.Value / eDBusbarQty
             NominalVoltageDropTT.Value = NominalVoltageDropTT.Value / OperatingVoltageT.Text * 100
 
             ' Only the nominal drop is checked in this branch.

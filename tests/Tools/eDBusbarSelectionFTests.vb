@@ -23,14 +23,17 @@ Public Class eDBusbarSelectionFTests
     Public Sub CalculatePicksTheFirstTrunkingAboveTheDeratedCurrent()
         eDOnUIThread(Sub()
                          Dim f = eDOpenWithInput()
+                         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.AmbientTempT, "35")
+                         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.FinalTempT, "85")
+                         f.OperatingLoadT.Value = 400 : f.OperatingPFT.Value = 0.85
                          f.ResultB.PerformClick()
-                         ' I = 500 kW / (√3 × 415 V × 0.8) = 869.5 A; / 0.89 (40 → 65 °C) = 977 A: the first copper TP+N+E above is 1000 A
-                         ' (R 37.1, X 12 µΩ/m); drop ≈ √3 I (R cosφ + X sinφ) × 50/100, in % of 415 V.
-                         Dim eDI As Double = 500000 / (Math.Sqrt(3) * 415 * 0.8)
+                         ' I = 400 kW / (√3 × 415 V × 0.85) = 654.7 A; / 1.37 (35 → 85 °C) = 477.9 A: the first copper TP+N+E above is 630 A
+                         ' (R 57.1, X 12 µΩ/m); drop ≈ √3 I (R cosφ + X sinφ) × 50 m = √3 × 654.7 × 54.86e-6 × 50 = 3.110 V, 0.7495 % of 415 V.
+                         Dim eDI As Double = 400000 / (Math.Sqrt(3) * 415 * 0.85)
                          Assert.Equal(eDI, f.FullLoadCurrentTT.Value, 6)
-                         Assert.Equal(eDI / 0.89, f.OverallDeratedCurrentTT.Value, 6)
-                         Assert.Equal(1000.0, f.CurrentRatingTT.Value, 6)
-                         Assert.Equal(Math.Sqrt(3) * eDI * (37.1 * 0.8 + 12 * 0.6) * 0.000001 * 0.5 / 415 * 100, f.NominalVoltageDropTT.Value, 6)
+                         Assert.Equal(eDI / 1.37, f.OverallDeratedCurrentTT.Value, 6)
+                         Assert.Equal(630.0, f.CurrentRatingTT.Value, 6)
+                         Assert.Equal(0.7495, f.NominalVoltageDropTT.Value, 4)
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
