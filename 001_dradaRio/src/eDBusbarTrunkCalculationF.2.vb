@@ -245,13 +245,13 @@ Partial Public Class eDBusbarTrunkCalculationF
 
             TotalLoadTT.Value = BBTotalSectionLoad
             If PoleConfigurationTT.WatermarkText = "P+N" Then
-                ' "P+N" is treated as single-phase: I = P*1000 / (V * PF). For example, 60 kW at
-                ' 230 V and PF 0.8 gives about 326 A.
-                TotalAmpTT.Value = (TotalLoadTT.Value * 1000) / (VoltageT.Value * PFT.Value)
+                ' "P+N" is treated as single-phase and the load's unit counts, as in each section
+                ' below: 60 kW at 230 V and PF 0.8 gives about 326 A; AMP is taken as entered.
+                TotalAmpTT.Value = dradaRioGlobals.dradaRioACCurrent(UnitT.Text, TotalLoadTT.Value, 1, VoltageT.Value, PFT.Value)
             Else
-                ' Three-phase current is P*1000 / (sqrt(3) * V * PF). For example, 60 kW at 400 V
-                ' and PF 0.8 gives 60000 / 554.3, about 108 A.
-                TotalAmpTT.Value = (TotalLoadTT.Value * 1000) / (sqrt(3) * VoltageT.Value * PFT.Value)
+                ' Three-phase: 60 kW at 400 V and PF 0.8 gives 60000 / 554.3, about 108 A;
+                ' 300 A and 120 A tap-offs give 420 A.
+                TotalAmpTT.Value = dradaRioGlobals.dradaRioACCurrent(UnitT.Text, TotalLoadTT.Value, 3, VoltageT.Value, PFT.Value)
             End If
 
             ' The checks run in order: length first, then rating. Rows are written only when both

@@ -6,9 +6,9 @@ Imports Xunit
 Public Class eDBusbarTrunkCalculationFTests
     ''' <summary>
     ''' Opens the tool, picks the 630 A copper TP+N+E trunking in the library pop-up as a user does
-    ''' (row, then Select), and adds tap-offs of 100 kW at 20 m and 50 kW at 30 m on 415 V, 3 phase, PF 0.85.
+    ''' (row, then Select), and adds tap-offs (100 kW at 20 m and 50 kW at 30 m unless given) on 415 V, 3 phase, PF 0.85.
     ''' </summary>
-    Private Shared Function eDOpenWithLoads() As dradaRio.eDBusbarTrunkCalculationF
+    Private Shared Function eDOpenWithLoads(Optional ByVal eDLoads As Double()() = Nothing) As dradaRio.eDBusbarTrunkCalculationF
         Dim f = CType(eDOpenTool("Busbar Trunking Calculations"), dradaRio.eDBusbarTrunkCalculationF)
         f.PhaseT.SelectedIndex = 1 : f.VoltageT.Value = 415 : f.PFT.Value = 0.85 : f.LengthT.Value = 100
         Dim eDTimer As New Windows.Forms.Timer With {.Interval = 100}
@@ -21,7 +21,7 @@ Public Class eDBusbarTrunkCalculationFTests
                                  End Sub
         eDTimer.Start()
         f.eDSelectBusbarB.PerformClick()
-        For Each eDLoad In {({100.0, 20.0}), ({50.0, 30.0})}
+        For Each eDLoad In If(eDLoads, {({100.0, 20.0}), ({50.0, 30.0})})
             f.LoadT.Value = eDLoad(0) : f.DistanceT.Value = eDLoad(1)
             f.AddLoadB.PerformClick()
         Next
@@ -46,6 +46,20 @@ Public Class eDBusbarTrunkCalculationFTests
                          Assert.Equal(eDI2, CDbl(f.LoadDataGridT.Rows(1).Cells("AmpGT").Value), 5)
                          Assert.Equal(eDDrop2, CDbl(f.LoadDataGridT.Rows(1).Cells("DropVGT").Value), 5)
                          Assert.Equal(eDDrop2 / (415 - eDDrop1) * 100, CDbl(f.LoadDataGridT.Rows(1).Cells("DropPerGT").Value), 5)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TapOffsInAmperesAddUpToTheTotalCurrent()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithLoads({({300.0, 40.0}), ({120.0, 35.0})})
+                         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.UnitT, "AMP")
+                         f.VoltageT.Value = 400 : f.PFT.Value = 0.9
+                         f.ResultB.PerformClick()
+                         ' 300 A + 120 A = 420 A, within the 630 A rating (not 420 × 1000 / (√3 × 400 × 0.9) = 673.575 A).
+                         Assert.Equal(420.0, f.TotalAmpTT.Value, 6)
+                         Assert.Equal(420.0, CDbl(f.LoadDataGridT.Rows(0).Cells("AmpGT").Value), 6)
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
