@@ -241,9 +241,9 @@ Partial Public Class eDPanelBusbarCalculationALF
             ElseIf BusbarGeoRatio > 240 Then
                 Kpp = (0.00001 * SkinCoeff * SkinCoeff) + (0.003 * SkinCoeff) + 0.951
             End If
-            ' Multiplying by 0.001 undoes the x 1000 from the DC step, which brings the value back
-            ' to the library's per-metre scale.
-            ACResistanceTT.Value = DCResistanceTT.Value * Kpp * 0.001
+            ' This stays in Ohm per km like the DC step, the unit of the inductance it is combined
+            ' with below, as in the CU form.
+            ACResistanceTT.Value = DCResistanceTT.Value * Kpp
             ' This converts back to mm². With interleaving it leaves half the original section,
             ' and the short-circuit step at the end uses that value.
             PhaseXSectionTT.Value = PhaseXSectionTT.Value * 100
@@ -269,8 +269,8 @@ Partial Public Class eDPanelBusbarCalculationALF
             End If
             ' The string round trip rounds the value to six decimal places.
             InductanceTT.Value = (InductanceTT.Value / 1000).ToString("#.######")
-            ' The inductance value is combined with ACResistance as if both were in the same
-            ' per-metre unit.
+            ' The inductance and ACResistance are both in Ohm per km, so the drop below takes
+            ' the length in metres / 1000.
             ImpedanceTT.Value = Math.Sqrt((InductanceTT.Value) ^ 2 + (ACResistanceTT.Value) ^ 2)
             '-------CIRCUIT CALCULATION-------'
             VoltageDropTT.Value = ActualCurrentTT.Value * ImpedanceTT.Value * LengthT.Value / 1000

@@ -34,6 +34,23 @@ Public Class eDPanelBusbarCalculationALFTests
     End Sub
 
     <Fact>
+    Public Sub TheACResistanceIsInTheReactancesOhmPerKm()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithInput()
+                         For Each eDChoice In {({f.UnitT, "KW"}), ({f.FinalTempT, "85"}), ({f.InstallationT, "Indoor with ventilated"})}
+                             eDPanelBusbarSizingCalculationCBIPFTests.eDPick(eDChoice(0), eDChoice(1))
+                         Next
+                         f.LoadT.Value = 900 : f.PFT.Value = 0.9 : f.MinOpVoltT.Value = 100 : f.LengthT.Value = 21
+                         f.ResultB.PerformClick()
+                         ' R 0.03125 Ω/km × (1 + 0.00403 × 65) / 2 bars × Kp 0.994 = 0.0196 Ω/km; X 0.070098 Ω/km (182 mm, 88.9 × 254 mm);
+                         ' I = 900 kW / (√3 × 415 V × 0.9) = 1391.2 A; drop = I × √(X² + R²) × 21 m / 1000 = 1391.2 × 0.072787 × 0.021 = 2.1265 V.
+                         Assert.Equal(0.0196, f.ACResistanceTT.Value, 4)
+                         Assert.Equal(2.1265, f.VoltageDropTT.Value, 4)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RefusesEmptyInputAndSavesCopiesReportsDeletes()
         eDOnUIThread(Sub()
                          Dim f = eDOpenWithInput()
