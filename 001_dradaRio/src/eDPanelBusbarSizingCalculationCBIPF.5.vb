@@ -183,16 +183,16 @@ Partial Public Class eDPanelBusbarSizingCalculationCBIPF
         BusbarChamberAreaTT.Value = BBCHeightT.Value * BBCDepthT.Value
 
         NoofBB = 1
-        If BusbarInterleavingT.Text = "With Interleaving" Then
-            NoofBBInterleaved = NoofBB * 2
-        Else
-            NoofBBInterleaved = NoofBB
-        End If
 
         ' Tries bar counts 1 to 4, and for each count scans the library rows in table order. The
         ' first row whose derated rating passes is chosen, so row order decides which size is
         ' picked.
         For i = 1 To 4
+            If BusbarInterleavingT.Text = "With Interleaving" Then
+                NoofBBInterleaved = NoofBB * 2
+            Else
+                NoofBBInterleaved = NoofBB
+            End If
             For iRow = 0 To eDDataTable.Rows.Count - 1
                 If eDDataTable.Rows(iRow)("Material") <> MaterialT.Text Then Continue For
                 Select Case NoofBB

@@ -38,6 +38,24 @@ Public Class eDPanelBusbarSizingCalculationCBIPFTests
     End Sub
 
     <Fact>
+    Public Sub AutoTakesTheAreaOfEveryBarForTheEnclosureFactor()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithInput()
+                         eDPick(f.MaterialT, "CU") : eDPick(f.FinalTempT, "65") : eDPick(f.AmbientTempT, "55") : eDPick(f.InstallationMethodT, "Indoor With Good Ventilated")
+                         f.LoadT.Value = 1700 : f.BBCHeightT.Value = 600 : f.BBCDepthT.Value = 450
+                         f.ResultB.PerformClick()
+                         ' K1 (CU, 55 → 65 °C) 0.51; no single bar passes. 2 × 160 × 10: 3200 mm² of 600 × 450 mm = 1.19 %, K2 0.9:
+                         ' 3590 A × 0.51 × 0.9 = 1647.8 A < 1700 A; 2 × 200 × 10: 4000 mm² (1.48 %), K2 0.9: 4310 × 0.51 × 0.9 = 1978.29 A.
+                         Assert.Equal("200 x 10", f.BusbarSizeT.Text)
+                         Assert.Equal("2", f.NoofBBT.Text)
+                         Assert.Equal(4000.0, f.BBAreaT.Value, 6)
+                         Assert.Equal(0.9, f.K2TT.Value, 6)
+                         Assert.Equal(1978.29, f.BBCurrentRatingActualTT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ManualChecksTheChosenBarsAgainstTheDeratedCurrent()
         eDOnUIThread(Sub()
                          Dim f = eDOpenWithInput()
