@@ -142,14 +142,16 @@ Partial Public Class eDPanelHeatLoadCalculationF
                           "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then
             ' Slot 0 of the shared row array is overwritten, so that array must already exist and
             ' hold at least one element from an earlier Select.
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Panel Heat Load Calculations").Rows.Add()
-            ' The Select runs after the blank row is added, but that row has no Design ID yet, so
-            ' index 0 is still the original record. Only that first matching row is copied, and
-            ' Rows.Add has already placed the new row in the table before its values are filled.
-            dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Panel Heat Load Calculations").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")(0).ItemArray.ToArray    ' Retrieve Data from Datasets
-            ' The number is appended to the text of the old ID. For example, "P1" with 550 becomes
-            ' "P1550". Nothing here checks that the new ID is not already in use.
-            dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDRandomNo
+            ' Save stores one row per device, so every row of the Design ID is copied, as in the
+            ' Busbar Trunking tool. The Select runs once, before the blank rows are added, and
+            ' Rows.Add places each new row in the table before its values are filled.
+            For Each eDFoundRow As DataRow In dradaRioProjectToolsDataSet.Tables("Panel Heat Load Calculations").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+                dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Panel Heat Load Calculations").Rows.Add()
+                dradaRioRecordRow(0).ItemArray = eDFoundRow.ItemArray.ToArray    ' Retrieve Data from Datasets
+                ' The number is appended to the text of the old ID. For example, "P1" with 550 becomes
+                ' "P1550". Nothing here checks that the new ID is not already in use.
+                dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDRandomNo
+            Next
             eDProjectCalculationRetrieve()          ' Default Data Set to Controls  in Project Calculation Form
             Me.TextExtra = ""
             Me.Tag = "Data Modified"

@@ -44,6 +44,28 @@ Public Class eDPanelHeatLoadCalculationFTests
     End Sub
 
     <Fact>
+    Public Sub ACopyOpensWithEveryDeviceOfTheDesign()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithDevices()
+                         f.QuantityT.Value = 2 : f.eDSelectB.PerformClick() : f.QuantityT.Value = 1 : f.eDSelectB.PerformClick()
+                         f.ResultB.PerformClick()
+                         f.ExhaustFanGD.CurrentCell = f.ExhaustFanGD.Rows(1).Cells("Fan Shape")
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Panel Heat Load Calculations")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "phl3" : f.PanelIDT.Text = "MCC-3"
+                         f.SaveB.PerformClick()
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "PHL3").Cells("DesignID")
+                         f.CreateCopyB.PerformClick()
+                         ' Three devices (10, 2 and 1 MCCB 250 A) saved as three rows; the copy has three rows too: six under PHL3*.
+                         Assert.Equal(6, eDTable.Select("[Design ID] LIKE 'PHL3*'").Length)
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("DesignID").Value) Like "PHL3?*").Cells("DesignID")
+                         f.OpenB.PerformClick()
+                         Assert.Equal(3, f.DevicePowerLossCalculationGD.Rows.Count)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RefusesEmptyInputAndSavesCopiesReportsDeletes()
         eDOnUIThread(Sub()
                          Dim f = eDOpenWithDevices()
