@@ -253,7 +253,7 @@ Partial Class eDBatterySizingSubstationF
         '
         'RandomLoadCB
         '
-        Me.RandomLoadCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked
+        Me.RandomLoadCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked
         Me.RandomLoadCB.Edge = ComponentFactory.Krypton.Toolkit.PaletteRelativeEdgeAlign.Near
         Me.RandomLoadCB.Image = CType(resources.GetObject("RandomLoadCB.Image"), System.Drawing.Image)
         Me.RandomLoadCB.ToolTipBody = "Select In Case Of Random Load "

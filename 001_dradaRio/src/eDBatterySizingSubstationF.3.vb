@@ -228,7 +228,7 @@ Partial Public Class eDBatterySizingSubstationF
     Private Sub RandomLoadCB_Click(sender As System.Object, e As System.EventArgs) Handles RandomLoadCB.Click
         ' The two random-load inputs are enabled together and disabled together, and the image
         ' shows which state applies.
-        If RandomLoadCB.Checked = ButtonCheckState.Unchecked Then
+        If RandomLoadCB.Checked = ButtonCheckState.Checked Then
             RandomLoadCB.Image = eDMainF.eDCheckImageList.Images("eDTick-Right.ico")
             RandomCapacityT.Enabled = True
             RandomDurationT.Enabled = True

@@ -4,13 +4,14 @@ Imports NPOI.HSSF.UserModel
 Imports Xunit
 
 Public Class eDBatterySizingSubstationFTests
-    ''' <summary>Opens the tool, enters a 100 A base load for 60 min, a 400 A load in its second minute and a 100 A random load for 10 min, and calculates.</summary>
+    ''' <summary>Opens the tool, enters a 100 A base load for 60 min, a 400 A load in its second minute and a 100 A random load for 10 min (ticked on), and calculates.</summary>
     Private Shared Function eDOpenCalculated() As dradaRio.eDBatterySizingSubstationF
         Dim f = CType(eDOpenTool("Battery Sizing-Substation"), dradaRio.eDBatterySizingSubstationF)
         f.BLCapacityT.Value = 100 : f.BLFromT.Value = 0 : f.BLToT.Value = 60
         f.eDBaseLoadAddB.PerformClick()
         f.NLLoadIDT.Text = "Breaker trip" : f.NLCurrentT.Value = 400 : f.NLFromT.Value = 1 : f.NLToT.Value = 2
         f.eDNewLoadAddB.PerformClick()
+        f.RandomLoadCB.PerformClick()
         f.RandomCapacityT.Value = 100 : f.RandomDurationT.Value = 10 : f.EndofCellVoltT.SelectedIndex = 1 : f.DesignFactorT.Value = 1.1 : f.AgingFactorT.Value = 1.25 : f.RoomTempT.Value = 25
         f.ResultB.PerformClick()
         Return f
@@ -27,7 +28,26 @@ Public Class eDBatterySizingSubstationFTests
                          Assert.Equal(3, f.DutyDataGrid.Rows.Count)
                          Assert.Equal(500.0, CDbl(f.DutyDataGrid.Rows(1).Cells("AMP").Value), 6)
                          Assert.Equal(58.0, CDbl(f.DutyDataGrid.Rows(2).Cells("DURATION").Value), 6)
+                         Assert.True(f.RandomCapacityT.Enabled)
                          Assert.Equal(545.875, f.BatterySizeT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RandomLoadLeftOffIsNotCounted()
+        eDOnUIThread(Sub()
+                         Dim f = CType(eDOpenTool("Battery Sizing-Substation"), dradaRio.eDBatterySizingSubstationF)
+                         f.BLCapacityT.Value = 100 : f.BLFromT.Value = 0 : f.BLToT.Value = 120
+                         f.eDBaseLoadAddB.PerformClick()
+                         f.NLLoadIDT.Text = "Pump" : f.NLCurrentT.Value = 60 : f.NLFromT.Value = 1 : f.NLToT.Value = 60
+                         f.eDNewLoadAddB.PerformClick()
+                         f.EndofCellVoltT.SelectedIndex = 1 : f.DesignFactorT.Value = 1.1 : f.AgingFactorT.Value = 1.25 : f.RoomTempT.Value = 15.6
+                         f.ResultB.PerformClick()
+                         ' Duty 100 A 1 min, 160 A 59 min, 100 A 60 min; to 1.75 V: S1 = 100 × 0.60 = 60; S2 = 100 × kT(60) 1.85 + 60 × 1.85 = 296;
+                         ' S3 = 100 × kT(120) 2.90 + 60 × 2.90 − 60 × 1.85 = 353. No random load: 353 × 1.1 × 1.25 × CF(15.6 °C) 1.11 = 538.77 Ah.
+                         Assert.False(f.RandomCapacityT.Enabled)
+                         Assert.Equal(538.76625, f.BatterySizeT.Value, 6)
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
