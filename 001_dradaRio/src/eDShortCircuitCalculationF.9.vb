@@ -115,7 +115,8 @@ Partial Public Class eDShortCircuitCalculationF
 
                 eDClassRating = eDDataGridT.SelectedRows(0).Cells("Current Rating (Amp)").Value & " mmxmm"
                 eDClassRatedVoltage = eDDataGridT.SelectedRows(0).Cells("Voltage Rating (kV)").Value
-                eDClassImpOhm = eDDataGridT.SelectedRows(0).Cells("Impedance (microOhm/Mtr)").Value * 0.000001
+                ' Micro-ohm per metre × 0.001 is ohm per km, the unit the formula below takes.
+                eDClassImpOhm = eDDataGridT.SelectedRows(0).Cells("Impedance (microOhm/Mtr)").Value * 0.001
                 eDClassPID = eDDataGridT.SelectedRows(0).Cells("PID").Value
                 eDClassQty = Convert.ToInt16(PCQtyT.Text)
                 eDClassLength = PCLengthT.Value

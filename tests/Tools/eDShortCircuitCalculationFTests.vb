@@ -168,4 +168,23 @@ Public Class eDShortCircuitCalculationFTests
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub BusbarImpedanceIsMicroOhmPerMetre()
+        eDOnUIThread(Sub()
+                         Dim f = CType(eDOpenTool("Distribution Network Short Circuit Calculations"), dradaRio.eDShortCircuitCalculationF)
+                         f.BaseMVAT.Value = 100 : f.SourceSCLevelT.Value = 500
+                         eDTree(f).SelectedNode = eDTree(f).AllNodes(0)
+                         eDAddElement(f, f.eDKAddTR, Function(r) CDbl(r.Cells("Rated Output (kVA)").Value) = 1000)
+                         eDTree(f).SelectedNode = eDTree(f).AllNodes(0).Children.Last()
+                         eDAddElement(f, f.eDKAddBusbar, Function(r) CDbl(r.Cells("Impedance (microOhm/Mtr)").Value) = 28.4)
+                         f.ResultB.PerformClick()
+                         ' 28.4 µΩ/m × 10 m = 284 µΩ over 0.433² / 100 = 1874.89 µΩ: 0.1515 pu; 100 / (0.2 + 5 + 0.1515) = 18.686 MVA; / (√3 × 0.433) = 24.916 kA.
+                         Dim eDBusbar = CType(eDTree(f).AllNodes(0).Children.Last().Children.Last().Tag, dradaRio.eDElements)
+                         Assert.Equal(0.1515, eDBusbar.eDElementImpedancePU, 4)
+                         Assert.Equal(18.686, eDBusbar.eDElementMVAsc, 3)
+                         Assert.Equal(24.916, eDBusbar.eDElementkASC, 3)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
 End Class
