@@ -238,7 +238,7 @@ Partial Public Class eDHarmonicsKFactorF
 
                 SumL1 = 0
                 For i = 0 To IThDDataGridInput.Rows.Count - 1
-                    IThDDataGridOutput.Rows(i).Cells("InByISquare").Value = (IAve / RMSCurrentT.Value) ^ 2
+                    IThDDataGridOutput.Rows(i).Cells("InByISquare").Value = (IThDDataGridOutput.Rows(i).Cells("InByI1").Value / RMSCurrentT.Value) ^ 2
                     IThDDataGridOutput.Rows(i).Cells("C1").Value = IThDDataGridInput.Rows(i).Cells("HOrderGD").Value ^ EddyQ.Text
                     ' The fundamental row contributes zero to the sum, so only harmonic orders
                     ' above the first add to Factor-K.

@@ -27,6 +27,26 @@ Public Class eDHarmonicsKFactorFTests
     End Sub
 
     <Fact>
+    Public Sub FactorKGivesEachRowItsOwnInByISquared()
+        eDOnUIThread(Sub()
+                         Dim f = CType(eDOpenTool("Harmonics K Factor Calculations"), dradaRio.eDHarmonicsKFactorF)
+                         f.SampleDataB.PerformClick()
+                         Dim eDOrders = {1, 5, 7, 11, 13, 17}, eDIn = {1.0, 0.35, 0.2, 0.09, 0.06, 0.03}
+                         For i = 5 To 0 Step -1
+                             f.IThDDataGridInput.Rows(i).Cells("HOrderGD").Value = eDOrders(i) : f.IThDDataGridInput.Rows(i).Cells("HMagnitudeGD").Value = eDIn(i)
+                         Next
+                         f.FactorKRB.Checked = True
+                         f.ResultB.PerformClick()
+                         ' Σ (In/I1)² = 1 + 0.1225 + 0.04 + 0.0081 + 0.0036 + 0.0009 = 1.1751 (RMS 1.08402); (In/I)² = (In/I1)² / 1.1751.
+                         Dim eDExpected = {0.85099, 0.10425, 0.03404, 0.00689, 0.00306, 0.000766}
+                         For i = 0 To 5
+                             Assert.Equal(eDExpected(i), CDbl(f.IThDDataGridOutput.Rows(i).Cells("InByISquare").Value), 5)
+                         Next
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SavesCopiesReportsDeletes()
         eDOnUIThread(Sub()
                          Dim f = eDOpenCalculated()
