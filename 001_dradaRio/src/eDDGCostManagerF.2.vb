@@ -269,8 +269,8 @@ Partial Public Class eDDGCostManagerF
         eDRow.Item("DG Set Model") = DGSetModelT.Text
         eDRow.Item("Engine Make") = EngineMakeT.Text
         eDRow.Item("Engine Model") = EngineModelT.Text
-        eDRow.Item("DG Set Capacity (kVA)") = DGSetCapacitykWeT.Value
-        eDRow.Item("DG Set Capacity (kWe)") = DGSetCapacitykVAT.Value
+        eDRow.Item("DG Set Capacity (kVA)") = DGSetCapacitykVAT.Value
+        eDRow.Item("DG Set Capacity (kWe)") = DGSetCapacitykWeT.Value
         eDRow.Item("DG set Duty") = DGsetDutyT.Text
         eDRow.Item("Sp Fuel Consumption") = SpFuelConsumptionT.Value
         eDRow.Item("Average Operating Load") = AverageOperatingLoadT.Value
@@ -319,8 +319,8 @@ Partial Public Class eDDGCostManagerF
         DGSetModelT.Text = eDRow.Item("DG Set Model")
         EngineMakeT.Text = eDRow.Item("Engine Make")
         EngineModelT.Text = eDRow.Item("Engine Model")
-        DGSetCapacitykWeT.Value = eDRow.Item("DG Set Capacity (kVA)")
-        DGSetCapacitykVAT.Value = eDRow.Item("DG Set Capacity (kWe)")
+        DGSetCapacitykWeT.Value = eDRow.Item("DG Set Capacity (kWe)")
+        DGSetCapacitykVAT.Value = eDRow.Item("DG Set Capacity (kVA)")
         DGsetDutyT.Text = eDRow.Item("DG set Duty")
         SpFuelConsumptionT.Value = eDRow.Item("Sp Fuel Consumption")
         AverageOperatingLoadT.Value = eDRow.Item("Average Operating Load")

@@ -47,7 +47,9 @@ Public Class eDDGCostManagerFTests
                          eDAnswerDialogs(eTaskDialogResult.Yes)
                          f.DesignIDT.Text = "oc1" : f.EquipmentIDT.Text = "DG-1"
                          f.SaveB.PerformClick()
-                         Assert.Equal(f.OperatingCostPerUnitTT.Value, CDbl(eDTable.Select("[Design ID]='OC1'")(0)("Operating Cost  / Unit")), 6)
+                         Dim eDSaved As DataRow = eDTable.Select("[Design ID]='OC1'")(0)
+                         Assert.Equal(f.OperatingCostPerUnitTT.Value, CDbl(eDSaved("Operating Cost  / Unit")), 6)
+                         Assert.Equal({500.0, 400.0}, {CDbl(eDSaved("DG Set Capacity (kVA)")), CDbl(eDSaved("DG Set Capacity (kWe)"))})
                          Dim eDPick = Sub() f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "OC1").Cells(0)
                          eDPick()
                          f.CreateCopyB.PerformClick()
@@ -60,8 +62,13 @@ Public Class eDDGCostManagerFTests
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("DG COST MANAGER")
                              Assert.Equal("Design ID : OC1", eDSheet.GetRow(4).GetCell(0).ToString)
                              Assert.Equal("Continuous", eDSheet.GetRow(14).GetCell(1).ToString)
+                             Assert.Equal({"500", "400"}, {eDSheet.GetRow(10).GetCell(1).ToString, eDSheet.GetRow(11).GetCell(1).ToString})
                              Assert.Equal(f.OperatingCostPerUnitTT.Value, CDbl(eDSheet.GetRow(39).GetCell(3).ToString), 6)
                          End Using
+                         f.DGSetCapacitykVAT.Value = 1 : f.DGSetCapacitykWeT.Value = 1
+                         eDPick()
+                         f.OpenB.PerformClick()
+                         Assert.Equal({500.0, 400.0}, {f.DGSetCapacitykVAT.Value, f.DGSetCapacitykWeT.Value})
                          eDPick()
                          f.DeleteB.PerformClick()
                          Assert.Equal(0, eDTable.Select("[Design ID]='OC1'").Length)
