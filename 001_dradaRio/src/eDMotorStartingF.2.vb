@@ -273,7 +273,7 @@ Partial Public Class eDMotorStartingF
         ' Per-length figure times length over 1000, e.g. 0.1 × 500 / 1000 = 0.05 ohm.
         Me.CableResiTotalTT.Value = Me.CableResiT.Value * Me.CableLT.Value / 1000
         Me.CableReactTotalTT.Value = Me.CableReactT.Value * Me.CableLT.Value / 1000
-        Me.TRConnLoadTT.Value = (Me.TRBaseLoadT.Value / Me.MotorFLPFT.Value) + (Me.MotorkWT.Value / Me.TRBaseLoadPFT.Value)
+        Me.TRConnLoadTT.Value = (Me.TRBaseLoadT.Value / Me.TRBaseLoadPFT.Value) + (Me.MotorkWT.Value / Me.MotorFLPFT.Value)
         ' Percent impedance on a kV² over MVA base. Example: 6 % at 11 kV and 2000 kVA gives 0.06
         ' × 121 / 2 = 3.63 ohm.
         Me.TRImpOhmTT.Value = ((Me.TRImpT.Value / 100) * Me.MotorRatedVT.Value ^ 2) / (Me.TRkVAT.Value / 1000)

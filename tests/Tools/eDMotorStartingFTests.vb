@@ -34,7 +34,8 @@ Public Class eDMotorStartingFTests
                          Dim f = eDOpenCalculated()
                          Dim eDVph As Double = 3300 / Math.Sqrt(3), eDIfl As Double = 1622 / (Math.Sqrt(3) * 3.3 * 0.85 * 0.95)
                          Assert.Equal(eDIfl, f.MotorFLAmpTT.Value, 9)
-                         Assert.Equal(5658 / 0.85 + 1622 / 0.9, f.TRConnLoadTT.Value, 9)
+                         ' Connected load: each load at its own PF, 5658 / 0.9 + 1622 / 0.85 = 6286.67 + 1908.24 = 8194.90 kVA.
+                         Assert.Equal(5658 / 0.9 + 1622 / 0.85, f.TRConnLoadTT.Value, 9)
                          Assert.Equal("Transformer Rating is Adequate", CType(f.TrSizecheckTT, DevComponents.Editors.VisualControlBase).WatermarkText)
                          Assert.Equal(0.1 * 3.3 ^ 2 / 12.5 + 3.3 ^ 2 / 1000, f.TotalImpOhmTT.Value, 12)
                          ' Busbar = terminal × F, F = √((cos φ + k R)² + (sin φ + k X)²), k = 6 Ifl / Vph; R, X for 1 km.
