@@ -100,7 +100,7 @@ Partial Public Class eDPumpMotorSizingF
         dradaRioReportExcelCellWrite("PumpMotorSizingCalculation", "A3", "Project : " & dradaRioRecordRow(0)("Project Name"))
         dradaRioReportExcelCellWrite("PumpMotorSizingCalculation", "A5", "Design ID : " & dradaRioRecordRow(0)("Design ID"))
         dradaRioReportExcelCellWrite("PumpMotorSizingCalculation", "B5", "Designed By : " & dradaRioRecordRow(0)("Design By"))
-        dradaRioReportExcelCellWrite("PumpMotorSizingCalculation", "B5", "Equipment ID : " & dradaRioRecordRow(0)("Equipment ID"))
+        dradaRioReportExcelCellWrite("PumpMotorSizingCalculation", "A6", "Equipment ID : " & dradaRioRecordRow(0)("Equipment ID"))
         dradaRioReportExcelCellWrite("PumpMotorSizingCalculation", "A7", "Revision No : " & dradaRioRecordRow(0)("Revision No"))
         dradaRioReportExcelCellWrite("PumpMotorSizingCalculation", "B7", "Revision Date : " & dradaRioRecordRow(0)("Revision Date"))
 

@@ -63,6 +63,8 @@ Public Class eDPumpMotorSizingFTests
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("PumpMotorSizingCalculation")
                              Assert.Equal("Design ID : PM1", eDSheet.GetRow(4).GetCell(0).ToString)
+                             Assert.StartsWith("Designed By : ", eDSheet.GetRow(4).GetCell(1).ToString)
+                             Assert.Equal("Equipment ID : P-101", eDSheet.GetRow(5).GetCell(0).ToString)
                              Assert.Equal(f.ShaftPowerTT.Value, CDbl(eDSheet.GetRow(33).GetCell(1).ToString), 9)
                              Assert.Equal("kW", eDSheet.GetRow(34).GetCell(3).ToString)
                          End Using
