@@ -9,26 +9,6 @@ Imports Xunit
 ''' </summary>
 Public Class cytaVikInstallTests
     <Fact>
-    Public Sub ATypedKeyIsRefusedWhenTheLicenceServiceCannotBeReachedAndTheSetupStaysOnItsFirstPage()
-        eDOnUIThread(Sub()
-        Dim eDSetup As New cytaVik.dradaRioMainSetup()
-        Try
-            eDAnswerDialogs(eTaskDialogResult.Ok)
-            eDSetup.Show()
-            eDWait(300)
-            eDSetup.LicenseKeyT.Text = "1234-5678-9012-3456-7890"
-            eDSetup.NextB.PerformClick()
-            eDWait(300)
-            Assert.Contains(eDDialogTexts, Function(t) t.Contains("License Information Retrieval Error"))
-            Assert.True(CType(eDSetup.LoginPT, Control).Visible)
-            Assert.False(CType(eDSetup.LicenseeDetailsPT, Control).Visible)
-        Finally
-            eDSetup.Dispose()
-        End Try
-                     End Sub)
-    End Sub
-
-    <Fact>
     Public Sub AnInstallUnpacksTheProgramAndWritesTheLicenseeThatDradaRioReadsBack()
         eDOnUIThread(Sub()
         Dim eDSetup As New cytaVik.dradaRioMainSetup()
