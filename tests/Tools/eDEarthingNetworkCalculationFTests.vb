@@ -81,4 +81,25 @@ Public Class eDEarthingNetworkCalculationFTests
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub AMeshReportsTheWidthAndThicknessOfItsStrip()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpen()
+                         f.MeshIncludeCB.PerformClick()
+                         eDPick(eDFind(f, "MeshSizeT"), "50x6MM")
+                         f.ResultB.PerformClick()
+                         f.DesignIDT.Text = "EN2" : f.EquipmentIDT.Text = "SS-2"
+                         f.SaveB.PerformClick()
+                         eDSelectSaved(f.SavedDataGridT, "EN2")
+                         Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDNetwork" & Guid.NewGuid().ToString("N") & ".xls")
+                         eDAnswerFileDialog(eDFile)
+                         f.ReportB.PerformClick()
+                         ' the 50x6MM strip: width 50 mm (C60), thickness 6 mm (C61)
+                         Dim eDSheet = eDReportSheet(eDFile, "ES")
+                         Assert.Equal("50", eDSheet.GetRow(59).GetCell(2).ToString())
+                         Assert.Equal("6", eDSheet.GetRow(60).GetCell(2).ToString())
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
 End Class

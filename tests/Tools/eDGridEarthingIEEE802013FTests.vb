@@ -31,7 +31,7 @@ Public Class eDGridEarthingIEEE802013FTests
                          eDFind(f, "NoofPedestalsT").Value = 10 : eDFind(f, "AvgPedestalHeightT").Value = 1.5
                          f.eDRiserCalculationFlyOut.Show()
                          f.eDRiserCalculationFlyCalB.PerformClick()
-                         Assert.Equal("20 x 3", eDFind(f, "RiserConductorSizeT").Text)
+                         Assert.Equal("20x3MM", eDFind(f, "RiserConductorSizeT").Text)
                          Assert.Equal(30, eDFind(f, "RiserConductorQtyTT").Value, 9)
                          Assert.Equal(0.489, eDFind(f, "RiserConductorWeightTT").Value, 9)
                          f.eDRiserCalculationFlyCloseB.PerformClick()

@@ -63,7 +63,7 @@ Public Class eDLightningProtectionISFTests
                          eDCommit(f.AirTerminationNetworkT, f.AirTerminationNetworkT.Items(1).ToString)
                          f.HorizontalMeshDiamentionT.SelectedIndex = 0
                          eDCommit(f.LPSShapeT, "STRIP")
-                         Assert.Equal("20 x 3", f.LPSSizeT.Text)
+                         Assert.Equal("20x3MM", f.LPSSizeT.Text)
                          f.ResultB.PerformClick()
                          Assert.Equal(0.0, f.ProtectedZoneTT.Value)
                          Assert.Equal(4.0, f.LengthWiseConductorTT.Value)
@@ -76,7 +76,7 @@ Public Class eDLightningProtectionISFTests
                          f.SaveB.PerformClick()
                          Dim eDRow As DataRow = eDTable.Select("[Design ID]='LP1'")(0)
                          Assert.Equal(280.0, CDbl(eDRow("Total Conductor On Roof")))
-                         Assert.Equal("20 x 3", eDRow("LPS Conductor Size"))
+                         Assert.Equal("20x3MM", eDRow("LPS Conductor Size"))
                          Dim eDGrid As DataGridView = f.SavedDataGridT
                          eDGrid.CurrentCell = eDGrid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "LP1").Cells(0)
                          f.CreateCopyB.PerformClick()

@@ -28,7 +28,7 @@ Public Class eDNeutral_IS3043FTests
                          Dim eDK As Double = 148.1 * Math.Sqrt(Math.Log(553 / 268))
                          Assert.Equal(eDK, f.KFactorTT.Value, 6)
                          Assert.Equal(eDNeutral * 1000 / eDK * 1.1, f.PECAreaReqdTT.Value, 6)
-                         Assert.Equal("20 x 3", f.PECSizeTT.Text)
+                         Assert.Equal("20x3MM", f.PECSizeTT.Text)
                          Assert.Equal(60.0, f.PECAreaTT.Value, 6)
                          f.TextExtra = "" : f.Close()
                      End Sub)
@@ -64,7 +64,7 @@ Public Class eDNeutral_IS3043FTests
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("EarthSizingIS3043")
                              Assert.Equal("Neutral Current", eDSheet.GetRow(14).GetCell(0).StringCellValue)
-                             Assert.Equal("20 x 3", eDSheet.GetRow(29).GetCell(1).ToString)
+                             Assert.Equal("20x3MM", eDSheet.GetRow(29).GetCell(1).ToString)
                          End Using
                          f.DeleteB.PerformClick()
                          Assert.Equal(0, eDTable.Select("[Design ID]='PEN1'").Length)

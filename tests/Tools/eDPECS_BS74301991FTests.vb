@@ -23,7 +23,7 @@ Public Class eDPECS_BS74301991FTests
                          Assert.Equal("STEEL", f.PECMaterialT.Text)
                          Assert.Equal(eDK, f.KFactorTT.Value, 6)
                          Assert.Equal(10000 / eDK * 1.1, f.PECAreaReqdTT.Value, 6)
-                         Assert.Equal("20 x 3", f.PECSizeTT.Text)
+                         Assert.Equal("20x3MM", f.PECSizeTT.Text)
                          Assert.Equal(3.0, f.PECQtyTT.Value, 6)
                          Assert.Equal(180.0, f.PECAreaTT.Value, 6)
                          ' A larger phase conductor sets the least protective conductor area.

@@ -24,7 +24,7 @@ Public Class eDPECS_IEC603645542011FTests
                          Assert.Equal(eDK, f.KFactorTT.Value, 6)
                          Assert.Equal(25000 / eDK * 1.1, f.PECAreaReqdTT.Value, 6)
                          Assert.Equal(25000 / f.PECAreaReqdTT.Value, f.CurrentDensityTT.Value, 6)
-                         Assert.Equal("25 x 6", f.PECSizeTT.Text)
+                         Assert.Equal("25x6MM", f.PECSizeTT.Text)
                          Assert.Equal(150.0, f.PECAreaTT.Value, 6)
                          f.TextExtra = "" : f.Close()
                      End Sub)
@@ -60,7 +60,7 @@ Public Class eDPECS_IEC603645542011FTests
                          f.ReportB.PerformClick()
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("EarthSizing-IEC 60364")
-                             Assert.Equal("25 x 6", eDSheet.GetRow(27).GetCell(1).ToString)
+                             Assert.Equal("25x6MM", eDSheet.GetRow(27).GetCell(1).ToString)
                              Assert.Equal("STRIP", eDSheet.GetRow(28).GetCell(1).ToString)
                          End Using
                          f.DeleteB.PerformClick()

@@ -21,7 +21,7 @@ Public Class eDPECS_IEE1991FTests
                          Assert.Equal("STRIP", f.PECShapeT.Text)
                          Assert.Equal(228.0, f.KFactorTT.Value, 6)
                          Assert.Equal(10000 / 228 * 1.5, f.PECAreaReqdTT.Value, 6)
-                         Assert.Equal("25 x 3", f.PECSizeTT.Text)
+                         Assert.Equal("25x3MM", f.PECSizeTT.Text)
                          Assert.Equal(75.0, f.PECAreaTT.Value, 6)
                          Assert.Equal(1.0, f.PECQtyTT.Value, 6)
                          f.TextExtra = "" : f.Close()
@@ -52,7 +52,7 @@ Public Class eDPECS_IEE1991FTests
                          f.ReportB.PerformClick()
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("EarthSizingIEE1991")
-                             Assert.Equal("25 x 3", eDSheet.GetRow(24).GetCell(1).ToString)
+                             Assert.Equal("25x3MM", eDSheet.GetRow(24).GetCell(1).ToString)
                              Assert.Equal("65.79", eDSheet.GetRow(20).GetCell(1).ToString)
                          End Using
                          f.DeleteB.PerformClick()

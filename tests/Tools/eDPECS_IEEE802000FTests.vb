@@ -21,7 +21,7 @@ Public Class eDPECS_IEEE802000FTests
                          Assert.Equal("Copper, commercial hard-drawn", f.PECMaterialTypeT.Text)
                          Assert.Equal(eDArea, f.PECAreaReqdTT.Value, 6)
                          ' Manual selection of the first strip, 20 x 3 (60 mm²): two conductors, 120 mm².
-                         Assert.Equal("20 x 3", f.PECSizeTT.Text)
+                         Assert.Equal("20x3MM", f.PECSizeTT.Text)
                          Assert.Equal(2.0, f.PECQtyTT.Value, 6)
                          Assert.Equal(120.0, f.PECAreaTT.Value, 6)
                          f.TextExtra = "" : f.Close()
@@ -53,7 +53,7 @@ Public Class eDPECS_IEEE802000FTests
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("PECSIEEE80")
                              Assert.Equal("99.84", eDSheet.GetRow(26).GetCell(1).ToString)
-                             Assert.Equal("20 x 3", eDSheet.GetRow(28).GetCell(1).ToString)
+                             Assert.Equal("20x3MM", eDSheet.GetRow(28).GetCell(1).ToString)
                              Assert.Equal("STRIP", eDSheet.GetRow(29).GetCell(1).ToString)
                              Assert.Equal("120", eDSheet.GetRow(30).GetCell(1).ToString)
                          End Using

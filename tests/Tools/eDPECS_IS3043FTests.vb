@@ -22,7 +22,7 @@ Public Class eDPECS_IS3043FTests
                          Assert.Equal(eDK, f.KFactorTT.Value, 6)
                          Assert.Equal(10000 / eDK * 1.1, f.PECAreaReqdTT.Value, 6)
                          Assert.Equal(10000 / f.PECAreaReqdTT.Value, f.CurrentDensityTT.Value, 6)
-                         Assert.Equal("25 x 6", f.PECSizeTT.Text)
+                         Assert.Equal("25x6MM", f.PECSizeTT.Text)
                          Assert.Equal(150.0, f.PECAreaTT.Value, 6)
                          f.TextExtra = "" : f.Close()
                      End Sub)
@@ -58,7 +58,7 @@ Public Class eDPECS_IS3043FTests
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("EarthSizingIS3043")
                              Assert.Equal("Design ID : IS1", eDSheet.GetRow(4).GetCell(0).StringCellValue)
-                             Assert.Equal("25 x 6", eDSheet.GetRow(29).GetCell(1).ToString)
+                             Assert.Equal("25x6MM", eDSheet.GetRow(29).GetCell(1).ToString)
                          End Using
                          f.DeleteB.PerformClick()
                          Assert.Equal(0, eDTable.Select("[Design ID]='IS1'").Length)
