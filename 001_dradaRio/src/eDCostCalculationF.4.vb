@@ -92,15 +92,15 @@ Partial Public Class eDCostCalculationF
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, _
                           MessageBoxIcon.Information, "NoOk", "Yes", "No", , "NoClose", "NoRetry") = Windows.Forms.DialogResult.Yes Then
 
-            ' A blank row is added first and then filled with the source row's values. The Design
-            ' ID is changed last so the copy differs from the source.
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Earthing Conductor Costing").Rows.Add()
-
-            ' Only the first row with the selected Design ID is copied.
-            dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Earthing Conductor Costing").Select("[Design ID]='" & _
-                                         SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")(0).ItemArray
-
-            dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & dradaRioKey
+            ' For each row (member) with the selected Design ID a blank row is added first and then
+            ' filled with the source row's values. The Design ID is changed last so the copy
+            ' differs from the source.
+            For Each FoundRow In dradaRioProjectToolsDataSet.Tables("Earthing Conductor Costing").Select("[Design ID]='" & _
+                                         SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+                dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Earthing Conductor Costing").Rows.Add()
+                dradaRioRecordRow(0).ItemArray = FoundRow.ItemArray
+                dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & dradaRioKey
+            Next
 
             eDProjectCalculationRetrieve()
             TextExtra = ""

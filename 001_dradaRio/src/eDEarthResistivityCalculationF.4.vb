@@ -136,13 +136,15 @@ Partial Public Class eDEarthResistivityCalculationF
 
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Asterisk, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = DialogResult.Yes Then
                 ' The no-argument Add creates a row with default values and appends it. Its values
-                ' are then replaced by those of the first row matching the selected design ID, so
-                ' only that one row is copied.
-                dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Earth Resistivity Measurement Method").Rows.Add()
-                dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Earth Resistivity Measurement Method").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")(0).ItemArray.ToArray
-                ' & turns the number into a suffix: design ID "D1" with 550 becomes "D1550". The
-                ' copy then no longer shares the source ID.
-                dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & Copy
+                ' are then replaced by those of a row of the selected design ID, one copy a row
+                ' (distance), all under the same new ID.
+                For Each FoundRow In dradaRioProjectToolsDataSet.Tables("Earth Resistivity Measurement Method").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+                    dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Earth Resistivity Measurement Method").Rows.Add()
+                    dradaRioRecordRow(0).ItemArray = FoundRow.ItemArray.ToArray
+                    ' & turns the number into a suffix: design ID "D1" with 550 becomes "D1550". The
+                    ' copy then no longer shares the source ID.
+                    dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & Copy
+                Next
                 eDProjectCalculationRetrieve()
                 Me.TextExtra = ""
                 ' Delete sets the same Tag value after a change.

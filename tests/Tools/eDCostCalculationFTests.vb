@@ -81,6 +81,23 @@ Public Class eDCostCalculationFTests
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub CreateCopyCopiesEveryMember()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpen()
+                         eDMember(f, "STRIP", "20x3MM", "STEEL") : eDMember(f, "ANGLE", "ISA 25x25x3", "AL")
+                         f.ResultB.PerformClick()
+                         f.DesignIDT.Text = "ec2" : f.EquipmentIDT.Text = "EQ-2"
+                         f.SaveB.PerformClick()
+                         eDSelectSaved(f.SavedDataGridT, "EC2")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.CreateCopyB.PerformClick()
+                         ' two members, two rows: the copy has both
+                         Assert.Equal(2, dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Earthing Conductor Costing").Select("[Design ID] LIKE 'EC2*' AND [Design ID] <> 'EC2'").Length)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
 End Class
 
 ''' <summary>Answers the program's Save dialog with a file name, as a user types it and clicks Save.</summary>

@@ -74,7 +74,8 @@ Public Class eDEarthResistivityCalculationFTests
                          Assert.Equal((125.134338 + 476.702239) / 2, CDbl(eDSheet.GetRow(91).GetCell(3).ToString()), 4)
                          eDAnswerDialogs(eTaskDialogResult.Yes)
                          f.CreateCopyB.PerformClick()
-                         Assert.Single(eDTable.Select("[Design ID] LIKE 'ER1*' AND [Design ID] <> 'ER1'"))
+                         ' both spacings are copied
+                         Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'ER1*' AND [Design ID] <> 'ER1'").Length)
                          eDSelectSaved(f.SavedDataGridT, "ER1")
                          eDAnswerDialogs(eTaskDialogResult.No)
                          f.DeleteB.PerformClick()
