@@ -31,7 +31,7 @@ Partial Public Class eDPECS_IEE1991F
         SavedTabT.Enabled = False
         If dradaRioInputValidityCheck(dradaRioErrorMsgHeader(3), "Null Paramter Is Not Allowed", _
                                       ShortCircuitCurrentT, ShortCircuitClearingTimeT, FactorOfSafetyT) = False Then Exit Sub
-        PECAreaReqdTT.Value = Convert.ToInt32(ShortCircuitCurrentT.Value) * 1000 * Math.Sqrt(ShortCircuitClearingTimeT.Value) / KFactorTT.Value
+        PECAreaReqdTT.Value = ShortCircuitCurrentT.Value * 1000 * Math.Sqrt(ShortCircuitClearingTimeT.Value) / KFactorTT.Value
         ' Example: 44.2 × a factor of 1.2 gives 53.0 mm².
         PECAreaReqdTT.Value = PECAreaReqdTT.Value * FactorOfSafetyT.Value
         ' With the box unchecked, the size is picked from the library; otherwise the chosen size

@@ -60,4 +60,20 @@ Public Class eDPECS_IEE1991FTests
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub AFaultCurrentInHundredthsOfAKiloAmpereIsNotRounded()
+        eDOnUIThread(Sub()
+                         Dim f = CType(eDOpenTool("Protective Earthing Conductor Sizing IEE"), dradaRio.eDPECS_IEE1991F)
+                         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.MethodOfInstallationT, "Separate Insulated Conductor")
+                         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.OperatingCondT, "XLPE Insulation")
+                         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.PECMaterialT, "Copper")
+                         f.ShortCircuitCurrentT.Value = 6.4 : f.ShortCircuitClearingTimeT.Value = 0.4 : f.FactorOfSafetyT.Value = 1.2
+                         f.ResultB.PerformClick()
+                         ' XLPE copper, k = 176: 6400 A x sqrt(0.4 s) / 176 x 1.2 = 27.598 mm2
+                         Assert.Equal(176.0, f.KFactorTT.Value, 6)
+                         Assert.Equal(27.598, f.PECAreaReqdTT.Value, 3)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
 End Class
