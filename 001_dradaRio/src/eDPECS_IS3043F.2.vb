@@ -329,7 +329,9 @@ Partial Public Class eDPECS_IS3043F
         End Select
 
         ' Changing Items and SelectedIndex in code raises no SelectionChangeCommitted, so the
-        ' dependent limits and allowances are refreshed explicitly.
+        ' size list of the shape set above and the dependent limits and allowances are
+        ' refreshed explicitly.
+        PECShapeT_SelectionChangeCommitted(sender, e)
         PECMaterialT_SelectionChangeCommitted(sender, e)
     End Sub
 

@@ -29,6 +29,19 @@ Public Class eDPECS_IS3043FTests
     End Sub
 
     <Fact>
+    Public Sub AnInsulatedConductorNotInACableIsSizedFromTheCableSizes()
+        eDOnUIThread(Sub()
+                         Dim f = CType(eDOpenTool("Protective Earthing Conductor Sizing IS:3043"), dradaRio.eDPECS_IS3043F)
+                         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.MethodOfInstallationT, "Insulated Protective Conductor not Incorporated in Cables")
+                         f.ShortCircuitCurrentT.Value = 3 : f.eDAutoB.PerformClick()
+                         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.PECSizeTT, "25 sq mm")
+                         ' AL in PVC, 40 -> 160 °C: k = 148.1 x sqrt(ln(388 / 268)) = 90.088; 3000 A x sqrt(1 s) / k x 1.10 = 36.63 mm2: 2 x 25 sq mm
+                         Assert.Equal(50.0, f.PECAreaTT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RefusesEmptyInputAndSavesCopiesReportsDeletes()
         eDOnUIThread(Sub()
                          Dim f = eDOpenCalculated()
