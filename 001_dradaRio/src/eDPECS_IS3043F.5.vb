@@ -105,9 +105,9 @@ Partial Public Class eDPECS_IS3043F
         If dradaRioOpenSaveDLG("*.eDx", "New", "dradaRio Project (Scratch Work) Files |", "dradaRio - Save Scratch Work Calculation") = "" Then Return
         If File.Exists(eDMainF.eDOpenDlg.Tag) Then File.Delete(eDMainF.eDOpenDlg.Tag)
         File.Create(eDMainF.eDOpenDlg.Tag).Close()
-        dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IS:3043").Rows.Add()}
-        eDSaveProjectParameters(dradaRioRecordRow(0))
-        dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IS:3043").WriteXml(eDMainF.eDOpenDlg.Tag)
+        Dim eDTable As DataTable = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IS:3043").Clone()
+        eDSaveProjectParameters(eDTable.Rows.Add())
+        eDTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         TextExtra = ""
         Tag = "Data Modified"
         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)

@@ -78,12 +78,16 @@ Public Class eDPECS_IS3043FTests
                          ' Scratch work: the calculation saved to a file of its own and opened from it again.
                          Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDPECSIS" & Date.Now.Ticks & ".eDx")
                          eDAnswerFileDialog(eDScratch)
+                         f.ShortCircuitCurrentT.Value = 12 : Dim eDRows As Integer = eDTable.Rows.Count
                          f.eDSaveProject.PerformClick()
-                         Assert.True(New FileInfo(eDScratch).Length > 0)
+                         ' the file holds the saved design alone; the project's table is left as it was
+                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Assert.Single(eDSaved.Tables(0).Rows)
+                         Assert.Equal(eDRows, eDTable.Rows.Count)
                          f.ShortCircuitCurrentT.Value = 20
                          eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
                          f.eDOpenProject.PerformClick()
-                         Assert.Equal(10.0, f.ShortCircuitCurrentT.Value, 6)
+                         Assert.Equal(12.0, f.ShortCircuitCurrentT.Value, 6)
                          Assert.Contains(eDDialogTexts, Function(t) t.Contains("Project Calculation Opened Successfully"))
                          f.TextExtra = "" : f.Close()
                      End Sub)
