@@ -23,7 +23,7 @@ Public Class eDCostCalculationFTests
         eDOnUIThread(Sub()
                          Dim f = eDOpen()
                          Assert.Equal("", String.Join("|", eDDialogTexts))
-                         eDMember(f, "STRIP", "20 x 3", "STEEL")
+                         eDMember(f, "STRIP", "20x3MM", "STEEL")
                          ' 60 sq mm x 1e-6 x 7850 kg/m3 = 0.471 kg/m; x 10 m x 2 = 9.42 kg
                          Assert.Equal("", String.Join("|", eDDialogTexts))
                          Assert.Equal(0.471, f.WeightT.Value, 6)
@@ -45,7 +45,7 @@ Public Class eDCostCalculationFTests
                          f.SGAdd.PerformClick()
                          Assert.Equal(0, f.eMemberDataGrid.Rows.Count)
                          Assert.Equal("Null Paramter Is Not Allowed", dradaRio.My.MyProject.Forms.eDMainF.eDFlyTextBody.Text)
-                         eDMember(f, "STRIP", "20 x 3", "STEEL")
+                         eDMember(f, "STRIP", "20x3MM", "STEEL")
                          f.ResultB.PerformClick()
                          f.SaveB.PerformClick()
                          Assert.Equal("Enter Valid Project Details", dradaRio.My.MyProject.Forms.eDMainF.eDFlyTextBody.Text)
@@ -57,7 +57,7 @@ Public Class eDCostCalculationFTests
                          f.DesignIDT.Text = "" : f.eMemberDataGrid.Rows.Clear()
                          f.OpenB.PerformClick()
                          Assert.Equal("EC1", f.DesignIDT.Text)
-                         Assert.Equal("20 x 3", f.eMemberDataGrid.Rows.Cast(Of DataGridViewRow)().Single().Cells("SDesignationGT").Value)
+                         Assert.Equal("20x3MM", f.eMemberDataGrid.Rows.Cast(Of DataGridViewRow)().Single().Cells("SDesignationGT").Value)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDCost" & Guid.NewGuid().ToString("N") & ".xls")
                          eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
@@ -78,6 +78,23 @@ Public Class eDCostCalculationFTests
                          Dim eDSaved As New DataSet
                          eDSaved.ReadXml(eDScratch)
                          Assert.Equal("STRIP", eDSaved.Tables("Earthing Conductor Costing").Select("[Design ID]='EC1'").Single()("PEC Shape"))
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CreateCopyCopiesEveryMember()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpen()
+                         eDMember(f, "STRIP", "20x3MM", "STEEL") : eDMember(f, "ANGLE", "ISA 25x25x3", "AL")
+                         f.ResultB.PerformClick()
+                         f.DesignIDT.Text = "ec2" : f.EquipmentIDT.Text = "EQ-2"
+                         f.SaveB.PerformClick()
+                         eDSelectSaved(f.SavedDataGridT, "EC2")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.CreateCopyB.PerformClick()
+                         ' two members, two rows: the copy has both
+                         Assert.Equal(2, dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Earthing Conductor Costing").Select("[Design ID] LIKE 'EC2*' AND [Design ID] <> 'EC2'").Length)
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub

@@ -21,7 +21,7 @@ Public Class eDPECS_IEE1991FTests
                          Assert.Equal("STRIP", f.PECShapeT.Text)
                          Assert.Equal(228.0, f.KFactorTT.Value, 6)
                          Assert.Equal(10000 / 228 * 1.5, f.PECAreaReqdTT.Value, 6)
-                         Assert.Equal("25 x 3", f.PECSizeTT.Text)
+                         Assert.Equal("25x3MM", f.PECSizeTT.Text)
                          Assert.Equal(75.0, f.PECAreaTT.Value, 6)
                          Assert.Equal(1.0, f.PECQtyTT.Value, 6)
                          f.TextExtra = "" : f.Close()
@@ -52,11 +52,27 @@ Public Class eDPECS_IEE1991FTests
                          f.ReportB.PerformClick()
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("EarthSizingIEE1991")
-                             Assert.Equal("25 x 3", eDSheet.GetRow(24).GetCell(1).ToString)
+                             Assert.Equal("25x3MM", eDSheet.GetRow(24).GetCell(1).ToString)
                              Assert.Equal("65.79", eDSheet.GetRow(20).GetCell(1).ToString)
                          End Using
                          f.DeleteB.PerformClick()
                          Assert.Equal(0, eDTable.Select("[Design ID]='IEE1'").Length)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AFaultCurrentInHundredthsOfAKiloAmpereIsNotRounded()
+        eDOnUIThread(Sub()
+                         Dim f = CType(eDOpenTool("Protective Earthing Conductor Sizing IEE"), dradaRio.eDPECS_IEE1991F)
+                         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.MethodOfInstallationT, "Separate Insulated Conductor")
+                         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.OperatingCondT, "XLPE Insulation")
+                         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.PECMaterialT, "Copper")
+                         f.ShortCircuitCurrentT.Value = 6.4 : f.ShortCircuitClearingTimeT.Value = 0.4 : f.FactorOfSafetyT.Value = 1.2
+                         f.ResultB.PerformClick()
+                         ' XLPE copper, k = 176: 6400 A x sqrt(0.4 s) / 176 x 1.2 = 27.598 mm2
+                         Assert.Equal(176.0, f.KFactorTT.Value, 6)
+                         Assert.Equal(27.598, f.PECAreaReqdTT.Value, 3)
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub

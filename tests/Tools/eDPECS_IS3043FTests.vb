@@ -22,8 +22,21 @@ Public Class eDPECS_IS3043FTests
                          Assert.Equal(eDK, f.KFactorTT.Value, 6)
                          Assert.Equal(10000 / eDK * 1.1, f.PECAreaReqdTT.Value, 6)
                          Assert.Equal(10000 / f.PECAreaReqdTT.Value, f.CurrentDensityTT.Value, 6)
-                         Assert.Equal("25 x 6", f.PECSizeTT.Text)
+                         Assert.Equal("25x6MM", f.PECSizeTT.Text)
                          Assert.Equal(150.0, f.PECAreaTT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AnInsulatedConductorNotInACableIsSizedFromTheCableSizes()
+        eDOnUIThread(Sub()
+                         Dim f = CType(eDOpenTool("Protective Earthing Conductor Sizing IS:3043"), dradaRio.eDPECS_IS3043F)
+                         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.MethodOfInstallationT, "Insulated Protective Conductor not Incorporated in Cables")
+                         f.ShortCircuitCurrentT.Value = 3 : f.eDAutoB.PerformClick()
+                         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.PECSizeTT, "25 sq mm")
+                         ' AL in PVC, 40 -> 160 °C: k = 148.1 x sqrt(ln(388 / 268)) = 90.088; 3000 A x sqrt(1 s) / k x 1.10 = 36.63 mm2: 2 x 25 sq mm
+                         Assert.Equal(50.0, f.PECAreaTT.Value, 6)
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
@@ -58,19 +71,23 @@ Public Class eDPECS_IS3043FTests
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("EarthSizingIS3043")
                              Assert.Equal("Design ID : IS1", eDSheet.GetRow(4).GetCell(0).StringCellValue)
-                             Assert.Equal("25 x 6", eDSheet.GetRow(29).GetCell(1).ToString)
+                             Assert.Equal("25x6MM", eDSheet.GetRow(29).GetCell(1).ToString)
                          End Using
                          f.DeleteB.PerformClick()
                          Assert.Equal(0, eDTable.Select("[Design ID]='IS1'").Length)
                          ' Scratch work: the calculation saved to a file of its own and opened from it again.
                          Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDPECSIS" & Date.Now.Ticks & ".eDx")
                          eDAnswerFileDialog(eDScratch)
+                         f.ShortCircuitCurrentT.Value = 12 : Dim eDRows As Integer = eDTable.Rows.Count
                          f.eDSaveProject.PerformClick()
-                         Assert.True(New FileInfo(eDScratch).Length > 0)
+                         ' the file holds the saved design alone; the project's table is left as it was
+                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Assert.Single(eDSaved.Tables(0).Rows)
+                         Assert.Equal(eDRows, eDTable.Rows.Count)
                          f.ShortCircuitCurrentT.Value = 20
                          eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
                          f.eDOpenProject.PerformClick()
-                         Assert.Equal(10.0, f.ShortCircuitCurrentT.Value, 6)
+                         Assert.Equal(12.0, f.ShortCircuitCurrentT.Value, 6)
                          Assert.Contains(eDDialogTexts, Function(t) t.Contains("Project Calculation Opened Successfully"))
                          f.TextExtra = "" : f.Close()
                      End Sub)
