@@ -12,14 +12,14 @@ Partial Public Class eDEarthingNetworkCalculationF
             ' Int((900 * Rnd()) + 100) gives a whole number from 100 to 999.
             Dim eDDesignID As Integer = Int((900 * Rnd()) + 100) ' Create a Unique Design ID Here
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Asterisk, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then
-                dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Earthing Network Calculation").Rows.Add
-                ' ItemArray copies every column of the first saved row with this Design ID,
-                ' including the Design ID itself. The new row is added blank first and filled from
-                ' that copy.
-                dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Earthing Network Calculation").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")(0).ItemArray.ToArray
-                ' Must come after the ItemArray copy, or the copy would keep the source ID. The
-                ' random number is appended as text, so design 12 with 457 becomes "12457".
-                dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDDesignID
+                ' Every saved row of the design is copied: a blank row is added, filled with the source row's
+                ' values (ItemArray copies the Design ID too), then given the new Design ID.
+                For Each FoundRow In dradaRioProjectToolsDataSet.Tables("Earthing Network Calculation").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+                    dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Earthing Network Calculation").Rows.Add
+                    dradaRioRecordRow(0).ItemArray = FoundRow.ItemArray.ToArray
+                    ' The random number is appended as text, so design 12 with 457 becomes "12457".
+                    dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDDesignID
+                Next
                 eDProjectCalculationRetrieve()
                 TextExtra = ""
                 ' Tag marks that the data set has changed since it was loaded.

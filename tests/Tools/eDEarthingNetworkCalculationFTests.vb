@@ -74,7 +74,7 @@ Public Class eDEarthingNetworkCalculationFTests
                          Assert.Equal("ROD", eDReportSheet(eDFile, "NON-BURIED").GetRow(11).GetCell(0).ToString())
                          eDAnswerDialogs(eTaskDialogResult.Yes)
                          f.CreateCopyB.PerformClick()
-                         Assert.Single(eDTable.Select("[Design ID] LIKE 'EN1*' AND [Design ID] <> 'EN1'"))
+                         Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'EN1*' AND [Design ID] <> 'EN1'").Length)
                          eDSelectSaved(f.SavedDataGridT, "EN1")
                          f.DeleteB.PerformClick()
                          Assert.Empty(eDTable.Select("[Design ID]='EN1'"))
