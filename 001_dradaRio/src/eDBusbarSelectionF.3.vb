@@ -91,9 +91,10 @@ Partial Public Class eDBusbarSelectionF
                     ' passing call leaves its values on screen.
                     If eDCalculate(eDSelectBusbarDGT.Rows(pp), pp1) = True Then
                         ' The handler is detached so this selection does not recompute from one
-                        ' run or show its own dialog.
+                        ' run or show its own dialog. The row is made current: a selection alone
+                        ' is lost when the results page first shows the grid.
                         RemoveHandler eDSelectBusbarDGTT.SelectionChanged, AddressOf eDSelectBusbarDGTT_SelectionChanged
-                        eDSelectBusbarDGTT.Rows(eDSelectBusbarDGT.Rows(pp).Index).Selected = True
+                        eDSelectBusbarDGTT.CurrentCell = eDSelectBusbarDGTT.Rows(eDSelectBusbarDGT.Rows(pp).Index).Cells("Current Rating (Amp)")
                         eDSelectedBusbar()
                         AddHandler eDSelectBusbarDGTT.SelectionChanged, AddressOf eDSelectBusbarDGTT_SelectionChanged
 

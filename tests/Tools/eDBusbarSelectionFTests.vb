@@ -39,6 +39,25 @@ Public Class eDBusbarSelectionFTests
     End Sub
 
     <Fact>
+    Public Sub TheTrunkingPickedWithinTheDropStaysShownWhenTheResultsFirstShow()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithInput()
+                         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.PhaseConductorMaterialT, "AL")
+                         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.AmbientTempT, "35")
+                         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.FinalTempT, "85")
+                         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.UnitT, "KVA")
+                         f.OperatingLoadT.Value = 500 : f.OperatingPFT.Value = 0.9 : f.BusbarLengthT.Value = 150 : f.NominalVoltageDropLimitT.Value = 1
+                         f.ResultB.PerformClick()
+                         ' I = 500 kVA / (√3 × 415 V) = 695.6 A; / 1.37 (AL, 35 → 85 °C) = 507.7 A, so 630 A heads the list. One run,
+                         ' √3 I (R × 0.9 + X × 0.436) × 150 m / 415 V: 2000 A (20.4, 12 µΩ/m) 1.027 %, 2500 A (16.5, 12) 0.8745 %.
+                         Assert.Equal(2500.0, CDbl(f.eDSelectBusbarDGTT.SelectedRows(0).Cells("Current Rating (Amp)").Value), 6)
+                         Assert.Equal(2500.0, f.CurrentRatingTT.Value, 6)
+                         Assert.Equal(0.8745, f.NominalVoltageDropTT.Value, 4)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ARowPickedInTheResultsGridIsTheOneShown()
         eDOnUIThread(Sub()
                          Dim f = eDOpenWithInput()
