@@ -215,4 +215,37 @@ Public Class dradaRioMainWindowTests
                          Directory.Delete(eDBackUp, True)
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub eDToolTabClosesByItsCloseButton()
+        eDOnUIThread(Sub()
+                         eDStartBehindLicence()
+                         eDAnswerDialogs(eTaskDialogResult.Ok)
+                         eDOpenTool("Reactor Sizing", "Open Tools In New Tab")
+                         Dim eDNavigator = dradaRio.My.MyProject.Forms.eDKProjectToolsF.eDKNavigatorMain
+                         Dim eDPage = eDNavigator.Pages.Last()
+                         Dim eDLog = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Project Tools Manager")
+                         Dim eDWrites = 0
+                         AddHandler eDLog.ColumnChanged, Sub(s, a) eDWrites += If(a.Column.ColumnName = "Tools Status", 1, 0)
+                         ' The page's own close button, clicked on screen.
+                         Dim eDClose = dradaRio.dradaRioGlobals.dradaRioPopulateChildControlList(eDNavigator).OfType(Of Button)().First(Function(b) b.Image Is eDPage.ButtonSpecs(1).Image)
+                         Dim eDAt = eDClose.PointToScreen(New Point(eDClose.Width \ 2, eDClose.Height \ 2))
+                         Process.Start("xdotool", "mousemove " & eDAt.X & " " & eDAt.Y & " sleep 0.2 click 1").WaitForExit()
+                         eDWait(500)
+                         Assert.False(eDNavigator.Pages.Contains(eDPage))
+                         Assert.Equal("Close 1", eDLog.Select("ID=" & eDPage.Tag)(0)("Tools Status") & " " & eDWrites)
+                         Assert.Empty(eDDialogTexts)
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub eDShortCircuitOpenedTwiceInATab()
+        eDOnUIThread(Sub()
+                         eDStartBehindLicence()
+                         eDAnswerDialogs(eTaskDialogResult.Ok)
+                         Dim eDForm = eDOpenTool("Distribution Network Short Circuit Calculations", "Open Tools In New Tab")
+                         Assert.Same(eDForm, eDOpenTool("Distribution Network Short Circuit Calculations", "Open Tools In New Tab"))
+                         Assert.Empty(eDDialogTexts)
+                     End Sub)
+    End Sub
 End Class

@@ -63,9 +63,9 @@ Public Module eDTestProgram
 
     ''' <summary>
     ''' Opens a tool as the tools list does (eDKProjectToolsF.eDProjectToolsOpen), with the tool
-    ''' permitted in the test's own copy of the project data; gives the tool's form.
+    ''' permitted in the test's own copy of the project data, in a window or (given) a tab; gives the tool's form.
     ''' </summary>
-    Public Function eDOpenTool(ByVal eDTool As String) As Form
+    Public Function eDOpenTool(ByVal eDTool As String, Optional ByVal eDAddForm As String = "Open Tools In New Window") As Form
         eDStartBehindLicence()
         ' The tools workspace sits in the main window as an open project puts it, so the tool's Load runs.
         Dim eDTools = dradaRio.My.MyProject.Forms.eDKProjectToolsF
@@ -74,8 +74,8 @@ Public Module eDTestProgram
         eDTools.eDKDWTools.BringToFront()
         Dim eDRow As DataRow = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Project Master Table").Select("[Tools]='" & eDTool & "'")(0)
         eDRow("Tools Permission Status") = True
-        ' The user's choice of the Add Form setting: each tool in a window of its own.
-        dradaRio.My.MyProject.Forms.eDMainF.eDTabSelectionT.Text = "Open Tools In New Window"
+        ' The user's choice of the Add Form setting: each tool in a window of its own, or in a tab.
+        dradaRio.My.MyProject.Forms.eDMainF.eDTabSelectionT.Text = eDAddForm
         dradaRio.My.MyProject.Forms.eDKProjectToolsF.eDProjectToolsOpen(eDTool)
         eDWait(100)
         Return dradaRio.My.MyProject.Forms.eDKProjectToolsF.eDCreateFormObjectInstance(eDRow("Form Name"))

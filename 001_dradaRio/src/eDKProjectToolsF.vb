@@ -258,6 +258,9 @@ Public Class eDKProjectToolsF
                                 ' keeps the page and skips the log update, while the other three
                                 ' states remove the page and record the state.
                                 If eDIsFormCloseByPage = True Then eDKForm.Close()
+                                ' A closed form has already run the close action for its page (eDForm_Close), which
+                                ' removed the page and wrote its log row.
+                                If Not eDKNavigatorMain.Pages.Contains(page) Then Exit Sub
                                 If eDKForm.Tag = "Close Without Saving" Then
                                     e.Action = CloseButtonAction.RemovePage
                                     eDIsToolsModified = "Close Without Saving"
