@@ -167,8 +167,9 @@ Namespace ComponentFactory.Krypton.Toolkit
             End Get
         End Property
 
-        ''' <summary>The form's button specs show as small buttons at its top right corner.</summary>
+        ''' <summary>Load runs once per form, as on .NET (Mono raises it again when a shown form is shown anew); the form's button specs show as small buttons at its top right corner.</summary>
         Protected Overrides Sub OnLoad(e As EventArgs)
+            If _loaded Then Return
             _loaded = True
             ShowSpecs()
             MyBase.OnLoad(e)
