@@ -148,4 +148,19 @@ Public Class eDDeviceLibrarySpreadSheetTests
                          End Using
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub FilterButtonsSitInTheColumnHeaderNotOnRowOne()
+        eDOnUIThread(Sub()
+                         Using eDForm = eDOpenSpreadSheet()
+                             Dim eDPicture As New Bitmap(eDForm.eDSpreadSheet.Width, eDForm.eDSpreadSheet.Height)
+                             eDForm.eDSpreadSheet.DrawToBitmap(eDPicture, New Rectangle(Point.Empty, eDPicture.Size))
+                             ' A filter button's 16 px top edge, as a run of grey pixels on the line y.
+                             Dim eDButtonEdge = Function(y As Integer) String.Concat(Enumerable.Range(0, eDPicture.Width).Select(Function(x) If(eDPicture.GetPixel(x, y).ToArgb() = Color.Gray.ToArgb(), "g", " "))).Contains(New String("g"c, 16))
+                             ' The column header is 20 px high; data row 1 lies below it.
+                             Assert.True(eDButtonEdge((20 - 16) \ 2))
+                             Assert.False(eDButtonEdge(20 + (eDForm.eDSpreadSheet.CurrentWorksheet.GetRowHeight(0) - 16) \ 2))
+                         End Using
+                     End Sub)
+    End Sub
 End Class

@@ -493,22 +493,26 @@ Namespace unvell.ReoGrid
                     DrawBorder(g, cell.BackslashBorder, rc.Left, rc.Top, rc.Right, rc.Bottom)
                 Next
             Next
-            ' Filter buttons in the title row.
+            ' Filter buttons in the last title row (with no title rows they are drawn in the column header).
             Dim f = ws.AutoColumnFilter
-            If f IsNot Nothing AndAlso f.TitleRow < l.RowY.Length AndAlso l.RowY(f.TitleRow) <> Integer.MinValue Then
-                For c As Integer = f.StartColumn To Math.Min(f.EndColumn, l.ColX.Length - 1)
-                    If l.ColX(c) = Integer.MinValue Then Continue For
-                    Dim rc As Rectangle = FilterButtonRect(ws, l, f.TitleRow, c)
-                    g.FillRectangle(Brushes.WhiteSmoke, rc)
-                    g.DrawRectangle(Pens.Gray, rc)
-                    DrawArrow(g, rc)
-                Next
-            End If
+            If f IsNot Nothing AndAlso f.TitleRows > 0 AndAlso f.TitleRows <= l.RowY.Length AndAlso l.RowY(f.TitleRows - 1) <> Integer.MinValue Then DrawFilterButtons(g, ws, l, f.TitleRows - 1)
         End Sub
 
+        Private Shared Sub DrawFilterButtons(g As Graphics, ws As Worksheet, l As GridLayout, r As Integer)
+            For c As Integer = ws.AutoColumnFilter.StartColumn To Math.Min(ws.AutoColumnFilter.EndColumn, l.ColX.Length - 1)
+                If l.ColX(c) = Integer.MinValue Then Continue For
+                Dim rc As Rectangle = FilterButtonRect(ws, l, r, c)
+                g.FillRectangle(Brushes.WhiteSmoke, rc)
+                g.DrawRectangle(Pens.Gray, rc)
+                DrawArrow(g, rc)
+            Next
+        End Sub
+
+        ''' <summary>The filter button of column c in row r, or in the column header for r = -1.</summary>
         Friend Shared Function FilterButtonRect(ws As Worksheet, l As GridLayout, r As Integer, c As Integer) As Rectangle
-            Dim h As Integer = Math.Min(16, ws.GetRowHeight(r) - 2)
-            Return New Rectangle(l.ColX(c) + ws.GetColumnWidth(c) - h - 1, l.RowY(r) + (ws.GetRowHeight(r) - h) \ 2, h, h)
+            Dim y As Integer = If(r < 0, 0, l.RowY(r)), rowH As Integer = If(r < 0, l.HeaderH, ws.GetRowHeight(r))
+            Dim h As Integer = Math.Min(16, rowH - 2)
+            Return New Rectangle(l.ColX(c) + ws.GetColumnWidth(c) - h - 1, y + (rowH - h) \ 2, h, h)
         End Function
 
         Private Shared Sub DrawBorder(g As Graphics, b As RangeBorderStyle, x1 As Integer, y1 As Integer, x2 As Integer, y2 As Integer)
@@ -605,6 +609,7 @@ Namespace unvell.ReoGrid
                             g.DrawRectangle(Pens.DarkGray, rc)
                             g.DrawString(mCurrent.ColumnHeaders(c).Text, f, Brushes.Black, rc, sf)
                         Next
+                        If mCurrent.AutoColumnFilter IsNot Nothing AndAlso mCurrent.AutoColumnFilter.TitleRows = 0 Then DrawFilterButtons(g, mCurrent, l, -1)
                     End If
                     If l.HeaderW > 0 Then
                         g.FillRectangle(Brushes.Gainsboro, 0, l.HeaderH, l.HeaderW, l.Bottom - l.HeaderH)
@@ -681,13 +686,13 @@ Namespace unvell.ReoGrid
             For Each r In l.VisRows
                 If y >= l.RowY(r) AndAlso y < l.RowY(r) + mCurrent.GetRowHeight(r) Then row = r
             Next
+            Dim f = mCurrent.AutoColumnFilter
+            If f IsNot Nothing AndAlso row = f.TitleRows - 1 AndAlso col >= f.StartColumn AndAlso col <= f.EndColumn AndAlso
+               FilterButtonRect(mCurrent, l, row, col).Contains(CInt(x), CInt(y)) Then Return HitArea.FilterButton
             If x < l.HeaderW AndAlso y < l.HeaderH Then Return HitArea.LeadHeader
             If y < l.HeaderH Then Return If(col >= 0, HitArea.ColumnHeader, HitArea.None)
             If x < l.HeaderW Then Return If(row >= 0, HitArea.RowHeader, HitArea.None)
             If row < 0 OrElse col < 0 Then Return HitArea.None
-            Dim f = mCurrent.AutoColumnFilter
-            If f IsNot Nothing AndAlso row = f.TitleRow AndAlso col >= f.StartColumn AndAlso col <= f.EndColumn AndAlso
-               FilterButtonRect(mCurrent, l, row, col).Contains(CInt(x), CInt(y)) Then Return HitArea.FilterButton
             Dim m As RangePosition = mCurrent.GetMergedRange(row, col)
             row = m.Row : col = m.Col
             Return HitArea.Cell

@@ -996,8 +996,8 @@ Namespace unvell.ReoGrid
             ForEachCell(mSelection, Sub(c) c.Style = st.Clone())
         End Sub
 
-        Public Function CreateColumnFilter(startCol As Integer, endCol As Integer, titleRow As Integer, ui As Data.AutoColumnFilterUI) As Data.AutoColumnFilter
-            AutoColumnFilter = New Data.AutoColumnFilter(Me, startCol, endCol, titleRow, ui)
+        Public Function CreateColumnFilter(startCol As Integer, endCol As Integer, titleRows As Integer, ui As Data.AutoColumnFilterUI) As Data.AutoColumnFilter
+            AutoColumnFilter = New Data.AutoColumnFilter(Me, startCol, endCol, titleRows, ui)
             Invalidate()
             Return AutoColumnFilter
         End Function
