@@ -163,4 +163,17 @@ Public Class eDDeviceLibrarySpreadSheetTests
                          End Using
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub TempAndAdsShowFeatureUnderDevelopment()
+        eDOnUIThread(Sub()
+                         Using eDForm = eDOpenSpreadSheet()
+                             eDWait(300)
+                             eDAnswerDialogs(eTaskDialogResult.Ok)
+                             eDClickOnScreen(eDForm.TempToolStripMenuItem)
+                             eDClickOnScreen(eDForm.AdsToolStripMenuItem)
+                             Assert.Equal(2, eDDialogTexts.Where(Function(t) t.Contains("!!! Feature Is Under Development !!!")).Count())
+                         End Using
+                     End Sub)
+    End Sub
 End Class

@@ -190,6 +190,13 @@ Public Module eDTestProgram
         eDTimer.Start()
     End Sub
 
+    ''' <summary>Clicks a menu, toolbar or ribbon item on screen, as a user does.</summary>
+    Public Sub eDClickOnScreen(ByVal eDItem As ToolStripItem)
+        Dim eDAt = eDItem.Owner.PointToScreen(New Point(eDItem.Bounds.X + eDItem.Bounds.Width \ 2, eDItem.Bounds.Y + eDItem.Bounds.Height \ 2))
+        Process.Start("xdotool", "mousemove " & eDAt.X & " " & eDAt.Y & " sleep 0.2 click 1").WaitForExit()
+        eDWait(500)
+    End Sub
+
     ''' <summary>Lets the window messages run for a while, as the user waits.</summary>
     Public Sub eDWait(ByVal eDMilliseconds As Integer)
         Dim eDUntil As Date = Date.Now.AddMilliseconds(eDMilliseconds)

@@ -94,4 +94,17 @@ Public Class eDeExcelTests
                          End Using
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ThemeEffectsShowFeatureUnderDevelopment()
+        eDOnUIThread(Sub()
+                         Using eDViewer = eDOpenLibrary("Air Changes")
+                             eDViewer.eDKRibbon.SelectedTab = eDViewer.TabOptions
+                             eDWait(300)
+                             eDAnswerDialogs(DevComponents.DotNetBar.eTaskDialogResult.Ok)
+                             eDClickOnScreen(dradaRio.dradaRioGlobals.dradaRioPopulateChildControlList(eDViewer).OfType(Of ToolStrip)().SelectMany(Function(s) s.Items.Cast(Of ToolStripItem)()).First(Function(i) i.Tag Is eDViewer.themesEffects))
+                             Assert.Contains("!!! Feature Is Under Development !!!", Assert.Single(eDDialogTexts))
+                         End Using
+                     End Sub)
+    End Sub
 End Class

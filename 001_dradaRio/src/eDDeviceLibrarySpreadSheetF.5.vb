@@ -199,4 +199,9 @@ Partial Public Class eDDeviceLibrarySpreadSheetF
         End Select
     End Sub
 
+    ''' <summary>Neither the program nor the sheet has anything for Temp or Ads: the program's own notice, as the tools list gives for a tool not yet made.</summary>
+    Private Sub TempAds_Click(sender As Object, e As EventArgs) Handles TempToolStripMenuItem.Click, AdsToolStripMenuItem.Click
+        dradaRioTaskDLG(dradaRioErrorMsgHeader(10), "!!! Feature Is Under Development !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Contact Software Administrator", "www.northwindsoftware.example", MessageBoxIcon.Information)
+    End Sub
+
 End Class

@@ -111,6 +111,11 @@ Partial Public Class eDeExcel
         If TextColorDLG.ShowDialog(Me) = DialogResult.OK Then eDSpreadSheet.BackColor = TextColorDLG.Color
     End Sub
 
+    ''' <summary>The sheet has no theme effects: the program's own notice, as the tools list gives for a tool not yet made.</summary>
+    Private Sub themesEffects_Click(sender As Object, e As EventArgs) Handles themesEffects.Click
+        dradaRioTaskDLG(dradaRioErrorMsgHeader(10), "!!! Feature Is Under Development !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Contact Software Administrator", "www.northwindsoftware.example", MessageBoxIcon.Information)
+    End Sub
+
     ''' <summary>Text of the selected cells flows on as a paragraph: it wraps inside the cell.</summary>
     Private Sub paragraphToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles paragraphToolStripMenuItem.Click
         eDWorksheet.SetRangeStyles(eDWorksheet.SelectionRange, New WorksheetRangeStyle With {.WrapText = True})
