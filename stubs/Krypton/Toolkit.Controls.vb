@@ -167,9 +167,13 @@ Namespace ComponentFactory.Krypton.Toolkit
             End Get
         End Property
 
-        ''' <summary>Load runs once per form, as on .NET (Mono raises it again when a shown form is shown anew); the form's button specs show as small buttons at its top right corner.</summary>
+        ''' <summary>
+        ''' Load runs once for a form shown modeless, as on .NET (Mono raises it again when an open tool's form
+        ''' moves into a new page); a dialog still loads at each ShowDialog. The form's button specs show as small
+        ''' buttons at its top right corner.
+        ''' </summary>
         Protected Overrides Sub OnLoad(e As EventArgs)
-            If _loaded Then Return
+            If _loaded AndAlso Not Modal Then Return
             _loaded = True
             ShowSpecs()
             MyBase.OnLoad(e)
