@@ -313,11 +313,11 @@ Partial Public Class eDBusbarSelectionF
         dradaRioComboBox.DropDownWidth = dradaRioComboWdth
     End Sub
     ''' <summary>
-    ''' Motor inputs are usable only while the motorised option is checked.
+    ''' Motor inputs are usable only while the motorised option is on (Unchecked, as the calculation reads it).
     ''' </summary>
     Private Sub MotorisedCB_Click(sender As Object, e As EventArgs) Handles MotorisedCB.Click
 
-        If MotorisedCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked Then
+        If MotorisedCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
             MotorisedCB.Image = eDMainF.eDCheckImageList.Images("eDTick-Right.ico")
             Me.MotorEfficiencyT.Enabled = True
             Me.StarterT.Enabled = True
@@ -337,11 +337,11 @@ Partial Public Class eDBusbarSelectionF
 
     End Sub
     ''' <summary>
-    ''' Switchgear inputs are usable only while the switchgear option is checked.
+    ''' Switchgear inputs are usable only while the switchgear option is on (Unchecked).
     ''' </summary>
     Private Sub SwitchgearCB_Click(sender As Object, e As EventArgs) Handles SwitchgearCB.Click
 
-        If SwitchgearCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked Then
+        If SwitchgearCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
             SwitchgearCB.Image = eDMainF.eDCheckImageList.Images("eDTick-Right.ico")
             Me.SwitchGearT.Enabled = True
             Me.SwitchGearDFT.Enabled = True
@@ -353,11 +353,11 @@ Partial Public Class eDBusbarSelectionF
 
     End Sub
     ''' <summary>
-    ''' THD is selectable only while harmonics are checked. ThdDFT is not toggled here.
+    ''' THD is selectable only while harmonics are on (Unchecked). ThdDFT is not toggled here.
     ''' </summary>
     Private Sub HarmonicsCB_Click(sender As Object, e As EventArgs) Handles HarmonicsCB.Click
 
-        If HarmonicsCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked Then
+        If HarmonicsCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
             HarmonicsCB.Image = eDMainF.eDCheckImageList.Images("eDTick-Right.ico")
             Me.THDT.Enabled = True
         Else

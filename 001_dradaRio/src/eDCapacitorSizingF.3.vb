@@ -58,7 +58,7 @@ Partial Public Class eDCapacitorSizingF
                 ' run stops here with both tabs still disabled.
                 If LoadOperatingPFT.Value < DesiredPFT.Value Then
 
-                    If HarmonicsCB.Checked = CheckState.Checked Then
+                    If HarmonicsCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
 
                         ' With harmonics on, the displacement PF is divided by sqrt(1 + THD²) to
                         ' get the true PF. For example, 0.8 with 30 % THD gives 0.8 / 1.044 =
@@ -157,7 +157,7 @@ Partial Public Class eDCapacitorSizingF
 
         ' -------------------------------- Detuned Series Compensation Calculation -------------------------
 
-        If DetunedSeriesFactorCB.Checked = CheckState.Checked Then
+        If DetunedSeriesFactorCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
 
             ' The maximum voltage is the operating voltage raised by the tolerance. For example,
             ' 415 V with 10 % gives 456.5 V.
@@ -330,7 +330,7 @@ Partial Public Class eDCapacitorSizingF
 
 
         ' With detuning off, all detuning inputs and results are stored as 0.
-        If DetunedSeriesFactorCB.Checked = CheckState.Checked Then
+        If DetunedSeriesFactorCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
 
             eDRow.Item("Detuned Series Factor CheckBox") = True
             eDRow.Item("Operating Voltage Tolerance") = OperatingVoltageToleranceT.Value
@@ -358,7 +358,7 @@ Partial Public Class eDCapacitorSizingF
 
         End If
 
-        If HarmonicsCB.Checked = CheckState.Checked Then
+        If HarmonicsCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
 
             eDRow.Item("Harmonics CheckBox") = True
             eDRow.Item("% 3rd Harmonic Current") = THDCurrentT.Value

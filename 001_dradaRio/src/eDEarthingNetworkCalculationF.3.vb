@@ -13,7 +13,7 @@ Partial Public Class eDEarthingNetworkCalculationF
     Private Sub ResultB_Click(sender As Object, e As EventArgs) Handles ResultB.Click
         'Reqd HDA Calculation 
 
-        If PlateIncludeCB.Checked <> 1 And PipeIncludeCB.Checked <> 1 And RodIncludeCB.Checked <> 1 And PECBGDataGrid.Rows.Count <= 0 Then
+        If PlateIncludeCB.Checked <> ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked And PipeIncludeCB.Checked <> ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked And RodIncludeCB.Checked <> ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked And PECBGDataGrid.Rows.Count <= 0 Then
             dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "No Data To Calculate", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Information : Included Atlist one Element", Nothing, MessageBoxIcon.Asterisk)
             Exit Sub
         End If
@@ -58,19 +58,19 @@ Partial Public Class eDEarthingNetworkCalculationF
 
         ' Included station electrodes combine in parallel as R1·R2/(R1+R2). For example, plate 4
         ' and pipe 6 give 24 / 10 = 2.4.
-        If PipeIncludeCB.Checked = 1 Then
-            If PlateIncludeCB.Checked = 1 Then
+        If PipeIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
+            If PlateIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
                 EStationOverallResi = PlateResiT.Value * PipeResiT.Value / (PlateResiT.Value + PipeResiT.Value)
             Else
                 EStationOverallResi = PipeResiT.Value
             End If
         Else
-            If PlateIncludeCB.Checked = 1 Then
+            If PlateIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
                 EStationOverallResi = PlateResiT.Value
             End If
         End If
 
-        If RodIncludeCB.Checked = 1 Then
+        If RodIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
             ' Zero means no electrode has been combined yet. A later element replaces the total
             ' instead of being combined with it.
             If EStationOverallResi = 0 Then
@@ -80,7 +80,7 @@ Partial Public Class eDEarthingNetworkCalculationF
                 EStationOverallResi = EStationOverallResi * RodResiT.Value / (EStationOverallResi + RodResiT.Value)
             End If
         End If
-        If MeshIncludeCB.Checked = 1 Then
+        If MeshIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
             If EStationOverallResi = 0 Then
                 EStationOverallResi = MeshResiT.Value
             Else
@@ -166,19 +166,19 @@ Partial Public Class eDEarthingNetworkCalculationF
         ' Areas add directly, unlike resistances, because each electrode contributes its own
         ' surface.
         EarthingSystemHDATT.Value = 0
-        If PipeIncludeCB.Checked = 1 Then
-            If PlateIncludeCB.Checked = 1 Then
+        If PipeIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
+            If PlateIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
                 EarthingSystemHDATT.Value = PipeHDAT.Value + PlateHDAT.Value
             Else
                 EarthingSystemHDATT.Value = PipeHDAT.Value
             End If
         Else
-            If PlateIncludeCB.Checked = 1 Then
+            If PlateIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
                 EarthingSystemHDATT.Value = PlateHDAT.Value
             End If
         End If
 
-        If RodIncludeCB.Checked = 1 Then
+        If RodIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
             If EarthingSystemHDATT.Value = 0 Then
                 EarthingSystemHDATT.Value = RodHDAT.Value
             Else
@@ -186,7 +186,7 @@ Partial Public Class eDEarthingNetworkCalculationF
             End If
         End If
 
-        If MeshIncludeCB.Checked = 1 Then
+        If MeshIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
             If EarthingSystemHDATT.Value = 0 Then
                 EarthingSystemHDATT.Value = MeshHDAT.Value
             Else
@@ -239,7 +239,7 @@ Partial Public Class eDEarthingNetworkCalculationF
         eDRow("Reqd Heat Dissipation Area") = ReqdHDATT.Value
         ' An element that is not included has its fields overwritten with zeros and empty strings.
         ' Values left in its inputs are not saved.
-        If PlateIncludeCB.Checked = 1 Then
+        If PlateIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
             eDRow("PlateTypeCheckBox") = True
             eDRow("Plate No Of Pits") = PlateNoOfPitsT.Value
             eDRow("Plate Length") = PlateLengthT.Value
@@ -266,7 +266,7 @@ Partial Public Class eDEarthingNetworkCalculationF
             eDRow("Plate Resistance") = 0.0
             eDRow("Plate Heat Diss Area") = 0.0
         End If
-        If PipeIncludeCB.Checked = 1 Then
+        If PipeIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
             eDRow("PipeTypeCheckBox") = True
             eDRow("Pipe No Of Pits") = PipeNoOfPitsT.Value
             eDRow("Pipe Length") = PipeLengthT.Value
@@ -293,7 +293,7 @@ Partial Public Class eDEarthingNetworkCalculationF
             eDRow("Pipe Resistance") = 0.0
             eDRow("Pipe Heat Diss Area") = 0.0
         End If
-        If RodIncludeCB.Checked = 1 Then
+        If RodIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
             eDRow("RodTypeCheckBox") = True
             eDRow("Rod No Of Pits") = RodNoOfPitsT.Value
             eDRow("Rod Length") = RodLengthT.Value
@@ -318,7 +318,7 @@ Partial Public Class eDEarthingNetworkCalculationF
             eDRow("Rod Resistance") = 0.0
             eDRow("Rod Heat Diss Area") = 0.0
         End If
-        If MeshIncludeCB.Checked = 1 Then
+        If MeshIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
             eDRow("MeshTypeCheckBox") = True
             eDRow("Mesh Material") = MeshMaterialT.Text
             eDRow("Mesh Quantity") = MeshNoOfPitsT.Value

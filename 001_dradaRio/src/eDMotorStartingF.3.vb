@@ -37,8 +37,8 @@ Partial Public Class eDMotorStartingF
         TRBaseLoadT.Value = eDRow.Item("Base load on Transformer")
         TRImpT.Value = eDRow.Item("Transformer Impedance")
         TRBaseLoadPFT.Value = eDRow.Item("Base load PF")
-        ' A false flag sets the box to Indeterminate, not Unchecked. Code that tests HTLTCableT
-        ' for the off state must expect Indeterminate.
+        ' CheckState's numbers are the button's: Checked (1) is LT, Indeterminate (2) is Unchecked,
+        ' HT, as the save (Checked = 1) wrote them.
         If eDRow.Item("HTLTCable") = True Then
             HTLTCableT.Checked = CheckState.Checked
         Else

@@ -193,7 +193,7 @@ Partial Public Class eDNeutral_IS3043F
     ''' In AUTO mode the size is chosen for the user, so manual size entry is disabled.
     ''' </summary>
     Private Sub eDAutoCB_Click(sender As Object, e As EventArgs) Handles eDAutoB.Click
-        If eDAutoB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked Then
+        If eDAutoB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
             eDAutoB.Image = eDMainF.eDCheckImageList.Images.Item("eDTick-Right.ico")
             PECSizeTT.Enabled = False
             ProtectiveEarthingConductorSelectionG.ValuesPrimary.Heading = "PEC Selection (AUTO)"
@@ -210,7 +210,7 @@ Partial Public Class eDNeutral_IS3043F
     Private Sub eDPhaseConductor_Click(sender As Object, e As EventArgs) Handles eDPhaseConductorB.Click
         ' The cross-section input is enabled only when the PEC material matches the phase
         ' material.
-        If eDPhaseConductorB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked Then
+        If eDPhaseConductorB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
             eDPhaseConductorB.Image = eDMainF.eDCheckImageList.Images.Item("eDTick-Right.ico")
             PhaseConductorConditionG.ValuesPrimary.Heading = "PEC Material = Phase Material"
             PhaseConductorCossSectionT.Enabled = True
@@ -225,7 +225,7 @@ Partial Public Class eDNeutral_IS3043F
     Private Sub eDCorrosionProtection_Click(sender As Object, e As EventArgs) Handles eDCorrosionProtectionB.Click
         ' A conductor protected against corrosion takes no corrosion allowance, so that input is
         ' disabled.
-        If eDCorrosionProtectionB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked Then
+        If eDCorrosionProtectionB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
             eDCorrosionProtectionB.Image = eDMainF.eDCheckImageList.Images.Item("eDTick-Right.ico")
             CorrosionConditionG.ValuesPrimary.Heading = "PEC Protected Against Corrosion"
             CorrosionAllowanceT.Enabled = False

@@ -162,7 +162,7 @@ Partial Public Class eDPECS_IEE1991F
     End Sub
 
     Private Sub eDAutoCB_Click(sender As System.Object, e As System.EventArgs) Handles eDAutoCB.Click
-        If Me.eDAutoCB.Checked = CheckState.Checked Then
+        If Me.eDAutoCB.Checked = ButtonCheckState.Unchecked Then
             Me.eDAutoCB.Image = eDMainF.eDCheckImageList.Images("eDTick-Right.ico")
             Me.PECSizeTT.Enabled = False
             Me.ProtectiveEarthingConductorSelectionG.ValuesPrimary.Heading = "PEC Selection (AUTO)"

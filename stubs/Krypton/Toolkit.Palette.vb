@@ -150,9 +150,9 @@ Namespace ComponentFactory.Krypton.Toolkit
     End Enum
 
     Public Enum ButtonCheckState
-        NotCheckButton
-        Unchecked
-        Checked
+        NotCheckButton = 0
+        Checked = 1
+        Unchecked = 2
     End Enum
 
     Public Enum ButtonEnabled

@@ -6,7 +6,9 @@ Imports Xunit
 Public Class eDPECS_IEC603645542011FTests
     Private Shared Function eDOpenCalculated() As dradaRio.eDPECS_IEC603645542011F
         Dim f = CType(eDOpenTool("Protective Earthing Conductor Sizing IEC:60364"), dradaRio.eDPECS_IEC603645542011F)
-        f.PECMaterialT.SelectedIndex = 2 : f.eDAutoCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked
+        ' Auto switched on as a user does, through its button on the group's header.
+        f.PECMaterialT.SelectedIndex = 2
+        dradaRio.dradaRioGlobals.dradaRioPopulateChildControlList(f.ProtectiveEarthingConductorSelectionG).OfType(Of Button)().Single(Function(b) TypeOf b.Parent Is FlowLayoutPanel).PerformClick()
         f.ShortCircuitCurrentT.Value = 25 : f.ShortCircuitClearingTimeT.SelectedIndex = 0 : f.CorrosionAllowanceT.Value = 10
         f.InitialTemperatureT.Value = 40 : f.FinalTemperatureT.Value = 395 : f.PhaseConductorCossSectionT.Value = 95
         f.ResultB.PerformClick()
@@ -21,6 +23,9 @@ Public Class eDPECS_IEC603645542011FTests
                          ' S = 25000 A × √1 s / k × 1.10 = 133.6 mm²: the first strip above is 25 x 6 (150 mm²).
                          Dim eDK As Double = 226 * Math.Sqrt(Math.Log(629.5 / 274.5))
                          Assert.Equal("CU", f.PECMaterialT.Text)
+                         ' Auto on (Checked): the heading says AUTO, the size list is locked, the size is picked.
+                         Assert.Equal("PEC Selection (AUTO)", f.ProtectiveEarthingConductorSelectionG.ValuesPrimary.Heading)
+                         Assert.False(f.PECSizeTT.Enabled)
                          Assert.Equal(eDK, f.KFactorTT.Value, 6)
                          Assert.Equal(25000 / eDK * 1.1, f.PECAreaReqdTT.Value, 6)
                          Assert.Equal(25000 / f.PECAreaReqdTT.Value, f.CurrentDensityTT.Value, 6)
