@@ -76,7 +76,8 @@ Public Class dradaRioStartTests
                              eDLogin.eDPW.Text = If(eDUser = "Designer", "eDDesign2024", "eDAdmin2024")
                              eDLogin.eDKBOk.PerformClick()
                              Assert.True(dradaRio.My.MyProject.Forms.eDMainF.Enabled)
-                             Assert.Equal(eDUser, dradaRio.My.MyProject.Forms.eDMainF.eDSBUser.Text)
+                             ' The status bar's user header shows the user signed in.
+                             Assert.Equal(eDUser, dradaRio.My.MyProject.Forms.eDMainF.eDSBUser.Values.Heading)
                              Assert.Equal(If(eDUser = "Designer", "Guest", "Administrator"), dradaRio.dradaRioGlobals.dradaRioUserType)
                          Next
                          ' Each sign-in is stored in the program database.

@@ -531,6 +531,17 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public Property Orientation As VisualOrientation = VisualOrientation.Top
         Public Property AllowButtonSpecToolTips As Boolean
 
+        ''' <summary>A header's text is its heading.</summary>
+        Public Overrides Property Text As String
+            Get
+                If Values Is Nothing Then Return MyBase.Text
+                Return Values.Heading
+            End Get
+            Set(value As String)
+                If Values Is Nothing Then MyBase.Text = value Else Values.Heading = value
+            End Set
+        End Property
+
         Private Sub ShowValues()
             _strip.Show(Values)
         End Sub
