@@ -128,7 +128,11 @@ Public Class dradaRioMainWindowTests
         eDOnUIThread(Sub()
                          eDStartBehindLicence()
                          Dim eDMain = dradaRio.My.MyProject.Forms.eDMainF
+                         Dim eDLight As Color = eDMain.BackColor
                          eDMain.eDKRGBStyleWin10Dark.PerformClick()
+                         ' The black palette shows: the main window takes its back colour, as the status bar does.
+                         Assert.NotEqual(eDLight, eDMain.BackColor)
+                         Assert.Equal(eDMain.eDBarStatus.BackColor, eDMain.BackColor)
                          eDMain.eDKRGBCalculatorShow.Checked = False
                          eDMain.eDTabSelectionT.Text = "Open Tools In New Tab"
                          eDAnswerDialogs(eTaskDialogResult.Yes)

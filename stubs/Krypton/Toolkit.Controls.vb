@@ -143,6 +143,7 @@ Namespace ComponentFactory.Krypton.Toolkit
 
     Public Class KryptonForm
         Inherits Form
+        Implements IGlobalPalette
         Private ReadOnly _buttonSpecs As New KryptonCollection(Of ButtonSpecAny)(Me)
 
         Public ReadOnly Property StateCommon As PaletteStates = NewStates(AddressOf ApplyStates)
@@ -159,6 +160,7 @@ Namespace ComponentFactory.Krypton.Toolkit
 
         Public Sub New()
             _buttonSpecs.Changed = AddressOf ShowSpecs
+            KryptonManager.Join(Me)
         End Sub
 
         Public ReadOnly Property ButtonSpecs As KryptonCollection(Of ButtonSpecAny)
@@ -193,6 +195,10 @@ Namespace ComponentFactory.Krypton.Toolkit
 
         Private Sub ApplyStates()
             If StateCommon.Back.Color1 <> Color.Empty Then BackColor = StateCommon.Back.Color1
+        End Sub
+
+        Private Sub ApplyPalette() Implements IGlobalPalette.ApplyPalette
+            If PaletteMode = PaletteMode.Global AndAlso StateCommon.Back.Color1.IsEmpty Then BackColor = KryptonManager.Back
         End Sub
     End Class
 
@@ -479,7 +485,11 @@ Namespace ComponentFactory.Krypton.Toolkit
 
     Public Class KryptonPanel
         Inherits Panel
-        Implements ISupportInitialize
+        Implements ISupportInitialize, IGlobalPalette
+
+        Public Sub New()
+            KryptonManager.Join(Me)
+        End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -500,6 +510,10 @@ Namespace ComponentFactory.Krypton.Toolkit
                 BackColor = StateCommon.Color1
             End If
         End Sub
+
+        Private Sub ApplyPalette() Implements IGlobalPalette.ApplyPalette
+            If PaletteMode = PaletteMode.Global AndAlso StateNormal.Color1.IsEmpty AndAlso StateCommon.Color1.IsEmpty Then BackColor = KryptonManager.Back
+        End Sub
     End Class
 
     ''' <summary>The panel of a KryptonHeaderGroup or of a side of a KryptonSplitContainer.</summary>
@@ -510,6 +524,7 @@ Namespace ComponentFactory.Krypton.Toolkit
     ''' <summary>A header: a strip showing heading, description and image, with button specs at its side.</summary>
     Public Class KryptonHeader
         Inherits Control
+        Implements IGlobalPalette
         Private ReadOnly _strip As HeaderStrip
 
         Public Sub New()
@@ -520,6 +535,7 @@ Namespace ComponentFactory.Krypton.Toolkit
             ButtonSpecs = New KryptonCollection(Of ButtonSpecAny)(Me)
             ButtonSpecs.Changed = Sub() _strip.SetButtons(ButtonSpecs)
             Height = 28
+            KryptonManager.Join(Me)
         End Sub
 
         Public ReadOnly Property Values As HeaderValuesBase
@@ -549,6 +565,10 @@ Namespace ComponentFactory.Krypton.Toolkit
         Private Sub ApplyStates()
             If StateCommon Is Nothing OrElse StateNormal Is Nothing Then Return
             _strip.ApplyStates(StateNormal, StateCommon)
+        End Sub
+
+        Private Sub ApplyPalette() Implements IGlobalPalette.ApplyPalette
+            _strip.ApplyPalette()
         End Sub
     End Class
 
@@ -595,6 +615,12 @@ Namespace ComponentFactory.Krypton.Toolkit
             ApplyText(Description, normal.Content.LongText, common.Content.LongText)
         End Sub
 
+        ''' <summary>The palette's header colours; a text colour the states set stays on its label.</summary>
+        Friend Sub ApplyPalette()
+            BackColor = KryptonManager.HeaderBack
+            ForeColor = KryptonManager.HeaderText
+        End Sub
+
         ''' <summary>One button a visible button spec, its click raising the spec's Click.</summary>
         Friend Sub SetButtons(specs As IEnumerable(Of ButtonSpec))
             _buttons.Controls.Clear()
@@ -606,7 +632,7 @@ Namespace ComponentFactory.Krypton.Toolkit
 
     Public Class KryptonHeaderGroup
         Inherits Control
-        Implements ISupportInitialize
+        Implements ISupportInitialize, IGlobalPalette
         Private ReadOnly _primary As HeaderStrip
         Private ReadOnly _secondary As HeaderStrip
 
@@ -622,6 +648,7 @@ Namespace ComponentFactory.Krypton.Toolkit
             ButtonSpecs = New KryptonCollection(Of ButtonSpecHeaderGroup)(Me)
             ButtonSpecs.Changed = AddressOf ShowButtons
             Size = New Size(200, 150)
+            KryptonManager.Join(Me)
         End Sub
 
         Public ReadOnly Property Panel As KryptonGroupPanel
@@ -662,6 +689,12 @@ Namespace ComponentFactory.Krypton.Toolkit
             _primary.ApplyStates(StateNormal.HeaderPrimary, StateCommon.HeaderPrimary)
             _secondary.ApplyStates(StateNormal.HeaderSecondary, StateCommon.HeaderSecondary)
             If StateCommon.Back.Color1 <> Color.Empty Then Panel.BackColor = StateCommon.Back.Color1
+        End Sub
+
+        Private Sub ApplyPalette() Implements IGlobalPalette.ApplyPalette
+            If PaletteMode <> PaletteMode.Global Then Return
+            _primary.ApplyPalette()
+            _secondary.ApplyPalette()
         End Sub
 
         ''' <summary>
@@ -773,9 +806,19 @@ Namespace ComponentFactory.Krypton.Toolkit
         End Function
     End Class
 
-    ''' <summary>Holds the global palette of the program.</summary>
+    ''' <summary>A Krypton control that shows the global palette's colours where it sets none of its own.</summary>
+    Friend Interface IGlobalPalette
+        Sub ApplyPalette()
+    End Interface
+
+    ''' <summary>
+    ''' Holds the global palette of the program and shows it: the palette's plain colours go to the
+    ''' Krypton controls made so far and to those made later.
+    ''' </summary>
     Public Class KryptonManager
         Inherits Component
+        Private Shared _mode As PaletteModeManager = PaletteModeManager.Office2010Silver
+        Private Shared ReadOnly _controls As New List(Of WeakReference(Of IGlobalPalette))
 
         Public Sub New()
         End Sub
@@ -784,7 +827,45 @@ Namespace ComponentFactory.Krypton.Toolkit
             container.Add(Me)
         End Sub
 
-        Public Property GlobalPaletteMode As PaletteModeManager = PaletteModeManager.Office2010Silver
+        Public Property GlobalPaletteMode As PaletteModeManager
+            Get
+                Return _mode
+            End Get
+            Set(value As PaletteModeManager)
+                _mode = value
+                Dim c As IGlobalPalette = Nothing
+                _controls.RemoveAll(Function(w) Not w.TryGetTarget(c))
+                For Each w In _controls.ToArray()
+                    If w.TryGetTarget(c) Then c.ApplyPalette()
+                Next
+            End Set
+        End Property
+
+        ''' <summary>The palette's back colour of forms, panels and navigator pages.</summary>
+        Friend Shared ReadOnly Property Back As Color
+            Get
+                Return If(_mode = PaletteModeManager.Office2010Black, Color.FromArgb(128, 128, 128), Color.FromArgb(233, 236, 240))
+            End Get
+        End Property
+
+        ''' <summary>The palette's back colour of headers, bars and the ribbon.</summary>
+        Friend Shared ReadOnly Property HeaderBack As Color
+            Get
+                Return If(_mode = PaletteModeManager.Office2010Black, Color.FromArgb(56, 56, 56), Color.FromArgb(208, 214, 222))
+            End Get
+        End Property
+
+        Friend Shared ReadOnly Property HeaderText As Color
+            Get
+                Return If(_mode = PaletteModeManager.Office2010Black, Color.White, Color.Black)
+            End Get
+        End Property
+
+        ''' <summary>A Krypton control made: it shows the palette now and after each change.</summary>
+        Friend Shared Sub Join(c As IGlobalPalette)
+            _controls.Add(New WeakReference(Of IGlobalPalette)(c))
+            c.ApplyPalette()
+        End Sub
     End Class
 
     ''' <summary>The Krypton message box: the Windows Forms message box with the same answer.</summary>

@@ -247,8 +247,9 @@ Namespace ComponentFactory.Krypton.Toolkit
             End Set
         End Property
 
+        ''' <summary>The colour set, else the global palette's back colour.</summary>
         Public Function GetBackColor1(state As PaletteState) As Color
-            If _color1.IsEmpty Then Return SystemColors.Control
+            If _color1.IsEmpty Then Return KryptonManager.Back
             Return _color1
         End Function
     End Class
