@@ -277,7 +277,7 @@ Namespace ComponentFactory.Krypton.Navigator
 
     Public Class KryptonNavigator
         Inherits Control
-        Implements ISupportInitialize
+        Implements ISupportInitialize, IGlobalPalette
         Private ReadOnly _strip As New FlowLayoutPanel()
         Private ReadOnly _client As New Panel()
         Private ReadOnly _tabs As New Dictionary(Of KryptonPage, CheckBox)
@@ -297,6 +297,7 @@ Namespace ComponentFactory.Krypton.Navigator
             Controls.Add(_client)
             Controls.Add(_strip)
             Size = New Size(250, 150)
+            KryptonManager.Join(Me)
         End Sub
 
         Public ReadOnly Property Pages As KryptonCollection(Of KryptonPage)
@@ -480,6 +481,13 @@ Namespace ComponentFactory.Krypton.Navigator
             If _selected Is Nothing Then SelectedPage = Pages.FirstOrDefault(Function(p) p.Visible)
             ShowSelected()
             RaiseEvent Initialized(Me, EventArgs.Empty)
+        End Sub
+
+        ''' <summary>The palette's colours: its header colour on the bar, its back colour behind the pages.</summary>
+        Private Sub ApplyPalette() Implements IGlobalPalette.ApplyPalette
+            If PaletteMode <> PaletteMode.Global Then Return
+            _strip.BackColor = KryptonManager.HeaderBack
+            _client.BackColor = KryptonManager.Back
         End Sub
     End Class
 

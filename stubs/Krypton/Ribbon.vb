@@ -654,7 +654,7 @@ Namespace ComponentFactory.Krypton.Ribbon
 
     Public Class KryptonRibbon
         Inherits Control
-        Implements ISupportInitialize
+        Implements ISupportInitialize, IGlobalPalette
         Private ReadOnly _top As New ToolStrip() With {.GripStyle = ToolStripGripStyle.Hidden, .Dock = DockStyle.Top}
         Private ReadOnly _groups As New ToolStrip() With {.GripStyle = ToolStripGripStyle.Hidden, .Dock = DockStyle.Fill,
             .ImageScalingSize = New Size(32, 32), .AutoSize = False}
@@ -675,6 +675,7 @@ Namespace ComponentFactory.Krypton.Ribbon
             Controls.Add(_top)
             Dock = DockStyle.Top
             Height = 115
+            KryptonManager.Join(Me)
         End Sub
 
         Public ReadOnly Property RibbonTabs As KryptonCollection(Of KryptonRibbonTab)
@@ -764,6 +765,14 @@ Namespace ComponentFactory.Krypton.Ribbon
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             _initializing = False
             RefreshRibbon()
+        End Sub
+
+        ''' <summary>The palette's colours: its header colours on the tabs strip, its back colour behind the groups.</summary>
+        Private Sub ApplyPalette() Implements IGlobalPalette.ApplyPalette
+            If PaletteMode <> PaletteMode.Global Then Return
+            _top.BackColor = KryptonManager.HeaderBack
+            _top.ForeColor = KryptonManager.HeaderText
+            _groups.BackColor = KryptonManager.Back
         End Sub
     End Class
 

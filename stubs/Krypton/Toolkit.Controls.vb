@@ -834,8 +834,12 @@ Namespace ComponentFactory.Krypton.Toolkit
             Set(value As PaletteModeManager)
                 _mode = value
                 Dim c As IGlobalPalette = Nothing
-                _controls.RemoveAll(Function(w) Not w.TryGetTarget(c))
-                For Each w In _controls.ToArray()
+                Dim live As WeakReference(Of IGlobalPalette)()
+                SyncLock _controls
+                    _controls.RemoveAll(Function(w) Not w.TryGetTarget(c))
+                    live = _controls.ToArray()
+                End SyncLock
+                For Each w In live
                     If w.TryGetTarget(c) Then c.ApplyPalette()
                 Next
             End Set
@@ -863,7 +867,9 @@ Namespace ComponentFactory.Krypton.Toolkit
 
         ''' <summary>A Krypton control made: it shows the palette now and after each change.</summary>
         Friend Shared Sub Join(c As IGlobalPalette)
-            _controls.Add(New WeakReference(Of IGlobalPalette)(c))
+            SyncLock _controls
+                _controls.Add(New WeakReference(Of IGlobalPalette)(c))
+            End SyncLock
             c.ApplyPalette()
         End Sub
     End Class
