@@ -215,4 +215,27 @@ Public Class dradaRioMainWindowTests
                          Directory.Delete(eDBackUp, True)
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub eDCalculatorsShowOnTheCalculatorsPage()
+        eDOnUIThread(Sub()
+                         eDStartBehindLicence()
+                         Dim eDMain = dradaRio.My.MyProject.Forms.eDMainF
+                         Do Until eDMain.eDSBReady.Text = "Ready"
+                             eDWait(50)
+                         Loop
+                         ' The user clicks the Calculators tab beside Tools.
+                         Dim eDTab = dradaRio.dradaRioGlobals.dradaRioPopulateChildControlList(eDMain.eDKToolsShortCut).OfType(Of CheckBox)().First(Function(c) c.Text = "Calculators")
+                         Dim eDAt = eDTab.PointToScreen(New Point(eDTab.Width \ 2, eDTab.Height \ 2))
+                         Process.Start("xdotool", "mousemove " & eDAt.X & " " & eDAt.Y & " sleep 0.2 click 1").WaitForExit()
+                         eDWait(300)
+                         ' Both calculators lie in the part of the page that the window and the screen show.
+                         Dim eDShown = Rectangle.Intersect(eDMain.eDKCalculator.RectangleToScreen(eDMain.eDKCalculator.ClientRectangle), eDMain.RectangleToScreen(eDMain.ClientRectangle))
+                         eDShown.Intersect(Screen.PrimaryScreen.Bounds)
+                         For Each eDCalculator As Control In {eDMain.eDKNPowerCalculator, eDMain.eDCalculator}
+                             Assert.True(eDShown.Contains(eDCalculator.RectangleToScreen(eDCalculator.ClientRectangle)), eDCalculator.Name & " lies outside " & eDShown.ToString())
+                         Next
+                         eDMain.eDKToolsShortCut.SelectedPage = eDMain.eDKTools
+                     End Sub)
+    End Sub
 End Class

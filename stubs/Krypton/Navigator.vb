@@ -471,8 +471,15 @@ Namespace ComponentFactory.Krypton.Navigator
             _strip.ResumeLayout()
         End Sub
 
+        ''' <summary>The pages keep the designer's size (their controls are anchored from it) until the navigator is laid out after its initialisation.</summary>
+        Protected Overrides Sub OnLayout(e As LayoutEventArgs)
+            MyBase.OnLayout(e)
+            If Not _initializing Then _client.ResumeLayout()
+        End Sub
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
             _initializing = True
+            _client.SuspendLayout()
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
