@@ -106,4 +106,19 @@ Public Class dradaRioStartTests
                          Assert.Equal(ComponentFactory.Krypton.Toolkit.PaletteModeManager.Office2010Silver, eDMain.eDKryptonManager.GlobalPaletteMode)
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub eDToolFitsItsWindowOnTheShippedSettings()
+        eDOnUIThread(Sub()
+                         eDStartBehindLicence()
+                         ' Theme Setting of the shipped data: tools in windows of their own, their page bars as icons.
+                         Dim eDMain = dradaRio.My.MyProject.Forms.eDMainF
+                         Assert.Equal("Open Tools In New Window Icon", eDMain.eDTabSelectionT.Text & " " & eDMain.eDTabControlTextT.Text)
+                         Dim eDTool As dradaRio.eDCapacitorSizingF = eDOpenTool("Capacitor Sizing")
+                         ' Its rightmost input, the scheme choice, lies inside the window's client area.
+                         Assert.True(eDTool.RectangleToScreen(eDTool.ClientRectangle).Contains(eDTool.SchemeT.RectangleToScreen(eDTool.SchemeT.ClientRectangle)))
+                         eDTool.Close()
+                     End Sub)
+    End Sub
+
 End Class

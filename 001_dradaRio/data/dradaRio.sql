@@ -85,4 +85,4 @@ CREATE TABLE [Theme Setting] (
 );
 INSERT INTO [Theme Setting] ([PID], [ID], [VNo], [VDate], [Windows 2007], [Windows 2010], [Calculator],
     [Power Calculator], [Show ToolTip], [Add Form], [Add Icon])
-VALUES (1, 1, '1.0.1.5', '2024-03-25 00:00:00', 0, 1, 1, 1, 1, 'Open Tools In New Tab', 'Text');
+VALUES (1, 1, '1.0.1.5', '2024-03-25 00:00:00', 0, 1, 1, 1, 1, 'Open Tools In New Window', 'Icon');

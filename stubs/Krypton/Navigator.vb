@@ -463,7 +463,7 @@ Namespace ComponentFactory.Krypton.Navigator
                 If spec.Visible Then _strip.Controls.Add(spec.CreateButton())
             Next
             If Button.CloseButtonDisplay <> ButtonDisplay.Hide AndAlso _selected IsNot Nothing Then
-                Dim close As New System.Windows.Forms.Button() With {.Text = "X", .AutoSize = True, .Margin = New Padding(1),
+                Dim close As New System.Windows.Forms.Button() With {.Text = "X", .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .Margin = New Padding(1),
                     .Enabled = Button.CloseButtonDisplay <> ButtonDisplay.ShowDisabled}
                 AddHandler close.Click, Sub() PerformCloseAction(_selected)
                 _strip.Controls.Add(close)

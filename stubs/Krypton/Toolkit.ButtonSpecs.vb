@@ -155,7 +155,7 @@ Namespace ComponentFactory.Krypton.Toolkit
 
         ''' <summary>The button that shows this spec on its owner's header.</summary>
         Friend Function CreateButton() As Button
-            _button = New Button() With {.AutoSize = True, .FlatStyle = FlatStyle.Flat, .Margin = New Padding(1)}
+            _button = New Button() With {.AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .FlatStyle = FlatStyle.Flat, .Margin = New Padding(1)}
             _button.FlatAppearance.BorderSize = 0
             AddHandler _button.Click, Sub() PerformClick()
             UpdateButton()
