@@ -121,4 +121,14 @@ Public Class dradaRioStartTests
                      End Sub)
     End Sub
 
+    <Fact>
+    Public Sub eDStartedWithoutAProjectToolsReadNewProject()
+        eDOnUIThread(Sub()
+                         eDStartBehindLicence()
+                         Dim eDTool As dradaRio.eDReactorSizingF = eDOpenTool("Reactor Sizing")
+                         Assert.Equal("New Project", eDTool.ProjectNameT.Text)
+                         Assert.Equal("dradaRio - Reactor Sizing (New Project)", eDTool.Text)
+                         eDTool.Close()
+                     End Sub)
+    End Sub
 End Class

@@ -130,6 +130,8 @@ Public Module eDTestProgram
         Do Until dradaRio.dradaRioGlobals.dradaRioProjectToolsTablesLoaded AndAlso dradaRio.dradaRioGlobals.dradaRioLibraryTablesLoaded AndAlso dradaRio.dradaRioGlobals.dradaRioDeviceLibraryTablesLoaded
             eDWait(20)
         Loop
+        ' No project file on the command line: Sub Main gives the main window an empty Tag.
+        dradaRio.My.MyProject.Forms.eDMainF.Tag = ""
         dradaRio.My.MyProject.Forms.eDLoginF.Show(dradaRio.My.MyProject.Forms.eDMainF)
         dradaRio.My.MyProject.Forms.eDMainF.Show()
         eDWait(200)

@@ -1,7 +1,8 @@
 ''' <summary>
 ''' The program's start: one instance only; the welcome window shows while the globals are read
 ''' and the licence is checked; then the main window runs with the sign-in over it. A project file
-''' given on the command line goes into the main window's Tag, which its Load opens.
+''' given on the command line goes into the main window's Tag, which its Load opens; without one the Tag is
+''' empty (not the designer's "Data Modified"), so the project name stays "New Project".
 ''' </summary>
 Module dradaRioStart
     <STAThread()>
@@ -16,7 +17,7 @@ Module dradaRioStart
         dradaRioGlobalsInitialisation()
         eDWelcomeF.Hide()
 
-        If eDArguments.Length > 0 Then eDMainF.Tag = eDArguments(0)
+        eDMainF.Tag = If(eDArguments.Length > 0, eDArguments(0), "")
         eDLoginF.Show(eDMainF)
         Application.Run(eDMainF)
     End Sub
