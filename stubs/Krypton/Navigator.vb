@@ -474,7 +474,7 @@ Namespace ComponentFactory.Krypton.Navigator
                 If spec.Visible AndAlso Not numbered Then _strip.Controls.Add(spec.CreateButton())
             Next
             If Button.CloseButtonDisplay <> ButtonDisplay.Hide AndAlso _selected IsNot Nothing Then
-                Dim close As New System.Windows.Forms.Button() With {.Text = "X", .AutoSize = True, .Margin = New Padding(1),
+                Dim close As New System.Windows.Forms.Button() With {.Text = "X", .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .Margin = New Padding(1),
                     .Enabled = Button.CloseButtonDisplay <> ButtonDisplay.ShowDisabled}
                 AddHandler close.Click, Sub() PerformCloseAction(_selected)
                 _strip.Controls.Add(close)
@@ -482,8 +482,15 @@ Namespace ComponentFactory.Krypton.Navigator
             _strip.ResumeLayout()
         End Sub
 
+        ''' <summary>The pages keep the designer's size (their controls are anchored from it) until the navigator is laid out after its initialisation.</summary>
+        Protected Overrides Sub OnLayout(e As LayoutEventArgs)
+            MyBase.OnLayout(e)
+            If Not _initializing Then _client.ResumeLayout()
+        End Sub
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
             _initializing = True
+            _client.SuspendLayout()
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
