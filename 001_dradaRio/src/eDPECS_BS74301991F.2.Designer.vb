@@ -1293,7 +1293,7 @@ Partial Class eDPECS_BS74301991F
         '
         'eDAutoCB
         '
-        Me.eDAutoCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked
+        Me.eDAutoCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked
         Me.eDAutoCB.Edge = ComponentFactory.Krypton.Toolkit.PaletteRelativeEdgeAlign.Near
         Me.eDAutoCB.Image = CType(resources.GetObject("eDAutoCB.Image"), System.Drawing.Image)
         Me.eDAutoCB.ToolTipBody = "Auto/Manual Selection"

@@ -1272,7 +1272,7 @@ Partial Class eDPECS_IEC603645542011F
         '
         'eDAutoCB
         '
-        Me.eDAutoCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked
+        Me.eDAutoCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked
         Me.eDAutoCB.Edge = ComponentFactory.Krypton.Toolkit.PaletteRelativeEdgeAlign.Near
         Me.eDAutoCB.Image = CType(resources.GetObject("eDAutoCB.Image"), System.Drawing.Image)
         Me.eDAutoCB.ToolTipBody = "Auto/Manual Selection"

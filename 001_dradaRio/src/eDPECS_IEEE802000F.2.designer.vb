@@ -1133,7 +1133,7 @@ Partial Class eDPECS_IEEE802000F
         '
         'eDAutoCB
         '
-        Me.eDAutoCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked
+        Me.eDAutoCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked
         Me.eDAutoCB.Edge = CType(0, ComponentFactory.Krypton.Toolkit.PaletteRelativeEdgeAlign)
         Me.eDAutoCB.Image = CType(resources.GetObject("eDAutoCB.Image"), System.Drawing.Image)
         Me.eDAutoCB.ToolTipBody = "Auto/Manual Selection"

@@ -18,14 +18,14 @@ Public Class eDPECS_BS74301991FTests
                          Dim f = eDOpenCalculated()
                          ' Bare steel 40 -> 500 °C: k = 78 × √ln((500 + 202) / (40 + 202)) = 80.50;
                          ' S = 10000 A × √1 s / k × 1.10 = 136.6 mm² (above the 100 mm² phase conductor);
-                         ' the chosen 20 x 3 strip (60 mm²) needs 3 conductors, 180 mm².
+                         ' Auto, as the tool opens: the first strip above it is one 25 x 6 (150 mm²).
                          Dim eDK As Double = 78 * Math.Sqrt(Math.Log(702 / 242))
                          Assert.Equal("STEEL", f.PECMaterialT.Text)
                          Assert.Equal(eDK, f.KFactorTT.Value, 6)
                          Assert.Equal(10000 / eDK * 1.1, f.PECAreaReqdTT.Value, 6)
-                         Assert.Equal("20x3MM", f.PECSizeTT.Text)
-                         Assert.Equal(3.0, f.PECQtyTT.Value, 6)
-                         Assert.Equal(180.0, f.PECAreaTT.Value, 6)
+                         Assert.Equal("25x6MM", f.PECSizeTT.Text)
+                         Assert.Equal(1.0, f.PECQtyTT.Value, 6)
+                         Assert.Equal(150.0, f.PECAreaTT.Value, 6)
                          ' A larger phase conductor sets the least protective conductor area.
                          f.PhaseConductorCossSectionT.Value = 300
                          f.ResultB.PerformClick()
@@ -65,7 +65,7 @@ Public Class eDPECS_BS74301991FTests
                          eDAnswerDialogs(eTaskDialogResult.Yes)
                          f.DesignIDT.Text = "bs1" : f.EquipmentIDT.Text = "LV-SWB"
                          f.SaveB.PerformClick()
-                         Assert.Equal(180.0, CDbl(eDTable.Select("[Design ID]='BS1'")(0)("Resulting Cross Section Area")), 6)
+                         Assert.Equal(150.0, CDbl(eDTable.Select("[Design ID]='BS1'")(0)("Resulting Cross Section Area")), 6)
                          f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "BS1").Cells(0)
                          f.CreateCopyB.PerformClick()
                          Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'BS1%'").Length)

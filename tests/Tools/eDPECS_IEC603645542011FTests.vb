@@ -6,9 +6,8 @@ Imports Xunit
 Public Class eDPECS_IEC603645542011FTests
     Private Shared Function eDOpenCalculated() As dradaRio.eDPECS_IEC603645542011F
         Dim f = CType(eDOpenTool("Protective Earthing Conductor Sizing IEC:60364"), dradaRio.eDPECS_IEC603645542011F)
-        ' Auto switched on as a user does, through its button on the group's header.
+        ' The tool opens with Auto on (Checked), as its heading shows.
         f.PECMaterialT.SelectedIndex = 2
-        dradaRio.dradaRioGlobals.dradaRioPopulateChildControlList(f.ProtectiveEarthingConductorSelectionG).OfType(Of Button)().Single(Function(b) TypeOf b.Parent Is FlowLayoutPanel).PerformClick()
         f.ShortCircuitCurrentT.Value = 25 : f.ShortCircuitClearingTimeT.SelectedIndex = 0 : f.CorrosionAllowanceT.Value = 10
         f.InitialTemperatureT.Value = 40 : f.FinalTemperatureT.Value = 395 : f.PhaseConductorCossSectionT.Value = 95
         f.ResultB.PerformClick()
@@ -23,7 +22,7 @@ Public Class eDPECS_IEC603645542011FTests
                          ' S = 25000 A × √1 s / k × 1.10 = 133.6 mm²: the first strip above is 25 x 6 (150 mm²).
                          Dim eDK As Double = 226 * Math.Sqrt(Math.Log(629.5 / 274.5))
                          Assert.Equal("CU", f.PECMaterialT.Text)
-                         ' Auto on (Checked): the heading says AUTO, the size list is locked, the size is picked.
+                         ' Auto on as opened (Checked): the heading says AUTO, the size list is locked, the size is picked.
                          Assert.Equal("PEC Selection (AUTO)", f.ProtectiveEarthingConductorSelectionG.ValuesPrimary.Heading)
                          Assert.False(f.PECSizeTT.Enabled)
                          Assert.Equal(eDK, f.KFactorTT.Value, 6)
@@ -31,6 +30,9 @@ Public Class eDPECS_IEC603645542011FTests
                          Assert.Equal(25000 / f.PECAreaReqdTT.Value, f.CurrentDensityTT.Value, 6)
                          Assert.Equal("25x6MM", f.PECSizeTT.Text)
                          Assert.Equal(150.0, f.PECAreaTT.Value, 6)
+                         ' Auto switched off as a user does, through its button on the group's header: MANUAL, the size list opens.
+                         dradaRio.dradaRioGlobals.dradaRioPopulateChildControlList(f.ProtectiveEarthingConductorSelectionG).OfType(Of Button)().Single(Function(b) TypeOf b.Parent Is FlowLayoutPanel).PerformClick()
+                         Assert.True(f.PECSizeTT.Enabled And f.ProtectiveEarthingConductorSelectionG.ValuesPrimary.Heading = "PEC Selection (MANUAL)")
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub

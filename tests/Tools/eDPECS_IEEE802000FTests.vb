@@ -20,10 +20,10 @@ Public Class eDPECS_IEEE802000FTests
                          Dim eDArea As Double = 25 / Math.Sqrt(0.00034 / (0.00381 * 1.78) * Math.Log(1326 / 292)) * 1.1
                          Assert.Equal("Copper, commercial hard-drawn", f.PECMaterialTypeT.Text)
                          Assert.Equal(eDArea, f.PECAreaReqdTT.Value, 6)
-                         ' Manual selection of the first strip, 20 x 3 (60 mm²): two conductors, 120 mm².
-                         Assert.Equal("20x3MM", f.PECSizeTT.Text)
-                         Assert.Equal(2.0, f.PECQtyTT.Value, 6)
-                         Assert.Equal(120.0, f.PECAreaTT.Value, 6)
+                         ' Auto, as the tool opens: the first strip above 99.84 mm² is one 25 x 6 (150 mm²).
+                         Assert.Equal("25x6MM", f.PECSizeTT.Text)
+                         Assert.Equal(1.0, f.PECQtyTT.Value, 6)
+                         Assert.Equal(150.0, f.PECAreaTT.Value, 6)
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
@@ -42,7 +42,7 @@ Public Class eDPECS_IEEE802000FTests
                          eDAnswerDialogs(eTaskDialogResult.Yes)
                          f.DesignIDT.Text = "ieee1" : f.EquipmentIDT.Text = "GIS"
                          f.SaveB.PerformClick()
-                         Assert.Equal(2.0, CDbl(eDTable.Select("[Design ID]='IEEE1'")(0)("Quentity")), 6)
+                         Assert.Equal(1.0, CDbl(eDTable.Select("[Design ID]='IEEE1'")(0)("Quentity")), 6)
                          f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "IEEE1").Cells(0)
                          f.CreateCopyB.PerformClick()
                          Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'IEEE1%'").Length)
@@ -53,9 +53,9 @@ Public Class eDPECS_IEEE802000FTests
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
                              Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("PECSIEEE80")
                              Assert.Equal("99.84", eDSheet.GetRow(26).GetCell(1).ToString)
-                             Assert.Equal("20x3MM", eDSheet.GetRow(28).GetCell(1).ToString)
+                             Assert.Equal("25x6MM", eDSheet.GetRow(28).GetCell(1).ToString)
                              Assert.Equal("STRIP", eDSheet.GetRow(29).GetCell(1).ToString)
-                             Assert.Equal("120", eDSheet.GetRow(30).GetCell(1).ToString)
+                             Assert.Equal("150", eDSheet.GetRow(30).GetCell(1).ToString)
                          End Using
                          f.DeleteB.PerformClick()
                          Assert.Equal(0, eDTable.Select("[Design ID]='IEEE1'").Length)
