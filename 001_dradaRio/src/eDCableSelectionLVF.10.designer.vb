@@ -518,7 +518,7 @@ Partial Class eDCableSelectionLVF
         '
         'HarmonicsCB
         '
-        Me.HarmonicsCB.Checked = CType(2, ComponentFactory.Krypton.Toolkit.ButtonCheckState)
+        Me.HarmonicsCB.Checked = CType(1, ComponentFactory.Krypton.Toolkit.ButtonCheckState)
         Me.HarmonicsCB.Edge = CType(0, ComponentFactory.Krypton.Toolkit.PaletteRelativeEdgeAlign)
         Me.HarmonicsCB.Image = CType(resources.GetObject("HarmonicsCB.Image"), System.Drawing.Image)
         Me.HarmonicsCB.ToolTipBody = "Select In Case Of Harmonics Load"

@@ -542,7 +542,7 @@ Partial Public Class eDCableSelectionMVF
         '
         'MotorisedCB
         '
-        Me.MotorisedCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked
+        Me.MotorisedCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked
         Me.MotorisedCB.Edge = ComponentFactory.Krypton.Toolkit.PaletteRelativeEdgeAlign.Near
         Me.MotorisedCB.Image = CType(resources.GetObject("MotorisedCB.Image"), System.Drawing.Image)
         Me.MotorisedCB.ToolTipBody = "Select In Case Of Motorised Load"

@@ -296,7 +296,7 @@ Partial Class eDCableSelectionMVF
         Me.ProtectiveDeviceConfigurationG.ValuesPrimary.Heading = "Protective Device Configuration"
         Me.ProtectiveDeviceConfigurationG.ValuesPrimary.Image = Nothing
         Me.ProtectiveDeviceConfigurationG.ValuesSecondary.Heading = "Room Air Change Requirement"
-        Me.SwitchgearCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked
+        Me.SwitchgearCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked
         Me.SwitchgearCB.Edge = ComponentFactory.Krypton.Toolkit.PaletteRelativeEdgeAlign.Near
         Me.SwitchgearCB.Image = CType(resources.GetObject("SwitchgearCB.Image"), System.Drawing.Image)
         Me.SwitchgearCB.ToolTipBody = "Select In Case Of PEC Data"

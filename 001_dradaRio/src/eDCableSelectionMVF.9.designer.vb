@@ -178,7 +178,7 @@ Partial Class eDCableSelectionMVF
         Me.HarmnicsLoadDetailsG.ValuesPrimary.Heading = "       Harmonics Load Details"
         Me.HarmnicsLoadDetailsG.ValuesPrimary.Image = Nothing
         Me.HarmnicsLoadDetailsG.ValuesSecondary.Heading = "Room Air Change Requirement"
-        Me.HarmonicsCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked
+        Me.HarmonicsCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked
         Me.HarmonicsCB.Edge = ComponentFactory.Krypton.Toolkit.PaletteRelativeEdgeAlign.Near
         Me.HarmonicsCB.Image = CType(resources.GetObject("HarmonicsCB.Image"), System.Drawing.Image)
         Me.HarmonicsCB.ToolTipBody = "Select In Case Of Harmonics Load"

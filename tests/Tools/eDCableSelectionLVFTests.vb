@@ -34,6 +34,9 @@ Public Class eDCableSelectionLVFTests
         Assert.Equal(4.62, f.NominalVoltageDropTT.Value, 2)
         ' Loss 3 I² R L = 3 × 173.9² × 0.342 × 0.2 / 1000 kW.
         Assert.Equal(3 * eDCurrent ^ 2 * 0.342 * 0.2 / 1000, CType(f.Controls.Find("I2RLOSS", True)(0), DevComponents.Editors.DoubleInput).Value, 6)
+        ' Harmonics are off as the tool opens (THD input locked): one click turns them on and opens the input.
+        f.HarmonicsCB.PerformClick()
+        Assert.True(eDFind(f, "ThirdHarmonicPT").Enabled)
                      End Sub)
     End Sub
 

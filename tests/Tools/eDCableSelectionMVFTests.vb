@@ -22,8 +22,7 @@ Public Class eDCableSelectionMVFTests
         Dim f = eDOpenWithOrdinaryInput()
         f.ResultB.PerformClick()
         Assert.Empty(eDDialogTexts)
-        ' I = 1000 kW / (√3 × 11 kV × 0.8) = 65.61 A (the motor option is on: × 100/90 efficiency × 0.9 load factor
-        ' leaves it so); the cable must withstand 5 kA × √0.25 = 2.5 kA: 35 mm² Al
+        ' I = 1000 kW / (√3 × 11 kV × 0.8) = 65.61 A (the motor option is off, as the tool opens); the cable must withstand 5 kA × √0.25 = 2.5 kA: 35 mm² Al
         ' (94 × 35 = 3.29 kA, 118 A in ground). Its drop: √3 (V + a - √(V² - b²)) per metre, a = I (R cosφ + X sinφ),
         ' b = I (X cosφ - R sinφ), with 1.113 + j0.122 ohm/km, times 500 m, as a percent of 11 kV.
         Dim eDCurrent As Double = 1000000 / (Math.Sqrt(3) * 11000 * 0.8)
@@ -109,15 +108,15 @@ Public Class eDCableSelectionMVFTests
         Dim eDRow As DataRow = dradaRio.dradaRioGlobals.dradaRioDataTableRead("Cable Selection - MV System", dradaRio.dradaRioGlobals.dradaRioProjectMDBConnection).Select("[Design ID]='MV-SAVE'").Single()
         Assert.Equal(35.0, CDbl(eDRow("Resulting Cable Size (Selection)")))
         Assert.Equal(Date.Today.ToShortDateString(), eDRow("Revision Date"))
-        ' The switchgear and motor options are taken (checked buttons): so saved, and so opened again.
-        Assert.True(CBool(eDRow("Switchgear")) And CBool(eDRow("Motorised")))
-        f.SwitchgearCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked
+        ' The switchgear and motor options are off as the tool opens (unchecked buttons, inputs locked): so saved, and so opened again.
+        Assert.False(CBool(eDRow("Switchgear")) Or CBool(eDRow("Motorised")))
+        f.SwitchgearCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked
         f.SavedDataGridT.CurrentCell = eDCableSelectionLVFTests.eDGridRow(f.SavedDataGridT, "MV-SAVE").Cells("DesignID")
         f.OpenB.PerformClick()
-        Assert.Equal(ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked, f.SwitchgearCB.Checked)
+        Assert.Equal(ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked, f.SwitchgearCB.Checked)
         Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDCableMV" & Guid.NewGuid().ToString("N") & ".xls")
         Dim eDReports As New List(Of Tuple(Of Action, String, String, String)) From {
-            Tuple.Create(Of Action, String, String, String)(Sub() f.eDKReportPresentation.PerformClick(), "CableSizingMV", "B30", f.SwitchGearT.Text),
+            Tuple.Create(Of Action, String, String, String)(Sub() f.eDKReportPresentation.PerformClick(), "CableSizingMV", "B30", "Not Applicable"),
             Tuple.Create(Of Action, String, String, String)(Sub() f.eDKReportSummary.PerformClick(), "CableSummary-Technical", "Z9", "35 mm²"),
             Tuple.Create(Of Action, String, String, String)(Sub() f.ExportToDataSheetB.PerformClick(), "MVDataSheet", "A5", "Designed By")}
         For Each eDReport In eDReports
