@@ -29,7 +29,7 @@ Partial Public Class eDEarthingNetworkCalculationF
         '---------------------Local Network Details-------------------------------------------------------------
 
         If eDRow("PlateTypeCheckBox") = True Then
-            PlateIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked
+            PlateIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked
             PlateIncludeCB.Image = eDMainF.eDCheckImageList.Images("eDTick-Right.ico")
             PlateNoOfPitsT.Value = eDRow("Plate No Of Pits")
             PlateLengthT.Value = eDRow("Plate Length")
@@ -46,7 +46,7 @@ Partial Public Class eDEarthingNetworkCalculationF
         Else
             ' Fields are zeroed rather than left alone, so values from a previously opened design
             ' do not linger when plates are excluded.
-            PlateIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked
+            PlateIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked
             PlateIncludeCB.Image = eDMainF.eDCheckImageList.Images("eDTick-Wrong.ico")
             PlateNoOfPitsT.Value = 0
             PlateLengthT.Value = 0
@@ -62,7 +62,7 @@ Partial Public Class eDEarthingNetworkCalculationF
         End If
 
         If eDRow("PipeTypeCheckBox") = True Then
-            PipeIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked
+            PipeIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked
             PipeIncludeCB.Image = eDMainF.eDCheckImageList.Images("eDTick-Right.ico")
             PipeNoOfPitsT.Value = eDRow("Pipe No Of Pits")
             PipeLengthT.Value = eDRow("Pipe Length")
@@ -77,7 +77,7 @@ Partial Public Class eDEarthingNetworkCalculationF
             PipeHDAT.Value = eDRow("Pipe Heat Diss Area")
         Else
             ' Cleared for the same reason as the plate fields.
-            PipeIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked
+            PipeIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked
             PipeIncludeCB.Image = eDMainF.eDCheckImageList.Images("eDTick-Wrong.ico")
             PipeNoOfPitsT.Value = 0
             PipeLengthT.Value = 0
@@ -94,7 +94,7 @@ Partial Public Class eDEarthingNetworkCalculationF
 
 
         If eDRow("RodTypeCheckBox") = True Then
-            RodIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked
+            RodIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked
             RodIncludeCB.Image = eDMainF.eDCheckImageList.Images("eDTick-Right.ico")
             RodNoOfPitsT.Value = eDRow("Rod No Of Pits")
             RodLengthT.Value = eDRow("Rod Length")
@@ -108,7 +108,7 @@ Partial Public Class eDEarthingNetworkCalculationF
             RodHDAT.Value = eDRow("Rod Heat Diss Area")
         Else
             ' Cleared for the same reason as the plate fields.
-            RodIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked
+            RodIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked
             RodIncludeCB.Image = eDMainF.eDCheckImageList.Images("eDTick-Wrong.ico")
             RodNoOfPitsT.Value = 0
             RodLengthT.Value = 0
@@ -123,7 +123,7 @@ Partial Public Class eDEarthingNetworkCalculationF
         End If
 
         If eDRow("MeshTypeCheckBox") = True Then
-            MeshIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked
+            MeshIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked
             MeshIncludeCB.Image = eDMainF.eDCheckImageList.Images("eDTick-Right.ico")
             MeshMaterialT.Text = eDRow("Mesh Material")
             MeshNoOfPitsT.Value = eDRow("Mesh Quantity")
@@ -134,7 +134,7 @@ Partial Public Class eDEarthingNetworkCalculationF
             MeshResiT.Value = eDRow("Mesh Resistance")
         Else
             ' Cleared for the same reason as the plate fields.
-            MeshIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked
+            MeshIncludeCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked
             MeshIncludeCB.Image = eDMainF.eDCheckImageList.Images("eDTick-Wrong.ico")
             MeshMaterialT.Text = ""
             MeshNoOfPitsT.Value = 0

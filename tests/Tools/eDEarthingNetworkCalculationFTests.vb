@@ -65,6 +65,9 @@ Public Class eDEarthingNetworkCalculationFTests
                          f.OpenB.PerformClick()
                          Assert.Equal("EN1", f.DesignIDT.Text)
                          Assert.Equal(25, eDFind(f, "SoilResistivityT").Value)
+                         ' The pipe was saved left out: one click includes it again and opens its inputs.
+                         f.PipeIncludeCB.PerformClick()
+                         Assert.True(eDFind(f, "PipeNoOfPitsT").Enabled)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDNetwork" & Guid.NewGuid().ToString("N") & ".xls")
                          eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
