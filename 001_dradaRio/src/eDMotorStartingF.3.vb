@@ -40,9 +40,9 @@ Partial Public Class eDMotorStartingF
         ' CheckState's numbers are the button's: Checked (1) is LT, Indeterminate (2) is Unchecked,
         ' HT, as the save (Checked = 1) wrote them.
         If eDRow.Item("HTLTCable") = True Then
-            HTLTCableT.Checked = CheckState.Checked
+            HTLTCableT.Checked = CheckState.Checked : HTLTCableT.Text = "LT"
         Else
-            HTLTCableT.Checked = CheckState.Indeterminate
+            HTLTCableT.Checked = CheckState.Indeterminate : HTLTCableT.Text = "HT"
         End If
         CableSizeT.Value = eDRow.Item("Cable Size")
         CableLT.Value = eDRow.Item("Length")

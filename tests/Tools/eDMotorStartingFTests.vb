@@ -83,6 +83,10 @@ Public Class eDMotorStartingFTests
                          eDGrid.CurrentCell = eDGrid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "MS1").Cells(0)
                          f.CreateCopyB.PerformClick()
                          Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'MS1%'").Length)
+                         ' Saved as HT; opened while LT is chosen, it reads HT again.
+                         f.HTLTCableT.PerformClick() : eDGrid.CurrentCell = eDGrid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "MS1").Cells(0)
+                         f.OpenB.PerformClick()
+                         Assert.Equal("HT", f.HTLTCableT.Text)
                          eDGrid.CurrentCell = eDGrid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "MS1").Cells(0)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDMotor" & Date.Now.Ticks & ".xls")
                          eDAnswerFileDialog(eDFile)
