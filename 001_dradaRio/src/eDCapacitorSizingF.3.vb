@@ -363,7 +363,7 @@ Partial Public Class eDCapacitorSizingF
             eDRow.Item("Harmonics CheckBox") = True
             eDRow.Item("% 3rd Harmonic Current") = THDCurrentT.Value
         Else
-            eDRow.Item("Harmonics CheckBox") = True
+            eDRow.Item("Harmonics CheckBox") = False
             eDRow.Item("% 3rd Harmonic Current") = 0
         End If
 

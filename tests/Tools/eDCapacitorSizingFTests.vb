@@ -52,6 +52,7 @@ Public Class eDCapacitorSizingFTests
                          f.DesignIDT.Text = "apfc1" : f.EquipmentIDT.Text = "PCC-1"
                          f.SaveB.PerformClick()
                          Assert.Equal(160.0, CDbl(eDTable.Select("[Design ID]='APFC1'")(0)("Switchgear Rating Required")), 6)
+                         Assert.False(CBool(eDTable.Select("[Design ID]='APFC1'")(0)("Harmonics CheckBox")))
                          f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "APFC1").Cells(0)
                          f.CreateCopyB.PerformClick()
                          Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'APFC1%'").Length)
