@@ -667,6 +667,17 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public Property AllowButtonSpecToolTips As Boolean
         Public Property PaletteMode As PaletteMode
 
+        ''' <summary>A header group's text is its primary heading.</summary>
+        Public Overrides Property Text As String
+            Get
+                If ValuesPrimary Is Nothing Then Return MyBase.Text
+                Return ValuesPrimary.Heading
+            End Get
+            Set(value As String)
+                If ValuesPrimary Is Nothing Then MyBase.Text = value Else ValuesPrimary.Heading = value
+            End Set
+        End Property
+
         Public Property HeaderVisiblePrimary As Boolean
             Get
                 Return _primary.Visible

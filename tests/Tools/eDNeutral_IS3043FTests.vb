@@ -49,6 +49,8 @@ Public Class eDNeutral_IS3043FTests
                          f.DesignIDT.Text = "pen1" : f.EquipmentIDT.Text = "TR-1"
                          f.SaveB.PerformClick()
                          Assert.True(CBool(eDTable.Select("[Design ID]='PEN1'")(0)("Is Neutral Current")))
+                         ' The corrosion heading shown is what is saved, so the design reopens unprotected (with its allowance).
+                         Assert.Equal("PEC Not Protected Against Corrosion", eDTable.Select("[Design ID]='PEN1'")(0)("PEC Corrosion Protection Criteria"))
                          ' Answering No to "Overwrite Design?" leaves the saved design as it was.
                          eDAnswerDialogs(eTaskDialogResult.No)
                          f.EquipmentIDT.Text = "TR-1-2" : f.SaveB.PerformClick()
