@@ -12,16 +12,13 @@ Public Class cytaVikSetupTests
             eDSetup.Show()
             eDWait(300)
             ' The Next button a user sees on the setup window, clicked with the mouse.
-            Dim eDNext = dradaRio.dradaRioGlobals.dradaRioPopulateChildControlList(eDSetup).OfType(Of Button)().Single(Function(b) b.Visible AndAlso b.Image Is eDSetup.NextB.Image)
-            Dim eDAt = eDNext.PointToScreen(New Point(eDNext.Width \ 2, eDNext.Height \ 2))
+            Dim eDNext = Function() dradaRio.dradaRioGlobals.dradaRioPopulateChildControlList(eDSetup).OfType(Of Button)().Single(Function(b) b.Visible AndAlso b.Image Is eDSetup.NextB.Image)
             cytaVik.cytaVikGlobal.dradaRioResultFromWeb = "no request"
-            Process.Start("xdotool", "mousemove " & eDAt.X & " " & eDAt.Y & " sleep 0.2 click 1").WaitForExit()
-            eDWait(300)
+            eDClickOnScreen(eDNext())
             Assert.Contains(eDDialogTexts, Function(t) t.Contains("Enter License Key"))
             Assert.Equal("no request", cytaVik.cytaVikGlobal.dradaRioResultFromWeb)
             eDSetup.LicenseKeyT.Text = "1234-5678-9012-3456-7890"
-            Process.Start("xdotool", "mousemove " & eDAt.X & " " & eDAt.Y & " sleep 0.2 click 1").WaitForExit()
-            eDWait(300)
+            eDClickOnScreen(eDNext())
             Assert.Contains(eDDialogTexts, Function(t) t.Contains("License Information Retrieval Error"))
             Assert.True(CType(eDSetup.LoginPT, Control).Visible)
         Finally

@@ -19,9 +19,7 @@ Public Class dradaRioMainWindowTests
                         If eDItem.Text <> eDText Then Continue For
                         eDButton.ContextMenuStrip.Show(eDMain, 10, 10)
                         eDWait(100)
-                        Dim eDAt = eDButton.ContextMenuStrip.PointToScreen(New Point(eDItem.Bounds.X + 10, eDItem.Bounds.Y + eDItem.Bounds.Height \ 2))
-                        Process.Start("xdotool", "mousemove " & eDAt.X & " " & eDAt.Y & " sleep 0.2 click 1").WaitForExit()
-                        eDWait(300)
+                        eDClickOnScreen(eDItem)
                         Return
                     Next
                 Next
@@ -233,9 +231,7 @@ Public Class dradaRioMainWindowTests
                          AddHandler eDLog.ColumnChanged, Sub(s, a) eDWrites += If(a.Column.ColumnName = "Tools Status", 1, 0)
                          ' The page's own close button, clicked on screen.
                          Dim eDClose = dradaRio.dradaRioGlobals.dradaRioPopulateChildControlList(eDNavigator).OfType(Of Button)().First(Function(b) b.Image Is eDPage.ButtonSpecs(1).Image)
-                         Dim eDAt = eDClose.PointToScreen(New Point(eDClose.Width \ 2, eDClose.Height \ 2))
-                         Process.Start("xdotool", "mousemove " & eDAt.X & " " & eDAt.Y & " sleep 0.2 click 1").WaitForExit()
-                         eDWait(500)
+                         eDClickOnScreen(eDClose)
                          Assert.False(eDNavigator.Pages.Contains(eDPage))
                          Assert.Equal("Close 1", eDLog.Select("ID=" & eDPage.Tag)(0)("Tools Status") & " " & eDWrites)
                          Assert.Empty(eDDialogTexts)
@@ -263,9 +259,7 @@ Public Class dradaRioMainWindowTests
                          Loop
                          ' The user clicks the Calculators tab beside Tools.
                          Dim eDTab = dradaRio.dradaRioGlobals.dradaRioPopulateChildControlList(eDMain.eDKToolsShortCut).OfType(Of CheckBox)().First(Function(c) c.Text = "Calculators")
-                         Dim eDAt = eDTab.PointToScreen(New Point(eDTab.Width \ 2, eDTab.Height \ 2))
-                         Process.Start("xdotool", "mousemove " & eDAt.X & " " & eDAt.Y & " sleep 0.2 click 1").WaitForExit()
-                         eDWait(300)
+                         eDClickOnScreen(eDTab)
                          ' Both calculators lie in the part of the page that the window and the screen show.
                          Dim eDShown = Rectangle.Intersect(eDMain.eDKCalculator.RectangleToScreen(eDMain.eDKCalculator.ClientRectangle), eDMain.RectangleToScreen(eDMain.ClientRectangle))
                          eDShown.Intersect(Screen.PrimaryScreen.Bounds)

@@ -194,7 +194,15 @@ Public Module eDTestProgram
 
     ''' <summary>Clicks a menu, toolbar or ribbon item on screen, as a user does.</summary>
     Public Sub eDClickOnScreen(ByVal eDItem As ToolStripItem)
-        Dim eDAt = eDItem.Owner.PointToScreen(New Point(eDItem.Bounds.X + eDItem.Bounds.Width \ 2, eDItem.Bounds.Y + eDItem.Bounds.Height \ 2))
+        eDClickOnScreen(eDItem.Owner.PointToScreen(New Point(eDItem.Bounds.X + eDItem.Bounds.Width \ 2, eDItem.Bounds.Y + eDItem.Bounds.Height \ 2)))
+    End Sub
+
+    ''' <summary>Clicks the middle of a control on screen, as a user does.</summary>
+    Public Sub eDClickOnScreen(ByVal eDControl As Control)
+        eDClickOnScreen(eDControl.PointToScreen(New Point(eDControl.Width \ 2, eDControl.Height \ 2)))
+    End Sub
+
+    Private Sub eDClickOnScreen(ByVal eDAt As Point)
         Process.Start("xdotool", "mousemove " & eDAt.X & " " & eDAt.Y & " sleep 0.2 click 1").WaitForExit()
         eDWait(500)
     End Sub
