@@ -48,6 +48,43 @@ Public Class dradaRioStartTests
     End Sub
 
     <Fact>
+    Public Sub eDMainWindowTakesClicksAfterSignIn()
+        ' The program as a user starts it (its own message loop runs the main window) on a display of its own, from a
+        ' folder beside the program's (the same drive) holding this machine's licensed data that the tests' start wrote.
+        eDOnUIThread(AddressOf eDStartBehindLicence)
+        Dim eDDir As String = eDProgramDir() & Process.GetCurrentProcess().Id, eDDisplay As String = ":" & (300 + Process.GetCurrentProcess().Id Mod 300)
+        Dim eDX As String = "DISPLAY=" & eDDisplay & " xdotool "
+        Directory.CreateDirectory(eDDir)
+        For Each eDFile In Directory.GetFiles(eDProgramDir()).Where(Function(f) f.EndsWith(".dll") OrElse Path.GetFileName(f).StartsWith("dradaRio"))
+            File.Copy(eDFile, Path.Combine(eDDir, Path.GetFileName(eDFile)), True)
+        Next
+        Dim eDStart As New ProcessStartInfo("mono", "dradaRio.exe") With {.WorkingDirectory = eDDir, .UseShellExecute = False}
+        eDStart.EnvironmentVariables("MONO_IOMAP") = "all"
+        eDStart.EnvironmentVariables("DISPLAY") = eDDisplay
+        Using eDScreen = Process.Start("Xvfb", eDDisplay & " -screen 0 1600x1000x24")
+            Threading.Thread.Sleep(1000)
+            Dim eDProgram = Process.Start(eDStart)
+            Dim eDLogin As String = ""
+            For eDTry = 1 To 240
+                eDLogin = eDRun("env", eDX & "search --onlyvisible --name ""^dradaRio - Log In$""").Trim()
+                If eDLogin <> "" OrElse eDProgram.HasExited Then Exit For
+                Threading.Thread.Sleep(500)
+            Next
+            ' The user types the Designer's password and clicks OK (157, 154: its middle); then the main window's Calculators tab.
+            eDRun("env", eDX & "sleep 2 windowfocus --sync " & eDLogin & " type eDDesign2024")
+            eDRun("env", eDX & "mousemove --window " & eDLogin & " 157 154 click 1 sleep 5")
+            Dim eDCalculator As String = eDRun("env", eDX & "search --onlyvisible --name ^Calculate$").Trim()
+            eDRun("env", eDX & "search --onlyvisible --name ^Calculators$ mousemove --window %1 45 10 click 1 sleep 2")
+            eDCalculator &= "|" & eDRun("env", eDX & "search --onlyvisible --name ^Calculate$").Trim()
+            If Not eDProgram.HasExited Then eDProgram.Kill()
+            eDScreen.Kill()
+            ' The calculator's Calculate button shows only once the click has turned to its page.
+            Assert.Matches("^\|\d", eDCalculator)
+        End Using
+        Directory.Delete(eDDir, True)
+    End Sub
+
+    <Fact>
     Public Sub eDSignInRefusesThenSignsInEachUserType()
         eDOnUIThread(Sub()
                          eDStartBehindLicence()

@@ -132,8 +132,8 @@ Public Module eDTestProgram
         Loop
         ' No project file on the command line: Sub Main gives the main window an empty Tag.
         dradaRio.My.MyProject.Forms.eDMainF.Tag = ""
-        dradaRio.My.MyProject.Forms.eDLoginF.Show(dradaRio.My.MyProject.Forms.eDMainF)
         dradaRio.My.MyProject.Forms.eDMainF.Show()
+        dradaRio.My.MyProject.Forms.eDLoginF.Show(dradaRio.My.MyProject.Forms.eDMainF)
         eDWait(200)
         eDSignIn(0, "eDAdmin2024")
     End Sub
