@@ -850,12 +850,8 @@ Namespace ComponentFactory.Krypton.Toolkit
             Set(value As PaletteModeManager)
                 _mode = value
                 Dim c As IGlobalPalette = Nothing
-                Dim live As WeakReference(Of IGlobalPalette)()
-                SyncLock _controls
-                    _controls.RemoveAll(Function(w) Not w.TryGetTarget(c))
-                    live = _controls.ToArray()
-                End SyncLock
-                For Each w In live
+                _controls.RemoveAll(Function(w) Not w.TryGetTarget(c))
+                For Each w In _controls.ToArray()
                     If w.TryGetTarget(c) Then c.ApplyPalette()
                 Next
             End Set
@@ -883,9 +879,7 @@ Namespace ComponentFactory.Krypton.Toolkit
 
         ''' <summary>A Krypton control made: it shows the palette now and after each change.</summary>
         Friend Shared Sub Join(c As IGlobalPalette)
-            SyncLock _controls
-                _controls.Add(New WeakReference(Of IGlobalPalette)(c))
-            End SyncLock
+            _controls.Add(New WeakReference(Of IGlobalPalette)(c))
             c.ApplyPalette()
         End Sub
     End Class
