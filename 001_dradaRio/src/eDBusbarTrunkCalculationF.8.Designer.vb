@@ -5,6 +5,8 @@ Partial Class eDBusbarTrunkCalculationF
     'settings and the end of the initialisation that InitializeComponent began.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart6()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(eDBusbarTrunkCalculationF))
+        Me.eDSuperToolTipB.Image = CType(resources.GetObject("eDSuperToolTipB.Image"), System.Drawing.Image)
         Me.eDSuperToolTipB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDSuperToolTipB.ToolTipTitle = "dradaRio"
         Me.eDSuperToolTipB.UniqueName = "50E06CE6B85A7BA5D555A48BFD264AA4"
@@ -18,6 +20,7 @@ Partial Class eDBusbarTrunkCalculationF
         '
         'eDOpenProject
         '
+        Me.eDOpenProject.Image = CType(resources.GetObject("eDOpenProject.Image"), System.Drawing.Image)
         Me.eDOpenProject.ToolTipBody = "Open Project Data (Scratch Work)"
         Me.eDOpenProject.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDOpenProject.ToolTipTitle = "dradaRio"
@@ -25,6 +28,7 @@ Partial Class eDBusbarTrunkCalculationF
         '
         'eDSaveProject
         '
+        Me.eDSaveProject.Image = CType(resources.GetObject("eDSaveProject.Image"), System.Drawing.Image)
         Me.eDSaveProject.ToolTipBody = "Save Project Data (Scratch Work)"
         Me.eDSaveProject.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDSaveProject.ToolTipTitle = "dradaRio"

@@ -7,6 +7,7 @@ Partial Class eDCalculationofCrossBondingofEHVCableF
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(eDCalculationofCrossBondingofEHVCableF))
         Me.Label1 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
         Me.SystemVoltageT = New DevComponents.Editors.DoubleInput()
         Me.Label2 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
@@ -1498,24 +1499,28 @@ Partial Class eDCalculationofCrossBondingofEHVCableF
         '
         'eDSuperToolTipB
         '
+        Me.eDSuperToolTipB.Image = CType(resources.GetObject("eDSuperToolTipB.Image"), System.Drawing.Image)
         Me.eDSuperToolTipB.ToolTipBody = "Show Tooltips"
         Me.eDSuperToolTipB.ToolTipTitle = "dradaRio"
         Me.eDSuperToolTipB.UniqueName = "4D202D35777EF3CD1EAF308D5D9FB083"
         '
         'eDSupportB
         '
+        Me.eDSupportB.Image = CType(resources.GetObject("eDSupportB.Image"), System.Drawing.Image)
         Me.eDSupportB.ToolTipBody = "Support"
         Me.eDSupportB.ToolTipTitle = "dradaRio"
         Me.eDSupportB.UniqueName = "8C4CE4A27145446CF4066F8EFF50E547"
         '
         'eDSaveProject
         '
+        Me.eDSaveProject.Image = CType(resources.GetObject("eDSaveProject.Image"), System.Drawing.Image)
         Me.eDSaveProject.ToolTipBody = "Save Scratch Work"
         Me.eDSaveProject.ToolTipTitle = "dradaRio"
         Me.eDSaveProject.UniqueName = "41B0C18C66B61A3682E58A29AB34428A"
         '
         'eDOpenProject
         '
+        Me.eDOpenProject.Image = CType(resources.GetObject("eDOpenProject.Image"), System.Drawing.Image)
         Me.eDOpenProject.ToolTipBody = "Open Scratch Work"
         Me.eDOpenProject.ToolTipTitle = "dradaRio"
         Me.eDOpenProject.UniqueName = "62B1763F0D7B53EE819968A932EB5AA4"

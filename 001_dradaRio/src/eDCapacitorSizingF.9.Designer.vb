@@ -5,6 +5,7 @@ Partial Class eDCapacitorSizingF
     'the end of the initialisation that InitializeComponent began.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart6()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(eDCapacitorSizingF))
         '
         'KryptonLabel3
         '
@@ -52,6 +53,7 @@ Partial Class eDCapacitorSizingF
         '
         'eDSuperToolTipB
         '
+        Me.eDSuperToolTipB.Image = CType(resources.GetObject("eDSuperToolTipB.Image"), System.Drawing.Image)
         Me.eDSuperToolTipB.ToolTipBody = "Display ToolTip (Toggle)"
         Me.eDSuperToolTipB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDSuperToolTipB.ToolTipTitle = "dradaRio"
@@ -59,6 +61,7 @@ Partial Class eDCapacitorSizingF
         '
         'eDSupportB
         '
+        Me.eDSupportB.Image = CType(resources.GetObject("eDSupportB.Image"), System.Drawing.Image)
         Me.eDSupportB.ToolTipBody = "Open Support"
         Me.eDSupportB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDSupportB.ToolTipTitle = "dradaRio"
@@ -66,6 +69,7 @@ Partial Class eDCapacitorSizingF
         '
         'eDOpenProject
         '
+        Me.eDOpenProject.Image = CType(resources.GetObject("eDOpenProject.Image"), System.Drawing.Image)
         Me.eDOpenProject.ToolTipBody = "Open Project Data (Scratch Work)"
         Me.eDOpenProject.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDOpenProject.ToolTipTitle = "dradaRio"
@@ -73,6 +77,7 @@ Partial Class eDCapacitorSizingF
         '
         'eDSaveProject
         '
+        Me.eDSaveProject.Image = CType(resources.GetObject("eDSaveProject.Image"), System.Drawing.Image)
         Me.eDSaveProject.ToolTipBody = "Save Project Data (Scratch Work)"
         Me.eDSaveProject.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDSaveProject.ToolTipTitle = "dradaRio"

@@ -6,6 +6,7 @@ Partial Class eDDGBackPresureCalculationF
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(eDDGBackPresureCalculationF))
         Me.eDHighlighter = New DevComponents.DotNetBar.Validator.Highlighter()
         Me.eDSuperTooltip = New DevComponents.DotNetBar.SuperTooltip()
         Me.eDTabControl = New ComponentFactory.Krypton.Navigator.KryptonNavigator()
@@ -762,6 +763,7 @@ Partial Class eDDGBackPresureCalculationF
         '
         'SaveB
         '
+        Me.SaveB.Image = CType(resources.GetObject("SaveB.Image"), System.Drawing.Image)
         Me.SaveB.ToolTipBody = "Save Project"
         Me.SaveB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.SaveB.ToolTipTitle = "dradaRio"
@@ -1047,6 +1049,7 @@ Partial Class eDDGBackPresureCalculationF
         '
         'OpenB
         '
+        Me.OpenB.Image = CType(resources.GetObject("OpenB.Image"), System.Drawing.Image)
         Me.OpenB.ToolTipBody = "Open Project/Calculation"
         Me.OpenB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.OpenB.ToolTipTitle = "dradaRio"
@@ -1054,6 +1057,7 @@ Partial Class eDDGBackPresureCalculationF
         '
         'ReportB
         '
+        Me.ReportB.Image = CType(resources.GetObject("ReportB.Image"), System.Drawing.Image)
         Me.ReportB.ToolTipBody = "Create Report"
         Me.ReportB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.ReportB.ToolTipTitle = "dradaRio"
@@ -1061,6 +1065,7 @@ Partial Class eDDGBackPresureCalculationF
         '
         'DeleteB
         '
+        Me.DeleteB.Image = CType(resources.GetObject("DeleteB.Image"), System.Drawing.Image)
         Me.DeleteB.ToolTipBody = "Delete Project/Calculation"
         Me.DeleteB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.DeleteB.ToolTipTitle = "dradaRio"
@@ -1068,6 +1073,7 @@ Partial Class eDDGBackPresureCalculationF
         '
         'CreateCopyB
         '
+        Me.CreateCopyB.Image = CType(resources.GetObject("CreateCopyB.Image"), System.Drawing.Image)
         Me.CreateCopyB.ToolTipBody = "Create Duplicate Project/Calculation"
         Me.CreateCopyB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.CreateCopyB.ToolTipTitle = "dradaRio"
@@ -1124,6 +1130,7 @@ Partial Class eDDGBackPresureCalculationF
         '
         'eDSuperToolTipB
         '
+        Me.eDSuperToolTipB.Image = CType(resources.GetObject("eDSuperToolTipB.Image"), System.Drawing.Image)
         Me.eDSuperToolTipB.ToolTipBody = "Display ToolTip (Toggle)"
         Me.eDSuperToolTipB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDSuperToolTipB.ToolTipTitle = "dradaRio"
@@ -1131,6 +1138,7 @@ Partial Class eDDGBackPresureCalculationF
         '
         'eDSupportB
         '
+        Me.eDSupportB.Image = CType(resources.GetObject("eDSupportB.Image"), System.Drawing.Image)
         Me.eDSupportB.ToolTipBody = "Open Support"
         Me.eDSupportB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDSupportB.ToolTipTitle = "dradaRio"
@@ -1138,6 +1146,7 @@ Partial Class eDDGBackPresureCalculationF
         '
         'eDOpenProject
         '
+        Me.eDOpenProject.Image = CType(resources.GetObject("eDOpenProject.Image"), System.Drawing.Image)
         Me.eDOpenProject.ToolTipBody = "Open Project Data (Scratch Work)"
         Me.eDOpenProject.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDOpenProject.ToolTipTitle = "dradaRio"
@@ -1145,6 +1154,7 @@ Partial Class eDDGBackPresureCalculationF
         '
         'eDSaveProject
         '
+        Me.eDSaveProject.Image = CType(resources.GetObject("eDSaveProject.Image"), System.Drawing.Image)
         Me.eDSaveProject.ToolTipBody = "Save Project Data (Scratch Work)"
         Me.eDSaveProject.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDSaveProject.ToolTipTitle = "dradaRio"

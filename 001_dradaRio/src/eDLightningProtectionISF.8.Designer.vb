@@ -5,12 +5,15 @@ Partial Class eDLightningProtectionISF
     'the end of the initialisation that InitializeComponent began.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart6()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(eDLightningProtectionISF))
+        Me.DeleteB.Image = CType(resources.GetObject("DeleteB.Image"), System.Drawing.Image)
         Me.DeleteB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.DeleteB.ToolTipTitle = "dradaRio"
         Me.DeleteB.UniqueName = "8972A70E15DF9C840FEBEED758A9B861"
         '
         'CreateCopyB
         '
+        Me.CreateCopyB.Image = CType(resources.GetObject("CreateCopyB.Image"), System.Drawing.Image)
         Me.CreateCopyB.ToolTipBody = "Create Duplicate Project/Calculation"
         Me.CreateCopyB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.CreateCopyB.ToolTipTitle = "dradaRio"
@@ -24,6 +27,7 @@ Partial Class eDLightningProtectionISF
         '
         'eDSuperToolTipB
         '
+        Me.eDSuperToolTipB.Image = CType(resources.GetObject("eDSuperToolTipB.Image"), System.Drawing.Image)
         Me.eDSuperToolTipB.ToolTipBody = "Display ToolTip (Toggle)"
         Me.eDSuperToolTipB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDSuperToolTipB.ToolTipTitle = "dradaRio"
@@ -31,6 +35,7 @@ Partial Class eDLightningProtectionISF
         '
         'eDSupportB
         '
+        Me.eDSupportB.Image = CType(resources.GetObject("eDSupportB.Image"), System.Drawing.Image)
         Me.eDSupportB.ToolTipBody = "Open Support"
         Me.eDSupportB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDSupportB.ToolTipTitle = "dradaRio"
@@ -38,6 +43,7 @@ Partial Class eDLightningProtectionISF
         '
         'eDOpenProject
         '
+        Me.eDOpenProject.Image = CType(resources.GetObject("eDOpenProject.Image"), System.Drawing.Image)
         Me.eDOpenProject.ToolTipBody = "Open Project Data (Scratch Work)"
         Me.eDOpenProject.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDOpenProject.ToolTipTitle = "dradaRio"
@@ -45,6 +51,7 @@ Partial Class eDLightningProtectionISF
         '
         'eDSaveProject
         '
+        Me.eDSaveProject.Image = CType(resources.GetObject("eDSaveProject.Image"), System.Drawing.Image)
         Me.eDSaveProject.ToolTipBody = "Save Project Data (Scratch Work)"
         Me.eDSaveProject.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDSaveProject.ToolTipTitle = "dradaRio"

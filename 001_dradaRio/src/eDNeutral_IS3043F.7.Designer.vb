@@ -5,9 +5,11 @@ Partial Class eDNeutral_IS3043F
     'that the form moves into its pop-up, form settings and the end of the initialisation.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart4()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(eDNeutral_IS3043F))
         '
         'ReportB
         '
+        Me.ReportB.Image = CType(resources.GetObject("ReportB.Image"), System.Drawing.Image)
         Me.ReportB.ToolTipBody = "Create Report"
         Me.ReportB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.ReportB.ToolTipTitle = "dradaRio"
@@ -15,6 +17,7 @@ Partial Class eDNeutral_IS3043F
         '
         'DeleteB
         '
+        Me.DeleteB.Image = CType(resources.GetObject("DeleteB.Image"), System.Drawing.Image)
         Me.DeleteB.ToolTipBody = "Delete Project/Calculation"
         Me.DeleteB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.DeleteB.ToolTipTitle = "dradaRio"
@@ -22,6 +25,7 @@ Partial Class eDNeutral_IS3043F
         '
         'CreateCopyB
         '
+        Me.CreateCopyB.Image = CType(resources.GetObject("CreateCopyB.Image"), System.Drawing.Image)
         Me.CreateCopyB.ToolTipBody = "Create Duplicate Project/Calculation"
         Me.CreateCopyB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.CreateCopyB.ToolTipTitle = "dradaRio"
@@ -340,6 +344,7 @@ Partial Class eDNeutral_IS3043F
         '
         'eDSuperToolTipB
         '
+        Me.eDSuperToolTipB.Image = CType(resources.GetObject("eDSuperToolTipB.Image"), System.Drawing.Image)
         Me.eDSuperToolTipB.ToolTipBody = "Display ToolTip (Toggle)"
         Me.eDSuperToolTipB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDSuperToolTipB.ToolTipTitle = "dradaRio"
@@ -347,6 +352,7 @@ Partial Class eDNeutral_IS3043F
         '
         'eDSupportB
         '
+        Me.eDSupportB.Image = CType(resources.GetObject("eDSupportB.Image"), System.Drawing.Image)
         Me.eDSupportB.ToolTipBody = "Open Support"
         Me.eDSupportB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDSupportB.ToolTipTitle = "dradaRio"
@@ -354,6 +360,7 @@ Partial Class eDNeutral_IS3043F
         '
         'eDOpenProject
         '
+        Me.eDOpenProject.Image = CType(resources.GetObject("eDOpenProject.Image"), System.Drawing.Image)
         Me.eDOpenProject.ToolTipBody = "Open Project Data (Scratch Work)"
         Me.eDOpenProject.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDOpenProject.ToolTipTitle = "dradaRio"
@@ -361,6 +368,7 @@ Partial Class eDNeutral_IS3043F
         '
         'eDSaveProject
         '
+        Me.eDSaveProject.Image = CType(resources.GetObject("eDSaveProject.Image"), System.Drawing.Image)
         Me.eDSaveProject.ToolTipBody = "Save Project Data (Scratch Work)"
         Me.eDSaveProject.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDSaveProject.ToolTipTitle = "dradaRio"

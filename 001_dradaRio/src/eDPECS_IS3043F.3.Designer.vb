@@ -2012,9 +2012,11 @@ Partial Class eDPECS_IS3043F
 
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart4()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(eDPECS_IS3043F))
         '
         'ReportB
         '
+        Me.ReportB.Image = CType(resources.GetObject("ReportB.Image"), System.Drawing.Image)
         Me.ReportB.ToolTipBody = "Create Report"
         Me.ReportB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.ReportB.ToolTipTitle = "dradaRio"
@@ -2022,6 +2024,7 @@ Partial Class eDPECS_IS3043F
         '
         'DeleteB
         '
+        Me.DeleteB.Image = CType(resources.GetObject("DeleteB.Image"), System.Drawing.Image)
         Me.DeleteB.ToolTipBody = "Delete Project/Calculation"
         Me.DeleteB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.DeleteB.ToolTipTitle = "dradaRio"
@@ -2029,6 +2032,7 @@ Partial Class eDPECS_IS3043F
         '
         'CreateCopyB
         '
+        Me.CreateCopyB.Image = CType(resources.GetObject("CreateCopyB.Image"), System.Drawing.Image)
         Me.CreateCopyB.ToolTipBody = "Create Duplicate Project/Calculation"
         Me.CreateCopyB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.CreateCopyB.ToolTipTitle = "dradaRio"
@@ -2133,6 +2137,7 @@ Partial Class eDPECS_IS3043F
         '
         'eDSuperToolTipB
         '
+        Me.eDSuperToolTipB.Image = CType(resources.GetObject("eDSuperToolTipB.Image"), System.Drawing.Image)
         Me.eDSuperToolTipB.ToolTipBody = "Display ToolTip (Toggle)"
         Me.eDSuperToolTipB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDSuperToolTipB.ToolTipTitle = "dradaRio"
@@ -2140,6 +2145,7 @@ Partial Class eDPECS_IS3043F
         '
         'eDSupportB
         '
+        Me.eDSupportB.Image = CType(resources.GetObject("eDSupportB.Image"), System.Drawing.Image)
         Me.eDSupportB.ToolTipBody = "Open Support"
         Me.eDSupportB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDSupportB.ToolTipTitle = "dradaRio"
@@ -2147,6 +2153,7 @@ Partial Class eDPECS_IS3043F
         '
         'eDOpenProject
         '
+        Me.eDOpenProject.Image = CType(resources.GetObject("eDOpenProject.Image"), System.Drawing.Image)
         Me.eDOpenProject.ToolTipBody = "Open Project Data (Scratch Work)"
         Me.eDOpenProject.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDOpenProject.ToolTipTitle = "dradaRio"
@@ -2154,6 +2161,7 @@ Partial Class eDPECS_IS3043F
         '
         'eDSaveProject
         '
+        Me.eDSaveProject.Image = CType(resources.GetObject("eDSaveProject.Image"), System.Drawing.Image)
         Me.eDSaveProject.ToolTipBody = "Save Project Data (Scratch Work)"
         Me.eDSaveProject.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDSaveProject.ToolTipTitle = "dradaRio"

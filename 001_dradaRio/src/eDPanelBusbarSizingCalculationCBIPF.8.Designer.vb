@@ -5,6 +5,7 @@ Partial Class eDPanelBusbarSizingCalculationCBIPF
     'settings and the end of the initialisation that InitializeComponent began.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart4()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(eDPanelBusbarSizingCalculationCBIPF))
         Me.SavedTabT.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.SavedTabT.ToolTipTitle = "dradaRio"
         Me.SavedTabT.UniqueName = "CA47A86287921BD2E26E01BC023791C4"
@@ -42,6 +43,7 @@ Partial Class eDPanelBusbarSizingCalculationCBIPF
         '
         'SaveB
         '
+        Me.SaveB.Image = CType(resources.GetObject("SaveB.Image"), System.Drawing.Image)
         Me.SaveB.ToolTipBody = "Save Project"
         Me.SaveB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.SaveB.ToolTipTitle = "dradaRio"
@@ -205,6 +207,7 @@ Partial Class eDPanelBusbarSizingCalculationCBIPF
         '
         'OpenB
         '
+        Me.OpenB.Image = CType(resources.GetObject("OpenB.Image"), System.Drawing.Image)
         Me.OpenB.ToolTipBody = "Open Project/Calculation"
         Me.OpenB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.OpenB.ToolTipTitle = "dradaRio"
@@ -212,6 +215,7 @@ Partial Class eDPanelBusbarSizingCalculationCBIPF
         '
         'ReportB
         '
+        Me.ReportB.Image = CType(resources.GetObject("ReportB.Image"), System.Drawing.Image)
         Me.ReportB.ToolTipBody = "Create Report"
         Me.ReportB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.ReportB.ToolTipTitle = "dradaRio"
@@ -219,6 +223,7 @@ Partial Class eDPanelBusbarSizingCalculationCBIPF
         '
         'DeleteB
         '
+        Me.DeleteB.Image = CType(resources.GetObject("DeleteB.Image"), System.Drawing.Image)
         Me.DeleteB.ToolTipBody = "Delete Project/Calculation"
         Me.DeleteB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.DeleteB.ToolTipTitle = "dradaRio"
@@ -226,6 +231,7 @@ Partial Class eDPanelBusbarSizingCalculationCBIPF
         '
         'CreateCopyB
         '
+        Me.CreateCopyB.Image = CType(resources.GetObject("CreateCopyB.Image"), System.Drawing.Image)
         Me.CreateCopyB.ToolTipBody = "Create Duplicate Project/Calculation"
         Me.CreateCopyB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.CreateCopyB.ToolTipTitle = "dradaRio"
@@ -244,6 +250,7 @@ Partial Class eDPanelBusbarSizingCalculationCBIPF
         '
         'eDSuperToolTipB
         '
+        Me.eDSuperToolTipB.Image = CType(resources.GetObject("eDSuperToolTipB.Image"), System.Drawing.Image)
         Me.eDSuperToolTipB.ToolTipBody = "Display ToolTip (Toggle)"
         Me.eDSuperToolTipB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDSuperToolTipB.ToolTipTitle = "dradaRio"
@@ -251,6 +258,7 @@ Partial Class eDPanelBusbarSizingCalculationCBIPF
         '
         'eDSupportB
         '
+        Me.eDSupportB.Image = CType(resources.GetObject("eDSupportB.Image"), System.Drawing.Image)
         Me.eDSupportB.ToolTipBody = "Open Support"
         Me.eDSupportB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDSupportB.ToolTipTitle = "dradaRio"
@@ -258,6 +266,7 @@ Partial Class eDPanelBusbarSizingCalculationCBIPF
         '
         'eDOpenProject
         '
+        Me.eDOpenProject.Image = CType(resources.GetObject("eDOpenProject.Image"), System.Drawing.Image)
         Me.eDOpenProject.ToolTipBody = "Open Project Data (Scratch Work)"
         Me.eDOpenProject.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDOpenProject.ToolTipTitle = "dradaRio"
@@ -265,6 +274,7 @@ Partial Class eDPanelBusbarSizingCalculationCBIPF
         '
         'eDSaveProject
         '
+        Me.eDSaveProject.Image = CType(resources.GetObject("eDSaveProject.Image"), System.Drawing.Image)
         Me.eDSaveProject.ToolTipBody = "Save Project Data (Scratch Work)"
         Me.eDSaveProject.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDSaveProject.ToolTipTitle = "dradaRio"

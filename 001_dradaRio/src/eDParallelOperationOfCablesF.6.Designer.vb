@@ -6,6 +6,7 @@ Partial Class eDParallelOperationOfCablesF
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(eDParallelOperationOfCablesF))
         Me.eDHighlighter = New DevComponents.DotNetBar.Validator.Highlighter()
         Me.eDSuperTooltip = New DevComponents.DotNetBar.SuperTooltip()
         Me.eDImageList = New System.Windows.Forms.ImageList(Me.components)
@@ -1428,6 +1429,7 @@ Partial Class eDParallelOperationOfCablesF
         '
         'SaveB
         '
+        Me.SaveB.Image = CType(resources.GetObject("SaveB.Image"), System.Drawing.Image)
         Me.SaveB.ToolTipBody = "Save Project"
         Me.SaveB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.SaveB.ToolTipTitle = "dradaRio"
@@ -1743,6 +1745,7 @@ Partial Class eDParallelOperationOfCablesF
         '
         'OpenB
         '
+        Me.OpenB.Image = CType(resources.GetObject("OpenB.Image"), System.Drawing.Image)
         Me.OpenB.ToolTipBody = "Open Project/Calculation"
         Me.OpenB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.OpenB.ToolTipTitle = "dradaRio"
@@ -1750,6 +1753,7 @@ Partial Class eDParallelOperationOfCablesF
         '
         'ReportB
         '
+        Me.ReportB.Image = CType(resources.GetObject("ReportB.Image"), System.Drawing.Image)
         Me.ReportB.ToolTipBody = "Create Report"
         Me.ReportB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.ReportB.ToolTipTitle = "dradaRio"
@@ -1757,6 +1761,7 @@ Partial Class eDParallelOperationOfCablesF
         '
         'DeleteB
         '
+        Me.DeleteB.Image = CType(resources.GetObject("DeleteB.Image"), System.Drawing.Image)
         Me.DeleteB.ToolTipBody = "Delete Project/Calculation"
         Me.DeleteB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.DeleteB.ToolTipTitle = "dradaRio"
@@ -1764,6 +1769,7 @@ Partial Class eDParallelOperationOfCablesF
         '
         'CreateCopyB
         '
+        Me.CreateCopyB.Image = CType(resources.GetObject("CreateCopyB.Image"), System.Drawing.Image)
         Me.CreateCopyB.ToolTipBody = "Create Duplicate Project/Calculation"
         Me.CreateCopyB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.CreateCopyB.ToolTipTitle = "dradaRio"
@@ -1852,6 +1858,7 @@ Partial Class eDParallelOperationOfCablesF
         '
         'eDSuperToolTipB
         '
+        Me.eDSuperToolTipB.Image = CType(resources.GetObject("eDSuperToolTipB.Image"), System.Drawing.Image)
         Me.eDSuperToolTipB.ToolTipBody = "Display ToolTip (Toggle)"
         Me.eDSuperToolTipB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDSuperToolTipB.ToolTipTitle = "dradaRio"
@@ -1859,6 +1866,7 @@ Partial Class eDParallelOperationOfCablesF
         '
         'eDSupportB
         '
+        Me.eDSupportB.Image = CType(resources.GetObject("eDSupportB.Image"), System.Drawing.Image)
         Me.eDSupportB.ToolTipBody = "Open Support"
         Me.eDSupportB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDSupportB.ToolTipTitle = "dradaRio"
@@ -1866,6 +1874,7 @@ Partial Class eDParallelOperationOfCablesF
         '
         'eDOpenProject
         '
+        Me.eDOpenProject.Image = CType(resources.GetObject("eDOpenProject.Image"), System.Drawing.Image)
         Me.eDOpenProject.ToolTipBody = "Open Project Data (Scratch Work)"
         Me.eDOpenProject.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDOpenProject.ToolTipTitle = "dradaRio"
@@ -1873,6 +1882,7 @@ Partial Class eDParallelOperationOfCablesF
         '
         'eDSaveProject
         '
+        Me.eDSaveProject.Image = CType(resources.GetObject("eDSaveProject.Image"), System.Drawing.Image)
         Me.eDSaveProject.ToolTipBody = "Save Project Data (Scratch Work)"
         Me.eDSaveProject.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDSaveProject.ToolTipTitle = "dradaRio"

@@ -8,6 +8,7 @@ Partial Class eDPumpMotorSizingF
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(eDPumpMotorSizingF))
         Me.Label18 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
         Me.InletOutletDiaT = New DevComponents.DotNetBar.Controls.ComboBoxEx()
         Me.eDInletDiaNotEq = New DevComponents.Editors.ComboItem()
@@ -1359,6 +1360,7 @@ Partial Class eDPumpMotorSizingF
         '
         'SaveB
         '
+        Me.SaveB.Image = CType(resources.GetObject("SaveB.Image"), System.Drawing.Image)
         Me.SaveB.ToolTipBody = "Save Project"
         Me.SaveB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.SaveB.ToolTipTitle = "dradaRio"
@@ -1644,6 +1646,7 @@ Partial Class eDPumpMotorSizingF
         '
         'OpenB
         '
+        Me.OpenB.Image = CType(resources.GetObject("OpenB.Image"), System.Drawing.Image)
         Me.OpenB.ToolTipBody = "Open Project/Calculation"
         Me.OpenB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.OpenB.ToolTipTitle = "dradaRio"
@@ -1651,6 +1654,7 @@ Partial Class eDPumpMotorSizingF
         '
         'ReportB
         '
+        Me.ReportB.Image = CType(resources.GetObject("ReportB.Image"), System.Drawing.Image)
         Me.ReportB.ToolTipBody = "Create Report"
         Me.ReportB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.ReportB.ToolTipTitle = "dradaRio"
@@ -1658,6 +1662,7 @@ Partial Class eDPumpMotorSizingF
         '
         'DeleteB
         '
+        Me.DeleteB.Image = CType(resources.GetObject("DeleteB.Image"), System.Drawing.Image)
         Me.DeleteB.ToolTipBody = "Delete Project/Calculation"
         Me.DeleteB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.DeleteB.ToolTipTitle = "dradaRio"
@@ -1665,6 +1670,7 @@ Partial Class eDPumpMotorSizingF
         '
         'CreateCopyB
         '
+        Me.CreateCopyB.Image = CType(resources.GetObject("CreateCopyB.Image"), System.Drawing.Image)
         Me.CreateCopyB.ToolTipBody = "Create Duplicate Project/Calculation"
         Me.CreateCopyB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.CreateCopyB.ToolTipTitle = "dradaRio"
@@ -1721,6 +1727,7 @@ Partial Class eDPumpMotorSizingF
         '
         'eDSuperToolTipB
         '
+        Me.eDSuperToolTipB.Image = CType(resources.GetObject("eDSuperToolTipB.Image"), System.Drawing.Image)
         Me.eDSuperToolTipB.ToolTipBody = "Display ToolTip (Toggle)"
         Me.eDSuperToolTipB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDSuperToolTipB.ToolTipTitle = "dradaRio"
@@ -1728,6 +1735,7 @@ Partial Class eDPumpMotorSizingF
         '
         'eDSupportB
         '
+        Me.eDSupportB.Image = CType(resources.GetObject("eDSupportB.Image"), System.Drawing.Image)
         Me.eDSupportB.ToolTipBody = "Open Support"
         Me.eDSupportB.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDSupportB.ToolTipTitle = "dradaRio"
@@ -1735,6 +1743,7 @@ Partial Class eDPumpMotorSizingF
         '
         'eDOpenProject
         '
+        Me.eDOpenProject.Image = CType(resources.GetObject("eDOpenProject.Image"), System.Drawing.Image)
         Me.eDOpenProject.ToolTipBody = "Open Project Data (Scratch Work)"
         Me.eDOpenProject.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDOpenProject.ToolTipTitle = "dradaRio"
@@ -1742,6 +1751,7 @@ Partial Class eDPumpMotorSizingF
         '
         'eDSaveProject
         '
+        Me.eDSaveProject.Image = CType(resources.GetObject("eDSaveProject.Image"), System.Drawing.Image)
         Me.eDSaveProject.ToolTipBody = "Save Project Data (Scratch Work)"
         Me.eDSaveProject.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
         Me.eDSaveProject.ToolTipTitle = "dradaRio"

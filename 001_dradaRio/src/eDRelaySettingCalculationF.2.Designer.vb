@@ -6,6 +6,7 @@ Partial Class eDRelaySettingCalculationF
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(eDRelaySettingCalculationF))
         Me.Label1 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
         Me.OCFaultLevelT = New DevComponents.Editors.DoubleInput()
         Me.Label11 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
@@ -1002,6 +1003,7 @@ Partial Class eDRelaySettingCalculationF
         '
         'eDSuperToolTipB
         '
+        Me.eDSuperToolTipB.Image = CType(resources.GetObject("eDSuperToolTipB.Image"), System.Drawing.Image)
         Me.eDSuperToolTipB.ToolTipBody = "Show Tooltips"
         Me.eDSuperToolTipB.ToolTipTitle = "dradaRio"
         Me.eDSuperToolTipB.UniqueName = "2A3B4C5D6E7F4A8B9C0D1E2F3A4B5C06"
@@ -1009,18 +1011,21 @@ Partial Class eDRelaySettingCalculationF
         '
         'eDSupportB
         '
+        Me.eDSupportB.Image = CType(resources.GetObject("eDSupportB.Image"), System.Drawing.Image)
         Me.eDSupportB.ToolTipBody = "Support"
         Me.eDSupportB.ToolTipTitle = "dradaRio"
         Me.eDSupportB.UniqueName = "3B4C5D6E7F8A4B9C0D1E2F3A4B5C6D07"
         '
         'eDSaveProject
         '
+        Me.eDSaveProject.Image = CType(resources.GetObject("eDSaveProject.Image"), System.Drawing.Image)
         Me.eDSaveProject.ToolTipBody = "Save Scratch Work"
         Me.eDSaveProject.ToolTipTitle = "dradaRio"
         Me.eDSaveProject.UniqueName = "4C5D6E7F8A9B4C0D1E2F3A4B5C6D7E08"
         '
         'eDOpenProject
         '
+        Me.eDOpenProject.Image = CType(resources.GetObject("eDOpenProject.Image"), System.Drawing.Image)
         Me.eDOpenProject.ToolTipBody = "Open Scratch Work"
         Me.eDOpenProject.ToolTipTitle = "dradaRio"
         Me.eDOpenProject.UniqueName = "5D6E7F8A9B0C4D1E2F3A4B5C6D7E8F09"

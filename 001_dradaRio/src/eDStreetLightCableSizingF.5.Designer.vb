@@ -1280,24 +1280,28 @@ Partial Class eDStreetLightCableSizingF
         '
         'eDSuperToolTipB
         '
+        Me.eDSuperToolTipB.Image = CType(resources.GetObject("eDSuperToolTipB.Image"), System.Drawing.Image)
         Me.eDSuperToolTipB.ToolTipBody = "Show Tooltips"
         Me.eDSuperToolTipB.ToolTipTitle = "dradaRio"
         Me.eDSuperToolTipB.UniqueName = "ECC7B7EDDA0DAD550E906CC5D6FDC5CF"
         '
         'eDSupportB
         '
+        Me.eDSupportB.Image = CType(resources.GetObject("eDSupportB.Image"), System.Drawing.Image)
         Me.eDSupportB.ToolTipBody = "Support"
         Me.eDSupportB.ToolTipTitle = "dradaRio"
         Me.eDSupportB.UniqueName = "595E8F71FBD431A85F7C80BF42E1651F"
         '
         'eDSaveProject
         '
+        Me.eDSaveProject.Image = CType(resources.GetObject("eDSaveProject.Image"), System.Drawing.Image)
         Me.eDSaveProject.ToolTipBody = "Save Scratch Work"
         Me.eDSaveProject.ToolTipTitle = "dradaRio"
         Me.eDSaveProject.UniqueName = "7EF4B4454AA0E0B8AAB5E2E1B86A3939"
         '
         'eDOpenProject
         '
+        Me.eDOpenProject.Image = CType(resources.GetObject("eDOpenProject.Image"), System.Drawing.Image)
         Me.eDOpenProject.ToolTipBody = "Open Scratch Work"
         Me.eDOpenProject.ToolTipTitle = "dradaRio"
         Me.eDOpenProject.UniqueName = "50DC184B0ECC3C508C6B32A67EF8F8ED"

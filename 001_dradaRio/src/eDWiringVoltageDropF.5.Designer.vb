@@ -7,6 +7,7 @@ Partial Class eDWiringVoltageDropF
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(eDWiringVoltageDropF))
         Me.Label1 = New ComponentFactory.Krypton.Toolkit.KryptonLabel()
         Me.CircuitLoadT = New DevComponents.Editors.DoubleInput()
         Me.UnitT = New DevComponents.DotNetBar.Controls.ComboBoxEx()
@@ -606,6 +607,7 @@ Partial Class eDWiringVoltageDropF
         'VoltDropCB
         '
         Me.VoltDropCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked
+        Me.VoltDropCB.Image = CType(resources.GetObject("VoltDropCB.Image"), System.Drawing.Image)
         Me.VoltDropCB.Text = ""
         Me.VoltDropCB.ToolTipBody = "Calculate Voltage Drop"
         Me.VoltDropCB.ToolTipTitle = "dradaRio"
@@ -662,6 +664,7 @@ Partial Class eDWiringVoltageDropF
         'MaxCircuitLengthCB
         '
         Me.MaxCircuitLengthCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked
+        Me.MaxCircuitLengthCB.Image = CType(resources.GetObject("MaxCircuitLengthCB.Image"), System.Drawing.Image)
         Me.MaxCircuitLengthCB.Text = ""
         Me.MaxCircuitLengthCB.ToolTipBody = "Calculate Max Circuit Length"
         Me.MaxCircuitLengthCB.ToolTipTitle = "dradaRio"
@@ -1380,24 +1383,28 @@ Partial Class eDWiringVoltageDropF
         '
         'eDSuperToolTipB
         '
+        Me.eDSuperToolTipB.Image = CType(resources.GetObject("eDSuperToolTipB.Image"), System.Drawing.Image)
         Me.eDSuperToolTipB.ToolTipBody = "Show Tooltips"
         Me.eDSuperToolTipB.ToolTipTitle = "dradaRio"
         Me.eDSuperToolTipB.UniqueName = "4FB7FD427DEAACD39F89F010EFCC7932"
         '
         'eDSupportB
         '
+        Me.eDSupportB.Image = CType(resources.GetObject("eDSupportB.Image"), System.Drawing.Image)
         Me.eDSupportB.ToolTipBody = "Support"
         Me.eDSupportB.ToolTipTitle = "dradaRio"
         Me.eDSupportB.UniqueName = "FBC964D4FA985C943B4AB832D6E66F1E"
         '
         'eDSaveProject
         '
+        Me.eDSaveProject.Image = CType(resources.GetObject("eDSaveProject.Image"), System.Drawing.Image)
         Me.eDSaveProject.ToolTipBody = "Save Scratch Work"
         Me.eDSaveProject.ToolTipTitle = "dradaRio"
         Me.eDSaveProject.UniqueName = "33542E0359E060E5DF7A396C26F141A5"
         '
         'eDOpenProject
         '
+        Me.eDOpenProject.Image = CType(resources.GetObject("eDOpenProject.Image"), System.Drawing.Image)
         Me.eDOpenProject.ToolTipBody = "Open Scratch Work"
         Me.eDOpenProject.ToolTipTitle = "dradaRio"
         Me.eDOpenProject.UniqueName = "47EEF922AE936B8DE9CAB1358912EE17"
