@@ -1060,14 +1060,14 @@ Partial Class eDCalculationofCrossBondingofEHVCableF
         '
         'ExportExcelB
         '
-        Me.ExportExcelB.Text = "Export"
+        Me.ExportExcelB.Image = CType(resources.GetObject("ExportExcelB.Image"), System.Drawing.Image)
         Me.ExportExcelB.ToolTipBody = "Export To Excel"
         Me.ExportExcelB.ToolTipTitle = "dradaRio"
         Me.ExportExcelB.UniqueName = "BADCCB1201D3929A30C7C9BB80459923"
         '
         'OpenEnlargeViewB
         '
-        Me.OpenEnlargeViewB.Text = "Enlarge"
+        Me.OpenEnlargeViewB.Image = CType(resources.GetObject("OpenEnlargeViewB.Image"), System.Drawing.Image)
         Me.OpenEnlargeViewB.ToolTipBody = "Open Enlarged View"
         Me.OpenEnlargeViewB.ToolTipTitle = "dradaRio"
         Me.OpenEnlargeViewB.UniqueName = "9DA4C601108FF63907E8E3EF9190B14C"
@@ -1421,6 +1421,7 @@ Partial Class eDCalculationofCrossBondingofEHVCableF
         '
         Me.SizingTabT.Controls.Add(Me.eDSpreadSheetContainer)
         Me.SizingTabT.Flags = 65534
+        Me.SizingTabT.ImageSmall = CType(resources.GetObject("SizingTabT.ImageSmall"), System.Drawing.Image)
         Me.SizingTabT.LastVisibleSet = True
         Me.SizingTabT.Name = "SizingTabT"
         Me.SizingTabT.Size = New System.Drawing.Size(710, 560)
