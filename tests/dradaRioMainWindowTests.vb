@@ -239,6 +239,33 @@ Public Class dradaRioMainWindowTests
     End Sub
 
     <Fact>
+    Public Sub eDToolTabsAndStoredCalculationButtonsAreNamedByTheirTooltips()
+        eDOnUIThread(Sub()
+                         eDAnswerDialogs(eTaskDialogResult.Ok)
+                         Dim eDForm = CType(eDOpenTool("Transformer Sizing"), dradaRio.eDTransformerSizingF)
+                         ' The one tooltip the Krypton stand-in gives its spec buttons and navigator tabs.
+                         Dim eDTip = CType(GetType(ComponentFactory.Krypton.Toolkit.ButtonSpec).Assembly.GetType("ComponentFactory.Krypton.Toolkit.KryptonText").GetField("KryptonToolTip", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), ToolTip)
+                         Dim eDNames = Function(eDControls As IEnumerable(Of Control)) eDControls.Select(Function(c) eDTip.GetToolTip(c).Split(ControlChars.Lf).Last()).ToArray()
+                         ' In Icon mode the tabs show placeholder images only: their tooltips tell them apart.
+                         Dim eDTabs = dradaRio.dradaRioGlobals.dradaRioPopulateChildControlList(eDForm.eDTabControl).OfType(Of CheckBox)().ToList()
+                         Assert.Equal({"Enter Input Parameters", "View Output Parameters", "Project Data Save", "Project Data Retrieve"}, eDNames(eDTabs))
+                         eDClickOnScreen(eDTabs.Last())
+                         ' So do the Stored Calculation buttons, each a face of at least 12 x 12 that no other button covers.
+                         Dim eDStored = dradaRio.dradaRioGlobals.dradaRioPopulateChildControlList(eDForm.StoredCalculationG).OfType(Of Button)().ToList()
+                         Assert.Equal({"Open Project/Calculation", "Create Report", "Delete Project/Calculation", "Create Duplicate Project/Calculation"}, eDNames(eDStored))
+                         For Each eDButton In eDStored
+                             Assert.True(eDButton.Width >= 12 AndAlso eDButton.Height >= 12, eDButton.Size.ToString())
+                             Dim eDAt As Control = eDForm
+                             Dim eDMiddle = eDButton.PointToScreen(New Point(eDButton.Width \ 2, eDButton.Height \ 2))
+                             Do While eDAt.GetChildAtPoint(eDAt.PointToClient(eDMiddle), GetChildAtPointSkip.Invisible) IsNot Nothing
+                                 eDAt = eDAt.GetChildAtPoint(eDAt.PointToClient(eDMiddle), GetChildAtPointSkip.Invisible)
+                             Loop
+                             Assert.Same(eDButton, eDAt)
+                         Next
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub eDShortCircuitOpenedTwiceInATab()
         eDOnUIThread(Sub()
                          eDStartBehindLicence()

@@ -1,7 +1,8 @@
 ' Stand-in for Krypton's ComponentFactory.Krypton.Navigator, written from this project's calls.
 ' A navigator holds KryptonPage panels and shows the selected one; in its bar modes a strip of
-' check buttons switches the pages, and the selected page's button specs and a close button sit
-' at the strip's end. Changing the page raises SelectedPageChanged.
+' check buttons switches the pages (each with its page's tooltip where ToolTips allows), and the
+' selected page's button specs and a close button sit at the strip's end. Changing the page raises
+' SelectedPageChanged.
 Option Strict On
 Imports System.ComponentModel
 Imports ComponentFactory.Krypton.Toolkit
@@ -80,7 +81,18 @@ Namespace ComponentFactory.Krypton.Navigator
     ''' <summary>A button spec of a navigator; the project also uses it as any button spec.</summary>
     Public Class ButtonSpecNavigator
         Inherits ButtonSpecAny
-        Public Property TypeRestricted As PaletteNavButtonSpecStyle = PaletteNavButtonSpecStyle.ArrowLeft
+        Private _typeRestricted As PaletteNavButtonSpecStyle = PaletteNavButtonSpecStyle.ArrowLeft
+
+        ''' <summary>The navigator's kind of the spec, which sets its Type (the arrow it shows).</summary>
+        Public Property TypeRestricted As PaletteNavButtonSpecStyle
+            Get
+                Return _typeRestricted
+            End Get
+            Set(value As PaletteNavButtonSpecStyle)
+                _typeRestricted = value
+                Type = If(value = PaletteNavButtonSpecStyle.ArrowRight, PaletteButtonSpecStyle.ArrowRight, PaletteButtonSpecStyle.ArrowLeft)
+            End Set
+        End Property
     End Class
 
     Public Class CloseActionEventArgs
@@ -253,10 +265,33 @@ Namespace ComponentFactory.Krypton.Navigator
         Public Property HeaderPositionBar As VisualOrientation = VisualOrientation.Top
     End Class
 
+    ''' <summary>Whether the navigator's button specs and its pages' tabs show their tooltips.</summary>
     Public Class NavigatorToolTips
-        Public Property AllowButtonSpecToolTips As Boolean
-        Public Property AllowPageToolTips As Boolean
+        Friend Owner As Action
+        Private _allowButtonSpecToolTips As Boolean
+        Private _allowPageToolTips As Boolean
+
         Public Property MapImage As MapKryptonPageImage
+
+        Public Property AllowButtonSpecToolTips As Boolean
+            Get
+                Return _allowButtonSpecToolTips
+            End Get
+            Set(value As Boolean)
+                _allowButtonSpecToolTips = value
+                If Owner IsNot Nothing Then Owner.Invoke()
+            End Set
+        End Property
+
+        Public Property AllowPageToolTips As Boolean
+            Get
+                Return _allowPageToolTips
+            End Get
+            Set(value As Boolean)
+                _allowPageToolTips = value
+                If Owner IsNot Nothing Then Owner.Invoke()
+            End Set
+        End Property
     End Class
 
     Public Class NavigatorStack
@@ -290,6 +325,7 @@ Namespace ComponentFactory.Krypton.Navigator
             Pages = New KryptonCollection(Of KryptonPage)
             Pages.Changed = AddressOf SyncPages
             Button = New NavigatorButton(Me) With {.Owner = AddressOf RefreshBar}
+            ToolTips.Owner = AddressOf RefreshBar
             _strip.Dock = DockStyle.Top
             _strip.AutoSize = True
             _strip.WrapContents = True
@@ -435,6 +471,9 @@ Namespace ComponentFactory.Krypton.Navigator
             If _initializing Then Return
             _strip.SuspendLayout()
             _strip.Controls.Clear()
+            For Each old In _tabs.Values
+                KryptonToolTip.SetToolTip(old, Nothing)
+            Next
             _tabs.Clear()
             ' A mode the project names by number only (the setup's pages, reached through Next and Previous) shows no
             ' page tabs: a primary header shows the selected page's title and the navigator's buttons instead.
@@ -443,7 +482,7 @@ Namespace ComponentFactory.Krypton.Navigator
             _primary.Visible = numbered AndAlso Header.HeaderVisiblePrimary
             If numbered Then
                 _primary.Heading.Text = If(_selected Is Nothing, "", _selected.TextTitle)
-                _primary.SetButtons(Button.ButtonSpecs)
+                _primary.SetButtons(Button.ButtonSpecs, ToolTips.AllowButtonSpecToolTips)
             End If
             Dim vertical = Bar.BarOrientation = VisualOrientation.Left OrElse Bar.BarOrientation = VisualOrientation.Right
             Select Case Bar.BarOrientation
@@ -461,17 +500,18 @@ Namespace ComponentFactory.Krypton.Navigator
                     .Appearance = Appearance.Button, .AutoSize = True, .Text = TabText(p), .Image = p.ImageSmall,
                     .TextImageRelation = TextImageRelation.ImageBeforeText, .Checked = p Is _selected,
                     .AutoCheck = False, .Margin = New Padding(1, 1, 0, 0), .Tag = p, .MinimumSize = minimum, .Enabled = p.Enabled}
+                If ToolTips.AllowPageToolTips Then KryptonToolTip.SetToolTip(tab, ToolTipText(p.ToolTipTitle, p.ToolTipBody))
                 AddHandler tab.Click, Sub() SelectedPage = page
                 _tabs(p) = tab
                 _strip.Controls.Add(tab)
             Next
             If _selected IsNot Nothing Then
                 For Each spec In _selected.ButtonSpecs
-                    If spec.Visible Then _strip.Controls.Add(spec.CreateButton())
+                    If spec.Visible Then _strip.Controls.Add(spec.CreateButton(ToolTips.AllowButtonSpecToolTips))
                 Next
             End If
             For Each spec In Button.ButtonSpecs
-                If spec.Visible AndAlso Not numbered Then _strip.Controls.Add(spec.CreateButton())
+                If spec.Visible AndAlso Not numbered Then _strip.Controls.Add(spec.CreateButton(ToolTips.AllowButtonSpecToolTips))
             Next
             If Button.CloseButtonDisplay <> ButtonDisplay.Hide AndAlso _selected IsNot Nothing Then
                 Dim close As New System.Windows.Forms.Button() With {.Text = "X", .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .Margin = New Padding(1),

@@ -1,6 +1,7 @@
 ' Stand-in for Krypton's ComponentFactory.Krypton.Toolkit (button specs, context menus and the
 ' collections that hold them), written from this project's calls. A button spec shows as a small
-' button on its owner's header; a context menu shows its items as a Windows Forms context menu.
+' button on its owner's header (its image, or the glyph of its fixed kind; its tooltip where the
+' owner allows); a context menu shows its items as a Windows Forms context menu.
 Option Strict On
 Imports System.Collections.ObjectModel
 Imports System.ComponentModel
@@ -63,6 +64,10 @@ Namespace ComponentFactory.Krypton.Toolkit
         Private _visible As Boolean = True
         Private _enabled As ButtonEnabled = ButtonEnabled.Container
         Private _checked As ButtonCheckState = ButtonCheckState.NotCheckButton
+        Private _toolTipTitle As String = ""
+        Private _toolTipBody As String = ""
+        Private _type As PaletteButtonSpecStyle = PaletteButtonSpecStyle.Generic
+        Private _toolTips As Boolean
 
         Public Event Click As EventHandler
 
@@ -118,13 +123,41 @@ Namespace ComponentFactory.Krypton.Toolkit
             End Set
         End Property
 
+        Public Property ToolTipTitle As String
+            Get
+                Return _toolTipTitle
+            End Get
+            Set(value As String)
+                _toolTipTitle = If(value, "")
+                UpdateButton()
+            End Set
+        End Property
+
+        Public Property ToolTipBody As String
+            Get
+                Return _toolTipBody
+            End Get
+            Set(value As String)
+                _toolTipBody = If(value, "")
+                UpdateButton()
+            End Set
+        End Property
+
+        ''' <summary>The fixed kind of the spec: one with no image shows the kind's glyph.</summary>
+        Public Property Type As PaletteButtonSpecStyle
+            Get
+                Return _type
+            End Get
+            Set(value As PaletteButtonSpecStyle)
+                _type = value
+                UpdateButton()
+            End Set
+        End Property
+
         Public Property UniqueName As String = ""
-        Public Property ToolTipTitle As String = ""
-        Public Property ToolTipBody As String = ""
         Public Property ToolTipImage As Image
         Public Property ToolTipStyle As LabelStyle = LabelStyle.ToolTip
         Public Property Style As PaletteButtonStyle = PaletteButtonStyle.Inherit
-        Public Property Type As PaletteButtonSpecStyle = PaletteButtonSpecStyle.Generic
         Public Property Orientation As PaletteButtonOrientation = PaletteButtonOrientation.Inherit
         Public Property Edge As PaletteRelativeEdgeAlign = PaletteRelativeEdgeAlign.Inherit
         Public Property ImageTransparentColor As Color = Color.Empty
@@ -153,8 +186,13 @@ Namespace ComponentFactory.Krypton.Toolkit
             End If
         End Sub
 
-        ''' <summary>The button that shows this spec on its owner's header.</summary>
-        Friend Function CreateButton() As Button
+        ''' <summary>
+        ''' The button that shows this spec on its owner's header; where the owner allows button spec tooltips
+        ''' (toolTips), its tooltip is the spec's title and body.
+        ''' </summary>
+        Friend Function CreateButton(toolTips As Boolean) As Button
+            If _button IsNot Nothing Then KryptonToolTip.SetToolTip(_button, Nothing)
+            _toolTips = toolTips
             _button = New Button() With {.AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .FlatStyle = FlatStyle.Flat, .Margin = New Padding(1)}
             _button.FlatAppearance.BorderSize = 0
             AddHandler _button.Click, Sub() PerformClick()
@@ -165,11 +203,30 @@ Namespace ComponentFactory.Krypton.Toolkit
         Private Sub UpdateButton()
             If _button Is Nothing Then Return
             _button.Text = Join(_text, ExtraText)
-            _button.Image = _image
+            _button.Image = If(_image, Glyph(_type))
             _button.Visible = _visible
             _button.Enabled = _enabled <> ButtonEnabled.False
             _button.FlatAppearance.BorderSize = If(_checked = ButtonCheckState.Checked, 1, 0)
+            KryptonToolTip.SetToolTip(_button, If(_toolTips, ToolTipText(_toolTipTitle, _toolTipBody), Nothing))
         End Sub
+
+        ''' <summary>A plain 16 x 16 glyph of a fixed kind (an arrow, a maximise box); Nothing for a generic spec.</summary>
+        Private Shared Function Glyph(kind As PaletteButtonSpecStyle) As Image
+            If kind = PaletteButtonSpecStyle.Generic Then Return Nothing
+            Dim bmp As New Bitmap(16, 16)
+            Using g = Graphics.FromImage(bmp)
+                Select Case kind
+                    Case PaletteButtonSpecStyle.ArrowLeft
+                        g.FillPolygon(SystemBrushes.ControlText, {New Point(4, 8), New Point(10, 2), New Point(10, 14)})
+                    Case PaletteButtonSpecStyle.ArrowRight
+                        g.FillPolygon(SystemBrushes.ControlText, {New Point(12, 8), New Point(6, 2), New Point(6, 14)})
+                    Case PaletteButtonSpecStyle.FormMax
+                        g.DrawRectangle(SystemPens.ControlText, 2, 2, 11, 11)
+                        g.FillRectangle(SystemBrushes.ControlText, 2, 2, 12, 3)
+                End Select
+            End Using
+            Return bmp
+        End Function
     End Class
 
     Public Class ButtonSpecAny

@@ -98,6 +98,14 @@ Namespace ComponentFactory.Krypton.Toolkit
     End Class
 
     Friend Module KryptonText
+        ''' <summary>The tooltips of button specs and navigator tabs, shown also on a tool's form that sits in a page.</summary>
+        Friend ReadOnly KryptonToolTip As New ToolTip() With {.ShowAlways = True}
+
+        ''' <summary>A tooltip's title and body as one text, on two lines as the ribbon shows them.</summary>
+        Function ToolTipText(title As String, body As String) As String
+            Return If(title <> "" AndAlso body <> "", title & vbCrLf & body, title & body)
+        End Function
+
         ''' <summary>Text and extra text as the control shows them.</summary>
         Function Join(text As String, extraText As String) As String
             If String.IsNullOrEmpty(extraText) Then Return text
@@ -150,13 +158,24 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public ReadOnly Property StateActive As PaletteStates = NewStates(AddressOf ApplyStates)
         Public ReadOnly Property StateInactive As PaletteStates = NewStates(AddressOf ApplyStates)
         Public Property TextExtra As String = ""
-        Public Property AllowButtonSpecToolTips As Boolean
         Public Property PaletteMode As PaletteMode
         Public Property GroupBackStyle As PaletteBackStyle = PaletteBackStyle.FormMain
         Public Property HeaderStyle As HeaderStyle = HeaderStyle.Form
 
         Private _specStrip As FlowLayoutPanel
         Private _loaded As Boolean
+        Private _allowToolTips As Boolean
+
+        ''' <summary>Whether the form's button specs show their tooltips.</summary>
+        Public Property AllowButtonSpecToolTips As Boolean
+            Get
+                Return _allowToolTips
+            End Get
+            Set(value As Boolean)
+                _allowToolTips = value
+                ShowSpecs()
+            End Set
+        End Property
 
         Public Sub New()
             _buttonSpecs.Changed = AddressOf ShowSpecs
@@ -191,11 +210,13 @@ Namespace ComponentFactory.Krypton.Toolkit
             End If
             _specStrip.Controls.Clear()
             For Each spec In _buttonSpecs
-                _specStrip.Controls.Add(spec.CreateButton())
+                _specStrip.Controls.Add(spec.CreateButton(_allowToolTips))
             Next
             _specStrip.Size = _specStrip.GetPreferredSize(Size.Empty)
             _specStrip.Location = New Point(ClientSize.Width - _specStrip.Width, 0)
             _specStrip.BringToFront()
+            ' The strip stands for Krypton's caption: docked content starts below it, so no spec covers another control's.
+            Padding = New Padding(0, _specStrip.Height, 0, 0)
         End Sub
 
         Private Sub ApplyStates()
@@ -538,7 +559,7 @@ Namespace ComponentFactory.Krypton.Toolkit
             Controls.Add(_strip)
             Values = New HeaderValuesBase() With {.Owner = AddressOf ShowValues}
             ButtonSpecs = New KryptonCollection(Of ButtonSpecAny)(Me)
-            ButtonSpecs.Changed = Sub() _strip.SetButtons(ButtonSpecs)
+            ButtonSpecs.Changed = Sub() _strip.SetButtons(ButtonSpecs, _allowToolTips)
             Height = 28
             KryptonManager.Join(Me)
         End Sub
@@ -550,7 +571,18 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public ReadOnly Property StateDisabled As PaletteStates = NewStates(Nothing)
         Public Property HeaderStyle As HeaderStyle = HeaderStyle.Primary
         Public Property Orientation As VisualOrientation = VisualOrientation.Top
+        Private _allowToolTips As Boolean
+
+        ''' <summary>Whether the header's button specs show their tooltips.</summary>
         Public Property AllowButtonSpecToolTips As Boolean
+            Get
+                Return _allowToolTips
+            End Get
+            Set(value As Boolean)
+                _allowToolTips = value
+                _strip.SetButtons(ButtonSpecs, value)
+            End Set
+        End Property
 
         ''' <summary>A header's text is its heading.</summary>
         Public Overrides Property Text As String
@@ -626,11 +658,11 @@ Namespace ComponentFactory.Krypton.Toolkit
             ForeColor = KryptonManager.HeaderText
         End Sub
 
-        ''' <summary>One button a visible button spec, its click raising the spec's Click.</summary>
-        Friend Sub SetButtons(specs As IEnumerable(Of ButtonSpec))
+        ''' <summary>One button a visible button spec, its click raising the spec's Click; with toolTips, each shows its spec's tooltip.</summary>
+        Friend Sub SetButtons(specs As IEnumerable(Of ButtonSpec), toolTips As Boolean)
             _buttons.Controls.Clear()
             For Each spec In specs
-                _buttons.Controls.Add(spec.CreateButton())
+                _buttons.Controls.Add(spec.CreateButton(toolTips))
             Next
         End Sub
     End Class
@@ -664,8 +696,19 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public ReadOnly Property StateNormal As PaletteStates = NewStates(AddressOf ApplyStates)
         Public ReadOnly Property StateDisabled As PaletteStates = NewStates(Nothing)
         Public Property GroupBackStyle As PaletteBackStyle = PaletteBackStyle.ControlClient
-        Public Property AllowButtonSpecToolTips As Boolean
         Public Property PaletteMode As PaletteMode
+        Private _allowToolTips As Boolean
+
+        ''' <summary>Whether the group's button specs show their tooltips.</summary>
+        Public Property AllowButtonSpecToolTips As Boolean
+            Get
+                Return _allowToolTips
+            End Get
+            Set(value As Boolean)
+                _allowToolTips = value
+                ShowButtons()
+            End Set
+        End Property
 
         ''' <summary>A header group's text is its primary heading.</summary>
         Public Overrides Property Text As String
@@ -697,7 +740,7 @@ Namespace ComponentFactory.Krypton.Toolkit
         End Property
 
         Private Sub ShowButtons()
-            _primary.SetButtons(ButtonSpecs)
+            _primary.SetButtons(ButtonSpecs, _allowToolTips)
         End Sub
 
         Private Sub ApplyStates()

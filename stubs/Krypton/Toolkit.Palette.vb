@@ -147,6 +147,8 @@ Namespace ComponentFactory.Krypton.Toolkit
         [Generic]
         ArrowLeft
         ArrowRight
+        ''' <summary>A form's maximise button (the pop-up's maximise button names it by its number).</summary>
+        FormMax = 14
     End Enum
 
     Public Enum ButtonCheckState
