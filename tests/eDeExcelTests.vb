@@ -60,6 +60,25 @@ Public Class eDeExcelTests
     End Sub
 
     <Fact>
+    Public Sub BoldClusterButtonOnScreenMakesTheSelectionBold()
+        eDOnUIThread(Sub()
+                         Using eDViewer = eDOpenLibrary("Air Changes")
+                             Dim eDSheet = eDViewer.eDSpreadSheet.CurrentWorksheet
+                             eDSheet.SelectRange("E2:F3")
+                             eDWait(300)
+                             ' The button has no text: its image is all a user sees of it.
+                             Dim eDBold = dradaRio.dradaRioGlobals.dradaRioPopulateChildControlList(eDViewer).OfType(Of ToolStrip)().SelectMany(Function(s) s.Items.Cast(Of ToolStripItem)()).First(Function(i) i.Tag Is eDViewer.basicTextStyleBold)
+                             Assert.NotNull(eDBold.Image)
+                             Assert.True(eDBold.Image.Width >= 12 AndAlso eDBold.Image.Height >= 12 AndAlso eDBold.Width >= eDBold.Image.Width)
+                             eDClickOnScreen(eDBold)
+                             Assert.True(eDSheet.Cells("E2").Style.Bold)
+                             Assert.True(eDSheet.Cells("F3").Style.Bold)
+                             Assert.False(eDSheet.Cells("E4").Style.Bold)
+                         End Using
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CaseClipboardAndZoomActOnTheSelection()
         eDOnUIThread(Sub()
                          Using eDViewer = eDOpenLibrary("Air Changes")

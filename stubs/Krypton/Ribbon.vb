@@ -239,9 +239,10 @@ Namespace ComponentFactory.Krypton.Ribbon
                         AddHandler b.Click, Sub() PerformClick()
                         _item = b
                 End Select
+                ' Each image shows at its own size (a cluster's small image at 16 x 16), not stretched to the strip's scaling size.
+                _item.ImageScaling = ToolStripItemImageScaling.None
                 If Large Then
                     _item.TextImageRelation = TextImageRelation.ImageAboveText
-                    _item.ImageScaling = ToolStripItemImageScaling.None
                 Else
                     _item.DisplayStyle = ToolStripItemDisplayStyle.ImageAndText
                 End If
@@ -349,7 +350,7 @@ Namespace ComponentFactory.Krypton.Ribbon
 
         Friend Overrides Function CreateItems() As IEnumerable(Of ToolStripItem)
             If _item Is Nothing Then
-                _item = New ToolStripSplitButton(Text, _imageSmall) With {.Tag = Me}
+                _item = New ToolStripSplitButton(Text, _imageSmall) With {.Tag = Me, .ImageScaling = ToolStripItemImageScaling.None}
                 AddHandler _item.ButtonClick, Sub() PerformClick()
                 AddHandler _item.DropDownOpening,
                     Sub()
