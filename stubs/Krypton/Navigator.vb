@@ -466,7 +466,7 @@ Namespace ComponentFactory.Krypton.Navigator
             End Select
         End Function
 
-        ''' <summary>Rebuilds the strip: one check button a visible page, then the buttons of the selected page.</summary>
+        ''' <summary>Rebuilds the strip: one check button a visible page, then the buttons of the selected page and the navigator, each shown while its spec is Visible.</summary>
         Friend Sub RefreshBar()
             If _initializing Then Return
             _strip.SuspendLayout()
@@ -507,11 +507,11 @@ Namespace ComponentFactory.Krypton.Navigator
             Next
             If _selected IsNot Nothing Then
                 For Each spec In _selected.ButtonSpecs
-                    If spec.Visible Then _strip.Controls.Add(spec.CreateButton(ToolTips.AllowButtonSpecToolTips))
+                    _strip.Controls.Add(spec.CreateButton(ToolTips.AllowButtonSpecToolTips))
                 Next
             End If
             For Each spec In Button.ButtonSpecs
-                If spec.Visible AndAlso Not numbered Then _strip.Controls.Add(spec.CreateButton(ToolTips.AllowButtonSpecToolTips))
+                If Not numbered Then _strip.Controls.Add(spec.CreateButton(ToolTips.AllowButtonSpecToolTips))
             Next
             If Button.CloseButtonDisplay <> ButtonDisplay.Hide AndAlso _selected IsNot Nothing Then
                 Dim close As New System.Windows.Forms.Button() With {.Text = "X", .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .Margin = New Padding(1),
