@@ -215,7 +215,9 @@ Namespace ComponentFactory.Krypton.Toolkit
             _specStrip.Size = _specStrip.GetPreferredSize(Size.Empty)
             _specStrip.Location = New Point(ClientSize.Width - _specStrip.Width, 0)
             _specStrip.BringToFront()
-            ' The strip stands for Krypton's caption: docked content starts below it, so no spec covers another control's.
+            ' The strip stands for Krypton's caption, outside the client area the designer sized: the form grows by it,
+            ' and docked content starts below it, so no spec covers another control's.
+            If WindowState = FormWindowState.Normal Then Height += _specStrip.Height - Padding.Top
             Padding = New Padding(0, _specStrip.Height, 0, 0)
         End Sub
 
@@ -680,6 +682,12 @@ Namespace ComponentFactory.Krypton.Toolkit
             Controls.Add(Panel)
             Controls.Add(_secondary)
             Controls.Add(_primary)
+            ' Krypton draws the headers on the group itself: a click there, or the pointer entering or resting there, is the group's.
+            For Each c As Control In New Control() {_primary, _primary.Heading, _primary.Description, _secondary, _secondary.Heading, _secondary.Description}
+                AddHandler c.Click, Sub() OnClick(EventArgs.Empty)
+                AddHandler c.MouseEnter, Sub() OnMouseEnter(EventArgs.Empty)
+                AddHandler c.MouseHover, Sub() OnMouseHover(EventArgs.Empty)
+            Next
             ValuesPrimary = New HeaderValuesBase() With {.Owner = Sub() _primary.Show(ValuesPrimary)}
             ValuesSecondary = New HeaderValuesBase() With {.Owner = Sub() _secondary.Show(ValuesSecondary)}
             ButtonSpecs = New KryptonCollection(Of ButtonSpecHeaderGroup)(Me)
