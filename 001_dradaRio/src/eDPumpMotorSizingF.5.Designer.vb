@@ -233,11 +233,12 @@ Partial Class eDPumpMotorSizingF
         Me.SystemTabT.AutoHiddenSlideSize = New System.Drawing.Size(200, 200)
         Me.SystemTabT.Controls.Add(Me.eDP)
         Me.SystemTabT.Flags = 65534
+        Me.SystemTabT.ImageSmall = CType(resources.GetObject("SystemTabT.ImageSmall"), System.Drawing.Image)
         Me.SystemTabT.LastVisibleSet = True
         Me.SystemTabT.MinimumSize = New System.Drawing.Size(50, 50)
         Me.SystemTabT.Name = "SystemTabT"
         Me.SystemTabT.Size = New System.Drawing.Size(560, 560)
-        Me.SystemTabT.Text = "Pump System"
+        Me.SystemTabT.Text = ""
         Me.SystemTabT.TextTitle = ""
         Me.SystemTabT.ToolTipBody = "Pump System"
         Me.SystemTabT.ToolTipStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.SuperTip
