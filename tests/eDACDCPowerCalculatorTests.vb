@@ -33,20 +33,23 @@ Public Class eDACDCPowerCalculatorTests
     End Sub
 
     <Fact>
-    Public Sub KilovoltAndKilowattUnitsScaleAndAZeroInputIsRefused()
+    Public Sub TheOnScreenCalculateGivesThreePhaseKilowattsAndRefusesAZeroCurrent()
         eDOnUIThread(Sub()
                          Dim eDCalc = eDPanel()
+                         Dim eDMain = dradaRio.My.MyProject.Forms.eDMainF
+                         eDMain.eDKToolsShortCut.SelectedPage = eDMain.eDKCalculator
                          eDCalc.eDKNACDCPowerCalculator.SelectedPage = eDCalc.eDKPACPower
                          eDCalc.eDKNACPower.SelectedPage = eDCalc.eDACPowerTT
-                         eDCalc.ACP_V.Value = 11 : eDPick(eDCalc.ACP_V_Unit, "kV")
-                         eDCalc.ACP_I.Value = 100 : eDPick(eDCalc.ACP_PH, "3") : eDCalc.ACP_PF.Value = 0.9
-                         eDCalc.eDCalculateB.PerformClick()
-                         ' sqrt(3) x 11000 V x 100 A x 0.9 = 1714.73 kW
-                         Assert.Equal(1714.73, CDbl(eDCalc.eDKP.Text), 2)
+                         eDCalc.ACP_V.Value = 0.415 : eDPick(eDCalc.ACP_V_Unit, "kV")
+                         eDCalc.ACP_I.Value = 100 : eDPick(eDCalc.ACP_PH, "3") : eDCalc.ACP_PF.Value = 0.8
+                         ' The Calculate button a user sees beside the answer, clicked with the mouse.
+                         Dim eDCalculate = Function() dradaRio.dradaRioGlobals.dradaRioPopulateChildControlList(eDCalc.eDKNPowerCalculator).OfType(Of Button)().Single(Function(b) b.Visible AndAlso b.Image Is eDCalc.eDCalculateB.Image)
+                         eDClickOnScreen(eDCalculate())
+                         ' sqrt(3) x 415 V x 100 A x 0.8 = 57 504.087 W
                          Assert.Equal("AC Power (KW) = ", eDCalc.eDAnswerT.Text)
-
+                         Assert.Equal("57.504087", eDCalc.eDKP.Text)
                          eDCalc.ACP_I.Value = 0
-                         eDCalc.eDCalculateB.PerformClick()
+                         eDClickOnScreen(eDCalculate())
                          Assert.Equal("#Input Error", eDCalc.eDAnswerT.Text)
                          Assert.Equal("0", eDCalc.eDKP.Text)
                      End Sub)
