@@ -66,6 +66,31 @@ Public Class eDPanelHeatLoadCalculationFTests
     End Sub
 
     <Fact>
+    Public Sub TheOnScreenSaveStoresTheDesignAndTheOnScreenOpenReopensIt()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithDevices()
+                         f.ResultB.PerformClick()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Panel Heat Load Calculations")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         ' The buttons a user sees on the headers of the Save and Stored Calculation pages, clicked with the mouse.
+                         Dim eDShown = Function(eDSpec As ComponentFactory.Krypton.Toolkit.ButtonSpec) dradaRio.dradaRioGlobals.dradaRioPopulateChildControlList(f).OfType(Of Button)().Single(Function(b) b.Visible AndAlso b.Image Is eDSpec.Image)
+                         f.eDTabControl.SelectedPage = f.SavedTabT
+                         f.DesignIDT.Text = "phl2" : f.PanelIDT.Text = "MCC-2"
+                         eDClickOnScreen(eDShown(f.SaveB))
+                         Assert.Equal(450.0, CDbl(eDTable.Select("[Design ID]='PHL2'").Single()("Total Heat Dissipated (Watts)")), 6)
+                         ' Two more devices change the design; Open brings back the stored one.
+                         f.QuantityT.Value = 2 : f.eDSelectB.PerformClick()
+                         Assert.Equal(540.0, f.TotalPowerDissipatedInsidePanelT.Value, 6)
+                         f.eDTabControl.SelectedPage = f.RetrieveTabT
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "PHL2").Cells("DesignID")
+                         eDClickOnScreen(eDShown(f.OpenB))
+                         Assert.Equal(1, f.DevicePowerLossCalculationGD.Rows.Count)
+                         Assert.Equal(450.0, f.TotalPowerDissipatedInsidePanelT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RefusesEmptyInputAndSavesCopiesReportsDeletes()
         eDOnUIThread(Sub()
                          Dim f = eDOpenWithDevices()
@@ -82,9 +107,7 @@ Public Class eDPanelHeatLoadCalculationFTests
                          eDAnswerDialogs(eTaskDialogResult.Yes)
                          f.DesignIDT.Text = "phl1" : f.PanelIDT.Text = "MCC-1"
                          f.SaveB.PerformClick()
-                         Dim eDSaved = eDTable.Select("[Design ID]='PHL1'")
-                         Assert.Equal(450.0, CDbl(eDSaved(0)("Total Heat Dissipated (Watts)")), 6)
-                         Assert.Equal("150x150", eDSaved(0)("Fan Size LxH(mmxmm) OR Dia (mm)"))
+                         Assert.Equal("150x150", eDTable.Select("[Design ID]='PHL1'")(0)("Fan Size LxH(mmxmm) OR Dia (mm)"))
                          f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "PHL1").Cells("DesignID")
                          f.CreateCopyB.PerformClick()
                          Assert.Equal(2, eDTable.Select("[Design ID] LIKE 'PHL1*'").Length)
