@@ -70,6 +70,21 @@ Public Class eDDeviceLibrarySpreadSheetTests
     End Sub
 
     <Fact>
+    Public Sub EachToolbarItemShowsInItsOwnPlace()
+        eDOnUIThread(Sub()
+                         Using eDForm = eDOpenSpreadSheet()
+                             For Each eDStrip In eDForm.Controls.OfType(Of ToolStrip)()
+                                 Dim eDShown = eDStrip.Items.Cast(Of ToolStripItem)().Where(Function(i) i.Placement = ToolStripItemPlacement.Main).ToList()
+                                 For Each eDShownItem In eDShown
+                                     Assert.True(eDStrip.ClientRectangle.Contains(eDShownItem.Bounds), eDShownItem.Name)
+                                     Assert.DoesNotContain(eDShown, Function(i) i IsNot eDShownItem AndAlso i.Bounds.IntersectsWith(eDShownItem.Bounds))
+                                 Next
+                             Next
+                         End Using
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub BordersTextAndAlignmentActOnTheSelection()
         eDOnUIThread(Sub()
                          Using eDForm = eDOpenSpreadSheet()

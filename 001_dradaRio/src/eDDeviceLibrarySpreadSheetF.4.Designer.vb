@@ -239,6 +239,7 @@ Partial Class eDDeviceLibrarySpreadSheetF
         Me.eDBackColorDlg = New System.Windows.Forms.ColorDialog()
         Me.eDBorderColorDlg = New System.Windows.Forms.ColorDialog()
         Me.SuspendLayout()
+        Me.eDToolStripFirst.SuspendLayout()
         Me.eDTSMFile.Name = "eDTSMFile"
         Me.eDTSMFile.Text = "&File"
         Me.eDTSMNew.Name = "eDTSMNew"
@@ -800,5 +801,8 @@ Partial Class eDDeviceLibrarySpreadSheetF
         Me.Text = "dradaRio - Device Library Spreadsheet"
         Me.ResumeLayout(False)
         Me.PerformLayout()
+        ' The first toolbar lays out first when shown: Mono's layout of a hidden strip sends far too many items
+        ' to the overflow, and the overflow's own layout then puts them, once back, over New, Open and Save.
+        Me.eDToolStripFirst.ResumeLayout(False)
     End Sub
 End Class
