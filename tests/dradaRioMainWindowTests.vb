@@ -296,4 +296,20 @@ Public Class dradaRioMainWindowTests
                          eDMain.eDKToolsShortCut.SelectedPage = eDMain.eDKTools
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub eDRibbonAboutSpecShowsTheAboutBox()
+        eDOnUIThread(Sub()
+                         eDStartBehindLicence()
+                         Dim eDMain = dradaRio.My.MyProject.Forms.eDMainF
+                         Dim eDShown = False
+                         eDWhenShown(Of dradaRio.eDAboutF)(Sub(f)
+                                                              eDShown = True
+                                                              f.Close()
+                                                          End Sub)
+                         ' The About button beside the ribbon's tabs, clicked on screen.
+                         eDClickOnScreen(dradaRio.dradaRioGlobals.dradaRioPopulateChildControlList(eDMain.eDKRibbon).OfType(Of Button)().First(Function(b) b.Image Is eDMain.eDKBAbout.Image))
+                         Assert.True(eDShown)
+                     End Sub)
+    End Sub
 End Class

@@ -660,6 +660,8 @@ Namespace ComponentFactory.Krypton.Ribbon
         Private ReadOnly _groups As New ToolStrip() With {.GripStyle = ToolStripGripStyle.Hidden, .Dock = DockStyle.Fill,
             .ImageScalingSize = New Size(32, 32), .AutoSize = False}
         Private ReadOnly _appButton As New ToolStripDropDownButton()
+        Private ReadOnly _specs As New FlowLayoutPanel() With {.WrapContents = False, .FlowDirection = FlowDirection.RightToLeft, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink}
+        Private _allowToolTips As Boolean
         Private _selectedTab As KryptonRibbonTab
         Private _initializing As Boolean
 
@@ -669,11 +671,14 @@ Namespace ComponentFactory.Krypton.Ribbon
             QATButtons = New KryptonCollection(Of KryptonRibbonQATButton)
             QATButtons.Changed = AddressOf RefreshRibbon
             ButtonSpecs = New KryptonCollection(Of ButtonSpecAny)(Me)
+            ButtonSpecs.Changed = AddressOf ShowSpecs
             _appButton.ShowDropDownArrow = False
             _appButton.Font = New Font(_appButton.Font, FontStyle.Bold)
             AddHandler _appButton.DropDownOpening, AddressOf FillAppMenu
             Controls.Add(_groups)
             Controls.Add(_top)
+            Controls.Add(_specs)
+            _specs.BringToFront()
             Dock = DockStyle.Top
             Height = 115
             KryptonManager.Join(Me)
@@ -685,7 +690,17 @@ Namespace ComponentFactory.Krypton.Ribbon
         Public ReadOnly Property RibbonAppButton As New RibbonAppButton()
         Public ReadOnly Property RibbonStrings As New RibbonStrings()
         Public ReadOnly Property StateCommon As PaletteStates = New PaletteStates()
+        ''' <summary>Whether the ribbon's button specs show their tooltips.</summary>
         Public Property AllowButtonSpecToolTips As Boolean
+            Get
+                Return _allowToolTips
+            End Get
+            Set(value As Boolean)
+                _allowToolTips = value
+                ShowSpecs()
+            End Set
+        End Property
+
         Public Property AllowFormIntegrate As Boolean
         Public Property InDesignHelperMode As Boolean
         Public Property PaletteMode As PaletteMode
@@ -738,6 +753,21 @@ Namespace ComponentFactory.Krypton.Ribbon
             _groups.ResumeLayout()
         End Sub
 
+        ''' <summary>The button specs show as small buttons at the right end of the tabs strip, whose tabs stay clear of them.</summary>
+        Private Sub ShowSpecs()
+            _specs.Controls.Clear()
+            For Each spec In ButtonSpecs
+                _specs.Controls.Add(spec.CreateButton(_allowToolTips))
+            Next
+            PerformLayout()
+        End Sub
+
+        Protected Overrides Sub OnLayout(e As LayoutEventArgs)
+            MyBase.OnLayout(e)
+            _top.Padding = New Padding(0, 0, _specs.Width, 0)
+            _specs.Location = New Point(Width - _specs.Width, _top.Top + Math.Max(0, (_top.Height - _specs.Height) \ 2))
+        End Sub
+
         ''' <summary>The application menu: its items, the recent documents, then its button specs.</summary>
         Private Sub FillAppMenu(sender As Object, e As EventArgs)
             _appButton.DropDownItems.Clear()
@@ -773,6 +803,7 @@ Namespace ComponentFactory.Krypton.Ribbon
             If PaletteMode <> PaletteMode.Global Then Return
             _top.BackColor = KryptonManager.HeaderBack
             _top.ForeColor = KryptonManager.HeaderText
+            _specs.BackColor = KryptonManager.HeaderBack
             _groups.BackColor = KryptonManager.Back
         End Sub
     End Class
