@@ -957,6 +957,7 @@ Partial Class eDeExcel
         '
         'buttonSpecHelp
         '
+        Me.buttonSpecHelp.Image = CType(resources.GetObject("buttonSpecHelp.Image"), System.Drawing.Image)
         Me.buttonSpecHelp.UniqueName = "E0D28D217A1E48CEE0D28D217A1E48CE"
         '
         'qatSave
