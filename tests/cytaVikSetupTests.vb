@@ -12,7 +12,7 @@ Public Class cytaVikSetupTests
             eDSetup.Show()
             eDWait(300)
             ' The Next button a user sees on the setup window, clicked with the mouse.
-            Dim eDNext = Function() dradaRio.dradaRioGlobals.dradaRioPopulateChildControlList(eDSetup).OfType(Of Button)().Single(Function(b) b.Visible AndAlso b.Image Is eDSetup.NextB.Image)
+            Dim eDNext = Function() eDShownButton(eDSetup, eDSetup.NextB.Image)
             cytaVik.cytaVikGlobal.dradaRioResultFromWeb = "no request"
             eDClickOnScreen(eDNext())
             Assert.Contains(eDDialogTexts, Function(t) t.Contains("Enter License Key"))

@@ -230,7 +230,7 @@ Public Class dradaRioMainWindowTests
                          Dim eDWrites = 0
                          AddHandler eDLog.ColumnChanged, Sub(s, a) eDWrites += If(a.Column.ColumnName = "Tools Status", 1, 0)
                          ' The page's own close button, clicked on screen.
-                         Dim eDClose = dradaRio.dradaRioGlobals.dradaRioPopulateChildControlList(eDNavigator).OfType(Of Button)().First(Function(b) b.Image Is eDPage.ButtonSpecs(1).Image)
+                         Dim eDClose = eDShownButton(eDNavigator, eDPage.ButtonSpecs(1).Image)
                          eDClickOnScreen(eDClose)
                          Assert.False(eDNavigator.Pages.Contains(eDPage))
                          Assert.Equal("Close 1", eDLog.Select("ID=" & eDPage.Tag)(0)("Tools Status") & " " & eDWrites)
@@ -308,7 +308,7 @@ Public Class dradaRioMainWindowTests
                                                               f.Close()
                                                           End Sub)
                          ' The About button beside the ribbon's tabs, clicked on screen.
-                         eDClickOnScreen(dradaRio.dradaRioGlobals.dradaRioPopulateChildControlList(eDMain.eDKRibbon).OfType(Of Button)().First(Function(b) b.Image Is eDMain.eDKBAbout.Image))
+                         eDClickOnScreen(eDShownButton(eDMain.eDKRibbon, eDMain.eDKBAbout.Image))
                          Assert.True(eDShown)
                      End Sub)
     End Sub

@@ -43,7 +43,7 @@ Public Class eDACDCPowerCalculatorTests
                          eDCalc.ACP_V.Value = 0.415 : eDPick(eDCalc.ACP_V_Unit, "kV")
                          eDCalc.ACP_I.Value = 100 : eDPick(eDCalc.ACP_PH, "3") : eDCalc.ACP_PF.Value = 0.8
                          ' The Calculate button a user sees beside the answer, clicked with the mouse.
-                         Dim eDCalculate = Function() dradaRio.dradaRioGlobals.dradaRioPopulateChildControlList(eDCalc.eDKNPowerCalculator).OfType(Of Button)().Single(Function(b) b.Visible AndAlso b.Image Is eDCalc.eDCalculateB.Image)
+                         Dim eDCalculate = Function() eDShownButton(eDCalc.eDKNPowerCalculator, eDCalc.eDCalculateB.Image)
                          eDClickOnScreen(eDCalculate())
                          ' sqrt(3) x 415 V x 100 A x 0.8 = 57 504.087 W
                          Assert.Equal("AC Power (KW) = ", eDCalc.eDAnswerT.Text)

@@ -192,6 +192,11 @@ Public Module eDTestProgram
         eDTimer.Start()
     End Sub
 
+    ''' <summary>The button a user sees inside a window part that shows the given image (a button spec's face, a tab's icon).</summary>
+    Public Function eDShownButton(ByVal eDIn As Control, ByVal eDImage As Image) As ButtonBase
+        Return dradaRio.dradaRioGlobals.dradaRioPopulateChildControlList(eDIn).OfType(Of ButtonBase)().Single(Function(b) b.Visible AndAlso b.Image Is eDImage)
+    End Function
+
     ''' <summary>Clicks a menu, toolbar or ribbon item on screen, as a user does.</summary>
     Public Sub eDClickOnScreen(ByVal eDItem As ToolStripItem)
         eDClickOnScreen(eDItem.Owner.PointToScreen(New Point(eDItem.Bounds.X + eDItem.Bounds.Width \ 2, eDItem.Bounds.Y + eDItem.Bounds.Height \ 2)))

@@ -32,12 +32,11 @@ Public Class eDPECS_IEE1991FTests
     Public Sub CalculatesAfterAVisitToTheStoredCalculations()
         eDOnUIThread(Sub()
                          Dim f = CType(eDOpenTool("Protective Earthing Conductor Sizing IEE"), dradaRio.eDPECS_IEE1991F)
-                         Dim eDOnScreen = Function(eDImage As Image) dradaRio.dradaRioGlobals.dradaRioPopulateChildControlList(f.eDTabControl).OfType(Of ButtonBase)().First(Function(b) b.Visible AndAlso b.Image Is eDImage)
                          ' The user looks at the stored calculations, goes back to the input and clicks Calculate.
-                         eDClickOnScreen(eDOnScreen(f.RetrieveTabT.ImageSmall))
-                         eDClickOnScreen(eDOnScreen(f.InputTabT.ImageSmall))
+                         eDClickOnScreen(eDShownButton(f.eDTabControl, f.RetrieveTabT.ImageSmall))
+                         eDClickOnScreen(eDShownButton(f.eDTabControl, f.InputTabT.ImageSmall))
                          f.ShortCircuitCurrentT.Value = 10 : f.ShortCircuitClearingTimeT.Value = 1 : f.FactorOfSafetyT.Value = 1.5
-                         eDClickOnScreen(eDOnScreen(f.ResultB.Image))
+                         eDClickOnScreen(eDShownButton(f.eDTabControl, f.ResultB.Image))
                          Assert.Equal("25x3MM", f.PECSizeTT.Text)
                          f.TextExtra = "" : f.Close()
                      End Sub)

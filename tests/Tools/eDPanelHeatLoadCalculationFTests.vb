@@ -73,17 +73,16 @@ Public Class eDPanelHeatLoadCalculationFTests
                          Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Panel Heat Load Calculations")
                          eDAnswerDialogs(eTaskDialogResult.Yes)
                          ' The buttons a user sees on the headers of the Save and Stored Calculation pages, clicked with the mouse.
-                         Dim eDShown = Function(eDSpec As ComponentFactory.Krypton.Toolkit.ButtonSpec) dradaRio.dradaRioGlobals.dradaRioPopulateChildControlList(f).OfType(Of Button)().Single(Function(b) b.Visible AndAlso b.Image Is eDSpec.Image)
                          f.eDTabControl.SelectedPage = f.SavedTabT
                          f.DesignIDT.Text = "phl2" : f.PanelIDT.Text = "MCC-2"
-                         eDClickOnScreen(eDShown(f.SaveB))
+                         eDClickOnScreen(eDShownButton(f, f.SaveB.Image))
                          Assert.Equal(450.0, CDbl(eDTable.Select("[Design ID]='PHL2'").Single()("Total Heat Dissipated (Watts)")), 6)
                          ' Two more devices change the design; Open brings back the stored one.
                          f.QuantityT.Value = 2 : f.eDSelectB.PerformClick()
                          Assert.Equal(540.0, f.TotalPowerDissipatedInsidePanelT.Value, 6)
                          f.eDTabControl.SelectedPage = f.RetrieveTabT
                          f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "PHL2").Cells("DesignID")
-                         eDClickOnScreen(eDShown(f.OpenB))
+                         eDClickOnScreen(eDShownButton(f, f.OpenB.Image))
                          Assert.Equal(1, f.DevicePowerLossCalculationGD.Rows.Count)
                          Assert.Equal(450.0, f.TotalPowerDissipatedInsidePanelT.Value, 6)
                          f.TextExtra = "" : f.Close()
