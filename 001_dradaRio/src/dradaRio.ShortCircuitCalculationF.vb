@@ -369,6 +369,7 @@ Partial Public Class eDEarthingNetworkCalculationF
             dradaRioComboNewWidth = CInt(dradaRioComboGraphics.MeasureString(dradaRioComboBox.Items(Count).ToString, dradaRioComboFont).Width) + dradaRioComboVScrollWidth
             If dradaRioComboWdth < dradaRioComboNewWidth Then dradaRioComboWdth = dradaRioComboNewWidth
         Next
+        dradaRioComboGraphics.Dispose()
         dradaRioComboBox.DropDownWidth = dradaRioComboWdth
 
     End Sub
