@@ -94,7 +94,7 @@ Partial Public Class eDAreaExhaustFanCalculationF
         eDDataPopUp.eDColumnsB.Visible = True
         eDDataPopUp.eDSelectB.Visible = True
         eDDataPopUp.eDMaxB.Visible = False
-        AddHandler eDDataPopUp.eDFilterB.Click, AddressOf eDFilterB_Click
+        AddHandler eDDataPopUp.eDFilterB.Click, Sub(s As Object, ev As System.EventArgs) eDFilterB_Click()
         AddHandler eDDataPopUp.eDColumnNameCM.ItemClicked, AddressOf eDItemChecked
         AddHandler eDDataPopUp.eDSelectB.Click, AddressOf eDSelectB_Click
 
