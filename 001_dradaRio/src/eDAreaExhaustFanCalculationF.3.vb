@@ -134,9 +134,10 @@ Partial Public Class eDAreaExhaustFanCalculationF
                 If (ExhaustFanDataGridT.Rows(eDExhaustFanRowCounter).Cells("Rated Flow (m³/h)").Value * NosFanRequiredRACTT.Value) >= AirFlowRequiredM3HRACTT.Value Then
                     ' The row index found in ExhaustFanDataGridT is used to select the row in
                     ' ExhaustFanDataGridTT, so both grids must list the fans in the same order.
-                    ' Selecting the row raises SelectionChanged, which recomputes both fan counts.
+                    ' Selecting the row and calling the SelectionChanged handler recomputes both fan counts.
                     ExhaustFanDataGridTT.Rows(ExhaustFanDataGridT.Rows(eDExhaustFanRowCounter).Index).Selected = True
                     ExhaustFanDataGridTT.FirstDisplayedScrollingRowIndex = (ExhaustFanDataGridTT.Rows(ExhaustFanDataGridT.Rows(eDExhaustFanRowCounter).Index).Index)
+                    ExhaustFanGD_SelectionChanged(ExhaustFanDataGridTT, EventArgs.Empty)
                     GoTo ExhaustFanSelectionOK
                 End If
             Next
@@ -296,6 +297,7 @@ ExhaustFanSelectionOK:
         For eDRowCounter = 0 To (dradaRioRecordRow.Count - 1)
             eDOpenProjectParameters((dradaRioRecordRow(eDRowCounter)))
         Next
+        Me.TextExtra = ""
 
         eDTabControl.SelectedIndex = 0
         ' Loading values can fire the change handlers, which disable these tabs. Enabling them
