@@ -70,7 +70,11 @@ Partial Public Class eDAreaExhaustFanCalculationF
         If SavedDataGridT.SelectedRows.Count = 1 Then
             ' Rnd() is in [0, 1), so this yields 100 to 999. For example, 900 * 0.5 + 100 gives
             ' 550.
+            Randomize()
             Dim eDNo As Integer = CInt(Int((999 - 100 + 1) * Rnd() + 100))
+            Do While dradaRioProjectToolsDataSet.Tables("Area Exhaust Fan Calculation").Select("[Design ID]='" & (Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value) & eDNo).Replace("'", "''") & "'").Length > 0
+                eDNo = CInt(Int((999 - 100 + 1) * Rnd() + 100))
+            Loop
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Asterisk, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then
                 ' The new row is added before the lookup. It still has no Design ID, so the lookup
                 ' returns the source row and copies all of its values.
@@ -151,11 +155,12 @@ Partial Public Class eDAreaExhaustFanCalculationF
         ' An empty path means the dialog was cancelled.
         If (dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "") Then Exit Sub
         Try
-            Dim xmlFile As New Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
-            ' With no resolver, the reader does not fetch DTDs or external entities that the file
-            ' refers to.
-            xmlFile.XmlResolver = Nothing
-            dradaRioXMLDataSet.ReadXml(xmlFile)
+            Using xmlFile As New Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+                ' With no resolver, the reader does not fetch DTDs or external entities that the file
+                ' refers to.
+                xmlFile.XmlResolver = Nothing
+                dradaRioXMLDataSet.ReadXml(xmlFile)
+            End Using
             ' Only the first table and its first row are read. A file with no rows raises an
             ' exception and is reported as not a calculation file.
             If dradaRioXMLDataSet.Tables(0).TableName = "Area Exhaust Fan Calculation" Then
@@ -184,11 +189,12 @@ Partial Public Class eDAreaExhaustFanCalculationF
         Else
             IO.File.Create(eDMainF.eDOpenDlg.Tag).Close()
         End If
-        ' A new row is added to the shared table and filled from the form. WriteXml then writes
-        ' every row in the table, and opening the file later reads only its first row.
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Area Exhaust Fan Calculation").Rows.Add()
+        ' A new row is added to an empty clone of the shared table and filled from the form, so
+        ' WriteXml writes only that row and opening the file reads it back.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Area Exhaust Fan Calculation").Clone()
+        dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
         eDSaveProjectParameters(dradaRioRecordRow(0))
-        dradaRioProjectToolsDataSet.Tables("Area Exhaust Fan Calculation").WriteXml(eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         TextExtra = ""
         ' Tag records that the saved-calculation table has changed.
         Tag = "Data Modified"
