@@ -149,7 +149,9 @@ Partial Public Class eDAssortedEarthingCalculationF
             ' is showing.
             eDSpreadSheet.Parent = StepAndTouchTabT
 
-            AddHandler eDCurrentWorkSheet.AfterCellEdit, AddressOf grid_AfterCellEdit
+            For Each eDSheetI As unvell.ReoGrid.Worksheet In eDSpreadSheet.Worksheets
+                AddHandler eDSheetI.AfterCellEdit, AddressOf grid_AfterCellEdit
+            Next
 
             eDKInputTabs.SelectedIndex = 0
 
@@ -269,6 +271,8 @@ Partial Public Class eDAssortedEarthingCalculationF
             If dradaRioComboWdth < dradaRioComboNewWidth Then dradaRioComboWdth = dradaRioComboNewWidth
 
         Next ItemI
+
+        dradaRioComboGraphics.Dispose()
 
         dradaRioComboBox.DropDownWidth = dradaRioComboWdth
 
