@@ -77,7 +77,7 @@ Partial Public Class eDBatterySizingBackUpF
         DevicePhaseT.Text = BatteryDataGridT.SelectedRows(0).Cells("DevicePhaseGT").Value
         DevicePFT.Value = BatteryDataGridT.SelectedRows(0).Cells("DevicePFGT").Value
         DeviceQtyT.Value = BatteryDataGridT.SelectedRows(0).Cells("DeviceQtyGT").Value
-        DeviceLoadWattT.Value = BatteryDataGridT.SelectedRows(0).Cells("DeviceTotalWattGT").Value
+        CalculateLoadB_Click(sender, e)
         eDFlyout.Show(InputsG)
     End Sub
 
@@ -95,7 +95,7 @@ Partial Public Class eDBatterySizingBackUpF
         DevicePhaseT.Text = BatteryDataGridT.SelectedRows(0).Cells("DevicePhaseGT").Value
         DevicePFT.Value = BatteryDataGridT.SelectedRows(0).Cells("DevicePFGT").Value
         DeviceQtyT.Value = BatteryDataGridT.SelectedRows(0).Cells("DeviceQtyGT").Value
-        DeviceLoadWattT.Value = BatteryDataGridT.SelectedRows(0).Cells("DeviceTotalWattGT").Value
+        CalculateLoadB_Click(sender, e)
         eDFlyout.Show(InputsG)
     End Sub
 
@@ -131,6 +131,9 @@ Partial Public Class eDBatterySizingBackUpF
         End If
 
         CalculateLoadB_Click(sender, e)
+        If BatteryDataGridT.SelectedRows.Count <= 0 Then
+            Exit Sub
+        End If
         ' Inserting at the selected index pushes the selected row down by one, so the new empty
         ' row is the one at SelectedRows(0).Index - 1 in the lines below.
         BatteryDataGridT.Rows.Insert(BatteryDataGridT.SelectedRows(0).Index, 1)
@@ -292,8 +295,13 @@ Partial Public Class eDBatterySizingBackUpF
         Else
             ' With no exact match, this takes the last row with a lower TEMP. That is the nearest
             ' lower temperature only if the table's rows are in ascending TEMP order. The table
-            ' needs at least one row below the entered temperature, or the index is -1.
+            ' needs at least one row below the entered temperature, or the calculation stops.
             dradaRioRecordRow = dradaRioLibraryDataSet.Tables("Batttery Temperature").Select("[TEMP] <" & AmbPerOperTempT.Value)
+            If dradaRioRecordRow.Count = 0 Then
+                dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Temperature Below Table Range", MessageBoxIcon.Error, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry",
+                               "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
+                Exit Sub
+            End If
             TempCorrectionFactorTT.Value = dradaRioRecordRow(dradaRioRecordRow.Count - 1).Item("CF")
         End If
         ' Example: 6250 VAh with ageing 1.25 and correction and rating factors of 1, on 48 V at
@@ -302,10 +310,10 @@ Partial Public Class eDBatterySizingBackUpF
             (BatteryAgeingFactorT.Value * TempCorrectionFactorTT.Value * BatteryCapacityRatingFactorT.Value) /
             (InverterDCVoltageT.Value * (BatteryDepthofDischargeT.Value / 100))
         ' Rounded up to whole batteries. For example, 203.5 Ah with 100 Ah units gives 3.
-        BatterySeriesTT.Value = Math.Ceiling(BatteryAHTT.Value / (AHRatingT.Value))
+        BatteryParallelTT.Value = Math.Ceiling(BatteryAHTT.Value / (AHRatingT.Value))
         ' Rounded up to whole batteries. For example, 48 V DC with 12 V units gives 4, so the
         ' total comes to 3 x 4 = 12.
-        BatteryParallelTT.Value = Math.Ceiling(InverterDCVoltageT.Value / (VoltageRatingT.Value))
+        BatterySeriesTT.Value = Math.Ceiling(InverterDCVoltageT.Value / (VoltageRatingT.Value))
         TotalBatteriesTT.Value = BatterySeriesTT.Value * BatteryParallelTT.Value
         BatteryAHTT.Value = BackUpVAHTT.Value * BatteryAgeingFactorT.Value * TempCorrectionFactorTT.Value *
                     BatteryCapacityRatingFactorT.Value / (InverterDCVoltageT.Value * (BatteryDepthofDischargeT.Value / 100))
