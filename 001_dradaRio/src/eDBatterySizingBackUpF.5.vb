@@ -68,10 +68,10 @@ Partial Public Class eDBatterySizingBackUpF
         BatteryParallelTT.Value = eDRow.Item("Number of Batteries in Parallel")
         TotalBatteriesTT.Value = eDRow.Item("Total Batteries")
         BatteryAHTT.Value = eDRow.Item("Battery AH Required")
-        ' A null Remarks leaves RemarksT as it was, so text from a previously opened design can
-        ' remain. This is the last field read, so leaving early skips nothing else.
+        ' A null Remarks clears RemarksT, so text from a previously opened design cannot
+        ' remain. This is the last field read.
         If IsDBNull(eDRow.Item("Remarks")) Then
-            Exit Sub
+            RemarksT.Text = ""
         Else
             RemarksT.Text = eDRow.Item("Remarks")
         End If
