@@ -93,10 +93,11 @@ Partial Public Class eDBatterySizingBackUpF
 
         Try
             ' The chosen file path is read from the open dialog's Tag.
-            Dim fs As New System.Xml.XmlTextReader(My.Forms.eDMainF.eDOpenDlg.Tag.ToString)
-            ' Stops the reader from resolving external entities or DTDs named in the file.
-            fs.XmlResolver = Nothing
-            eDOpenProjectDataSet.ReadXml(fs)
+            Using fs As New System.Xml.XmlTextReader(My.Forms.eDMainF.eDOpenDlg.Tag.ToString)
+                ' Stops the reader from resolving external entities or DTDs named in the file.
+                fs.XmlResolver = Nothing
+                eDOpenProjectDataSet.ReadXml(fs)
+            End Using
 
             ' Only the first table's name is checked; WriteXml of the backup table names its
             ' elements "Battery Sizing-BackUp".
