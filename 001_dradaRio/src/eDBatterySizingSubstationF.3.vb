@@ -131,10 +131,10 @@ Partial Public Class eDBatterySizingSubstationF
     Private Sub eDNewLoadUpdateB_Click(sender As System.Object, e As System.EventArgs) Handles eDNewLoadUpdateB.Click
         If BatteryDataGrid.SelectedRows.Count > 0 Then
             If Not dradaRioInputValidityCheck(dradaRioErrorMsgHeader(3), "Null Paramter Is Not Allowed", NLLoadIDT, NLCurrentT, NLFromT, NLToT) Then Exit Sub
-            BatteryDataGrid.Rows(BatteryDataGrid.Rows.Count - 1).Cells("LoadID").Value = NLLoadIDT.Text
-            BatteryDataGrid.Rows(BatteryDataGrid.Rows.Count - 1).Cells("CurrentAmp").Value = NLCurrentT.Value
-            BatteryDataGrid.Rows(BatteryDataGrid.Rows.Count - 1).Cells("FromMinute").Value = NLFromT.Value
-            BatteryDataGrid.Rows(BatteryDataGrid.Rows.Count - 1).Cells("ToMinute").Value = NLToT.Value
+            BatteryDataGrid.Rows(BatteryDataGrid.SelectedRows(0).Index).Cells("LoadID").Value = NLLoadIDT.Text
+            BatteryDataGrid.Rows(BatteryDataGrid.SelectedRows(0).Index).Cells("CurrentAmp").Value = NLCurrentT.Value
+            BatteryDataGrid.Rows(BatteryDataGrid.SelectedRows(0).Index).Cells("FromMinute").Value = NLFromT.Value
+            BatteryDataGrid.Rows(BatteryDataGrid.SelectedRows(0).Index).Cells("ToMinute").Value = NLToT.Value
             eDNewLoadFlyout.Close()
         End If
     End Sub
@@ -143,6 +143,7 @@ Partial Public Class eDBatterySizingSubstationF
         ' Row 0 always holds the base load, so nothing may be inserted above it; this keeps the
         ' base load first.
         If BatteryDataGrid.SelectedRows(0).Index = 0 Then Exit Sub
+        If Not eDLoadIDCheck() Then Exit Sub
         If Not dradaRioInputValidityCheck(dradaRioErrorMsgHeader(3), "Null Paramter Is Not Allowed", NLLoadIDT, NLCurrentT, NLFromT, NLToT) Then Exit Sub
         Dim BaseLoadRow As New DataGridViewRow
         ' Insert adds one blank row at the selected index and pushes the selected row down by one,
@@ -161,7 +162,7 @@ Partial Public Class eDBatterySizingSubstationF
     ''' The flyout opens in insert mode only when the selection is below the base load.
     ''' </summary>
     Private Sub InsertToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles InsertLoadTM.Click
-        If BatteryDataGrid.SelectedRows(0).Index = 0 Then Exit Sub
+        If BatteryDataGrid.SelectedRows.Count <= 0 OrElse BatteryDataGrid.SelectedRows(0).Index = 0 Then Exit Sub
         eDNewLoadAddB.Visible = False
         eDNewLoadInsertB.Visible = True
         eDNewLoadUpdateB.Visible = False
@@ -203,10 +204,11 @@ Partial Public Class eDBatterySizingSubstationF
     Private Sub ChangeToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ChangeLoadTM.Click
         ' Row 0 is edited in the base-load flyout and any other row in the new-load flyout; the
         ' other flyout is closed so only one editor is open at a time.
+        If BatteryDataGrid.SelectedRows.Count <= 0 Then Exit Sub
         If BatteryDataGrid.SelectedRows(0).Index = 0 Then
-            eDNewLoadAddB.Visible = False
+            eDBaseLoadAddB.Visible = False
             eDNewLoadInsertB.Visible = False
-            eDNewLoadUpdateB.Visible = True
+            eDBaseLoadUpdateB.Visible = True
             eDNewLoadFlyout.Close()
             BLCapacityT.Value = BatteryDataGrid.Rows(0).Cells("CurrentAmp").Value
             BLFromT.Value = BatteryDataGrid.Rows(0).Cells("FromMinute").Value
@@ -217,10 +219,10 @@ Partial Public Class eDBatterySizingSubstationF
             eDNewLoadAddB.Visible = False
             eDNewLoadInsertB.Visible = False
             eDNewLoadUpdateB.Visible = True
-            NLLoadIDT.Text = BatteryDataGrid.Rows(BatteryDataGrid.Rows.Count - 1).Cells("LoadID").Value
-            NLCurrentT.Value = BatteryDataGrid.Rows(BatteryDataGrid.Rows.Count - 1).Cells("CurrentAmp").Value
-            NLFromT.Value = BatteryDataGrid.Rows(BatteryDataGrid.Rows.Count - 1).Cells("FromMinute").Value
-            NLToT.Value = BatteryDataGrid.Rows(BatteryDataGrid.Rows.Count - 1).Cells("ToMinute").Value
+            NLLoadIDT.Text = BatteryDataGrid.Rows(BatteryDataGrid.SelectedRows(0).Index).Cells("LoadID").Value
+            NLCurrentT.Value = BatteryDataGrid.Rows(BatteryDataGrid.SelectedRows(0).Index).Cells("CurrentAmp").Value
+            NLFromT.Value = BatteryDataGrid.Rows(BatteryDataGrid.SelectedRows(0).Index).Cells("FromMinute").Value
+            NLToT.Value = BatteryDataGrid.Rows(BatteryDataGrid.SelectedRows(0).Index).Cells("ToMinute").Value
             eDNewLoadFlyout.Show(eDNewLoadHG)
         End If
     End Sub
