@@ -36,11 +36,11 @@ Partial Public Class eDBatterySizingSubstationF
         ' Design IDs are kept in upper case, so the duplicate check and the saved rows use the
         ' same text.
         DesignIDT.Text = DesignIDT.Text.ToUpper
-        If dradaRioProjectToolsDataSet.Tables("Battery Sizing-Substation").Select("[Design ID]='" & DesignIDT.Text & "'").Length > 0 Then
+        If dradaRioProjectToolsDataSet.Tables("Battery Sizing-Substation").Select("[Design ID]='" & DesignIDT.Text.Replace("'", "''") & "'").Length > 0 Then
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Design ID  " & "[" & DesignIDT.Text & "]" & "  Already Exists !!! Overwrite Design?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Overwrite Will Replace Old Calculation", Nothing, MessageBoxIcon.Information) = DialogResult.Yes Then
                 ' All rows of the old design are deleted before the new ones are added, so an
                 ' overwrite does not leave the design with both old and new rows.
-                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Battery Sizing-Substation").Select("[Design ID]='" & DesignIDT.Text & "'")
+                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Battery Sizing-Substation").Select("[Design ID]='" & DesignIDT.Text.Replace("'", "''") & "'")
                 For i1 As Integer = 0 To dradaRioRecordRow.Length - 1
                     dradaRioRecordRow(i1).Delete()
                 Next
@@ -76,7 +76,7 @@ Partial Public Class eDBatterySizingSubstationF
         DutyDataGrid.Rows.Clear()
         BatteryDataGrid.Rows.Clear()
         ' Every stored row of the design is passed in turn to rebuild the grids.
-        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Battery Sizing-Substation").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Battery Sizing-Substation").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
         For I1 As Integer = 0 To dradaRioRecordRow.Count - 1
             eDOpenProjectParameters(dradaRioRecordRow(I1))
         Next
@@ -112,7 +112,7 @@ Partial Public Class eDBatterySizingSubstationF
         dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & My.Forms.eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
 
-        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Battery Sizing-Substation").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Battery Sizing-Substation").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
 
         ' Header and single-value fields are taken from the first stored row of the design only.
         dradaRioReportExcelCellWrite("Battery", "A1", "Licensee : " & dradaRioLicenseeName)
@@ -156,7 +156,7 @@ Partial Public Class eDBatterySizingSubstationF
 
         If SavedDataGridT.SelectedRows.Count <> 1 Then Exit Sub
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = DialogResult.Yes Then
-            Dim Rows() As DataRow = dradaRioProjectToolsDataSet.Tables("Battery Sizing-Substation").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+            Dim Rows() As DataRow = dradaRioProjectToolsDataSet.Tables("Battery Sizing-Substation").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
             ' Rnd is in [0, 1), so this gives a whole number from 100 to 999. It is appended to
             ' the old ID, so "D1" becomes something like "D1537".
             Dim cCopyNo As Integer = CInt(Int(900 * Rnd() + 100))
@@ -183,7 +183,7 @@ Partial Public Class eDBatterySizingSubstationF
             Exit Sub
         Else
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(8), "Delete Calculation?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Permanently Deletes Calculation", Nothing, MessageBoxIcon.Information) = DialogResult.Yes Then
-                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Battery Sizing-Substation").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Battery Sizing-Substation").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
                 ' Deletes every stored row of the design, then removes its grid row directly
                 ' instead of reloading the list.
                 For I1 As Integer = 0 To dradaRioRecordRow.Count - 1
@@ -226,15 +226,15 @@ Partial Public Class eDBatterySizingSubstationF
         If TitleCB.Checked = True Then
             ' The text is drawn into the image bitmap itself, so eDPictureBox.Image must be set.
             ' The title stays part of the image until it is drawn over.
-            Using g As Graphics = Graphics.FromImage(eDPictureBox.Image)
-                g.DrawString(TitleTextT.Text, New Font("Tahoma", 14, FontStyle.Bold), Brushes.Magenta, New Point(250, 10))
+            Using g As Graphics = Graphics.FromImage(eDPictureBox.Image), f As New Font("Tahoma", 14, FontStyle.Bold)
+                g.DrawString(TitleTextT.Text, f, Brushes.Magenta, New Point(250, 10))
             End Using
         Else
             ' Unchecking draws the current title text in white at the same spot. This hides the
             ' title only on a white background, and only if the text is unchanged since it was
             ' drawn.
-            Using g As Graphics = Graphics.FromImage(eDPictureBox.Image)
-                g.DrawString(TitleTextT.Text, New Font("Tahoma", 14, FontStyle.Bold), Brushes.White, New Point(250, 10))
+            Using g As Graphics = Graphics.FromImage(eDPictureBox.Image), f As New Font("Tahoma", 14, FontStyle.Bold)
+                g.DrawString(TitleTextT.Text, f, Brushes.White, New Point(250, 10))
             End Using
         End If
         ' Drawing into the bitmap does not repaint the control, so the refresh is needed to show
