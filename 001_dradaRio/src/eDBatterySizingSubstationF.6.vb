@@ -26,6 +26,11 @@ Partial Public Class eDBatterySizingSubstationF
 
         For trn As Integer = 0 To BatteryDataGrid.Rows.Count - 1
             xx(trn) = CType(BatteryDataGrid.Rows(trn).Cells("CurrentAmp").Value, Double)
+            For prv As Integer = 0 To trn - 1
+                If BatteryDataGrid.Rows(trn).Cells("FromMinute").Value < BatteryDataGrid.Rows(prv).Cells("ToMinute").Value Then
+                    xx(trn) = xx(trn) + CType(BatteryDataGrid.Rows(prv).Cells("CurrentAmp").Value, Double)
+                End If
+            Next
             yy(trn) = CType(BatteryDataGrid.Rows(trn).Cells("ToMinute").Value, Double)
         Next
 
@@ -33,7 +38,7 @@ Partial Public Class eDBatterySizingSubstationF
 
         Array.Sort(yy)
 
-        ' The largest current sets the Y (amps) scale, and the largest ToMinute sets the X
+        ' The largest stacked current sets the Y (amps) scale, and the largest ToMinute sets the X
         ' (minutes) scale.
         Dim eDMaxValueX As Double = xx(BatteryDataGrid.Rows.Count)
         Dim eDMaxValueY As Double = yy(BatteryDataGrid.Rows.Count)
@@ -55,30 +60,30 @@ Partial Public Class eDBatterySizingSubstationF
         ' Ten labels per axis, each at scale / 10 * i: a 70-minute scale gives 7, 14 … 70.
         For i = 1 To 10
 
-            Using g As Graphics = Graphics.FromImage(eDPictureBox.Image)
+            Using g As Graphics = Graphics.FromImage(eDPictureBox.Image), eDLabelFont As New Font("Tahoma", 10)
 
-                g.DrawString(((XMaxScaleT.Value - XMinScaleT.Value) / 10 * i), New Font("Tahoma", 10), Brushes.Black, New Point(75 + eDHorzValueRef, 310))
+                g.DrawString(((XMaxScaleT.Value - XMinScaleT.Value) / 10 * i), eDLabelFont, Brushes.Black, New Point(75 + eDHorzValueRef, 310))
 
-                g.DrawString(((YMaxScaleT.Value - YMinScaleT.Value) / 10 * i), New Font("Tahoma", 10), Brushes.Black, New Point(40, 300 - eDVertValueRef))
+                g.DrawString(((YMaxScaleT.Value - YMinScaleT.Value) / 10 * i), eDLabelFont, Brushes.Black, New Point(40, 300 - eDVertValueRef))
 
             End Using
 
-            eDHorzValueRef = eDHorzValueRef + 45
+            eDHorzValueRef = eDHorzValueRef + 50
             eDVertValueRef = eDVertValueRef + 26
 
         Next
 
-        Using g2 As Graphics = Graphics.FromImage(eDPictureBox.Image)
+        Using g2 As Graphics = Graphics.FromImage(eDPictureBox.Image), eDAxisPen As New Pen(Brushes.Black, 5), eDCaptionFont As New Font("Tahoma", 14)
             ' Draw the lines.
-            g2.DrawLine(New Pen(Brushes.Black, 5), 70, 10, 70, 305)
-            g2.DrawLine(New Pen(Brushes.Black, 5), 70, 305, 560, 305)
+            g2.DrawLine(eDAxisPen, 70, 10, 70, 305)
+            g2.DrawLine(eDAxisPen, 70, 305, 560, 305)
 
             ' These letters, drawn one under another, form the vertical "AMPS" caption.
-            g2.DrawString("A", New Font("Tahoma", 14), Brushes.Green, New Point(10, 75))
-            g2.DrawString("M", New Font("Tahoma", 14), Brushes.Green, New Point(10, 100))
-            g2.DrawString("P", New Font("Tahoma", 14), Brushes.Green, New Point(10, 125))
-            g2.DrawString("S", New Font("Tahoma", 14), Brushes.Green, New Point(10, 150))
-            g2.DrawString("Minutes", New Font("Tahoma", 14), Brushes.Green, New Point(250, 350))
+            g2.DrawString("A", eDCaptionFont, Brushes.Green, New Point(10, 75))
+            g2.DrawString("M", eDCaptionFont, Brushes.Green, New Point(10, 100))
+            g2.DrawString("P", eDCaptionFont, Brushes.Green, New Point(10, 125))
+            g2.DrawString("S", eDCaptionFont, Brushes.Green, New Point(10, 150))
+            g2.DrawString("Minutes", eDCaptionFont, Brushes.Green, New Point(250, 350))
         End Using
 
         Dim k As Integer
@@ -132,13 +137,14 @@ Partial Public Class eDBatterySizingSubstationF
             End If
             'graphing ends here..
 
-            Using g2 As Graphics = System.Drawing.Graphics.FromImage(eDPictureBox.Image)
+            Using g2 As Graphics = System.Drawing.Graphics.FromImage(eDPictureBox.Image), eDBarPen As New Pen(Brushes.Black, 2)
 
                 Dim eDRectangle As Rectangle = New Rectangle(eDHorzValue, eDVertMaxValue, eDHorzMaxValue - eDHorzValue, eDVertBaseValue - eDVertMaxValue)
 
-                g2.DrawRectangle(New Pen(Brushes.Black, 2), eDRectangle)
+                g2.DrawRectangle(eDBarPen, eDRectangle)
 
                 g2.FillRectangle(eDHatchBrush, eDRectangle)
+                eDHatchBrush.Dispose()
 
             End Using
             ' Drawing into the Image does not repaint the control, so it is refreshed after each
@@ -175,6 +181,8 @@ Partial Public Class eDBatterySizingSubstationF
         eDPrintPreviewDlg.Document = eDPrintDoc
 
         eDPrintPreviewDlg.ShowDialog()
+        eDPrintPreviewDlg.Dispose()
+        eDPrintDoc.Dispose()
     End Sub
 
     Private Sub eDPrintImageHandler(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
@@ -194,11 +202,12 @@ Partial Public Class eDBatterySizingSubstationF
         If dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "" Then Return
 
         Try
-            Dim eDFile As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
-            ' With no resolver, external DTDs and entities named in the file are not fetched.
-            eDFile.XmlResolver = Nothing
+            Using eDFile As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+                ' With no resolver, external DTDs and entities named in the file are not fetched.
+                eDFile.XmlResolver = Nothing
 
-            eDHoldData.ReadXml(eDFile)
+                eDHoldData.ReadXml(eDFile)
+            End Using
 
             ' The first table's name identifies a battery-sizing file, and each of its rows
             ' restores one set of parameters.
