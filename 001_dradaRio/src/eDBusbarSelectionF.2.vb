@@ -117,6 +117,7 @@ Partial Public Class eDBusbarSelectionF
         Me.PhaseConductorMaterialT.SelectedIndex = 0
         ' Index 1 requires at least two distinct phases in the library.
         Me.PhaseT.SelectedIndex = 1
+        PhaseT_SelectionChangeCommitted(Me.PhaseT, EventArgs.Empty)
 
         Me.OperatingVoltageT.SelectedIndex = 0
         Me.THDT.SelectedIndex = 0
@@ -310,6 +311,7 @@ Partial Public Class eDBusbarSelectionF
             End If
 
         Next
+        dradaRioComboGraphics.Dispose()
         dradaRioComboBox.DropDownWidth = dradaRioComboWdth
     End Sub
     ''' <summary>
