@@ -27,14 +27,14 @@ Partial Public Class eDBusbarSelectionF
         ActualSCCurrentTT.Value = SCCurrentT.Value * Math.Sqrt(TripTimeT.Value)
 
         ' The unchecked state runs the efficiency and load factor branch. Starting current is
-        ' built from the already rescaled full load current and applies both factors again: 100 A
-        ' at 90 % efficiency, load factor 1 and inrush 6 gives 111.1 A full load and 740.7 A
+        ' built from the already rescaled full load current: 100 A
+        ' at 90 % efficiency, load factor 1 and inrush 6 gives 111.1 A full load and 666.7 A
         ' starting.
         If MotorisedCB.Checked = ButtonCheckState.Unchecked Then
             ' **** Full Load Current Re-Calculation *** '
             FullLoadCurrentTT.Value = FullLoadCurrentTT.Value * (100 / MotorEfficiencyT.Value) * LoadFactorT.Value
             ' *** Starting Current Calculation *** '
-            StartingCurrentTT.Value = FullLoadCurrentTT.Value * InrushCurrentT.Value * (100 / MotorEfficiencyT.Value) * LoadFactorT.Value
+            StartingCurrentTT.Value = FullLoadCurrentTT.Value * InrushCurrentT.Value
         Else
             StartingCurrentTT.WatermarkText = "Not Applicable"
             StartingVoltageDropTT.WatermarkText = "Not Applicable"
@@ -132,13 +132,18 @@ p:
 
             For iSW = 0 To BusbarSwitchGearDT.DefaultView.Count - 1
                     ' When SwitchGearDFT is at most 1, every kept row also exceeds the overall
-                    ' current, so the first row wins. If no row is kept, the rating field keeps
-                    ' its previous value.
+                    ' current, so the first row wins. If no row qualifies, the routine stops
+                    ' without results.
                     If BusbarSwitchGearDT.DefaultView(iSW).Item("Current Rating (Amp)") > OverallDeratedCurrentTT.Value Then
                     ProtectiveSwitchGearRatingTT.Value = BusbarSwitchGearDT.DefaultView(iSW).Item("Current Rating (Amp)")
                         GoTo ayp
                     End If
                 Next
+            dradaRioGlobals.dradaRioTaskDLG(dradaRioErrorMsgHeader(2), "Suitable Switchgear Rating Is Not Available In Library", _
+                                          MessageBoxIcon.Error, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", _
+                                         "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Update Switchgear Library", _
+                                         Nothing, MessageBoxIcon.Asterisk)
+            Exit Sub
 aYP:
             BusbarSwitchGearDT = Nothing
         Else
@@ -158,11 +163,11 @@ aYP:
     ''' </summary>
     Private Function eDCalculate(ByVal eDRow As DataGridViewRow, eDBusbarQty As Integer) As Boolean
         ' *** Selected Busbar Details *** '
-        BusbarResistanceTT.Value = IIf(IsDBNull(eDRow.Cells("Resistance (microOhm/Mtr)").Value), 0, eDRow.Cells("Resistance (microOhm/Mtr)").Value * 0.000001)
+        BusbarResistanceTT.Value = If(IsDBNull(eDRow.Cells("Resistance (microOhm/Mtr)").Value), 0, eDRow.Cells("Resistance (microOhm/Mtr)").Value * 0.000001)
         ' Library values are micro-ohm per metre; the factor gives ohm per metre, and an empty
         ' cell counts as zero.
-        BusbarReactanceTT.Value = IIf(IsDBNull(eDRow.Cells("Reactance (microOhm/Mtr)").Value), 0, eDRow.Cells("Reactance (microOhm/Mtr)").Value * 0.000001)
-        BusbarImpedanceTT.Value = IIf(IsDBNull(eDRow.Cells("Impedance (microOhm/Mtr)").Value), 0, eDRow.Cells("Impedance (microOhm/Mtr)").Value * 0.000001)
+        BusbarReactanceTT.Value = If(IsDBNull(eDRow.Cells("Reactance (microOhm/Mtr)").Value), 0, eDRow.Cells("Reactance (microOhm/Mtr)").Value * 0.000001)
+        BusbarImpedanceTT.Value = If(IsDBNull(eDRow.Cells("Impedance (microOhm/Mtr)").Value), 0, eDRow.Cells("Impedance (microOhm/Mtr)").Value * 0.000001)
 
         ' *** Voltage Drop Calculation *** '
         If MotorisedCB.Checked = ButtonCheckState.Unchecked Then
