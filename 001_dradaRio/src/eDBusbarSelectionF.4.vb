@@ -182,9 +182,9 @@ Partial Public Class eDBusbarSelectionF
         EEartCondCossAreaTT.Value = CDbl(eDRow("External Earth Conductor Cross Section Area (sq mm)"))
         ProtectiveSwitchgearRatingTT.Value = CDbl(eDRow("Protective Switchgear Rating"))
         SupplierTT.WatermarkText = CStr(eDRow("Supplier"))
-        ' Remarks is only written to the form when the check finds a value. Otherwise the text box
-        ' keeps whatever it held before.
-        If IsNothing(eDRow("Remarks")) Then
+        ' A null Remarks clears the text box, so no text from a previous design stays.
+        If IsNothing(eDRow("Remarks")) OrElse IsDBNull(eDRow("Remarks")) Then
+            RemarksT.Text = ""
         Else
             RemarksT.Text = CStr(eDRow("Remarks"))
         End If
@@ -201,7 +201,7 @@ Partial Public Class eDBusbarSelectionF
         ' ToTable with True keeps only distinct combinations of these eight columns. Two saved
         ' rows that agree on all eight appear once here.
         eDDataTable = RecordTable.DefaultView.ToTable(True, "Design ID", "Project Name", "Revision No", "Revision Date", "From Location", "To Location", "Phase Conductor Material", "Insulation")
-        For II As Integer = 0 To RecordTable.Rows.Count - 1
+        For II As Integer = 0 To eDDataTable.Rows.Count - 1
             SavedDataGridT.Rows.Add()
             SavedDataGridT.Rows(II).Height = 20
             ' Grid cells are addressed by column name ("ProjectName", "PhaseCoductorMaterial"), so
