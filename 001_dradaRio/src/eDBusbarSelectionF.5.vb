@@ -42,6 +42,7 @@ Partial Public Class eDBusbarSelectionF
             ' cell.
             dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
             dradaRioReportXLSConnection.Open()
+            Try
             ' The report is built from CurrentRow. The selection check above only decides whether
             ' the report starts.
             dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Busbar Selection").Select("[Design ID]=" + "'" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
@@ -146,7 +147,9 @@ Partial Public Class eDBusbarSelectionF
                 dradaRioReportExcelCellWrite("BusbarSizing", "B71", (dradaRioRecordRow(0)("Supplier")))
 
             End If
-            dradaRioReportXLSConnection.Close()
+            Finally
+                dradaRioReportXLSConnection.Close()
+            End Try
             dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
         End If
     End Sub
@@ -166,7 +169,11 @@ Partial Public Class eDBusbarSelectionF
             ' Rnd() returns a value in [0, 1), so this yields a whole number from 100 to 999; for
             ' example, Rnd() = 0.5 gives Fix(900 * 0.5) + 100 = 550. It is appended to the source
             ' ID as text, so "D1" becomes "D1550".
+            Randomize()
             Dim dradaRioIDRand As Integer = Fix((999 - 100 + 1) * Rnd()) + 100
+            Do While dradaRioProjectToolsDataSet.Tables("Busbar Selection").Select("[Design ID]=" + "'" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & dradaRioIDRand & "'").Length > 0
+                dradaRioIDRand = Fix((999 - 100 + 1) * Rnd()) + 100
+            Loop
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then
                 ' The new row is added to the table empty, then filled by copying every field of
                 ' the source row. The source is looked up only after the add, so it is still found
@@ -219,8 +226,12 @@ Partial Public Class eDBusbarSelectionF
         eDSelectBusbarDGTT.ClearFilter(True, Nothing)
         ' The library rating is in kV and the operating voltage is in volts, hence the division by
         ' 1000. For example, 11000 gives 11, so only configurations rated 11 kV or more are
-        ' listed. CDbl throws if the voltage text is empty or not numeric.
-        eDSelectBusbarDGT.LoadFilter("[Insulation]= '" + InsulationT.Text + "' And [Voltage Rating (kV)] >= " + CStr(CDbl(OperatingVoltageT.Text) / 1000) + " And [Phase Conductor Material]='" + PhaseConductorMaterialT.Text + "' And [Phase]='" + PhaseT.Text + "' And [Pole Configuration]='" + PoleConfigurationT.Text + "'", Nothing)
+        ' listed. An empty or non-numeric voltage text is reported and no filter is loaded.
+        If Not IsNumeric(OperatingVoltageT.Text) Then
+            dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Enter A Valid Operating Voltage", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
+            Exit Sub
+        End If
+        eDSelectBusbarDGT.LoadFilter("[Insulation]= '" + InsulationT.Text + "' And [Voltage Rating (kV)] >= " + (CDbl(OperatingVoltageT.Text) / 1000).ToString(System.Globalization.CultureInfo.InvariantCulture) + " And [Phase Conductor Material]='" + PhaseConductorMaterialT.Text + "' And [Phase]='" + PhaseT.Text + "' And [Pole Configuration]='" + PoleConfigurationT.Text + "'", Nothing)
         eDSelectBusbarDGT.Columns("PID").Visible = False
         If eDSelectBusbarDGT.Rows.Count > 0 Then
             eDPopUpForm.ShowDialog(Me)
