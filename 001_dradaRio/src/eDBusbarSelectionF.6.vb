@@ -35,7 +35,7 @@ Partial Public Class eDBusbarSelectionF
 
             ' The summary reads the watermarks and values set above, so it must run after them.
             BusbarConfigurationsG.ValuesPrimary.Description = PhaseT.Text & " Phase, " & PoleConfigurationTT.WatermarkText & ", " & PhaseConductorMaterialTT.WatermarkText & ", " & InsulationTT.WatermarkText &
-            ", " & CStr(VoltageRatingTT.Value) & " kV, IP:" & CStr(IPRatingTT.Value) & ", " & CStr(ShortCktWCTT.Value) & " kA, Supplier: " & SupplierTT.Text
+            ", " & CStr(VoltageRatingTT.Value) & " kV, IP:" & CStr(IPRatingTT.Value) & ", " & CStr(ShortCktWCTT.Value) & " kA, Supplier: " & SupplierTT.WatermarkText
 
             ' Both lists are emptied first so temperatures from a previously chosen material do
             ' not remain.
@@ -107,17 +107,18 @@ Partial Public Class eDBusbarSelectionF
 
         Try
 
-            Dim XMLStreamReader As New System.Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+            Using XMLStreamReader As New System.Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
             ' With no resolver, no external entities or DTDs are fetched while reading.
             XMLStreamReader.XmlResolver = Nothing
 
             XMLDataSet.ReadXml(XMLStreamReader)
+            End Using
 
             ' The first table's name identifies the file type, matching the table that saving
-            ' writes. Only its first row is loaded.
+            ' writes. Only its last row, the latest save, is loaded.
             If XMLDataSet.Tables(0).TableName = "Busbar Selection" Then
 
-                eDOpenProjectParameters(XMLDataSet.Tables(0).Rows(0))
+                eDOpenProjectParameters(XMLDataSet.Tables(0).Rows(XMLDataSet.Tables(0).Rows.Count - 1))
 
             Else
 
@@ -162,12 +163,14 @@ Partial Public Class eDBusbarSelectionF
 
         End If
 
-        ' A new row is appended on every save, and WriteXml writes every row the table holds.
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Busbar Selection").Rows.Add()
+        ' The file holds only this calculation, written from an empty copy of the table; the
+        ' project's own table gets no row.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Busbar Selection").Clone()
+        Dim BusbarSaveRow As DataRow = eDSaveTable.Rows.Add()
 
-        Call eDSaveProjectParameters(dradaRioRecordRow(0))
+        Call eDSaveProjectParameters(BusbarSaveRow)
 
-        dradaRioProjectToolsDataSet.Tables("Busbar Selection").WriteXml(eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
 
         TextExtra = ""
 
