@@ -266,18 +266,19 @@ Partial Public Class eDBusbarTrunkCalculationF
                 ' The first section carries every tap-off, so the running load starts at the full
                 ' total.
                 BBSectionLoad = BBTotalSectionLoad
+                Dim BBSectionVoltage As Double = VoltageT.Value
 
 
                 For g As Integer = 0 To LoadDataGridT.Rows.Count - 1
                     If PoleConfigurationTT.WatermarkText = "P+N" Then
-                        BBSectionCurrent = dradaRioGlobals.dradaRioACCurrent(UnitT.Text, BBSectionLoad, Convert.ToDouble(PhaseT.Text), VoltageT.Value, PFT.Value)
+                        BBSectionCurrent = dradaRioGlobals.dradaRioACCurrent(UnitT.Text, BBSectionLoad, Convert.ToDouble(PhaseT.Text), BBSectionVoltage, PFT.Value)
                     Else
-                        BBSectionCurrent = dradaRioGlobals.dradaRioACCurrent(UnitT.Text, BBSectionLoad, Convert.ToDouble(PhaseT.Text), VoltageT.Value, PFT.Value)
+                        BBSectionCurrent = dradaRioGlobals.dradaRioACCurrent(UnitT.Text, BBSectionLoad, Convert.ToDouble(PhaseT.Text), BBSectionVoltage, PFT.Value)
                     End If
 
                     ' Resistance and reactance are scaled by 1e-6 before use. The result is a drop
                     ' per unit distance, which is multiplied by the row's distance below.
-                    BBSectionVoltDrop = dradaRioGlobals.dradaRioACVoltageDrop(VoltageT.Value,
+                    BBSectionVoltDrop = dradaRioGlobals.dradaRioACVoltageDrop(BBSectionVoltage,
                                                              BBSectionCurrent,
                                                              BusbarResistanceTT.Value * 0.000001,
                                                              PFT.Value,
@@ -291,20 +292,20 @@ Partial Public Class eDBusbarTrunkCalculationF
                         BBSectionVoltDrop = BBSectionVoltDrop * LoadDataGridT.Rows.Item(g).Cells.Item("DistanceGT").Value
                     End If
 
-                    BBSectionVoltageP = 100 - (((VoltageT.Value - VoltageT.Value) / VoltageT.Value) * 100)
+                    BBSectionVoltageP = 100 - (((VoltageT.Value - BBSectionVoltage) / VoltageT.Value) * 100)
                     ' This reduces to drop / V * 100. For example, an 8 V drop on 400 V gives 2%.
-                    BBSectionVoltDropP = 100 - (((VoltageT.Value - BBSectionVoltDrop) / VoltageT.Value) * 100)
+                    BBSectionVoltDropP = 100 - (((BBSectionVoltage - BBSectionVoltDrop) / BBSectionVoltage) * 100)
 
                     LoadDataGridT.Rows.Item(g).Cells.Item("AmpGT").Value = BBSectionCurrent
-                    LoadDataGridT.Rows.Item(g).Cells.Item("VoltageVGT").Value = VoltageT.Value
+                    LoadDataGridT.Rows.Item(g).Cells.Item("VoltageVGT").Value = BBSectionVoltage
                     LoadDataGridT.Rows.Item(g).Cells.Item("VoltagePerGT").Value = BBSectionVoltageP
                     LoadDataGridT.Rows.Item(g).Cells.Item("DropVGT").Value = BBSectionVoltDrop
                     LoadDataGridT.Rows.Item(g).Cells.Item("DropPerGT").Value = BBSectionVoltDropP
 
-                    ' VoltageT is overwritten with the voltage left after this section, so the
-                    ' next row's drop starts from the lower value. After the loop the input field
-                    ' holds the far-end voltage, not the supply voltage that was entered.
-                    VoltageT.Value = VoltageT.Value - BBSectionVoltDrop
+                    ' BBSectionVoltage is set to the voltage left after this section, so the
+                    ' next row's drop starts from the lower value. The input field keeps the
+                    ' supply voltage that was entered.
+                    BBSectionVoltage = BBSectionVoltage - BBSectionVoltDrop
                     ' The load still to be carried shrinks by this row's kW, so each section
                     ' carries its own tap-off plus every one after it. For rows of 30, 20 and 10
                     ' kW, the sections carry 60, 30 and 10 kW.
