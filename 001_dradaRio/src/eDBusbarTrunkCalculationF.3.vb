@@ -58,8 +58,11 @@ Partial Public Class eDBusbarTrunkCalculationF
         End If
     End Sub
     Private Sub ChangeLaodDataB_Click(sender As Object, e As EventArgs) Handles ChangeLoadB.Click
-        ' A row must be selected here; SelectedRows(0) is read with no count check. Only the first
-        ' selected row is changed.
+        ' A row must be selected here. Only the first selected row is changed.
+        If LoadDataGridT.SelectedRows.Count <= 0 Then
+            dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Select Load to Change", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
+            Exit Sub
+        End If
         LoadDataGridT.SelectedRows(0).Cells("kWGT").Value = LoadT.Value
         LoadDataGridT.SelectedRows(0).Cells("DistanceGT").Value = DistanceT.Value
         eDTapOffLoadFlyout.Close()
@@ -132,11 +135,11 @@ Partial Public Class eDBusbarTrunkCalculationF
             EEartCondQuaTT.Value = IIf(IsDBNull(eDSelectBusbarDGT.SelectedRows(0).Cells("External Earth Conductor Quantity").Value) = True, Nothing, eDSelectBusbarDGT.SelectedRows(0).Cells("External Earth Conductor Quantity").Value)
             EEartCondCossAreaTT.Value = IIf(IsDBNull(eDSelectBusbarDGT.SelectedRows(0).Cells("External Earth Conductor Cross Section Area (sq mm)").Value) = True, Nothing, eDSelectBusbarDGT.SelectedRows(0).Cells("External Earth Conductor Cross Section Area (sq mm)").Value)
             SupplierTT.WatermarkText = IIf(IsDBNull(eDSelectBusbarDGT.SelectedRows(0).Cells("Supplier").Value) = True, Nothing, eDSelectBusbarDGT.SelectedRows(0).Cells("Supplier").Value)
-            ' Resistance, reactance and impedance have no DBNull guard. These three library
-            ' columns must hold a number for the selected busbar.
-            BusbarResistanceTT.Value = eDSelectBusbarDGT.SelectedRows(0).Cells("Resistance (microOhm/Mtr)").Value
-            BusbarReactanceTT.Value = eDSelectBusbarDGT.SelectedRows(0).Cells("Reactance (microOhm/Mtr)").Value
-            BusbarImpedanceTT.Value = eDSelectBusbarDGT.SelectedRows(0).Cells("Impedance (microOhm/Mtr)").Value
+            ' Resistance, reactance and impedance use the same DBNull guard, so a missing value
+            ' shows as 0.
+            BusbarResistanceTT.Value = IIf(IsDBNull(eDSelectBusbarDGT.SelectedRows(0).Cells("Resistance (microOhm/Mtr)").Value) = True, Nothing, eDSelectBusbarDGT.SelectedRows(0).Cells("Resistance (microOhm/Mtr)").Value)
+            BusbarReactanceTT.Value = IIf(IsDBNull(eDSelectBusbarDGT.SelectedRows(0).Cells("Reactance (microOhm/Mtr)").Value) = True, Nothing, eDSelectBusbarDGT.SelectedRows(0).Cells("Reactance (microOhm/Mtr)").Value)
+            BusbarImpedanceTT.Value = IIf(IsDBNull(eDSelectBusbarDGT.SelectedRows(0).Cells("Impedance (microOhm/Mtr)").Value) = True, Nothing, eDSelectBusbarDGT.SelectedRows(0).Cells("Impedance (microOhm/Mtr)").Value)
             ' The summary is built after all the fields are filled, because it reads them back
             ' from the controls. For example, a 630 A, 1.1 kV, 50 kA busbar reads "630A, …, 1.1
             ' kV,, 50 kA, Supplier: …".
