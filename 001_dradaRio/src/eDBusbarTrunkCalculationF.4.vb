@@ -92,9 +92,12 @@ Partial Public Class eDBusbarTrunkCalculationF
         LoadDataGridT.Rows(LoadDataGridT.Rows.Count - 1).Cells("VoltagePerGT").Value = eDRow("Grid Voltage (%)")
         LoadDataGridT.Rows(LoadDataGridT.Rows.Count - 1).Cells("DropVGT").Value = eDRow("Grid Drop (V)")
         LoadDataGridT.Rows(LoadDataGridT.Rows.Count - 1).Cells("DropPerGT").Value = eDRow("Grid Drop (%)")
-        ' Remarks is read last, so exiting here still leaves every other field loaded.
-        If IsNothing(eDRow("Remarks")) Then Exit Sub
-        RemarksT.Text = eDRow("Remarks")
+        ' A null Remarks clears the text box, so no text from a previous design stays.
+        If IsNothing(eDRow("Remarks")) OrElse IsDBNull(eDRow("Remarks")) Then
+            RemarksT.Text = ""
+        Else
+            RemarksT.Text = eDRow("Remarks")
+        End If
     End Sub
     Private Sub eDProjectCalculationRetrieve()
         SavedDataGridT.Rows.Clear()
@@ -167,6 +170,7 @@ Partial Public Class eDBusbarTrunkCalculationF
         ' All stored rows for the selected design are fetched, one per load.
         dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Busbar Trunking Calculations").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
         Dim eDRecordCount As Integer
+        LoadDataGridT.Rows.Clear()
         For eDRecordCount = 0 To dradaRioRecordRow.Count - 1
             eDOpenProjectParameters(dradaRioRecordRow(eDRecordCount))
         Next
