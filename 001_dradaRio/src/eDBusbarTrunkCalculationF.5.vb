@@ -117,13 +117,14 @@ Partial Public Class eDBusbarTrunkCalculationF
         Try
 
             '// Open Selected Project (Scratch Work) File. 
-            Dim eDXmlDataReader As New System.Xml.XmlTextReader(My.Forms.eDMainF.eDOpenDlg.Tag.ToString())
+            Using eDXmlDataReader As New System.Xml.XmlTextReader(My.Forms.eDMainF.eDOpenDlg.Tag.ToString())
             ' Clearing the resolver stops the reader from fetching any external DTD or entity that
             ' the chosen file refers to, so loading reads only the file itself.
             eDXmlDataReader.XmlResolver = Nothing
 
             '// Load XML File Into DataSet 
             eDData.ReadXml(eDXmlDataReader)
+            End Using
 
             '// Check If Loaded External Project File Table Name Is "Busbar Trunking Calculations" 
             If eDData.Tables(0).TableName = "Busbar Trunking Calculations" Then
@@ -196,11 +197,16 @@ Partial Public Class eDBusbarTrunkCalculationF
         '// Rows Count 
         Dim RowCount As Integer = LoadDataGridT.Rows.Count - 1
 
+        '// Separate Table For Scratch Work Rows 
+        Dim eDSaveTable As System.Data.DataTable = dradaRioProjectToolsDataSet.Tables("Busbar Trunking Calculations").Clone()
+        Dim eDSaveSet As New System.Data.DataSet(dradaRioProjectToolsDataSet.DataSetName)
+        eDSaveSet.Tables.Add(eDSaveTable)
+
         '// Populate Project Title Block Information 
         For I As Integer = 0 To RowCount
 
             '// Save Project Parameters To Data Set 
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Busbar Trunking Calculations").Rows.Add()
+            dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
 
             '// Save Project Title Block 
             eDSaveProjectParameters(dradaRioRecordRow(0), I)
@@ -208,7 +214,7 @@ Partial Public Class eDBusbarTrunkCalculationF
         Next 'Rows 
 
         '// Write External Calculation File 
-        dradaRioProjectToolsDataSet.Tables("Busbar Trunking Calculations").WriteXml(My.Forms.eDMainF.eDOpenDlg.Tag, True)
+        eDSaveTable.WriteXml(My.Forms.eDMainF.eDOpenDlg.Tag, True)
 
         '// Update Change On MainForm If Not All Data Is Saved 
         Me.TextExtra = "" : Me.Tag = "Data Modified"
