@@ -54,6 +54,7 @@ Partial Public Class eDCableSelectionLVF
             dradaRioReportXLSConnection _
             = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
             dradaRioReportXLSConnection.Open()
+            Try
 
             ' The header fields come from the first row of this table. At least one saved
             ' calculation must exist, because the only check is the grid selection test at the
@@ -142,8 +143,10 @@ Partial Public Class eDCableSelectionLVF
                 eDCellNo = eDCellNo + 1
             Next
 
-            dradaRioReportXLSConnection.Close()
             eDCanvasT = Nothing
+            Finally
+                dradaRioReportXLSConnection.Close()
+            End Try
 
             dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
         End If
@@ -162,7 +165,7 @@ Partial Public Class eDCableSelectionLVF
                     ' The empty row added above takes every column value of the selected
                     ' calculation, including its Design ID. The next line then overwrites that ID
                     ' with the suffixed one.
-                    dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Cable Selection - LV System").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")(0).ItemArray.ToArray
+                    dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Cable Selection - LV System").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & "", "'", "''") & "'")(0).ItemArray.ToArray
                     dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDNo
                     eDProjectCalculationRetrieve()
                     TextExtra = ""
@@ -178,7 +181,7 @@ Partial Public Class eDCableSelectionLVF
                     ' DataRow.Delete only marks the table row as deleted, or drops it at once if
                     ' it was added since the last AcceptChanges. The grid row is removed
                     ' separately on the next lines because the grid is not rebuilt here.
-                    dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Cable Selection - LV System").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+                    dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Cable Selection - LV System").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & "", "'", "''") & "'")
                     dradaRioRecordRow(0).Delete()
                     .Rows.Remove(.SelectedRows(0))
                     Tag = "Data Modified"
