@@ -35,6 +35,7 @@ Partial Public Class eDCableSelectionLVF
         ' as column names, so addresses such as D9 refer to the actual sheet cells.
         dradaRioReportXLSConnection = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
 
         ' Cable labels are D9 to D15.
         dradaRioReportExcelCellWrite("CableCompare", "D9", eDWorkSheet.Cells.Item("D9").Data)      'Input CableLabel
@@ -63,7 +64,9 @@ Partial Public Class eDCableSelectionLVF
         dradaRioReportExcelCellWrite("CableCompare", "E24", eDWorkSheet.Cells.Item("E24").Data)
         dradaRioReportExcelCellWrite("CableCompare", "E25", eDWorkSheet.Cells.Item("E25").Data)
 
-        dradaRioReportXLSConnection.Close()
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
 
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Calculation Exported To Excel Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
 
@@ -96,8 +99,8 @@ Partial Public Class eDCableSelectionLVF
             TrefoilTouchingCB.Enabled = True
             TrefoilTouchingCB.Checked = True
 
-            ' Columns 1 to 6 are the single-core trefoil or touching arrangements.
-            For j As Integer = 1 To 6
+            ' Columns 1 to 5 are the single-core trefoil or touching arrangements.
+            For j As Integer = 1 To 5
                 eDSelectDataGrid.Columns.Item(j).ReadOnly = False                                                   '  Trefoil or Touching Arrangement Enabled On Datagrid to Select
                 eDSelectDataGrid.Columns.Item(j).DefaultCellStyle.ForeColor = Color.Blue
             Next
@@ -105,6 +108,13 @@ Partial Public Class eDCableSelectionLVF
             For j As Integer = 6 To 15
                 eDSelectDataGrid.Columns.Item(j).DefaultCellStyle.ForeColor = Color.Gray
             Next
+
+            If eDSelectDataGrid.SelectedCells.Count > 0 Then
+                If eDSelectDataGrid.CurrentCell.ReadOnly = True Then
+                    eDSelectDataGrid.CurrentCell.Selected = False
+                    GFT.WatermarkText = ""
+                End If
+            End If
 
         Else
             TrefoilTouchingCB.Enabled = False
@@ -395,6 +405,8 @@ Partial Public Class eDCableSelectionLVF
     ''' </summary>
     Private Sub eDCableImageRings()
 
+        Dim previousImage As Image = CableLVImageTTT.Image
+
         If CoreTTT.SelectedItem.ToString = "1c" And PhaseConductorShapeTTT.SelectedItem.ToString = "round" Then
             CableLVImageTTT.Image = eDImageList.Images(0)
 
@@ -429,6 +441,10 @@ Partial Public Class eDCableSelectionLVF
 
         End If
 
+        If previousImage IsNot Nothing AndAlso previousImage IsNot CableLVImageTTT.Image Then
+            previousImage.Dispose()
+        End If
+
         ' Ring coordinates are in image pixels; stretching scales them with the picture.
         CableLVImageTTT.SizeMode = PictureBoxSizeMode.StretchImage
         CableLVImageTTT.Refresh()
@@ -443,63 +459,69 @@ Partial Public Class eDCableSelectionLVF
                 ' 182→160→138 wide) and about 10 px top and bottom (12→22→32, 225→205→185 high).
                 ' With a 10 px pen, the rings nearly touch. A transparent pen leaves the picture
                 ' unchanged.
-                myGraphic.DrawEllipse(New Pen(Brushes.Transparent, 10), 35, 12, 182, 225)  'Outer Sheath if Not Checked
-                myGraphic.DrawEllipse(New Pen(Brushes.Transparent, 10), 46, 22, 160, 205)   'Armour if Not Checked
-                myGraphic.DrawEllipse(New Pen(Brushes.Transparent, 10), 56, 32, 138, 185)   'Filler if Not Checked
+                DrawRing(myGraphic, Brushes.Transparent, 10, 35, 12, 182, 225)  'Outer Sheath if Not Checked
+                DrawRing(myGraphic, Brushes.Transparent, 10, 46, 22, 160, 205)   'Armour if Not Checked
+                DrawRing(myGraphic, Brushes.Transparent, 10, 56, 32, 138, 185)   'Filler if Not Checked
             End Using
 
         ElseIf OuterSheathCheckTTT.Checked = True And ArmourCheckTTT.Checked = False And FillersCheckTTT.Checked = False Then
             Using myGraphic = Graphics.FromImage(CableLVImageTTT.Image)
-                myGraphic.DrawEllipse(New Pen(Brushes.Red, 10), 35, 12, 182, 225)  'Outer Sheath if  Checked
-                myGraphic.DrawEllipse(New Pen(Brushes.Transparent, 10), 46, 22, 160, 205)
-                myGraphic.DrawEllipse(New Pen(Brushes.Transparent, 10), 56, 32, 138, 185)
+                DrawRing(myGraphic, Brushes.Red, 10, 35, 12, 182, 225)  'Outer Sheath if  Checked
+                DrawRing(myGraphic, Brushes.Transparent, 10, 46, 22, 160, 205)
+                DrawRing(myGraphic, Brushes.Transparent, 10, 56, 32, 138, 185)
             End Using
 
         ElseIf OuterSheathCheckTTT.Checked = False And ArmourCheckTTT.Checked = True And FillersCheckTTT.Checked = False Then
             Using myGraphic = Graphics.FromImage(CableLVImageTTT.Image)
-                myGraphic.DrawEllipse(New Pen(Brushes.Magenta, 10), 35, 12, 182, 225)  'Armour if Checked
-                myGraphic.DrawEllipse(New Pen(Brushes.Transparent, 10), 46, 22, 160, 205)
-                myGraphic.DrawEllipse(New Pen(Brushes.Transparent, 10), 56, 32, 138, 185)
+                DrawRing(myGraphic, Brushes.Magenta, 10, 35, 12, 182, 225)  'Armour if Checked
+                DrawRing(myGraphic, Brushes.Transparent, 10, 46, 22, 160, 205)
+                DrawRing(myGraphic, Brushes.Transparent, 10, 56, 32, 138, 185)
             End Using
 
         ElseIf OuterSheathCheckTTT.Checked = False And ArmourCheckTTT.Checked = False And FillersCheckTTT.Checked = True Then
             Using myGraphic = Graphics.FromImage(CableLVImageTTT.Image)
-                myGraphic.DrawEllipse(New Pen(Brushes.Yellow, 10), 35, 12, 182, 225)  'Fillers if  Checked
-                myGraphic.DrawEllipse(New Pen(Brushes.Transparent, 10), 46, 22, 160, 205)
-                myGraphic.DrawEllipse(New Pen(Brushes.Transparent, 10), 56, 32, 138, 185)
+                DrawRing(myGraphic, Brushes.Yellow, 10, 35, 12, 182, 225)  'Fillers if  Checked
+                DrawRing(myGraphic, Brushes.Transparent, 10, 46, 22, 160, 205)
+                DrawRing(myGraphic, Brushes.Transparent, 10, 56, 32, 138, 185)
             End Using
 
         ElseIf OuterSheathCheckTTT.Checked = True And ArmourCheckTTT.Checked = True And FillersCheckTTT.Checked = False Then
             Using myGraphic = Graphics.FromImage(CableLVImageTTT.Image)
-                myGraphic.DrawEllipse(New Pen(Brushes.Red, 10), 35, 12, 182, 225)  'Outer Sheath and armour Checked
-                myGraphic.DrawEllipse(New Pen(Brushes.Magenta, 10), 46, 22, 160, 205)
-                myGraphic.DrawEllipse(New Pen(Brushes.Transparent, 10), 56, 32, 138, 185)
+                DrawRing(myGraphic, Brushes.Red, 10, 35, 12, 182, 225)  'Outer Sheath and armour Checked
+                DrawRing(myGraphic, Brushes.Magenta, 10, 46, 22, 160, 205)
+                DrawRing(myGraphic, Brushes.Transparent, 10, 56, 32, 138, 185)
             End Using
 
         ElseIf OuterSheathCheckTTT.Checked = True And ArmourCheckTTT.Checked = True And FillersCheckTTT.Checked = True Then
             Using myGraphic = Graphics.FromImage(CableLVImageTTT.Image)
-                myGraphic.DrawEllipse(New Pen(Brushes.Red, 10), 35, 12, 182, 225) ' Outer, Armour, Filler
-                myGraphic.DrawEllipse(New Pen(Brushes.Magenta, 10), 46, 22, 160, 205)
-                myGraphic.DrawEllipse(New Pen(Brushes.Yellow, 10), 56, 32, 138, 185)
+                DrawRing(myGraphic, Brushes.Red, 10, 35, 12, 182, 225) ' Outer, Armour, Filler
+                DrawRing(myGraphic, Brushes.Magenta, 10, 46, 22, 160, 205)
+                DrawRing(myGraphic, Brushes.Yellow, 10, 56, 32, 138, 185)
             End Using
 
         ElseIf OuterSheathCheckTTT.Checked = True And ArmourCheckTTT.Checked = False And FillersCheckTTT.Checked = True Then
             Using myGraphic = Graphics.FromImage(CableLVImageTTT.Image)
-                myGraphic.DrawEllipse(New Pen(Brushes.Red, 10), 35, 12, 182, 225) 'Outer Sheath and Filler Checked
-                myGraphic.DrawEllipse(New Pen(Brushes.Yellow, 10), 46, 22, 160, 205)
-                myGraphic.DrawEllipse(New Pen(Brushes.Transparent, 10), 56, 32, 138, 185)
+                DrawRing(myGraphic, Brushes.Red, 10, 35, 12, 182, 225) 'Outer Sheath and Filler Checked
+                DrawRing(myGraphic, Brushes.Yellow, 10, 46, 22, 160, 205)
+                DrawRing(myGraphic, Brushes.Transparent, 10, 56, 32, 138, 185)
             End Using
         ElseIf OuterSheathCheckTTT.Checked = False And ArmourCheckTTT.Checked = True And FillersCheckTTT.Checked = True Then
             Using myGraphic = Graphics.FromImage(CableLVImageTTT.Image)
-                myGraphic.DrawEllipse(New Pen(Brushes.Magenta, 10), 35, 12, 182, 225) ' Armour and Filler Checked
-                myGraphic.DrawEllipse(New Pen(Brushes.Yellow, 10), 46, 22, 160, 205)
-                myGraphic.DrawEllipse(New Pen(Brushes.Transparent, 10), 56, 32, 138, 185)
+                DrawRing(myGraphic, Brushes.Magenta, 10, 35, 12, 182, 225) ' Armour and Filler Checked
+                DrawRing(myGraphic, Brushes.Yellow, 10, 46, 22, 160, 205)
+                DrawRing(myGraphic, Brushes.Transparent, 10, 56, 32, 138, 185)
             End Using
         End If
 
         ' A second refresh is needed because the rings were drawn into the image after the box
         ' last painted it.
         CableLVImageTTT.Refresh()
+    End Sub
+
+    Private Shared Sub DrawRing(ByVal g As Graphics, ByVal ringBrush As Brush, ByVal penWidth As Single, ByVal x As Integer, ByVal y As Integer, ByVal w As Integer, ByVal h As Integer)
+        Using ringPen As New Pen(ringBrush, penWidth)
+            g.DrawEllipse(ringPen, x, y, w, h)
+        End Using
     End Sub
 
 
