@@ -139,8 +139,11 @@ Partial Public Class eDCableSelectionLVF
             ' With no resolver, the reader does not fetch external DTDs or entities named in the
             ' file.
             eDSchemeReader.XmlResolver = Nothing
-            ProjectToolsDataSet.ReadXml(eDSchemeReader)
-            eDSchemeReader.Close()
+            Try
+                ProjectToolsDataSet.ReadXml(eDSchemeReader)
+            Finally
+                eDSchemeReader.Close()
+            End Try
             ' Only the first table is checked, and it must carry the table name that eDSaveProject
             ' writes. Only its first row is loaded.
             If ProjectToolsDataSet.Tables(0).TableName = "Cable Selection - LV System" Then
@@ -170,11 +173,12 @@ Partial Public Class eDCableSelectionLVF
             System.IO.File.Create(eDMainF.eDOpenDlg.Tag).Close()
         End If
 
-        ' The new row is filled by eDSaveProjectParameters before the table is written. WriteXml
-        ' writes every row the table holds at that moment.
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Cable Selection - LV System").Rows.Add()
+        ' The new row is filled by eDSaveProjectParameters in an empty copy of the table, so the
+        ' file holds only this calculation and the project's table is left as it is.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Cable Selection - LV System").Clone()
+        dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
         eDSaveProjectParameters(dradaRioRecordRow(0))
-        dradaRioProjectToolsDataSet.Tables("Cable Selection - LV System").WriteXml(eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         Me.TextExtra = ""
         Me.Tag = "Data Modified"
         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
