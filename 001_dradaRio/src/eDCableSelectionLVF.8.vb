@@ -48,9 +48,9 @@ Partial Public Class eDCableSelectionLVF
                 Exit Sub
             End If
         Else
-            ' Writing to element 0 requires dradaRioRecordRow to already hold at least one slot;
-            ' the new row becomes the target.
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Cable Selection - LV System").Rows.Add()
+            ' dradaRioRecordRow is replaced by a one-element array holding the new row, which
+            ' becomes the target.
+            dradaRioRecordRow = New System.Data.DataRow() {dradaRioProjectToolsDataSet.Tables("Cable Selection - LV System").Rows.Add()}
         End If
         eDSaveProjectParameters(dradaRioRecordRow(0))
         CableConfigurationG.ValuesPrimary.Description = "Design ID: " & DesignIDT.Text
