@@ -69,9 +69,10 @@ Partial Public Class eDCableSelectionLVF
         ' row 1 plain data rather than column names, so A1 can be written like any other cell.
         dradaRioGlobals.dradaRioReportXLSConnection = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
 
-        ' The connection stays open for all the cell writes below and is closed only after the
-        ' last one.
+        ' The connection stays open for all the cell writes below and is closed after the last
+        ' one, or as soon as any step fails.
         dradaRioGlobals.dradaRioReportXLSConnection.Open()
+        Try
 
         ' The design is looked up by the grid's current row. Single quotes are doubled so an ID
         ' with an apostrophe still forms a valid filter, e.g. A'1 becomes [Design ID]='A''1'.
@@ -166,23 +167,23 @@ Partial Public Class eDCableSelectionLVF
             dradaRioGlobals.dradaRioReportExcelCellWrite("CableSizing", "B55", Math.Round(dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting Full Load Current"), 2))
             dradaRioGlobals.dradaRioReportExcelCellWrite("CableSizing", "B56", Math.Round(dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting Over All Derated Current"), 2))
             dradaRioGlobals.dradaRioReportExcelCellWrite("CableSizing", "B57", dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting Neutral Current (Harmonics)"))
-            dradaRioGlobals.dradaRioReportExcelCellWrite("CableSizing", "B58", IIf(IsDBNull(dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting Actual Short Circuit Current")), 0, Math.Round(dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting Actual Short Circuit Current"), 2)))
+            dradaRioGlobals.dradaRioReportExcelCellWrite("CableSizing", "B58", If(IsDBNull(dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting Actual Short Circuit Current")), 0, Math.Round(dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting Actual Short Circuit Current"), 2)))
             ' The remarks are split into parts 0, 1 and 2, which go to B59, B60 and B61. A part
             ' that comes back as Nothing is written as 0. IIf evaluates both branches, so
             ' dradaRioShowParticularString runs twice for each cell.
             dradaRioGlobals.dradaRioReportExcelCellWrite("CableSizing", "B59", IIf(dradaRioGlobals.dradaRioShowParticularString(dradaRioGlobals.dradaRioRecordRow(0).Item("Remarks"), 0, 1) = Nothing, 0, dradaRioGlobals.dradaRioShowParticularString(dradaRioGlobals.dradaRioRecordRow(0).Item("Remarks"), 0, 1)))
             dradaRioGlobals.dradaRioReportExcelCellWrite("CableSizing", "B60", IIf(dradaRioGlobals.dradaRioShowParticularString(dradaRioGlobals.dradaRioRecordRow(0).Item("Remarks"), 1, 1) = Nothing, 0, dradaRioGlobals.dradaRioShowParticularString(dradaRioGlobals.dradaRioRecordRow(0).Item("Remarks"), 1, 1)))
             dradaRioGlobals.dradaRioReportExcelCellWrite("CableSizing", "B61", IIf(dradaRioGlobals.dradaRioShowParticularString(dradaRioGlobals.dradaRioRecordRow(0).Item("Remarks"), 2, 1) = Nothing, 0, dradaRioGlobals.dradaRioShowParticularString(dradaRioGlobals.dradaRioRecordRow(0).Item("Remarks"), 2, 1)))
-            dradaRioGlobals.dradaRioReportExcelCellWrite("CableSizing", "B63", IIf(IsDBNull(dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting Nominal Voltage Drop")), 0, Math.Round(dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting Nominal Voltage Drop"), 3)))
+            dradaRioGlobals.dradaRioReportExcelCellWrite("CableSizing", "B63", If(IsDBNull(dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting Nominal Voltage Drop")), 0, Math.Round(dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting Nominal Voltage Drop"), 3)))
             dradaRioGlobals.dradaRioReportExcelCellWrite("CableSizing", "B64", dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting Starting Voltage Drop"))
             ' This builds a readable cable description. For example, 2 cables, 4 cores, 95,
             ' Copper, XLPE, Armoured gives "2No. 4X 95mm² Copper XLPE ArmouredCable". The text is
             ' joined directly to the values, so it carries only the spaces written here.
             dradaRioGlobals.dradaRioReportExcelCellWrite("CableSizing", "B65", dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting No of Cables (Based on Loading Condition)") & "No. " & dradaRioGlobals.dradaRioRecordRow(0).Item("Cores") & "X " & dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting Cable Size (Based on Loading Condition)") & "mm² " & dradaRioGlobals.dradaRioRecordRow(0).Item("Phase Conductor Material") & " " & dradaRioGlobals.dradaRioRecordRow(0).Item("Insulation Type") & " " & dradaRioGlobals.dradaRioRecordRow(0).Item("Armour") & "Cable")
-            dradaRioGlobals.dradaRioReportExcelCellWrite("CableSizing", "B66", dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting No of Cables (Based on S C Condition)") & "No. " & dradaRioGlobals.dradaRioRecordRow(0).Item("Cores") & "X " & dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting Cable Size (Based on S C Condition)") & "mm² " & dradaRioGlobals.dradaRioRecordRow(0).Item("Phase Conductor Material") & " " & dradaRioGlobals.dradaRioRecordRow(0).Item("Insulation Type") & " " & dradaRioGlobals.dradaRioRecordRow(0).Item("Armour") & "(" & "Cable")
-            dradaRioGlobals.dradaRioReportExcelCellWrite("CableSizing", "B67", dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting No of Cables (Based on Nominal Voltage Drop)") & "No. " & dradaRioGlobals.dradaRioRecordRow(0).Item("Cores") & "X " & dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting Cable Size (Based on Nominal Voltage Drop)") & "mm² " & dradaRioGlobals.dradaRioRecordRow(0).Item("Phase Conductor Material") & " " & dradaRioGlobals.dradaRioRecordRow(0).Item("Insulation Type") & " " & dradaRioGlobals.dradaRioRecordRow(0).Item("Armour") & "(" & "Cable")
-            dradaRioGlobals.dradaRioReportExcelCellWrite("CableSizing", "B68", dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting No of Cables (Based on Starting Voltage Drop)") & "No. " & dradaRioGlobals.dradaRioRecordRow(0).Item("Cores") & "X " & dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting Cable Size (Based on Starting Voltage Drop)") & "mm² " & dradaRioGlobals.dradaRioRecordRow(0).Item("Phase Conductor Material") & " " & dradaRioGlobals.dradaRioRecordRow(0).Item("Insulation Type") & " " & dradaRioGlobals.dradaRioRecordRow(0).Item("Armour") & "(" & "Cable")
-            dradaRioGlobals.dradaRioReportExcelCellWrite("CableSizing", "B69", dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting No of Cables (Selection)") & "No. " & dradaRioGlobals.dradaRioRecordRow(0).Item("Cores") & "X " & dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting Cable Size (Selection)") & "mm² " & dradaRioGlobals.dradaRioRecordRow(0).Item("Phase Conductor Material") & " " & dradaRioGlobals.dradaRioRecordRow(0).Item("Insulation Type") & " " & dradaRioGlobals.dradaRioRecordRow(0).Item("Armour") & "(" & "Cable")
+            dradaRioGlobals.dradaRioReportExcelCellWrite("CableSizing", "B66", dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting No of Cables (Based on S C Condition)") & "No. " & dradaRioGlobals.dradaRioRecordRow(0).Item("Cores") & "X " & dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting Cable Size (Based on S C Condition)") & "mm² " & dradaRioGlobals.dradaRioRecordRow(0).Item("Phase Conductor Material") & " " & dradaRioGlobals.dradaRioRecordRow(0).Item("Insulation Type") & " " & dradaRioGlobals.dradaRioRecordRow(0).Item("Armour") & "Cable")
+            dradaRioGlobals.dradaRioReportExcelCellWrite("CableSizing", "B67", dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting No of Cables (Based on Nominal Voltage Drop)") & "No. " & dradaRioGlobals.dradaRioRecordRow(0).Item("Cores") & "X " & dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting Cable Size (Based on Nominal Voltage Drop)") & "mm² " & dradaRioGlobals.dradaRioRecordRow(0).Item("Phase Conductor Material") & " " & dradaRioGlobals.dradaRioRecordRow(0).Item("Insulation Type") & " " & dradaRioGlobals.dradaRioRecordRow(0).Item("Armour") & "Cable")
+            dradaRioGlobals.dradaRioReportExcelCellWrite("CableSizing", "B68", dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting No of Cables (Based on Starting Voltage Drop)") & "No. " & dradaRioGlobals.dradaRioRecordRow(0).Item("Cores") & "X " & dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting Cable Size (Based on Starting Voltage Drop)") & "mm² " & dradaRioGlobals.dradaRioRecordRow(0).Item("Phase Conductor Material") & " " & dradaRioGlobals.dradaRioRecordRow(0).Item("Insulation Type") & " " & dradaRioGlobals.dradaRioRecordRow(0).Item("Armour") & "Cable")
+            dradaRioGlobals.dradaRioReportExcelCellWrite("CableSizing", "B69", dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting No of Cables (Selection)") & "No. " & dradaRioGlobals.dradaRioRecordRow(0).Item("Cores") & "X " & dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting Cable Size (Selection)") & "mm² " & dradaRioGlobals.dradaRioRecordRow(0).Item("Phase Conductor Material") & " " & dradaRioGlobals.dradaRioRecordRow(0).Item("Insulation Type") & " " & dradaRioGlobals.dradaRioRecordRow(0).Item("Armour") & "Cable")
             dradaRioGlobals.dradaRioReportExcelCellWrite("CableSizing", "B71", dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting Phase Conductor Size"))
             dradaRioGlobals.dradaRioReportExcelCellWrite("CableSizing", "B72", dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting Neutral Conductor Size"))
             dradaRioGlobals.dradaRioReportExcelCellWrite("CableSizing", "B73", dradaRioGlobals.dradaRioRecordRow(0).Item("Resulting Phase Conductor Material"))
@@ -212,7 +213,9 @@ Partial Public Class eDCableSelectionLVF
         End If
 
         ' The connection is closed whether or not a design row was found.
-        dradaRioGlobals.dradaRioReportXLSConnection.Close()
+        Finally
+            dradaRioGlobals.dradaRioReportXLSConnection.Close()
+        End Try
 
         dradaRioGlobals.dradaRioTaskDLG(dradaRioGlobals.dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information)
 
