@@ -37,6 +37,7 @@ Partial Public Class eDCableSelectionMVF
         ' by plain references such as A1. The Jet provider runs only in a 32-bit process.
         dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
 
         ' The header fields use Rows(0) only, so the table must hold at least one row by this
         ' point. The file has already been created.
@@ -121,9 +122,11 @@ Partial Public Class eDCableSelectionMVF
             dradaRioReportExcelCellWrite("CableSummary-Technical", "AF" & eDCellNo.ToString, dradaRioProjectToolsReportTable.Rows(eDRecordNo).Item("Remarks"))
             eDCellNo += 1
         Next
-        ' The connection is closed only after every record is written. Clearing the local
+        ' The connection is closed once the records are written, or when a write fails. Clearing the local
         ' reference leaves the data set's table untouched.
-        dradaRioReportXLSConnection.Close()
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
         dradaRioProjectToolsReportTable = Nothing
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
     End Sub
@@ -137,7 +140,7 @@ Partial Public Class eDCableSelectionMVF
             ' The new row is added empty first. The original's values are then copied into it as
             ' an array, and only the Design ID is replaced.
             dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Cable Selection - MV System").Rows.Add()
-            dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Cable Selection - MV System").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")(0).ItemArray.ToArray()
+            dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Cable Selection - MV System").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value.ToString.Replace("'", "''") & "'")(0).ItemArray.ToArray()
             ' The copy's ID is the original ID with the three-digit number appended, e.g. "MV-01"
             ' and 457 give "MV-01457".
             dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & dradaRioRandomNo
@@ -155,7 +158,7 @@ Partial Public Class eDCableSelectionMVF
                 ' The row is looked up by its Design ID. Delete marks it as deleted in the
                 ' DataTable rather than removing it at once. The grid row is removed by hand
                 ' because the grid is not rebuilt here.
-                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Cable Selection - MV System").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Cable Selection - MV System").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value.ToString.Replace("'", "''") & "'")
                 dradaRioRecordRow(0).Delete()
                 SavedDataGridT.Rows.Remove(SavedDataGridT.SelectedRows(0))
                 Tag = "Data Modified"
@@ -175,19 +178,17 @@ Partial Public Class eDCableSelectionMVF
         For c As Integer = 0 To eDSelectDataGrid.Columns.Count - 1 Step 1
             eDSelectDataGrid.Columns(c).ReadOnly = True
         Next
-        ' Single-core cables offer only trefoil touching and columns 1 to 6. Multi-core cables
+        ' Single-core cables offer only trefoil touching and columns 1 to 5. Multi-core cables
         ' offer horizontal or tier formation and columns 6 to 15.
         If CoreT.Text = "1C" Then
             HorizontalFormationCB.Enabled = False
             TierFormationCB.Enabled = False
             TrefoilTouchingCB.Enabled = True
             TrefoilTouchingCB.Checked = True
-            For n As Integer = 1 To 6
+            For n As Integer = 1 To 5
                 eDSelectDataGrid.Columns(n).ReadOnly = False
                 eDSelectDataGrid.Columns(n).DefaultCellStyle.ForeColor = Color.Blue
             Next
-            ' Column 6 is set by both loops, so the second loop's setting wins. For 1C it stays
-            ' editable but is painted gray.
             For n As Integer = 6 To 15
                 eDSelectDataGrid.Columns(n).DefaultCellStyle.ForeColor = Color.Gray
             Next
@@ -205,14 +206,14 @@ Partial Public Class eDCableSelectionMVF
                 eDSelectDataGrid.Columns(n).ReadOnly = False
                 eDSelectDataGrid.Columns(n).DefaultCellStyle.ForeColor = Color.Blue
             Next
-            ' After the columns are re-locked, a selected cell may now sit in a read-only column.
-            ' Its selection is dropped and GFT.WatermarkText is cleared, so OK does not copy a
-            ' factor from the other layout into GroupFactorDFT.
-            If eDSelectDataGrid.SelectedCells.Count > 0 Then
-                If eDSelectDataGrid.CurrentCell.ReadOnly = True Then
-                    eDSelectDataGrid.CurrentCell.Selected = False
-                    GFT.WatermarkText = ""
-                End If
+        End If
+        ' After the columns are re-locked, a selected cell may now sit in a read-only column.
+        ' Its selection is dropped and GFT.WatermarkText is cleared, so OK does not copy a
+        ' factor from the other layout into GroupFactorDFT.
+        If eDSelectDataGrid.SelectedCells.Count > 0 Then
+            If eDSelectDataGrid.CurrentCell.ReadOnly = True Then
+                eDSelectDataGrid.CurrentCell.Selected = False
+                GFT.WatermarkText = ""
             End If
         End If
 
