@@ -356,7 +356,7 @@ Partial Public Class eDCableSelectionMVF
         ' named in the file. Any exception gives the same "not a calculation file" message,
         ' including one from a file with no tables or rows.
         Try
-            Dim eDXMLFileReader As New Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+            Using eDXMLFileReader As New Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
             eDXMLFileReader.XmlResolver = Nothing
             eDProjectDataSet.ReadXml(eDXMLFileReader)
             ' A file is accepted only if its first table has this exact name, and only that
@@ -367,6 +367,7 @@ Partial Public Class eDCableSelectionMVF
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", Windows.Forms.MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, Windows.Forms.MessageBoxIcon.None) ' Function Message Box
                 Exit Sub
             End If
+            End Using
         Catch ex As Exception
             dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", Windows.Forms.MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, Windows.Forms.MessageBoxIcon.None) ' Function Message Box
             Exit Sub
@@ -393,9 +394,10 @@ Partial Public Class eDCableSelectionMVF
         End If
 
         '=============================================================== Input Data from Grids
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Cable Selection - MV System").Rows.Add() ' Creates a New Row in the Data Table for Writing
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Cable Selection - MV System").Clone() ' An empty copy of the table, so the file holds only this calculation
+        dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()} ' Creates a New Row in the copy for Writing
         eDSaveProjectParameters(dradaRioRecordRow(0))
-        dradaRioProjectToolsDataSet.Tables("Cable Selection - MV System").WriteXml(eDMainF.eDOpenDlg.Tag) ' Writes the Table to the XML File
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag) ' Writes the Table to the XML File
         Me.TextExtra = ""
         Me.Tag = "Data Modified"
         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", Windows.Forms.MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, Windows.Forms.MessageBoxIcon.None) ' Function Message Box
