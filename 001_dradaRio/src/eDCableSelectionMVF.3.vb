@@ -243,6 +243,7 @@ Partial Public Class eDCableSelectionMVF
         ElseIf InstalationMethodT.SelectedItem.ToString = "Duct" Then
             AmbientTempT.Enabled = True
             AmbientTempT.Text = "40"
+            If AmbientTempT.SelectedItem IsNot Nothing Then AmbientTempT_SelectionChangeCommitted(sender, e)
             GroundTempT.Enabled = False
             SoilThermalT.Enabled = False
             LayingDepthT.Enabled = False
@@ -254,6 +255,7 @@ Partial Public Class eDCableSelectionMVF
         ElseIf InstalationMethodT.SelectedItem.ToString = "Air" Then
             AmbientTempT.Enabled = True
             AmbientTempT.Text = "40"
+            If AmbientTempT.SelectedItem IsNot Nothing Then AmbientTempT_SelectionChangeCommitted(sender, e)
             GroundTempT.Enabled = False
             SoilThermalT.Enabled = False
             LayingDepthT.Enabled = False
