@@ -44,7 +44,7 @@ Partial Public Class eDCableSelectionMVF
          ' Example: 100 A at 95 % efficiency and load factor 1 gives 105.26 A. The next line
          ' starts from this scaled value, so swapping the two lines changes the starting current.
          FullLoadCurrentTT.Value = FullLoadCurrentTT.Value * (100 / MotorEfficiencyT.Value) * LoadFactorT.Value
-         StartingCurrentTT.Value = FullLoadCurrentTT.Value * InrushAmpT.Value * (100 / MotorEfficiencyT.Value) * LoadFactorT.Value
+         StartingCurrentTT.Value = FullLoadCurrentTT.Value * InrushAmpT.Value
       Else
          ' Only the watermark is set here. A StartingCurrentTT.Value left from an earlier
          ' motorised run stays in place.
@@ -57,8 +57,9 @@ Partial Public Class eDCableSelectionMVF
          ' 200 × 0.2 × 3 = 120 A. This uses the phase current before the band adjustment below.
          HarmonicsCurrentTT.Value = FullLoadCurrentTT.Value * (ThirdHarmonicPT.Value / 100) * 3
          ' From 0 to 15 % the current is unchanged. Above 15 % only 1C cores are accepted: up to
-         ' 45 % the current is divided by 0.86 (200 A becomes 232.56 A), and above 45 % it is
-         ' divided by 1. At 0 % or below no branch matches and no message is shown.
+         ' 33 % the phase current is divided by 0.86 (200 A becomes 232.56 A); above 33 % the
+         ' neutral current is used instead, divided by 0.86 up to 45 % and by 1 above 45 %.
+         ' At 0 % or below no branch matches and no message is shown.
          If ThirdHarmonicPT.Value > 0 And ThirdHarmonicPT.Value <= 15 Then
             FullLoadCurrentTT.Value = FullLoadCurrentTT.Value
          ElseIf ThirdHarmonicPT.Value > 15 And ThirdHarmonicPT.Value <= 33 Then
@@ -70,14 +71,14 @@ Partial Public Class eDCableSelectionMVF
             End If
          ElseIf ThirdHarmonicPT.Value > 33 And ThirdHarmonicPT.Value <= 45 Then
             If CoreT.Text = "1C" Then
-               FullLoadCurrentTT.Value = FullLoadCurrentTT.Value / 0.86
+               FullLoadCurrentTT.Value = HarmonicsCurrentTT.Value / 0.86
             Else
                dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Select Cable Core To Match : Neutral Conductor = Phase Conductor", MessageBoxIcon.Warning, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Information : Select Proper Busbar", Nothing, MessageBoxIcon.Information)
                Exit Sub
             End If
          ElseIf ThirdHarmonicPT.Value > 45 Then
             If CoreT.Text = "1C" Then
-               FullLoadCurrentTT.Value = FullLoadCurrentTT.Value / 1
+               FullLoadCurrentTT.Value = HarmonicsCurrentTT.Value / 1
             Else
                dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Select Cable Core To Match : Neutral Conductor = Phase Conductor", MessageBoxIcon.Warning, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Information : Select Proper Busbar", Nothing, MessageBoxIcon.Information)
                Exit Sub
