@@ -146,9 +146,12 @@ Partial Public Class eDCableSelectionMVF
         CableSizeVDT = eDDataTableView.Item(eDRecordNo).Item("Phase Conductor Size (sq mm)")
         NoOfCablesVDTT.WatermarkText = NoOfCablesVDT & " No. X " & CableSizeVDT & " mm²"
         CableSizeSelectedT = eDDataTableView.Item(eDRecordNo).Item("Phase Conductor Size (sq mm)")
-        ' The chosen count covers both load and running drop. The starting-drop count is merged in
-        ' later, after loss and withstand are already worked out from this value.
+        ' The chosen count covers both load and running drop, and also the starting drop when the
+        ' load is motorised. Loss and withstand are worked out from this value.
         NoOfCablesSelectedMVT = Math.Max(NoOfCablesLoadT, NoOfCablesVDT)
+        If MotorisedCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked Then
+            NoOfCablesSelectedMVT = Math.Max(NoOfCablesSelectedMVT, NoOfCablesSVDT)
+        End If
         NoOfCablesSelectedTT.WatermarkText = NoOfCablesSelectedMVT & " No. X " & CableSizeSelectedT & " mm²"
         If PhaseT.Text = "1" Then
             ' The loss per run is (I/n)² times the run resistance, then multiplied by n runs and
@@ -181,7 +184,7 @@ Partial Public Class eDCableSelectionMVF
             CableSizeSVDT = eDDataTableView.Item(eDRecordNo).Item("Phase Conductor Size (sq mm)")
             NoOfCablesSVDTT.WatermarkText = NoOfCablesSVDT & " No. X " & CableSizeSVDT & " mm²"
 
-            NoOfCablesSelectedMVT = Math.Max(NoOfCablesSelectedTT.Value, NoOfCablesSVDT)
+            NoOfCablesSelectedMVT = Math.Max(NoOfCablesSelectedMVT, NoOfCablesSVDT)
             NoOfCablesSelectedTT.WatermarkText = NoOfCablesSelectedMVT & " No. X " & CableSizeSelectedT & " mm²"
         End If
         ' The summary uses the final count, including the starting-drop count when the load is
