@@ -191,9 +191,9 @@ Partial Public Class eDCableSelectionMVF
                 ' followed by that unit.
                 SavedDataGridT.Rows(eDRecordNo).Cells("LoadT").Value = .Item("Operating  Load") & " " & .Item("Operating  Load Unit")
                 ' This builds the same cable description as the result group, e.g. 2 cables, 3
-                ' cores, 240 gives "2 Nos. x 3 x 240 mm² ...". System comes from the form's
-                ' SystemT, not from this row, so every row shows the same System.
-                SavedDataGridT.Rows(eDRecordNo).Cells("SizeT").Value = .Item("Resulting No of Cables (Selection)") & " Nos. x " & .Item("Cores") & " x " & .Item("Resulting Cable Size (Selection)") & " mm² " & .Item("Phase Conductor Material") & "(" & .Item("Insulation Type") & ")" & "(" & SystemT.Text & ")" & "(" & .Item("Resulting Voltage Rating Earth") & "kV" & ") (" & .Item("Armour") & ")"
+                ' cores, 240 gives "2 Nos. x 3 x 240 mm² ...". System comes from this row's
+                ' own System column.
+                SavedDataGridT.Rows(eDRecordNo).Cells("SizeT").Value = .Item("Resulting No of Cables (Selection)") & " Nos. x " & .Item("Cores") & " x " & .Item("Resulting Cable Size (Selection)") & " mm² " & .Item("Phase Conductor Material") & "(" & .Item("Insulation Type") & ")" & "(" & .Item("System") & ")" & "(" & .Item("Resulting Voltage Rating Earth") & "kV" & ") (" & .Item("Armour") & ")"
 
             End With
         Next
