@@ -14,7 +14,7 @@ Partial Public Class eDCalculationofCrossBondingofEHVCableF
             ' ToTable with True keeps only distinct combinations of these four columns, so
             ' identical entries show once in the grid.
             eDDataTable = .DefaultView.ToTable(True, "Design ID", "Project Name", "Revision No", "Revision Date")
-            For p = 0 To .Rows.Count - 1
+            For p = 0 To eDDataTable.Rows.Count - 1
                 SavedDataGridT.Rows.Add()
                 SavedDataGridT.Rows.Item(p).HeaderCell.Value = Convert.ToString(p + 1)
                 SavedDataGridT.Rows.Item(p).Height = 20
@@ -145,7 +145,10 @@ Partial Public Class eDCalculationofCrossBondingofEHVCableF
             Dim eDRandomNumber As Integer
             ' This gives a whole number from 100 to 999. For example, Rnd() = 0.5 gives Int(900 *
             ' 0.5 + 100) = 550, so "CB-01" becomes "CB-01550".
-            eDRandomNumber = Int((999 - 100 + 1) * Rnd() + 100)
+            Randomize()
+            Do
+                eDRandomNumber = Int((999 - 100 + 1) * Rnd() + 100)
+            Loop While dradaRioProjectToolsDataSet.Tables("Cross Bonding of EHV Cable IEC:60287").Select("[Design ID]=" & "'" & (Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value) & eDRandomNumber).Replace("'", "''") & "'").Length > 0
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then
                 ' The new row is added first and then filled from the source row. The Design ID is
                 ' replaced last, because copying ItemArray also copies the original ID.
