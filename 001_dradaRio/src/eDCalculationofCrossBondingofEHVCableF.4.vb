@@ -85,7 +85,7 @@ Partial Public Class eDCalculationofCrossBondingofEHVCableF
         dradaRioReportExcelCellWrite("CableSizingEHV", "B45", eDWorkSheet.Cells("B45").Data)
         dradaRioReportExcelCellWrite("CableSizingEHV", "B46", eDWorkSheet.Cells("B46").Data)
         dradaRioReportExcelCellWrite("CableSizingEHV", "B47", eDWorkSheet.Cells("B47").Data)
-        dradaRioReportExcelCellWrite("CableSizingEHV", "B48", eDWorkSheet.Cells("B49").Data)
+        dradaRioReportExcelCellWrite("CableSizingEHV", "B48", eDWorkSheet.Cells("B48").Data)
 
         dradaRioReportXLSConnection.Close()
 
@@ -100,7 +100,7 @@ Partial Public Class eDCalculationofCrossBondingofEHVCableF
         eDPopUpForm.Controls.Clear()
         eDPopUpForm.Controls.Add(eDSelectEHVDGT)
         eDSelectEHVDGT.Dock = DockStyle.Fill
-        eDPopUpForm.Text = eDPopUpForm.Text + "Select EHV Cable"
+        eDPopUpForm.Text = "Select EHV Cable"
         eDPopUpForm.Height = 500
         eDPopUpForm.Width = 700
         eDPopUpForm.FormBorderStyle = FormBorderStyle.Sizable
@@ -138,7 +138,7 @@ Partial Public Class eDCalculationofCrossBondingofEHVCableF
             CableCoreT.Text = IIf(IsDBNull(eDSelectEHVDGT.SelectedRows(0).Cells("Cores").Value), 0, eDSelectEHVDGT.SelectedRows(0).Cells("Cores").Value)
             CableOverallDiaT.Value = IIf(IsDBNull(eDSelectEHVDGT.SelectedRows(0).Cells("Overall Diameter (mm)").Value), 0, eDSelectEHVDGT.SelectedRows(0).Cells("Overall Diameter (mm)").Value)
             CableSheathThicknessT.Value = IIf(IsDBNull(eDSelectEHVDGT.SelectedRows(0).Cells("Nominal Thickness of Outer Sheath (mm)").Value), 0, eDSelectEHVDGT.SelectedRows(0).Cells("Nominal Thickness of Outer Sheath (mm)").Value)
-            InputsG.ValuesPrimary.Description = CableSizeT.Value & " sqmm, " & SystemVoltageT.Value & " kV, " & CableCoreT.WatermarkText
+            InputsG.ValuesPrimary.Description = CableSizeT.Value & " sqmm, " & SystemVoltageT.Value & " kV, " & CableCoreT.Text
             ' Hiding the modal pop-up ends its ShowDialog call. That lets
             ' eDSelectEHVConfigurationB_Click continue and move the grid back to eD1.
             eDPopUpForm.Hide()
@@ -174,7 +174,7 @@ Partial Public Class eDCalculationofCrossBondingofEHVCableF
             Return
         End If
         Try
-            Dim MyReader As New Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+            Using MyReader As New Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
             ' With no resolver, external DTDs and entities named in the file are not fetched while
             ' reading.
             MyReader.XmlResolver = Nothing
@@ -186,6 +186,7 @@ Partial Public Class eDCalculationofCrossBondingofEHVCableF
             Else : dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Information, "Ok")
                 Return
             End If
+            End Using
         Catch ex As Exception
             dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Information, "Ok")
             Return
@@ -212,11 +213,12 @@ Partial Public Class eDCalculationofCrossBondingofEHVCableF
             End If
         End If
 
-        ' Each save appends a row to the shared table, and WriteXml writes every row the table
-        ' holds. Opening a project reads only Rows(0).
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Cross Bonding of EHV Cable IEC:60287").Rows.Add
+        ' The row is added to an empty copy of the table, so the file holds only this calculation
+        ' and the project table gets no extra row. Opening a project reads only Rows(0).
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Cross Bonding of EHV Cable IEC:60287").Clone()
+        dradaRioRecordRow(0) = eDSaveTable.Rows.Add
         eDSaveProjectParameters(dradaRioRecordRow(0))
-        dradaRioProjectToolsDataSet.Tables("Cross Bonding of EHV Cable IEC:60287").WriteXml(eDMainF.eDOpenDlg.Tag) ' Save DataSet as XML data
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag) ' Save DataSet as XML data
         Me.TextExtra = ""
         Me.Tag = "Data Modified"
         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Information, "Ok")
