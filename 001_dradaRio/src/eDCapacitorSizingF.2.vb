@@ -247,6 +247,7 @@ Partial Public Class eDCapacitorSizingF
                 dradaRioComboWdth = dradaRioComboNewWidth
             End If
         Next
+        dradaRioComboGraphics.Dispose()
         dradaRioComboBox.DropDownWidth = dradaRioComboWdth
     End Sub
 
