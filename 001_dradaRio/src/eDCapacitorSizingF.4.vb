@@ -236,11 +236,11 @@ Partial Public Class eDCapacitorSizingF
         ' this, an ID containing a quote breaks the Select.
         dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Capacitor Sizing").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
 
-        ' A single stored row is loaded with -1, so only the scalar fields are filled. With
-        ' several rows, each one fills the form and adds its bank row, and the last row's scalar
-        ' values remain.
+        ' A single stored row saved without banks (bank rating 0) is loaded with -1, so only the
+        ' scalar fields are filled. With several rows, each one fills the form and adds its bank row,
+        ' and the last row's scalar values remain.
         If dradaRioRecordRow.Count = 1 Then
-            eDOpenProjectParameters(dradaRioRecordRow(0), -1)
+            eDOpenProjectParameters(dradaRioRecordRow(0), If(IsDBNull(dradaRioRecordRow(0).Item("Bank Rating At Rated Voltage (kVAR)")) OrElse dradaRioRecordRow(0).Item("Bank Rating At Rated Voltage (kVAR)") = 0, -1, 0))
         Else
             For eDi As Integer = 0 To dradaRioRecordRow.Count - 1 Step 1
                 eDOpenProjectParameters(dradaRioRecordRow(eDi), eDi)
