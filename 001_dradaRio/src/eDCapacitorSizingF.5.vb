@@ -27,7 +27,7 @@ Partial Public Class eDCapacitorSizingF
             ' This returns every row sharing the Design ID, one per bank entry. Row 0 supplies the
             ' header, inputs, results and bank totals, and all rows feed the bank table. At least
             ' one row must match, because row 0 is read without a check.
-            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Capacitor Sizing").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Capacitor Sizing").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
             ' An existing file at the target path is deleted and rebuilt from the template, so no
             ' cells from an earlier export survive. The half-second pause sits between the delete
             ' and the re-creation.
@@ -65,9 +65,10 @@ Partial Public Class eDCapacitorSizingF
             ' only loads in a 32-bit process. HDR=NO stops the first row from being taken as
             ' column names, so cells such as A1 can be written like any other.
             dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
-            ' The connection stays open for every cell write below and is closed only after the
-            ' scheme's block completes.
+            ' The connection stays open for every cell write below and is closed once the
+            ' scheme's block completes or a write fails.
             dradaRioReportXLSConnection.Open()
+            Try
 
             ' Each scheme writes to its own sheet with its own cell map. These addresses must
             ' match the template exactly. Load inputs run B11-B23 and results B25-B38. Metering
@@ -256,9 +257,11 @@ Partial Public Class eDCapacitorSizingF
                     Next
             End Select
 
-            ' The close and the success message are reached only after every write for the scheme
-            ' has returned.
-            dradaRioReportXLSConnection.Close()
+            ' The close always runs; the success message is reached only after every write for
+            ' the scheme has returned.
+            Finally
+                dradaRioReportXLSConnection.Close()
+            End Try
             dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
 
         Else
