@@ -50,7 +50,9 @@ Partial Public Class eDCapacitorSizingF
         If SavedDataGridT.SelectedRows.Count = 1 Then
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(8), "Delete Calculation?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Permanently Deletes Calculation", Nothing, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
                 dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Capacitor Sizing").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
-                dradaRioRecordRow(0).Delete()
+                For Each TempRow As DataRow In dradaRioRecordRow
+                    TempRow.Delete()
+                Next
                 ' The grid row is removed directly rather than by reloading the saved list.
                 SavedDataGridT.Rows.Remove(SavedDataGridT.SelectedRows(0))
                 Me.Tag = "Data Modified"
@@ -160,8 +162,12 @@ Partial Public Class eDCapacitorSizingF
             ' This counts capacitor units, the sum of the quantities, not grid rows.
             TotalBankStagesTT.Value += BankkVARGTTT.Rows(i).Cells("BankQuantityGT").Value
         Next
-        ' When the grid is empty, both totals are zero and this divides zero by zero.
-        OverallBankPReducedTT.Value = (TotalBankRatingOVTT.Value / TotalBankRatingRVTT.Value) * 100
+        ' When the grid is empty, both totals are zero and the overall figure is set to zero.
+        If TotalBankRatingRVTT.Value = 0 Then
+            OverallBankPReducedTT.Value = 0
+        Else
+            OverallBankPReducedTT.Value = (TotalBankRatingOVTT.Value / TotalBankRatingRVTT.Value) * 100
+        End If
         ' This is only a warning. The stages stay in the grid even when their operating-voltage
         ' output exceeds the bank rating.
         If CapacitorBankRatingFinalTT.Value < TotalBankRatingOVTT.Value Then
@@ -171,9 +177,9 @@ Partial Public Class eDCapacitorSizingF
 #End Region
 
     Private Sub eDBankStageFlyoutHG_Click(sender As Object, e As EventArgs) Handles eDBankStageFlyoutHG.Click
-        If Not IsDBNull(BankRatedVTT.Value) Then
+        If BankRatedVTT.ValueObject Is Nothing Then
             ' The stage rated voltage is pre-filled from the bank's capacitor voltage rating when
-            ' the flyout header is clicked.
+            ' it is empty and the flyout header is clicked.
             BankRatedVTT.Value = CapacitorVoltageRatingT.Value
 
         End If
@@ -189,7 +195,7 @@ Partial Public Class eDCapacitorSizingF
 
     Private Sub eDOpenProject_Click(sender As Object, e As EventArgs) Handles eDOpenProject.Click
         Dim TempXMLData As New DataSet
-        Dim TempXMLDataReader As XmlTextReader
+        Dim TempXMLDataReader As XmlTextReader = Nothing
         ' An empty return means the dialog was cancelled. The chosen path is read back from
         ' eDMainF.eDOpenDlg.Tag.
         If dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "" Then Return
@@ -204,6 +210,7 @@ Partial Public Class eDCapacitorSizingF
                 ' The stage grid is cleared before loading, so opened stages replace the current
                 ' ones instead of appending to them.
                 BankkVARGTTT.Rows.Clear()
+            End If
                 If TempXMLData.Tables(0).TableName = "Capacitor Sizing" Then
                     For Each DataRow In TempXMLData.Tables(0).Rows
                         ' Each row is passed with the total row count, since every row carries one
@@ -214,10 +221,11 @@ Partial Public Class eDCapacitorSizingF
                     dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
                     Exit Sub
                 End If
-            End If
         Catch ex As Exception
             dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
             Exit Sub
+        Finally
+            If TempXMLDataReader IsNot Nothing Then TempXMLDataReader.Close()
         End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
         eDTabControl.SelectedIndex = 0
@@ -233,20 +241,20 @@ Partial Public Class eDCapacitorSizingF
         Else
             IO.File.Create(eDMainF.eDOpenDlg.Tag).Close()
         End If
+        Dim TempTable As DataTable = dradaRioProjectToolsDataSet.Tables("Capacitor Sizing").Clone()
         ' With no stages, one row is still saved so the form-level inputs are kept in the file.
         If BankkVARGTTT.Rows.Count = 0 Then
-            ' New rows go into the shared "Capacitor Sizing" table and stay there after saving.
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Capacitor Sizing").Rows.Add()
+            ' New rows go into a copy of the "Capacitor Sizing" table layout, not the shared table.
+            dradaRioRecordRow(0) = TempTable.Rows.Add()
             eDSaveProjectParameters(dradaRioRecordRow(0), 0)
         Else
             For i = 0 To BankkVARGTTT.Rows.Count - 1
-                dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Capacitor Sizing").Rows.Add()
+                dradaRioRecordRow(0) = TempTable.Rows.Add()
                 eDSaveProjectParameters(dradaRioRecordRow(0), i)
             Next
         End If
-        ' This writes the whole table, including every row already held in it, not just the rows
-        ' added above.
-        dradaRioProjectToolsDataSet.Tables("Capacitor Sizing").WriteXml(eDMainF.eDOpenDlg.Tag)
+        ' This writes only the rows added above.
+        TempTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         Me.TextExtra = ""
         Me.Tag = "Data Modified"
         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
