@@ -193,6 +193,7 @@ Partial Public Class eDCostCalculationF
             dradaRioComboNewWidth = CInt(dradaRioComboGraphics.MeasureString(dradaRioComboBox.Items(i).ToString(), dradaRioComboFont).Width) + dradaRioComboVScrollWidth
             If dradaRioComboWdth < dradaRioComboNewWidth Then dradaRioComboWdth = dradaRioComboNewWidth
         Next i
+        dradaRioComboGraphics.Dispose()
         dradaRioComboBox.DropDownWidth = dradaRioComboWdth
     End Sub
 
@@ -253,8 +254,8 @@ Partial Public Class eDCostCalculationF
                                "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.Error)
             End If
         End If
-        ' Assumes the list just filled holds at least one designation.
-        DesignationT.SelectedIndex = 0
+        ' Selected only when the list just filled holds at least one designation.
+        If DesignationT.Items.Count > 0 Then DesignationT.SelectedIndex = 0
         Calculate()
     End Sub
 
