@@ -8,10 +8,13 @@ Imports Microsoft.VisualBasic
 Partial Public Class eDCostCalculationF
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
+    Private eDCalculateFailed As Boolean
+
     Private Sub SGAdd_Click(sender As Object, e As EventArgs) Handles SGAdd.Click
         If Not dradaRioInputValidityCheck(dradaRioErrorMsgHeader(3), "Null Paramter Is Not Allowed", New Control() {ShapeT, MaterialT, DesignationT, LengthT, QtyT}) Then Exit Sub
 
         Calculate()
+        If eDCalculateFailed Then Exit Sub
 
         ' The new row is added last, so Rows.Count - 1 addresses it in the lines below.
         eMemberDataGrid.Rows.Add()
@@ -49,6 +52,7 @@ Partial Public Class eDCostCalculationF
         Calculate()
     End Sub
     Private Sub Calculate()
+        eDCalculateFailed = False
         ' Each shape matches at most one of the blocks below. A shape outside these names leaves
         ' every weight field unchanged.
         If ShapeT.Text = "STRIP" Or ShapeT.Text = "WIRE" Or ShapeT.Text = "ROD" Then
@@ -63,6 +67,7 @@ Partial Public Class eDCostCalculationF
                 ' = 7.85.
                 GrossWeightT.Value = (WeightT.Value * QtyT.Value * LengthT.Value)
             Else
+                eDCalculateFailed = True
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "STRIP/WIRE/ROD Library Data Not Available!!! ", MessageBoxIcon.Error, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.Error)
                 Exit Sub
             End If
@@ -87,6 +92,7 @@ Partial Public Class eDCostCalculationF
                 End Select
                 GrossWeightT.Value = (WeightT.Value * QtyT.Value * LengthT.Value)
             Else
+                eDCalculateFailed = True
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "ANGLE - Library Data Not Available!!! ", MessageBoxIcon.Error, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.Error)
                 Exit Sub
             End If
@@ -104,6 +110,7 @@ Partial Public Class eDCostCalculationF
                 End Select
                 GrossWeightT.Value = (WeightT.Value * QtyT.Value * LengthT.Value)
             Else
+                eDCalculateFailed = True
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "BEAM - Library Data Not Available!!! ", MessageBoxIcon.Error, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.Error)
                 Exit Sub
             End If
@@ -121,6 +128,7 @@ Partial Public Class eDCostCalculationF
                 End Select
                 GrossWeightT.Value = (WeightT.Value * QtyT.Value * LengthT.Value)
             Else
+                eDCalculateFailed = True
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "CHANNEL - Library Data Not Available!!! ", MessageBoxIcon.Error, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.Error)
             End If
         End If
