@@ -83,6 +83,7 @@ Partial Public Class eDDCCableSizingCalculationF
             dradaRioComboNewWidth = CInt(dradaRioComboGraphics.MeasureString(dradaRioComboBox.Items(i).ToString(), dradaRioComboFont).Width) + dradaRioComboVScrollWidth
             If dradaRioComboWdth < dradaRioComboNewWidth Then dradaRioComboWdth = dradaRioComboNewWidth
         Next
+        dradaRioComboGraphics.Dispose()
         dradaRioComboBox.DropDownWidth = CInt(dradaRioComboWdth)
     End Sub
 
@@ -164,9 +165,9 @@ MoreParaLbl:
         For eDRowIndex = 0 To eDDataTableView.Count - 1
             Select Case InstalationMethodT.Text
                 Case "On Surface"
-                    eDCableCurrentRating = eDDataTableView.Item(eDRowIndex).Item("Current Rating On Surface (Amp)")
+                    eDCableCurrentRating = If(IsDBNull(eDDataTableView.Item(eDRowIndex).Item("Current Rating On Surface (Amp)")), 0, eDDataTableView.Item(eDRowIndex).Item("Current Rating On Surface (Amp)"))
                 Case "Air"
-                    eDCableCurrentRating = eDDataTableView.Item(eDRowIndex).Item("Current Rating In Air (Amp)")
+                    eDCableCurrentRating = If(IsDBNull(eDDataTableView.Item(eDRowIndex).Item("Current Rating In Air (Amp)")), 0, eDDataTableView.Item(eDRowIndex).Item("Current Rating In Air (Amp)"))
             End Select
             ' A zero or negative rating in any row that is reached stops the whole search instead
             ' of skipping that row. If the installation method matches neither case, the rating
@@ -246,7 +247,7 @@ ResultLbl:
         dradaRioRecordRow = eDDataTable.Select("[PID]=" & eDDCCableDataGDTT.SelectedRows(0).Cells("PID").Value)
         ' Each required library field must be present and non-zero. Otherwise the user is told and
         ' nothing is recalculated.
-        If IsDBNull(dradaRioRecordRow(0).Item("Resistance At PVC-70 °C XLPE-90 °C (Ohm/km)")) OrElse dradaRioRecordRow(0).Item("Resistance At PVC-70 °C XLPE-90 °C (Ohm/km)") = 0 Then
+        If IsDBNull(dradaRioRecordRow(0).Item("Conductor DC Resistance (Ohm/km at 20°C)")) OrElse dradaRioRecordRow(0).Item("Conductor DC Resistance (Ohm/km at 20°C)") = 0 Then
             dradaRioTaskDLG(dradaRioErrorMsgHeader(2), "Resistance Data Is Not Available For Selected Cable Size", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, "Update Library Data", MessageBoxIcon.Information)
             Exit Sub
         End If
