@@ -159,10 +159,7 @@ Partial Public Class eDDCCableSizingCalculationF
         ImpedanceTT.Value = eDRow.Item("Impedance")
         SCWithstandCapacityTT.Value = eDRow.Item("S C Withstand Capacity")
         SupplierTT.WatermarkText = eDRow.Item("Supplier")
-        If IsNothing(eDRow.Item("Remarks")) Then
-        Else
-            RemarksT.Text = eDRow.Item("Remarks")
-        End If
+        RemarksT.Text = Convert.ToString(eDRow.Item("Remarks"))
 
     End Sub
 
