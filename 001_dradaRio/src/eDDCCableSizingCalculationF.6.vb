@@ -280,9 +280,10 @@ Partial Public Class eDDCCableSizingCalculationF
     Try
       ' DTD processing is prohibited, so a file containing a DTD throws here and is reported as
       ' not a calculation file.
-      Dim XmlRead As New XmlTextReader((eDMainF.eDOpenDlg.Tag).ToString)
-      XmlRead.DtdProcessing = DtdProcessing.Prohibit
-      dradaRioDataset.ReadXml(XmlRead)
+      Using XmlRead As New XmlTextReader((eDMainF.eDOpenDlg.Tag).ToString)
+        XmlRead.DtdProcessing = DtdProcessing.Prohibit
+        dradaRioDataset.ReadXml(XmlRead)
+      End Using
       ' Only the first table's name is checked, and only its first row is loaded. An empty table
       ' makes Rows(0) throw, which the Catch reports the same way.
       If dradaRioDataset.Tables(0).TableName = "DC Cable Sizing Calculation" Then
@@ -321,11 +322,12 @@ Partial Public Class eDDCCableSizingCalculationF
       IO.File.Create(eDMainF.eDOpenDlg.Tag).Close()
     End If
 
-    ' Each save adds a new row to the shared project table. WriteXml writes every row the table
-    ' holds at that moment, including rows added by earlier saves.
-    dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("DC Cable Sizing Calculation").Rows.Add()
+    ' The row is added to an empty copy of the project table, so WriteXml writes only the
+    ' current calculation and the project table gets no extra row.
+    Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("DC Cable Sizing Calculation").Clone()
+    dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
     eDSaveProjectParameters(dradaRioRecordRow(0))
-    dradaRioProjectToolsDataSet.Tables("DC Cable Sizing Calculation").WriteXml(eDMainF.eDOpenDlg.Tag)
+    eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
 
     TextExtra = ""
     Tag = "Data Modified"
