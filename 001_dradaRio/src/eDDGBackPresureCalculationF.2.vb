@@ -275,7 +275,8 @@ Partial Public Class eDDGBackPresureCalculationF
         SilencerBackpressTT.Value = eDRow("Silencer Back Pressure")
         TotalExhuastBackpresTT.Value = eDRow("Total Exhuast System Back Pressure")
 
-        If IsNothing(eDRow("Remarks")) Then
+        If IsDBNull(eDRow("Remarks")) Then
+            RemarksT.Text = ""
         Else
             RemarksT.Text = eDRow("Remarks")
         End If
@@ -356,6 +357,7 @@ Partial Public Class eDDGBackPresureCalculationF
             dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("DG Set Exhaust Pipe Back Pressure").Select _
                                      ("[Design ID]='" & Replace(CStr(SavedDataGridT.CurrentRow.Cells("DesignID").Value & ""), "'", "''") & "'")
             Call eDOpenProjectParameters(dradaRioRecordRow(0))
+            Me.TextExtra = ""
             eDTabControl.SelectedIndex = 0
             SavedTabT.Enabled = True
         End If
