@@ -161,6 +161,7 @@ Partial Public Class eDDGCostManagerF
             End If
         Next
 
+        dradaRioComboGraphics.Dispose()
         dradaRioComboBox.DropDownWidth = CInt(dradaRioComboWdth)
     End Sub
 
