@@ -217,7 +217,7 @@ Partial Public Class eDDGCostManagerF
         eDXMLFileInput = New DataSet()
         If dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "" Then Exit Sub
         Try
-            Dim eDXMLFile As New Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+            Using eDXMLFile As New Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
             ' A file that contains a DTD now throws while it is read. It then gets the same
             ' message as a file that is not a calculation file.
             eDXMLFile.DtdProcessing = DtdProcessing.Prohibit
@@ -230,6 +230,7 @@ Partial Public Class eDDGCostManagerF
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
                 Exit Sub
             End If
+            End Using
         Catch ex As Exception
             dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
             Exit Sub
