@@ -22,6 +22,7 @@ Partial Public Class eDDGSetFoundationSizingF
             dradaRioComboNewWidth = CInt(dradaRioComboGraphics.MeasureString(dradaRioComboBox.Items(dradaRioItem).ToString(), dradaRioComboFont).Width) + dradaRioComboVScrollWidth
             If (dradaRioComboWdth < dradaRioComboNewWidth) Then dradaRioComboWdth = dradaRioComboNewWidth
         Next
+        dradaRioComboGraphics.Dispose()
         dradaRioComboBox.DropDownWidth = CInt(dradaRioComboWdth)
     End Sub
 
@@ -108,9 +109,9 @@ Partial Public Class eDDGSetFoundationSizingF
             FoundationWidthFtTT.Value = FoundationWidthFtTT.Value * 0.3048
             FoundationDepthTT.Value = FoundationDepthTT.Value * 0.3048
             FoundationDimentionTT.Text = ""
-            ' Substring(0, 3) keeps the first three characters of each value, so 1.2192 is shown
-            ' as "1.2".
-            FoundationDimentionTT.WatermarkText = FoundationLengthFtTT.Value.ToString.Substring(0, 3) & " x " & FoundationWidthFtTT.Value.ToString.Substring(0, 3) & " x " & FoundationDepthTT.Value.ToString.Substring(0, 3) & " Mtr."
+            ' Each value is cut to one decimal place, so 1.2192 is shown as "1.2" and 12.192 as
+            ' "12.1".
+            FoundationDimentionTT.WatermarkText = (Int(FoundationLengthFtTT.Value * 10) / 10).ToString("0.0") & " x " & (Int(FoundationWidthFtTT.Value * 10) / 10).ToString("0.0") & " x " & (Int(FoundationDepthTT.Value * 10) / 10).ToString("0.0") & " Mtr."
         Else
             DesignPermittedTT.WatermarkText = "NO"
             If (FoundationDepthTT.Value < MinFNDDepthRequiredFtTT.Value) Then
@@ -200,7 +201,7 @@ Partial Public Class eDDGSetFoundationSizingF
         LoadTT.Value = eDRow("Load")
         FoundationDimentionTT.WatermarkText = eDRow("Foundation Dimension")
         DesignPermittedTT.WatermarkText = eDRow("Design Suggestion")
-        If IsNothing(eDRow("Remarks")) Then Exit Sub Else RemarksT.Text = eDRow("Remarks")
+        If IsDBNull(eDRow("Remarks")) Then RemarksT.Text = "" Else RemarksT.Text = eDRow("Remarks")
     End Sub
 
     Private Sub eDProjectCalculationRetrieve()
