@@ -120,15 +120,16 @@ Partial Public Class eDDGSetFoundationSizingF
         If dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "" Then Exit Sub
 
         Try
-            Dim objeDTextReader As New System.Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+            Using objeDTextReader As New System.Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
             ' A file containing a DTD raises an exception here, and the Catch reports it as not
             ' being a calculation file.
             objeDTextReader.DtdProcessing = System.Xml.DtdProcessing.Prohibit
             eDProjectStreamXml.ReadXml(objeDTextReader)
-            ' Only the first table and its first row are used. A file with no tables or no rows
+            End Using
+            ' Only the first table and its last row are used. A file with no tables or no rows
             ' throws and reaches the same message.
             If eDProjectStreamXml.Tables(0).TableName = "DG Set Foundation Sizing" Then
-                eDOpenProjectParameters(eDProjectStreamXml.Tables(0).Rows(0))
+                eDOpenProjectParameters(eDProjectStreamXml.Tables(0).Rows(eDProjectStreamXml.Tables(0).Rows.Count - 1))
             Else
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
                 Exit Sub
@@ -153,11 +154,13 @@ Partial Public Class eDDGSetFoundationSizingF
         End If
 
 
-        ' WriteXml below writes every row of the table, not only the row added here. The open
-        ' handler checks this table name and reads back only Rows(0).
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("DG Set Foundation Sizing").Rows.Add()
+        ' The row is added to a copy of the table's structure, so WriteXml below writes only this
+        ' calculation and the shared table is left as it was. The open handler checks this table
+        ' name and reads back the last row.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("DG Set Foundation Sizing").Clone()
+        dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
         eDSaveProjectParameters(dradaRioRecordRow(0))
-        dradaRioProjectToolsDataSet.Tables("DG Set Foundation Sizing").WriteXml(eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         TextExtra = ""
         Tag = "Data Modified"
         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
