@@ -221,35 +221,35 @@ Partial Public Class eDDGSizingF
                     GoTo eDOutErr
                 Else
                     LoadDataGT.Rows(LoadDataGT.Rows.Count - 1).Cells("LoadNameGT").Value = eDWorkSheet.Cells("B" & CStr(eDRows)).Data
-                    If eDWorkSheet.Cells("C" & CStr(eDRows)).Data Is Nothing Or eDWorkSheet.Cells("C" & CStr(eDRows)).Data.Equals(System.DBNull.Value) Or eDWorkSheet.Cells("C" & CStr(eDRows)).Data.Equals("") Then
+                    If eDWorkSheet.Cells("C" & CStr(eDRows)).Data Is Nothing OrElse eDWorkSheet.Cells("C" & CStr(eDRows)).Data.Equals(System.DBNull.Value) OrElse eDWorkSheet.Cells("C" & CStr(eDRows)).Data.Equals("") Then
                         GoTo eDOutErr
                     Else
                         LoadDataGT.Rows(LoadDataGT.Rows.Count - 1).Cells("LoadTypeGT").Value = eDWorkSheet.Cells("C" & CStr(eDRows)).Data
                         ' Numeric columns (D, F, G, K, J, L) treat zero as missing. Text columns
                         ' (C, E, H, I) treat an empty string as missing.
-                        If eDWorkSheet.Cells("D" & CStr(eDRows)).Data Is Nothing Or eDWorkSheet.Cells("D" & CStr(eDRows)).Data.Equals(System.DBNull.Value) Or eDWorkSheet.Cells("D" & CStr(eDRows)).Data = 0 Then
+                        If eDWorkSheet.Cells("D" & CStr(eDRows)).Data Is Nothing OrElse eDWorkSheet.Cells("D" & CStr(eDRows)).Data.Equals(System.DBNull.Value) OrElse eDWorkSheet.Cells("D" & CStr(eDRows)).Data = 0 Then
                             GoTo eDOutErr
                         Else
                             LoadDataGT.Rows(LoadDataGT.Rows.Count - 1).Cells("RatingGT").Value = eDWorkSheet.Cells("D" & CStr(eDRows)).Data
-                            If eDWorkSheet.Cells("E" & CStr(eDRows)).Data Is Nothing Or eDWorkSheet.Cells("E" & CStr(eDRows)).Data.Equals(System.DBNull.Value) Or eDWorkSheet.Cells("E" & CStr(eDRows)).Data.Equals("") Then
+                            If eDWorkSheet.Cells("E" & CStr(eDRows)).Data Is Nothing OrElse eDWorkSheet.Cells("E" & CStr(eDRows)).Data.Equals(System.DBNull.Value) OrElse eDWorkSheet.Cells("E" & CStr(eDRows)).Data.Equals("") Then
                                 GoTo eDOutErr
                             Else
                                 LoadDataGT.Rows(LoadDataGT.Rows.Count - 1).Cells("UnitGT").Value = eDWorkSheet.Cells("E" & CStr(eDRows)).Data
-                                If eDWorkSheet.Cells("F" & CStr(eDRows)).Data Is Nothing Or eDWorkSheet.Cells("F" & CStr(eDRows)).Data.Equals(System.DBNull.Value) Or eDWorkSheet.Cells("F" & CStr(eDRows)).Data = 0 Then
+                                If eDWorkSheet.Cells("F" & CStr(eDRows)).Data Is Nothing OrElse eDWorkSheet.Cells("F" & CStr(eDRows)).Data.Equals(System.DBNull.Value) OrElse eDWorkSheet.Cells("F" & CStr(eDRows)).Data = 0 Then
                                     GoTo eDOutErr
                                 Else
                                     LoadDataGT.Rows(LoadDataGT.Rows.Count - 1).Cells("FullLoadPFGT").Value = eDWorkSheet.Cells("F" & CStr(eDRows)).Data
 
-                                    If eDWorkSheet.Cells("G" & CStr(eDRows)).Data Is Nothing Or eDWorkSheet.Cells("G" & CStr(eDRows)).Data.Equals(System.DBNull.Value) Or eDWorkSheet.Cells("G" & CStr(eDRows)).Data = 0 Then
+                                    If eDWorkSheet.Cells("G" & CStr(eDRows)).Data Is Nothing OrElse eDWorkSheet.Cells("G" & CStr(eDRows)).Data.Equals(System.DBNull.Value) OrElse eDWorkSheet.Cells("G" & CStr(eDRows)).Data = 0 Then
                                         GoTo eDOutErr
                                     Else
                                         LoadDataGT.Rows(LoadDataGT.Rows.Count - 1).Cells("QuantityGT").Value = eDWorkSheet.Cells("G" & CStr(eDRows)).Data
-                                        If eDWorkSheet.Cells("H" & CStr(eDRows)).Data Is Nothing Or eDWorkSheet.Cells("H" & CStr(eDRows)).Data.Equals(System.DBNull.Value) Or eDWorkSheet.Cells("H" & CStr(eDRows)).Data.Equals("") Then
+                                        If eDWorkSheet.Cells("H" & CStr(eDRows)).Data Is Nothing OrElse eDWorkSheet.Cells("H" & CStr(eDRows)).Data.Equals(System.DBNull.Value) OrElse eDWorkSheet.Cells("H" & CStr(eDRows)).Data.Equals("") Then
                                             GoTo eDOutErr
                                         Else
                                             LoadDataGT.Rows(LoadDataGT.Rows.Count - 1).Cells("LoadFactorGT").Value = eDWorkSheet.Cells("H" & CStr(eDRows)).Data
                                             'Pass the Values for Export Table
-                                            If eDWorkSheet.Cells("K" & CStr(eDRows)).Data Is Nothing Or eDWorkSheet.Cells("K" & CStr(eDRows)).Data.Equals(System.DBNull.Value) Or eDWorkSheet.Cells("K" & CStr(eDRows)).Data = 0 Then
+                                            If eDWorkSheet.Cells("K" & CStr(eDRows)).Data Is Nothing OrElse eDWorkSheet.Cells("K" & CStr(eDRows)).Data.Equals(System.DBNull.Value) OrElse eDWorkSheet.Cells("K" & CStr(eDRows)).Data = 0 Then
                                                 GoTo eDOutErr
                                             Else
                                                 LoadDataGT.Rows(LoadDataGT.Rows.Count - 1).Cells("VDPerGT").Value = eDWorkSheet.Cells("K" & CStr(eDRows)).Data
@@ -258,15 +258,15 @@ Partial Public Class eDDGSizingF
                                                 ' case in LoadTypeExpT_SelectionChangeCommitted. Any
                                                 ' other type skips columns I, J and L.
                                                 If LoadDataGT.Rows(LoadDataGT.Rows.Count - 1).Cells("LoadTypeGT").Value = "MOTORISED LOAD" Then
-                                                    If eDWorkSheet.Cells("I" & CStr(eDRows)).Data Is Nothing Or eDWorkSheet.Cells("I" & CStr(eDRows)).Data.Equals(System.DBNull.Value) Or eDWorkSheet.Cells("I" & CStr(eDRows)).Data.Equals("") Then
+                                                    If eDWorkSheet.Cells("I" & CStr(eDRows)).Data Is Nothing OrElse eDWorkSheet.Cells("I" & CStr(eDRows)).Data.Equals(System.DBNull.Value) OrElse eDWorkSheet.Cells("I" & CStr(eDRows)).Data.Equals("") Then
                                                         GoTo eDOutErr
                                                     Else
                                                         LoadDataGT.Rows(LoadDataGT.Rows.Count - 1).Cells("StarterGT").Value = eDWorkSheet.Cells("I" & CStr(eDRows)).Data
-                                                        If eDWorkSheet.Cells("J" & CStr(eDRows)).Data Is Nothing Or eDWorkSheet.Cells("J" & CStr(eDRows)).Data.Equals(System.DBNull.Value) Or eDWorkSheet.Cells("J" & CStr(eDRows)).Data = 0 Then
+                                                        If eDWorkSheet.Cells("J" & CStr(eDRows)).Data Is Nothing OrElse eDWorkSheet.Cells("J" & CStr(eDRows)).Data.Equals(System.DBNull.Value) OrElse eDWorkSheet.Cells("J" & CStr(eDRows)).Data = 0 Then
                                                             GoTo eDOutErr
                                                         Else
                                                             LoadDataGT.Rows(LoadDataGT.Rows.Count - 1).Cells("EfficiencyPerGT").Value = eDWorkSheet.Cells("J" & CStr(eDRows)).Data
-                                                            If eDWorkSheet.Cells("L" & CStr(eDRows)).Data Is Nothing Or eDWorkSheet.Cells("L" & CStr(eDRows)).Data.Equals(System.DBNull.Value) Or eDWorkSheet.Cells("L" & CStr(eDRows)).Data = 0 Then
+                                                            If eDWorkSheet.Cells("L" & CStr(eDRows)).Data Is Nothing OrElse eDWorkSheet.Cells("L" & CStr(eDRows)).Data.Equals(System.DBNull.Value) OrElse eDWorkSheet.Cells("L" & CStr(eDRows)).Data = 0 Then
                                                                 GoTo eDOutErr
                                                             Else
                                                                 LoadDataGT.Rows(LoadDataGT.Rows.Count - 1).Cells("StartingCurrentnIflGT").Value = eDWorkSheet.Cells("L" & CStr(eDRows)).Data
@@ -402,6 +402,7 @@ eDOutErr:
             dradaRioGlobals.dradaRioComboNewWidth = CInt(dradaRioGlobals.dradaRioComboGraphics.MeasureString(dradaRioGlobals.dradaRioComboBox.Items(eDComboIndex).ToString, dradaRioGlobals.dradaRioComboFont).Width) + dradaRioGlobals.dradaRioComboVScrollWidth
             If dradaRioGlobals.dradaRioComboWdth < dradaRioGlobals.dradaRioComboNewWidth Then dradaRioGlobals.dradaRioComboWdth = dradaRioGlobals.dradaRioComboNewWidth
         Next eDComboIndex
+        dradaRioGlobals.dradaRioComboGraphics.Dispose()
         dradaRioGlobals.dradaRioComboBox.DropDownWidth = dradaRioGlobals.dradaRioComboWdth
     End Sub
 
