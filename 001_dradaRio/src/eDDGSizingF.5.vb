@@ -100,9 +100,9 @@ Partial Public Class eDDGSizingF
 
                 End Select
 
-                ' Rating / PF * load factor % * quantity, e.g. 10 / 0.8 * 0.8 * 2 = 20.
+                ' Rated kW / PF * load factor % * quantity, e.g. 10 / 0.8 * 0.8 * 2 = 20.
                 LoadDataGT.Rows(Index).Cells("RatedOutputkVAGT").Value = _
-                    LoadDataGT.Rows(Index).Cells("RatingGT").Value * _
+                    LoadDataGT.Rows(Index).Cells("RatedOutputkVAGT").Value * _
                     (1 / LoadDataGT.Rows(Index).Cells("FullLoadPFGT").Value) * _
                     (LoadDataGT.Rows(Index).Cells("LoadFactorGT").Value / 100) * _
                     LoadDataGT.Rows(Index).Cells("QuantityGT").Value
@@ -114,7 +114,7 @@ Partial Public Class eDDGSizingF
                         ' below is the starting multiple times this input value.
                         LoadDataGT.Rows(Index).Cells("RatedInputkVAGT").Value = LoadDataGT.Rows(Index).Cells("RatedOutputkVAGT").Value / (LoadDataGT.Rows(Index).Cells("EfficiencyPerGT").Value * 0.01)
                         LoadDataGT.Rows(Index).Cells("StartingCurrentGT").Value = LoadDataGT.Rows(Index).Cells("StartingCurrentnIflGT").Value * _
-                             dradaRioACCurrent("KVA", LoadDataGT.Rows(Index).Cells("RatedOutputkVAGT").Value, _
+                             dradaRioACCurrent("KVA", LoadDataGT.Rows(Index).Cells("RatedInputkVAGT").Value, _
                                               PhaseT.Value, OperatingVoltageT.Text, LoadDataGT.Rows(Index).Cells("FullLoadPFGT").Value)
                         LoadDataGT.Rows(Index).Cells("StartingkVAGT").Value = LoadDataGT.Rows(Index).Cells("StartingCurrentnIflGT").Value * LoadDataGT.Rows(Index).Cells("RatedInputkVAGT").Value
 
@@ -160,7 +160,7 @@ Partial Public Class eDDGSizingF
                 dradaRioDataTableView = New DataView(dradaRioLibraryDataSet.Tables("DG Data"))
                 ' Only ratings strictly above total / overall derating are kept, e.g. 90 / 0.9
                 ' gives ratings above 100 kVA.
-                dradaRioDataTableView.RowFilter = "[Rating (kVA)] >" & eDTotaLRatedInputkW / ALTOverallDFT.Value
+                dradaRioDataTableView.RowFilter = "[Rating (kVA)] >" & (eDTotaLRatedInputkW / ALTOverallDFT.Value).ToString(System.Globalization.CultureInfo.InvariantCulture)
                 If dradaRioDataTableView.Count <= 0 Then 'Show Warning Data
                     dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "DG Set kVA Rating Is Not Available In Library", MessageBoxIcon.Information, "Ok", , , , , , , , , , "Update Library", Nothing, MessageBoxIcon.Information)
                     Return
@@ -170,14 +170,16 @@ Partial Public Class eDDGSizingF
                 dradaRioDataTableView.Sort = "[Rating (kVA)]"
 
                 'Inital Check Rating
-                dradaRioRecordRow = dradaRioLibraryDataSet.Tables("DG Data").Select("[Rating (kVA)] >" & eDTotaLRatedInputkW / ALTOverallDFT.Value & "")
+                dradaRioRecordRow = dradaRioLibraryDataSet.Tables("DG Data").Select("[Rating (kVA)] >" & (eDTotaLRatedInputkW / ALTOverallDFT.Value).ToString(System.Globalization.CultureInfo.InvariantCulture) & "")
 
                 ' Candidates are tried in the order the array holds them. The first one whose
                 ' voltage dips pass is taken for this row.
                 For Ind As Integer = 0 To dradaRioRecordRow.Count - 1
-                    ' A null XD'' leaves the cell holding the value from the previous candidate.
+                    ' A candidate with a null XD'' is skipped.
                     If Not IsDBNull(dradaRioRecordRow(Ind)("XD'' (pu)")) Then
                         LoadDataGT.Rows(Index).Cells("XddGT").Value = dradaRioRecordRow(Ind)("XD'' (pu)")
+                    Else
+                        Continue For
                     End If
                     ' Converts the per-unit Xd'' to ohms on the derated rating base. For example,
                     ' 415 V, 0.15 pu and 100 kVA at factor 1 give 415^2 / 100000 * 0.15 ≈ 0.258.
@@ -240,11 +242,11 @@ EndPoint:
 
 
         Catch ex As Exception
-            ' Execution continues after this, so the engine calculation below uses whatever
-            ' alternator rating is already present.
+            ' The run stops after this, so the engine calculation below is not done.
             dradaRioTaskDLG(dradaRioErrorMsgHeader(3), _
                             ex.Message, _
                             MessageBoxIcon.Error, "Ok", , , , , , , , , , "", "", MessageBoxIcon.Information)
+            Return
         End Try
 
         'Mechanical kVA
