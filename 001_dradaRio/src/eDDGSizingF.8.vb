@@ -153,11 +153,11 @@ Partial Public Class eDDGSizingF
                 XMLReader.DtdProcessing = DtdProcessing.Prohibit
                 ReadXMLData.ReadXml(XMLReader)
             End Using
-            LoadDataGT.Rows.Clear()
 
             ' Only the first table's name is checked to recognise a calculation file. Each of its
             ' rows is then passed to eDOpenProjectParameters in order.
             If ReadXMLData.Tables(0).TableName = "DG Set Sizing" Then
+                LoadDataGT.Rows.Clear()
                 For I00 As Int32 = 0 To ReadXMLData.Tables(0).Rows.Count - 1
                     eDOpenProjectParameters(ReadXMLData.Tables(0).Rows(I00))
                 Next I00
@@ -185,16 +185,19 @@ Partial Public Class eDDGSizingF
             File.Create(eDMainF.eDOpenDlg.Tag).Close()
         End If
 
+        ' The rows go into a copy of the table's structure, so the file holds only this
+        ' calculation and the shared table is left as it was.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("DG Set Sizing").Clone()
         For I00 As Int32 = 0 To LoadDataGT.Rows.Count - 1
-            ' Each grid row gets a new row in the "DG Set Sizing" table. eDSaveProjectParameters
+            ' Each grid row gets a new row in the "DG Set Sizing" copy. eDSaveProjectParameters
             ' fills it using the grid index.
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("DG Set Sizing").Rows.Add()
+            dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
             eDSaveProjectParameters(dradaRioRecordRow(0), I00)
         Next I00
 
         ' The file holds only this one table. Its name is what the open handler checks to accept
         ' the file.
-        dradaRioProjectToolsDataSet.Tables("DG Set Sizing").WriteXml(eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         Me.TextExtra = "" : Me.Tag = "Data Modified"
         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
     End Sub
