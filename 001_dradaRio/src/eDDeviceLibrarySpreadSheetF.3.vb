@@ -128,7 +128,7 @@ Partial Public Class eDDeviceLibrarySpreadSheetF
             ' MoveRight and MoveDown act as a pair. Whatever state this item ends in, the other
             ' takes the opposite, so exactly one direction is checked.
             Case "eDTSMMoveRight"
-                If eDTSMMoveRight.Checked Then
+                If Not eDTSMMoveRight.Checked Then
                     eDWorkSheet.SelectionForwardDirection = SelectionForwardDirection.Right
                     eDTSMMoveDown.Checked = False
                 Else
@@ -137,7 +137,7 @@ Partial Public Class eDDeviceLibrarySpreadSheetF
                 End If
 
             Case "eDTSMMoveDown"
-                If eDTSMMoveDown.Checked Then
+                If Not eDTSMMoveDown.Checked Then
                     eDWorkSheet.SelectionForwardDirection = SelectionForwardDirection.Down
                     eDTSMMoveRight.Checked = False
                 Else
