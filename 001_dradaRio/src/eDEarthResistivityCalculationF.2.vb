@@ -57,6 +57,7 @@ Partial Public Class eDEarthResistivityCalculationF
             RetrieveTabT.Text = ""
             ResultsTabT.Text = ""
             SavedTabT.Text = ""
+            GraphTabT.Text = ""
             ResultB.Text = ""
 
 
