@@ -207,7 +207,8 @@ Partial Public Class eDEarthResistivityCalculationF
         DirectionDataGridIP.Rows(DirectionDataGridIP.Rows.Count - 1).Cells("SouthWestGT").Value = eDRow("South West")
         DirectionDataGridIP.Rows(DirectionDataGridIP.Rows.Count - 1).Cells("IrregularityFactorGT").Value = eDRow("Irregularity Factor")
         DirectionDataGridIP.Rows(DirectionDataGridIP.Rows.Count - 1).Cells("AvrgResistanceGT").Value = eDRow("Resistance")
-        If IsNothing(eDRow("Remarks")) Then
+        If IsDBNull(eDRow("Remarks")) Then
+            RemarksT.Text = ""
         Else
             RemarksT.Text = eDRow("Remarks")
         End If
