@@ -16,6 +16,9 @@ Partial Public Class eDEarthResistivityCalculationF
 		' The new row goes in at the selected row's index and pushes the selected row down one, so
 		' from here the new row is found at that row's index minus one. At least one row must be
 		' selected.
+		If DirectionDataGridIP.SelectedRows.Count = 0 Then
+			Exit Sub
+		End If
 		DirectionDataGridIP.Rows.Insert(DirectionDataGridIP.SelectedRows(0).Index, 1)
 
 		' Cells ending in IGT take the typed readings from the T fields. Cells ending in GT, and
@@ -129,12 +132,12 @@ Partial Public Class eDEarthResistivityCalculationF
 		End If
 
 		Try
-			Dim dradaRioPrjReader As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+			Using dradaRioPrjReader As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
 			' With DTDs prohibited, a file that carries one throws while reading and ends in the
 			' catch below instead of loading.
 			dradaRioPrjReader.DtdProcessing = DtdProcessing.Prohibit
 			eDProjectSelectDLG.ReadXml(dradaRioPrjReader)
-			dradaRioPrjReader.Close()
+			End Using
 
 			' A file counts as a project only if its first table has the name that
 			' eDSaveProject_Click writes.
@@ -174,12 +177,15 @@ Partial Public Class eDEarthResistivityCalculationF
 		End If
 
 		Dim eDRowCount As Integer
+		' The file gets a copy of the table's columns only, so it holds this calculation alone and
+		' the project's table is left as it was.
+		Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Earth Resistivity Measurement Method").Clone()
 		For eDRowCount = 0 To DirectionDataGridIP.Rows.Count - 1
 			' Adds one table row per grid row and fills it from that grid row.
-			dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Earth Resistivity Measurement Method").Rows.Add()
+			dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
 			eDSaveProjectParameters(dradaRioRecordRow(0), eDRowCount)
 		Next
-		dradaRioProjectToolsDataSet.Tables("Earth Resistivity Measurement Method").WriteXml(eDMainF.eDOpenDlg.Tag)
+		eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
 		Me.TextExtra = ""
 		Me.Tag = "Data Modified"
 		dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
