@@ -10,7 +10,11 @@ Partial Public Class eDEarthingNetworkCalculationF
         ' happens and no message is shown.
         If SavedDataGridT.SelectedRows.Count = 1 Then
             ' Int((900 * Rnd()) + 100) gives a whole number from 100 to 999.
+            Randomize()
             Dim eDDesignID As Integer = Int((900 * Rnd()) + 100) ' Create a Unique Design ID Here
+            Do While dradaRioProjectToolsDataSet.Tables("Earthing Network Calculation").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDDesignID & "'").Length > 0
+                eDDesignID = Int((900 * Rnd()) + 100)
+            Loop
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Asterisk, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then
                 ' Every saved row of the design is copied: a blank row is added, filled with the source row's
                 ' values (ItemArray copies the Design ID too), then given the new Design ID.
