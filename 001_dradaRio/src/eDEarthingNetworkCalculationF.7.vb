@@ -4,6 +4,7 @@ Partial Class eDEarthingNetworkCalculationF
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
     Private Sub InsertPECNB_Click(sender As Object, e As EventArgs) Handles InsertPECNB.Click
+        If PECNBDataGrid.SelectedRows.Count <= 0 Then Exit Sub
         Dim eDControlArr() As Control = {PECNBSizeT, PECNBShapeT, PECNBResiAt20T, PECNBNoOfConductorT, PECNBMaterialT, PECNBInstallationT, PECNBConductorLengthT}
         ' Invalid input stops here, before any calculation or grid change.
         If dradaRioInputValidityCheck(dradaRioErrorMsgHeader(3), "Null Paramter Is Not Allowed", eDControlArr) = False Then Exit Sub
@@ -12,28 +13,29 @@ Partial Class eDEarthingNetworkCalculationF
         PECNBAddInsertChangeCalculations()
         ' Inserting at the selected index pushes the selected row down one place, so after this
         ' call "SelectedRows(0).Index - 1" is the new blank row. Every write below depends on that
-        ' shift. With no row selected, SelectedRows(0) throws.
+        ' shift. The guard at the top exits when no row is selected.
         PECNBDataGrid.Rows.Insert(PECNBDataGrid.SelectedRows(0).Index, 1)
         PECNBDataGrid.Rows(PECNBDataGrid.SelectedRows(0).Index - 1).Cells("PECNBMaterialShapeGT").Value = PECNBShapeT.Text
         PECNBDataGrid.Rows(PECNBDataGrid.SelectedRows(0).Index - 1).Cells("PECNBMaterialGT").Value = PECNBMaterialT.Text
         PECNBDataGrid.Rows(PECNBDataGrid.SelectedRows(0).Index - 1).Cells("PECNBConductorLengthGT").Value = PECNBConductorLengthT.Value
         PECNBDataGrid.Rows(PECNBDataGrid.SelectedRows(0).Index - 1).Cells("PECNBSizeGT").Value = PECNBSizeT.Text
-        PECNBDataGrid.Rows(PECNBDataGrid.SelectedRows(0).Index - 1).Cells("PECNBNoofPECGT").Value = PECBGNoOfConductorT.Value
+        PECNBDataGrid.Rows(PECNBDataGrid.SelectedRows(0).Index - 1).Cells("PECNBNoofPECGT").Value = PECNBNoOfConductorT.Value
         PECNBDataGrid.Rows(PECNBDataGrid.SelectedRows(0).Index - 1).Cells("PECNBResistivityAt20GT").Value = PECNBResiAt20T.Value
         PECNBDataGrid.Rows(PECNBDataGrid.SelectedRows(0).Index - 1).Cells("PECNBResistanceGT").Value = PECNBResistanceT.Value
         PECNBDataGrid.Rows(PECNBDataGrid.SelectedRows(0).Index - 1).Cells("PECNBConnectionMethodGT").Value = PECNBInstallationT.Text
     End Sub
     Private Sub ChangePECNB_Click(sender As Object, e As EventArgs) Handles ChangePECNB.Click
+        If PECNBDataGrid.SelectedRows.Count <= 0 Then Exit Sub
         Dim eDControlArr() As Control = {PECNBSizeT, PECNBShapeT, PECNBResiAt20T, PECNBNoOfConductorT, PECNBMaterialT, PECNBInstallationT, PECNBConductorLengthT}
-        ' Same validation as Insert. The selected row is then overwritten in place, and
-        ' SelectedRows(0) throws if no row is selected.
+        ' Same validation as Insert. The selected row is then overwritten in place; the guard at
+        ' the top exits when no row is selected.
         If dradaRioInputValidityCheck(dradaRioErrorMsgHeader(3), "Null Paramter Is Not Allowed", eDControlArr) = False Then Exit Sub
         PECNBAddInsertChangeCalculations()
         PECNBDataGrid.SelectedRows(0).Cells("PECNBMaterialShapeGT").Value = PECNBShapeT.Text
         PECNBDataGrid.SelectedRows(0).Cells("PECNBMaterialGT").Value = PECNBMaterialT.Text
         PECNBDataGrid.SelectedRows(0).Cells("PECNBConductorLengthGT").Value = PECNBConductorLengthT.Value
         PECNBDataGrid.SelectedRows(0).Cells("PECNBSizeGT").Value = PECNBSizeT.Text
-        PECNBDataGrid.SelectedRows(0).Cells("PECNBNoofPECGT").Value = PECBGNoOfConductorT.Value
+        PECNBDataGrid.SelectedRows(0).Cells("PECNBNoofPECGT").Value = PECNBNoOfConductorT.Value
         PECNBDataGrid.SelectedRows(0).Cells("PECNBResistivityAt20GT").Value = PECNBResiAt20T.Value
         PECNBDataGrid.SelectedRows(0).Cells("PECNBResistanceGT").Value = PECNBResistanceT.Value
         PECNBDataGrid.SelectedRows(0).Cells("PECNBConnectionMethodGT").Value = PECNBInstallationT.Text
@@ -108,7 +110,7 @@ Partial Class eDEarthingNetworkCalculationF
             PECNBMaterialT.Text = PECNBDataGrid.SelectedRows(0).Cells("PECNBMaterialGT").Value
             PECNBConductorLengthT.Value = PECNBDataGrid.SelectedRows(0).Cells("PECNBConductorLengthGT").Value
             PECNBSizeT.Text = PECNBDataGrid.SelectedRows(0).Cells("PECNBSizeGT").Value
-            PECBGNoOfConductorT.Value = PECNBDataGrid.SelectedRows(0).Cells("PECNBNoofPECGT").Value
+            PECNBNoOfConductorT.Value = PECNBDataGrid.SelectedRows(0).Cells("PECNBNoofPECGT").Value
             PECNBResiAt20T.Value = PECNBDataGrid.SelectedRows(0).Cells("PECNBResistivityAt20GT").Value
             PECNBResistanceT.Value = PECNBDataGrid.SelectedRows(0).Cells("PECNBResistanceGT").Value
             PECNBInstallationT.Text = PECNBDataGrid.SelectedRows(0).Cells("PECNBConnectionMethodGT").Value
@@ -190,11 +192,12 @@ Partial Class eDEarthingNetworkCalculationF
         Dim eDTmpDS As New DataSet
         If dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "" Then Exit Sub
         Try
-            Dim eDTmpXR As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+            Using eDTmpXR As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
             ' A file that contains a DTD makes ReadXml throw. The Catch then reports it as not
             ' being a calculation file.
             eDTmpXR.DtdProcessing = DtdProcessing.Prohibit
             eDTmpDS.ReadXml(eDTmpXR)
+            End Using
             ' Only the name of the first table is checked. Each of its rows is then applied in
             ' order.
             If eDTmpDS.Tables(0).TableName = "Earthing Network Calculation" Then
@@ -223,11 +226,14 @@ Partial Class eDEarthingNetworkCalculationF
         End If
         ' The upper bound is inclusive, so this adds one record more than the larger grid has
         ' rows. Indexes 0 through that row count are passed in.
+        ' The file gets a copy of the table's columns only, so it holds this calculation alone and
+        ' the project's table is left as it was.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Earthing Network Calculation").Clone()
         For i As Integer = 0 To Math.Max(PECNBDataGrid.Rows.Count, PECBGDataGrid.Rows.Count)
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Earthing Network Calculation").Rows.Add()
+            dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
             eDSaveProjectParameters(dradaRioRecordRow(0), i)
         Next
-        dradaRioProjectToolsDataSet.Tables("Earthing Network Calculation").WriteXml(eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         Me.TextExtra = ""
         Me.Tag = "Data Modified"
         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
