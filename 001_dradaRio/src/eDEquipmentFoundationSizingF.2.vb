@@ -23,7 +23,7 @@ Partial Public Class eDEquipmentFoundationSizingF
         Else
             ' The Design ID is pasted into a DataTable filter between single quotes, so the value
             ' must match the stored ID exactly, as text.
-            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Equipment Foundation Sizing").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Equipment Foundation Sizing").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & "", "'", "''") & "'")
             ' Only the first matching row is loaded. When nothing matches, the form still switches
             ' tabs without loading anything.
             If dradaRioRecordRow.Count > 0 Then eDOpenProjectParameters(dradaRioRecordRow(0))
@@ -66,8 +66,9 @@ Partial Public Class eDEquipmentFoundationSizingF
 
         ' Opened before the cell writes and closed only after the last one.
         dradaRioReportXLSConnection.Open()
+        Try
 
-        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Equipment Foundation Sizing").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Equipment Foundation Sizing").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & "", "'", "''") & "'")
         ' Sheet name and cell addresses are tied to the template layout. Moving a cell in the
         ' template means changing its address here.
         dradaRioReportExcelCellWrite("foundation", "A1", "Licensee : " & dradaRioLicenseeName)
@@ -105,7 +106,9 @@ Partial Public Class eDEquipmentFoundationSizingF
         dradaRioReportExcelCellWrite("foundation", "B27", dradaRioRecordRow(0).Item("Foundation Dimension"))
         dradaRioReportExcelCellWrite("foundation", "B28", dradaRioRecordRow(0).Item("Design Suggestion"))
 
-        dradaRioReportXLSConnection.Close()
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
         Call dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
     End Sub
 
@@ -123,7 +126,7 @@ Partial Public Class eDEquipmentFoundationSizingF
         ' on the next line still returns the original.
         dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Equipment Foundation Sizing").Rows.Add()
         ' The copy includes the original Design ID, which is replaced on the next line.
-        dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Equipment Foundation Sizing").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")(0).ItemArray.ToArray
+        dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Equipment Foundation Sizing").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & "", "'", "''") & "'")(0).ItemArray.ToArray
         dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & Suffix
         Call eDProjectCalculationRetrieve()
 
@@ -137,7 +140,7 @@ Partial Public Class eDEquipmentFoundationSizingF
 
         If SavedDataGridT.SelectedRows.Count = 1 Then
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(8), "Delete Calculation?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Permanently Deletes Calculation", Nothing, MessageBoxIcon.Asterisk) <> DialogResult.Yes Then Exit Sub
-            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Equipment Foundation Sizing").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Equipment Foundation Sizing").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & "", "'", "''") & "'")
             ' Delete() only marks a stored row as Deleted until changes are accepted. The grid row
             ' is removed separately.
             dradaRioRecordRow(0).Delete()
@@ -157,7 +160,7 @@ Partial Public Class eDEquipmentFoundationSizingF
         If dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "" Then Exit Sub
 
         Try
-            Dim reader As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+            Using reader As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
             ' With DTDs prohibited, a file that contains one throws while reading. The Catch below
             ' reports it as not a calculation file.
             reader.DtdProcessing = DtdProcessing.Prohibit
@@ -170,6 +173,7 @@ Partial Public Class eDEquipmentFoundationSizingF
             Else
                 Call dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) : Exit Sub
             End If
+            End Using
         Catch ex As Exception
             Call dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) : Exit Sub
         End Try
@@ -195,14 +199,14 @@ Partial Public Class eDEquipmentFoundationSizingF
         End If
 
 
-        ' The new row stays in the shared table after saving, which is why the form is then marked
-        ' as modified.
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Equipment Foundation Sizing").Rows.Add()
+        ' The new row goes into a copy of the table's structure, so the shared table is left as it
+        ' was.
+        Dim eDSaveThisTable As DataTable = dradaRioProjectToolsDataSet.Tables("Equipment Foundation Sizing").Clone()
+        dradaRioRecordRow(0) = eDSaveThisTable.Rows.Add()
         eDSaveProjectParameters(dradaRioRecordRow(0))
 
-        ' WriteXml writes the whole table, so the file holds every stored calculation plus the new
-        ' row.
-        dradaRioProjectToolsDataSet.Tables("Equipment Foundation Sizing").WriteXml(eDMainF.eDOpenDlg.Tag)
+        ' WriteXml writes the whole copy, so the file holds only the new row.
+        eDSaveThisTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         Me.TextExtra = ""
         Me.Tag = "Data Modified"
         Call dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
