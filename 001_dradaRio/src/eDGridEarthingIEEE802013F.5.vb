@@ -52,6 +52,7 @@ Partial Public Class eDGridEarthingIEEE802013F
         ' cell addresses like A1 reach the sheet's own first row.
         dradaRioReportXLSConnection = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
         ' If no saved row has this Design ID, the first dradaRioRecordRow(0) access below throws.
         dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Grid Earthing Design IEEE:80").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
 
@@ -162,7 +163,9 @@ Partial Public Class eDGridEarthingIEEE802013F
         dradaRioReportExcelCellWrite("GE-IEEE80", "G163", Math.Round(dradaRioRecordRow(0)("Grid Conductor Weight")))
 
 
-        dradaRioReportXLSConnection.Close()
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False)
     End Sub
     Private Sub CreateCopyB_Click(sender As Object, e As EventArgs) Handles CreateCopyB.Click
@@ -172,11 +175,15 @@ Partial Public Class eDGridEarthingIEEE802013F
         End If
         ' Rnd returns a value in [0, 1), so iRand falls in 100..999. For example, Rnd = 0.5 gives
         ' Int(450 + 100) = 550, and ID "D1" becomes "D1550".
+        Randomize()
         Dim iRand As Integer = Int(((900) * Rnd()) + 100) '(upperbound - lowerbound + 1) * Rnd() + lowerbound
+        Do While dradaRioProjectToolsDataSet.Tables("Grid Earthing Design IEEE:80").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & iRand & "'").Length > 0
+            iRand = Int(((900) * Rnd()) + 100)
+        Loop
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False) <> DialogResult.Yes Then
             Exit Sub
         End If
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Grid Earthing Design IEEE:80").Rows.Add()
+        dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Grid Earthing Design IEEE:80").Rows.Add()}
         ' The new row already exists but still has its default Design ID, so this Select still
         ' finds only the source row. ItemArray copies every column, Design ID included.
         dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Grid Earthing Design IEEE:80").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")(0).ItemArray.ToArray
