@@ -20,7 +20,7 @@ Partial Public Class eDGridEarthingIEEE802013F
         dradaRioRecordRow = dradaRioLibraryDataSet.Tables("ES Earthing Data").Select("[Conductor Size]=" & "'" & RiserConductorSizeT.Text & "'")
         ' Only the first matching material row is used for the specific weight.
         Dim CMRows = dradaRioLibraryDataSet.Tables("ES IEEE80 Material Constants").Select("[Earthing Conductor Material]=" & "'" & RiserMaterialT.Text & "'")
-        If dradaRioRecordRow.Count > 0 Then
+        If dradaRioRecordRow.Count > 0 AndAlso CMRows.Count > 0 Then
             ' Shape text must be one of the four upper-case values; any other leaves the weight as
             ' it was.
             Select Case RiserConductorShapeT.Text
@@ -44,11 +44,12 @@ Partial Public Class eDGridEarthingIEEE802013F
         Dim OpenCalculationDataSet As New DataSet
         If dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "" Then Exit Sub
         Try
-            Dim CalxmlReader As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+            Using CalxmlReader As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
             ' With no resolver, external entities and DTD references are not fetched while
             ' reading.
             CalxmlReader.XmlResolver = Nothing
             OpenCalculationDataSet.ReadXml(CalxmlReader)
+            End Using
             ' Only the first table and its first row are read, and the table name must match
             ' exactly.
             If OpenCalculationDataSet.Tables(0).TableName = "Grid Earthing Design IEEE:80" Then eDOpenProjectParameters(OpenCalculationDataSet.Tables(0).Rows(0)) Else dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) : Exit Sub
@@ -69,9 +70,12 @@ Partial Public Class eDGridEarthingIEEE802013F
         Else
             File.Create(eDMainF.eDOpenDlg.Tag).Close()
         End If
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Grid Earthing Design IEEE:80").Rows.Add()
+        ' The file gets a copy of the table's columns only, so it holds this calculation alone and
+        ' the project's table is left as it was.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Grid Earthing Design IEEE:80").Clone()
+        dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
         eDSaveProjectParameters(dradaRioRecordRow(0))
-        dradaRioProjectToolsDataSet.Tables("Grid Earthing Design IEEE:80").WriteXml(eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         Me.TextExtra = ""
         Me.Tag = "Data Modified"
         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
