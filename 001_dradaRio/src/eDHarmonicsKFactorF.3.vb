@@ -52,24 +52,25 @@ Partial Public Class eDHarmonicsKFactorF
         EddyQ.Text = eDRow.Item("Eddy Current Loss Exponent (q)")
         EddyE.Value = eDRow.Item("Eddy Current Loss - Fundamental (e)")
 
-        IThDDataGridInput.Rows.Add()
-        IThDDataGridInput.Rows(IThDDataGridInput.Rows.Count - 1).Cells("HOrderGD").Value = eDRow.Item("HOrderGDOutput")
-        IThDDataGridInput.Rows(IThDDataGridInput.Rows.Count - 1).Cells("HMagnitudeGD").Value = eDRow.Item("HMagnitudeGDOutput")
+        Dim eDInputRow As Integer = IThDDataGridInput.Rows.Add()
+        IThDDataGridInput.Rows(eDInputRow).Cells("HOrderGD").Value = eDRow.Item("HOrderGDOutput")
+        IThDDataGridInput.Rows(eDInputRow).Cells("HMagnitudeGD").Value = eDRow.Item("HMagnitudeGDOutput")
 
-        IThDDataGridOutput.Rows.Add()
-        IThDDataGridOutput.Rows(IThDDataGridOutput.Rows.Count - 1).Cells("HOrderGDOutput").Value = eDRow.Item("HOrderGDOutput")
-        IThDDataGridOutput.Rows(IThDDataGridOutput.Rows.Count - 1).Cells("HMagnitudeGDOutput").Value = eDRow.Item("HMagnitudeGDOutput")
-        IThDDataGridOutput.Rows(IThDDataGridOutput.Rows.Count - 1).Cells("InSquare").Value = eDRow.Item("InSquare")
-        IThDDataGridOutput.Rows(IThDDataGridOutput.Rows.Count - 1).Cells("InByI1").Value = eDRow.Item("InByI1")
-        IThDDataGridOutput.Rows(IThDDataGridOutput.Rows.Count - 1).Cells("InByI1Square").Value = eDRow.Item("InByI1Square")
-        IThDDataGridOutput.Rows(IThDDataGridOutput.Rows.Count - 1).Cells("InByISquare").Value = eDRow.Item("InByISquare")
-        IThDDataGridOutput.Rows(IThDDataGridOutput.Rows.Count - 1).Cells("C1").Value = eDRow.Item("C1")
-        IThDDataGridOutput.Rows(IThDDataGridOutput.Rows.Count - 1).Cells("C2").Value = eDRow.Item("C2")
+        Dim eDOutputRow As Integer = IThDDataGridOutput.Rows.Add()
+        IThDDataGridOutput.Rows(eDOutputRow).Cells("HOrderGDOutput").Value = eDRow.Item("HOrderGDOutput")
+        IThDDataGridOutput.Rows(eDOutputRow).Cells("HMagnitudeGDOutput").Value = eDRow.Item("HMagnitudeGDOutput")
+        IThDDataGridOutput.Rows(eDOutputRow).Cells("InSquare").Value = eDRow.Item("InSquare")
+        IThDDataGridOutput.Rows(eDOutputRow).Cells("InByI1").Value = eDRow.Item("InByI1")
+        IThDDataGridOutput.Rows(eDOutputRow).Cells("InByI1Square").Value = eDRow.Item("InByI1Square")
+        IThDDataGridOutput.Rows(eDOutputRow).Cells("InByISquare").Value = eDRow.Item("InByISquare")
+        IThDDataGridOutput.Rows(eDOutputRow).Cells("C1").Value = eDRow.Item("C1")
+        IThDDataGridOutput.Rows(eDOutputRow).Cells("C2").Value = eDRow.Item("C2")
 
         RMSCurrentT.Value = eDRow.Item("RMS Current")
         KT.Value = eDRow.Item("K Rated")
 
-        If IsNothing(eDRow.Item("Remarks")) Then
+        If IsNothing(eDRow.Item("Remarks")) OrElse IsDBNull(eDRow.Item("Remarks")) Then
+            RemarksT.Text = ""
         Else
             RemarksT.Text = eDRow.Item("Remarks")
         End If
@@ -106,12 +107,12 @@ Partial Public Class eDHarmonicsKFactorF
         DesignIDT.Text = DesignIDT.Text.ToUpper
 
         'Search For Existing Design ID Before Inserting New Entry
-        If dradaRioProjectToolsDataSet.Tables("Harmonics K Factor Calculations").Select("[Design ID]='" & DesignIDT.Text & "'").Length > 0 Then
+        If dradaRioProjectToolsDataSet.Tables("Harmonics K Factor Calculations").Select("[Design ID]='" & DesignIDT.Text.Replace("'", "''") & "'").Length > 0 Then
             'If Design ID Already Exits Then Ask Whether Overwrite is requuired, If Yes Delete Existing Record
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Design ID  [" & DesignIDT.Text & "]  Already Exists !!! Overwrite Design?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Overwrite Will Replace Old Calculation", Nothing, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
                 ' All rows of the design are deleted first, one per harmonic, so the overwrite
                 ' does not leave stale harmonics mixed in.
-                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Harmonics K Factor Calculations").Select("[Design ID]='" & DesignIDT.Text & "'")
+                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Harmonics K Factor Calculations").Select("[Design ID]='" & DesignIDT.Text.Replace("'", "''") & "'")
                 For J = 0 To dradaRioRecordRow.Length - 1
                     dradaRioRecordRow(J).Delete()
                 Next
@@ -146,7 +147,7 @@ Partial Public Class eDHarmonicsKFactorF
         If SavedDataGridT.SelectedRows.Count <= 0 Then Exit Sub
 
         ' The design is taken from CurrentRow, not from SelectedRows.
-        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Harmonics K Factor Calculations").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Harmonics K Factor Calculations").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
 
         IThDDataGridInput.Rows.Clear()
 
@@ -203,7 +204,7 @@ Partial Public Class eDHarmonicsKFactorF
 
         ' Header cells come from the first row, because every row of a design carries the same
         ' header values.
-        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Harmonics K Factor Calculations").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Harmonics K Factor Calculations").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
 
         'Write Header To Calculation Report Excel File 
         dradaRioReportExcelCellWrite("K-Factor", "A1", "Licensee : " & dradaRioLicenseeName)
@@ -263,10 +264,13 @@ Partial Public Class eDHarmonicsKFactorF
         If SavedDataGridT.SelectedRows.Count <> 1 Then Exit Sub
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value,
                           MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) <> Windows.Forms.DialogResult.Yes Then Exit Sub
-        eDExistingRecord = dradaRioProjectToolsDataSet.Tables("Harmonics K Factor Calculations").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+        eDExistingRecord = dradaRioProjectToolsDataSet.Tables("Harmonics K Factor Calculations").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
         ' Rnd() is in [0,1), so this gives 100 to 999. That number is appended to the design ID,
         ' so "TX1" becomes "TX1457".
-        eDRandomNumber = Int((900 * Rnd()) + 100)
+        Randomize()
+        Do
+            eDRandomNumber = Int((900 * Rnd()) + 100)
+        Loop While dradaRioProjectToolsDataSet.Tables("Harmonics K Factor Calculations").Select("[Design ID]='" & (Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value) & eDRandomNumber).Replace("'", "''") & "'").Length > 0
         For Each eDExistingRecord_Current As DataRow In eDExistingRecord
             dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Harmonics K Factor Calculations").Rows.Add()
             ' Copies every column of the source row, then the Design ID is replaced so the copy
@@ -296,7 +300,7 @@ Partial Public Class eDHarmonicsKFactorF
 
         ' Delete marks every harmonic row of the design. The rows leave the table once changes are
         ' accepted.
-        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Harmonics K Factor Calculations").Select("[Design ID]='" & SavedDataGridT.SelectedRows(0).Cells("DesignID").Value & "'")
+        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Harmonics K Factor Calculations").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.SelectedRows(0).Cells("DesignID").Value).Replace("'", "''") & "'")
         For I = 0 To dradaRioRecordRow.Length - 1
             dradaRioRecordRow(I).Delete()
         Next
@@ -315,23 +319,29 @@ Partial Public Class eDHarmonicsKFactorF
         If dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "" Then Exit Sub
         Try
             'Create XmlTextReader instance
-            Dim eDXMLReader As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString())
+            Using eDXMLReader As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString())
             ' DTDs are rejected and no resolver is set, so reading the scratch file never fetches
             ' external resources.
             eDXMLReader.DtdProcessing = DtdProcessing.Prohibit
             eDXMLReader.XmlResolver = Nothing
             eDScratchData.ReadXml(eDXMLReader)
+            End Using
             ' Only the name of the first table decides whether the file is accepted.
             If eDScratchData.Tables(0).TableName = "Harmonics K Factor Calculations" Then
 
+                IThDDataGridInput.Rows.Clear()
+                IThDDataGridInput.AllowUserToAddRows = False
+                IThDDataGridOutput.Rows.Clear()
                 For eDRow = 0 To eDScratchData.Tables(0).Rows.Count - 1
                     eDOpenProjectParameters(eDScratchData.Tables(0).Rows(eDRow))
                 Next
+                IThDDataGridInput.AllowUserToAddRows = True
             Else
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
                 Exit Sub
             End If
         Catch ex As Exception
+            IThDDataGridInput.AllowUserToAddRows = True
             dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
             Exit Sub
         End Try
