@@ -29,6 +29,7 @@ Public Class eDKProjectToolsF
     Private eDKTripler As KryptonRibbonGroupTriple
     Private eDKButton As KryptonRibbonGroupButton
     Private eDChedkedMenuItem As ToolStripMenuItem
+    Private Declare Function DestroyIcon Lib "user32.dll" (ByVal hIcon As IntPtr) As Boolean
     '*****************************************************************************
     'Name  : eDKDWTools_Initialized
     'inputs: None
@@ -466,7 +467,10 @@ eDStop:
                 eDKPage.ImageSmall = eDAssignImages(eDString, eDToolsImgList)
                 eDKPage.ImageLarge = eDKPage.ImageSmall
                 ' DirectCast requires ImageSmall to be a Bitmap.
-                eDKForm.Icon = Drawing.Icon.FromHandle(DirectCast(eDKPage.ImageSmall, Bitmap).GetHicon)
+                Dim eDHIcon As IntPtr = DirectCast(eDKPage.ImageSmall, Bitmap).GetHicon
+                eDKForm.Icon = DirectCast(Drawing.Icon.FromHandle(eDHIcon).Clone, Drawing.Icon)
+                ' GetHicon makes a Windows icon handle that only DestroyIcon frees; Mono has no user32.
+                If Environment.OSVersion.Platform = PlatformID.Win32NT Then DestroyIcon(eDHIcon)
                 eDKPage.Text = eDString
                 ' The page Tag carries the log ID. The close action uses it to select the log row
                 ' with "ID=" & Tag, so it must equal the ID written below.
@@ -491,9 +495,9 @@ eDStop:
                 dradaRioRecordRow(0).Item("Open Time") = TimeOfDay
                 dradaRioRecordRow(0).Item("Tools Status") = "Open"
                 eDKToolsGrid.DataSource = dradaRioProjectToolsDataSet.Tables("Project Tools Manager")
-                ' Open Time uses 24-hour hours and Close Time 12-hour hours. For example, the same
-                ' instant shows as 14:05:09 PM and as 02:05:09 PM.
-                eDKToolsGrid.Columns("Open Time").DefaultCellStyle.Format = "HH:mm:ss tt"
+                ' Open Time and Close Time both use 12-hour hours. For example, the same
+                ' instant shows as 02:05:09 PM in both columns.
+                eDKToolsGrid.Columns("Open Time").DefaultCellStyle.Format = "hh:mm:ss tt"
                 eDKToolsGrid.Columns("Close Time").DefaultCellStyle.Format = "hh:mm:ss tt "
                 '****************************************************************************************************
                 If eDMainF.eDTabSelectionT.Text = "Open Tools In New Tab" Then
@@ -721,8 +725,8 @@ eDStop:
             End If
         Next
         '*********************************Close All Pages In Main Tab*****************************************************
-        For Each eDPage As KryptonPage In eDKNavigatorMain.Pages
-            eDKNavigatorMain.PerformCloseAction(eDPage)
+        For eDPageIndex As Integer = eDKNavigatorMain.Pages.Count - 1 To 0 Step -1
+            eDKNavigatorMain.PerformCloseAction(eDKNavigatorMain.Pages(eDPageIndex))
         Next
         '*********************************************************************************
         For Each eDControl As Control In eDMainF.Controls
