@@ -458,7 +458,7 @@ Partial Public Class eDLightningProtectionIECF
         End If
         If RTOLT.SelectedIndex = 2 Then
             ' The heritage category has only the RB and RV components.
-            D2HeritageTT.Value = eDInput_RP * eDInput_RF * eDInput_LF2 * eDInput_NZ / eDInput_NT
+            D2HeritageTT.Value = eDInput_RP * eDInput_RF * eDInput_LF3 * eDInput_NZ / eDInput_NT
 
             Dim CF3 As Double = D2HeritageTT.Value
             Dim CF5 As Double = D2HeritageTT.Value
