@@ -153,8 +153,8 @@ Partial Public Class eDLightningProtectionIECF
         RTHeritageTT.Value = eDRow.Item("RTHeritage")
         RTOLHeritageTT.Text = eDRow.Item("RTOLHeritage")
         CONCLUSIONHeritageTT.Text = eDRow.Item("CONCLUSIONHeritage")
-        If IsNothing(eDRow.Item("Remarks")) Then
-
+        If IsNothing(eDRow.Item("Remarks")) OrElse IsDBNull(eDRow.Item("Remarks")) Then
+            RemarksT.Text = ""
         Else
             RemarksT.Text = eDRow.Item("Remarks")
         End If
