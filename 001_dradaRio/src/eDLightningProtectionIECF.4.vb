@@ -55,6 +55,7 @@ Partial Public Class eDLightningProtectionIECF
         dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Lightning Protection Risk Assessment IEC:62305").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
 
         dradaRioReportXLSConnection.Open()
+        Try
 
 
         ' Fill in LICENSEE DETAILS..
@@ -238,9 +239,11 @@ Partial Public Class eDLightningProtectionIECF
         dradaRioReportExcelCellWrite("LPIEC62305", "D126", dradaRioRecordRow(0)("RTHeritage"))
         dradaRioReportExcelCellWrite("LPIEC62305", "D127", dradaRioRecordRow(0)("CONCLUSIONHeritage"))
 
-        ' There is no exception handling in this method. If any lookup or write throws, execution
-        ' never reaches this close or the success message.
+        ' If any lookup or write throws after the open, the connection is still closed here, but
+        ' execution never reaches the success message.
+        Finally
         dradaRioReportXLSConnection.Close()
+        End Try
 
         ' This message appears only after the last cell is written and the connection is closed.
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
