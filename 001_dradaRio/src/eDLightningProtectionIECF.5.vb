@@ -49,11 +49,12 @@ Partial Public Class eDLightningProtectionIECF
 
         Try
 
-            Dim eDXmlDoc As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+            Using eDXmlDoc As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
             ' With no resolver, the reader cannot load external entities or DTDs the file refers
             ' to.
             eDXmlDoc.XmlResolver = Nothing
             eDOpenData.ReadXml(eDXmlDoc)
+            End Using
 
             ' Only the first table and its first row are used. An empty table throws here and is
             ' caught below with the same "not a calculation file" message.
@@ -92,10 +93,11 @@ Partial Public Class eDLightningProtectionIECF
         End If
 
 
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Lightning Protection Risk Assessment IEC:62305").Rows.Add()
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Lightning Protection Risk Assessment IEC:62305").Clone()
+        dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
         eDSaveProjectParameters((dradaRioRecordRow(0)))
-        ' WriteXml writes every row of the table, including the one just added.
-        dradaRioProjectToolsDataSet.Tables("Lightning Protection Risk Assessment IEC:62305").WriteXml(eDMainF.eDOpenDlg.Tag)
+        ' WriteXml writes only the row just added to the copy of the table.
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         TextExtra = ""
         Tag = "Data Modified"
         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
