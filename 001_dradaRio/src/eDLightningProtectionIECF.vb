@@ -249,6 +249,7 @@ Partial Public Class eDLightningProtectionIECF
             dradaRioComboNewWidth = CInt(dradaRioComboGraphics.MeasureString(dradaRioComboBox.Items(i).ToString, dradaRioComboFont).Width) + dradaRioComboVScrollWidth
             If dradaRioComboWdth < dradaRioComboNewWidth Then dradaRioComboWdth = dradaRioComboNewWidth
         Next i
+        dradaRioComboGraphics.Dispose()
         dradaRioComboBox.DropDownWidth = dradaRioComboWdth
     End Sub
 
@@ -434,7 +435,7 @@ Partial Public Class eDLightningProtectionIECF
     Private Sub CDJT_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles CDJT.SelectionChangeCommitted
         Select Case CDJT.SelectedIndex
             Case 0
-                CDJ.Value = 0.025
+                CDJ.Value = 0.25
             Case 1
                 CDJ.Value = 0.5
             Case 2
