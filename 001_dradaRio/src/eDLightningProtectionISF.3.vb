@@ -167,7 +167,6 @@ Partial Public Class eDLightningProtectionISF
             LightningFlashesT.MaxValue = 20
             LightningFlashesT.Value = 9.2
         End If
-        LightningFlashesT.Value = 0
         LightningFlashesT.Focus()
         eDMainF.eDFlyOut.TargetControl = LightningFlashesT
         eDMainF.eDFlyTextHeader.Text = dradaRioGlobals.dradaRioErrorMsgHeader(10) & ": " & LightningFlashesT.WatermarkText
@@ -242,6 +241,7 @@ Partial Public Class eDLightningProtectionISF
         ' The search starts from the current DropDownWidth, so the drop-down only ever widens and
         ' never shrinks.
         dradaRioGlobals.dradaRioComboBox.DropDownWidth = dradaRioGlobals.dradaRioComboWdth
+        dradaRioGlobals.dradaRioComboGraphics.Dispose()
     End Sub
 
     Private Sub AirTerminationNetworkT_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles AirTerminationNetworkT.SelectionChangeCommitted
