@@ -87,7 +87,8 @@ Partial Public Class eDLightningProtectionISF
         SpacingBtwConductorWidthTT.Value = eDRow("Spacing Between Conductor Width Wise")
         NoofEarthPitsTT.Value = eDRow("No of Earth Pits")
         NoofTestLinksTT.Value = eDRow("No of Test Links")
-        If IsNothing(eDRow("Remarks")) Then
+        If IsNothing(eDRow("Remarks")) OrElse IsDBNull(eDRow("Remarks")) Then
+            RemarksT.Text = ""
         Else
             RemarksT.Text = eDRow("Remarks")
         End If
