@@ -39,6 +39,7 @@ Partial Public Class eDLightningProtectionISF
         ' a data row, so the A1, B10 and other addresses below map straight onto sheet cells.
         dradaRioReportXLSConnection = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
 
         '---------------------------------------------------------------------------------------------------------------'
 
@@ -129,9 +130,11 @@ Partial Public Class eDLightningProtectionISF
 
         End Select
 
-        ' The connection is closed only after every cell write, and before the success message is
-        ' shown.
-        dradaRioReportXLSConnection.Close()
+        ' The connection is closed after the cell writes, or when any of them fails, and before the
+        ' success message is shown.
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
 
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
 
@@ -224,19 +227,20 @@ Partial Public Class eDLightningProtectionISF
 
         Try
 
-            Dim eDXMLRead As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+            Using eDXMLRead As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
             ' With no resolver, the reader does not fetch external DTDs or entities named in the
             ' file.
             eDXMLRead.XmlResolver = Nothing
             eDProjectFile.ReadXml(eDXMLRead)
+            End Using
 
             ' Only the first table's name is checked. A file whose first table has any other name
             ' is rejected as not a calculation file.
             If eDProjectFile.Tables(0).TableName = "Lightning Protection Risk Assessment IS:2309" Then
 
-                ' Only the first row is loaded. An empty table makes Rows(0) throw, and the Catch
-                ' below reports this as a wrong file type.
-                eDOpenProjectParameters(eDProjectFile.Tables(0).Rows(0))
+                ' Only the last row, the one most recently saved, is loaded. An empty table makes the
+                ' row index invalid, and the Catch below reports this as a wrong file type.
+                eDOpenProjectParameters(eDProjectFile.Tables(0).Rows(eDProjectFile.Tables(0).Rows.Count - 1))
 
             Else : dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) : Exit Sub
 
@@ -276,17 +280,18 @@ Partial Public Class eDLightningProtectionISF
             System.IO.File.Create(eDMainF.eDOpenDlg.Tag).Close()
         End If
 
-        ' A new row is appended to the shared table and filled from the current form values.
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Lightning Protection Risk Assessment IS:2309").Rows.Add()
+        ' A new row is added to an empty copy of the shared table and filled from the current form
+        ' values; the shared table itself is left as it was.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Lightning Protection Risk Assessment IS:2309").Clone()
+        dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
 
         eDSaveProjectParameters(dradaRioRecordRow(0))
 
-        ' WriteXml writes every row in the table, including the one just added. The table name
-        ' becomes the element name that the open routine checks against.
-        dradaRioProjectToolsDataSet.Tables("Lightning Protection Risk Assessment IS:2309").WriteXml(eDMainF.eDOpenDlg.Tag)
+        ' WriteXml writes only the row just added. The table name becomes the element name that
+        ' the open routine checks against.
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
 
         Me.TextExtra = ""
-        ' The form is flagged as changed because the shared table now holds an extra row.
         Me.Tag = "Data Modified"
 
         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
