@@ -181,12 +181,13 @@ Partial Public Class eDMainF
 	'Changed in Revision 1.0.0.3 DataBase Version to 1.0
 	Private Sub eDKRGBUpgradeProject_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles eDKRGBUpgradeProject.Click
 
-		' The chosen path replaces dradaRioProjectName before the confirmation, and it stays there
-		' even if the user says No.
-		dradaRioProjectName = dradaRioOpenSaveDLG("*.eDTool", "Open", "dradaRio Project Files|", "dradaRio - Open Project")
-		If dradaRioProjectName = "" Then Exit Sub
+		' The chosen path replaces dradaRioProjectName only after the user confirms the
+		' upgrade.
+		Dim eDUpgradeName As String = dradaRioOpenSaveDLG("*.eDTool", "Open", "dradaRio Project Files|", "dradaRio - Open Project")
+		If eDUpgradeName = "" Then Exit Sub
 
-		If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Upgrade Project : " & dradaRioProjectName & " ?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, "Upgraded Project Can't Be Reverted Back To Old Version", MessageBoxIcon.Information) = Windows.Forms.DialogResult.No Then Exit Sub
+		If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Upgrade Project : " & eDUpgradeName & " ?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, "Upgraded Project Can't Be Reverted Back To Old Version", MessageBoxIcon.Information) = Windows.Forms.DialogResult.No Then Exit Sub
+		dradaRioProjectName = eDUpgradeName
 
 		Dim eDProcessMessage As String = "Processing Request...Opening Project Data"
 		dradaRioDeskTopNotification(eDProcessMessage, eDProcessMessage, eDProcessMessage, 0, eDSBProgress)
@@ -241,7 +242,7 @@ Partial Public Class eDMainF
 								Dim eDUserColumn As DataColumn = eDProjectTable.Columns(eDColumn.ColumnName)
 								If eDUserColumn Is Nothing Then
 									If dradaRioAlterTable("ADD COLUMN", eDProjectTable, eDColumn, dradaRioProjectMDBConnection) Then
-										eDProcessMessage = "Changed"
+										If eDProcessMessage <> "Error In Change" Then eDProcessMessage = "Changed"
 										eDChangeLog = eDChangeLog & "Column Added:" & eDProjectTable.TableName & ":" & eDColumn.ColumnName & vbNewLine
 									Else
 										eDProcessMessage = "Error In Change"
@@ -250,7 +251,7 @@ Partial Public Class eDMainF
 									'Perform changes by comparing DataType of eDNewColumn & eDUserColumn
 									If eDColumn.DataType.Equals(eDUserColumn.DataType) = False Then
 										If dradaRioAlterTable("ALTER COLUMN", eDProjectTable, eDColumn, dradaRioProjectMDBConnection) Then
-											eDProcessMessage = "Changed"
+											If eDProcessMessage <> "Error In Change" Then eDProcessMessage = "Changed"
 											eDChangeLog = eDChangeLog & "Column Changed:" & eDProjectTable.TableName & ":" & eDColumn.ColumnName & vbNewLine
 										Else
 											eDProcessMessage = "Error In Change"
@@ -263,7 +264,7 @@ Partial Public Class eDMainF
 				Else
 					'Table Is Not Present In Project Data..So Table Will Be Added
 					If dradaRioAlterTable("CREATE TABLE", eDTable, Nothing, dradaRioProjectMDBConnection) Then
-						eDProcessMessage = "Changed"
+						If eDProcessMessage <> "Error In Change" Then eDProcessMessage = "Changed"
 						eDChangeLog = eDChangeLog & "Table Added:" & eDTable.TableName & vbNewLine
 					Else
 						eDProcessMessage = "Error In Change"
@@ -278,7 +279,7 @@ Partial Public Class eDMainF
 				If dradaRioProjectToolsNativeDataSet.Tables.Contains(eDProjectTable.TableName) Then Continue For
 				If dradaRioAlterTable("DELETE TABLE", eDProjectTable, Nothing, dradaRioProjectMDBConnection) Then
 					eDChangeLog = eDChangeLog & "Table Removed:" & eDProjectTable.TableName & vbNewLine
-					eDProcessMessage = "Changed"
+					If eDProcessMessage <> "Error In Change" Then eDProcessMessage = "Changed"
 				Else
 					eDProcessMessage = "Error In Change"
 				End If
@@ -288,8 +289,8 @@ Partial Public Class eDMainF
 			eDProcessMessage = "Error In Change"
 		End Try
 
-		' Every path through this block sets eDProcessMessage, so the check below shows the result
-		' of the master table step.
+		' An error from the earlier passes is kept, so the check below reports it even when the
+		' master table step succeeds.
 		Try
 			'Delete Existing Table Data
 			If dradaRioAlterTable("DELETE TABLE", dradaRioProjectToolsDataSet.Tables("Project Master Table"), Nothing, dradaRioProjectMDBConnection) Then
@@ -303,7 +304,7 @@ Partial Public Class eDMainF
 					dradaRioDBCommand.CommandText = "INSERT INTO [Project Master Table] SELECT * FROM [MS Access;DATABASE=" & dradaRioDefaultProgramDir & "\dradaRioProject.eDB;].[Project Master Table]"
 					dradaRioDBCommand.ExecuteNonQuery()
 					dradaRioProjectMDBConnection.Close()
-					eDProcessMessage = "Changed"
+					If eDProcessMessage <> "Error In Change" Then eDProcessMessage = "Changed"
 				Else
 					eDProcessMessage = "Error In Change"
 				End If
@@ -312,6 +313,7 @@ Partial Public Class eDMainF
 			End If
 
 		Catch eDEx As Exception
+			dradaRioProjectMDBConnection.Close()
 			eDProcessMessage = "Error In Change"
 		End Try
 
