@@ -315,7 +315,7 @@ Partial Public Class eDMainF
         dradaRioDataTableView = New DataView(dradaRioProjectToolsDataSet.Tables("Project Master Table").DefaultView.ToTable(True, New String() {"Tools"}))
         ' Single quotes are doubled to keep the text inside the LIKE literal, so O'Brien becomes
         ' 'O''Brien'. Empty text gives '%%', which lists every tool.
-        dradaRioDataTableView.RowFilter = "[Tools] Like '%" & eDToolsTextT.Text.Replace("'", "''") & "%'"
+        dradaRioDataTableView.RowFilter = "[Tools] Like '%" & eDEscapeLikeValue(eDToolsTextT.Text) & "%'"
         eDToolsList.Rows.Clear()
         eDDataTable = dradaRioDataTableView.ToTable()
         For Each eDRow As DataRow In eDDataTable.Rows
@@ -324,6 +324,21 @@ Partial Public Class eDMainF
             eDToolsList.Rows(eDToolsList.Rows.Count - 1).Cells("Tools").Value = eDRow("Tools")
         Next
     End Sub
+
+    Private Function eDEscapeLikeValue(ByVal eDValue As String) As String
+        Dim eDBuilder As New System.Text.StringBuilder()
+        For Each eDChar As Char In eDValue
+            Select Case eDChar
+                Case "["c, "]"c, "*"c, "%"c
+                    eDBuilder.Append("[").Append(eDChar).Append("]")
+                Case "'"c
+                    eDBuilder.Append("''")
+                Case Else
+                    eDBuilder.Append(eDChar)
+            End Select
+        Next
+        Return eDBuilder.ToString()
+    End Function
 
     Private Sub eDOpenToolsB_Click(sender As Object, e As EventArgs) Handles eDOpenToolsB.Click
         If eDToolsList.SelectedRows.Count <= 0 Then
@@ -341,7 +356,7 @@ Partial Public Class eDMainF
             dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Project Master Table").Select("[Tools]='" &
                                                                                        eDToolsList.SelectedRows _
                                                                                            (
-                                                                                               0).Cells("Tools").Value &
+                                                                                               0).Cells("Tools").Value.ToString().Replace("'", "''") &
                                                                                        "'")
             If dradaRioRecordRow.Count > 0 Then
                 If Not IsDBNull(dradaRioRecordRow(0).Item("Form Name")) Then
@@ -449,7 +464,7 @@ Partial Public Class eDMainF
         Try
             ' The clicked menu item's text is used as the tool name, and only the first matching
             ' row is used.
-            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Project Master Table").Select("[Tools]='" & sender.text & _
+            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Project Master Table").Select("[Tools]='" & CStr(sender.text).Replace("'", "''") & _
                         "'")
             If dradaRioRecordRow.Count > 0 Then
                 If Not IsDBNull(dradaRioRecordRow(0).Item("Form Name")) Then
@@ -468,6 +483,7 @@ Partial Public Class eDMainF
                             ' again once it returns normally.
                             eDNIconTray.Visible = False
                             eDKForm.ShowDialog()
+                            eDKForm.Dispose()
                             eDNIconTray.Visible = True
                         End If
                     Else
