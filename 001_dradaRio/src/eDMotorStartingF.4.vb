@@ -115,19 +115,20 @@ Partial Public Class eDMotorStartingF
         ' eDMainF.eDOpenDlg.Tag.
         If dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "" Then Exit Sub
         Try
-            Dim eDTempXML As XmlTextReader = New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+            Using eDTempXML As XmlTextReader = New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
             ' A file containing a DTD throws here and is reported as not being a calculation file.
             eDTempXML.DtdProcessing = DtdProcessing.Prohibit
             eDTempDS.ReadXml(eDTempXML)
-            ' A file with no tables or no rows throws at Tables(0) or Rows(0) and lands in the
-            ' catch below.
+            ' A file with no tables or no rows throws at Tables(0) or at the row lookup and lands
+            ' in the catch below.
             If eDTempDS.Tables(0).TableName <> "Large Motor Starting" Then
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
                 Exit Sub
             Else
-                ' Only the first row of the file is loaded.
-                eDOpenProjectParameters(eDTempDS.Tables(0).Rows(0))
+                ' Only the last row of the file, the most recently saved, is loaded.
+                eDOpenProjectParameters(eDTempDS.Tables(0).Rows(eDTempDS.Tables(0).Rows.Count - 1))
             End If
+            End Using
         Catch ex As Exception
             dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
             Exit Sub
@@ -146,12 +147,13 @@ Partial Public Class eDMotorStartingF
         Else
             File.Create(eDMainF.eDOpenDlg.Tag).Close()
         End If
-        ' The new row stays in the project's saved-calculation table. For that reason the form is
-        ' flagged as modified below.
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Large Motor Starting").Rows.Add()
+        ' The new row goes into a copy of the table's structure, so the project's
+        ' saved-calculation table is left as it was.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Large Motor Starting").Clone()
+        dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
         eDSaveProjectParameters(dradaRioRecordRow(0))
-        ' The whole table is written, so the file also holds every calculation saved earlier.
-        dradaRioProjectToolsDataSet.Tables("Large Motor Starting").WriteXml(eDMainF.eDOpenDlg.Tag)
+        ' The whole copy is written, so the file holds only this calculation.
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         TextExtra = ""
         Tag = "Data Modified"
         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
