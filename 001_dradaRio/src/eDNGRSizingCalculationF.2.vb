@@ -139,6 +139,7 @@ Partial Public Class eDNGRSizingCalculationF
                 dradaRioComboWdth = dradaRioComboNewWidth
             End If
         Next
+        dradaRioComboGraphics.Dispose()
         dradaRioComboBox.DropDownWidth = dradaRioComboWdth
     End Sub
     Private Sub DeviceT_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeviceT.SelectionChangeCommitted
@@ -198,25 +199,27 @@ Partial Public Class eDNGRSizingCalculationF
     Private Sub ResultB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResultB.Click
         SavedTabT.Enabled = False
         ResultsTabT.Enabled = False
-        ' The LV inputs are passed here even when they are hidden because the device is not a
-        ' transformer.
-        If dradaRioInputValidityCheck(dradaRioErrorMsgHeader(3), "Null Paramter Is Not Allowed", VoltageLVT, VoltageHVT, RatingT, AllowedFaultCurrentLVT, AllowedFaultCurrentHVT) = False Then
+        ' The LV inputs are checked only for a transformer. For other devices the HV inputs
+        ' take their place.
+        If dradaRioInputValidityCheck(dradaRioErrorMsgHeader(3), "Null Paramter Is Not Allowed", If(DeviceT.Text = "Transformer", VoltageLVT, VoltageHVT), VoltageHVT, RatingT, If(DeviceT.Text = "Transformer", AllowedFaultCurrentLVT, AllowedFaultCurrentHVT), AllowedFaultCurrentHVT) = False Then
             Exit Sub
         End If
-        ' Equal HV and LV voltages pass this check. The LV voltage is compared even when its field
-        ' is hidden for a non-transformer device.
-        If VoltageLVT.Value > VoltageHVT.Value Then
+        ' Equal HV and LV voltages pass this check. The LV voltage is compared only for a
+        ' transformer.
+        If DeviceT.Text = "Transformer" AndAlso VoltageLVT.Value > VoltageHVT.Value Then
             dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "HV Rating Should Be More Than LV Rating", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
             Exit Sub
         End If
-        ' Outputs are zeroed first, so a non-transformer device leaves the LV full-load, NGR and
-        ' unprotected values at 0, and those zeros are what gets saved.
+        ' Outputs are zeroed first, so a non-transformer device leaves the LV full-load, allowed
+        ' fault current, NGR and unprotected values at 0, and those zeros are what gets saved.
         FullLoadCurrentHVTT.Value = 0
         FullLoadCurrentLVTT.Value = 0
         NGRHVTT.Value = 0
         NGRLVTT.Value = 0
         PWndUnProtectHVTT.Value = 0
         PWndUnProtectLVTT.Value = 0
+        AllowedFaultCurrentAHVTT.Value = 0
+        AllowedFaultCurrentALVTT.Value = 0
         If DeviceT.Text = "Transformer" Then
             ' Full-load current is Rating / (√3 × V). Example: a rating of 1000 at 11 gives 1000 /
             ' 19.05, about 52.49.
