@@ -36,10 +36,8 @@ Partial Public Class eDNGRSizingCalculationF
         Me.PWndUnProtectLVTT.Value = eDRow("Wdg UnProtected(%)2")
         Me.NGRHVTT.Value = eDRow("NGR Value(Ohm)1")
         Me.NGRLVTT.Value = eDRow("NGR Value(Ohm)2")
-        ' Remarks is read last, so leaving early here still fills every other field and only
-        ' leaves RemarksT with its previous text.
-        If IsNothing(eDRow("Remarks")) Then Exit Sub
-        Me.RemarksT.Text = eDRow("Remarks")
+        ' A null Remarks gives an empty box, not the previous design's text.
+        Me.RemarksT.Text = Convert.ToString(eDRow("Remarks"))
     End Sub
 
     Private Sub eDProjectCalculationRetrieve()
@@ -137,6 +135,7 @@ Partial Public Class eDNGRSizingCalculationF
             ' can be written.
             dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
             dradaRioReportXLSConnection.Open()
+            Try
             dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("NGR Sizing").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
             dradaRioReportExcelCellWrite("NGR", "A1", "Licensee : " & dradaRioLicenseeName)
             dradaRioReportExcelCellWrite("NGR", "A2", "Phone : " & dradaRioContactNo)
@@ -180,7 +179,9 @@ Partial Public Class eDNGRSizingCalculationF
                 dradaRioReportExcelCellWrite("NGR", "B23", dradaRioRecordRow(0).Item("NGR Value(Ohm)1"))
                 dradaRioReportExcelCellWrite("NGR", "B24", "Not Applicable")
             End If
-            dradaRioReportXLSConnection.Close()
+            Finally
+                dradaRioReportXLSConnection.Close()
+            End Try
             dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
         End If
     End Sub
@@ -192,7 +193,10 @@ Partial Public Class eDNGRSizingCalculationF
         Else
             ' Rnd returns a value from 0 up to but not including 1, so Int(900 * Rnd() + 100)
             ' gives 100 to 999. For example, 0.5 gives 550, and a source ID "T1" becomes "T1550".
-            RandomNo = CType(Int((((999 - 100) + 1) * Rnd()) + 100), Integer)
+            Randomize()
+            Do
+                RandomNo = CType(Int((((999 - 100) + 1) * Rnd()) + 100), Integer)
+            Loop While dradaRioProjectToolsDataSet.Tables("NGR Sizing").Select("[Design ID]='" & (Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value) & RandomNo).Replace("'", "''") & "'").Length > 0
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Asterisk, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = DialogResult.Yes Then
                 With dradaRioProjectToolsDataSet.Tables("NGR Sizing")
                     dradaRioRecordRow(0) = .Rows.Add
@@ -229,7 +233,7 @@ Partial Public Class eDNGRSizingCalculationF
         Dim eDImportDataSet As New System.Data.DataSet
         If dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "" Then Exit Sub
         Try
-            Dim eDXMLReader As New Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+            Using eDXMLReader As New Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
             ' With no resolver, the reader does not fetch external resources that the file refers
             ' to.
             eDXMLReader.XmlResolver = Nothing
@@ -242,6 +246,7 @@ Partial Public Class eDNGRSizingCalculationF
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
                 Exit Sub
             End If
+            End Using
         Catch ex As Exception
             dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
             Exit Sub
