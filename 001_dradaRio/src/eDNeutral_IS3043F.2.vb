@@ -16,7 +16,7 @@ Partial Public Class eDNeutral_IS3043F
         ' kept.
         dradaRioGlobals.dradaRioRecordRow = dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Neutral Earthing Conductor Sizing IS:3043").Select("[Is Neutral Current]='True'")
 
-        Me.Text = "dradaRio - Protective Earthing Neutral (PEN) Conductor Sizing (IS 3043:2018)" + dradaRioProjectName + ")"
+        Me.Text = "dradaRio - Protective Earthing Neutral (PEN) Conductor Sizing (IS 3043:2018) (" + dradaRioProjectName + ")"
         eDL1.Text = "Neutral Current"
         eDL2.Text = "Short Circuit Clearing Time"
 
