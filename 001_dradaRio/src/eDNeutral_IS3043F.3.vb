@@ -176,6 +176,7 @@ Partial Public Class eDNeutral_IS3043F
             dradaRioComboNewWidth = CInt(dradaRioComboGraphics.MeasureString(dradaRioComboBox.Items(dradaRioIndx).ToString, dradaRioComboFont).Width) + dradaRioComboVScrollWidth
             If dradaRioComboWdth < dradaRioComboNewWidth Then dradaRioComboWdth = dradaRioComboNewWidth
         Next
+        dradaRioComboGraphics.Dispose()
         dradaRioComboBox.DropDownWidth = CInt(dradaRioComboWdth)
     End Sub
 
