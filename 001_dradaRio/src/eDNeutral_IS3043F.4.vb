@@ -14,7 +14,8 @@ Partial Public Class eDNeutral_IS3043F
         If dradaRioInputValidityCheck(dradaRioErrorMsgHeader(3), "Null Paramter Is Not Allowed", ShortCircuitCurrentT, ShortCircuitClearingTimeT, InitialTemperatureT, FinalTemperatureT) = False Then
             Return False
         End If
-        If eDCorrosionProtectionB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked And CorrosionAllowanceT.Value <= 0 Then dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Enter Corrosion Allowance", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Information : Important Parameter For Calculation", Nothing, MessageBoxIcon.Information)
+        If eDCorrosionProtectionB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked And CorrosionAllowanceT.Value <= 0 Then dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Enter Corrosion Allowance", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Information : Important Parameter For Calculation", Nothing, MessageBoxIcon.Information) : Return False
+        If FinalTemperatureT.Value <= InitialTemperatureT.Value Then dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Final Temperature Must Be More Than Initial Temperature", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Information : Important Parameter For Calculation", Nothing, MessageBoxIcon.Information) : Return False
         ' Hazardous areas use their own temperature window (40–200 °C) for every installation
         ' method. The per-method limits below apply only outside hazardous areas.
         If OperatingAreaT.SelectedItem.ToString = "Hazardous (Burial)" Or OperatingAreaT.SelectedItem.ToString = "Hazardous (Non Burial)" Then
