@@ -12,7 +12,11 @@ Partial Public Class eDNeutral_IS3043F
 
         ' Rnd() is in [0,1), so this yields a three-digit suffix from 100 to 999; Design ID "T1"
         ' with 472 becomes "T1472".
+        Randomize()
         Dim A As Integer = CInt(Int((900 * Rnd()) + 100))
+        Do While dradaRioProjectToolsDataSet.Tables("Neutral Earthing Conductor Sizing IS:3043").Select("[Design ID]=" & "'" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & A & "'").Length > 0
+            A = CInt(Int((900 * Rnd()) + 100))
+        Loop
 
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) <> Windows.Forms.DialogResult.Yes Then Return
 
@@ -110,7 +114,7 @@ Partial Public Class eDNeutral_IS3043F
     Private Sub eDOpenProject_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles eDOpenProject.Click
 
         Dim eDDataSet As New DataSet
-        Dim eDXMLFileReader As Xml.XmlTextReader
+        Dim eDXMLFileReader As Xml.XmlTextReader = Nothing
 
         If dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "" Then Return
 
@@ -120,10 +124,10 @@ Partial Public Class eDNeutral_IS3043F
             ' opened file.
             eDXMLFileReader.XmlResolver = Nothing
             eDDataSet.ReadXml(eDXMLFileReader)
-            ' Only the first table's name is checked. A file with no rows throws at Rows(0), and
-            ' the Catch reports it as a wrong file.
+            ' Only the first table's name is checked. The last row is the one saved last; a file
+            ' with no rows throws at Rows(...), and the Catch reports it as a wrong file.
             If eDDataSet.Tables(0).TableName = "Neutral Earthing Conductor Sizing IS:3043" Then
-                eDOpenProjectParameters(eDDataSet.Tables(0).Rows(0))
+                eDOpenProjectParameters(eDDataSet.Tables(0).Rows(eDDataSet.Tables(0).Rows.Count - 1))
             Else
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
                 Return
@@ -131,6 +135,8 @@ Partial Public Class eDNeutral_IS3043F
         Catch ex As Exception
             dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
             Return
+        Finally
+            If eDXMLFileReader IsNot Nothing Then eDXMLFileReader.Close()
         End Try
 
         dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
@@ -149,11 +155,13 @@ Partial Public Class eDNeutral_IS3043F
             IO.File.Create(eDMainF.eDOpenDlg.Tag).Close()
         End If
 
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Neutral Earthing Conductor Sizing IS:3043").Rows.Add()
+        ' The file gets a copy of the table's columns only, so it holds this calculation alone and
+        ' the project's table is left as it was.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Neutral Earthing Conductor Sizing IS:3043").Clone()
+        dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
 
         eDSaveProjectParameters(dradaRioRecordRow(0))
-        ' Writes the whole table, so saved designs and the row just added all go into the file.
-        dradaRioProjectToolsDataSet.Tables("Neutral Earthing Conductor Sizing IS:3043").WriteXml(eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
 
         TextExtra = ""
         Tag = "Data Modified"
