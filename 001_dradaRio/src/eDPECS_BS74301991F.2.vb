@@ -23,6 +23,7 @@ Partial Public Class eDPECS_BS74301991F
                 dradaRioComboWdth = dradaRioComboNewWidth
             End If
         Next
+        dradaRioComboGraphics.Dispose()
         ' With no items the loop does not run and the width stays as it was.
         dradaRioComboBox.DropDownWidth = CInt(dradaRioComboWdth)
     End Sub
