@@ -28,12 +28,12 @@ Partial Public Class eDPECS_BS74301991F
                 PECAreaReqdTT.Value = PhaseConductorCossSectionT.Value
             End If
         ElseIf PhaseConductorCossSectionT.Value > 16 And PhaseConductorCossSectionT.Value <= 35 Then
-            If PECAreaReqdTT.Value < PhaseConductorCossSectionT.Value Then
-                PECAreaReqdTT.Value = PhaseConductorCossSectionT.Value
+            If PECAreaReqdTT.Value < 16 Then
+                PECAreaReqdTT.Value = 16
             End If
         ElseIf PhaseConductorCossSectionT.Value > 35 Then
-            If PECAreaReqdTT.Value < PhaseConductorCossSectionT.Value Then
-                PECAreaReqdTT.Value = PhaseConductorCossSectionT.Value
+            If PECAreaReqdTT.Value < PhaseConductorCossSectionT.Value / 2 Then
+                PECAreaReqdTT.Value = PhaseConductorCossSectionT.Value / 2
             End If
         End If
         ' Current density is in A/mm² and uses the area after the phase conductor floor is
@@ -226,13 +226,13 @@ Partial Public Class eDPECS_BS74301991F
         End If
         ' The Design ID is upper-cased before lookup, so stored IDs are matched in upper case.
         DesignIDT.Text = DesignIDT.Text.ToUpper
-        If dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing BS:7430").Select("[Design ID]='" & DesignIDT.Text & "'").Length > 0 Then
+        If dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing BS:7430").Select("[Design ID]='" & Replace(DesignIDT.Text, "'", "''") & "'").Length > 0 Then
             Dim eDResult As DialogResult = dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Design ID  [" & DesignIDT.Text & "]  Already Exists !!! Overwrite Design?", _
                       MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", _
                        "NoCommandButton", "NoCheckBox", False, "Overwrite Will Replace Old Calculation", Nothing, MessageBoxIcon.Information)
             If eDResult = Windows.Forms.DialogResult.Yes Then
                 ' Overwrite writes into the first existing row with that Design ID.
-                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing BS:7430").Select("[Design ID]='" & DesignIDT.Text & "'")
+                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing BS:7430").Select("[Design ID]='" & Replace(DesignIDT.Text, "'", "''") & "'")
             Else
                 Exit Sub
             End If
@@ -257,7 +257,7 @@ Partial Public Class eDPECS_BS74301991F
             Exit Sub
         End If
         ' The record is looked up by the Design ID of the grid's current row.
-        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing BS:7430").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing BS:7430").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
         If dradaRioRecordRow.Count > 0 Then
             eDOpenProjectParameters(dradaRioRecordRow(0))
         End If
