@@ -35,6 +35,7 @@ Partial Public Class eDPECS_BS74301991F
         dradaRioReportXLSConnection = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         'Part 3 of 7 - Open Connection
         dradaRioReportXLSConnection.Open()
+        Try
         'Part 4 of 7 - Copy Datatable To XLS Table
         dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing BS:7430").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & "", "'", "''") & "'")
         'Part 5 Of 7 - Copy Table Cells To XLS Cells
@@ -73,8 +74,10 @@ Partial Public Class eDPECS_BS74301991F
         dradaRioReportExcelCellWrite("EarthSizingBS7430", "B28", dradaRioRecordRow(0).Item("Resulting Size"))
         dradaRioReportExcelCellWrite("EarthSizingBS7430", "B29", dradaRioRecordRow(0).Item("Shape Of Earth Electrode"))
         dradaRioReportExcelCellWrite("EarthSizingBS7430", "B30", dradaRioRecordRow(0).Item("Resulting Cross Section Area"))
-        ' The connection is closed only after every cell is written.
+        Finally
+        ' The connection is closed after every cell is written, or when a write fails.
         dradaRioReportXLSConnection.Close()
+        End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok")
     End Sub
 
@@ -136,6 +139,7 @@ Partial Public Class eDPECS_BS74301991F
         dradaRioReportXLSConnection = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         'Part 3 of 9 - Open Connection
         dradaRioReportXLSConnection.Open()
+        Try
         'Part 4 Of 9 Copy Cells
         dradaRioReportExcelCellWrite("BS7430", "C9", eDWorkSheet.Cells("C9").Data)
         dradaRioReportExcelCellWrite("BS7430", "C10", eDWorkSheet.Cells("C10").Data)
@@ -146,7 +150,9 @@ Partial Public Class eDPECS_BS74301991F
         dradaRioReportExcelCellWrite("BS7430", "C15", eDWorkSheet.Cells("C15").Data)
         dradaRioReportExcelCellWrite("BS7430", "C16", eDWorkSheet.Cells("C16").Data)
 
+        Finally
         dradaRioReportXLSConnection.Close()
+        End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Calculation Exported To Excel Sucessfully !!!", MessageBoxIcon.Information, "Ok")
     End Sub
 #End Region
@@ -154,7 +160,7 @@ Partial Public Class eDPECS_BS74301991F
 #Region "Opens Saved Project TextFile"
     Private Sub eDOpenProject_Click(sender As System.Object, e As System.EventArgs) Handles eDOpenProject.Click
         'WorkAround To ClearDataSet Contents
-        Dim eDTempDS As New DataSet(), eDXmlReader As XmlTextReader
+        Dim eDTempDS As New DataSet(), eDXmlReader As XmlTextReader = Nothing
         If dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "" Then Exit Sub
         Try 'Checks Whether Opened File Is dradaRio Calculation File
             eDXmlReader = New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
@@ -162,10 +168,10 @@ Partial Public Class eDPECS_BS74301991F
             ' message.
             eDXmlReader.DtdProcessing = DtdProcessing.Prohibit
             eDTempDS.ReadXml(eDXmlReader)
-            ' Only the first table's name is checked and only its first row is loaded. An empty
-            ' table makes Rows(0) throw, which the Catch reports as not a calculation file.
+            ' Only the first table's name is checked and only its last row is loaded. An empty
+            ' table makes the row lookup throw, which the Catch reports as not a calculation file.
             If eDTempDS.Tables(0).TableName = "Protective Earthing Conductor Sizing BS:7430" Then
-                eDOpenProjectParameters(eDTempDS.Tables(0).Rows(0))
+                eDOpenProjectParameters(eDTempDS.Tables(0).Rows(eDTempDS.Tables(0).Rows.Count - 1))
             Else
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Information, "Ok")
                 Exit Sub
@@ -173,6 +179,8 @@ Partial Public Class eDPECS_BS74301991F
         Catch ex As Exception
             dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Information, "Ok")
             Exit Sub
+        Finally
+            If eDXmlReader IsNot Nothing Then eDXmlReader.Close()
         End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Information, "Ok")
         ' After a successful load, the first tab is shown.
@@ -192,11 +200,12 @@ Partial Public Class eDPECS_BS74301991F
             IO.File.Create(eDMainF.eDOpenDlg.Tag).Close()
         End If
         'Add Record  Set 0
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing BS:7430").Rows.Add()
+        ' The row goes into a copy of the table's layout, so the file holds this design alone and
+        ' the project's table is left as it was. Opening a file loads its last row.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing BS:7430").Clone()
+        dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
         eDSaveProjectParameters(dradaRioRecordRow(0))
-        ' WriteXml writes the whole table, not only the row just added. Each save adds one more
-        ' row, so the file holds every saved design. Opening a file loads only its first row.
-        dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing BS:7430").WriteXml(eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         MyBase.TextExtra = ""
         MyBase.Tag = "Data Modified"
         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Information, "Ok")
