@@ -170,10 +170,10 @@ Partial Public Class eDPECS_BS74301991F
             eDWorkSheet.SetCols(6) 'Set Total Number of Columns
             eDWorkSheet.HideRows(0, 7)
 
-            ' Order matters: the whole sheet is locked first and then only C10:C14 is unlocked for
+            ' Order matters: the whole sheet is locked first and then only C9:C13 is unlocked for
             ' input.
             eDWorkSheet.Ranges("A1:F16").IsReadonly = True
-            eDWorkSheet.Ranges("C10:C14").IsReadonly = False 'Data Imput Area for Special Calculations
+            eDWorkSheet.Ranges("C9:C13").IsReadonly = False 'Data Imput Area for Special Calculations
 
             ' Two decimals with a thousands separator, so 1234.5 shows as 1,234.50.
             eDWorkSheet.SetRangeDataFormat("C9:C13", unvell.ReoGrid.DataFormat.CellDataFormatFlag.Number, New unvell.ReoGrid.DataFormat.NumberDataFormatter.NumberFormatArgs With {.DecimalPlaces = 2, .UseSeparator = True})
@@ -204,6 +204,7 @@ Partial Public Class eDPECS_BS74301991F
             MethodOfInstallationT.Enabled = True
             InsulatingMaterialT.Text = "---"
             InsulatingMaterialT.Enabled = False
+            eDInitialFinalTemperatureLimits()
         End If
     End Sub
     Private Sub MethodOfinstallationT_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles MethodOfInstallationT.SelectionChangeCommitted
