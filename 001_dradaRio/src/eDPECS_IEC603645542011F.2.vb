@@ -199,8 +199,8 @@ Partial Public Class eDPECS_IEC603645542011F
             InsulatingMaterialT.Enabled = False
 
             ' The hazardous limits are set directly because the installation method is fixed to a
-            ' bare conductor here. The non-hazardous branch leaves the limits until a later
-            ' selection recalculates them.
+            ' bare conductor here. The non-hazardous branch recalculates the limits for the chosen
+            ' method and material.
             eDInitialFinalTemperatureLimitSetting(40, 200)
         Else
             MethodOfInstallationT.Items.Add("Bare Conductor With No Risk of Fire")
@@ -211,6 +211,7 @@ Partial Public Class eDPECS_IEC603645542011F
             MethodOfInstallationT.Enabled = True
             InsulatingMaterialT.Text = "---"
             InsulatingMaterialT.Enabled = False
+            eDInitialFinalTemperatureLimits()
         End If
 
     End Sub
@@ -376,6 +377,7 @@ Partial Public Class eDPECS_IEC603645542011F
 
             End If
         Next
+        dradaRioComboGraphics.Dispose()
         dradaRioComboBox.DropDownWidth = dradaRioComboWdth
     End Sub
     Private Sub PECShapeT_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles PECShapeT.SelectionChangeCommitted
