@@ -311,9 +311,9 @@ Partial Public Class eDPECS_IEC603645542011F
         If PhaseConductorCossSectionT.Value <= 16 Then
             If PECAreaReqdTT.Value < PhaseConductorCossSectionT.Value Then : PECAreaReqdTT.Value = PhaseConductorCossSectionT.Value : End If
         ElseIf (PhaseConductorCossSectionT.Value > 16 And PhaseConductorCossSectionT.Value <= 35) Then
-            If PECAreaReqdTT.Value < PhaseConductorCossSectionT.Value Then : PECAreaReqdTT.Value = PhaseConductorCossSectionT.Value : End If
+            If PECAreaReqdTT.Value < 16 Then : PECAreaReqdTT.Value = 16 : End If
         ElseIf PhaseConductorCossSectionT.Value > 35 Then
-            If PECAreaReqdTT.Value < PhaseConductorCossSectionT.Value Then : PECAreaReqdTT.Value = PhaseConductorCossSectionT.Value : End If
+            If PECAreaReqdTT.Value < PhaseConductorCossSectionT.Value / 2 Then : PECAreaReqdTT.Value = PhaseConductorCossSectionT.Value / 2 : End If
         End If
         '*>Calculation of Current Density
         CurrentDensityTT.Value = (ShortCircuitCurrentT.Value * 1000) / PECAreaReqdTT.Value
@@ -335,6 +335,11 @@ Partial Public Class eDPECS_IEC603645542011F
             ' Sorting by area makes the first qualifying row the smallest size that fits at the
             ' current quantity.
             eDDataTableView.Sort = "[Cross Section Area (sq mm)]"
+            If Double.IsNaN(CDbl(PECAreaReqdTT.Value)) OrElse Double.IsInfinity(CDbl(PECAreaReqdTT.Value)) Then
+                dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Final Temperature Must Be More Than Initial Temperature", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", _
+                                         "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Information : Important Parameter For Calculation", Nothing, MessageBoxIcon.Asterisk)
+                Exit Sub
+            End If
             ' Quantity restarts at 1 on every run instead of continuing from the previous result.
             PECQtyTT.Value = 1
             ' Sizes are tried smallest first with one conductor; if no single size strictly
@@ -342,9 +347,11 @@ Partial Public Class eDPECS_IEC603645542011F
             ' again. With areas 50, 70 and 95 and 95.65 required, one conductor fails every row,
             ' and two conductors of 50 give 100, so 50 with quantity 2 is chosen.
             Do
+                Dim eDAreaFound As Boolean = False
                 For i = 0 To eDDataTableView.Count - 1
                     ' Rows with no cross-section area are skipped and never chosen.
                     If IsDBNull(eDDataTableView(i)("Cross Section Area (sq mm)")) = False Then
+                        If eDDataTableView(i)("Cross Section Area (sq mm)") > 0 Then eDAreaFound = True
                         ' The comparison is strict, so a size whose area exactly equals the
                         ' required area is not accepted, and the next larger size or quantity is
                         ' taken instead.
@@ -361,6 +368,11 @@ Partial Public Class eDPECS_IEC603645542011F
                     End If
                 Next
                 ' Reached only after a scan with no qualifying row.
+                If eDAreaFound = False Then
+                    dradaRioTaskDLG(dradaRioErrorMsgHeader(2), "Earthing Conductor Size Is Not Available In Library", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", _
+                                             "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, PECShapeT.Text, Nothing, MessageBoxIcon.Asterisk)
+                    Exit Sub
+                End If
                 PECQtyTT.Value = PECQtyTT.Value + 1
             Loop
         Else
