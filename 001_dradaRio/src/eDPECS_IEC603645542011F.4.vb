@@ -90,9 +90,8 @@ Partial Public Class eDPECS_IEC603645542011F
         PECSizeTT.Text = eDRow("Resulting Size")
         PECQtyTT.Value = eDRow("Resulting No Of Earth Conductor")
         PECAreaTT.Value = eDRow("Resulting Cross Section Area")
-        ' Remarks is read last, so exiting here skips no other field.
-        If IsNothing(eDRow("Remarks")) Then Exit Sub
-        RemarksT.Text = eDRow("Remarks")
+        ' A null remark clears the remarks box.
+        If IsDBNull(eDRow("Remarks")) Then RemarksT.Text = "" Else RemarksT.Text = eDRow("Remarks")
 
     End Sub
 #End Region
