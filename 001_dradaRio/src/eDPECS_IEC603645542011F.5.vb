@@ -15,8 +15,11 @@ Partial Public Class eDPECS_IEC603645542011F
             Dim rdr As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
             ' With no resolver, the reader fetches no external DTDs or entities named in the file.
             rdr.XmlResolver = Nothing
-            eDDataSet.ReadXml(rdr)
-            rdr.Close()
+            Try
+                eDDataSet.ReadXml(rdr)
+            Finally
+                rdr.Close()
+            End Try
             If (eDDataSet.Tables(0).TableName = "Protective Earthing Conductor Sizing IEC:60364") Then
                 eDOpenProjectParameters(eDDataSet.Tables(0).Rows(0))
             Else
@@ -33,8 +36,8 @@ Partial Public Class eDPECS_IEC603645542011F
     End Sub
 
     ''' <summary>
-    ''' Adds the current inputs as a new row to the shared table and writes that table to the chosen
-    ''' file.
+    ''' Writes the current inputs as the one row of a copy of the table's layout to the chosen file;
+    ''' the project's table is left as it was.
     ''' </summary>
     Private Sub eDSaveProject_Click(ByVal sender As Object, ByVal e As EventArgs) Handles eDSaveProject.Click
         If dradaRioOpenSaveDLG("*.eDx", "New", "dradaRio Project (Scratch Work) Files |", "dradaRio - Save Scratch Work Calculation") = "" Then Exit Sub
@@ -44,9 +47,10 @@ Partial Public Class eDPECS_IEC603645542011F
         Else
             File.Create(eDMainF.eDOpenDlg.Tag).Close()
         End If
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEC:60364").Rows.Add()
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEC:60364").Clone()
+        dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
         eDSaveProjectParameters(dradaRioRecordRow(0))
-        dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEC:60364").WriteXml(eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         Me.TextExtra = ""
         Me.Tag = "Data Modified"
         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
