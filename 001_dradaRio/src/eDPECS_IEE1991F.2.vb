@@ -193,6 +193,7 @@ Partial Public Class eDPECS_IEE1991F
             dradaRioComboNewWidth = CType(dradaRioComboGraphics.MeasureString(dradaRioComboBox.Items(I).ToString(), dradaRioComboFont).Width, Int32) + dradaRioComboVScrollWidth
             If dradaRioComboWdth < dradaRioComboNewWidth Then dradaRioComboWdth = dradaRioComboNewWidth
         Next
+        dradaRioComboGraphics.Dispose()
         dradaRioComboBox.DropDownWidth = dradaRioComboWdth
     End Sub
 
