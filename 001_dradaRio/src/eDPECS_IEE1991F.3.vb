@@ -146,7 +146,7 @@ x:          ''Auto Selection Calculation Complete Here .....
         PECSizeTT.Text = eDRow("PECSize")
         KFactorTT.Value = eDRow("K Factor")
         PECAreaReqdTT.Value = eDRow("Cross Section Required")
-        PECAreaTT.WatermarkText = eDRow("Cross Section of Selection Size")
+        PECAreaTT.Value = eDRow("Cross Section of Selection Size")
         PECQtyTT.Value = eDRow("No of Conductor")
         If IsNothing(eDRow("Remarks")) = True Then
             Return
