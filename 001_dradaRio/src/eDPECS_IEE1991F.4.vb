@@ -12,7 +12,7 @@ Partial Public Class eDPECS_IEE1991F
 
                 ' Doubling single quotes escapes them for the Select filter, so a Design ID
                 ' containing an apostrophe still matches instead of breaking the expression.
-                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
+                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.SelectedRows(0).Cells("DesignID").Value).Replace("'", "''") & "'")
                 ' Delete only marks the DataTable row as deleted. The grid row is removed next so
                 ' the grid and table stay in step.
                 dradaRioRecordRow(0).Delete()
@@ -34,16 +34,17 @@ Partial Public Class eDPECS_IEE1991F
         If dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "" Then Exit Sub
 
         Try
-            Dim eDXmlTextReader As New Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+            Using eDXmlTextReader As New Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
             ' Prohibiting DTDs and clearing the resolver stops the reader from processing DTDs or
             ' fetching external resources referenced by the file.
             eDXmlTextReader.DtdProcessing = Xml.DtdProcessing.Prohibit
             eDXmlTextReader.XmlResolver = Nothing
             eDOpenProjectDataSet.ReadXml(eDXmlTextReader)
-            ' Only the first table's name is checked, and only its first row is loaded. Any
-            ' further rows in the file are ignored.
+            End Using
+            ' Only the first table's name is checked, and only its last row, the one added by the
+            ' save, is loaded. Any earlier rows in the file are ignored.
             If eDOpenProjectDataSet.Tables(0).TableName = "Protective Earthing Conductor Sizing IEE" Then
-                eDOpenProjectParameters(eDOpenProjectDataSet.Tables(0).Rows(0))
+                eDOpenProjectParameters(eDOpenProjectDataSet.Tables(0).Rows(eDOpenProjectDataSet.Tables(0).Rows.Count - 1))
             Else
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
                 Exit Sub
@@ -72,11 +73,12 @@ Partial Public Class eDPECS_IEE1991F
             File.Create(eDMainF.eDOpenDlg.Tag).Close()
         End If
 
-        ' A new row is added to the shared table. WriteXml then writes every row in that table, so
-        ' the saved file can hold more than this calculation.
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE").Rows.Add
+        ' The row goes into a copy of the table's layout, so the file holds this calculation alone
+        ' and the project's table is left as it was.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE").Clone()
+        dradaRioRecordRow(0) = eDSaveTable.Rows.Add
         eDSaveProjectParameters(dradaRioRecordRow(0))
-        dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE").WriteXml(eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         Me.TextExtra = ""
         Me.Tag = "Data Modified"
         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
