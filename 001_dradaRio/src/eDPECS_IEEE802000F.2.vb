@@ -9,11 +9,11 @@ Partial Public Class eDPECS_IEEE802000F
         ' The ID is stored in upper case, so the value saved and the duplicate lookup below always
         ' use the same form.
         DesignIDT.Text = DesignIDT.Text.ToUpper
-        If dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80").Select("[Design ID]='" & DesignIDT.Text & "'").Length > 0 Then
+        If dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80").Select("[Design ID]='" & DesignIDT.Text.Replace("'", "''") & "'").Length > 0 Then
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Design ID  [" & DesignIDT.Text & "]  Already Exists !!! Overwrite Design?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Overwrite Will Replace Old Calculation", Nothing, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
                 ' Overwrite reuses the existing row, so the table never holds two rows with this
                 ' Design ID from this path.
-                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80").Select("[Design ID]='" & DesignIDT.Text & "'")
+                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80").Select("[Design ID]='" & DesignIDT.Text.Replace("'", "''") & "'")
             Else
                 Exit Sub
             End If
@@ -35,7 +35,7 @@ Partial Public Class eDPECS_IEEE802000F
     Private Sub OpenB_Click(sender As Object, e As EventArgs) Handles OpenB.Click
         If SavedDataGridT.SelectedRows.Count > 0 Then
             ' The guard counts selected rows, but the lookup uses the DesignID cell of CurrentRow.
-            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
             ' If no row matches, nothing is loaded, but the tab still switches.
             If dradaRioRecordRow.Count > 0 Then eDOpenProjectParameters(dradaRioRecordRow(0))
             eDTabControl.SelectedIndex = 0
@@ -69,8 +69,9 @@ Partial Public Class eDPECS_IEEE802000F
             ' by plain addresses like A1.
             dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
             dradaRioReportXLSConnection.Open()
+            Try
             ' The report is built from the stored row, not from unsaved values on the form.
-            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
             dradaRioReportExcelCellWrite("PECSIEEE80", "A1", "Licensee : " & dradaRioLicenseeName)
             dradaRioReportExcelCellWrite("PECSIEEE80", "A2", "Phone : " & dradaRioContactNo)
             dradaRioReportExcelCellWrite("PECSIEEE80", "E2", "email : " & dradaRioEmailID)
@@ -102,7 +103,9 @@ Partial Public Class eDPECS_IEEE802000F
             dradaRioReportExcelCellWrite("PECSIEEE80", "B29", dradaRioRecordRow(0)("Size"))
             dradaRioReportExcelCellWrite("PECSIEEE80", "B30", dradaRioRecordRow(0)("Shape"))
             dradaRioReportExcelCellWrite("PECSIEEE80", "B31", dradaRioRecordRow(0)("Cross Section Area"))
-            dradaRioReportXLSConnection.Close()
+            Finally
+                dradaRioReportXLSConnection.Close()
+            End Try
             dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, Nothing)
             Exit Sub
         End If
@@ -118,7 +121,7 @@ Partial Public Class eDPECS_IEEE802000F
                 dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80").Rows.Add
                 ' All values are copied first and the ID is replaced after. The other order would
                 ' let the copied array overwrite the new ID.
-                dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")(0).ItemArray.ToArray
+                dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")(0).ItemArray.ToArray
                 ' The suffix is appended to the text, e.g. "PEC1" with 550 becomes "PEC1550".
                 dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & Random
                 eDProjectCalculationRetrieve()
@@ -131,7 +134,7 @@ Partial Public Class eDPECS_IEEE802000F
     Private Sub DeleteB_Click(sender As Object, e As EventArgs) Handles DeleteB.Click
         If SavedDataGridT.SelectedRows.Count = 1 Then
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(8), "Delete Calculation?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Permanently Deletes Calculation", Nothing, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
-                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
                 ' Delete() acts on the DataTable row. The grid row is removed separately on the
                 ' next line.
                 dradaRioRecordRow(0).Delete()
@@ -147,10 +150,11 @@ Partial Public Class eDPECS_IEEE802000F
         Dim ProjectDS As DataSet = New DataSet
         If dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "" Then Exit Sub
         Try
-            Dim XMLReader As XmlTextReader = New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+            Using XMLReader As XmlTextReader = New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
             ' With no resolver, external entities and DTD references in the file are not fetched.
             XMLReader.XmlResolver = Nothing
             ProjectDS.ReadXml(XMLReader)
+            End Using
             ' Only the first table's name is checked, and only its first row is loaded.
             If ProjectDS.Tables(0).TableName = "Protective Earthing Conductor Sizing IEEE:80" Then
                 eDOpenProjectParameters(ProjectDS.Tables(0).Rows(0))
@@ -176,11 +180,13 @@ Partial Public Class eDPECS_IEEE802000F
         Else
             System.IO.File.Create(eDMainF.eDOpenDlg.Tag).Close()
         End If
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80").Rows.Add
+        ' The row goes into a copy of the table's layout, so the file holds this calculation alone,
+        ' under the table name that eDOpenProject_Click checks on load, and the project's table is
+        ' left as it was.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80").Clone()
+        dradaRioRecordRow(0) = eDSaveTable.Rows.Add
         eDSaveProjectParameters(dradaRioRecordRow(0))
-        ' WriteXml writes every row of the table, under the table name that eDOpenProject_Click
-        ' checks on load.
-        dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80").WriteXml(eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         TextExtra = ""
         Tag = "Data Modified"
         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, Nothing)
