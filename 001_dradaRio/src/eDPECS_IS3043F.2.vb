@@ -252,7 +252,8 @@ Partial Public Class eDPECS_IS3043F
             eDInitialFinalTemperatureLimitSetting(40, 200)
         Else
             MethodOfInstallationT.Enabled = True
-            InsulatingMaterialT.Enabled = False
+            InsulatingMaterialT.Enabled = (MethodOfInstallationT.SelectedItem.ToString <> "Bare Conductor With No Risk of Fire")
+            eDInitialFinalTemperatureLimits()
         End If
 
         eDCorrosionAllowancesF()
@@ -442,6 +443,8 @@ Partial Public Class eDPECS_IS3043F
             dradaRioComboNewWidth = CInt(dradaRioComboGraphics.MeasureString((dradaRioComboBox.Items(eDIndex).ToString), dradaRioComboFont).Width) + dradaRioComboVScrollWidth
             If dradaRioComboWdth < dradaRioComboNewWidth Then dradaRioComboWdth = dradaRioComboNewWidth
         Next eDIndex
+
+        dradaRioComboGraphics.Dispose()
 
         dradaRioComboBox.DropDownWidth = CInt(dradaRioComboWdth)
     End Sub
