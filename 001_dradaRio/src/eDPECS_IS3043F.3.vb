@@ -124,9 +124,11 @@ Partial Public Class eDPECS_IS3043F
                 ' triggers the message.
                 If Me.FinalTemperatureT.Value > 200 Then
                     dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Final Temperature Must Be Less Than 200 Deg Cen", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Information : Important Parameter For Calculation", Nothing, MessageBoxIcon.Information)
+                    Return False
                 End If
                 If Me.InitialTemperatureT.Value < 40 Then
                     dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Initial Temperature Must Be More Than 40 Deg Cen", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Information : Important Parameter For Calculation", Nothing, MessageBoxIcon.Information)
+                    Return False
                 End If
             Else
                 ' For a bare conductor with no risk of fire, the final limit depends on the
