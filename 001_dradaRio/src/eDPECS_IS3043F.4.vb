@@ -28,15 +28,15 @@ Partial Public Class eDPECS_IS3043F
         ' applies only while the button is checked, which a loaded design sets for "PEC Not
         ' Protected Against Corrosion".
         If eDCorrosionProtectionB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked Then PECAreaReqdTT.Value = PECAreaReqdTT.Value * (1 + CorrosionAllowanceT.Value / 100)
-        ' Unchecked means the earthing and phase materials are the same. In every band the
-        ' required area is then raised to at least the phase cross-section.
+        ' Unchecked means the earthing and phase materials are the same. The required area is
+        ' then raised to at least the phase section up to 16, 16 up to 35, and half above 35.
         If eDPhaseConductorB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
             If PhaseConductorCossSectionT.Value <= 16 Then
                 If PECAreaReqdTT.Value < PhaseConductorCossSectionT.Value Then PECAreaReqdTT.Value = PhaseConductorCossSectionT.Value
             ElseIf PhaseConductorCossSectionT.Value > 16 And PhaseConductorCossSectionT.Value <= 35 Then
-                If PECAreaReqdTT.Value < PhaseConductorCossSectionT.Value Then PECAreaReqdTT.Value = PhaseConductorCossSectionT.Value
+                If PECAreaReqdTT.Value < 16 Then PECAreaReqdTT.Value = 16
             ElseIf PhaseConductorCossSectionT.Value > 35 Then
-                If PECAreaReqdTT.Value < PhaseConductorCossSectionT.Value Then PECAreaReqdTT.Value = PhaseConductorCossSectionT.Value
+                If PECAreaReqdTT.Value < PhaseConductorCossSectionT.Value / 2 Then PECAreaReqdTT.Value = PhaseConductorCossSectionT.Value / 2
             End If
         End If
         ' Density uses the required area, not the area finally chosen: 10000 / 84.1 ≈ 118.9.
@@ -53,15 +53,15 @@ Partial Public Class eDPECS_IS3043F
             eDDataTableView.Sort = "[Cross Section Area (sq mm)]"
             PECQtyTT.Value = 1
             ' Tries one conductor of each size, then two, and so on. The loop ends only when some
-            ' non-null library area times the count is strictly greater than the requirement. For
+            ' non-null library area times the count is at least the requirement. For
             ' a requirement of 84.1 with sizes up to 70, two × 50 = 100 is chosen.
             Do
                 For I As Integer = 0 To eDDataTableView.Count - 1
                     If Not IsDBNull(eDDataTableView(I)("Cross Section Area (sq mm)")) Then
-                        ' Strictly greater is required, so an exact match is passed over. By
-                        ' contrast, the Ceiling in the manual branch accepts an exact match (100 /
+                        ' An exact match is accepted, as the Ceiling in the manual branch also
+                        ' accepts an exact match (100 /
                         ' 50 gives 2).
-                        If PECAreaReqdTT.Value < PECQtyTT.Value * eDDataTableView(I)("Cross Section Area (sq mm)") Then
+                        If PECAreaReqdTT.Value <= PECQtyTT.Value * eDDataTableView(I)("Cross Section Area (sq mm)") Then
                             PECAreaTT.Value = PECQtyTT.Value * eDDataTableView(I)("Cross Section Area (sq mm)")
                             PECSizeTT.Text = eDDataTableView(I)("Conductor size")
                             ' Leaves both the For and the Do, and skips the manual branch.
@@ -183,9 +183,8 @@ CALCULATED:
         PECShapeT.WatermarkText = eDRow("Resulting Shape")
         PECAreaTT.Value = eDRow("Resulting Cross Section Area")
         PECSizeTT.Text = eDRow("Size")
-        ' A null remark leaves whatever text the remarks box already held.
-        If IsDBNull(eDRow("Remarks")) Then Exit Sub
-        RemarksT.Text = eDRow("Remarks")
+        ' A null remark clears the remarks box.
+        If IsDBNull(eDRow("Remarks")) Then RemarksT.Text = "" Else RemarksT.Text = eDRow("Remarks")
     End Sub
     Private Sub eDProjectCalculationRetrieve()
         SavedDataGridT.Rows.Clear()
