@@ -238,6 +238,7 @@ Partial Public Class eDPanelBusbarCalculationALF
             ' The width only grows, so it never drops below the designer's DropDownWidth.
             If dradaRioComboWdth < dradaRioComboNewWidth Then dradaRioComboWdth = dradaRioComboNewWidth
         Next
+        dradaRioComboGraphics.Dispose()
         dradaRioComboBox.DropDownWidth = CInt(dradaRioComboWdth)
     End Sub
     Private Sub eDFormChangedEvents()
