@@ -99,9 +99,13 @@ Partial Public Class eDPanelBusbarCalculationALF
                 ' 0.0284.
                 ResistanceTT.Value = CType(dradaRioRecordRow(0)("Resistance (Ohm/Mtr)") * 1000000, Double)
                 PhaseXSectionTT.Value = CType(dradaRioRecordRow(0)("Area (sq mm)") * QuantityT.Text * 2, Double)
-                ' The record array is reused for the neutral size. It is not checked for
-                ' emptiness, so a neutral size missing from the library throws at the row index.
+                ' The record array is reused for the neutral size. A neutral size missing from
+                ' the library stops the calculation with a message.
                 dradaRioRecordRow = dradaRioLibraryDataSet.Tables("Busbar Data-AL & CU Bare Conductors").Select("[Size (mm x mm)]=" & "'" & NeutralBusbarMMT.Text & "'" & "And MATERIAL=" & "'" & MaterialT.WatermarkText & "'")
+                If dradaRioRecordRow.Count <= 0 Then
+                    dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Neutral Busbar Size Is Not Available In Library", MessageBoxIcon.Information, "Ok", "NoYes", "NONo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Update library", Nothing, MessageBoxIcon.Information)
+                    Exit Sub
+                End If
                 NeutralXSectionTT.Value = CType(dradaRioRecordRow(0)("Area (sq mm)") * NeutralBusT.Text * 2, Double)
                 TotalEquivalentXSectionTT = (WidthPerBusbarTT.Value * HeightPerBusbarTT.Value * CType(QuantityT.Text, Double) * 2) * 3 + (dradaRioRecordRow(0)("Width (mm)") * dradaRioRecordRow(0)("Thickness (mm)") * NeutralBusT.Text * 2)
             Else
@@ -120,6 +124,10 @@ Partial Public Class eDPanelBusbarCalculationALF
                 ResistanceTT.Value = CType(dradaRioRecordRow(0)("Resistance (Ohm/Mtr)") * 1000000, Double)
                 PhaseXSectionTT.Value = CType(dradaRioRecordRow(0)("Area (sq mm)") * QuantityT.Text, Double)
                 dradaRioRecordRow = dradaRioLibraryDataSet.Tables("Busbar Data-AL & CU Bare Conductors").Select("[Size (mm x mm)]=" & "'" & NeutralBusbarMMT.Text & "'" & "And MATERIAL=" & "'" & MaterialT.WatermarkText & "'")
+                If dradaRioRecordRow.Count <= 0 Then
+                    dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Neutral Busbar Size Is Not Available In Library", MessageBoxIcon.Information, "Ok", "NoYes", "NONo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Update library", Nothing, MessageBoxIcon.Information)
+                    Exit Sub
+                End If
                 NeutralXSectionTT.Value = CType(dradaRioRecordRow(0)("Area (sq mm)") * NeutralBusT.Text, Double)
                 Dim NeutralWidthTT As Double
                 Dim NeutralThicknessTT As Double
@@ -142,7 +150,7 @@ Partial Public Class eDPanelBusbarCalculationALF
                 D1TT.Value = CType(dradaRioRecordRow(0)("Derating Factor"), Double)
             End If
             '--------------ALTITUDE DERATING FACTOR---------------'
-            D2TT.Value = IIf(AltitudeT.Value < 2000, 1, (AltitudeT.Value / 300 / 100) + 1)
+            D2TT.Value = IIf(AltitudeT.Value < 2000, 1, 1 - (AltitudeT.Value / 300 / 100))
             '---------GET DERATING FACTOR FOR GRADE OF AL--------'
             dradaRioRecordRow = dradaRioLibraryDataSet.Tables("Busbar AL Grade DF").Select("[Grade Of AL]=" & "'" & GradeT.Text & "'")
             If dradaRioRecordRow.Count <= 0 Then
@@ -179,7 +187,7 @@ Partial Public Class eDPanelBusbarCalculationALF
                 D6TT.Value = 0.95
             ElseIf ActualCurrentTT.Value > 3000 Then
                 D6TT.Value = 0.85
-            ElseIf ActualCurrentTT.Value > 1601 And ActualCurrentTT.Value <= 3000 Then
+            ElseIf ActualCurrentTT.Value >= 1601 And ActualCurrentTT.Value <= 3000 Then
                 If SpaceWidthRatio >= 0 And SpaceWidthRatio <= 1.9999 Then
                     D6TT.Value = 0.8
                 ElseIf SpaceWidthRatio >= 2 And SpaceWidthRatio <= 3.9999 Then
