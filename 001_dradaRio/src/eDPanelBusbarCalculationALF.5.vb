@@ -37,6 +37,7 @@ Partial Public Class eDPanelBusbarCalculationALF
         ' so cell addresses map straight to sheet rows.
         dradaRioReportXLSConnection = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
         ' Single quotes are doubled so that a Design ID containing an apostrophe does not break
         ' the Select filter expression.
         dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - AL").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
@@ -194,7 +195,9 @@ Partial Public Class eDPanelBusbarCalculationALF
             ''''''''''''Thermal Analysis''''''''''''''''
             dradaRioReportExcelCellWrite("BusbarAL", "E153", Math.Round(dradaRioRecordRow(0)("Final Temp Rise"), 2))
         End If
-        dradaRioReportXLSConnection.Close()
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!")
     End Sub
 #End Region
