@@ -172,6 +172,7 @@ Partial Public Class eDShortCircuitCalculationF
         ' coordinates. The Jet 4.0 provider is available only to 32-bit processes.
         dradaRioReportXLSConnection = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
         dradaRioReportExcelCellWrite("Source", "A1", "Licensee : " & dradaRioLicenseeName)
         dradaRioReportExcelCellWrite("Source", "A2", "Phone : " & dradaRioContactNo)
         dradaRioReportExcelCellWrite("Source", "F2", "email : " & dradaRioEmailID)
@@ -199,7 +200,9 @@ Partial Public Class eDShortCircuitCalculationF
             dradaRioReportExcelCellWrite("Source", "L" & eDCellNo.ToString, SourceDG.Rows(i).Cells("SSCMVAscGT").Value)
             eDCellNo += 1
         Next
-        dradaRioReportXLSConnection.Close()
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information)
     End Sub
 
@@ -207,11 +210,11 @@ Partial Public Class eDShortCircuitCalculationF
         Dim eDDataSet As New DataSet
         If dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "" Then Exit Sub
         Try
-            Dim eDXMLReader As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
-            ' With no resolver, DTDs or external entities named in the file are not fetched.
-            eDXMLReader.XmlResolver = Nothing
-            eDDataSet.ReadXml(eDXMLReader)
-            eDXMLReader.Close()
+            Using eDXMLReader As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+                ' With no resolver, DTDs or external entities named in the file are not fetched.
+                eDXMLReader.XmlResolver = Nothing
+                eDDataSet.ReadXml(eDXMLReader)
+            End Using
             ' Only files whose first table carries the name used by Save are accepted.
             If eDDataSet.Tables(0).TableName = "Distribution Network Short Circuit Calculations" Then
                 eDSLDDrg.Clear()
@@ -259,16 +262,19 @@ Partial Public Class eDShortCircuitCalculationF
             IO.File.Create(eDMainF.eDOpenDlg.Tag).Close()
         End If
 
+        ' The rows go into an empty clone of the shared table, so the file holds only this
+        ' calculation and nothing is added to the project data.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Distribution Network Short Circuit Calculations").Clone()
         For eDCount = 0 To eDSLDTree.AllNodes.Count - 1 Step 1
             ' This is set before the row is filled, so each record is written while this node's
             ' element is current.
             eDCurrentElement = CType(eDSLDTree.AllNodes(eDCount).Tag, eDElements)
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Distribution Network Short Circuit Calculations").Rows.Add()
+            dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
             eDSaveProjectParameters(dradaRioRecordRow(0))
         Next
         ' There is one record per tree node, in AllNodes order, and Open replays the records in
         ' this same order.
-        dradaRioProjectToolsDataSet.Tables("Distribution Network Short Circuit Calculations").WriteXml(eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         TextExtra = ""
         Tag = "Data Modified"
         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Information)

@@ -91,6 +91,7 @@ Partial Public Class eDShortCircuitCalculationF
             dradaRioComboNewWidth = CInt(dradaRioComboGraphics.MeasureString(dradaRioComboBox.Items(eDIdx).ToString, dradaRioComboFont).Width) + dradaRioComboVScrollWidth
             If dradaRioComboWdth < dradaRioComboNewWidth Then dradaRioComboWdth = dradaRioComboNewWidth
         Next
+        dradaRioComboGraphics.Dispose()
         ' The dropdown only ever grows to fit the widest item and is never narrowed.
         dradaRioComboBox.DropDownWidth = dradaRioComboWdth
     End Sub

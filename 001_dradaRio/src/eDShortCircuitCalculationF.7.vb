@@ -39,10 +39,11 @@ Partial Public Class eDShortCircuitCalculationF
         ' can be addressed directly.
         dradaRioReportXLSConnection = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
 
         ' Header and source values repeat on every row of a design, so they are read from the
         ' first match only.
-        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Distribution Network Short Circuit " & "Calculations").Select("[Design ID]='" & Me.SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Distribution Network Short Circuit " & "Calculations").Select("[Design ID]='" & Convert.ToString(Me.SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
         If dradaRioRecordRow.Count > 0 Then
             dradaRioReportExcelCellWrite("Distribution", "A1", "Licensee : " & dradaRioLicenseeName)
             dradaRioReportExcelCellWrite("Distribution", "A2", "Phone : " & dradaRioContactNo)
@@ -84,8 +85,10 @@ Partial Public Class eDShortCircuitCalculationF
             Next I
         End If
         ' When no rows match, the file keeps the bare template and the success message is still
-        ' shown.
-        dradaRioReportXLSConnection.Close()
+        ' shown. The connection is closed also when a write fails.
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
 
         Call dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
     End Sub
@@ -98,10 +101,15 @@ Partial Public Class eDShortCircuitCalculationF
         If Me.SavedDataGridT.SelectedRows.Count <> 1 Then Exit Sub
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & Me.SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) <> Windows.Forms.DialogResult.Yes Then Exit Sub
 
-        Dim eRows As DataRow() = dradaRioProjectToolsDataSet.Tables("Distribution Network Short Circuit " & "Calculations").Select("[Design ID]='" & Me.SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+        Dim eRows As DataRow() = dradaRioProjectToolsDataSet.Tables("Distribution Network Short Circuit " & "Calculations").Select("[Design ID]='" & Convert.ToString(Me.SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
         ' Rnd() is below 1, so the suffix is 100 to 999. One suffix is shared by all copied rows
-        ' so they stay grouped, e.g. "D1" becomes "D1457".
+        ' so they stay grouped, e.g. "D1" becomes "D1457". A suffix that gives an existing ID is
+        ' drawn again.
+        Randomize()
         Dim ID As Integer = Int((900 * Rnd()) + 100)
+        Do While dradaRioProjectToolsDataSet.Tables("Distribution Network Short Circuit Calculations").Select("[Design ID]='" & (Convert.ToString(Me.SavedDataGridT.CurrentRow.Cells("DesignID").Value) & ID).Replace("'", "''") & "'").Length > 0
+            ID = Int((900 * Rnd()) + 100)
+        Loop
         For Each eRow As DataRow In eRows
             dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Distribution Network Short Circuit " & "Calculations").Rows.Add
             ' The Design ID must be set after the ItemArray copy, which overwrites every column.
@@ -123,7 +131,7 @@ Partial Public Class eDShortCircuitCalculationF
 
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(8), "Delete Calculation?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Permanently Deletes Calculation", Nothing, MessageBoxIcon.Information) <> Windows.Forms.DialogResult.Yes Then Exit Sub
 
-        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Distribution Network Short Circuit Calculations").Select("[Design ID]='" & Me.SavedDataGridT.SelectedRows(0).Cells("DesignID").Value & "'")
+        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Distribution Network Short Circuit Calculations").Select("[Design ID]='" & Convert.ToString(Me.SavedDataGridT.SelectedRows(0).Cells("DesignID").Value).Replace("'", "''") & "'")
         For I = 0 To dradaRioRecordRow.Length - 1
             ' Rows added since the last AcceptChanges are removed outright. Other rows are only
             ' marked Deleted in the data set.
