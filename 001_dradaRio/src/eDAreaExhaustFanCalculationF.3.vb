@@ -226,7 +226,8 @@ ExhaustFanSelectionOK:
         AirFlowRequiredCFMHLTT.Value = eDRow("Air Flow Required CFM")
         AirFlowRequiredM3HLTT.Value = eDRow("Air Flow Required Per Hour")
         NosFanRequiredHLTT.Value = eDRow("Fan Required in Room Heat Load")
-        If IsNothing(eDRow("Remarks")) Then
+        If IsDBNull(eDRow("Remarks")) Then
+            RemarksT.Text = ""
         Else
             RemarksT.Text = eDRow("Remarks")
         End If

@@ -32,6 +32,7 @@ Partial Public Class eDAreaExhaustFanCalculationF
             ' addresses such as "A1" map directly onto the template's layout.
             dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
             dradaRioReportXLSConnection.Open()
+            Try
             ' Single quotes are doubled so the Design ID stays a valid DataTable filter literal.
             ' The first match is used, so each Design ID is expected to appear once in the table.
             dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Area Exhaust Fan Calculation").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
@@ -61,7 +62,9 @@ Partial Public Class eDAreaExhaustFanCalculationF
             dradaRioReportExcelCellWrite("Exhaust Fan Calculation", "B27", dradaRioRecordRow(0).Item("Air Flow Required CFM"))
             dradaRioReportExcelCellWrite("Exhaust Fan Calculation", "B28", dradaRioRecordRow(0).Item("Air Flow Required Per Hour"))
             dradaRioReportExcelCellWrite("Exhaust Fan Calculation", "B29", dradaRioRecordRow(0).Item("Fan Required in Room Heat Load"))
-            dradaRioReportXLSConnection.Close()
+            Finally
+                dradaRioReportXLSConnection.Close()
+            End Try
             dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
         End If
     End Sub
@@ -165,6 +168,7 @@ Partial Public Class eDAreaExhaustFanCalculationF
             ' exception and is reported as not a calculation file.
             If dradaRioXMLDataSet.Tables(0).TableName = "Area Exhaust Fan Calculation" Then
                 eDOpenProjectParameters(dradaRioXMLDataSet.Tables(0).Rows(0))
+                TextExtra = ""
             Else
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
                 Exit Sub
