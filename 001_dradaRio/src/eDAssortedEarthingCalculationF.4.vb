@@ -20,7 +20,8 @@ Partial Public Class eDAssortedEarthingCalculationF
         DesignByT.Text = CStr(eDRow.Item("Design By"))
         EquipmentIDT.Text = CStr(eDRow.Item("Equipment ID"))
 
-        If IsNothing(eDRow.Item("Remarks")) Then
+        If IsDBNull(eDRow.Item("Remarks")) Then
+            RemarksT.Text = ""
         Else
             RemarksT.Text = CStr(eDRow.Item("Remarks"))
         End If
@@ -184,6 +185,7 @@ Partial Public Class eDAssortedEarthingCalculationF
         ' A1 refer to actual sheet cells; Excel 8.0 is the .xls format.
         dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & dradaRio.eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
 
         ' The report reads the stored record for the grid's current row, not the values on screen,
         ' so unsaved edits do not reach the report.
@@ -228,7 +230,9 @@ Partial Public Class eDAssortedEarthingCalculationF
             Next
         End If
 
-        dradaRioReportXLSConnection.Close()
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
 
         dradaRioGlobals.dradaRioTaskDLG(dradaRioGlobals.dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
     End Sub
@@ -238,8 +242,13 @@ Partial Public Class eDAssortedEarthingCalculationF
         ' Copying needs exactly one selected row; otherwise it exits silently.
         If SavedDataGridT.SelectedRows.Count <> 1 Then Exit Sub
         ' The suffix is Int(900 * Rnd() + 100), and Rnd() is in [0, 1), so it runs from 100 to
-        ' 999; for example, Rnd() = 0.5 gives 550, and Design ID "D1" becomes "D1550".
+        ' 999; for example, Rnd() = 0.5 gives 550, and Design ID "D1" becomes "D1550". A suffix
+        ' that gives an existing ID is drawn again.
+        Randomize()
         Dim eDCopyFactor As Integer = Int((999 - 100 + 1) * Rnd() + 100)
+        Do While dradaRioProjectToolsDataSet.Tables("Assorted Earthing Calculations IS:3043").Select("[Design ID]='" & (Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value) & eDCopyFactor).Replace("'", "''") & "'").Length > 0
+            eDCopyFactor = Int((999 - 100 + 1) * Rnd() + 100)
+        Loop
 
         If dradaRioGlobals.dradaRioTaskDLG(dradaRioGlobals.dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then
             dradaRioGlobals.dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Assorted Earthing Calculations IS:3043").Rows.Add
@@ -283,12 +292,12 @@ Partial Public Class eDAssortedEarthingCalculationF
         ' Any failure while reading or loading, including a file with no tables or no rows, ends
         ' in the same not-a-calculation-file message.
         Try
-            Dim eDXMLReader As New XmlTextReader(dradaRio.eDMainF.eDOpenDlg.Tag.ToString)
-            ' A file containing a DTD throws here and is reported through the catch below as not
-            ' being a calculation file.
-            eDXMLReader.DtdProcessing = DtdProcessing.Prohibit
-            eDCalculation.ReadXml(eDXMLReader)
-            eDXMLReader.Close()
+            Using eDXMLReader As New XmlTextReader(dradaRio.eDMainF.eDOpenDlg.Tag.ToString)
+                ' A file containing a DTD throws here and is reported through the catch below as
+                ' not being a calculation file.
+                eDXMLReader.DtdProcessing = DtdProcessing.Prohibit
+                eDCalculation.ReadXml(eDXMLReader)
+            End Using
 
             If eDCalculation.Tables(0).TableName = "Assorted Earthing Calculations IS:3043" Then
                 ' Only the first table's name is checked and only its first row is loaded; any
@@ -322,12 +331,13 @@ Partial Public Class eDAssortedEarthingCalculationF
             IO.File.Create(dradaRio.eDMainF.eDOpenDlg.Tag).Close()
         End If
 
-        dradaRioGlobals.dradaRioRecordRow(0) = dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Assorted Earthing Calculations IS:3043").Rows.Add
+        ' The row goes into an empty clone of the shared table, so WriteXml writes only this
+        ' calculation and nothing is added to the project data.
+        Dim eDSaveTable As DataTable = dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Assorted Earthing Calculations IS:3043").Clone()
+        dradaRioGlobals.dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
         eDSaveProjectParameters(dradaRioGlobals.dradaRioRecordRow(0))
 
-        ' WriteXml writes every row of the shared table to the file, not only the row just added,
-        ' and that row stays in the dataset afterwards.
-        dradaRioProjectToolsDataSet.Tables("Assorted Earthing Calculations IS:3043").WriteXml(dradaRio.eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(dradaRio.eDMainF.eDOpenDlg.Tag)
 
         Me.TextExtra = ""
         Me.Tag = "Data Modified"
