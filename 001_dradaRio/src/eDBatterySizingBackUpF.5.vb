@@ -142,6 +142,7 @@ Partial Public Class eDBatterySizingBackUpF
         For eDIndex As Integer = 0 To dradaRioRecordRow.Count - 1
             eDOpenProjectParameters(dradaRioRecordRow(eDIndex))
         Next
+        TextExtra = ""
         eDTabControl.SelectedIndex = 0
         SavedTabT.Enabled = True
         ResultsTabT.Enabled = True
@@ -173,6 +174,7 @@ Partial Public Class eDBatterySizingBackUpF
         ' is treated as data, so cell addresses such as "B11" refer to actual sheet positions.
         dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";" + "Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
         ' The design comes from the grid's current row, and all of its device records are read.
         dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Battery Sizing-BackUp").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
         If dradaRioRecordRow.Count > 0 Then
@@ -230,7 +232,9 @@ Partial Public Class eDBatterySizingBackUpF
                 eDRowIndex = eDRowIndex + 1
             Next
         End If
-        dradaRioReportXLSConnection.Close()
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
     End Sub
 

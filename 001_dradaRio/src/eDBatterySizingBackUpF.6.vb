@@ -22,8 +22,12 @@ Partial Public Class eDBatterySizingBackUpF
                 Dim dradaRioCopyRow As DataRow() = dradaRioProjectToolsDataSet.Tables("Battery Sizing-BackUp").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
                 ' Rnd() returns a value in [0, 1), so this gives 100 to 999; for example, 0.5
                 ' gives 900 * 0.5 + 100 = 550. It is drawn once, so every copied row shares one
-                ' new ID.
+                ' new ID; it is drawn again while that ID already exists.
+                Randomize()
                 Dim dradaRioRandomNumber As Integer = Int((999 - 100 + 1) * Rnd() + 100)
+                Do While dradaRioProjectToolsDataSet.Tables("Battery Sizing-BackUp").Select("[Design ID]='" & (Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value) & dradaRioRandomNumber).Replace("'", "''") & "'").Length > 0
+                    dradaRioRandomNumber = Int((999 - 100 + 1) * Rnd() + 100)
+                Loop
                 For Each dradaRioRow As DataRow In dradaRioCopyRow
 
                     dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Battery Sizing-BackUp").Rows.Add()
@@ -106,6 +110,7 @@ Partial Public Class eDBatterySizingBackUpF
                 For Y As Integer = 0 To eDOpenProjectDataSet.Tables(0).Rows.Count - 1
                     eDOpenProjectParameters(eDOpenProjectDataSet.Tables(0).Rows(Y))
                 Next
+                Me.TextExtra = ""
             Else
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!",
                                   MessageBoxIcon.Information, "Ok", "NoYes", "NoNo",
@@ -155,16 +160,16 @@ Partial Public Class eDBatterySizingBackUpF
             System.IO.File.Create(My.Forms.eDMainF.eDOpenDlg.Tag).Close()
         End If
 
-        ' Adds one backup row per sizing row; with no rows the table is written unchanged.
+        ' Adds one backup row per sizing row to an empty clone of the shared table, so the file
+        ' holds only this calculation and nothing is added to the project data.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Battery Sizing-BackUp").Clone()
         For Creationpoint As Integer = 0 To BatteryDataGridT.Rows.Count - 1
 
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Battery Sizing-BackUp").Rows.Add()
+            dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
             eDSaveProjectParameters(dradaRioRecordRow(0), Creationpoint)
         Next
 
-        ' Writes the whole backup table, including any designs already stored in it, not only the
-        ' rows added above.
-        dradaRioProjectToolsDataSet.Tables("Battery Sizing-BackUp").WriteXml(eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         Me.TextExtra = ""
         Me.Tag = "Data Modified"
 
