@@ -446,8 +446,9 @@ Partial Public Class eDBatterySizingSubstationF
             VerticalGridLineCB.Checked = False
         End If
 
-        ' Remarks is the only text field checked for DBNull before use.
+        ' Remarks is the only text field checked for DBNull before use; a null clears the box.
         If IsDBNull(eDRow("Remarks")) Then
+            RemarksT.Text = ""
         Else
             RemarksT.Text = eDRow("Remarks")
         End If

@@ -80,6 +80,7 @@ Partial Public Class eDBatterySizingSubstationF
         For I1 As Integer = 0 To dradaRioRecordRow.Count - 1
             eDOpenProjectParameters(dradaRioRecordRow(I1))
         Next
+        MyBase.TextExtra = ""
         eDTabControl.SelectedIndex = 0
         SavedTabT.Enabled = True
         ResultsTabT.Enabled = True
@@ -111,6 +112,7 @@ Partial Public Class eDBatterySizingSubstationF
         ' row as data, so cells are addressed from A1.
         dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & My.Forms.eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
 
         dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Battery Sizing-Substation").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
 
@@ -148,7 +150,9 @@ Partial Public Class eDBatterySizingSubstationF
             eDCellNo = eDCellNo + 1
         Next
 
-        dradaRioReportXLSConnection.Close()
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
 
     End Sub
@@ -158,8 +162,13 @@ Partial Public Class eDBatterySizingSubstationF
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = DialogResult.Yes Then
             Dim Rows() As DataRow = dradaRioProjectToolsDataSet.Tables("Battery Sizing-Substation").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
             ' Rnd is in [0, 1), so this gives a whole number from 100 to 999. It is appended to
-            ' the old ID, so "D1" becomes something like "D1537".
+            ' the old ID, so "D1" becomes something like "D1537"; it is drawn again while that ID
+            ' already exists.
+            Randomize()
             Dim cCopyNo As Integer = CInt(Int(900 * Rnd() + 100))
+            Do While dradaRioProjectToolsDataSet.Tables("Battery Sizing-Substation").Select("[Design ID]='" & (Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value) & cCopyNo).Replace("'", "''") & "'").Length > 0
+                cCopyNo = CInt(Int(900 * Rnd() + 100))
+            Loop
             ' All copied rows share one copy number, so the copy stays one design under a single
             ' Design ID.
             For Each eDRow As DataRow In Rows

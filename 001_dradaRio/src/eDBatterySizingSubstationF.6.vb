@@ -69,7 +69,7 @@ Partial Public Class eDBatterySizingSubstationF
             End Using
 
             eDHorzValueRef = eDHorzValueRef + 50
-            eDVertValueRef = eDVertValueRef + 26
+            eDVertValueRef = eDVertValueRef + 25
 
         Next
 
@@ -216,6 +216,7 @@ Partial Public Class eDBatterySizingSubstationF
                 For i = 0 To eDHoldData.Tables(0).Rows.Count - 1
                     eDOpenProjectParameters(eDHoldData.Tables(0).Rows(i))
                 Next
+                TextExtra = ""
             Else
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(6), _
                            "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
@@ -254,12 +255,15 @@ Partial Public Class eDBatterySizingSubstationF
 
         Dim eDRow As Integer
 
+        ' The records go into an empty clone of the shared table, so the file holds only this
+        ' calculation and nothing is added to the project data.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Battery Sizing-Substation").Clone()
         For eDRow = 0 To eDNoRows
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Battery Sizing-Substation").Rows.Add()
+            dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
             eDSaveProjectParameters(dradaRioRecordRow(0), eDRow)
         Next
 
-        dradaRioProjectToolsDataSet.Tables("Battery Sizing-Substation").WriteXml(eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
 
         TextExtra = ""
         Tag = "Data Modified"
