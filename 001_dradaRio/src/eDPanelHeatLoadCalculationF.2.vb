@@ -236,6 +236,7 @@ Partial Public Class eDPanelHeatLoadCalculationF
             ' keep track of widest element 
             If dradaRioComboWdth < dradaRioComboNewWidth Then dradaRioComboWdth = dradaRioComboNewWidth
         Next
+        dradaRioComboGraphics.Dispose()
         dradaRioComboBox.DropDownWidth = dradaRioComboWdth
         ' set the new width 
     End Sub
@@ -358,6 +359,9 @@ Partial Public Class eDPanelHeatLoadCalculationF
             AirflowrateRequiredMtrTT.Value = AltitudeCoefficientTT.Value * (((TotalPowerDissipatedInsidePanelT.Value - ConstantforPanelMaterialT.Value * OpenSurfaceAreaPanelTT.Value * (DesiredMaximumtemperatureinsidetheenclosureT.Value - AmbienttemperatureT.Value)) / (DesiredMaximumtemperatureinsidetheenclosureT.Value - AmbienttemperatureT.Value)))
             ' 0.59 converts cubic metres per hour to CFM (1 m³/h is about 0.589 CFM).
             AirflowrateRequiredCFMTT.Value = AirflowrateRequiredMtrTT.Value * 0.59
+            ' The fan row may stay selected from an earlier run, so no selection change fires:
+            ' the handler is called to count the fans for the new airflow.
+            ExhaustFanGD_SelectionChanged(ExhaustFanGD, EventArgs.Empty)
             ResultsTabT.Enabled = True
             SavedTabT.Enabled = True
             ' Fresh results are not yet stored, so closing still asks before discarding them.

@@ -121,7 +121,8 @@ Partial Public Class eDPanelHeatLoadCalculationF
         ' one device row there. Columns the device table does not have are dropped.
         eDDeviceDataTable.ImportRow(eDRow)
 
-        If IsNothing(eDRow.Item("Remarks")) Then
+        If IsDBNull(eDRow.Item("Remarks")) Then
+            RemarksT.Text = ""
         Else
             RemarksT.Text = eDRow.Item("Remarks")
         End If
@@ -226,6 +227,7 @@ Partial Public Class eDPanelHeatLoadCalculationF
             eDOpenProjectParameters(dradaRioRecordRow(eDrowct))
 
         Next
+        TextExtra = ""
 
         eDTabControl.SelectedIndex = 0
         ResultsTabT.Enabled = True

@@ -45,10 +45,11 @@ Partial Public Class eDPanelHeatLoadCalculationF
         ' 32-bit processes only.
         dradaRioReportXLSConnection = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + CType(eDMainF.eDOpenDlg.Tag, String) + ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
 
         ' A saved calculation is stored as one row per device. Panel and fan values are read from
         ' row 0 only, and the loop below writes every matched row.
-        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Panel Heat Load Calculations").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Panel Heat Load Calculations").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
         If dradaRioRecordRow.Count > 0 Then
             dradaRioReportExcelCellWrite("PANEL EXHAUST FAN", "A1", "Licensee : " & dradaRioLicenseeName)       ' A1 Contains Licensee Details 
             dradaRioReportExcelCellWrite("PANEL EXHAUST FAN", "A2", "Phone : " & dradaRioContactNo)
@@ -126,8 +127,10 @@ Partial Public Class eDPanelHeatLoadCalculationF
         End If
 
         ' If no row matched, the file stays an unfilled copy of the template and the success
-        ' message is still shown.
-        dradaRioReportXLSConnection.Close()
+        ' message is still shown. The connection is closed also when a write fails.
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Asterisk, _
                        "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
     End Sub
@@ -136,8 +139,12 @@ Partial Public Class eDPanelHeatLoadCalculationF
         ' Returns without a message, unlike Delete, when the selection is not exactly one row.
         If SavedDataGridT.SelectedRows.Count <> 1 Then Return   ' Should Select only One row.
         ' Rnd gives 0 up to but not including 1, so this yields 100 to 999. For example, Rnd = 0.5
-        ' gives Int(900 * 0.5 + 100) = 550.
+        ' gives Int(900 * 0.5 + 100) = 550. A number that gives an existing ID is drawn again.
+        Randomize()
         Dim eDRandomNo As Integer = CInt(Int((1000 - 100) * Rnd() + 100))
+        Do While dradaRioProjectToolsDataSet.Tables("Panel Heat Load Calculations").Select("[Design ID]='" & (Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value) & eDRandomNo).Replace("'", "''") & "'").Length > 0
+            eDRandomNo = CInt(Int((1000 - 100) * Rnd() + 100))
+        Loop
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Asterisk, _
                           "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then
             ' Slot 0 of the shared row array is overwritten, so that array must already exist and
@@ -145,11 +152,11 @@ Partial Public Class eDPanelHeatLoadCalculationF
             ' Save stores one row per device, so every row of the Design ID is copied, as in the
             ' Busbar Trunking tool. The Select runs once, before the blank rows are added, and
             ' Rows.Add places each new row in the table before its values are filled.
-            For Each eDFoundRow As DataRow In dradaRioProjectToolsDataSet.Tables("Panel Heat Load Calculations").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+            For Each eDFoundRow As DataRow In dradaRioProjectToolsDataSet.Tables("Panel Heat Load Calculations").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
                 dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Panel Heat Load Calculations").Rows.Add()
                 dradaRioRecordRow(0).ItemArray = eDFoundRow.ItemArray.ToArray    ' Retrieve Data from Datasets
                 ' The number is appended to the text of the old ID. For example, "P1" with 550 becomes
-                ' "P1550". Nothing here checks that the new ID is not already in use.
+                ' "P1550".
                 dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDRandomNo
             Next
             eDProjectCalculationRetrieve()          ' Default Data Set to Controls  in Project Calculation Form
@@ -170,7 +177,7 @@ Partial Public Class eDPanelHeatLoadCalculationF
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(8), "Delete Calculation?", MessageBoxIcon.Question, _
                           "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, _
                           "Permanently Deletes Calculation", Nothing, MessageBoxIcon.Asterisk) = Windows.Forms.DialogResult.Yes Then
-            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Panel Heat Load Calculations").Select("[Design ID]='" & SavedDataGridT.SelectedRows(0).Cells("DesignID").Value & "'")
+            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Panel Heat Load Calculations").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.SelectedRows(0).Cells("DesignID").Value).Replace("'", "''") & "'")
             ' The loop runs over the array returned by Select, not over the table, so deleting
             ' rows does not shift the indexes still to visit. Every device row of this Design ID
             ' is deleted, not just one.

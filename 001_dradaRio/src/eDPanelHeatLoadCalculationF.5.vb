@@ -133,7 +133,6 @@ Partial Public Class eDPanelHeatLoadCalculationF
 
     Private Sub eDOpenProject_Click(sender As Object, e As EventArgs) Handles eDOpenProject.Click
 
-        Dim eDXReader As System.Xml.XmlTextReader
         Dim eDOpenDataSet As New DataSet
 
         ' An empty result means nothing was chosen. Otherwise the chosen path is read from the
@@ -146,11 +145,12 @@ Partial Public Class eDPanelHeatLoadCalculationF
 
             Try
 
-                eDXReader = New System.Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
-                ' With no resolver, the reader does not fetch external DTDs or entities named in
-                ' the file.
-                eDXReader.XmlResolver = Nothing
-                eDOpenDataSet.ReadXml(eDXReader)
+                Using eDXReader As New System.Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+                    ' With no resolver, the reader does not fetch external DTDs or entities named
+                    ' in the file.
+                    eDXReader.XmlResolver = Nothing
+                    eDOpenDataSet.ReadXml(eDXReader)
+                End Using
 
                 ' Only the first table's name is checked to tell whether the file is a calculation
                 ' file.
@@ -165,6 +165,7 @@ Partial Public Class eDPanelHeatLoadCalculationF
                         eDOpenProjectParameters(eDOpenDataSet.Tables.Item(0).Rows(eDRowIndex))
 
                     Next
+                    TextExtra = ""
 
                 Else
 
@@ -210,12 +211,15 @@ Partial Public Class eDPanelHeatLoadCalculationF
 
             End If
 
+            ' The device rows go into an empty clone of the shared table, so the file holds only
+            ' this calculation and nothing is added to the project data.
+            Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Panel Heat Load Calculations").Clone()
             For eDRowIndex = 0 To DevicePowerLossCalculationGD.Rows.Count - 1
-                dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Panel Heat Load Calculations").Rows.Add()
+                dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
                 eDSaveProjectParameters(dradaRioRecordRow(0), eDRowIndex)
             Next
 
-            dradaRioProjectToolsDataSet.Tables("Panel Heat Load Calculations").WriteXml(eDMainF.eDOpenDlg.Tag)
+            eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
             TextExtra = ""
             Tag = "Data Modified"
             dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
