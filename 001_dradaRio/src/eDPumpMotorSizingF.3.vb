@@ -237,6 +237,7 @@ Partial Public Class eDPumpMotorSizingF
             ' below its current width.
             If dradaRioComboWdth < dradaRioComboNewWidth Then dradaRioComboWdth = dradaRioComboNewWidth
         Next eDF
+        dradaRioComboGraphics.Dispose()
 
         dradaRioComboBox.DropDownWidth = dradaRioComboWdth
 
@@ -479,10 +480,12 @@ Partial Public Class eDPumpMotorSizingF
         MotorRatingSelectedUnitTT.Text = eDRow("Motor Rating Selected Unit")
 
         ' Remarks is the only column checked for DBNull; every other column read above must hold a
-        ' value. When Remarks is null, RemarksT keeps its previous text. This line must stay last
-        ' because Exit Sub skips everything after it.
-        If IsDBNull(eDRow("Remarks")) Then Exit Sub
-        RemarksT.Text = eDRow("Remarks")
+        ' value. When Remarks is null, RemarksT is cleared.
+        If IsDBNull(eDRow("Remarks")) Then
+            RemarksT.Text = ""
+        Else
+            RemarksT.Text = eDRow("Remarks")
+        End If
 
     End Sub
 

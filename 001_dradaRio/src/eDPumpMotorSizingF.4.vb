@@ -14,13 +14,13 @@ Partial Public Class eDPumpMotorSizingF
         DesignIDT.Text = DesignIDT.Text.ToUpper
         ' IDs are upper-cased before this lookup, so IDs that differ only in letter case count as
         ' the same design.
-        If dradaRioProjectToolsDataSet.Tables("Pump Motor Sizing").Select("[Design ID]='" & DesignIDT.Text & "'").Length > 0 Then
+        If dradaRioProjectToolsDataSet.Tables("Pump Motor Sizing").Select("[Design ID]='" & DesignIDT.Text.Replace("'", "''") & "'").Length > 0 Then
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Design ID  [" & DesignIDT.Text & "]  Already Exists !!! Overwrite Design?", MessageBoxIcon.Question,
                               "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False,
                               "Overwrite Will Replace Old Calculation", Nothing, MessageBoxIcon.Information) = DialogResult.Yes Then
                 ' On overwrite the existing row is reused, so the design keeps its place in the
                 ' table and no second row with this ID appears.
-                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Pump Motor Sizing").Select("[Design ID]='" & DesignIDT.Text & "'")
+                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Pump Motor Sizing").Select("[Design ID]='" & DesignIDT.Text.Replace("'", "''") & "'")
             Else
                 Exit Sub
             End If
@@ -50,9 +50,10 @@ Partial Public Class eDPumpMotorSizingF
         ' Finds the stored row by the Design ID cell of the grid's current row, not by the grid
         ' index.
         dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Pump Motor Sizing").Select("[Design ID]='" &
-                                                       SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+                                                       Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
         ' Loads the form only when a matching row exists.
         If dradaRioRecordRow.Count > 0 Then eDOpenProjectParameters(dradaRioRecordRow(0))
+        TextExtra = ""
         eDTabControl.SelectedIndex = 0
         ResultsTabT.Enabled = True
         SavedTabT.Enabled = True
@@ -89,11 +90,12 @@ Partial Public Class eDPumpMotorSizingF
         ' Jet provider. HDR=NO keeps row 1 as data so cell addresses like A1 map directly.
         dradaRioReportXLSConnection = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
 
         ' Looks up the row again from the grid, so the report shows the stored values, not what is
         ' on screen.
         dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Pump Motor Sizing").Select("[Design ID]='" &
-                                            SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+                                            Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
         dradaRioReportExcelCellWrite("PumpMotorSizingCalculation", "A1", "Licensee : " & dradaRioLicenseeName)
         dradaRioReportExcelCellWrite("PumpMotorSizingCalculation", "A2", "Phone : " & dradaRioContactNo)
         dradaRioReportExcelCellWrite("PumpMotorSizingCalculation", "D2", "email : " & dradaRioEmailID)
@@ -135,7 +137,9 @@ Partial Public Class eDPumpMotorSizingF
         dradaRioReportExcelCellWrite("PumpMotorSizingCalculation", "B35", dradaRioRecordRow(0)("Motor Rating Selected"))
         dradaRioReportExcelCellWrite("PumpMotorSizingCalculation", "D35", dradaRioRecordRow(0)("Motor Rating Selected Unit"))
 
-        dradaRioReportXLSConnection.Close()
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information,
                        "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
     End Sub
@@ -143,8 +147,13 @@ Partial Public Class eDPumpMotorSizingF
         ' Needs exactly one selected row; otherwise it does nothing and shows no message.
         If Not SavedDataGridT.SelectedRows.Count = 1 Then Exit Sub
         ' Rnd returns values from 0 up to but not including 1, so this gives a whole number from
-        ' 100 to 999, e.g. Rnd = 0.5 gives Int(900 * 0.5 + 100) = 550.
+        ' 100 to 999, e.g. Rnd = 0.5 gives Int(900 * 0.5 + 100) = 550. A number that gives an
+        ' existing ID is drawn again.
+        Randomize()
         Dim RandomCopyNo As Integer = Int((999 - 100 + 1) * Rnd() + 100)
+        Do While dradaRioProjectToolsDataSet.Tables("Pump Motor Sizing").Select("[Design ID]='" & (Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value) & RandomCopyNo).Replace("'", "''") & "'").Length > 0
+            RandomCopyNo = Int((999 - 100 + 1) * Rnd() + 100)
+        Loop
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information,
                           "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) =
             DialogResult.Yes Then
@@ -153,7 +162,7 @@ Partial Public Class eDPumpMotorSizingF
             ' is the source design. After the copy, both rows share one ID until the next line
             ' renames the copy.
             dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Pump Motor Sizing").Select("[Design ID]='" &
-             SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")(0).ItemArray.ToArray
+             Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")(0).ItemArray.ToArray
             ' The suffix is appended to the ID, e.g. "PM-01" with 550 gives "PM-01550".
             dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & RandomCopyNo
             eDProjectCalculationRetrieve()
@@ -167,7 +176,7 @@ Partial Public Class eDPumpMotorSizingF
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(8), "Delete Calculation?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry",
                               "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Permanently Deletes Calculation", Nothing, MessageBoxIcon.Information) = DialogResult.Yes Then
                 dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Pump Motor Sizing").Select("[Design ID]='" &
-                                                   SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+                                                   Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
                 ' Delete marks the row in the data set. The grid row is then removed by hand,
                 ' because the grid is filled separately.
                 dradaRioRecordRow(0).Delete()
@@ -189,15 +198,17 @@ Partial Public Class eDPumpMotorSizingF
         If XMLFile = "" Then Exit Sub
 
         Try
-            Dim XmlR As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
-            ' With no resolver, external DTDs and entities named in the file are not fetched.
-            XmlR.XmlResolver = Nothing
-            eDXMLDataSet.ReadXml(XmlR)
+            Using XmlR As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+                ' With no resolver, external DTDs and entities named in the file are not fetched.
+                XmlR.XmlResolver = Nothing
+                eDXMLDataSet.ReadXml(XmlR)
+            End Using
             ' Only a file whose first table is named "Pump Motor Sizing" is accepted, and only its
             ' first row is loaded. A file with no tables or no rows throws and lands in the Catch
             ' below.
             If eDXMLDataSet.Tables(0).TableName = "Pump Motor Sizing" Then
                 eDOpenProjectParameters(eDXMLDataSet.Tables(0).Rows(0))
+                TextExtra = ""
             Else
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Information,
                                "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
@@ -227,11 +238,12 @@ Partial Public Class eDPumpMotorSizingF
             File.Create(eDMainF.eDOpenDlg.Tag).Close()
         End If
 
-        ' The new row stays in the project table after the file is written.
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Pump Motor Sizing").Rows.Add()
+        ' The new row goes into an empty clone of the project table, so WriteXml writes only this
+        ' calculation and nothing is added to the project data.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Pump Motor Sizing").Clone()
+        dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
         eDSaveProjectParameters(dradaRioRecordRow(0))
-        ' WriteXml writes every row in the table, not only the row just added.
-        dradaRioProjectToolsDataSet.Tables("Pump Motor Sizing").WriteXml(eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         TextExtra = ""
         Tag = "Data Modified"
         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Information,
