@@ -30,6 +30,46 @@ Public Class eDAreaExhaustFanCalculationFTests
     End Sub
 
     <Fact>
+    Public Sub CalculatingAgainWithTheSameFanRecountsTheFansForTheHeatLoad()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         ' Twice the heat load, 59643 m3/h: the 900 mm fan (20000 m3/h) stays picked for the air changes,
+                         ' and 3 of it carry the heat load.
+                         f.HeatLoadT.Value = 100
+                         f.ResultB.PerformClick()
+                         Assert.Equal("900", f.ExhaustFanDataGridTT.SelectedRows(0).Cells("Fan Size LxH(mmxmm) OR Dia (mm)").Value)
+                         Assert.Equal(2, f.NosFanRequiredRACTT.Value)
+                         Assert.Equal(3, f.NosFanRequiredHLTT.Value)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheScratchFileHoldsTheCalculationAloneAndOpensItAgain()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Area Exhaust Fan Calculation")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         ' One calculation stored in the project, then another saved as scratch work.
+                         f.DesignIDT.Text = "ex2" : f.EquipmentIDT.Text = "Hall-2"
+                         f.SaveB.PerformClick()
+                         f.HeatLoadT.Value = 60 : f.ResultB.PerformClick()
+                         Dim eDRows As Integer = eDTable.Rows.Count
+                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDExhaustFan" & Date.Now.Ticks & ".eDx")
+                         eDAnswerFileDialog(eDScratch)
+                         f.eDSaveProject.PerformClick()
+                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Assert.Single(eDSaved.Tables(0).Rows)
+                         Assert.Equal(eDRows, eDTable.Rows.Count)
+                         f.HeatLoadT.Value = 70
+                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
+                         f.eDOpenProject.PerformClick()
+                         Assert.Equal(60.0, f.HeatLoadT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PicksAirChangesRefusesInputsThenSavesCopiesReportsDeletes()
         eDOnUIThread(Sub()
                          Dim f = eDOpenCalculated()
