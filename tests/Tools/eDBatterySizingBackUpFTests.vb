@@ -22,19 +22,33 @@ Public Class eDBatterySizingBackUpFTests
         eDOnUIThread(Sub()
                          Dim f = eDOpenCalculated()
                          ' 2000 W / 0.80 = 2500 W, / PF 0.8 = 3125 VA; 3125 / 48 V = 65.1 A; × 2 h = 6250 VAh;
-                         ' CF at 25 °C = 1.00: 6250 × 1.25 × 1 × 1 / (48 × 0.8) = 203.45 Ah -> 3 of 100 Ah, 48/12 = 4, 12 in all.
+                         ' CF at 25 °C = 1.00: 6250 × 1.25 × 1 × 1 / (48 × 0.8) = 203.45 Ah -> 3 strings of 100 Ah in parallel,
+                         ' 48/12 = 4 in series, 12 in all.
                          Assert.Equal(2000.0, f.MaximumDemandTT.Value, 6)
                          Assert.Equal(3125.0, f.MinInverterCapacityVATT.Value, 6)
                          Assert.Equal(3125 / 48, f.CurrentDrainTT.Value, 6)
                          Assert.Equal(1.0, f.TempCorrectionFactorTT.Value, 6)
                          Assert.Equal(6250 * 1.25 / (48 * 0.8), f.BatteryAHTT.Value, 6)
-                         Assert.Equal(3.0, f.BatterySeriesTT.Value, 6)
-                         Assert.Equal(4.0, f.BatteryParallelTT.Value, 6)
+                         Assert.Equal(4.0, f.BatterySeriesTT.Value, 6)
+                         Assert.Equal(3.0, f.BatteryParallelTT.Value, 6)
                          Assert.Equal(12.0, f.TotalBatteriesTT.Value, 6)
                          ' No exact row for 30 °C: the nearest lower one, 29.4 °C (0.97).
                          f.AmbPerOperTempT.Value = 30
                          f.ResultB.PerformClick()
                          Assert.Equal(0.97, f.TempCorrectionFactorTT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ChangingALoadShowsItsWattsPerUnit()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         ' The row holds 4 x 500 W: the fly-out shows 500 W a unit and 2000 W in all.
+                         f.BatteryDataGridT.CurrentCell = f.BatteryDataGridT.Rows(0).Cells("DeviceNameGT")
+                         f.ChangeDataBS.PerformClick()
+                         Assert.Equal(500.0, f.DeviceLoadWattT.Value, 6)
+                         Assert.Equal(2000.0, f.DeviceTotalLoadWattT.Value, 6)
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
