@@ -35,6 +35,67 @@ Public Class eDBatterySizingSubstationFTests
     End Sub
 
     <Fact>
+    Public Sub TheGraphScaleHoldsTheStackedLoads()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         ' In its second minute the 400 A load stands on the 100 A base load: 500 A, so the amps scale runs to 600.
+                         Assert.Equal(600.0, f.YMaxScaleT.Value, 6)
+                         Assert.Equal(70.0, f.XMaxScaleT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheGridMenuChangesTheSelectedLoadAndLeavesAnEmptyGridAlone()
+        eDOnUIThread(Sub()
+                         Dim f = CType(eDOpenTool("Battery Sizing-Substation"), dradaRio.eDBatterySizingSubstationF)
+                         ' No load yet: Change and Insert find no row to work on.
+                         f.ChangeLoadTM.PerformClick()
+                         f.InsertLoadTM.PerformClick()
+                         f.BLCapacityT.Value = 100 : f.BLFromT.Value = 0 : f.BLToT.Value = 60
+                         f.eDBaseLoadAddB.PerformClick()
+                         f.NLLoadIDT.Text = "Pump" : f.NLCurrentT.Value = 60 : f.NLFromT.Value = 1 : f.NLToT.Value = 30
+                         f.eDNewLoadAddB.PerformClick()
+                         f.NLLoadIDT.Text = "Breaker trip" : f.NLCurrentT.Value = 400 : f.NLFromT.Value = 1 : f.NLToT.Value = 2
+                         f.eDNewLoadAddB.PerformClick()
+                         ' The middle load, picked and changed from the grid's menu.
+                         f.BatteryDataGrid.CurrentCell = f.BatteryDataGrid.Rows(1).Cells("LoadID")
+                         f.ChangeLoadTM.PerformClick()
+                         Assert.Equal("Pump", f.NLLoadIDT.Text)
+                         Assert.Equal(60.0, f.NLCurrentT.Value, 6)
+                         f.NLCurrentT.Value = 80
+                         f.eDNewLoadUpdateB.PerformClick()
+                         Assert.Equal(80.0, CDbl(f.BatteryDataGrid.Rows(1).Cells("CurrentAmp").Value), 6)
+                         Assert.Equal("Breaker trip", f.BatteryDataGrid.Rows(2).Cells("LoadID").Value)
+                         Assert.Equal(400.0, CDbl(f.BatteryDataGrid.Rows(2).Cells("CurrentAmp").Value), 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ADesignIDWithAnApostropheIsSavedOpenedCopiedAndDeleted()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Battery Sizing-Substation")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "o'hara-1" : f.BatteryIDT.Text = "110V DC"
+                         f.SaveB.PerformClick()
+                         Assert.Equal(3, eDTable.Select("[Design ID]='O''HARA-1'").Length)
+                         Dim eDPick = Sub() f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "O'HARA-1").Cells(0)
+                         eDPick()
+                         f.OpenB.PerformClick()
+                         Assert.Equal(2, f.BatteryDataGrid.Rows.Count)
+                         eDPick()
+                         f.CreateCopyB.PerformClick()
+                         Assert.Equal(6, eDTable.Select("[Design ID] LIKE 'O''HARA-1*'").Length)
+                         eDPick()
+                         f.DeleteB.PerformClick()
+                         Assert.Equal(0, eDTable.Select("[Design ID]='O''HARA-1'").Length)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RandomLoadLeftOffIsNotCounted()
         eDOnUIThread(Sub()
                          Dim f = CType(eDOpenTool("Battery Sizing-Substation"), dradaRio.eDBatterySizingSubstationF)
