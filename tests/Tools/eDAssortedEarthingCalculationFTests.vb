@@ -46,6 +46,21 @@ Public Class eDAssortedEarthingCalculationFTests
     End Sub
 
     <Fact>
+    Public Sub AnEditOnTheMeshSheetMarksTheCalculationUnsaved()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpen()
+                         f.eDKInputTabs.SelectedIndex = 1
+                         Assert.Equal("", f.TextExtra)
+                         ' A cell of the mesh page's sheet, edited as the grid ends a user's edit.
+                         Dim eDWork = f.eDSpreadSheet.CurrentWorksheet
+                         Assert.True(eDWork.EndEdit(eDWork.Cells("B10"), 1000.0))
+                         Assert.Equal("*", f.TextExtra)
+                         Assert.False(f.SavedTabT.Enabled)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ConcreteIsSavedFromItsOwnSheetAndSaveReportCopyDeleteReachTheProjectTable()
         eDOnUIThread(Sub()
                          Dim f = eDOpen()
