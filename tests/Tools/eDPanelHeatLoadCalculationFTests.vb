@@ -32,6 +32,23 @@ Public Class eDPanelHeatLoadCalculationFTests
     End Sub
 
     <Fact>
+    Public Sub CalculatingAgainRecountsTheFansOfThePickedFan()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithDevices()
+                         f.ResultB.PerformClick()
+                         ' 42.11 m³/h over the 105 m³/h fan: one fan.
+                         f.ExhaustFanGD.CurrentCell = f.ExhaustFanGD.Rows(1).Cells("Fan Shape")
+                         Assert.Equal(1.0, f.NoOfFansRequiredT.Value, 6)
+                         ' Ten more MCCBs, 900 W: 3.1 × (900 − 5.5 × 5.712 × 10) / 10 = 181.61 m³/h, two of the same fan.
+                         f.QuantityT.Value = 10 : f.eDSelectB.PerformClick()
+                         f.ResultB.PerformClick()
+                         Assert.Equal(3.1 * (900 - 5.5 * 5.712 * 10) / 10, f.AirflowrateRequiredMtrTT.Value, 6)
+                         Assert.Equal(2.0, f.NoOfFansRequiredT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EditingAQuantityRetotalsTheDevicesHeat()
         eDOnUIThread(Sub()
                          Dim f = eDOpenWithDevices()
