@@ -64,14 +64,14 @@ Partial Public Class eDBusbarSelectionF
         If BusbarConfigurationsG.ValuesPrimary.Description = "[Not Selected]" Then
             ' Operating voltage is entered in volts and compared in kV. Only busbars rated
             ' strictly above the overall derated current pass.
-            eDSelectBusbarDGT.LoadFilter("[Insulation]= '" & InsulationT.Text & "' And [Voltage Rating (kV)] >= " & OperatingVoltageT.Text / 1000 _
+            eDSelectBusbarDGT.LoadFilter("[Insulation]= '" & InsulationT.Text & "' And [Voltage Rating (kV)] >= " & (OperatingVoltageT.Text / 1000).ToString(System.Globalization.CultureInfo.InvariantCulture) _
                                           & " And [Phase Conductor Material]='" & PhaseConductorMaterialT.Text & "' And [Phase]='" & PhaseT.Text _
-                                          & "' And [Pole Configuration]='" & PoleConfigurationT.Text & "' AND [Current Rating (Amp)] > " & OverallDeratedCurrentTT.Value, Nothing)
+                                          & "' And [Pole Configuration]='" & PoleConfigurationT.Text & "' AND [Current Rating (Amp)] > " & OverallDeratedCurrentTT.Value.ToString(System.Globalization.CultureInfo.InvariantCulture), Nothing)
             ' Both grids get the same filter, so a row index from one grid names the same busbar
             ' in the other. The selection below relies on that.
-            eDSelectBusbarDGTT.LoadFilter("[Insulation]= '" & InsulationT.Text & "' And [Voltage Rating (kV)] >= " & OperatingVoltageT.Text / 1000 _
+            eDSelectBusbarDGTT.LoadFilter("[Insulation]= '" & InsulationT.Text & "' And [Voltage Rating (kV)] >= " & (OperatingVoltageT.Text / 1000).ToString(System.Globalization.CultureInfo.InvariantCulture) _
                                           & " And [Phase Conductor Material]='" & PhaseConductorMaterialT.Text & "' And [Phase]='" & PhaseT.Text _
-                                          & "' And [Pole Configuration]='" & PoleConfigurationT.Text & "' AND [Current Rating (Amp)] > " & OverallDeratedCurrentTT.Value, Nothing)
+                                          & "' And [Pole Configuration]='" & PoleConfigurationT.Text & "' AND [Current Rating (Amp)] > " & OverallDeratedCurrentTT.Value.ToString(System.Globalization.CultureInfo.InvariantCulture), Nothing)
 
             ' With no candidate the routine stops here and the result tabs stay disabled.
             If eDSelectBusbarDGT.RowCount <= 0 Then
@@ -127,7 +127,7 @@ p:
             Dim BusbarSwitchGearDT As DataTable = dradaRioGlobals.dradaRioDeviceLibraryDataSet.Tables(SwitchGearT.Text)
             ' Only ratings of at least overall current / SwitchGearDFT are kept, sorted ascending;
             ' 277.8 A with 0.8 needs at least 347.3 A.
-            BusbarSwitchGearDT.DefaultView.RowFilter = "[Current Rating (Amp)] >= " & OverallDeratedCurrentTT.Value / SwitchGearDFT.Value
+            BusbarSwitchGearDT.DefaultView.RowFilter = "[Current Rating (Amp)] >= " & (OverallDeratedCurrentTT.Value / SwitchGearDFT.Value).ToString(System.Globalization.CultureInfo.InvariantCulture)
             BusbarSwitchGearDT.DefaultView.Sort = "[Current Rating (Amp)]"
 
             For iSW = 0 To BusbarSwitchGearDT.DefaultView.Count - 1

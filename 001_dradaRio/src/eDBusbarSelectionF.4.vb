@@ -228,9 +228,9 @@ Partial Public Class eDBusbarSelectionF
         ' A'1 becomes [Design ID]='A''1'. Without this, an ID containing a quote breaks the
         ' filter.
         If Not dradaRioProjectToolsDataSet.Tables("Busbar Selection").Select("[Design ID]='" & DesignIDT.Text.Replace("'", "''") & "'").Length > 0 Then
-            ' A new row is written into slot 0 of dradaRioRecordRow, so that array must already
-            ' hold at least one element here.
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Busbar Selection").Rows.Add()
+            ' The new row becomes the only element of dradaRioRecordRow, so an empty array left
+            ' by an earlier lookup does not matter.
+            dradaRioRecordRow = {dradaRioProjectToolsDataSet.Tables("Busbar Selection").Rows.Add()}
         Else
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Design ID  [" & DesignIDT.Text & "]  Already Exists !!! Overwrite Design?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Overwrite Will Replace Old Calculation", Nothing, MessageBoxIcon.Information) = DialogResult.Yes Then
                 ' On overwrite, the array is replaced by every row matching the ID. Only the first

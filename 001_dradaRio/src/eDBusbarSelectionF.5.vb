@@ -178,7 +178,7 @@ Partial Public Class eDBusbarSelectionF
                 ' The new row is added to the table empty, then filled by copying every field of
                 ' the source row. The source is looked up only after the add, so it is still found
                 ' by its original Design ID.
-                dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Busbar Selection").Rows.Add
+                dradaRioRecordRow = {dradaRioProjectToolsDataSet.Tables("Busbar Selection").Rows.Add}
                 dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Busbar Selection").Select("[Design ID]=" + "'" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")(0).ItemArray.ToArray
                 ' The copied Design ID is overwritten here, so afterwards the old ID matches only
                 ' the original row and the copy is reachable by its new ID.

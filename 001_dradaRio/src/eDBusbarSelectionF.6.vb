@@ -76,7 +76,7 @@ Partial Public Class eDBusbarSelectionF
         ' Clearing restores the base filter built from the parameter combos, not an unfiltered
         ' list. Only busbars rated at or above the operating voltage remain. For example, 0.415
         ' keeps 0.6 and 1.1 kV rows. The voltage text is inserted unquoted, so it must be numeric.
-        eDSelectBusbarDGT.LoadFilter("[Insulation]= '" & InsulationT.Text & "' And [Voltage Rating (kV)] >= " & OperatingVoltageT.Text / 1000 & " And [Phase Conductor Material]='" & PhaseConductorMaterialT.Text & "' And [Phase]='" & PhaseT.Text & "' And [Pole Configuration]='" & PoleConfigurationT.Text & "'", Nothing)
+        eDSelectBusbarDGT.LoadFilter("[Insulation]= '" & InsulationT.Text & "' And [Voltage Rating (kV)] >= " & (OperatingVoltageT.Text / 1000).ToString(System.Globalization.CultureInfo.InvariantCulture) & " And [Phase Conductor Material]='" & PhaseConductorMaterialT.Text & "' And [Phase]='" & PhaseT.Text & "' And [Pole Configuration]='" & PoleConfigurationT.Text & "'", Nothing)
     End Sub
 
     Private Sub eDResultantParametersFlyCloseB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles eDResultantParametersFlyCloseB.Click
