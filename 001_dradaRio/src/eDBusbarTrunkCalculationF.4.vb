@@ -211,6 +211,7 @@ Partial Public Class eDBusbarTrunkCalculationF
             "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag _
             & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
         Dim eDCellNo As Long
         dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Busbar Trunking Calculations").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
         dradaRioReportExcelCellWrite("Busbar Trunk", "A1", "Licensee : " & dradaRioLicenseeName)
@@ -257,8 +258,10 @@ Partial Public Class eDBusbarTrunkCalculationF
             eDCellNo += 1
         Next
         ' The connection is closed before the success dialog, so the workbook is released before
-        ' the user can open it.
-        dradaRioReportXLSConnection.Close()
+        ' the user can open it; a failed write closes it too.
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
     End Sub
 #End Region

@@ -24,7 +24,11 @@ Partial Public Class eDBusbarTrunkCalculationF
                 ' One random suffix from 100 to 999 is shared by every copied row, so all rows of
                 ' the copy stay grouped under one new Design ID. For example, Rnd() = 0.5 gives
                 ' 550, and ID "B1" becomes "B1550".
+                Randomize()
                 Dim ONum As Integer = Int(900 * Rnd() + 100)
+                Do While dradaRioProjectToolsDataSet.Tables("Busbar Trunking Calculations").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & ONum & "'").Length > 0
+                    ONum = Int(900 * Rnd() + 100)
+                Loop
                 ' Rows.Add() with no values appends a default row first. Its ItemArray is then
                 ' overwritten with the source values, and only the Design ID is changed.
                 For Each FoundRow In FoundRows
@@ -102,8 +106,8 @@ Partial Public Class eDBusbarTrunkCalculationF
     End Sub
 
     ''' <summary>
-    ''' Only the first table and its first row are loaded. An empty file, a missing table or a table
-    ''' with no rows throws, and the Catch reports that as an invalid file.
+    ''' Only the first table is read; each of its rows is one load of the calculation. An empty file
+    ''' or a missing table throws, and the Catch reports that as an invalid file.
     ''' </summary>
     Private Sub eDOpenProject_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles eDOpenProject.Click
 
@@ -129,8 +133,11 @@ Partial Public Class eDBusbarTrunkCalculationF
             '// Check If Loaded External Project File Table Name Is "Busbar Trunking Calculations" 
             If eDData.Tables(0).TableName = "Busbar Trunking Calculations" Then
 
-                '// Open Project Properties 
-                eDOpenProjectParameters(eDData.Tables(0).Rows(0))
+                '// Open Project Properties: every stored load row, into an emptied load grid 
+                LoadDataGridT.Rows.Clear()
+                For Each eDDataRow As System.Data.DataRow In eDData.Tables(0).Rows
+                    eDOpenProjectParameters(eDDataRow)
+                Next
 
             Else 'eDData.Tables(0).TableName <> "Busbar Trunking Calculations"
 
