@@ -214,7 +214,8 @@ Partial Public Class eDPanelBusbarCalculationALF
         AmpacityMarginTT.Value = eDRow("Ampacity Margin")
         CurrentCapCT.WatermarkText = eDRow("CurrentCapCT")
         DesignCT.WatermarkText = eDRow("DesignCT")
-        If IsNothing(eDRow("Remarks")) Then
+        If IsNothing(eDRow("Remarks")) OrElse IsDBNull(eDRow("Remarks")) Then
+            RemarksT.Text = ""
         Else
             RemarksT.Text = eDRow("Remarks")
         End If

@@ -47,7 +47,11 @@ Partial Public Class eDPanelBusbarCalculationALF
         If SavedDataGridT.SelectedRows.Count = 1 Then 'Project Calculation Selected
             ' Rnd() is below 1, so this gives a whole number from 100 to 999. For example, Design
             ' ID "P12" can become "P12457".
+            Randomize()
             Dim eDRandomization = CInt(Int((999 - 100 + 1) * Rnd() + 100))
+            Do While dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - AL").Select("[Design ID]='" & (Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value) & eDRandomization).Replace("'", "''") & "'").Length > 0
+                eDRandomization = CInt(Int((999 - 100 + 1) * Rnd() + 100))
+            Loop
 
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value,
                               MessageBoxIcon.Asterisk, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox",
@@ -90,19 +94,18 @@ Partial Public Class eDPanelBusbarCalculationALF
 #Region "Menu Strip Button Events"
     Private Sub eDOpenProject_Click(sender As Object, e As EventArgs) Handles eDOpenProject.Click
         Dim eDOpenProjectData As New DataSet
-        Dim dradaRioPathFileXML As XmlTextReader
         ' An empty result ends the handler with nothing changed. The chosen path is read back from
         ' eDMainF.eDOpenDlg.Tag.
         If dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "" Then
             Exit Sub
         Else
             Try
-                dradaRioPathFileXML = New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+                Using dradaRioPathFileXML As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
                 ' With DTDs prohibited, a file that contains a DOCTYPE throws here and ends up in
                 ' the Catch below.
                 dradaRioPathFileXML.DtdProcessing = DtdProcessing.Prohibit
                 eDOpenProjectData.ReadXml(dradaRioPathFileXML)
-                dradaRioPathFileXML.Close()
+                End Using
                 ' Only the first table and its first row are used. A file with no tables or no
                 ' rows throws, and shows the same "not a calculation file" message.
                 If eDOpenProjectData.Tables(0).TableName = "Panel Busbar Sizing Calculations - AL" Then
@@ -136,12 +139,12 @@ Partial Public Class eDPanelBusbarCalculationALF
                 File.Create(eDMainF.eDOpenDlg.Tag).Close()
             End If
         End If
-        ' The new row stays in the dataset table after the save.
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - AL").Rows.Add()
-        eDSaveProjectParameters(dradaRioRecordRow(0))
-        ' WriteXml writes every row of the table, not just the one added above. The table name it
-        ' writes is what the open handler checks.
-        dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - AL").WriteXml(eDMainF.eDOpenDlg.Tag)
+        ' The file holds only this calculation, written from an empty copy of the table; the
+        ' project's own table gets no row. The table name it writes is what the open handler checks.
+        Dim eDSaveTable As System.Data.DataTable = dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - AL").Clone()
+        Dim eDSaveRow As System.Data.DataRow = eDSaveTable.Rows.Add()
+        eDSaveProjectParameters(eDSaveRow)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         Me.TextExtra = ""
         Me.Tag = "Data Modified"
         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox",
