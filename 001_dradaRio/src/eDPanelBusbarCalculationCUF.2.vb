@@ -67,6 +67,10 @@ Partial Class eDPanelBusbarCalculationCUF
                 ResistanceTT.Value = dradaRioRecordRow(0)("Resistance (Ohm/Mtr)") * 1000000
                 PhaseXSectionTT.Value = dradaRioRecordRow(0)("Area (sq mm)") * QuantityT.Text * 2
                 dradaRioRecordRow = dradaRioLibraryDataSet.Tables("Busbar Data-AL & CU Bare Conductors").Select("[Size (mm x mm)]='" & NeutralBusbarMMT.Text & "'And MATERIAL='" & MaterialT.WatermarkText & "' And [Busbar Paint]='" & InsulatingMaterialT.Text & "'")
+                If dradaRioRecordRow.Count <= 0 Then
+                    dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Neutral Busbar Size Is Not Available In Library", MessageBoxIcon.Information, "Ok", "NoYes", "NONo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Update library", Nothing, MessageBoxIcon.Information)
+                    Exit Sub
+                End If
                 NeutralXSectionTT.Value = dradaRioRecordRow(0)("Area (sq mm)") * NeutralBusT.Text * 2
                 ' This is the total copper area of three phases plus the neutral, in mm². It feeds
                 ' the enclosure fill ratio at 93.
@@ -88,6 +92,10 @@ Partial Class eDPanelBusbarCalculationCUF
                 ResistanceTT.Value = dradaRioRecordRow(0)("Resistance (Ohm/Mtr)") * 1000000
                 PhaseXSectionTT.Value = dradaRioRecordRow(0)("Area (sq mm)") * QuantityT.Text
                 dradaRioRecordRow = dradaRioLibraryDataSet.Tables("Busbar Data-AL & CU Bare Conductors").Select("[Size (mm x mm)]='" & NeutralBusbarMMT.Text & "'And MATERIAL='" & MaterialT.WatermarkText & "' And [Busbar Paint]='" & InsulatingMaterialT.Text & "'")
+                If dradaRioRecordRow.Count <= 0 Then
+                    dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Neutral Busbar Size Is Not Available In Library", MessageBoxIcon.Information, "Ok", "NoYes", "NONo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Update library", Nothing, MessageBoxIcon.Information)
+                    Exit Sub
+                End If
                 NeutralXSectionTT.Value = dradaRioRecordRow(0)("Area (sq mm)") * NeutralBusT.Text
                 XMAX = PhaseXSectionTT.Value * 3 + NeutralXSectionTT.Value
             End If
@@ -101,9 +109,9 @@ Partial Class eDPanelBusbarCalculationCUF
                 Else
                     D1TT.Value = dradaRioRecordRow(0)("Derating Factor")
                 End If
-                ' The altitude factor is 1 below 2000. Above that it grows by 0.01 per 300 over
-                ' 2000; for example, 2600 gives 1.02.
-                D2TT.Value = IIf(AltitudeT.Value < 2000, 1, (AltitudeT.Value - 2000) / 300 / 100 + 1)
+                ' The altitude factor is 1 below 2000. Above that it falls by 0.01 per 300 over
+                ' 2000; for example, 2600 gives 0.98.
+                D2TT.Value = IIf(AltitudeT.Value < 2000, 1, 1 - (AltitudeT.Value - 2000) / 300 / 100)
                 ' This is the copper area as a percentage of the enclosure area HeightT × DepthT,
                 ' truncated so it matches a whole-number XRATIO row. For example, 3000 / 100000 ×
                 ' 100 gives 3.
@@ -119,14 +127,14 @@ Partial Class eDPanelBusbarCalculationCUF
                     If BusbarInterleavingT.Text = "With Interleaving" Then
                         ActualCurrentTT.Value = ActualCurrentTT.Value / 2
                     End If
-                    ' A current of exactly 1601, a K value in a gap such as 1.99995, or a K above
-                    ' 10 matches no branch, and D5 keeps whatever value it already had.
+                    ' A K value in a gap such as 1.99995, or a K above 10, matches no branch, and
+                    ' D5 keeps whatever value it already had.
                     If ActualCurrentTT.Value < 1601 Then
                         D5TT.Value = 0.95
                     ElseIf ActualCurrentTT.Value > 3000 Then
                         D5TT.Value = 0.85
                     Else
-                        If ActualCurrentTT.Value > 1601 And ActualCurrentTT.Value <= 3000 Then
+                        If ActualCurrentTT.Value >= 1601 And ActualCurrentTT.Value <= 3000 Then
                             If K >= 0 And K <= 1.9999 Then
                                 D5TT.Value = 0.8
                             ElseIf K >= 2 And K <= 3.9999 Then

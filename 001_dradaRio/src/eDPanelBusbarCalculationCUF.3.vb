@@ -224,9 +224,9 @@ Partial Public Class eDPanelBusbarCalculationCUF
         CurrentCapCT.WatermarkText = eDRow("CurrentCapCT")
         DesignCT.WatermarkText = eDRow("DesignCT")
 
-        ' Remarks is assigned only when the field is not Nothing. Otherwise the box keeps whatever
-        ' text it already had.
-        If IsNothing(eDRow("Remarks")) Then
+        ' A null Remarks clears the box, so no text from a previous design stays.
+        If IsNothing(eDRow("Remarks")) OrElse IsDBNull(eDRow("Remarks")) Then
+            RemarksT.Text = ""
         Else
             RemarksT.Text = eDRow("Remarks")
         End If

@@ -39,6 +39,7 @@ Partial Public Class eDPanelBusbarCalculationCUF
         ' cells such as A1 can be written like any other cell.
         dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
         ' Every later read uses element 0. If no row has this Design ID, the first such read
         ' throws.
         dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - CU").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
@@ -181,8 +182,10 @@ Partial Public Class eDPanelBusbarCalculationCUF
         dradaRioReportExcelCellWrite("BusbarCU", "E142", dradaRioRecordRow(0)("Factor of Safty for Insulator"))
         dradaRioReportExcelCellWrite("BusbarCU", "E150", Math.Round(dradaRioRecordRow(0)("Final Temp Rise"), 2))
         ' Closing the connection releases the workbook before the user is told the report is
-        ' ready.
-        dradaRioReportXLSConnection.Close()
+        ' ready; a failed write closes it too.
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
     End Sub
 

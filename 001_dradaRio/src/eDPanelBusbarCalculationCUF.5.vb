@@ -9,7 +9,11 @@ Partial Public Class eDPanelBusbarCalculationCUF
         If SavedDataGridT.SelectedRows.Count = 1 Then
             ' Rnd() returns a value in [0, 1), so this gives 100 to 999. For example, Rnd() = 0.5
             ' gives 550, and design ID "PB1" becomes "PB1550".
+            Randomize()
             Dim CopyNumber As Integer = Int(900 * Rnd() + 100)
+            Do While dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - CU").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & CopyNumber, "'", "''") & "'").Length > 0
+                CopyNumber = Int(900 * Rnd() + 100)
+            Loop
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = DialogResult.Yes Then
                 dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - CU").Rows.Add()
                 ' Doubling single quotes escapes the ID for the Select filter expression.
@@ -50,10 +54,11 @@ Partial Public Class eDPanelBusbarCalculationCUF
         ' eDMainF.eDOpenDlg.Tag.
         If dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "" Then Exit Sub
         Try
-            Dim eDProjectFileReader As New Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+            Using eDProjectFileReader As New Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
             ' With no resolver, external DTDs and entities in the file are not fetched.
             eDProjectFileReader.XmlResolver = Nothing
             ProjectToolsSet.ReadXml(eDProjectFileReader)
+            End Using
             If ProjectToolsSet.Tables(0).TableName = "Panel Busbar Sizing Calculations - CU" Then
                 ' Only the first row is loaded. A file with no rows throws here and lands in the
                 ' Catch, which shows the same message.
@@ -80,9 +85,11 @@ Partial Public Class eDPanelBusbarCalculationCUF
         Else
             IO.File.Create(eDMainF.eDOpenDlg.Tag).Close()
         End If
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - CU").Rows.Add() : eDSaveProjectParameters(dradaRioRecordRow(0))
-        ' WriteXml writes every row in the table, not only the row added above.
-        dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - CU").WriteXml(eDMainF.eDOpenDlg.Tag)
+        ' The file holds only this calculation, written from an empty copy of the table; the
+        ' project's own table gets no row.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - CU").Clone()
+        Dim eDSaveRow As DataRow = eDSaveTable.Rows.Add() : eDSaveProjectParameters(eDSaveRow)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         TextExtra = "" : Tag = "Data Modified"
         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
     End Sub

@@ -199,6 +199,7 @@ Partial Public Class eDPanelBusbarCalculationCUF
             ' DropDownWidth.
             If dradaRioGlobals.dradaRioComboWdth < dradaRioGlobals.dradaRioComboNewWidth Then dradaRioGlobals.dradaRioComboWdth = dradaRioGlobals.dradaRioComboNewWidth
         Next
+        dradaRioGlobals.dradaRioComboGraphics.Dispose()
         dradaRioGlobals.dradaRioComboBox.DropDownWidth = dradaRioGlobals.dradaRioComboWdth
     End Sub
 
