@@ -234,6 +234,7 @@ Partial Public Class eDPanelBusbarSizingCalculationCBIPF
             If dradaRioComboWdth < dradaRioComboNewWidth Then dradaRioComboWdth = dradaRioComboNewWidth
 
         Next
+        dradaRioComboGraphics.Dispose()
 
         dradaRioComboBox.DropDownWidth = dradaRioComboWdth
 

@@ -51,7 +51,7 @@ Partial Public Class eDPanelBusbarSizingCalculationCBIPF
         K1TT.Value = eDRow("K1 (Ambient DF)")
         K2TT.Value = eDRow("K2 (Encloser DF)")
         K3TT.Value = eDRow("K3 (Material Constant)")
-        RemarksT.Text = eDRow("Remarks")
+        RemarksT.Text = Convert.ToString(eDRow("Remarks"))
     End Sub
 
     ''' <summary>
@@ -165,6 +165,7 @@ Partial Public Class eDPanelBusbarSizingCalculationCBIPF
         '*** Data Connection For XLS 
         dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
         ' Only the first matching row is written. The cell addresses below must match the layout
         ' of the template's "Panel Busbar-CBIP" sheet.
         dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - CBIP").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
@@ -203,7 +204,9 @@ Partial Public Class eDPanelBusbarSizingCalculationCBIPF
         dradaRioReportExcelCellWrite("Panel Busbar-CBIP", "B38", dradaRioRecordRow(0).Item("Busbar Area / Phase"))
         dradaRioReportExcelCellWrite("Panel Busbar-CBIP", "B39", dradaRioRecordRow(0).Item("Busbar Current Density"))
         '***
-        dradaRioReportXLSConnection.Close()
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information,
                        "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False,
                        Nothing, Nothing, MessageBoxIcon.None)
@@ -215,7 +218,11 @@ Partial Public Class eDPanelBusbarSizingCalculationCBIPF
         If SavedDataGridT.SelectedRows.Count = 1 Then
             ' Rnd returns a value from 0 up to but not including 1, so this gives 100 to 999; for
             ' example Rnd = 0.5 gives 550, and design ID PB-01 becomes PB-01550.
+            Randomize()
             Dim eDRandomNumberString As Integer = CInt(Int(900 * Rnd() + 100))
+            Do While dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - CBIP").Select("[Design ID]='" & (Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value) & eDRandomNumberString).Replace("'", "''") & "'").Length > 0
+                eDRandomNumberString = CInt(Int(900 * Rnd() + 100))
+            Loop
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information,
                               "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False,
                               Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then

@@ -21,11 +21,12 @@ Partial Public Class eDPanelBusbarSizingCalculationCBIPF
         If (dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "") Then Return
 
         Try
-            Dim OpenXmlReader As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+            Using OpenXmlReader As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
             ' With no resolver, external DTDs and entities named in the file are not fetched while
             ' reading.
             OpenXmlReader.XmlResolver = Nothing
             OpenPanelBusbarCBIPDataSet.ReadXml(OpenXmlReader)
+            End Using
 
             ' Only the first table is checked, and its name must match the table name that saving
             ' writes.
@@ -63,10 +64,12 @@ Partial Public Class eDPanelBusbarSizingCalculationCBIPF
             File.Create(eDMainF.eDOpenDlg.Tag).Close()
         End If
 
-        ' Each save adds a row to the shared table, and WriteXml writes every row in it.
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - CBIP").Rows.Add()
-        eDSaveProjectParameters(dradaRioRecordRow(0))
-        dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - CBIP").WriteXml(eDMainF.eDOpenDlg.Tag)
+        ' The file holds only this calculation, written from an empty copy of the table; the
+        ' project's own table gets no row.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - CBIP").Clone()
+        Dim eDSaveRow As DataRow = eDSaveTable.Rows.Add()
+        eDSaveProjectParameters(eDSaveRow)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
 
         TextExtra = ""
         Tag = "Data Modified"
