@@ -110,4 +110,59 @@ Public Class eDBusbarSelectionFTests
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub AMotorsStartingCurrentCountsItsEfficiencyOnce()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithInput()
+                         eDAnswerDialogs(eTaskDialogResult.Ok)
+                         f.MotorisedCB.PerformClick() : f.MotorEfficiencyT.Value = 90
+                         f.ResultB.PerformClick()
+                         ' Full load 500 kW / (√3 × 415 V × 0.8) / 90 % = 966.2 A; starting 6 × 966.2 = 5797 A (not a second ÷ 90 %: 6441 A).
+                         Dim eDI As Double = 500000 / (Math.Sqrt(3) * 415 * 0.8) / 0.9
+                         Assert.Equal(eDI, f.FullLoadCurrentTT.Value, 6)
+                         Assert.Equal(eDI * 6, f.StartingCurrentTT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ASwitchgearRatedBelowTheCurrentLeavesNoResults()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithInput()
+                         eDAnswerDialogs(eTaskDialogResult.Ok)
+                         f.SwitchgearCB.PerformClick()
+                         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.SwitchGearT, "MCCB")
+                         f.OperatingLoadT.Value = 1000
+                         f.ResultB.PerformClick()
+                         eDWait(300)
+                         ' 1000 kW: 1739 A / 0.89 = 1954 A, above every MCCB of the library (up to 1250 A).
+                         Assert.Contains(eDDialogTexts, Function(t) t.Contains("Suitable Switchgear Rating Is Not Available In Library"))
+                         Assert.False(f.ResultsTabT.Enabled)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ScratchWorkHoldsTheCalculationAloneAndOpensTheLatestSave()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithInput()
+                         f.ResultB.PerformClick()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Busbar Selection")
+                         Dim eDRows As Integer = eDTable.Rows.Count
+                         eDAnswerDialogs(eTaskDialogResult.Ok)
+                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDBusbarSel" & Date.Now.Ticks)
+                         eDAnswerFileDialog(eDScratch & "a.eDx") : f.eDSaveProject.PerformClick()
+                         f.OperatingLoadT.Value = 400
+                         eDAnswerFileDialog(eDScratch & "b.eDx") : f.eDSaveProject.PerformClick()
+                         ' each file holds its own save alone; the project's table is left as it was
+                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch & "b.eDx")
+                         Assert.Single(eDSaved.Tables(0).Rows)
+                         Assert.Equal(eDRows, eDTable.Rows.Count)
+                         f.OperatingLoadT.Value = 300
+                         eDAnswerFileDialog(eDScratch & "b.eDx", "dradaRio - Open", "Open") : f.eDOpenProject.PerformClick()
+                         Assert.Equal(400.0, f.OperatingLoadT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
 End Class
