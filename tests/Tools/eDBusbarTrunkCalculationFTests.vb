@@ -113,4 +113,44 @@ Public Class eDBusbarTrunkCalculationFTests
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub CalculatingAgainKeepsTheSupplyVoltageAndEachSectionsShareOfIt()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithLoads()
+                         f.ResultB.PerformClick()
+                         Dim eDDrop1 As Double = CDbl(f.LoadDataGridT.Rows(0).Cells("DropVGT").Value)
+                         Dim eDDrop2 As Double = CDbl(f.LoadDataGridT.Rows(1).Cells("DropVGT").Value)
+                         f.ResultB.PerformClick()
+                         ' The entered 415 V stays; the second section starts from what the first leaves, shown as a share of 415 V.
+                         Assert.Equal(415.0, f.VoltageT.Value, 6)
+                         Assert.Equal(100.0, CDbl(f.LoadDataGridT.Rows(0).Cells("VoltagePerGT").Value), 6)
+                         Assert.Equal(415 - eDDrop1, CDbl(f.LoadDataGridT.Rows(1).Cells("VoltageVGT").Value), 6)
+                         Assert.Equal((415 - eDDrop1) / 415 * 100, CDbl(f.LoadDataGridT.Rows(1).Cells("VoltagePerGT").Value), 6)
+                         Assert.Equal(eDDrop2, CDbl(f.LoadDataGridT.Rows(1).Cells("DropVGT").Value), 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ScratchWorkHoldsEveryTapOffAloneAndOpensThemIntoAnEmptiedGrid()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithLoads()
+                         f.ResultB.PerformClick()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Busbar Trunking Calculations")
+                         Dim eDRows As Integer = eDTable.Rows.Count
+                         eDAnswerDialogs(eTaskDialogResult.Ok)
+                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDBusbarTrunk" & Date.Now.Ticks & ".eDx")
+                         eDAnswerFileDialog(eDScratch) : f.eDSaveProject.PerformClick()
+                         ' the file holds this calculation's two tap-offs alone; the project's table is left as it was
+                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Assert.Equal(2, eDSaved.Tables(0).Rows.Count)
+                         Assert.Equal(eDRows, eDTable.Rows.Count)
+                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open") : f.eDOpenProject.PerformClick()
+                         Assert.Equal(2, f.LoadDataGridT.Rows.Count)
+                         Assert.Equal(100.0, CDbl(f.LoadDataGridT.Rows(0).Cells("kWGT").Value), 6)
+                         Assert.Equal(30.0, CDbl(f.LoadDataGridT.Rows(1).Cells("DistanceGT").Value), 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
 End Class
