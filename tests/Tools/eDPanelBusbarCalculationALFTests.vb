@@ -82,4 +82,38 @@ Public Class eDPanelBusbarCalculationALFTests
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub HighAltitudeAndExactly1601ADerateTheRating()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithInput()
+                         f.LoadT.Value = 1601 : f.MinOpVoltT.Value = 100 : f.AltitudeT.Value = 2400
+                         f.ResultB.PerformClick()
+                         ' D2 = 1 − 2400 / 300 / 100 = 0.92 (not 1.08); 1601 A takes the 1601 to 3000 A spacing factor, 0.8 for 182 / 254 mm.
+                         Assert.Equal(0.92, f.D2TT.Value, 6)
+                         Assert.Equal(0.8, f.D6TT.Value, 6)
+                         Assert.Equal(0.89 * 0.92 * 0.93 * 0.8 * 0.8, f.OverallDFTT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ScratchWorkHoldsTheCalculationAloneAndOpensIt()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithInput()
+                         f.ResultB.PerformClick()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - AL")
+                         Dim eDRows As Integer = eDTable.Rows.Count
+                         eDAnswerDialogs(eTaskDialogResult.Ok)
+                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDPanelAL" & Date.Now.Ticks & ".eDx")
+                         eDAnswerFileDialog(eDScratch) : f.eDSaveProject.PerformClick()
+                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Assert.Single(eDSaved.Tables(0).Rows)
+                         Assert.Equal(eDRows, eDTable.Rows.Count)
+                         f.LoadT.Value = 800
+                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open") : f.eDOpenProject.PerformClick()
+                         Assert.Equal(1000.0, f.LoadT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
 End Class
