@@ -69,4 +69,38 @@ Public Class eDPanelBusbarCalculationCUFTests
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub HighAltitudeAndExactly1601ADerateTheRating()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithInput()
+                         f.LoadT.Value = 1601 : f.MinOpVoltT.Value = 100 : f.AltitudeT.Value = 2600
+                         f.ResultB.PerformClick()
+                         ' D2 = 1 − (2600 − 2000) / 300 / 100 = 0.98 (not 1.02); 1601 A takes the 1601 to 3000 A spacing factor, 0.8.
+                         Assert.Equal(0.98, f.D2TT.Value, 6)
+                         Assert.Equal(0.8, f.D5TT.Value, 6)
+                         Assert.Equal(0.89 * 0.98 * 0.8 * 0.8, f.OverallDFTT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ScratchWorkHoldsTheCalculationAloneAndOpensIt()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithInput()
+                         f.ResultB.PerformClick()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - CU")
+                         Dim eDRows As Integer = eDTable.Rows.Count
+                         eDAnswerDialogs(eTaskDialogResult.Ok)
+                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDPanelCU" & Date.Now.Ticks & ".eDx")
+                         eDAnswerFileDialog(eDScratch) : f.eDSaveProject.PerformClick()
+                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Assert.Single(eDSaved.Tables(0).Rows)
+                         Assert.Equal(eDRows, eDTable.Rows.Count)
+                         f.LoadT.Value = 1500
+                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open") : f.eDOpenProject.PerformClick()
+                         Assert.Equal(2000.0, f.LoadT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
 End Class
