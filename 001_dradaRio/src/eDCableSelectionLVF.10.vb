@@ -159,9 +159,10 @@ Partial Public Class eDCableSelectionLVF
                 ' Rnd returns a value from 0 up to but not including 1, so this yields a whole
                 ' number from 100 to 999. It becomes the suffix of the copied Design ID, so "DES"
                 ' becomes something like "DES457".
+                Randomize()
                 Dim eDNo As Integer = Int((999 - 100 + 1) * Rnd() + 100)
                 If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = DialogResult.Yes Then
-                    dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Cable Selection - LV System").Rows.Add()
+                    dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Cable Selection - LV System").Rows.Add()}
                     ' The empty row added above takes every column value of the selected
                     ' calculation, including its Design ID. The next line then overwrites that ID
                     ' with the suffixed one.

@@ -38,6 +38,7 @@ Partial Public Class eDCableSelectionLVF
         ' With HDR=NO, Jet treats row 1 as data and names the columns F1, F2 and so on. In a
         ' single-cell range the only column is F1, so each UPDATE writes exactly that one cell.
         dradaRioReportXLSConnection.Open()
+        Try
 
         ' OLE DB matches "?" placeholders by position, not by name. Each command therefore needs
         ' exactly one parameter, added in order.
@@ -114,7 +115,9 @@ Partial Public Class eDCableSelectionLVF
             dradaRioReportData.ExecuteNonQuery()
         End If
 
-        dradaRioReportXLSConnection.Close()
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
     End Sub
     Private Sub eDProtectedDeviceFlyOutCloseB_Click(sender As Object, e As EventArgs) Handles eDProtectedDeviceFlyOutCloseB.Click

@@ -844,7 +844,7 @@ Partial Class eDCableSelectionLVF
         Me.eDHighlighter.SetHighlightOnFocus(Me.StartingPFT, True)
         Me.StartingPFT.Increment = 1.0R
         Me.StartingPFT.Location = New System.Drawing.Point(570, 10)
-        Me.StartingPFT.MaxValue = 5.0R
+        Me.StartingPFT.MaxValue = 0.5R
         Me.StartingPFT.MinValue = 0.001R
     End Sub
 

@@ -23,6 +23,7 @@ Partial Public Class eDCableSelectionLVF
         ElseIf InstalationMethodT.SelectedItem.ToString = "Duct" Then
             AmbientTempT.Enabled = True
             AmbientTempT.Text = "40"
+            If AmbientTempT.SelectedItem IsNot Nothing Then AmbientTempT_SelectionChangeCommitted(sender, e)
             GroundTempT.Enabled = False
             SoilThermalT.Enabled = False
             LayingDepthT.Enabled = False
@@ -37,6 +38,7 @@ Partial Public Class eDCableSelectionLVF
         ElseIf InstalationMethodT.SelectedItem.ToString = "Air" Then
             AmbientTempT.Enabled = True
             AmbientTempT.Text = "40"
+            If AmbientTempT.SelectedItem IsNot Nothing Then AmbientTempT_SelectionChangeCommitted(sender, e)
             GroundTempT.Enabled = False
             SoilThermalT.Enabled = False
             LayingDepthT.Enabled = False

@@ -50,7 +50,7 @@ Partial Public Class eDCableSelectionLVF
 
             ' Starting current is built from the already corrected full-load current, so this line
             ' must stay after the lines above.
-            StartingCurrentTT.Value = FullLoadCurrentTT.Value * InrushAmpT.Value * (100 / MotorEfficiencyT.Value) * LoadFactorT.Value
+            StartingCurrentTT.Value = FullLoadCurrentTT.Value * InrushAmpT.Value
 
         Else
             StartingCurrentTT.Value = 0
@@ -68,9 +68,10 @@ Partial Public Class eDCableSelectionLVF
                 NeutralCurrentTT.Value = FullLoadCurrentTT.Value * (ThirdHarmonicPT.Value / 100) * 3
 
                 ' These are bands of third harmonic content. Up to 15 % the current is left as is.
-                ' Above 15 % and up to 45 % it is divided by 0.86, so 100 A becomes 116.3 A; above
-                ' 45 % it is divided by 1. Only 1C and 4C cables pass above 15 %. A value of 0
-                ' matches no band and leaves the current unchanged.
+                ' Above 15 % and up to 33 % it is divided by 0.86, so 100 A becomes 116.3 A; above
+                ' 33 % the neutral current is used instead, divided by 0.86 up to 45 % and by 1
+                ' above. Only 1C and 4C cables pass above 15 %. A value of 0 matches no band and
+                ' leaves the current unchanged.
                 If ThirdHarmonicPT.Value > 0 And ThirdHarmonicPT.Value <= 15 Then
                     'No Derating Is Required For Three Phase Circuit Cables
                     FullLoadCurrentTT.Value = FullLoadCurrentTT.Value
@@ -85,7 +86,7 @@ Partial Public Class eDCableSelectionLVF
                 ElseIf ThirdHarmonicPT.Value > 33 And ThirdHarmonicPT.Value <= 45 Then
                     'Derating Factor As Per Neutral Conductor = Phase Conductor
                     If CoreT.Text = "1C" Or CoreT.Text = "4C" Then
-                        FullLoadCurrentTT.Value = FullLoadCurrentTT.Value / 0.86
+                        FullLoadCurrentTT.Value = NeutralCurrentTT.Value / 0.86
                     Else
                         dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Select Cable Core To Match : Neutral Conductor = Phase Conductor", MessageBoxIcon.Warning, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Information : Select Proper Busbar", Nothing, MessageBoxIcon.Information)
                         Exit Sub
@@ -93,7 +94,7 @@ Partial Public Class eDCableSelectionLVF
                 ElseIf ThirdHarmonicPT.Value > 45 Then
                     'Derating Factor As Per Neutral Conductor = Phase Conductor
                     If CoreT.Text = "1C" Or CoreT.Text = "4C" Then
-                        FullLoadCurrentTT.Value = FullLoadCurrentTT.Value / 1
+                        FullLoadCurrentTT.Value = NeutralCurrentTT.Value / 1
                     Else
                         dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Select Cable Core To Match : Neutral Conductor = Phase Conductor", MessageBoxIcon.Warning, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Information : Select Proper Busbar", Nothing, MessageBoxIcon.Information)
                         Exit Sub

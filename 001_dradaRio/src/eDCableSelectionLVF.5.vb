@@ -155,15 +155,16 @@ Partial Public Class eDCableSelectionLVF
             Me.CableSizeLVVDT = eDDataTableView(eDRecordNo)("Phase Conductor Size (sq mm)")
             Me.NoOfCablesVDTT.WatermarkText = Me.NoOfCablesLVVDT & " No. X " & Me.CableSizeLVVDT & " mm²"
             Me.CableSizeSelectedLVT = eDDataTableView(eDRecordNo)("Phase Conductor Size (sq mm)")
-            ' The selection is the larger of the load and running voltage-drop counts. The
-            ' starting-drop count is added only at the motorised step below.
+            ' The selection is the larger of the load and running voltage-drop counts, and of the
+            ' starting-drop count for a motorised load.
             Me.NoOfCablesSelectedLVT = Math.Max(Me.NoOfCablesLoadLVT, Me.NoOfCablesLVVDT)
+            If MotorisedCB.Checked = ButtonCheckState.Unchecked Then Me.NoOfCablesSelectedLVT = Math.Max(Me.NoOfCablesSelectedLVT, Me.NoOfCablesLVSVDT)
             Me.NoOfCablesSelectedTT.WatermarkText = Me.NoOfCablesSelectedLVT & " No. X " & Me.CableSizeSelectedLVT & " mm²"
             If PhaseT.Text = "1" Then
                 ' Loss is conductors x (I/N)² x per-run resistance x N, in kW. It uses 2 conductors
                 ' for single-phase and 3 otherwise. For example, 100 A over 2 runs of 100 m at 0.5
                 ' Ohm/km: 3 x 2500 x 0.05 x 2 / 1000 = 0.75 kW. The loss and kA withstand use the
-                ' count before the starting-drop and star-delta adjustments.
+                ' count before the star-delta adjustment.
                 Me.I2RLOSS.Value = 2 * ((Me.FullLoadCurrentTT.Value / Me.NoOfCablesSelectedLVT) * (Me.FullLoadCurrentTT.Value / Me.NoOfCablesSelectedLVT)) * ((Me.CableLengthT.Value * Me.ResistanceTT.Value / 1000) * Me.NoOfCablesSelectedLVT) / 1000
             Else
                 Me.I2RLOSS.Value = 3 * ((Me.FullLoadCurrentTT.Value / Me.NoOfCablesSelectedLVT) * (Me.FullLoadCurrentTT.Value / Me.NoOfCablesSelectedLVT)) * ((Me.CableLengthT.Value * Me.ResistanceTT.Value / 1000) * Me.NoOfCablesSelectedLVT) / 1000
