@@ -53,6 +53,7 @@ Partial Public Class eDCableSelectionMVF
             ' written like any other cell.
             dradaRioReportXLSConnection = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
             dradaRioReportXLSConnection.Open()
+            Try
             ' Doubling each apostrophe keeps a Design ID such as O'Neil-01 from ending the
             ' quoted literal in the Select filter. The record is taken from CurrentRow, while
             ' the check above only counts SelectedRows.
@@ -184,8 +185,10 @@ Partial Public Class eDCableSelectionMVF
                 dradaRioReportExcelCellWrite("CableSizingMV", "B94", dradaRioRecordRow(0)("Resulting Supplier"))
             End If
             ' Closing the connection releases the workbook before the user is told the report
-            ' is ready.
-            dradaRioReportXLSConnection.Close()
+            ' is ready, and also when a write fails.
+            Finally
+                dradaRioReportXLSConnection.Close()
+            End Try
             dradaRioTaskDLG(dradaRioErrorMsgHeader(6), ("Report Generated Sucessfully !!!"), MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
         End If
     End Sub

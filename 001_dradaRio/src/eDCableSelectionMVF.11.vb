@@ -135,11 +135,12 @@ Partial Public Class eDCableSelectionMVF
         ' A copy is made only when exactly one saved row is selected.
         If SavedDataGridT.SelectedRows.Count <> 1 Then Exit Sub
         ' Int(900 * Rnd()) lies in 0..899, so the suffix is always 100..999.
+        Randomize()
         Dim dradaRioRandomNo% = CInt(Int((900 * Rnd()) + 100))
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then
             ' The new row is added empty first. The original's values are then copied into it as
             ' an array, and only the Design ID is replaced.
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Cable Selection - MV System").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Cable Selection - MV System").Rows.Add()}
             dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Cable Selection - MV System").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value.ToString.Replace("'", "''") & "'")(0).ItemArray.ToArray()
             ' The copy's ID is the original ID with the three-digit number appended, e.g. "MV-01"
             ' and 457 give "MV-01457".

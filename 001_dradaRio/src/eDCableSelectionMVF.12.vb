@@ -169,6 +169,7 @@ Partial Public Class eDCableSelectionMVF
         ' below is the single column of its one-cell range.
         dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
         '==========================================================================Licensee Data
         dradaRioReportData = New OleDbCommand("UPDATE [MVDataSheet$A1:A1] SET F1=?", dradaRioReportXLSConnection)
         dradaRioReportData.Parameters.AddWithValue("@F1", "Licensee : " & dradaRioLicenseeName)
@@ -268,7 +269,9 @@ Partial Public Class eDCableSelectionMVF
         dradaRioReportData.Parameters.AddWithValue("@F1", OuterSheathTTT.Text)
         dradaRioReportData.ExecuteNonQuery()
 
-        dradaRioReportXLSConnection.Close()
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", _
                         Windows.Forms.MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, Windows.Forms.MessageBoxIcon.None)
     End Sub
@@ -280,6 +283,7 @@ Partial Public Class eDCableSelectionMVF
     ''' </summary>
     Private Sub imageRings()
 
+        Dim previousImage As Image = CableMVImageTTT.Image
 
         '=========================================================================== Selection of Cable Image
         If CStr(CoreTTT.SelectedItem.ToString) = "1C" And CStr(PhaseConductorShapeTTT.SelectedItem.ToString) = "ROUND" Then
@@ -290,6 +294,9 @@ Partial Public Class eDCableSelectionMVF
             CableMVImageTTT.Image = eDImageList.Images(2)
         ElseIf CStr(CoreTTT.SelectedItem.ToString) = "3C" And CStr(PhaseConductorShapeTTT.SelectedItem.ToString) = "SECTORAL" Then
             CableMVImageTTT.Image = eDImageList.Images(3)
+        End If
+        If previousImage IsNot Nothing AndAlso previousImage IsNot CableMVImageTTT.Image Then
+            previousImage.Dispose()
         End If
 
         '=========================================================================== Refresing Image to incorporate changes
@@ -308,27 +315,32 @@ Partial Public Class eDCableSelectionMVF
                 ' spans x 46–206 and y 22–227. A 10 px pen reaches 5 px each side of its path. So
                 ' at the left the outer stroke ends at x 40 and the inner begins at x 41, and at
                 ' the top both meet at y 17.
-                g.DrawEllipse(New Pen(Brushes.Transparent, 10), 35, 12, 182, 225)
-                g.DrawEllipse(New Pen(Brushes.Transparent, 10), 46, 22, 160, 205)
+                DrawRing(g, Brushes.Transparent, 10, 35, 12, 182, 225)
+                DrawRing(g, Brushes.Transparent, 10, 46, 22, 160, 205)
             End Using
         ElseIf InnerScreenCBTTT.Checked = True And OuterScreenCBTTT.Checked = False Then
             Using g As Graphics = Graphics.FromImage(CableMVImageTTT.Image)
-                g.DrawEllipse(New Pen(Brushes.Magenta, 10), 35, 12, 182, 225)
-                g.DrawEllipse(New Pen(Brushes.Transparent, 10), 46, 22, 160, 205)
+                DrawRing(g, Brushes.Magenta, 10, 35, 12, 182, 225)
+                DrawRing(g, Brushes.Transparent, 10, 46, 22, 160, 205)
             End Using
         ElseIf InnerScreenCBTTT.Checked = False And OuterScreenCBTTT.Checked = True Then
             Using g As Graphics = Graphics.FromImage(CableMVImageTTT.Image)
-                g.DrawEllipse(New Pen(Brushes.Red, 10), 35, 12, 182, 225)
-                g.DrawEllipse(New Pen(Brushes.Transparent, 10), 46, 22, 160, 205)
+                DrawRing(g, Brushes.Red, 10, 35, 12, 182, 225)
+                DrawRing(g, Brushes.Transparent, 10, 46, 22, 160, 205)
             End Using
         ElseIf InnerScreenCBTTT.Checked = True And OuterScreenCBTTT.Checked = True Then
             Using g As Graphics = Graphics.FromImage(CableMVImageTTT.Image)
-                g.DrawEllipse(New Pen(Brushes.Red, 10), 35, 12, 182, 225)
-                g.DrawEllipse(New Pen(Brushes.Magenta, 10), 46, 22, 160, 205)
+                DrawRing(g, Brushes.Red, 10, 35, 12, 182, 225)
+                DrawRing(g, Brushes.Magenta, 10, 46, 22, 160, 205)
             End Using
         End If
         '=========================================================================== Refreshing Image to ensure full drawing is done
         CableMVImageTTT.Refresh()
+    End Sub
+    Private Shared Sub DrawRing(ByVal g As Graphics, ByVal ringBrush As Brush, ByVal penWidth As Single, ByVal x As Integer, ByVal y As Integer, ByVal w As Integer, ByVal h As Integer)
+        Using ringPen As New Pen(ringBrush, penWidth)
+            g.DrawEllipse(ringPen, x, y, w, h)
+        End Using
     End Sub
     Private Sub eDProtectedDeviceFlyOutCloseB_Click(sender As Object, e As EventArgs) Handles eDProtectedDeviceFlyOutCloseB.Click
         eDProtectionDeviceFlyOut.Close()

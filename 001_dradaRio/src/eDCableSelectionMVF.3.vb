@@ -319,6 +319,7 @@ Partial Public Class eDCableSelectionMVF
                 dradaRioGlobals.dradaRioComboWdth = dradaRioGlobals.dradaRioComboNewWidth
             End If
         Next
+        dradaRioGlobals.dradaRioComboGraphics.Dispose()
         dradaRioGlobals.dradaRioComboBox.DropDownWidth = dradaRioGlobals.dradaRioComboWdth
     End Sub
 

@@ -28,7 +28,7 @@ Partial Public Class eDCableSelectionMVF
                 Exit Sub
             End If
         Else
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Cable Selection - MV System").Rows.Add
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Cable Selection - MV System").Rows.Add}
         End If
 
         ' The row is filled before the table is stored, so the database receives the new values.
