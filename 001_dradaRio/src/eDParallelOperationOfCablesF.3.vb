@@ -210,6 +210,7 @@ Partial Public Class eDParallelOperationOfCablesF
                 dradaRioComboWdth = dradaRioComboNewWidth
             End If
         Next
+        dradaRioComboGraphics.Dispose()
         dradaRioComboBox.DropDownWidth = dradaRioComboWdth
     End Sub
 
@@ -363,8 +364,9 @@ Partial Public Class eDParallelOperationOfCablesF
         CB2CurrentSharingAMPTT.Value = eDRow("Cable 2 Current Sharing Amp")
         CB2CableLoadingTT.Value = eDRow("Cable 2 Cable Loading")
 
-        ' A DBNull Remarks leaves the current text unchanged.
+        ' A DBNull Remarks clears the text, so no earlier design's remarks stay.
         If IsDBNull(eDRow("Remarks")) Then
+            RemarksT.Text = ""
         Else
             RemarksT.Text = eDRow("Remarks")
         End If
@@ -434,7 +436,7 @@ Partial Public Class eDParallelOperationOfCablesF
 
             ' Rows.Add with no values appends a row of defaults. eDSaveProjectParameters then
             ' fills it in place.
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Parallel Operation Of Cables").Rows.Add
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Parallel Operation Of Cables").Rows.Add}
 
         End If
 

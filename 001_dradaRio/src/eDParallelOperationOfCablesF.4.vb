@@ -14,7 +14,7 @@ Partial Public Class eDParallelOperationOfCablesF
             Exit Sub
         End If
         ' Only the first record with a matching Design ID is loaded.
-        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Parallel Operation Of Cables").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Parallel Operation Of Cables").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
         If dradaRioRecordRow.Count > 0 Then                                                 'PROCESS RECORD DATA
             eDOpenProjectParameters(dradaRioRecordRow(0))
         End If
@@ -53,9 +53,10 @@ Partial Public Class eDParallelOperationOfCablesF
         ' cells such as A1 stay writable and addressable.
         dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")  'XLS     
         dradaRioReportXLSConnection.Open()                                                          'Open Excel File
+        Try
         ' The record is looked up again from the current grid row, so the report always reflects
         ' the selected saved calculation.
-        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Parallel Operation Of Cables").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Parallel Operation Of Cables").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
         dradaRioReportExcelCellWrite("ParallelCable", "A1", "Licensee : " & dradaRioLicenseeName)
         dradaRioReportExcelCellWrite("ParallelCable", "A2", "Phone : " & dradaRioContactNo)
         dradaRioReportExcelCellWrite("ParallelCable", "B2", "email : " & dradaRioEmailID)
@@ -97,7 +98,9 @@ Partial Public Class eDParallelOperationOfCablesF
         dradaRioReportExcelCellWrite("ParallelCable", "C24", Math.Round(dradaRioRecordRow(0).Item("Cable 2 Current Sharing Amp"), 2))
         dradaRioReportExcelCellWrite("ParallelCable", "C25", Math.Round(dradaRioRecordRow(0).Item("Cable 2 Cable Loading"), 2))
 
-        dradaRioReportXLSConnection.Close()
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
 
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
     End Sub
@@ -108,14 +111,15 @@ Partial Public Class eDParallelOperationOfCablesF
         End If
         ' Rnd returns a value in [0, 1), so 900 * Rnd + 100 lies in [100, 1000) and Int yields 100
         ' to 999.
+        Randomize()
         Dim eDID As Integer = Int((900 * Rnd()) + 100)                         'Generate 3 digit Random Number
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then
-            ' The new row is added to the table first and filled in afterwards. This replaces
-            ' element 0 of the shared dradaRioRecordRow array.
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Parallel Operation Of Cables").Rows.Add()                              'Add new item to Data Table
+            ' The new row is added to the table first and filled in afterwards. The shared
+            ' dradaRioRecordRow array is replaced by one that holds it.
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Parallel Operation Of Cables").Rows.Add()}                              'Add new item to Data Table
             ' Every field, including the source Design ID, is copied. The next line replaces the
             ' Design ID.
-            dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Parallel Operation Of Cables").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")(0).ItemArray.ToArray 'Add New Data Row>Copy record from selected row
+            dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Parallel Operation Of Cables").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")(0).ItemArray.ToArray 'Add New Data Row>Copy record from selected row
             ' The suffix is appended to the original ID, for example "A1" with 457 gives "A1457".
             dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDID            'Create Copy of RECORD
             eDProjectCalculationRetrieve()
@@ -127,7 +131,7 @@ Partial Public Class eDParallelOperationOfCablesF
     Private Sub DeleteB_Click(sender As Object, e As EventArgs) Handles DeleteB.Click
         If SavedDataGridT.SelectedRows.Count = 1 Then
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(8), "Delete Calculation?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Permanently Deletes Calculation", Nothing, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
-                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Parallel Operation Of Cables").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Parallel Operation Of Cables").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
                 ' DataRow.Delete marks the row deleted in the data set. The grid row is then
                 ' removed separately.
                 dradaRioRecordRow(0).Delete()

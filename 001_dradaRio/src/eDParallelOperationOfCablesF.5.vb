@@ -65,12 +65,12 @@ Partial Public Class eDParallelOperationOfCablesF
         Dim eDDataSet As New DataSet
         If dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "" Then Exit Sub
         Try
-            Dim eDStreamReader As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+            Using eDStreamReader As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
             ' With no resolver, the reader does not fetch external resources that the file refers
             ' to.
             eDStreamReader.XmlResolver = Nothing
             eDDataSet.ReadXml(eDStreamReader)
-            eDStreamReader.Close()
+            End Using
             ' Only the first table and its first row are read. An empty table makes Rows(0) throw,
             ' which the Catch reports as a wrong file.
             If eDDataSet.Tables(0).TableName = "Parallel Operation Of Cables" Then
@@ -96,10 +96,12 @@ Partial Public Class eDParallelOperationOfCablesF
         Else
             IO.File.Create(eDMainF.eDOpenDlg.Tag).Close()
         End If
-        ' Each save adds a row to the shared table, and WriteXml writes every row the table holds.
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Parallel Operation Of Cables").Rows.Add()
+        ' The row is filled in an empty copy of the table, so the file holds only this calculation
+        ' and the project's table is left as it is.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Parallel Operation Of Cables").Clone()
+        dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
         eDSaveProjectParameters(dradaRioRecordRow(0))
-        dradaRioProjectToolsDataSet.Tables("Parallel Operation Of Cables").WriteXml(eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         Me.TextExtra = ""
         Me.Tag = "Data Modified"
         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
