@@ -72,7 +72,8 @@ Partial Public Class eDStreetLightCableSizingF
         PoleDataGridTT.Rows(PoleDataGridTT.Rows.Count - 1).Cells("VoltagePerGT").Value = eDRow("Grid Voltage (%)")
         PoleDataGridTT.Rows(PoleDataGridTT.Rows.Count - 1).Cells("DropVGT").Value = eDRow("Grid Drop (V)")
         PoleDataGridTT.Rows(PoleDataGridTT.Rows.Count - 1).Cells("DropPerGT").Value = eDRow("Grid Drop (%)")
-        If IsNothing(eDRow("Remarks")) Then
+        If IsDBNull(eDRow("Remarks")) Then
+            RemarksT.Text = ""
         Else
             RemarksT.Text = eDRow("Remarks")
         End If
@@ -121,7 +122,7 @@ Partial Public Class eDStreetLightCableSizingF
         ' Each pole grid row becomes its own table row, which repeats the project parameters next
         ' to that pole's values.
         For eDGridRowNo = 0 To PoleDataGridTT.Rows.Count - 1
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Street Light Cable Selection").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Street Light Cable Selection").Rows.Add()}
             eDSaveProjectParameters(dradaRioRecordRow(0), eDGridRowNo)
         Next
         TextExtra = ""
@@ -179,6 +180,7 @@ Partial Public Class eDStreetLightCableSizingF
         ' fixed cell addresses such as A1 can be written.
         dradaRioReportXLSConnection = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
 
         ' The header cells use the first row only, because every row of a design carries the same
         ' project and cable values.
@@ -237,8 +239,10 @@ Partial Public Class eDStreetLightCableSizingF
             eDCellNo = eDCellNo + 1
         Next
         ' The connection is closed before the success message appears, so the workbook is no
-        ' longer open through this connection when the user sees it.
-        dradaRioReportXLSConnection.Close()
+        ' longer open through this connection when the user sees it; a failed write closes it too.
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
 
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
     End Sub

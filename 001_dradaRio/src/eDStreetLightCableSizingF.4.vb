@@ -19,15 +19,16 @@ Partial Public Class eDStreetLightCableSizingF
 
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Asterisk, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then
 
-                Dim eCopySelect = dradaRioProjectToolsDataSet.Tables("Street Light Cable Selection").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+                Dim eCopySelect = dradaRioProjectToolsDataSet.Tables("Street Light Cable Selection").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
 
                 ' Rnd() is in [0, 1), so this gives a whole number from 100 to 999 inclusive.
+                Randomize()
                 Dim eDesignID As Integer = Int((999 - 100 + 1) * Rnd() + 100)
 
                 ' A calculation can span several rows that share one Design ID, so every row with
                 ' that ID is copied.
                 For Each Rows As DataRow In eCopySelect
-                    dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Street Light Cable Selection").Rows.Add()
+                    dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Street Light Cable Selection").Rows.Add()}
                     ' ItemArray copies every column, including the old Design ID, so the ID must
                     ' be overwritten after this line.
                     dradaRioRecordRow(0).ItemArray = Rows.ItemArray
@@ -47,7 +48,7 @@ Partial Public Class eDStreetLightCableSizingF
         If (SavedDataGridT.SelectedRows.Count = 1) Then
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(8), "Delete Calculation?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Permanently Deletes Calculation", Nothing, MessageBoxIcon.Asterisk) = Windows.Forms.DialogResult.Yes Then
                 ' The filter quotes the ID, so Design ID is compared as text.
-                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Street Light Cable Selection").Select("[Design ID]='" & SavedDataGridT.SelectedRows(0).Cells("DesignID").Value & "'")
+                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Street Light Cable Selection").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.SelectedRows(0).Cells("DesignID").Value).Replace("'", "''") & "'")
                 For nDeleteRow As Integer = 0 To dradaRioRecordRow.Length - 1
                     ' Rows that were only added since the last AcceptChanges are removed outright;
                     ' the others stay in the table marked Deleted.
@@ -165,11 +166,11 @@ Partial Public Class eDStreetLightCableSizingF
         ' eDOpenDlg.Tag.
         If dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "" Then Exit Sub
         Try
-            Dim ProjectReader As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+            Using ProjectReader As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
             ' No external DTDs or entities are fetched while the file is read.
             ProjectReader.XmlResolver = Nothing
             eDCalculationSet.ReadXml(ProjectReader)
-            ProjectReader.Close()
+            End Using
             ' Only the first table's name is checked. Save writes the "Street Light Cable
             ' Selection" table, so files written by save pass this check.
             If Not eDCalculationSet.Tables(0).TableName = "Street Light Cable Selection" Then
@@ -200,13 +201,14 @@ Partial Public Class eDStreetLightCableSizingF
         Else
             File.Create(eDMainF.eDOpenDlg.Tag).Close()
         End If
-        ' One new row per pole grid row is appended to the shared table.
+        ' One new row per pole grid row is added to an empty copy of the table, so the file holds
+        ' only this calculation and the project's table is left as it is.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Street Light Cable Selection").Clone()
         For nCount = 0 To PoleDataGridTT.Rows.Count - 1
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Street Light Cable Selection").Rows.Add()
+            dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
             Call eDSaveProjectParameters(dradaRioRecordRow(0), nCount)
         Next
-        ' The whole table is written, so rows already in it are saved along with the new ones.
-        dradaRioProjectToolsDataSet.Tables("Street Light Cable Selection").WriteXml(eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         Me.TextExtra = ""
         Me.Tag = "Data Modified"
         Call dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
