@@ -405,8 +405,8 @@ Partial Public Class eDWiringVoltageDropF
         ReserveCapaPerTT.Value = eDRow("Reserve Capacity %")
         ReserveCapaWTT.Value = eDRow("Reserve Capacity W")
         MaxCktLengthTT.Value = eDRow("Max Ckt Length")
-        If IsNothing(eDRow("Remarks")) Then
-
+        If IsDBNull(eDRow("Remarks")) Then
+            RemarksT.Text = ""
         Else
             RemarksT.Text = eDRow("Remarks")
         End If

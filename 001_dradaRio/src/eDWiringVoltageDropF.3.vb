@@ -31,20 +31,20 @@ Partial Public Class eDWiringVoltageDropF
         ' The ID is upper-cased before the lookup, so the duplicate check and the stored key use
         ' the same text.
         DesignIDT.Text = DesignIDT.Text.ToUpper
-        If dradaRioProjectToolsDataSet.Tables("Circuit Wiring Loading And Voltage Drop").Select("[Design ID]='" + DesignIDT.Text + "'").Length > 0 Then
+        If dradaRioProjectToolsDataSet.Tables("Circuit Wiring Loading And Voltage Drop").Select("[Design ID]='" + DesignIDT.Text.Replace("'", "''") + "'").Length > 0 Then
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(3), _
                   "Design ID  [" & DesignIDT.Text & "]  Already Exists !!! Overwrite Design?", _
                  MessageBoxIcon.Question, _
                   "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, _
                   "Overwrite Will Replace Old Calculation", Nothing, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
                 ' On overwrite, the first matching row is reused and refilled in place.
-                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Circuit Wiring Loading And Voltage Drop").Select("[Design ID]='" + DesignIDT.Text + "'")
+                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Circuit Wiring Loading And Voltage Drop").Select("[Design ID]='" + DesignIDT.Text.Replace("'", "''") + "'")
             Else : Exit Sub
             End If
         Else
             ' Rows.Add() with no values appends a blank row. eDSaveProjectParameters then fills it
-            ' through element 0 of the array.
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Circuit Wiring Loading And Voltage Drop").Rows.Add()
+            ' through element 0 of a new array that holds it.
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Circuit Wiring Loading And Voltage Drop").Rows.Add()}
         End If
         eDSaveProjectParameters(dradaRioRecordRow(0))
         TextExtra = ""
@@ -67,7 +67,7 @@ Partial Public Class eDWiringVoltageDropF
         Else
             ' The lookup uses the grid's current row, not SelectedRows. The form still switches to
             ' the first tab when no row matches.
-            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Circuit Wiring Loading And Voltage Drop").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Circuit Wiring Loading And Voltage Drop").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
             If dradaRioRecordRow.Count > 0 Then
                 eDOpenProjectParameters(dradaRioRecordRow(0))
             End If
@@ -105,8 +105,9 @@ Partial Public Class eDWiringVoltageDropF
         ' only runs in a 32-bit process.
         dradaRioReportXLSConnection = New Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
         ' The report always uses the first row whose Design ID matches the current grid row.
-        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Circuit Wiring Loading And Voltage Drop").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Circuit Wiring Loading And Voltage Drop").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
 
         ' The sheet name and cell addresses must match the layout of the embedded template. Labels
         ' go in column A and values in column B, rows 9 to 30, with a blank row between groups.
@@ -143,7 +144,9 @@ Partial Public Class eDWiringVoltageDropF
         dradaRioReportExcelCellWrite("ckt loading", "B29", dradaRioRecordRow(0)("Permitted Volt Drop"))
         dradaRioReportExcelCellWrite("ckt loading", "B30", dradaRioRecordRow(0)("Max Ckt Length"))
 
-        dradaRioReportXLSConnection.Close()
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", _
                MessageBoxIcon.Information, _
           "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, _
@@ -156,18 +159,19 @@ Partial Public Class eDWiringVoltageDropF
         If SavedDataGridT.SelectedRows.Count = 1 Then
             ' Rnd returns a value in [0, 1), so 900 * Rnd + 100 truncates to 100 through 999. For
             ' example, Rnd = 0.5 gives 550.
+            Randomize()
             Dim RandomNumber As Integer = Int((999 - 100 + 1) * Rnd() + 100) '100 to 999 Range
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), _
                   "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, _
                 MessageBoxIcon.Information, _
                   "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, _
                   Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then
-                dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Circuit Wiring Loading And Voltage Drop").Rows.Add()
+                dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Circuit Wiring Loading And Voltage Drop").Rows.Add()}
                 ' The Select runs before the new row receives any values, so it matches only the
                 ' source row. After the copy, both rows carry the same Design ID until the next
                 ' line renames the copy.
                 dradaRioRecordRow(0).ItemArray = _
-              dradaRioProjectToolsDataSet.Tables("Circuit Wiring Loading And Voltage Drop").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")(0).ItemArray.ToArray
+              dradaRioProjectToolsDataSet.Tables("Circuit Wiring Loading And Voltage Drop").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")(0).ItemArray.ToArray
                 ' The random suffix is appended to the text of the ID, e.g. "P-01" & 550 gives
                 ' "P-01550".
                 dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & RandomNumber
@@ -185,7 +189,7 @@ Partial Public Class eDWiringVoltageDropF
                  MessageBoxIcon.Question, _
                   "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, _
                   "Permanently Deletes Calculation", Nothing, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
-                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Circuit Wiring Loading And Voltage Drop").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Circuit Wiring Loading And Voltage Drop").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
                 ' DataRow.Delete removes a row added since the last AcceptChanges outright. Any
                 ' other row is only marked Deleted until changes are accepted.
                 dradaRioRecordRow(0).Delete()
@@ -277,10 +281,11 @@ Partial Public Class eDWiringVoltageDropF
         Dim eDOpenProjectPath As String = dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation")
         If eDOpenProjectPath = "" Then Exit Sub
         Try
-            Dim eDXMLReader = New Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString) ' create an xmlreader 
+            Using eDXMLReader = New Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString) ' create an xmlreader 
             ' With no resolver, external DTDs and entities referenced by the file are not fetched.
             eDXMLReader.XmlResolver = Nothing
             eDSavedData.ReadXml(eDXMLReader) 'assign the xml reader data into a datset
+            End Using
             ' Only the first table and its first row are used. An empty file or table throws and
             ' ends in the same message as a wrong table name.
             If eDSavedData.Tables(0).TableName = "Circuit Wiring Loading And Voltage Drop" Then

@@ -30,11 +30,12 @@ Partial Public Class eDWiringVoltageDropF
         End If
 
         'Save Project Parameters
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Circuit Wiring Loading And Voltage Drop").Rows.Add()
+        ' The row is filled in an empty copy of the table, so the file holds only this calculation
+        ' and the project's table is left as it is.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Circuit Wiring Loading And Voltage Drop").Clone()
+        dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
         eDSaveProjectParameters(dradaRioRecordRow(0))
-        ' The whole table is written, so rows added by earlier saves on this table are written
-        ' too.
-        dradaRioProjectToolsDataSet.Tables("Circuit Wiring Loading And Voltage Drop").WriteXml(eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         Me.TextExtra = ""
         Me.Tag = "Data Modified"
         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
