@@ -100,6 +100,79 @@ Public Class eDCableSelectionMVFTests
     End Sub
 
     <Fact>
+    Public Sub AMotorStartsAtItsInrushOnceCorrectedAndItsStartingDropCountSetsTheLoss()
+        eDOnUIThread(Sub()
+        Dim f = eDOpenWithOrdinaryInput()
+        f.MotorisedCB.PerformClick()
+        f.MotorEfficiencyT.Value = 95 : f.LoadFactorT.Value = 1 : f.InrushAmpT.Value = 6 : f.StartingPFT.Value = 0.2 : f.StartingVoltageDropLimitT.Value = 1
+        Try
+            f.ResultB.PerformClick()
+            ' I = 65.61 A / 0.95 = 69.06 A; the motor starts at 6 × 69.06 = 414.4 A: the efficiency counts once.
+            Dim eDCurrent As Double = 1000000 / (Math.Sqrt(3) * 11000 * 0.8) / 0.95
+            Assert.Equal(eDCurrent, f.FullLoadCurrentTT.Value, 6)
+            Assert.Equal(6 * eDCurrent, f.StartingCurrentTT.Value, 6)
+            ' 35 mm² Al (1.113 ohm/km) picked in the result grid: one run carries the load within 5 %, but the start
+            ' drops about 1.1 %, over the 1 % limit: two runs, and the loss is that of two runs, 3 I² R L / 2.
+            f.SelectCableDataGridTT.CurrentCell = f.SelectCableDataGridTT.Rows.Cast(Of DataGridViewRow)().First(Function(r) CDbl(r.Cells("Phase Conductor Size (sq mm)").Value) = 35).Cells(5)
+            Assert.Equal("1 No. X 35 mm²", f.NoOfCablesLoadTT.WatermarkText)
+            Assert.Equal("2 No. X 35 mm²", f.NoOfCablesSelectedTT.WatermarkText)
+            Assert.Equal(3 * eDCurrent ^ 2 * 1.113 * 0.5 / 2 / 1000, CType(f.Controls.Find("I2RLOSS", True)(0), DevComponents.Editors.DoubleInput).Value, 6)
+        Finally
+            f.MotorisedCB.PerformClick()
+            f.MotorEfficiencyT.Value = 90 : f.LoadFactorT.Value = 0.9 : f.StartingVoltageDropLimitT.Value = 15
+        End Try
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AboveAThirdOfThirdHarmonicTheNeutralCurrentSizesASingleCoreCable()
+        eDOnUIThread(Sub()
+        Dim f = eDOpenWithOrdinaryInput()
+        f.CoreT.Text = "1C"
+        f.HarmonicsCB.PerformClick()
+        eDFind(f, "ThirdHarmonicPT").Value = 40
+        Try
+            f.ResultB.PerformClick()
+            ' The neutral carries 3 × 40 % of 65.61 A = 78.73 A, more than a phase: the cable is sized for 78.73 / 0.86 = 91.55 A.
+            Dim eDCurrent As Double = 1000000 / (Math.Sqrt(3) * 11000 * 0.8)
+            Assert.Equal(eDCurrent * 1.2, f.HarmonicsCurrentTT.Value, 6)
+            Assert.Equal(eDCurrent * 1.2 / 0.86, f.FullLoadCurrentTT.Value, 6)
+        Finally
+            f.HarmonicsCB.PerformClick()
+            eDFind(f, "ThirdHarmonicPT").Value = 1 : f.CoreT.Text = "3C"
+        End Try
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AScratchFileHoldsTheCalculationAloneAndOpensItAgain()
+        eDOnUIThread(Sub()
+        Dim f = eDOpenWithOrdinaryInput()
+        f.ResultB.PerformClick()
+        eDCableSelectionLVFTests.eDSaveDesign(f, f.SaveB, "mv-scratch")
+        Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Cable Selection - MV System")
+        Dim eDRows As Integer = eDTable.Rows.Count
+        ' Saved twice, the second time with 1200 kW: that file holds the 1200 kW calculation alone, and the project keeps its designs.
+        Dim eDScratch As String = ""
+        For Each eDLoad In {1000.0, 1200.0}
+            eDScratch = Path.Combine(Path.GetTempPath(), "eDCableMV" & Guid.NewGuid().ToString("N") & ".eDx")
+            f.OperatingLoadT.Value = eDLoad
+            eDAnswerFileDialog(eDScratch)
+            f.eDSaveProject.PerformClick()
+        Next
+        Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+        Assert.Equal(1200.0, CDbl(eDSaved.Tables(0).Rows.Cast(Of DataRow)().Single()("Operating  Load")))
+        Assert.Equal(eDRows, eDTable.Rows.Count)
+        Assert.Equal(1000.0, CDbl(eDTable.Select("[Design ID]='MV-SCRATCH'").Single()("Operating  Load")))
+        f.OperatingLoadT.Value = 500
+        eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
+        f.eDOpenProject.PerformClick()
+        Assert.Equal(1200.0, f.OperatingLoadT.Value, 6)
+        Assert.Contains(eDDialogTexts, Function(t) t.Contains("Project Calculation Opened Successfully"))
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SaveCopyDeleteAndReportsReachTheProjectTableAndTheTemplates()
         eDOnUIThread(Sub()
         Dim f = eDOpenWithOrdinaryInput()
