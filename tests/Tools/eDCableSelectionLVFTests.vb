@@ -113,6 +113,79 @@ Public Class eDCableSelectionLVFTests
     End Sub
 
     <Fact>
+    Public Sub AMotorStartsAtItsInrushOnceCorrectedAndItsStartingDropCountSetsTheLoss()
+        eDOnUIThread(Sub()
+        Dim f = eDOpenWithOrdinaryInput(200)
+        f.MotorisedCB.PerformClick()
+        f.MotorEfficiencyT.Value = 90 : f.LoadFactorT.Value = 1 : f.InrushAmpT.Value = 6 : f.StartingPFT.Value = 0.2 : f.StartingVoltageDropLimitT.Value = 10
+        Try
+            f.ResultB.PerformClick()
+            ' I = 173.9 A / 0.9 = 193.2 A (direct on line); the motor starts at 6 × 193.2 = 1159.4 A: the efficiency counts once.
+            Dim eDCurrent As Double = 100000 / (Math.Sqrt(3) * 415 * 0.8) / 0.9
+            Assert.Equal(eDCurrent, f.FullLoadCurrentTT.Value, 6)
+            Assert.Equal(6 * eDCurrent, f.StartingCurrentTT.Value, 6)
+            ' 95 mm² (0.246 ohm/km) picked in the result grid: one run carries the load within 5 %, but the start
+            ' drops about 11.7 %, over the 10 % limit: two runs, and the loss is that of two runs, 3 I² R L / 2.
+            f.SelectCableDataGridTT.CurrentCell = f.SelectCableDataGridTT.Rows.Cast(Of DataGridViewRow)().First(Function(r) CDbl(r.Cells("Phase Conductor Size (sq mm)").Value) = 95).Cells(5)
+            Assert.Equal("1 No. X 95 mm²", f.NoOfCablesLoadTT.WatermarkText)
+            Assert.Equal("2 No. X 95 mm²", f.NoOfCablesSelectedTT.WatermarkText)
+            Assert.Equal(3 * eDCurrent ^ 2 * 0.246 * 0.2 / 2 / 1000, CType(f.Controls.Find("I2RLOSS", True)(0), DevComponents.Editors.DoubleInput).Value, 6)
+        Finally
+            f.MotorisedCB.PerformClick()
+            f.MotorEfficiencyT.Value = 90 : f.LoadFactorT.Value = 0.9 : f.StartingVoltageDropLimitT.Value = 15
+        End Try
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AboveAThirdOfThirdHarmonicTheNeutralCurrentSizesTheCable()
+        eDOnUIThread(Sub()
+        Dim f = eDOpenWithOrdinaryInput(200)
+        f.CoreT.Text = "4C"
+        f.HarmonicsCB.PerformClick()
+        eDFind(f, "ThirdHarmonicPT").Value = 40
+        Try
+            f.ResultB.PerformClick()
+            ' The neutral carries 3 × 40 % of 173.9 A = 208.7 A, more than a phase: the cable is sized for 208.7 / 0.86 = 242.6 A.
+            Dim eDCurrent As Double = 100000 / (Math.Sqrt(3) * 415 * 0.8)
+            Assert.Equal(eDCurrent * 1.2, f.NeutralCurrentTT.Value, 6)
+            Assert.Equal(eDCurrent * 1.2 / 0.86, f.FullLoadCurrentTT.Value, 6)
+        Finally
+            f.HarmonicsCB.PerformClick()
+            eDFind(f, "ThirdHarmonicPT").Value = 1 : f.CoreT.Text = "3C"
+        End Try
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AScratchFileHoldsTheCalculationAloneAndOpensItAgain()
+        eDOnUIThread(Sub()
+        Dim f = eDOpenWithOrdinaryInput(200)
+        f.ResultB.PerformClick()
+        eDSaveDesign(f, f.SaveB, "lv-scratch")
+        Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Cable Selection - LV System")
+        Dim eDRows As Integer = eDTable.Rows.Count
+        ' Saved twice, the second time with 120 kW: that file holds the 120 kW calculation alone, and the project keeps its designs.
+        Dim eDScratch As String = ""
+        For Each eDLoad In {100.0, 120.0}
+            eDScratch = Path.Combine(Path.GetTempPath(), "eDCableLV" & Guid.NewGuid().ToString("N") & ".eDx")
+            f.OperatingLoadT.Value = eDLoad
+            eDAnswerFileDialog(eDScratch)
+            f.eDSaveProject.PerformClick()
+        Next
+        Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+        Assert.Equal(120.0, CDbl(eDSaved.Tables(0).Rows.Cast(Of DataRow)().Single()("Operating  Load")))
+        Assert.Equal(eDRows, eDTable.Rows.Count)
+        Assert.Equal(100.0, CDbl(eDTable.Select("[Design ID]='LV-SCRATCH'").Single()("Operating  Load")))
+        f.OperatingLoadT.Value = 50
+        eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
+        f.eDOpenProject.PerformClick()
+        Assert.Equal(120.0, f.OperatingLoadT.Value, 6)
+        Assert.Contains(eDDialogTexts, Function(t) t.Contains("Project Calculation Opened Successfully"))
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SaveCopyAndDeleteReachTheProjectTable()
         eDOnUIThread(Sub()
         Dim f = eDOpenWithOrdinaryInput(200)
