@@ -80,4 +80,30 @@ Public Class eDWiringVoltageDropFTests
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub AScratchFileHoldsTheCalculationAloneAndOpensItAgain()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Circuit Wiring Loading And Voltage Drop")
+                         Dim eDRows As Integer = eDTable.Rows.Count
+                         ' Saved twice, the second time with 1200 W: that file holds the 1200 W calculation alone, and the project's table gets no row.
+                         Dim eDScratch As String = ""
+                         For Each eDValue In {1000.0, 1200.0}
+                             eDScratch = Path.Combine(Path.GetTempPath(), "eDWiring" & Guid.NewGuid().ToString("N") & ".eDx")
+                             f.CircuitLoadT.Value = eDValue
+                             eDAnswerFileDialog(eDScratch)
+                             f.eDSaveProject.PerformClick()
+                         Next
+                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Assert.Equal(1200.0, CDbl(eDSaved.Tables(0).Rows.Cast(Of DataRow)().Single()("Circuit Load")))
+                         Assert.Equal(eDRows, eDTable.Rows.Count)
+                         f.CircuitLoadT.Value = 500.0
+                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
+                         f.eDOpenProject.PerformClick()
+                         Assert.Equal(1200.0, f.CircuitLoadT.Value, 6)
+                         Assert.Contains(eDDialogTexts, Function(t) t.Contains("Project Calculation Opened Successfully"))
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
 End Class
