@@ -323,7 +323,6 @@ Partial Public Class eDCalculationofCrossBondingofEHVCableF
         Me.TotalInducedSheathVoltageTT.Value = eDRow("Total Induced Sheath Voltage")
         Me.TotalInducedSheathVoltageFactorTT.Value = eDRow("Total Induced Sheath Voltage ES")
         Me.InducedSheathVoltageAtMidPointTT.Value = eDRow("Induced Sheath Voltage At Mid Point")
-        If IsNothing(eDRow("Remarks")) Then Exit Sub
-        Me.RemarksT.Text = eDRow("Remarks")
+        Me.RemarksT.Text = Convert.ToString(eDRow("Remarks"))
     End Sub
 End Class

@@ -95,6 +95,7 @@ Partial Public Class eDCalculationofCrossBondingofEHVCableF
             ' plain A1 references.
             dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
             dradaRioReportXLSConnection.Open()
+            Try
             'Step 4. Selecting One Record From Database
             dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Cross Bonding of EHV Cable IEC:60287").Select("[Design ID]=" & "'" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
 
@@ -134,7 +135,9 @@ Partial Public Class eDCalculationofCrossBondingofEHVCableF
             dradaRioReportExcelCellWrite("CrossBonding", "B29", dradaRioRecordRow(0).Item("Total Induced Sheath Voltage ES"))
             dradaRioReportExcelCellWrite("CrossBonding", "B30", dradaRioRecordRow(0).Item("Induced Sheath Voltage At Mid Point"))
 
-            dradaRioReportXLSConnection.Close()
+            Finally
+                dradaRioReportXLSConnection.Close()
+            End Try
             dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
         End If
     End Sub

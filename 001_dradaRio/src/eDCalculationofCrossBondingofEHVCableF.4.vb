@@ -49,6 +49,7 @@ Partial Public Class eDCalculationofCrossBondingofEHVCableF
         ' HDR=NO keeps row 1 as data, so cell addresses match the template exactly.
         dradaRioReportXLSConnection = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
 
         ' Column B of the on-screen sheet is copied to the same addresses on CableSizingEHV. Rows
         ' 19, 28, 31 and 44 are not copied.
@@ -87,7 +88,9 @@ Partial Public Class eDCalculationofCrossBondingofEHVCableF
         dradaRioReportExcelCellWrite("CableSizingEHV", "B47", eDWorkSheet.Cells("B47").Data)
         dradaRioReportExcelCellWrite("CableSizingEHV", "B48", eDWorkSheet.Cells("B48").Data)
 
-        dradaRioReportXLSConnection.Close()
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
 
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Calculation Exported To Excel Sucessfully !!!", MessageBoxIcon.Information, "Ok")
 
