@@ -106,10 +106,7 @@ Partial Public Class eDCapacitorSizingF
         TotalBankRatingOVTT.Value = eDRow.Item("Total Bank Rating At Operating Voltage (kVAR)")
         OverallBankPReducedTT.Value = eDRow.Item("Overall  Bank Reduction (%)")
 
-        If IsNothing(eDRow.Item("Remarks")) Then
-        Else
-            RemarksT.Text = eDRow.Item("Remarks")
-        End If
+        RemarksT.Text = Convert.ToString(eDRow.Item("Remarks"))
 
         ' An index of -1 loads only the scalar fields. An index of 0 or more also appends one bank
         ' grid row, so calling this once per stored row rebuilds the grid in row order.

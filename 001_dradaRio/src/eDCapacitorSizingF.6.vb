@@ -24,10 +24,13 @@ Partial Public Class eDCapacitorSizingF
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then
             Dim TempID As Integer
             ' One design ID can own several rows, one per stage, and all of them are copied.
-            Dim TempDataRow = dradaRioProjectToolsDataSet.Tables("Capacitor Sizing").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+            Dim TempDataRow = dradaRioProjectToolsDataSet.Tables("Capacitor Sizing").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
             ' Rnd() is in [0, 1), so the suffix is a three-digit number from 100 to 999. For
             ' example, "CS1" becomes "CS1457".
-            TempID = Int(900 * Rnd() + 100)
+            Randomize()
+            Do
+                TempID = Int(900 * Rnd() + 100)
+            Loop While dradaRioProjectToolsDataSet.Tables("Capacitor Sizing").Select("[Design ID]='" & (Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value) & TempID).Replace("'", "''") & "'").Length > 0
             For Each DataRow In TempDataRow
                 dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Capacitor Sizing").Rows.Add()
                 ' ItemArray copies every column, including the ID, so the ID must be overwritten
@@ -49,7 +52,7 @@ Partial Public Class eDCapacitorSizingF
 
         If SavedDataGridT.SelectedRows.Count = 1 Then
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(8), "Delete Calculation?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Permanently Deletes Calculation", Nothing, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
-                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Capacitor Sizing").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Capacitor Sizing").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
                 For Each TempRow As DataRow In dradaRioRecordRow
                     TempRow.Delete()
                 Next
