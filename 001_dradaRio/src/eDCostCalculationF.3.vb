@@ -210,8 +210,7 @@ Partial Public Class eDCostCalculationF
 
         TotalWeightT.Value = eDRow("Total Cost")
 
-        If IsNothing(eDRow("Remarks")) Then Exit Sub
-        RemarksT.Text = eDRow("Remarks")
+        RemarksT.Text = Convert.ToString(eDRow("Remarks"))
     End Sub
     Private Sub eDProjectCalculationRetrieve()
         SavedDataGridT.Rows.Clear()

@@ -38,10 +38,11 @@ Partial Public Class eDCostCalculationF
         ' being treated as column names, so cells can be addressed directly.
         dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
 
         ' Every row sharing the selected Design ID belongs to one calculation. The header fields
         ' and the total come from the first row, so no match fails at row 0.
-        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Earthing Conductor Costing").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Earthing Conductor Costing").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
 
         dradaRioReportExcelCellWrite("Calculation", "A1", "Licensee : " & dradaRioLicenseeName)
         dradaRioReportExcelCellWrite("Calculation", "A2", "Phone : " & dradaRioContactNo)
@@ -73,7 +74,9 @@ Partial Public Class eDCostCalculationF
         ' The total is read from the first record only.
         dradaRioReportExcelCellWrite("Calculation", "E8", dradaRioRecordRow(0).Item("Total Cost"))
 
-        dradaRioReportXLSConnection.Close()
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
 
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok")
 
@@ -87,7 +90,10 @@ Partial Public Class eDCostCalculationF
         ' Rnd returns a value from 0 up to but not including 1, so Int(900 * Rnd() + 100) is a
         ' whole number from 100 to 999. It is appended to the source ID, so "D1" with key 437
         ' becomes "D1437".
-        dradaRioKey = Int((900 * Rnd()) + 100)
+        Randomize()
+        Do
+            dradaRioKey = Int((900 * Rnd()) + 100)
+        Loop While dradaRioProjectToolsDataSet.Tables("Earthing Conductor Costing").Select("[Design ID]='" & (Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value) & dradaRioKey).Replace("'", "''") & "'").Length > 0
 
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, _
                           MessageBoxIcon.Information, "NoOk", "Yes", "No", , "NoClose", "NoRetry") = Windows.Forms.DialogResult.Yes Then
@@ -96,7 +102,7 @@ Partial Public Class eDCostCalculationF
             ' filled with the source row's values. The Design ID is changed last so the copy
             ' differs from the source.
             For Each FoundRow In dradaRioProjectToolsDataSet.Tables("Earthing Conductor Costing").Select("[Design ID]='" & _
-                                         SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+                                         Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
                 dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Earthing Conductor Costing").Rows.Add()
                 dradaRioRecordRow(0).ItemArray = FoundRow.ItemArray
                 dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & dradaRioKey
@@ -117,7 +123,7 @@ Partial Public Class eDCostCalculationF
 
                 ' DataRow.Delete only marks these rows as deleted in the dataset, so the grid row
                 ' is removed separately below.
-                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Earthing Conductor Costing").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Earthing Conductor Costing").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
                 For i = 0 To dradaRioRecordRow.Length - 1
                     dradaRioRecordRow(i).Delete()
                 Next
@@ -138,11 +144,12 @@ Partial Public Class eDCostCalculationF
         If dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "" Then Exit Sub
 
         Try
-            Dim XmlReader As New Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
-            ' Setting XmlResolver to Nothing stops the reader from resolving external DTDs or
-            ' entities referenced by the opened file.
-            XmlReader.XmlResolver = Nothing
-            dradaRioRootDataset.ReadXml(XmlReader)
+            Using XmlReader As New Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+                ' Setting XmlResolver to Nothing stops the reader from resolving external DTDs or
+                ' entities referenced by the opened file.
+                XmlReader.XmlResolver = Nothing
+                dradaRioRootDataset.ReadXml(XmlReader)
+            End Using
 
             ' Only the first table's name is checked, and only its first row is loaded. A file
             ' with no rows throws here and gets the same message as a wrong file.
@@ -177,14 +184,17 @@ Partial Public Class eDCostCalculationF
             File.Create(eDMainF.eDOpenDlg.Tag).Close()
         End If
 
+        ' The rows go into an empty copy of the table, so the file holds only this calculation and
+        ' the project table gets no extra rows.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Earthing Conductor Costing").Clone()
         For r = 0 To eMemberDataGrid.Rows.Count - 1
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Earthing Conductor Costing").Rows.Add()
+            dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
             eDSaveProjectParameters(dradaRioRecordRow(0), r)
         Next
 
         ' Only the "Earthing Conductor Costing" table is written, which is the table name the open
         ' routine checks for.
-        dradaRioProjectToolsDataSet.Tables("Earthing Conductor Costing").WriteXml(eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         TextExtra = ""
         Tag = "Data Modified"
 
