@@ -40,6 +40,7 @@ Partial Public Class eDDCCableSizingCalculationF
         ' as A1 and A2 can be written. The Jet 4.0 provider is 32-bit only.
         dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
         ' Single quotes in the Design ID are doubled so the DataTable.Select filter stays a valid
         ' string literal.
         dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("DC Cable Sizing Calculation").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
@@ -100,14 +101,20 @@ Partial Public Class eDDCCableSizingCalculationF
             dradaRioReportExcelCellWrite("DC System", "B35", dradaRioRecordRow(0).Item("Power Loss"))
             dradaRioReportExcelCellWrite("DC System", "B36", dradaRioRecordRow(0).Item("Power Loss Per"))
         End If
-        dradaRioReportXLSConnection.Close()
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information)
     End Sub
     Private Sub CreateCopyB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreateCopyB.Click
         If SavedDataGridT.SelectedRows.Count = 1 Then
             ' Rnd returns a value in [0, 1), so this gives a whole number from 100 to 999. For
             ' example, Rnd = 0.5 gives Int(450 + 100) = 550.
-            Dim eDTempNo As Integer = Int((999 - 100 + 1) * Rnd() + 100)
+            Dim eDTempNo As Integer
+            Randomize()
+            Do
+                eDTempNo = Int((999 - 100 + 1) * Rnd() + 100)
+            Loop While dradaRioProjectToolsDataSet.Tables("DC Cable Sizing Calculation").Select("[Design ID]='" & (Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value) & eDTempNo).Replace("'", "''") & "'").Length > 0
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No") = DialogResult.Yes Then
                 ' This writes into element 0 of the array left by the last Select, so that array
                 ' must already hold at least one element. Rows.Add() with no values appends a row
@@ -156,6 +163,7 @@ Partial Public Class eDDCCableSizingCalculationF
         ' report.
         dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
 
         ' Each ReoGrid cell is copied to the same address in the template, so the two layouts must
         ' match cell for cell.
@@ -182,7 +190,9 @@ Partial Public Class eDDCCableSizingCalculationF
         dradaRioReportExcelCellWrite("CableCompare", "E23", eDWorkSheet.Cells("E23").Data)
         dradaRioReportExcelCellWrite("CableCompare", "E24", eDWorkSheet.Cells("E24").Data)
         dradaRioReportExcelCellWrite("CableCompare", "E25", eDWorkSheet.Cells("E25").Data)
-        dradaRioReportXLSConnection.Close()
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Calculation Exported To Excel Sucessfully !!!", MessageBoxIcon.Information)
     End Sub
     Private Sub eDSelectData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles eDLibraryDataB.Click
