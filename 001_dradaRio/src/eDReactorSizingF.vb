@@ -221,8 +221,7 @@ Public Class eDReactorSizingF
         RestrictedShortCircuitLevelT.Value = eDRow("Restricted Short Circuit Level")
         ReactorRatingT.Value = eDRow("Reactor Rating")
         ReactorVoltageDropT.Value = eDRow("Reactor Voltage Drop")
-        If IsNothing(eDRow.Item("Remarks")) = True Then Exit Sub
-        RemarksT.Text = eDRow("Remarks")
+        RemarksT.Text = Convert.ToString(eDRow("Remarks"))
     End Sub
 
     Private Sub eDProjectCalculationRetrieve()
@@ -312,6 +311,7 @@ Public Class eDReactorSizingF
                 "Data Source=" & eDMainF.eDOpenDlg.Tag & _
                 ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
 
         dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Reactor Sizing").Select("[Design ID]='" & Replace(Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value), "'", "''") & "'")
 
@@ -335,7 +335,9 @@ Public Class eDReactorSizingF
         dradaRioReportExcelCellWrite("ReactorSizing", "B15", dradaRioRecordRow(0).Item("Reactor Rating"))
         dradaRioReportExcelCellWrite("ReactorSizing", "B16", dradaRioRecordRow(0).Item("Reactor Voltage Drop"))
 
-        dradaRioReportXLSConnection.Close()
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
     End Sub
 
@@ -345,7 +347,10 @@ Public Class eDReactorSizingF
         If SavedDataGridT.SelectedRows.Count <> 1 Then Exit Sub
         ' Rnd is in [0, 1), so r is a whole number from 100 to 999. A copy of "RX1" could become
         ' "RX1457".
-        r = Int((900 * Rnd()) + 100)
+        Randomize()
+        Do
+            r = Int((900 * Rnd()) + 100)
+        Loop While dradaRioProjectToolsDataSet.Tables("Reactor Sizing").Select("[Design ID]='" & Replace(Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value) & r, "'", "''") & "'").Length > 0
 
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = DialogResult.Yes Then
             dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Reactor Sizing").Rows.Add()
@@ -381,11 +386,12 @@ Public Class eDReactorSizingF
         eDDataSet = New DataSet
         If dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "" Then Exit Sub
         Try
-            Dim xmlFile As New Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
-            ' Clearing the resolver stops the reader from loading external entities or DTDs
-            ' referenced by the chosen file.
-            xmlFile.XmlResolver = Nothing
-            eDDataSet.ReadXml(xmlFile)
+            Using xmlFile As New Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+                ' Clearing the resolver stops the reader from loading external entities or DTDs
+                ' referenced by the chosen file.
+                xmlFile.XmlResolver = Nothing
+                eDDataSet.ReadXml(xmlFile)
+            End Using
             ' Only the first table's first row is loaded. A file whose first table has another
             ' name is rejected. An unreadable file or one with no tables ends in the Catch with
             ' the same message.
@@ -413,12 +419,13 @@ Public Class eDReactorSizingF
         Else
             IO.File.Create(eDMainF.eDOpenDlg.Tag).Close()
         End If
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Reactor Sizing").Rows.Add()
+        ' The row is added to an empty copy of the table, so WriteXml writes only the current
+        ' calculation and the project table gets no extra row.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Reactor Sizing").Clone()
+        dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
         Call eDSaveProjectParameters(dradaRioRecordRow(0))
 
-        ' WriteXml writes every row of the table, including the row just added, not only the
-        ' current calculation.
-        dradaRioProjectToolsDataSet.Tables("Reactor Sizing").WriteXml(eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
 
         TextExtra = ""
         Me.Tag = "Data Modified"
