@@ -145,43 +145,45 @@ Partial Public Class eDDeviceLibrarySpreadSheetF
                     eDTSMMoveRight.Checked = True
                 End If
 
-            ' The three style items and the three mode items below each keep exactly one check.
+            ' The three style items and the three mode items below each keep exactly one check. The
+            ' click toggles the clicked item's check after this handler, so it is cleared here and the
+            ' toggle then checks it.
             ' "Dotted" maps to the library's default style, and "Solid" to the focus rectangle.
             Case "eDTSMSelectStyleNone"
                 eDWorkSheet.SelectionStyle = WorksheetSelectionStyle.None
-                eDTSMSelectStyleNone.Checked = True
+                eDTSMSelectStyleNone.Checked = False
                 eDTSMSelectStyleSolid.Checked = False
                 eDTSMSelectStyleDotted.Checked = False
 
             Case "eDTSMSelectStyleSolid"
                 eDWorkSheet.SelectionStyle = WorksheetSelectionStyle.FocusRect
                 eDTSMSelectStyleNone.Checked = False
-                eDTSMSelectStyleSolid.Checked = True
+                eDTSMSelectStyleSolid.Checked = False
                 eDTSMSelectStyleDotted.Checked = False
 
             Case "eDTSMSelectStyleDotted"
                 eDWorkSheet.SelectionStyle = WorksheetSelectionStyle.Default
                 eDTSMSelectStyleNone.Checked = False
                 eDTSMSelectStyleSolid.Checked = False
-                eDTSMSelectStyleDotted.Checked = True
+                eDTSMSelectStyleDotted.Checked = False
 
             Case "eDTSMSelectModeNone"
                 eDWorkSheet.SelectionMode = WorksheetSelectionMode.None
-                eDTSMSelectModeNone.Checked = True
+                eDTSMSelectModeNone.Checked = False
                 eDTSMSelectModeCell.Checked = False
                 eDTSMSelectModeRange.Checked = False
 
             Case "eDTSMSelectModeCell"
                 eDWorkSheet.SelectionMode = WorksheetSelectionMode.Cell
                 eDTSMSelectModeNone.Checked = False
-                eDTSMSelectModeCell.Checked = True
+                eDTSMSelectModeCell.Checked = False
                 eDTSMSelectModeRange.Checked = False
 
             Case "eDTSMSelectModeRange"
                 eDWorkSheet.SelectionMode = WorksheetSelectionMode.Range
                 eDTSMSelectModeNone.Checked = False
                 eDTSMSelectModeCell.Checked = False
-                eDTSMSelectModeRange.Checked = True
+                eDTSMSelectModeRange.Checked = False
         End Select
     End Sub
 
