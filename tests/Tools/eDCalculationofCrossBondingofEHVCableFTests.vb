@@ -76,4 +76,53 @@ Public Class eDCalculationofCrossBondingofEHVCableFTests
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub DeletingAStoredDesignThenSavingRebuildsTheSavedList()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Cross Bonding of EHV Cable IEC:60287")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "ehv2" : f.EquipmentIDT.Text = "GIS Bay 3"
+                         f.SaveB.PerformClick()
+                         ' the project is stored, as when it was opened from its file: a deleted row stays in the table as Deleted
+                         eDTable.AcceptChanges()
+                         eDSelectSaved(f.SavedDataGridT, "EHV2")
+                         f.DeleteB.PerformClick()
+                         f.DesignIDT.Text = "ehv3"
+                         f.SaveB.PerformClick()
+                         Dim eDListed = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).Select(Function(r) Convert.ToString(r.Cells("DesignID").Value)).ToList()
+                         Assert.Contains("EHV3", eDListed)
+                         Assert.DoesNotContain("EHV2", eDListed)
+                         Assert.Equal(eDTable.DefaultView.ToTable(True, "Design ID", "Project Name", "Revision No", "Revision Date").Rows.Count, eDListed.Count)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ScratchFileHoldsThisCalculationAloneAndOpensBack()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Cross Bonding of EHV Cable IEC:60287")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "ehv4" : f.EquipmentIDT.Text = "GIS Bay 4"
+                         f.SaveB.PerformClick()
+                         Dim eDRows As Integer = eDTable.Rows.Count
+                         f.DesignIDT.Text = "EHV5" : f.LoadCurrentT.Value = 800
+                         f.ResultB.PerformClick()
+                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDCrossBonding" & Date.Now.Ticks & ".eDx")
+                         eDAnswerFileDialog(eDScratch)
+                         f.eDSaveProject.PerformClick()
+                         ' the project's table is left as it was; the file holds this calculation alone
+                         Assert.Equal(eDRows, eDTable.Rows.Count)
+                         Assert.Single(eDTable.Select("[Design ID]='EHV4'"))
+                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Assert.Equal("EHV5", eDSaved.Tables(0).Rows.Cast(Of DataRow).Single()("Design ID"))
+                         f.LoadCurrentT.Value = 1000
+                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
+                         f.eDOpenProject.PerformClick()
+                         Assert.Equal(800.0, f.LoadCurrentT.Value)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
 End Class
