@@ -70,4 +70,64 @@ Public Class eDCapacitorSizingFTests
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub BankStagesComeBackOnOpenAndGoWithTheirDesign()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Capacitor Sizing")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "apfc2" : f.EquipmentIDT.Text = "PCC-2"
+                         f.SaveB.PerformClick()
+                         ' one stage of 25 kVAR at 480 V: 25 × (415/480)² = 18.69 kVAR at 415 V
+                         f.BankRatingRVTT.Value = 25 : f.BankRatedVTT.Value = 480 : f.BankQuantityTT.Value = 1
+                         f.AddDataBS.PerformClick()
+                         f.DesignIDT.Text = "apfc3"
+                         f.SaveB.PerformClick()
+                         f.AddDataBS.PerformClick()
+                         f.DesignIDT.Text = "apfc4"
+                         f.SaveB.PerformClick()
+                         Assert.Equal(2, eDTable.Select("[Design ID]='APFC4'").Length)
+                         ' removing every stage leaves an overall reduction of 0, not 0/0
+                         f.BankkVARGTTT.Rows(0).Selected = True : f.DeleteBS.PerformClick()
+                         f.BankkVARGTTT.Rows(0).Selected = True : f.DeleteBS.PerformClick()
+                         Assert.Equal(0.0, f.OverallBankPReducedTT.Value)
+                         eDSelectSaved(f.SavedDataGridT, "APFC3")
+                         f.OpenB.PerformClick()
+                         Assert.Equal(25.0, CDbl(f.BankkVARGTTT.Rows.Cast(Of DataGridViewRow).Single().Cells("BankRatingRVGT").Value))
+                         eDSelectSaved(f.SavedDataGridT, "APFC2")
+                         f.OpenB.PerformClick()
+                         Assert.Equal(0, f.BankkVARGTTT.Rows.Count)
+                         eDSelectSaved(f.SavedDataGridT, "APFC4")
+                         f.DeleteB.PerformClick()
+                         Assert.Empty(eDTable.Select("[Design ID]='APFC4'"))
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ScratchFileHoldsThisDesignsStagesAloneAndOpensBack()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Capacitor Sizing")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "apfc5" : f.EquipmentIDT.Text = "PCC-5"
+                         f.SaveB.PerformClick()
+                         f.BankRatingRVTT.Value = 25 : f.BankRatedVTT.Value = 480 : f.BankQuantityTT.Value = 1
+                         f.AddDataBS.PerformClick() : f.AddDataBS.PerformClick()
+                         Dim eDRows As Integer = eDTable.Rows.Count
+                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDCapacitor" & Date.Now.Ticks & ".eDx")
+                         eDAnswerFileDialog(eDScratch)
+                         f.eDSaveProject.PerformClick()
+                         ' the project's table is left as it was; the file holds this design's two stages alone
+                         Assert.Equal(eDRows, eDTable.Rows.Count)
+                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Assert.Equal(2, eDSaved.Tables(0).Rows.Count)
+                         f.BankkVARGTTT.Rows.Clear()
+                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
+                         f.eDOpenProject.PerformClick()
+                         Assert.Equal(2, f.BankkVARGTTT.Rows.Count)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
 End Class
