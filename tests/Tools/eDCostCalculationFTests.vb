@@ -98,6 +98,29 @@ Public Class eDCostCalculationFTests
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ScratchFileHoldsThisCalculationAloneAndLeavesTheProjectTable()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpen()
+                         eDMember(f, "STRIP", "20x3MM", "STEEL") : eDMember(f, "ANGLE", "ISA 25x25x3", "AL")
+                         f.ResultB.PerformClick()
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "ec3" : f.EquipmentIDT.Text = "EQ-3"
+                         f.SaveB.PerformClick()
+                         Dim eDTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Earthing Conductor Costing")
+                         Dim eDRows As Integer = eDTable.Rows.Count
+                         f.DesignIDT.Text = "EC4"
+                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDCost" & Guid.NewGuid().ToString("N") & ".eDx")
+                         eDAnswerFileDialog(eDScratch)
+                         f.eDSaveProject.PerformClick()
+                         ' the project's table is left as it was; the file holds this calculation's two members alone
+                         Assert.Equal(eDRows, eDTable.Rows.Count)
+                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Assert.Equal({"EC4", "EC4"}, eDSaved.Tables(0).Rows.Cast(Of DataRow).Select(Function(r) r("Design ID").ToString()))
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
 End Class
 
 ''' <summary>Answers the program's Save dialog with a file name, as a user types it and clicks Save.</summary>
