@@ -89,4 +89,48 @@ Public Class eDDCCableSizingCalculationFTests
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ScratchFileHoldsThisCalculationAloneAndOpensBack()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("DC Cable Sizing Calculation")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "dc2" : f.EquipmentIDT.Text = "UPS DB 2"
+                         f.SaveB.PerformClick()
+                         Dim eDRows As Integer = eDTable.Rows.Count
+                         f.DesignIDT.Text = "DC3" : f.CableLengthT.Value = 60
+                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDDCCable" & Date.Now.Ticks & ".eDx")
+                         eDAnswerFileDialog(eDScratch)
+                         f.eDSaveProject.PerformClick()
+                         ' the project's table is left as it was; the file holds this calculation alone
+                         Assert.Equal(eDRows, eDTable.Rows.Count)
+                         Assert.Single(eDTable.Select("[Design ID]='DC2'"))
+                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Assert.Equal("DC3", eDSaved.Tables(0).Rows.Cast(Of DataRow).Single()("Design ID"))
+                         f.CableLengthT.Value = 100
+                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
+                         f.eDOpenProject.PerformClick()
+                         Assert.Equal(60.0, f.CableLengthT.Value)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OpensAStoredDesignWithoutRemarks()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("DC Cable Sizing Calculation")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "dc4" : f.EquipmentIDT.Text = "UPS DB 4" : f.RemarksT.Text = "Feeder to UPS DB 4"
+                         f.SaveB.PerformClick()
+                         ' a stored design whose Remarks were never written
+                         eDTable.Select("[Design ID]='DC4'")(0)("Remarks") = DBNull.Value
+                         eDSelectSaved(f.SavedDataGridT, "DC4")
+                         f.OpenB.PerformClick()
+                         Assert.Equal("UPS DB 4", f.EquipmentIDT.Text)
+                         Assert.Equal("", f.RemarksT.Text)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
 End Class
