@@ -191,4 +191,27 @@ Public Class eDDeviceLibrarySpreadSheetTests
                          End Using
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub SelectionMenusKeepOneItemChecked()
+        eDOnUIThread(Sub()
+                         Using eDForm = eDOpenSpreadSheet()
+                             Dim eDSheet = eDForm.eDSpreadSheet.CurrentWorksheet
+                             Dim eDRight = CType(eDItem(eDForm, "eDTSMMoveRight"), ToolStripMenuItem)
+                             Dim eDDown = CType(eDItem(eDForm, "eDTSMMoveDown"), ToolStripMenuItem)
+                             eDRight.PerformClick()
+                             Assert.True(eDRight.Checked) : Assert.False(eDDown.Checked)
+                             Assert.Equal(SelectionForwardDirection.Right, eDSheet.SelectionForwardDirection)
+                             eDRight.PerformClick()
+                             Assert.False(eDRight.Checked) : Assert.True(eDDown.Checked)
+                             Assert.Equal(SelectionForwardDirection.Down, eDSheet.SelectionForwardDirection)
+                             Dim eDDotted = CType(eDItem(eDForm, "eDTSMSelectStyleDotted"), ToolStripMenuItem)
+                             eDDotted.PerformClick()
+                             Assert.True(eDDotted.Checked) : Assert.False(CType(eDItem(eDForm, "eDTSMSelectStyleSolid"), ToolStripMenuItem).Checked)
+                             Assert.Equal(WorksheetSelectionStyle.Default, eDSheet.SelectionStyle)
+                             eDDotted.PerformClick()
+                             Assert.True(eDDotted.Checked)
+                         End Using
+                     End Sub)
+    End Sub
 End Class
