@@ -37,9 +37,10 @@ Partial Public Class eDDGBackPresureCalculationF
         ' so cell addresses such as A1 refer to the actual first row.
         dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
         ' The Design ID is expected to be unique, and the report uses the first matching row. With
         ' no match, the lines below fail on index 0.
-        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("DG Set Exhaust Pipe Back Pressure").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("DG Set Exhaust Pipe Back Pressure").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & "", "'", "''") & "'")
         dradaRioReportExcelCellWrite("DG back pressure", "A1", "Licensee : " & dradaRioLicenseeName)
         dradaRioReportExcelCellWrite("DG back pressure", "A2", "Phone : " & dradaRioContactNo)
         dradaRioReportExcelCellWrite("DG back pressure", "C2", "email : " & dradaRioEmailID)
@@ -66,7 +67,9 @@ Partial Public Class eDDGBackPresureCalculationF
         dradaRioReportExcelCellWrite("DG back pressure", "B18", dradaRioRecordRow(0).Item("Silencer Back Pressure"))
         dradaRioReportExcelCellWrite("DG back pressure", "B19", dradaRioRecordRow(0).Item("Total Exhuast System Back Pressure"))
 
-        dradaRioReportXLSConnection.Close()
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
 
 
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
@@ -76,14 +79,18 @@ Partial Public Class eDDGBackPresureCalculationF
         If SavedDataGridT.SelectedRows.Count = 1 Then
             ' This gives a three-digit suffix from 100 to 999. For example, "DG01" with 457
             ' becomes "DG01457".
+            Randomize()
             Dim DuplicateRecordNumber As Integer = Int(Rnd() * 900 + 100)
+            Do While dradaRioProjectToolsDataSet.Tables("DG Set Exhaust Pipe Back Pressure").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & DuplicateRecordNumber, "'", "''") & "'").Length > 0
+                DuplicateRecordNumber = Int(Rnd() * 900 + 100)
+            Loop
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = DialogResult.Yes Then
                 ' The new row is added before the lookup. Its Design ID is still empty, so it
                 ' cannot match, and index 0 is the original record.
                 dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("DG Set Exhaust Pipe Back Pressure").Rows.Add()
                 ' Writing into slot 0 of the shared row array needs that array to already hold at
                 ' least one element.
-                dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("DG Set Exhaust Pipe Back Pressure").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")(0).ItemArray
+                dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("DG Set Exhaust Pipe Back Pressure").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & "", "'", "''") & "'")(0).ItemArray
                 ' ItemArray copies the original's Design ID too, so the ID must be replaced after
                 ' the copy, or two rows would share it.
                 dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & DuplicateRecordNumber
@@ -99,7 +106,7 @@ Partial Public Class eDDGBackPresureCalculationF
         If SavedDataGridT.SelectedRows.Count = 1 Then
             If SavedDataGridT.SelectedRows.Count = 1 Then
                 If dradaRioTaskDLG(dradaRioErrorMsgHeader(8), "Delete Calculation?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Permanently Deletes Calculation", Nothing, MessageBoxIcon.Information) = DialogResult.Yes Then
-                    dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("DG Set Exhaust Pipe Back Pressure").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+                    dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("DG Set Exhaust Pipe Back Pressure").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & "", "'", "''") & "'")
                     dradaRioRecordRow(0).Delete()
                     SavedDataGridT.Rows.Remove(SavedDataGridT.SelectedRows(0))
                     ' This marks the form's data as changed after the delete.
@@ -115,13 +122,14 @@ Partial Public Class eDDGBackPresureCalculationF
         Dim eDCalcDataSet As New DataSet
         If dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "" Then Exit Sub
         Try
-            Dim eDCalcReader As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+            Using eDCalcReader As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
             ' A file containing a DTD makes the read throw. It lands in the Catch below and is
             ' reported as not being a calculation file, as is a file with no tables or rows.
             eDCalcReader.DtdProcessing = DtdProcessing.Prohibit
             eDCalcDataSet.ReadXml(eDCalcReader)
-            ' Only the first table is checked, and only its first row is loaded. That row matches
-            ' the form just saved only when it comes first in the file.
+            End Using
+            ' Only the first table is checked, and only its first row is loaded. A file holds only
+            ' the calculation that was saved into it.
             If eDCalcDataSet.Tables(0).TableName = "DG Set Exhaust Pipe Back Pressure" Then
                 eDOpenProjectParameters(eDCalcDataSet.Tables(0).Rows(0))
             Else
@@ -136,6 +144,7 @@ Partial Public Class eDDGBackPresureCalculationF
 
         dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
         ' After a successful load, the view switches to the first tab.
+        TextExtra = ""
         eDTabControl.SelectedIndex = 0
     End Sub
 
@@ -147,13 +156,14 @@ Partial Public Class eDDGBackPresureCalculationF
         Else
             File.Create(eDMainF.eDOpenDlg.Tag).Close()
         End If
-        ' The form is saved as a new row in the shared dataset table, and that row stays there
-        ' after the file is written.
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("DG Set Exhaust Pipe Back Pressure").Rows.Add()
+        ' The form is saved as a row of a copy of the table's structure, so the shared table is
+        ' left as it was.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("DG Set Exhaust Pipe Back Pressure").Clone()
+        dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
         eDSaveProjectParameters(dradaRioRecordRow(0))
-        ' WriteXml writes every row of the shared table, including the one just added. Because no
-        ' schema is written, opening the file infers every column as a string.
-        dradaRioProjectToolsDataSet.Tables("DG Set Exhaust Pipe Back Pressure").WriteXml(eDMainF.eDOpenDlg.Tag)
+        ' WriteXml writes only that row. Because no schema is written, opening the file infers
+        ' every column as a string.
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         TextExtra = ""
         Tag = "Data Modified"
         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
