@@ -73,6 +73,7 @@ Partial Public Class eDDGCostManagerF
         If dradaRioRecordRow.Count > 0 Then
             eDOpenProjectParameters(dradaRioRecordRow(0))
         End If
+        TextExtra = ""
         eDTabControl.SelectedIndex = 0
         SavedTabT.Enabled = True
         ResultsTabT.Enabled = True
@@ -102,6 +103,7 @@ Partial Public Class eDDGCostManagerF
         ' cell. Jet 4.0 runs only in a 32-bit process.
         dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
 
         ' The ID comes from CurrentRow and element 0 is read directly, so that ID must exist in
         ' the table.
@@ -163,8 +165,10 @@ Partial Public Class eDDGCostManagerF
 
         dradaRioReportExcelCellWrite("DG COST MANAGER", "D40", dradaRioRecordRow(0).Item("Operating Cost  / Unit"))
 
-        ' Closing the connection releases the workbook so Excel can open it after the message.
-        dradaRioReportXLSConnection.Close()
+        Finally
+            ' Closing the connection releases the workbook so Excel can open it after the message.
+            dradaRioReportXLSConnection.Close()
+        End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
     End Sub
 
@@ -175,7 +179,11 @@ Partial Public Class eDDGCostManagerF
         If SavedDataGridT.SelectedRows.Count = 1 Then
             ' Rnd returns a value in [0, 1), so this gives a whole number from 100 to 999; for
             ' example, Rnd = 0.5 gives Int(900 * 0.5 + 100) = 550.
+            Randomize()
             Dim eDRdmNo As Integer = Int((999 - 100 + 1) * Rnd() + 100)
+            Do While dradaRioProjectToolsDataSet.Tables("DG Set Operating Cost Calculation").Select("[Design ID]='" & Replace(Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value) & eDRdmNo, "'", "''") & "'").Length > 0
+                eDRdmNo = Int((999 - 100 + 1) * Rnd() + 100)
+            Loop
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Asterisk, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then
                 ' The new row is added first and then filled from the source row, so element 0 of
                 ' dradaRioRecordRow must already exist.
@@ -237,6 +245,7 @@ Partial Public Class eDDGCostManagerF
         End Try
 
         dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
+        TextExtra = ""
         eDTabControl.SelectedIndex = 0
         ResultsTabT.Enabled = True
     End Sub

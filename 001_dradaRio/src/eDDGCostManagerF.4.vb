@@ -15,10 +15,12 @@ Partial Public Class eDDGCostManagerF
         Else
             File.Create(eDMainF.eDOpenDlg.Tag).Close()
         End If
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("DG Set Operating Cost Calculation").Rows.Add()
+        ' The row is added to a copy of the table's structure, so WriteXml writes only this
+        ' calculation and the shared table is left as it was.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("DG Set Operating Cost Calculation").Clone()
+        dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
         eDSaveProjectParameters(dradaRioRecordRow(0))
-        ' WriteXml writes every row in the table, not only the one just added.
-        dradaRioProjectToolsDataSet.Tables("DG Set Operating Cost Calculation").WriteXml(eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         Me.TextExtra = ""
         Me.Tag = "Data Modified"
         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
