@@ -262,6 +262,7 @@ Partial Public Class eDDGSetFoundationSizingF
         If dradaRioRecordRow.Count > 0 Then
             eDOpenProjectParameters(dradaRioRecordRow(0))
         End If
+        Me.TextExtra = ""
         eDTabControl.SelectedIndex = 0
         ' Setting input values above can raise eDFromChanged, which disables these tabs. They are
         ' re-enabled only after the load so the stored results stay reachable.

@@ -33,11 +33,12 @@ Partial Public Class eDDGSetFoundationSizingF
         ' than headers, so an address such as A1 names the real first cell.
         dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
 
         ' The filter takes the Design ID from CurrentRow, not from SelectedRows, so the focused
         ' row decides which calculation is reported. Every write below reads row 0 and expects at
         ' least one saved row with that exact ID.
-        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("DG Set Foundation Sizing").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("DG Set Foundation Sizing").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & "", "'", "''") & "'")
 
         ' The cell addresses follow the layout of the template's "foundation" sheet. Moving a
         ' field in the template means changing its address here.
@@ -71,7 +72,9 @@ Partial Public Class eDDGSetFoundationSizingF
         dradaRioReportExcelCellWrite("foundation", "B22", dradaRioRecordRow(0)("Load"))
         dradaRioReportExcelCellWrite("foundation", "B23", dradaRioRecordRow(0)("Foundation Dimension"))
         dradaRioReportExcelCellWrite("foundation", "B24", dradaRioRecordRow(0)("Design Suggestion"))
-        dradaRioReportXLSConnection.Close()
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
 
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
     End Sub
@@ -80,13 +83,17 @@ Partial Public Class eDDGSetFoundationSizingF
         If SavedDataGridT.SelectedRows.Count <> 1 Then Exit Sub
         ' Rnd returns a value from 0 up to but not including 1, so Int gives a three-digit suffix
         ' from 100 to 999. For example, 0.5 gives 550.
+        Randomize()
         Dim eDRandom As Integer = CInt(Int(900 * Rnd() + 100))
+        Do While dradaRioProjectToolsDataSet.Tables("DG Set Foundation Sizing").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDRandom, "'", "''") & "'").Length > 0
+            eDRandom = CInt(Int(900 * Rnd() + 100))
+        Loop
 
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then
             dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("DG Set Foundation Sizing").Rows.Add()
             ' Adding the new row does not change the Select result, which still finds the source
             ' row. Its ItemArray copies every column, including Design ID.
-            dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("DG Set Foundation Sizing").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")(0).ItemArray.ToArray()
+            dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("DG Set Foundation Sizing").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & "", "'", "''") & "'")(0).ItemArray.ToArray()
             ' This line must follow the copy so the new row gets its own ID. For example, ID "G12"
             ' with suffix 550 becomes "G12550".
             dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDRandom
@@ -107,7 +114,7 @@ Partial Public Class eDDGSetFoundationSizingF
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(8), "Delete Calculation?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Permanently Deletes Calculation", Nothing, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
             ' The table row is looked up while the grid row still exists. The grid row is then
             ' removed by hand so the grid matches the table.
-            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("DG Set Foundation Sizing").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("DG Set Foundation Sizing").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & "", "'", "''") & "'")
             dradaRioRecordRow(0).Delete()
             SavedDataGridT.Rows.Remove(SavedDataGridT.SelectedRows(0))
             Tag = "Data Modified"
@@ -139,6 +146,7 @@ Partial Public Class eDDGSetFoundationSizingF
             Exit Sub
         End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
+        TextExtra = ""
         eDTabControl.SelectedIndex = 0
         ResultsTabT.Enabled = True
     End Sub
