@@ -27,6 +27,7 @@ Partial Public Class eDEquipmentFoundationSizingF
             ' Only the first matching row is loaded. When nothing matches, the form still switches
             ' tabs without loading anything.
             If dradaRioRecordRow.Count > 0 Then eDOpenProjectParameters(dradaRioRecordRow(0))
+            Me.TextExtra = ""
             eDTabControl.SelectedIndex = 0
             SavedTabT.Enabled = True
             ResultsTabT.Enabled = True
@@ -118,7 +119,11 @@ Partial Public Class eDEquipmentFoundationSizingF
 
         ' Rnd() is in [0,1), so this gives 100 to 999. For example, 0.5 gives 550, and "EF-01"
         ' becomes "EF-01550". The suffix is appended as text, not added.
+        Randomize()
         Dim Suffix As Integer = Int((900 * Rnd()) + 100)
+        Do While dradaRioProjectToolsDataSet.Tables("Equipment Foundation Sizing").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & Suffix, "'", "''") & "'").Length > 0
+            Suffix = Int((900 * Rnd()) + 100)
+        Loop
 
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Asterisk, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) <> DialogResult.Yes Then Exit Sub
 
@@ -181,6 +186,7 @@ Partial Public Class eDEquipmentFoundationSizingF
 
         Call dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
 
+        Me.TextExtra = ""
         eDTabControl.SelectedIndex = 0
         ResultsTabT.Enabled = True
 

@@ -143,6 +143,7 @@ Partial Public Class eDEquipmentFoundationSizingF
                 dradaRioComboWdth = dradaRioComboNewWidth
             End If
         Next
+        dradaRioComboGraphics.Dispose()
         dradaRioComboBox.DropDownWidth = dradaRioComboWdth
     End Sub
 
@@ -235,9 +236,9 @@ Partial Public Class eDEquipmentFoundationSizingF
             FoundationWidthFtTT.Value = FoundationWidthFtTT.Value * 0.3048
             FoundationDepthTT.Value = FoundationDepthTT.Value * 0.3048
             FoundationDimentionTT.Text = ""
-            ' Each figure keeps only its first three characters, so 4.90 ft × 0.3048 = 1.4935 m is
-            ' shown as "1.4".
-            FoundationDimentionTT.WatermarkText = FoundationLengthFtTT.Value.ToString.Substring(0, 3) & " x " & FoundationWidthFtTT.Value.ToString.Substring(0, 3) & " x " & FoundationDepthTT.Value.ToString.Substring(0, 3) & " Mtr."
+            ' Each figure is cut to one decimal place, so 4.90 ft × 0.3048 = 1.4935 m is shown as
+            ' "1.4" and 12.192 m as "12.1".
+            FoundationDimentionTT.WatermarkText = (Int(FoundationLengthFtTT.Value * 10) / 10).ToString("0.0") & " x " & (Int(FoundationWidthFtTT.Value * 10) / 10).ToString("0.0") & " x " & (Int(FoundationDepthTT.Value * 10) / 10).ToString("0.0") & " Mtr."
         Else
             DesignPermittedTT.WatermarkText = "NO"
             If FoundationDepthTT.Value < MinFNDDepthRequiredFtTT.Value Then
@@ -331,7 +332,8 @@ Partial Public Class eDEquipmentFoundationSizingF
         LoadTT.Value = eDRow.Item("Load")
         FoundationDimentionTT.WatermarkText = eDRow.Item("Foundation Dimension")
         DesignPermittedTT.WatermarkText = eDRow.Item("Design Suggestion")
-        If IsNothing(eDRow.Item("Remarks")) = True Then
+        If IsDBNull(eDRow.Item("Remarks")) = True Then
+            RemarksT.Text = ""
         Else
             RemarksT.Text = eDRow.Item("Remarks")
         End If
