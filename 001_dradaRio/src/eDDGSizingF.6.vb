@@ -97,7 +97,8 @@ Partial Public Class eDDGSizingF
         FanHPT.Value = eDRow("Fan HP")
         EngineBHPTT.Value = eDRow("Net Engine HP Require")
         AlternatorRatingTT.Value = eDRow("Alternator Rating")
-        If IsNothing(eDRow("Remarks")) Then
+        If IsDBNull(eDRow("Remarks")) Then
+            RemarksT.Text = ""
         Else
             RemarksT.Text = eDRow("Remarks")
         End If
@@ -217,6 +218,7 @@ Partial Public Class eDDGSizingF
             eDOpenProjectParameters(dradaRioRecordRow(eDi))
         Next eDi
         '***********************************************************************************
+        TextExtra = ""
         eDTabControl.SelectedIndex = 0
         SavedTabT.Enabled = True
     End Sub

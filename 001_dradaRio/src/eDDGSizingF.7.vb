@@ -35,9 +35,10 @@ Partial Public Class eDDGSizingF
         ' such as A1 and A2 can be written rather than taken as column names.
         dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
 
         ' Every saved row for one design shares its Design ID, and this filter collects them all.
-        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("DG Set Sizing").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("DG Set Sizing").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & "", "'", "''") & "'")
         ' With no matching rows nothing is written, and the recreated template is left as it is.
         If dradaRioRecordRow.Count > 0 Then
             ' Design-level fields are read from the first matching row only.
@@ -101,8 +102,10 @@ Partial Public Class eDDGSizingF
             Next
         End If
 
-        ' The connection stays open across all cell writes and is closed only after the last one.
-        dradaRioReportXLSConnection.Close()
+        Finally
+            ' The connection stays open across all cell writes and is closed only after the last one.
+            dradaRioReportXLSConnection.Close()
+        End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
     End Sub
 
@@ -115,11 +118,15 @@ Partial Public Class eDDGSizingF
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = DialogResult.Yes Then
                 ' The rows to copy are gathered before any are added, so the copies made below,
                 ' which have a different ID, are never picked up by this loop.
-                Dim eDRecToCopy As DataRow() = dradaRioProjectToolsDataSet.Tables("DG Set Sizing").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+                Dim eDRecToCopy As DataRow() = dradaRioProjectToolsDataSet.Tables("DG Set Sizing").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & "", "'", "''") & "'")
                 ' Rnd() is in [0, 1), so 900 * Rnd() + 100 is in [100, 1000) and Int gives a
                 ' three-digit suffix from 100 to 999. The one suffix is drawn once and shared by
                 ' every copied row, so the copies stay grouped under one new Design ID.
+                Randomize()
                 Dim xID As Integer = Int((900 * Rnd()) + 100)
+                Do While dradaRioProjectToolsDataSet.Tables("DG Set Sizing").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & xID, "'", "''") & "'").Length > 0
+                    xID = Int((900 * Rnd()) + 100)
+                Loop
                 For Each xRow As DataRow In eDRecToCopy
                     ' The first slot of the shared row array holds each new row while its values
                     ' are filled in.
@@ -148,7 +155,7 @@ Partial Public Class eDDGSizingF
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(8), "Do you Want To Delete Design ID:" & SavedDataGridT.SelectedRows(0).Cells("DesignID").Value,
                 MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = DialogResult.Yes Then
 
-                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("DG Set Sizing").Select("[Design ID]='" & SavedDataGridT.SelectedRows(0).Cells("DesignID").Value & "'")
+                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("DG Set Sizing").Select("[Design ID]='" & Replace(SavedDataGridT.SelectedRows(0).Cells("DesignID").Value & "", "'", "''") & "'")
                 ' The loop goes by index over the array returned by Select, so deleting rows does
                 ' not change the set being walked.
                 For xCount As Integer = 0 To dradaRioRecordRow.Length - 1

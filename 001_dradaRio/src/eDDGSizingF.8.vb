@@ -171,6 +171,7 @@ Partial Public Class eDDGSizingF
         End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
         ' After a successful open, the view returns to the first tab.
+        Me.TextExtra = ""
         eDTabControl.SelectedIndex = 0
     End Sub
     Private Sub eDSaveProject_Click(sender As Object, e As EventArgs) Handles eDSaveProject.Click
