@@ -162,6 +162,7 @@ Partial Public Class eDHarmonicsKFactorF
 
         IThDDataGridInput.AllowUserToAddRows = True
 
+        TextExtra = ""
         eDTabControl.SelectedIndex = 0
 
         SavedTabT.Enabled = True
@@ -201,6 +202,7 @@ Partial Public Class eDHarmonicsKFactorF
         dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
 
         dradaRioReportXLSConnection.Open()
+        Try
 
         ' Header cells come from the first row, because every row of a design carries the same
         ' header values.
@@ -248,8 +250,10 @@ Partial Public Class eDHarmonicsKFactorF
             J = J + 1
         Next
 
-        ' The connection is closed before the success message.
-        dradaRioReportXLSConnection.Close()
+        Finally
+            ' The connection is closed before the success message.
+            dradaRioReportXLSConnection.Close()
+        End Try
 
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
 
@@ -348,6 +352,7 @@ Partial Public Class eDHarmonicsKFactorF
 
         dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
         ' Returns to the first tab so the loaded inputs are visible.
+        TextExtra = ""
         eDTabControl.SelectedIndex = 0
         ResultsTabT.Enabled = True
     End Sub

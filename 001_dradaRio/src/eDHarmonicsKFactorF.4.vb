@@ -20,13 +20,16 @@ Partial Public Class eDHarmonicsKFactorF
         ' Upper bound is the last grid index; an empty grid gives -1, so the loop is skipped.
         Dim iRows As Integer = Me.IThDDataGridOutput.Rows.Count - 1
 
+        ' The rows go into a copy of the table's structure, so the file holds only this
+        ' calculation and the shared table is left as it was.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Harmonics K Factor Calculations").Clone()
         Dim iRowsCounter As Integer
         For iRowsCounter = 0 To iRows
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Harmonics K Factor Calculations").Rows.Add
+            dradaRioRecordRow(0) = eDSaveTable.Rows.Add
             eDSaveProjectParameters(dradaRioRecordRow(0), iRowsCounter)
         Next
 
-        dradaRioProjectToolsDataSet.Tables("Harmonics K Factor Calculations").WriteXml(eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
 
         Me.TextExtra = ""
         Me.Tag = "Data Modified"
