@@ -79,7 +79,8 @@ Partial Public Class eDMotorStartingF
         MotorTVoltLineTT.Value = eDRow.Item("Motor Terminal Voltage Line Voltage (kV)")
         MotorTVoltPhPTT.Value = eDRow.Item("Motor Terminal Voltage Voltage (%)")
         MotorTVDPhPTT.Value = eDRow.Item("Motor Terminal Voltage Volt Drop (%)")
-        If IsNothing(eDRow.Item("Remarks")) Then
+        If IsDBNull(eDRow.Item("Remarks")) Then
+            RemarksT.Text = ""
         Else
             RemarksT.Text = eDRow.Item("Remarks")
         End If
@@ -151,6 +152,7 @@ Partial Public Class eDMotorStartingF
         If dradaRioRecordRow.Count > 0 Then
             eDOpenProjectParameters(dradaRioRecordRow(0))
         End If
+        Me.TextExtra = ""
         eDTabControl.SelectedIndex = 0
         ResultsTabT.Enabled = True
         SavedTabT.Enabled = True
@@ -186,6 +188,7 @@ Partial Public Class eDMotorStartingF
         ' row 1 ordinary data, so addresses such as A1 point at real cells.
         dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
         ' The report reads the stored record for the current grid row. Unsaved edits on the form
         ' are not included.
         dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Large Motor Starting").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
@@ -257,8 +260,10 @@ Partial Public Class eDMotorStartingF
             dradaRioReportExcelCellWrite("MotorStarting", "B54", dradaRioRecordRow(0).Item("Motor Terminal Voltage Volt Drop (%)"))
         End If
 
-        ' The connection is closed here only after every write has returned normally.
-        dradaRioReportXLSConnection.Close()
+        Finally
+            ' The connection is closed here even when a write fails.
+            dradaRioReportXLSConnection.Close()
+        End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
     End Sub
 End Class

@@ -17,7 +17,11 @@ Partial Public Class eDMotorStartingF
         If SavedDataGridT.SelectedRows.Count <> 1 Then Exit Sub
         ' Rnd() is in [0, 1), so this gives a three-digit suffix from 100 to 999. For example, ID
         ' "M1" with 457 becomes "M1457".
+        Randomize()
         Dim eDRandom As Integer = Int((999 - 100 + 1) * Rnd() + 100)
+        Do While dradaRioProjectToolsDataSet.Tables("Large Motor Starting").Select("[Design ID]='" & (Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value) & eDRandom).Replace("'", "''") & "'").Length > 0
+            eDRandom = Int((999 - 100 + 1) * Rnd() + 100)
+        Loop
         ' The dialog shows only Yes and No. Any answer other than Yes leaves the table unchanged.
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) <> Windows.Forms.DialogResult.Yes Then Exit Sub
         dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Large Motor Starting").Rows.Add()
@@ -135,6 +139,7 @@ Partial Public Class eDMotorStartingF
         End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
         ' After opening, the first tab is shown and the results tab is enabled.
+        TextExtra = ""
         eDTabControl.SelectedIndex = 0
         ResultsTabT.Enabled = True
     End Sub
