@@ -75,6 +75,7 @@ Partial Public Class eDRelaySettingCalculationF
         ' are left as they are.
         dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Relay Setting Calculation").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
         If dradaRioRecordRow.Count > 0 Then eDOpenProjectParameters(dradaRioRecordRow(0))
+        Me.TextExtra = ""
         eDTabControl.SelectedIndex = 0
         SavedTabT.Enabled = True
         ResultsTabT.Enabled = True
@@ -102,6 +103,7 @@ Partial Public Class eDRelaySettingCalculationF
         ' process; HDR=NO keeps row 1 as data so cells such as A1 can be written.
         dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
         dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Relay Setting Calculation").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
         ' With no matching row the copied template is left unfilled.
         If dradaRioRecordRow.Count > 0 Then
@@ -134,7 +136,9 @@ Partial Public Class eDRelaySettingCalculationF
             dradaRioReportExcelCellWrite("Relay Setting", "B29", dradaRioRecordRow(0).Item("E/F TMS"))
         End If
 
-        dradaRioReportXLSConnection.Close()
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
 
     End Sub
@@ -143,7 +147,11 @@ Partial Public Class eDRelaySettingCalculationF
         ' Needs exactly one selected row and exits silently otherwise.
         If SavedDataGridT.SelectedRows.Count <> 1 Then Exit Sub
         ' Rnd() is in [0, 1), so this gives 100 to 999; e.g. Rnd() = 0.5 gives 550.
+        Randomize()
         Dim RndNmbr As Integer = Int((900 * Rnd()) + 100)
+        Do While dradaRioProjectToolsDataSet.Tables("Relay Setting Calculation").Select("[Design ID]='" & (Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value) & RndNmbr).Replace("'", "''") & "'").Length > 0
+            RndNmbr = Int((900 * Rnd()) + 100)
+        Loop
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Asterisk, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) <> DialogResult.Yes Then Exit Sub
         ' The new row is added before the source lookup; its Design ID is still empty, so the
         ' Select below returns only the source row.
@@ -176,13 +184,13 @@ Partial Public Class eDRelaySettingCalculationF
         If dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "" Then Exit Sub
 
         Try
-            Dim MyXmlTextReader As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+            Using MyXmlTextReader As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
             ' Stops the reader from fetching external DTDs or entities named in the file.
             MyXmlTextReader.XmlResolver = Nothing
             ' ReadXml infers the schema, so the first table takes the element name written by
             ' WriteXml.
             eDOpenProjectDataSet.ReadXml(MyXmlTextReader)
-            MyXmlTextReader.Close()
+            End Using
             ' Matches the table name that eDSaveProject_Click writes, since WriteXml uses the
             ' table name as the row element.
             If eDOpenProjectDataSet.Tables(0).TableName = "Relay Setting Calculation" Then
@@ -197,6 +205,7 @@ Partial Public Class eDRelaySettingCalculationF
             Exit Sub
         End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
+        Me.TextExtra = ""
         eDTabControl.SelectedIndex = 0
         ResultsTabT.Enabled = True
     End Sub
@@ -210,11 +219,12 @@ Partial Public Class eDRelaySettingCalculationF
         Else
             File.Create(eDMainF.eDOpenDlg.Tag).Close()
         End If
-        ' Fills a new row in the shared table; WriteXml below writes every row of that table, not
-        ' only this one.
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Relay Setting Calculation").Rows.Add()
+        ' Fills a new row in a copy of the table's structure; WriteXml below writes only this row
+        ' and the shared table is left as it was.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Relay Setting Calculation").Clone()
+        dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
         eDSaveProjectParameters(dradaRioRecordRow(0))
-        dradaRioProjectToolsDataSet.Tables("Relay Setting Calculation").WriteXml(eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         Me.TextExtra = ""
         Me.Tag = "Data Modified"
         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)

@@ -294,7 +294,8 @@ Partial Public Class eDRelaySettingCalculationF
         EFPmsTT.Value = eDRow("E/F PMS")
         EFTmsTT.Value = eDRow("E/F TMS")
 
-        If IsNothing(eDRow("Remarks")) Then
+        If IsDBNull(eDRow("Remarks")) Then
+            RemarksT.Text = ""
         Else
             RemarksT.Text = eDRow("Remarks")
         End If
