@@ -61,4 +61,27 @@ Public Class eDDGBackPresureCalculationFTests
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub AStoredCalculationWithoutRemarksOpensAndClosesWithoutAskingToSave()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "bp2" : f.EquipmentIDT.Text = "DG-2"
+                         f.SaveB.PerformClick()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("DG Set Exhaust Pipe Back Pressure")
+                         eDTable.Select("[Design ID]='BP2'")(0)("Remarks") = DBNull.Value
+                         ' The form shows another design when the stored one is opened.
+                         f.RemarksT.Text = "Other design" : f.PipeLengthT.Value = 12
+                         f.ResultB.PerformClick()
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "BP2").Cells(0)
+                         f.OpenB.PerformClick()
+                         Assert.Equal("", f.RemarksT.Text)
+                         Assert.Equal(10, f.PipeLengthT.Value)
+                         Assert.Equal(0.99364619, f.TotalExhuastBackpresTT.Value, 6)
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.Close()
+                         Assert.DoesNotContain(eDDialogTexts, Function(t) t.Contains("Without Saving"))
+                     End Sub)
+    End Sub
 End Class
