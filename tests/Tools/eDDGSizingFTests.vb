@@ -66,4 +66,52 @@ Public Class eDDGSizingFTests
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub AMotorRatedInHPIsConvertedAndStartsOnItsInputKVA()
+        eDOnUIThread(Sub()
+                         Dim f = CType(eDOpenTool("DG Set Sizing"), dradaRio.eDDGSizingF)
+                         f.DutyT.SelectedIndex = 0 : f.OperatingVoltageT.SelectedIndex = 0 : f.TempratureT.SelectedIndex = 2 : f.AltitudeT.SelectedIndex = 0 : f.EncloserT.SelectedIndex = 0
+                         f.LoadNameExpT.Text = "Pump" : f.LoadTypeExpT.SelectedIndex = 1 : f.StarterExpT.SelectedIndex = 0 : f.RatingExpT.Value = 10 : f.UnitExpT.SelectedIndex = 1
+                         f.FullLoadPFExpT.Value = 0.8 : f.QuantityExpT.Value = 1 : f.LoadFactorExpT.Value = 100 : f.AllowedVoltageExpT.Value = 20
+                         f.NxFLAmpExpT.Value = 6 : f.EfficiencyExpT.Value = 90
+                         f.AddLoadB.PerformClick()
+                         eDAnswerDialogs(eTaskDialogResult.Ok)
+                         f.ResultB.PerformClick()
+                         ' 10 HP x 0.746 = 7.46 kW at 0.8 PF = 9.325 kVA out, / 90 % = 10.361 kVA in; 6 x its full-load current to start.
+                         Dim eDRow As DataGridViewRow = f.LoadDataGT.Rows(0)
+                         Dim eDInput As Double = 10 * 0.746 / 0.8 / 0.9
+                         Assert.Equal(10 * 0.746 / 0.8, CDbl(eDRow.Cells("RatedOutputkVAGT").Value), 9)
+                         Assert.Equal(eDInput, CDbl(eDRow.Cells("RatedInputkVAGT").Value), 9)
+                         Assert.Equal(6 * eDInput * 1000 / (Math.Sqrt(f.PhaseT.Value) * CDbl(f.OperatingVoltageT.Text)), CDbl(eDRow.Cells("StartingCurrentGT").Value), 9)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AScratchSaveHoldsOnlyTheCurrentLoadsAndKeepsTheStoredCalculations()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("DG Set Sizing")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "dg2" : f.EquipmentIDT.Text = "DG-2"
+                         f.SaveB.PerformClick()
+                         f.DesignIDT.Text = "dg3"
+                         f.SaveB.PerformClick()
+                         Dim eDStored As Integer = eDTable.Rows.Count
+                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDDGSizing" & Guid.NewGuid().ToString("N") & ".eDx")
+                         eDAnswerFileDialog(eDScratch)
+                         f.eDSaveProject.PerformClick()
+                         Assert.Equal(eDStored, eDTable.Rows.Count)
+                         Assert.Single(eDTable.Select("[Design ID]='DG2'"))
+                         Dim eDSaved As New DataSet
+                         eDSaved.ReadXml(eDScratch)
+                         Assert.Equal(f.LoadDataGT.Rows.Count, eDSaved.Tables("DG Set Sizing").Rows.Count)
+                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
+                         f.eDOpenProject.PerformClick()
+                         Assert.Equal(1, f.LoadDataGT.Rows.Count)
+                         Assert.Equal("Lighting", f.LoadDataGT.Rows(0).Cells("LoadNameGT").Value)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
 End Class
