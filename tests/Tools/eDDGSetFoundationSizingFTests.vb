@@ -66,4 +66,38 @@ Public Class eDDGSetFoundationSizingFTests
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ABlockOfTenMetresOrMoreShowsItsDimensionToOneDecimal()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         f.FoundationUnitT.SelectedIndex = 1 : f.FoundationLengthT.Value = 40 : f.FoundationWidthT.Value = 40
+                         f.ResultB.PerformClick()
+                         ' 40 ft = 12.192 m; depth 3 x 110230 lb/(145 x 1600 ft2) = 1.4254 ft = 0.434 m.
+                         Assert.Equal("YES", f.DesignPermittedTT.WatermarkText)
+                         Assert.Equal("12.1 x 12.1 x 0.4 Mtr.", f.FoundationDimentionTT.WatermarkText)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AScratchFileOpensTheCalculationSavedIntoIt()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "fd2" : f.EquipmentIDT.Text = "DG-2"
+                         f.SaveB.PerformClick()
+                         f.FoundationWidthT.Value = 4.5
+                         f.ResultB.PerformClick()
+                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDDGFoundation" & Guid.NewGuid().ToString("N") & ".eDx")
+                         eDAnswerFileDialog(eDScratch)
+                         f.eDSaveProject.PerformClick()
+                         f.FoundationWidthT.Value = 5
+                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
+                         f.eDOpenProject.PerformClick()
+                         Assert.Equal(4.5, f.FoundationWidthT.Value)
+                         Assert.Single(dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("DG Set Foundation Sizing").Select("[Design ID]='FD2'"))
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
 End Class
