@@ -68,4 +68,38 @@ Public Class eDEquipmentFoundationSizingFTests
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ABlockOfTenMetresOrMoreShowsItsDimensionToOneDecimal()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         f.FoundationUnitT.SelectedIndex = 1 : f.FoundationLengthT.Value = 40 : f.FoundationWidthT.Value = 40
+                         f.ResultB.PerformClick()
+                         ' 40 ft = 12.192 m; depth 3 x 44092 lb/(145 x 1600 ft2) = 0.5702 ft = 0.174 m.
+                         Assert.Equal("YES", f.DesignPermittedTT.WatermarkText)
+                         Assert.Equal("12.1 x 12.1 x 0.1 Mtr.", f.FoundationDimentionTT.WatermarkText)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AScratchFileOpensTheCalculationSavedIntoIt()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "ef2" : f.EquipmentIDT.Text = "TR-2"
+                         f.SaveB.PerformClick()
+                         f.FoundationWidthT.Value = 2.8
+                         f.ResultB.PerformClick()
+                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDEquipmentFoundation" & Guid.NewGuid().ToString("N") & ".eDx")
+                         eDAnswerFileDialog(eDScratch)
+                         f.eDSaveProject.PerformClick()
+                         f.FoundationWidthT.Value = 3.1
+                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
+                         f.eDOpenProject.PerformClick()
+                         Assert.Equal(2.8, f.FoundationWidthT.Value)
+                         Assert.Single(dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Equipment Foundation Sizing").Select("[Design ID]='EF2'"))
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
 End Class
