@@ -101,4 +101,25 @@ Public Class eDMotorStartingFTests
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub AScratchFileOpensTheCalculationSavedIntoIt()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "ms2" : f.EquipmentIDT.Text = "BFP-B"
+                         f.SaveB.PerformClick()
+                         f.TRkVAT.Value = 15000
+                         f.ResultB.PerformClick()
+                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDMotor" & Guid.NewGuid().ToString("N") & ".eDx")
+                         eDAnswerFileDialog(eDScratch)
+                         f.eDSaveProject.PerformClick()
+                         f.TRkVAT.Value = 20000
+                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
+                         f.eDOpenProject.PerformClick()
+                         Assert.Equal(15000, f.TRkVAT.Value)
+                         Assert.Single(dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Large Motor Starting").Select("[Design ID]='MS2'"))
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
 End Class
