@@ -70,6 +70,7 @@ Partial Public Class eDEarthResistivityCalculationF
                 ' for all the writes below and is closed after the last one.
                 dradaRioReportXLSConnection = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
                 dradaRioReportXLSConnection.Open()
+                Try
                 ' Project details and the average below come from the first matching row only, so
                 ' at least one row must match the selected design ID.
                 dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Earth Resistivity Measurement Method").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
@@ -114,7 +115,9 @@ Partial Public Class eDEarthResistivityCalculationF
 
                     eDCellNo += 1
                 Next
-                dradaRioReportXLSConnection.Close()
+                Finally
+                    dradaRioReportXLSConnection.Close()
+                End Try
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
             End If
         Else
@@ -132,7 +135,11 @@ Partial Public Class eDEarthResistivityCalculationF
         If SavedDataGridT.SelectedRows.Count = 1 Then
             ' Rnd is in [0, 1), so this gives an integer from 100 to 999. A draw of 0.5 gives
             ' Int(900 * 0.5 + 100) = 550. The number is drawn before the user confirms.
+            Randomize()
             Copy = Int((999 - 100 + 1) * Rnd() + 100)
+            Do While dradaRioProjectToolsDataSet.Tables("Earth Resistivity Measurement Method").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & Copy & "'").Length > 0
+                Copy = Int((999 - 100 + 1) * Rnd() + 100)
+            Loop
 
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Asterisk, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = DialogResult.Yes Then
                 ' The no-argument Add creates a row with default values and appends it. Its values
