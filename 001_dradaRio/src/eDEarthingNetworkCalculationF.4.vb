@@ -188,8 +188,8 @@ Partial Public Class eDEarthingNetworkCalculationF
             PECNBOverAllResistanceTT.Value = eDRow("Non Burial Overall Resistance")
         End If
 
-        If IsNothing(eDRow("Remarks")) Then
-            '-----No Code-----'
+        If IsDBNull(eDRow("Remarks")) Then
+            RemarksT.Text = ""
         Else
             RemarksT.Text = eDRow("Remarks")
         End If

@@ -37,6 +37,7 @@ Partial Public Class eDEarthingNetworkCalculationF
         ' worksheet cells. Excel 8.0 is the .xls format of the template.
         dradaRioReportXLSConnection = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
         ' One design is stored as several rows sharing a Design ID, one per buried or non-buried
         ' conductor entry. Header, soil, electrode and total fields are read from the first
         ' matching row only.
@@ -262,8 +263,10 @@ Partial Public Class eDEarthingNetworkCalculationF
         dradaRioReportExcelCellWrite("ES", "C85", dradaRioRecordRow(0)("Total Heat Dissipation Area"))
         dradaRioReportExcelCellWrite("ES", "F89", dradaRioRecordRow(0)("Earthing Scheme"))
         ' The workbook is written through this connection, and closing it releases the file before
-        ' the success message is shown.
-        dradaRioReportXLSConnection.Close()
+        ' the success message is shown, or when a write fails.
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Asterisk, "Ok")
     End Sub
 
