@@ -77,6 +77,7 @@ Partial Public Class eDGridEarthingIEEE802013F
             dradaRioComboNewWidth = CInt(dradaRioComboGraphics.MeasureString(dradaRioComboBox.Items(dradaRioComboNum).ToString, dradaRioComboFont).Width) + dradaRioComboVScrollWidth
             If dradaRioComboWdth < dradaRioComboNewWidth Then dradaRioComboWdth = dradaRioComboNewWidth
         Next dradaRioComboNum
+        dradaRioComboGraphics.Dispose()
         dradaRioComboBox.DropDownWidth = dradaRioComboWdth
     End Sub
 

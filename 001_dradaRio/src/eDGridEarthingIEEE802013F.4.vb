@@ -219,7 +219,7 @@ Partial Public Class eDGridEarthingIEEE802013F
         OIterationDistanceStartT.Text = eDRow("Option Conductor Spacing Iteration Distance Starts")
         OIterationStepT.Value = eDRow("Option Conductor Spacing Iteration step")
 
-        If Not IsNothing(eDRow("Remarks")) Then RemarksT.Text = eDRow("Remarks")
+        RemarksT.Text = Convert.ToString(eDRow("Remarks"))
 
         ' The summary controls are filled from the TT controls set above, so this block has to
         ' stay after them.
@@ -289,8 +289,7 @@ Partial Public Class eDGridEarthingIEEE802013F
             If eDResponse = DialogResult.Yes Then dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Grid Earthing Design IEEE:80").Select("[Design ID]='" & DesignIDT.Text.Replace("'", "''") & "'") Else Exit Sub
         Else
             ' The new row starts with column defaults and is filled by eDSaveProjectParameters.
-            ' dradaRioRecordRow must already hold at least one element for this assignment.
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Grid Earthing Design IEEE:80").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Grid Earthing Design IEEE:80").Rows.Add()}
         End If
 
         eDSaveProjectParameters(dradaRioRecordRow(0))
