@@ -20,13 +20,14 @@ Partial Public Class eDNGRSizingCalculationF
             File.Create(eDMainF.eDOpenDlg.Tag).Close()
         End If
 
-        ' Each save appends a fresh row instead of reusing one.
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.tables("NGR Sizing").rows.Add
+        ' The file gets a copy of the table's columns only, so it holds this calculation alone and
+        ' the project's table is left as it was.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.tables("NGR Sizing").Clone()
+        dradaRioRecordRow(0) = eDSaveTable.rows.Add
 
         eDSaveProjectParameters(dradaRioRecordRow(0))
 
-        ' Writes every row in the table, so rows added by earlier saves land in this file too.
-        dradaRioProjectToolsDataSet.tables("NGR Sizing").WriteXml(eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
 
         Me.TextExtra = ""
         Me.Tag = "Data Modified"
