@@ -129,8 +129,9 @@ Partial Public Class eDNeutral_IS3043F
         PECShapeT.WatermarkText = eDRow("Resulting Shape")
         PECAreaTT.Value = eDRow("Resulting Cross Section Area")
         PECSizeTT.Text = eDRow("Size")
-        ' A null Remarks leaves the box's current text unchanged.
+        ' A null Remarks empties the box.
         If IsDBNull(eDRow("Remarks")) Then
+            RemarksT.Text = ""
         Else
             RemarksT.Text = eDRow("Remarks")
         End If
@@ -256,6 +257,7 @@ Partial Public Class eDNeutral_IS3043F
         ' keeps row 1 as data, so cells are addressed purely by A1 references.
         dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
 
         ' The report is built from the saved row, not from the form. Edits not yet saved do not
         ' appear.
@@ -311,7 +313,9 @@ Partial Public Class eDNeutral_IS3043F
         dradaRioReportExcelCellWrite("EarthSizingIS3043", "B30", dradaRioRecordRow(0)("Resulting Size"))
         dradaRioReportExcelCellWrite("EarthSizingIS3043", "B31", dradaRioRecordRow(0)("Resulting Shape"))
         dradaRioReportExcelCellWrite("EarthSizingIS3043", "B32", dradaRioRecordRow(0)("Resulting Cross Section Area"))
-        dradaRioReportXLSConnection.Close()
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
 
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
 
