@@ -86,4 +86,55 @@ Public Class eDEarthResistivityCalculationFTests
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub InsertWithNoSpacingSelectedLeavesTheGridAsItIs()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpen()
+                         eDAddSpacing(f, 2, 10, 12, 11, 9, 10, 12, 11, 9)
+                         f.DirectionDataGridIP.ClearSelection()
+                         f.InsertDataBS.PerformClick()
+                         f.DirectionInsertB.PerformClick()
+                         Assert.Equal(1, f.DirectionDataGridIP.Rows.Count)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ADesignWithoutRemarksOpensAndScratchWorkHoldsTheCalculationAlone()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpen()
+                         eDAddSpacing(f, 2, 10, 12, 11, 9, 10, 12, 11, 9)
+                         eDAddSpacing(f, 4, 20, 20, 20, 20, 20, 20, 20, 20)
+                         f.ResultB.PerformClick()
+                         f.DesignIDT.Text = "er2" : f.EquipmentIDT.Text = "YARD-2"
+                         f.SaveB.PerformClick()
+                         Dim eDTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Earth Resistivity Measurement Method")
+                         ' a stored design with no remarks opens with an empty Remarks box
+                         For Each eDRow In eDTable.Select("[Design ID]='ER2'")
+                             eDRow("Remarks") = DBNull.Value
+                         Next
+                         f.RemarksT.Text = "another design's remarks"
+                         eDSelectSaved(f.SavedDataGridT, "ER2")
+                         f.OpenB.PerformClick()
+                         Assert.Equal("", f.RemarksT.Text)
+                         Assert.Equal(2, f.DirectionDataGridIP.Rows.Count)
+                         ' scratch work: the file holds this calculation's two spacings alone, and the project's table is left as it was
+                         f.DesignIDT.Text = "ER3"
+                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDSoil" & Guid.NewGuid().ToString("N") & ".eDx")
+                         eDAnswerFileDialog(eDScratch)
+                         f.eDSaveProject.PerformClick()
+                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Assert.Equal(2, eDSaved.Tables(0).Rows.Count)
+                         Assert.Equal(2, eDTable.Select("[Design ID]='ER2'").Length)
+                         Assert.Empty(eDTable.Select("[Design ID]='ER3'"))
+                         f.DirectionDataGridIP.Rows.Clear()
+                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
+                         f.eDOpenProject.PerformClick()
+                         Assert.Equal("ER3", f.DesignIDT.Text)
+                         Assert.Equal(2, f.DirectionDataGridIP.Rows.Count)
+                         Assert.Equal(125.134338, CDbl(f.DirectionDataGridIP.Rows(0).Cells("AvrgResistanceGT").Value), 5)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
 End Class
