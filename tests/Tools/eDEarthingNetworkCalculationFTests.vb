@@ -105,4 +105,58 @@ Public Class eDEarthingNetworkCalculationFTests
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub TheAboveGroundConductorCountIsTheOneEnteredForIt()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpen()
+                         eDFind(f, "PECNBResiAt20T").Value = 1.724
+                         f.AddPECNB.PerformClick()
+                         f.PECNBDataGrid.ClearSelection()
+                         f.PECNBDataGrid.Rows(0).Selected = True
+                         ' Change: four conductors, 1.724 x 100 / 1e6 x 100 m / 50.3 sq mm / 4 = 8.5686e-5 ohm
+                         eDFind(f, "PECNBNoOfConductorT").Value = 4
+                         f.ChangePECNB.PerformClick()
+                         Assert.Equal(4, CDbl(f.PECNBDataGrid.Rows(0).Cells("PECNBNoofPECGT").Value))
+                         Assert.Equal(0.0000856858, CDbl(f.PECNBDataGrid.Rows(0).Cells("PECNBResistanceGT").Value), 9)
+                         ' Insert: one conductor, in a new row before the selected one
+                         eDFind(f, "PECNBNoOfConductorT").Value = 1
+                         f.InsertPECNB.PerformClick()
+                         Assert.Equal(2, f.PECNBDataGrid.Rows.Count)
+                         Assert.Equal(1, CDbl(f.PECNBDataGrid.Rows(0).Cells("PECNBNoofPECGT").Value))
+                         ' with no row selected, Insert and Change leave the grid as it is
+                         f.PECNBDataGrid.ClearSelection()
+                         f.InsertPECNB.PerformClick()
+                         f.ChangePECNB.PerformClick()
+                         Assert.Equal(2, f.PECNBDataGrid.Rows.Count)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ScratchWorkHoldsTheCalculationAloneAndOpensAgain()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpen()
+                         f.ResultB.PerformClick()
+                         f.DesignIDT.Text = "EN3" : f.EquipmentIDT.Text = "SS-3"
+                         f.SaveB.PerformClick()
+                         Dim eDTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Earthing Network Calculation")
+                         Dim eDStored As Integer = eDTable.Select("[Design ID]='EN3'").Length
+                         f.DesignIDT.Text = "EN4"
+                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDNetwork" & Guid.NewGuid().ToString("N") & ".eDx")
+                         eDAnswerFileDialog(eDScratch)
+                         f.eDSaveProject.PerformClick()
+                         ' the file holds this calculation alone, and the project's table is left as it was
+                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Assert.All(eDSaved.Tables(0).Rows.Cast(Of DataRow)(), Sub(r) Assert.Equal("EN4", r("Design ID")))
+                         Assert.Equal(eDStored, eDTable.Select("[Design ID]='EN3'").Length)
+                         Assert.Empty(eDTable.Select("[Design ID]='EN4'"))
+                         eDFind(f, "SoilResistivityT").Value = 60
+                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
+                         f.eDOpenProject.PerformClick()
+                         Assert.Equal("EN4", f.DesignIDT.Text)
+                         Assert.Equal(25, eDFind(f, "SoilResistivityT").Value)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
 End Class
