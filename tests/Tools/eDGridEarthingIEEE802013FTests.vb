@@ -78,4 +78,31 @@ Public Class eDGridEarthingIEEE802013FTests
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ScratchWorkHoldsTheCalculationAloneAndOpensAgain()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpen()
+                         f.SoilResistivityT.Value = 50
+                         f.ResultB.PerformClick()
+                         f.DesignIDT.Text = "ge2" : f.EquipmentIDT.Text = "SS-2"
+                         f.SaveB.PerformClick()
+                         Dim eDTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Grid Earthing Design IEEE:80")
+                         f.DesignIDT.Text = "GE3"
+                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDGrid" & Guid.NewGuid().ToString("N") & ".eDx")
+                         eDAnswerFileDialog(eDScratch)
+                         f.eDSaveProject.PerformClick()
+                         ' the file holds this calculation alone, and the project's table is left as it was
+                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Assert.Equal("GE3", eDSaved.Tables(0).Rows.Cast(Of DataRow)().Single()("Design ID"))
+                         Assert.Single(eDTable.Select("[Design ID]='GE2'"))
+                         Assert.Empty(eDTable.Select("[Design ID]='GE3'"))
+                         f.SoilResistivityT.Value = 60
+                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
+                         f.eDOpenProject.PerformClick()
+                         Assert.Equal("GE3", f.DesignIDT.Text)
+                         Assert.Equal(50, f.SoilResistivityT.Value)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
 End Class
