@@ -68,4 +68,46 @@ Public Class eDNGRSizingCalculationFTests
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub AGeneratorIsSizedWithItsHiddenLVSideEmptyAndKeepsNoLVFaultCurrent()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         Assert.True(f.AllowedFaultCurrentALVTT.Value > 0)
+                         f.DeviceT.SelectedIndex = 1
+                         f.VoltageLVT.Text = "" : f.AllowedFaultCurrentLVT.Text = ""
+                         f.ResultB.PerformClick()
+                         Dim eDHV As Double = 2000 / (Math.Sqrt(3) * 11)
+                         Assert.True(f.ResultsTabT.Enabled)
+                         Assert.Equal(11000 / (Math.Sqrt(3) * eDHV), f.NGRHVTT.Value, 6)
+                         Assert.Equal(0.0, f.AllowedFaultCurrentALVTT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ScratchWorkHoldsTheCalculationAloneAndOpensAgain()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "ngr2" : f.EquipmentIDT.Text = "TR-2"
+                         f.SaveB.PerformClick()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("NGR Sizing")
+                         f.DesignIDT.Text = "NGR3"
+                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDNGR" & Date.Now.Ticks & ".eDx")
+                         eDAnswerFileDialog(eDScratch)
+                         f.eDSaveProject.PerformClick()
+                         ' the file holds this calculation alone, and the project's table is left as it was
+                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Assert.Equal("NGR3", eDSaved.Tables(0).Rows.Cast(Of DataRow)().Single()("Design ID"))
+                         Assert.Single(eDTable.Select("[Design ID]='NGR2'"))
+                         Assert.Empty(eDTable.Select("[Design ID]='NGR3'"))
+                         f.RatingT.Value = 1000
+                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
+                         f.eDOpenProject.PerformClick()
+                         Assert.Equal("NGR3", f.DesignIDT.Text)
+                         Assert.Equal(2000, f.RatingT.Value)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
 End Class
