@@ -73,4 +73,52 @@ Public Class eDNeutral_IS3043FTests
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub NoCorrosionAllowanceOrAFinalTemperatureNotAboveTheInitialIsRefused()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         Assert.True(f.SavedTabT.Enabled)
+                         eDAnswerDialogs(eTaskDialogResult.Ok)
+                         f.CorrosionAllowanceT.Value = 0
+                         f.ResultB.PerformClick()
+                         eDWait(300)
+                         Assert.Contains(eDDialogTexts, Function(t) t.Contains("Enter Corrosion Allowance"))
+                         Assert.False(f.SavedTabT.Enabled)
+                         f.CorrosionAllowanceT.Value = 10
+                         f.FinalTemperatureT.Value = f.InitialTemperatureT.Value
+                         f.ResultB.PerformClick()
+                         eDWait(300)
+                         Assert.Contains(eDDialogTexts, Function(t) t.Contains("Final Temperature Must Be More Than Initial Temperature"))
+                         Assert.False(f.SavedTabT.Enabled)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ScratchWorkHoldsTheCalculationAloneAndOpensAgain()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "pen2" : f.EquipmentIDT.Text = "TR-2"
+                         f.SaveB.PerformClick()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Neutral Earthing Conductor Sizing IS:3043")
+                         f.DesignIDT.Text = "PEN3"
+                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDPEN" & Date.Now.Ticks & ".eDx")
+                         eDAnswerFileDialog(eDScratch)
+                         f.eDSaveProject.PerformClick()
+                         ' the file holds this calculation alone, and the project's table is left as it was
+                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Assert.Equal("PEN3", eDSaved.Tables(0).Rows.Cast(Of DataRow)().Single()("Design ID"))
+                         Assert.Single(eDTable.Select("[Design ID]='PEN2'"))
+                         Assert.Empty(eDTable.Select("[Design ID]='PEN3'"))
+                         Dim eDCurrent As Double = f.ShortCircuitCurrentT.Value
+                         f.ShortCircuitCurrentT.Value = 20
+                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
+                         f.eDOpenProject.PerformClick()
+                         Assert.Equal("PEN3", f.DesignIDT.Text)
+                         Assert.Equal(eDCurrent, f.ShortCircuitCurrentT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
 End Class
