@@ -10,7 +10,11 @@ Partial Public Class eDLightningProtectionIECF
 
             ' Rnd() returns a value in [0, 1), so this gives 100 to 999. It is appended as text to
             ' the copied ID, so "A12" with 457 becomes "A12457".
+            Randomize()
             Dim dradaRioDuplicateID As Integer = Int((999 - 100 + 1) * Rnd() + 100)
+            Do While dradaRioProjectToolsDataSet.Tables("Lightning Protection Risk Assessment IEC:62305").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & dradaRioDuplicateID, "'", "''") & "'").Length > 0
+                dradaRioDuplicateID = Int((999 - 100 + 1) * Rnd() + 100)
+            Loop
 
             If (dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Asterisk, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes) Then
                 dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Lightning Protection Risk Assessment IEC:62305").Rows.Add()
