@@ -43,7 +43,7 @@ Partial Public Class eDLightningProtectionISF
 
         '---------------------------------------------------------------------------------------------------------------'
 
-        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Lightning Protection Risk Assessment IS:2309").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Lightning Protection Risk Assessment IS:2309").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
 
         dradaRioReportExcelCellWrite("LPIS2309", "A1", "Licensee : " & dradaRioLicenseeName)
         dradaRioReportExcelCellWrite("LPIS2309", "A2", "Phone : " & dradaRioContactNo)
@@ -151,7 +151,11 @@ Partial Public Class eDLightningProtectionISF
 
             ' Rnd returns a value from 0 up to but not including 1, so this gives a whole number
             ' from 100 to 999. For example, Rnd = 0.5 gives Int(550) = 550.
+            Randomize()
             Dim RandomNumber As Int32 = CInt(Int(900 * Rnd() + 100))
+            Do While dradaRioProjectToolsDataSet.Tables("Lightning Protection Risk Assessment IS:2309").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value & RandomNumber).Replace("'", "''") & "'").Length > 0
+                RandomNumber = CInt(Int(900 * Rnd() + 100))
+            Loop
 
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then
 
@@ -161,7 +165,7 @@ Partial Public Class eDLightningProtectionISF
 
                 ' The new row is still blank when the Select runs, so the filter finds the source
                 ' row. The values must be copied before the Design ID is changed on the next line.
-                dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Lightning Protection Risk Assessment IS:2309").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")(0).ItemArray.ToArray
+                dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Lightning Protection Risk Assessment IS:2309").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")(0).ItemArray.ToArray
 
                 ' The copy's ID is the source ID with the three-digit number joined on, so "LP-01"
                 ' with 550 becomes "LP-01550".
@@ -190,7 +194,7 @@ Partial Public Class eDLightningProtectionISF
 
                 ' The record is found again by the Design ID of the current grid row, not by the
                 ' grid row's index.
-                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Lightning Protection Risk Assessment IS:2309").Select("[Design ID]='" & Me.SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Lightning Protection Risk Assessment IS:2309").Select("[Design ID]='" & Convert.ToString(Me.SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
                 ' Delete on a row loaded from storage only marks it deleted until changes are
                 ' accepted. On a row added this session it removes the row at once.
                 dradaRioRecordRow(0).Delete()
