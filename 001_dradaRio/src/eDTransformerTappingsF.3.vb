@@ -32,8 +32,8 @@ Partial Public Class eDTransformerTappingsF
         TrVGD.Rows(TrVGD.Rows.Count - 1).Cells("SecondaryVoltageGT").Value = eDRow("Grid Secondary Voltage")
         TrVGD.Rows(TrVGD.Rows.Count - 1).Cells("PrimaryCurrentGT").Value = eDRow("Grid Primary Current")
 
-        If IsNothing(eDRow("Remarks")) Then
-            Exit Sub
+        If IsNothing(eDRow("Remarks")) OrElse IsDBNull(eDRow("Remarks")) Then
+            RemarksT.Text = ""
         Else : RemarksT.Text = eDRow("Remarks")
         End If
     End Sub
@@ -122,6 +122,7 @@ Partial Public Class eDTransformerTappingsF
         ' HDR=NO keeps the first row as data so cells can be addressed directly.
         dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
         dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Transformer Tapping").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
         dradaRioReportExcelCellWrite("TransformerTapping", "A1", "Licensee : " & dradaRioLicenseeName)
         dradaRioReportExcelCellWrite("TransformerTapping", "A2", "Phone : " & dradaRioContactNo)
@@ -152,7 +153,9 @@ Partial Public Class eDTransformerTappingsF
             eDCellNo += 1
         Next
 
-        dradaRioReportXLSConnection.Close()
+        Finally
+            dradaRioReportXLSConnection.Close()
+        End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!")
     End Sub
 
@@ -164,7 +167,11 @@ Partial Public Class eDTransformerTappingsF
                 Dim eDCopyRow() As DataRow = dradaRioProjectToolsDataSet.Tables("Transformer Tapping").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
                 ' Rnd returns a value in [0,1), so NNo falls in 100 to 999. For example, 0.4711
                 ' gives Int(423.99 + 100) = 523.
+                Randomize()
                 Dim NNo As Integer : NNo = CInt(Int((900 * Rnd()) + 100))
+                Do While dradaRioProjectToolsDataSet.Tables("Transformer Tapping").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value & NNo).Replace("'", "''") & "'").Length > 0
+                    NNo = CInt(Int((900 * Rnd()) + 100))
+                Loop
                 For Each eDRow As DataRow In eDCopyRow
                     dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Transformer Tapping").Rows.Add()
                     ' ItemArray copies every column, including the old Design ID, which the next
@@ -213,11 +220,11 @@ Partial Public Class eDTransformerTappingsF
             Exit Sub
         End If
         Try
-            Dim eDOpenProjectXMLTR As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString())
-            ' With no resolver, external DTDs and entities in the chosen file are not fetched.
-            eDOpenProjectXMLTR.XmlResolver = Nothing
-            eDOpenProjectDS.ReadXml(eDOpenProjectXMLTR)
-            eDOpenProjectXMLTR.Close()
+            Using eDOpenProjectXMLTR As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString())
+                ' With no resolver, external DTDs and entities in the chosen file are not fetched.
+                eDOpenProjectXMLTR.XmlResolver = Nothing
+                eDOpenProjectDS.ReadXml(eDOpenProjectXMLTR)
+            End Using
             ' Only the first table name is checked. It must match the table name that
             ' eDSaveProject writes.
             If eDOpenProjectDS.Tables(0).TableName = "Transformer Tapping" Then
@@ -246,13 +253,14 @@ Partial Public Class eDTransformerTappingsF
         Else
             System.IO.File.Create(eDMainF.eDOpenDlg.Tag).Close()
         End If
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Transformer Tapping").Clone()
         For R = 0 To TrVGD.Rows.Count - 1
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Transformer Tapping").Rows.Add
+            dradaRioRecordRow(0) = eDSaveTable.Rows.Add
             eDSaveProjectParameters(dradaRioRecordRow(0), R)
         Next
-        ' The whole shared table is written, so the scratch file holds every design in it, not
-        ' only the one on screen.
-        dradaRioProjectToolsDataSet.Tables("Transformer Tapping").WriteXml(eDMainF.eDOpenDlg.Tag)
+        ' Only the design on screen is written, from an empty copy of the shared table, so the
+        ' shared table gains no rows.
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         TextExtra = ""
         Tag = "Data Modified"
         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!")
