@@ -279,7 +279,8 @@ Partial Public Class eDTransformerLossCapitalisationF
     LoadDataGT.Rows(LoadDataGT.Rows.Count - 1).Cells("CULossGT").Value = eDRow("Cu Loss (kW)")
     LoadDataGT.Rows(LoadDataGT.Rows.Count - 1).Cells("AUXLossGT").Value = eDRow("Aux Loss (kW)")
     LoadDataGT.Rows(LoadDataGT.Rows.Count - 1).Cells("QuotedPriceGT").Value = eDRow("Quoted Price (Rs)")
-    If IsNothing(eDRow("Remarks")) Then
+    If IsNothing(eDRow("Remarks")) OrElse IsDBNull(eDRow("Remarks")) Then
+      RemarksT.Text = ""
     Else
       RemarksT.Text = eDRow("Remarks")
     End If

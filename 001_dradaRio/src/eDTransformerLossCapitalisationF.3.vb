@@ -27,9 +27,10 @@ Partial Public Class eDTransformerLossCapitalisationF
             ' addressed by plain references such as A1.
             dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
             dradaRioReportXLSConnection.Open()
+            Try
             ' Every row sharing the Design ID is one transformer offer of the same calculation.
             ' The header and input cells are taken from the first row only.
-            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Transformer Losses Capitalization").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Transformer Losses Capitalization").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
             dradaRioReportExcelCellWrite("TR", "A1", "Licensee : " + dradaRioLicenseeName)
             dradaRioReportExcelCellWrite("TR", "A2", "Phone : " + dradaRioContactNo)
             dradaRioReportExcelCellWrite("TR", "C2", "email : " + dradaRioEmailID)
@@ -65,7 +66,9 @@ Partial Public Class eDTransformerLossCapitalisationF
                 dradaRioReportExcelCellWrite("TR", "I" + eDCellNo.ToString, dradaRioRecordRow(i)("Capitalised Cost (Rs)"))
                 eDCellNo += 1
             Next
-            dradaRioReportXLSConnection.Close()
+            Finally
+                dradaRioReportXLSConnection.Close()
+            End Try
             dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
         Else
             dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Select/Save Calculation To Initiate Report Creating Process", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
@@ -80,10 +83,14 @@ Partial Public Class eDTransformerLossCapitalisationF
         Dim CopyIndex As Integer
         If SavedDataGridT.SelectedRows.Count = 1 Then
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then
-                Dim dtCopyDesignRows As DataRow() = dradaRioProjectToolsDataSet.Tables("Transformer Losses Capitalization").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+                Dim dtCopyDesignRows As DataRow() = dradaRioProjectToolsDataSet.Tables("Transformer Losses Capitalization").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
                 ' Rnd() is in [0, 1), so the suffix is 100 to 999. For example, "TR01" becomes
                 ' something like "TR01457".
+                Randomize()
                 CopyIndex = CInt(Int(900 * Rnd() + 100))
+                Do While dradaRioProjectToolsDataSet.Tables("Transformer Losses Capitalization").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value & CopyIndex).Replace("'", "''") & "'").Length > 0
+                    CopyIndex = CInt(Int(900 * Rnd() + 100))
+                Loop
                 ' All rows get the same suffix, so the copied offers stay grouped under one new
                 ' ID.
                 For Each dtCopyDesignRow As DataRow In dtCopyDesignRows
@@ -110,7 +117,7 @@ Partial Public Class eDTransformerLossCapitalisationF
     Private Sub DeleteB_Click(sender As System.Object, e As System.EventArgs) Handles DeleteB.Click
         If SavedDataGridT.SelectedRows.Count = 1 Then
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(8), "Delete Calculation?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Permanently Deletes Calculation", Nothing, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
-                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Transformer Losses Capitalization").Select("[Design ID]='" & SavedDataGridT.SelectedRows(0).Cells("DesignID").Value & "'")
+                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Transformer Losses Capitalization").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.SelectedRows(0).Cells("DesignID").Value).Replace("'", "''") & "'")
                 For i = 0 To dradaRioRecordRow.Length - 1
                     ' DataRow.Delete only marks rows that already existed as deleted until changes
                     ' are accepted. Rows added since then are removed at once.
@@ -259,12 +266,13 @@ Partial Public Class eDTransformerLossCapitalisationF
         strProjectCalculationFileName = dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation")
         If strProjectCalculationFileName = "" Then Exit Sub
         Try
-            Dim nReader As New System.Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
-            ' DTDs are prohibited and no resolver is set, so no external entity is fetched. A file
-            ' containing a DTD throws and is reported as an invalid file.
-            nReader.DtdProcessing = System.Xml.DtdProcessing.Prohibit
-            nReader.XmlResolver = Nothing
-            Call dradaRioProjectOpenDataSet.ReadXml(nReader)
+            Using nReader As New System.Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+                ' DTDs are prohibited and no resolver is set, so no external entity is fetched. A file
+                ' containing a DTD throws and is reported as an invalid file.
+                nReader.DtdProcessing = System.Xml.DtdProcessing.Prohibit
+                nReader.XmlResolver = Nothing
+                Call dradaRioProjectOpenDataSet.ReadXml(nReader)
+            End Using
             ' Only the first table's name is checked to recognise a calculation file.
             If dradaRioProjectOpenDataSet.Tables(0).TableName = "Transformer Losses Capitalization" Then
                 For i = 0 To dradaRioProjectOpenDataSet.Tables(0).Rows.Count - 1

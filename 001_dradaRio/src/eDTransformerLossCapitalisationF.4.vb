@@ -50,15 +50,16 @@ Partial Public Class eDTransformerLossCapitalisationF
             System.IO.File.Create(eDMainF.eDOpenDlg.Tag).Close()
         End If
 
-        ' One new table row is added per grid row and filled from grid row I. An empty grid adds
-        ' none.
+        ' One new row is added per grid row to an empty copy of the shared table and filled from
+        ' grid row I. An empty grid adds none.
+        Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Transformer Losses Capitalization").Clone()
         For I = 0 To LoadDataGT.Rows.Count - 1 Step 1
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Transformer Losses Capitalization").Rows.Add()
+            dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
             eDSaveProjectParameters(dradaRioRecordRow(0), I)
         Next
 
-        ' WriteXml writes every row the table holds, not only the rows added above.
-        dradaRioProjectToolsDataSet.Tables("Transformer Losses Capitalization").WriteXml(eDMainF.eDOpenDlg.Tag)
+        ' WriteXml writes only the rows added above.
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         TextExtra = ""
         Tag = "Data Modified"
 
