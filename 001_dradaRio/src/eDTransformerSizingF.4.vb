@@ -57,6 +57,7 @@ Partial Public Class eDTransformerSizingF
             dradaRioComboNewWidth = CInt(dradaRioComboGraphics.MeasureString(dradaRioComboBox.Items(x).ToString(), dradaRioComboFont).Width) + dradaRioComboVScrollWidth
             If dradaRioComboWdth < dradaRioComboNewWidth Then dradaRioComboWdth = dradaRioComboNewWidth
         Next
+        dradaRioComboGraphics.Dispose()
 
         dradaRioComboBox.DropDownWidth = dradaRioComboWdth
 

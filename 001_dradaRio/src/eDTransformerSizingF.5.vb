@@ -143,7 +143,7 @@ Partial Public Class eDTransformerSizingF
         ' The ID is upper-cased before the duplicate check, so each save of an ID is stored in one
         ' form.
         DesignIDT.Text = DesignIDT.Text.ToUpper
-        If dradaRioProjectToolsDataSet.Tables("Transformer Sizing").Select("[Design ID]='" & DesignIDT.Text & "'").Length > 0 Then
+        If dradaRioProjectToolsDataSet.Tables("Transformer Sizing").Select("[Design ID]='" & DesignIDT.Text.Replace("'", "''") & "'").Length > 0 Then
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Design ID  [" & DesignIDT.Text & "]  Already Exists !!! Overwrite Design?",
                               MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox",
                               False, "Overwrite Will Replace Old Calculation", Nothing, MessageBoxIcon.Asterisk) =
@@ -152,13 +152,13 @@ Partial Public Class eDTransformerSizingF
                 ' Overwriting removes both the panel rows and the feeder rows of this Design ID
                 ' before the new ones are imported.
                 eDDataView = New DataView(dradaRioProjectToolsDataSet.Tables("Transformer Sizing"))
-                eDDataView.RowFilter = "[Design ID] ='" & DesignIDT.Text & "'"
+                eDDataView.RowFilter = "[Design ID] ='" & DesignIDT.Text.Replace("'", "''") & "'"
                 For Each R As DataRowView In eDDataView
                     R.Delete()
                 Next
 
                 eDDataView = New DataView(dradaRioProjectToolsDataSet.Tables("Transformer Sizing - Feeder Data"))
-                eDDataView.RowFilter = "[Design ID] ='" & DesignIDT.Text & "'"
+                eDDataView.RowFilter = "[Design ID] ='" & DesignIDT.Text.Replace("'", "''") & "'"
                 For Each R As DataRowView In eDDataView
                     R.Delete()
                 Next
@@ -225,7 +225,7 @@ Partial Public Class eDTransformerSizingF
         eDCreateNewDiagram()
 
         eDPanelDataTable.Rows.Clear()
-        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Transformer Sizing").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Transformer Sizing").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
         For Each R As DataRow In dradaRioRecordRow
             ' Rows.Add with ItemArray copies values by column position, so both tables need the
             ' same column order.
@@ -236,7 +236,7 @@ Partial Public Class eDTransformerSizingF
         eDOpenProjectParameters(dradaRioRecordRow(0))
 
         eDFeederDataTable.Rows.Clear()
-        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Transformer Sizing - Feeder Data").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Transformer Sizing - Feeder Data").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
         For Each R As DataRow In dradaRioRecordRow
             eDFeederDataTable.Rows.Add(R.ItemArray)
         Next

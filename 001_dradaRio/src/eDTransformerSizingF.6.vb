@@ -52,8 +52,9 @@ Partial Public Class eDTransformerSizingF
             ' format.
             dradaRioReportXLSConnection = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
             dradaRioReportXLSConnection.Open()
+            Try
 
-            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Transformer Sizing").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Transformer Sizing").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
             If dradaRioRecordRow.Count > 0 Then
                 dradaRioReportExcelCellWrite("TRSizing", "A1", "Licensee : " & dradaRioLicenseeName)
                 dradaRioReportExcelCellWrite("TRSizing", "A2", "Phone : " & dradaRioContactNo)
@@ -86,7 +87,7 @@ Partial Public Class eDTransformerSizingF
 
             End If
 
-            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Transformer Sizing - Feeder Data").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Transformer Sizing - Feeder Data").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
             If dradaRioRecordRow.Count > 0 Then
                 ' Feeder rows also start at row 10, in columns K to S, beside the panel rows.
                 eDCellNo = 10
@@ -106,7 +107,9 @@ Partial Public Class eDTransformerSizingF
                 Next
 
             End If
-            dradaRioReportXLSConnection.Close()
+            Finally
+                dradaRioReportXLSConnection.Close()
+            End Try
             dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
         End If
     End Sub
@@ -118,11 +121,15 @@ Partial Public Class eDTransformerSizingF
     Private Sub CreateCopyB_Click(sender As Object, e As EventArgs) Handles CreateCopyB.Click
         If SavedDataGridT.SelectedRows.Count = 1 Then
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = DialogResult.Yes Then
-                Dim eDSelectedRows() As DataRow = dradaRioProjectToolsDataSet.Tables("Transformer Sizing").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+                Dim eDSelectedRows() As DataRow = dradaRioProjectToolsDataSet.Tables("Transformer Sizing").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
 
                 ' Rnd is in [0, 1), so this gives a whole number from 100 to 999. For example, Rnd
                 ' 0.5 gives Int(450 + 100) = 550.
+                Randomize()
                 Dim eDNewDesignID As Integer = Int((999 - 100 + 1) * Rnd() + 100)
+                Do While dradaRioProjectToolsDataSet.Tables("Transformer Sizing").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDNewDesignID).Replace("'", "''") & "'").Length > 0
+                    eDNewDesignID = Int((999 - 100 + 1) * Rnd() + 100)
+                Loop
                 For Each r As DataRow In eDSelectedRows
                     dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Transformer Sizing").Rows.Add()
                     dradaRioRecordRow(0).ItemArray = r.ItemArray.ToArray()
@@ -132,7 +139,7 @@ Partial Public Class eDTransformerSizingF
                     dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDNewDesignID
                 Next
 
-                eDSelectedRows = dradaRioProjectToolsDataSet.Tables("Transformer Sizing - Feeder Data").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+                eDSelectedRows = dradaRioProjectToolsDataSet.Tables("Transformer Sizing - Feeder Data").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
 
                 For Each r As DataRow In eDSelectedRows
                     dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Transformer Sizing - Feeder Data").Rows.Add()
@@ -156,12 +163,12 @@ Partial Public Class eDTransformerSizingF
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(8), "Delete Calculation?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Permanently Deletes Calculation", Nothing, MessageBoxIcon.Information) = DialogResult.Yes Then
                 ' Rows in both tables are marked deleted, so no feeder rows remain for a removed
                 ' Design ID.
-                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Transformer Sizing").Select("[Design ID]='" & SavedDataGridT.SelectedRows(0).Cells("DesignID").Value & "'")
+                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Transformer Sizing").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.SelectedRows(0).Cells("DesignID").Value).Replace("'", "''") & "'")
                 For x = 0 To dradaRioRecordRow.Length - 1
                     dradaRioRecordRow(x).Delete()
                 Next
 
-                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Transformer Sizing - Feeder Data").Select("[Design ID]='" & SavedDataGridT.SelectedRows(0).Cells("DesignID").Value & "'")
+                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Transformer Sizing - Feeder Data").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.SelectedRows(0).Cells("DesignID").Value).Replace("'", "''") & "'")
                 For x = 0 To dradaRioRecordRow.Length - 1
                     dradaRioRecordRow(x).Delete()
                 Next
@@ -179,7 +186,6 @@ Partial Public Class eDTransformerSizingF
     ''' copies of both tables for a later save.
     ''' </summary>
     Private Sub eDOpenProject_Click(sender As Object, e As EventArgs) Handles eDOpenProject.Click
-        Dim eDScratchReader As XmlTextReader
         Dim eDTable As DataTable
 
         eDDataset = New DataSet
@@ -192,13 +198,13 @@ Partial Public Class eDTransformerSizingF
             Exit Sub
         End If
         Try
-            eDScratchReader = New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
-            ' A file carrying a DTD makes ReadXml throw. It then ends in the Catch with the
-            ' not-a-calculation-file message.
-            eDScratchReader.DtdProcessing = DtdProcessing.Prohibit
+            Using eDScratchReader As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+                ' A file carrying a DTD makes ReadXml throw. It then ends in the Catch with the
+                ' not-a-calculation-file message.
+                eDScratchReader.DtdProcessing = DtdProcessing.Prohibit
 
-            eDDataset.ReadXml(eDScratchReader)
-            eDScratchReader.Close()
+                eDDataset.ReadXml(eDScratchReader)
+            End Using
             eDCreateNewDiagram()
             For Each eDTable In eDDataset.Tables
                 If eDTable.TableName = "Transformer Sizing" Then
