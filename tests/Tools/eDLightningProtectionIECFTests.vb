@@ -89,4 +89,62 @@ Public Class eDLightningProtectionIECFTests
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub AdjacentStructureAndHeritageLossUseTheirOwnFactors()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         ' An adjacent 30 × 20 × 15 m structure surrounded by higher objects (the list's first location, CDJ 0.25).
+                         f.LADJ.Value = 30 : f.WADJ.Value = 20 : f.HADJ.Value = 15
+                         ' Loss of cultural heritage (RT 1E-4), its loss factor LF3 set to 0.1.
+                         eDLightningProtectionISFTests.eDCommit(f.RTOLT, f.RTOLT.Items(2).ToString)
+                         eDLightningProtectionISFTests.eDCommit(f.LF3T, f.LF3T.Items(1).ToString)
+                         Assert.Equal(0.1, f.LF3.Value)
+                         f.ResultB.PerformClick()
+                         Assert.Equal(0.25, f.CDJ.Value)
+                         Dim eDADJ As Double = 30 * 20 + 2 * 45 * 50 + Math.PI * 45 ^ 2
+                         Dim eDNDJ As Double = 0.1 * 30 * eDADJ * 0.25 * 0.2 * 0.000001
+                         Assert.Equal(eDNDJ, f.NDJTT.Value, 15)
+                         ' RP and RF are held at 1 for heritage: D2 = LF3 × NZ/NT; RB = ND × PB × D2, RV = (NL + NDJ) × PV × D2.
+                         Dim eDD2 As Double = 0.1 * 2 / 5
+                         Assert.Equal(eDD2, f.D2HeritageTT.Value, 15)
+                         Dim eDR1 As Double = f.NDTT.Value * 0.02 * eDD2 + (f.NLTT.Value + eDNDJ) * 0.05 * eDD2
+                         Assert.Equal(eDR1, f.R1HeritageTT.Value, 15)
+                         Assert.Equal(If(eDR1 < 0.0001, "STRUCTURE IS PROTECTED", "PROTECTION IS REQUIRED"), f.CONCLUSIONHeritageTT.Text)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AStoredCalculationWithoutRemarksOpensAndScratchWorkHoldsThisCalculationAlone()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Lightning Protection Risk Assessment IEC:62305")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "lpi2" : f.EquipmentIDT.Text = "Substation"
+                         f.SaveB.PerformClick()
+                         ' A stored row with no remarks (a database null) opens, and the remarks typed before are not kept.
+                         eDTable.Select("[Design ID]='LPI2'")(0)("Remarks") = DBNull.Value
+                         f.RemarksT.Text = "typed before"
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "LPI2").Cells(0)
+                         f.OpenB.PerformClick()
+                         Assert.Equal("", f.RemarksT.Text)
+                         ' Scratch work: this calculation saved to a file of its own, with the stored one still in the project.
+                         f.L.Value = 50 : f.ResultB.PerformClick()
+                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDLPIEC" & Date.Now.Ticks & ".eDx")
+                         Dim eDRows As Integer = eDTable.Rows.Count
+                         eDAnswerFileDialog(eDScratch)
+                         f.eDSaveProject.PerformClick()
+                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Assert.Single(eDSaved.Tables(0).Rows)
+                         Assert.Equal(eDRows, eDTable.Rows.Count)
+                         f.L.Value = 40
+                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
+                         f.eDOpenProject.PerformClick()
+                         Assert.Equal(50.0, f.L.Value)
+                         Assert.Contains(eDDialogTexts, Function(t) t.Contains("Project Calculation Opened Successfully"))
+                         eDTable.Select("[Design ID]='LPI2'")(0).Delete()
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
 End Class
