@@ -52,9 +52,12 @@ Public Class eDLightningProtectionISFTests
     Public Sub RefusesUnsetFlashesMeshRoofAndSavesCopiesReportsDeletes()
         eDOnUIThread(Sub()
                          Dim f = eDOpenCalculated()
-                         ' Picking a place shows the flash range and leaves the value for the user to enter.
+                         ' Picking a place shows the flash range and puts the band's mean in the field.
                          eDCommit(f.PlaceCloseToT, "Chennai")
-                         Assert.Equal("Min Value: 1.2" & vbLf & "Max Value: 10" & vbLf & "Mean Value: 0", dradaRio.My.MyProject.Forms.eDMainF.eDFlyTextBody.Text)
+                         Assert.Equal("Min Value: 1.2" & vbLf & "Max Value: 10" & vbLf & "Mean Value: 3.7", dradaRio.My.MyProject.Forms.eDMainF.eDFlyTextBody.Text)
+                         Assert.Equal(3.7, f.LightningFlashesT.Value)
+                         ' The user empties the field.
+                         f.LightningFlashesT.ValueObject = Nothing
                          f.ResultB.PerformClick()
                          Assert.Equal("Null Paramter Is Not Allowed", dradaRio.My.MyProject.Forms.eDMainF.eDFlyTextBody.Text)
                          Assert.False(f.SavedTabT.Enabled)
@@ -92,6 +95,39 @@ Public Class eDLightningProtectionISFTests
                          End Using
                          f.DeleteB.PerformClick()
                          Assert.Equal(0, eDTable.Select("[Design ID]='LP1'").Length)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AStoredCalculationWithoutRemarksOpensAndScratchWorkHoldsThisCalculationAlone()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Lightning Protection Risk Assessment IS:2309")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "lp2" : f.EquipmentIDT.Text = "Admin Block"
+                         f.SaveB.PerformClick()
+                         ' A stored row with no remarks (a database null) opens, and the remarks typed before are not kept.
+                         eDTable.Select("[Design ID]='LP2'")(0)("Remarks") = DBNull.Value
+                         f.RemarksT.Text = "typed before"
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "LP2").Cells(0)
+                         f.OpenB.PerformClick()
+                         Assert.Equal("", f.RemarksT.Text)
+                         ' Scratch work: this calculation saved to a file of its own, with the stored one still in the project.
+                         f.BuildingHeightT.Value = 25 : f.ResultB.PerformClick()
+                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDLPIS" & Date.Now.Ticks & ".eDx")
+                         Dim eDRows As Integer = eDTable.Rows.Count
+                         eDAnswerFileDialog(eDScratch)
+                         f.eDSaveProject.PerformClick()
+                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Assert.Single(eDSaved.Tables(0).Rows)
+                         Assert.Equal(eDRows, eDTable.Rows.Count)
+                         f.BuildingHeightT.Value = 20
+                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
+                         f.eDOpenProject.PerformClick()
+                         Assert.Equal(25.0, f.BuildingHeightT.Value)
+                         Assert.Contains(eDDialogTexts, Function(t) t.Contains("Project Calculation Opened Successfully"))
+                         eDTable.Select("[Design ID]='LP2'")(0).Delete()
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
