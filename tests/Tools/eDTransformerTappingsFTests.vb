@@ -75,4 +75,41 @@ Public Class eDTransformerTappingsFTests
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub AStoredCalculationWithoutRemarksOpensAndScratchWorkHoldsThisCalculationAlone()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated("Primary Side")
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Transformer Tapping")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "tap2" : f.EquipmentIDT.Text = "TR-2"
+                         f.SaveB.PerformClick()
+                         ' Stored rows with no remarks (a database null) open, and the remarks typed before are not kept.
+                         For Each eDRow As DataRow In eDTable.Select("[Design ID]='TAP2'")
+                             eDRow("Remarks") = DBNull.Value
+                         Next
+                         f.RemarksT.Text = "typed before"
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "TAP2").Cells(0)
+                         f.OpenB.PerformClick()
+                         Assert.Equal(7, f.TrVGD.Rows.Count)
+                         Assert.Equal("", f.RemarksT.Text)
+                         ' Scratch work: this calculation's 7 taps saved to a file of their own, with the stored design still in the project.
+                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDTap" & Date.Now.Ticks & ".eDx")
+                         Dim eDRows As Integer = eDTable.Rows.Count
+                         eDAnswerFileDialog(eDScratch)
+                         f.eDSaveProject.PerformClick()
+                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Assert.Equal(7, eDSaved.Tables(0).Rows.Count)
+                         Assert.Equal(eDRows, eDTable.Rows.Count)
+                         f.TrVGD.Rows.Clear() : f.TRkVARatingT.Value = 6000
+                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
+                         f.eDOpenProject.PerformClick()
+                         Assert.Equal(5000.0, f.TRkVARatingT.Value)
+                         Assert.Equal(7, f.TrVGD.Rows.Count)
+                         For Each eDRow As DataRow In eDTable.Select("[Design ID]='TAP2'")
+                             eDRow.Delete()
+                         Next
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
 End Class
