@@ -79,4 +79,36 @@ Public Class eDTransformerLossCapitalisationFTests
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub AStoredCalculationWithoutRemarksOpensAndScratchWorkHoldsThisCalculationAlone()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Transformer Losses Capitalization")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "tlc2" : f.EquipmentIDT.Text = "TR-2"
+                         f.SaveB.PerformClick()
+                         ' A stored row with no remarks (a database null) opens, and the remarks typed before are not kept.
+                         eDTable.Select("[Design ID]='TLC2'")(0)("Remarks") = DBNull.Value
+                         f.RemarksT.Text = "typed before"
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "TLC2").Cells(0)
+                         f.OpenB.PerformClick()
+                         Assert.Equal("", f.RemarksT.Text)
+                         ' Scratch work: this calculation's offer saved to a file of its own, with the stored design still in the project.
+                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDTLC" & Date.Now.Ticks & ".eDx")
+                         Dim eDRows As Integer = eDTable.Rows.Count
+                         eDAnswerFileDialog(eDScratch)
+                         f.eDSaveProject.PerformClick()
+                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Assert.Single(eDSaved.Tables(0).Rows)
+                         Assert.Equal(eDRows, eDTable.Rows.Count)
+                         f.LoadDataGT.Rows.Clear() : f.TransformerRatingT.Value = 2000
+                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
+                         f.eDOpenProject.PerformClick()
+                         Assert.Equal(1000.0, f.TransformerRatingT.Value)
+                         Assert.Equal(1, f.LoadDataGT.Rows.Count)
+                         eDTable.Select("[Design ID]='TLC2'")(0).Delete()
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
 End Class
