@@ -98,4 +98,31 @@ Public Class eDTransformerSizingFTests
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ADesignIDWithAnApostropheSavesOpensReportsAndDeletes()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Transformer Sizing")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "o'neil-1" : f.TransformerIDT.Text = "TR-1"
+                         f.SaveB.PerformClick()
+                         Assert.Equal(2, eDTable.Select("[Design ID]='O''NEIL-1'").Length)
+                         ' Saved again under the same ID, the design overwrites its rows.
+                         f.SaveB.PerformClick()
+                         Assert.Equal(2, eDTable.Select("[Design ID]='O''NEIL-1'").Length)
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "O'NEIL-1").Cells(0)
+                         f.OpenB.PerformClick()
+                         Assert.Equal("MCC-1", f.eDCTV.Nodes(0).Nodes(0).Name)
+                         Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDTRSizing" & Date.Now.Ticks & ".xls")
+                         eDAnswerFileDialog(eDFile)
+                         f.ReportB.PerformClick()
+                         Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
+                             Assert.Equal("Design ID : O'NEIL-1", New HSSFWorkbook(eDStream).GetSheet("TRSizing").GetRow(4).GetCell(0).ToString)
+                         End Using
+                         f.DeleteB.PerformClick()
+                         Assert.Equal(0, eDTable.Select("[Design ID]='O''NEIL-1'").Length)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
 End Class
