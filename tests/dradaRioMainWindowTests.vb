@@ -312,4 +312,20 @@ Public Class dradaRioMainWindowTests
                          Assert.True(eDShown)
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub eDToolsSearchTakesItsTextAsWritten()
+        eDOnUIThread(Sub()
+                         eDStartBehindLicence()
+                         Dim eDMain = dradaRio.My.MyProject.Forms.eDMainF
+                         ' No tool's name holds a bracket or an asterisk: the list empties, and nothing throws.
+                         eDMain.eDToolsTextT.Text = "["
+                         Assert.Equal(0, eDMain.eDToolsList.Rows.Count)
+                         eDMain.eDToolsTextT.Text = "*"
+                         Assert.Equal(0, eDMain.eDToolsList.Rows.Count)
+                         eDMain.eDToolsTextT.Text = "Transformer Tap"
+                         Assert.Equal("Transformer Tapping", eDMain.eDToolsList.Rows.Cast(Of DataGridViewRow).Single().Cells("Tools").Value)
+                         eDMain.eDToolsTextT.Text = ""
+                     End Sub)
+    End Sub
 End Class

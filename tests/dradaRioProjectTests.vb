@@ -129,6 +129,24 @@ Public Class dradaRioProjectTests
     End Sub
 
     <Fact>
+    Public Sub UpgradeAnsweredNoLeavesTheProjectNameAlone()
+        eDOnUIThread(Sub()
+                         Dim m = dradaRio.My.MyProject.Forms.eDMainF
+                         Dim eDFile As String = eDNewProject()
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         m.eDKQAClose.PerformClick()
+                         Dim eDName As String = dradaRioProjectName
+                         ' The user picks a project to upgrade, then answers No.
+                         eDAnswerDialogs(eTaskDialogResult.No)
+                         eDAnswerFileDialog(eDFile, "dradaRio - Open Project", "Open")
+                         m.eDKRGBUpgradeProject.PerformClick()
+                         Assert.Contains(eDDialogTexts, Function(t) t.Contains("Upgrade Project : " & eDFile))
+                         Assert.Equal(eDName, dradaRioProjectName)
+                         Assert.Equal("dradaRio - No Project", m.Text)
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AProjectGivenOnTheCommandLineOpensAtStart()
         ' The program installed in a folder of its own on this (licensed) machine, started with a project file.
         eDOnUIThread(Sub()
