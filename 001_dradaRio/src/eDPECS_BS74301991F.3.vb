@@ -52,6 +52,10 @@ Partial Public Class eDPECS_BS74301991F
             End If
             'Sort The Conductor Shape Selected As Per Increasing Cross Section 
             eDDataTableView.Sort = "[Cross Section Area (sq mm)]"
+            If Double.IsNaN(PECAreaReqdTT.Value) OrElse Double.IsInfinity(PECAreaReqdTT.Value) Then
+                dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Final Temperature Must Be More Than Initial Temperature", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Information : Important Parameter For Calculation", Nothing, MessageBoxIcon.Information)
+                Exit Sub
+            End If
             ' The search starts with one conductor and tries every size in ascending order. If
             ' none is large enough, it adds one parallel conductor and tries again. Because the
             ' count is raised only after the inner loop, Exit Do keeps the count that matched.
@@ -59,10 +63,9 @@ Partial Public Class eDPECS_BS74301991F
             Do
                 For I = 0 To eDDataTableView.Count - 1
                     If Not IsDBNull(eDDataTableView.Item(I).Item("Cross Section Area (sq mm)")) Then
-                        ' The comparison is strict, so a size exactly equal to the required area
-                        ' is passed over. With 70 mm² required, a 70 mm² size is skipped and the
-                        ' next larger one is taken.
-                        If PECAreaReqdTT.Value < PECQtyTT.Value * eDDataTableView.Item(I).Item("Cross Section Area (sq mm)") Then
+                        ' A size exactly equal to the required area is accepted, as in manual
+                        ' mode. With 70 mm² required, a 70 mm² size is taken.
+                        If PECAreaReqdTT.Value <= PECQtyTT.Value * eDDataTableView.Item(I).Item("Cross Section Area (sq mm)") Then
                             PECAreaTT.Value = PECQtyTT.Value * eDDataTableView.Item(I).Item("Cross Section Area (sq mm)")
                             PECSizeTT.Text = eDDataTableView.Item(I).Item("Conductor size")
                             Exit Do
@@ -192,10 +195,7 @@ Partial Public Class eDPECS_BS74301991F
         PECSizeTT.Text = eDRow("Resulting Size")
         PECQtyTT.Value = eDRow("Resulting No Of Earth Conductor")
         PECAreaTT.Value = eDRow("Resulting Cross Section Area")
-        If IsNothing(eDRow("Remarks")) Then
-        Else
-            RemarksT.Text = eDRow("Remarks")
-        End If
+        If IsDBNull(eDRow("Remarks")) Then RemarksT.Text = "" Else RemarksT.Text = eDRow("Remarks")
     End Sub
 
     Private Sub eDProjectCalculationRetrieve()
