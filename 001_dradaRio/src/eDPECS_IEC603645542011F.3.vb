@@ -342,8 +342,8 @@ Partial Public Class eDPECS_IEC603645542011F
             End If
             ' Quantity restarts at 1 on every run instead of continuing from the previous result.
             PECQtyTT.Value = 1
-            ' Sizes are tried smallest first with one conductor; if no single size strictly
-            ' exceeds the required area, the quantity goes up by one and the whole list is scanned
+            ' Sizes are tried smallest first with one conductor; if no single size reaches the
+            ' required area, the quantity goes up by one and the whole list is scanned
             ' again. With areas 50, 70 and 95 and 95.65 required, one conductor fails every row,
             ' and two conductors of 50 give 100, so 50 with quantity 2 is chosen.
             Do
@@ -352,10 +352,9 @@ Partial Public Class eDPECS_IEC603645542011F
                     ' Rows with no cross-section area are skipped and never chosen.
                     If IsDBNull(eDDataTableView(i)("Cross Section Area (sq mm)")) = False Then
                         If eDDataTableView(i)("Cross Section Area (sq mm)") > 0 Then eDAreaFound = True
-                        ' The comparison is strict, so a size whose area exactly equals the
-                        ' required area is not accepted, and the next larger size or quantity is
-                        ' taken instead.
-                        If PECAreaReqdTT.Value < PECQtyTT.Value * eDDataTableView(i)("Cross Section Area (sq mm)") Then
+                        ' A size whose area exactly equals the required area is accepted, as in
+                        ' manual mode.
+                        If PECAreaReqdTT.Value <= PECQtyTT.Value * eDDataTableView(i)("Cross Section Area (sq mm)") Then
                             ' The total area is the quantity times the size's area, which is at
                             ' least the required area.
                             PECAreaTT.Value = PECQtyTT.Value * eDDataTableView(i)("Cross Section Area (sq mm)")
@@ -384,8 +383,7 @@ Partial Public Class eDPECS_IEC603645542011F
             If dradaRioRecordRow.Count > 0 Then
                 ' In manual mode the quantity is the required area divided by the chosen size,
                 ' rounded up. For example, 95.65 / 70 = 1.37 gives 2 conductors and a total of 140
-                ' mm². Here an exact fit gives quantity 1, unlike the strict test in automatic
-                ' mode.
+                ' mm². An exact fit gives quantity 1, as in automatic mode.
                 PECQtyTT.Value = Math.Ceiling(PECAreaReqdTT.Value / dradaRioRecordRow(0)("Cross Section Area (sq mm)"))
                 PECAreaTT.Value = (CDbl(PECQtyTT.Value * dradaRioRecordRow(0)("Cross Section Area (sq mm)")))
             End If

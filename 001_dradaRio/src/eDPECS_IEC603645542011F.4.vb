@@ -199,6 +199,7 @@ Partial Public Class eDPECS_IEC603645542011F
         ' being taken as column names, so cells such as A1 can be written as data.
         dradaRioReportXLSConnection = New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
         ' The report reads the saved row, not the editor controls, so edits that have not been
         ' saved do not appear in it.
         dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEC:60364").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & "", "'", "''") & "'")
@@ -232,7 +233,9 @@ Partial Public Class eDPECS_IEC603645542011F
         dradaRioReportExcelCellWrite("EarthSizing-IEC 60364", "B29", dradaRioRecordRow(0)("Resulting Shape"))
         dradaRioReportExcelCellWrite("EarthSizing-IEC 60364", "B30", dradaRioRecordRow(0)("Resulting Cross Section Area"))
 
+        Finally
         dradaRioReportXLSConnection.Close()
+        End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
     End Sub
     Private Sub CreateCopyB_Click(sender As Object, e As EventArgs) Handles CreateCopyB.Click
