@@ -50,16 +50,16 @@ Partial Public Class eDPECS_IEE1991F
             eDDataTableView.Sort = "[Cross Section Area (sq mm)]"
             PECQtyTT.Value = 1
             ' This relies on at least one row in the view having a positive area; with n
-            ' conductors a row passes once n times its area exceeds the requirement.
+            ' conductors a row passes once n times its area reaches the requirement.
             Do While 1 = 1
                 For I = 0 To eDDataTableView.Count - 1
                     If IsDBNull(eDDataTableView(I)("Cross Section Area (sq mm)")) = False Then
-                        ' The test is strict, so a size exactly equal to the required area is
-                        ' passed over. The quantity rises only after every size fails, so fewer
+                        ' A size exactly equal to the required area is accepted, as in manual
+                        ' mode. The quantity rises only after every size fails, so fewer
                         ' conductors win over a smaller size. Example: required 200 with sizes up
                         ' to 120 fails at one conductor; at two, 2 × 120 = 240 is the first to
                         ' pass.
-                        If PECAreaReqdTT.Value < PECQtyTT.Value * eDDataTableView(I)("Cross Section Area (sq mm)") Then
+                        If PECAreaReqdTT.Value <= PECQtyTT.Value * eDDataTableView(I)("Cross Section Area (sq mm)") Then
                             PECAreaTT.Value = PECQtyTT.Value * eDDataTableView(I)("Cross Section Area (sq mm)")
                             PECSizeTT.Text = eDDataTableView(I)("Conductor size")
                             ' Leaves both the For and the Do loop at once.
@@ -76,7 +76,7 @@ x:          ''Auto Selection Calculation Complete Here .....
             dradaRioRecordRow = dradaRioLibraryDataSet.Tables("ES Earthing Data").Select _
                                       ("[Conductor Size]='" & PECSizeTT.SelectedItem.ToString & "'")
             If dradaRioRecordRow.Count > 0 Then
-                ' Unlike the auto search, an exact fit is accepted here. Example: 53 / 25 = 2.12
+                ' As in the auto search, an exact fit is accepted here. Example: 53 / 25 = 2.12
                 ' rounds up to 3 conductors, 75 mm²; 50 / 25 = 2.0 stays at 2.
                 PECQtyTT.Value = Math.Ceiling(PECAreaReqdTT.Value / dradaRioRecordRow(0)("Cross Section Area (sq mm)"))
                 PECAreaTT.Value = PECQtyTT.Value * dradaRioRecordRow(0)("Cross Section Area (sq mm)")
@@ -148,11 +148,7 @@ x:          ''Auto Selection Calculation Complete Here .....
         PECAreaReqdTT.Value = eDRow("Cross Section Required")
         PECAreaTT.Value = eDRow("Cross Section of Selection Size")
         PECQtyTT.Value = eDRow("No of Conductor")
-        If IsNothing(eDRow("Remarks")) = True Then
-            Return
-        Else
-            RemarksT.Text = eDRow("Remarks")
-        End If
+        If IsDBNull(eDRow("Remarks")) Then RemarksT.Text = "" Else RemarksT.Text = eDRow("Remarks")
     End Sub
     Private Sub eDProjectCalculationRetrieve()
         SavedDataGridT.Rows.Clear()
@@ -177,10 +173,10 @@ x:          ''Auto Selection Calculation Complete Here .....
         ' IDs are stored in upper case, so the overwrite check and later lookups see one spelling.
         DesignIDT.Text = DesignIDT.Text.ToUpper
         ' Overwrite reuses the existing row, so a Design ID is not duplicated by Save.
-        If dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE").Select("[Design ID]='" & DesignIDT.Text & "'").Length > 0 Then
+        If dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE").Select("[Design ID]='" & DesignIDT.Text.Replace("'", "''") & "'").Length > 0 Then
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Design ID  [" & DesignIDT.Text & "]  Already Exists !!! Overwrite Design?", MessageBoxIcon.Question, "NoOk", _
                          "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Overwrite Will Replace Old Calculation", Nothing, MessageBoxIcon.Information) = DialogResult.Yes Then
-                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE").Select("[Design ID]='" & DesignIDT.Text & "'")
+                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE").Select("[Design ID]='" & DesignIDT.Text.Replace("'", "''") & "'")
             Else
                 Exit Sub
             End If
@@ -198,7 +194,7 @@ x:          ''Auto Selection Calculation Complete Here .....
             dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Select Calculation To Open !!!", MessageBoxIcon.Warning, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Check Stored Calculation Location", Nothing, MessageBoxIcon.Information)
             Exit Sub
         End If
-        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("Designid").Value & "'")
+        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("Designid").Value).Replace("'", "''") & "'")
         If dradaRioRecordRow.Count > 0 Then eDOpenProjectParameters(dradaRioRecordRow(0))
         eDTabControl.SelectedIndex = 0
         Me.SavedTabT.Enabled = True
@@ -228,9 +224,10 @@ x:          ''Auto Selection Calculation Complete Here .....
         ' data, so writes can address template cells such as A1.
         dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
         ' The report reads the stored row, not the form, so edits made since the last save are not
         ' exported.
-        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
         dradaRioReportExcelCellWrite("EarthSizingIEE1991", "A1", "Licensee : " & dradaRioLicenseeName)
         dradaRioReportExcelCellWrite("EarthSizingIEE1991", "A2", "Phone : " & dradaRioContactNo)
         dradaRioReportExcelCellWrite("EarthSizingIEE1991", "C2", "email : " & dradaRioEmailID)
@@ -257,7 +254,9 @@ x:          ''Auto Selection Calculation Complete Here .....
         dradaRioReportExcelCellWrite("EarthSizingIEE1991", "B25", dradaRioRecordRow(0)("Resulting Size"))
         dradaRioReportExcelCellWrite("EarthSizingIEE1991", "B26", dradaRioRecordRow(0)("Shape of earth Electrode"))
         dradaRioReportExcelCellWrite("EarthSizingIEE1991", "B27", dradaRioRecordRow(0)("Cross Section of Selection Size"))
+        Finally
         dradaRioReportXLSConnection.Close()
+        End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
     End Sub
 #End Region
@@ -273,7 +272,7 @@ x:          ''Auto Selection Calculation Complete Here .....
         ' The right side is evaluated before the new row is filled, so the Select finds only the
         ' source row. Copying the ItemArray also copies the source Design ID, which is why the
         ' rename must follow.
-        dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")(0).ItemArray.ToArray
+        dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")(0).ItemArray.ToArray
         dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & I
         eDProjectCalculationRetrieve()
         TextExtra = ""
