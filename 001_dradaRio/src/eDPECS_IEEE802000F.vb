@@ -199,6 +199,7 @@ Partial Public Class eDPECS_IEEE802000F
             ' current width.
             If (dradaRioComboWdth < dradaRioComboNewWidth) Then dradaRioComboWdth = dradaRioComboNewWidth
         Next
+        dradaRioComboGraphics.Dispose()
 
         dradaRioComboBox.DropDownWidth = dradaRioComboWdth
     End Sub
@@ -300,18 +301,18 @@ Partial Public Class eDPECS_IEEE802000F
 
             PECQtyTT.Value = 1
 
-            ' Quantity starts at 1. The first size whose total area exceeds the requirement wins.
+            ' Quantity starts at 1. The first size whose total area reaches the requirement wins.
             ' Only when no single size is large enough does the quantity go up by one and the scan
             ' repeat.
             Do
 
                 For Cnt As Integer = 0 To eDDataTableView.Count - 1
                     If IsDBNull(eDDataTableView.Item(Cnt)("Cross Section Area (sq mm)")) = False Then
-                        ' The comparison is strict, so a total area exactly equal to the
-                        ' requirement is not accepted. For example, if 120 is required and the
-                        ' largest size is 95, the quantity becomes 2 and the first size with twice
-                        ' its area above 120 is chosen.
-                        If PECAreaReqdTT.Value < (PECQtyTT.Value * eDDataTableView.Item(Cnt)("Cross Section Area (sq mm)")) Then
+                        ' A total area exactly equal to the requirement is accepted, as in manual
+                        ' mode. For example, if 120 is required and the largest size is 95, the
+                        ' quantity becomes 2 and the first size with twice its area at least 120
+                        ' is chosen.
+                        If PECAreaReqdTT.Value <= (PECQtyTT.Value * eDDataTableView.Item(Cnt)("Cross Section Area (sq mm)")) Then
                             PECAreaTT.Value = PECQtyTT.Value * eDDataTableView.Item(Cnt)("Cross Section Area (sq mm)")
                             PECSizeTT.Text = eDDataTableView.Item(Cnt)("Conductor size")
                             GoTo itemfound
@@ -433,12 +434,9 @@ itemfound:
         PECShapeT.Text = eDRow.Item("PEC Shape")
         PECSizeTT.Text = eDRow.Item("PEC Size")
         PECQtyTT.Value = eDRow.Item("Quentity")
-        PECAreaTT.WatermarkText = eDRow.Item("Cross Section Area")
+        PECAreaTT.Value = eDRow.Item("Cross Section Area")
 
-        If IsNothing(eDRow.Item("Remarks")) Then
-        Else
-            RemarksT.Text = eDRow.Item("Remarks")
-        End If
+        If IsDBNull(eDRow.Item("Remarks")) Then RemarksT.Text = "" Else RemarksT.Text = eDRow.Item("Remarks")
 
     End Sub
 
