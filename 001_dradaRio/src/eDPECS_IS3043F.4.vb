@@ -51,6 +51,10 @@ Partial Public Class eDPECS_IS3043F
             ' The ascending sort makes the first size that passes the smallest one for the current
             ' count.
             eDDataTableView.Sort = "[Cross Section Area (sq mm)]"
+            If Double.IsNaN(PECAreaReqdTT.Value) OrElse Double.IsInfinity(PECAreaReqdTT.Value) Then
+                dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Final Temperature Must Be More Than Initial Temperature", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Information : Important Parameter For Calculation", Nothing, MessageBoxIcon.Information)
+                Exit Sub
+            End If
             PECQtyTT.Value = 1
             ' Tries one conductor of each size, then two, and so on. The loop ends only when some
             ' non-null library area times the count is at least the requirement. For

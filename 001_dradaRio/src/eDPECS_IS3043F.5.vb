@@ -47,6 +47,7 @@ Partial Public Class eDPECS_IS3043F
         If dradaRioCommandCheckBox.Checked = False Then dradaRioExcelInterOp(eDMainF.eDOpenDlg.Tag, 1)
         dradaRioReportXLSConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & eDMainF.eDOpenDlg.Tag & ";Extended Properties='Excel 8.0;HDR=NO'")
         dradaRioReportXLSConnection.Open()
+        Try
         dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IS:3043").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & "", "'", "''") & "'")
         dradaRioReportExcelCellWrite("EarthSizingIS3043", "A1", "Licensee : " & dradaRioLicenseeName)
         dradaRioReportExcelCellWrite("EarthSizingIS3043", "A2", "Phone : " & dradaRioContactNo)
@@ -80,7 +81,9 @@ Partial Public Class eDPECS_IS3043F
         dradaRioReportExcelCellWrite("EarthSizingIS3043", "B30", dradaRioRecordRow(0)("Resulting Size"))
         dradaRioReportExcelCellWrite("EarthSizingIS3043", "B31", dradaRioRecordRow(0)("Resulting Shape"))
         dradaRioReportExcelCellWrite("EarthSizingIS3043", "B32", dradaRioRecordRow(0)("Resulting Cross Section Area"))
+        Finally
         dradaRioReportXLSConnection.Close()
+        End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Generated Sucessfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
     End Sub
 
@@ -88,9 +91,10 @@ Partial Public Class eDPECS_IS3043F
         Dim eDDataSet As New DataSet
         If dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "" Then Return
         Try
-            Dim eDXMLFileReader As New Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+            Using eDXMLFileReader As New Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
             eDXMLFileReader.XmlResolver = Nothing
             eDDataSet.ReadXml(eDXMLFileReader)
+            End Using
             If eDDataSet.Tables(0).TableName <> "Protective Earthing Conductor Sizing IS:3043" Then Throw New InvalidDataException()
             eDOpenProjectParameters(eDDataSet.Tables(0).Rows(0))
         Catch ex As Exception
