@@ -26,10 +26,64 @@ Public Class eDPECS_BS74301991FTests
                          Assert.Equal("25x6MM", f.PECSizeTT.Text)
                          Assert.Equal(1.0, f.PECQtyTT.Value, 6)
                          Assert.Equal(150.0, f.PECAreaTT.Value, 6)
-                         ' A larger phase conductor sets the least protective conductor area.
+                         ' A phase conductor above 35 mm² sets the least protective conductor area at half its
+                         ' section, 150 mm², which one 25 x 6 strip meets exactly.
                          f.PhaseConductorCossSectionT.Value = 300
                          f.ResultB.PerformClick()
-                         Assert.Equal(300.0, f.PECAreaReqdTT.Value, 6)
+                         Assert.Equal(150.0, f.PECAreaReqdTT.Value, 6)
+                         Assert.Equal("25x6MM", f.PECSizeTT.Text)
+                         Assert.Equal(1.0, f.PECQtyTT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LeavingTheHazardousAreaRestoresTheLimitsAndAFallingTemperatureStops()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.OperatingAreaT, "Hazardous")
+                         Assert.Equal(200.0, f.FinalTemperatureT.Value, 6)
+                         ' Back in a non-hazardous area, bare steel again allows 40 -> 500 °C.
+                         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.OperatingAreaT, "Non - Hazardous")
+                         Assert.Equal(500.0, f.FinalTemperatureT.MaxValue, 6)
+                         f.ResultB.PerformClick()
+                         Assert.Equal(78 * Math.Sqrt(Math.Log(702 / 242)), f.KFactorTT.Value, 6)
+                         ' A final temperature below the initial gives no k; Auto stops with a message.
+                         eDAnswerDialogs(eTaskDialogResult.Ok)
+                         f.InitialTemperatureT.Value = 300 : f.FinalTemperatureT.Value = 100
+                         f.ResultB.PerformClick()
+                         Assert.Contains(eDDialogTexts, Function(t) t.Contains("Final Temperature Must Be More Than Initial Temperature"))
+                         Assert.False(f.SavedTabT.Enabled)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ReopensAStoredDesignWithoutRemarksAndScratchWorkAlone()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing BS:7430")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "bs2" : f.EquipmentIDT.Text = "LV-SWB" : f.RemarksT.Text = "Checked"
+                         f.SaveB.PerformClick()
+                         ' A stored design whose remarks are empty (null) in the project data.
+                         f.DesignIDT.Text = "bs3" : f.SaveB.PerformClick()
+                         eDTable.Select("[Design ID]='BS3'")(0)("Remarks") = DBNull.Value
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "BS3").Cells(0)
+                         f.OpenB.PerformClick()
+                         Assert.Equal("BS3", f.DesignIDT.Text)
+                         Assert.Equal("", f.RemarksT.Text)
+                         ' Scratch work while the table holds stored designs: the file holds this design
+                         ' alone, the table is left as it was, and opening the file brings it back.
+                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDPECSBS" & Date.Now.Ticks & ".eDx")
+                         eDAnswerFileDialog(eDScratch)
+                         f.ShortCircuitCurrentT.Value = 12 : Dim eDRows As Integer = eDTable.Rows.Count
+                         f.eDSaveProject.PerformClick()
+                         Assert.Equal(eDRows, eDTable.Rows.Count)
+                         f.ShortCircuitCurrentT.Value = 20
+                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
+                         f.eDOpenProject.PerformClick()
+                         Assert.Equal(12.0, f.ShortCircuitCurrentT.Value, 6)
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
