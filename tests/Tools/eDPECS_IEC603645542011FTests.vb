@@ -38,6 +38,62 @@ Public Class eDPECS_IEC603645542011FTests
     End Sub
 
     <Fact>
+    Public Sub TheLeastAreaTheRestoredLimitsAndAFallingTemperature()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         ' A phase conductor above 35 mm² asks for half its section, 150 mm², which one
+                         ' 25 x 6 strip meets exactly.
+                         f.PhaseConductorCossSectionT.Value = 300
+                         f.ResultB.PerformClick()
+                         Assert.Equal(150.0, f.PECAreaReqdTT.Value, 6)
+                         Assert.Equal("25x6MM", f.PECSizeTT.Text)
+                         Assert.Equal(1.0, f.PECQtyTT.Value, 6)
+                         ' Leaving a hazardous area brings back the bare copper limits, 40 -> 395 °C.
+                         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.OperatingAreaT, "Hazardous")
+                         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.OperatingAreaT, "Non - Hazardous")
+                         Assert.Equal(395.0, f.FinalTemperatureT.Value, 6)
+                         ' A final temperature below the initial gives no k; Auto stops with a message.
+                         eDAnswerDialogs(eTaskDialogResult.Ok)
+                         f.InitialTemperatureT.Value = 200 : f.FinalTemperatureT.Value = 100
+                         f.ResultB.PerformClick()
+                         Assert.Contains(eDDialogTexts, Function(t) t.Contains("Final Temperature Must Be More Than Initial Temperature"))
+                         Assert.False(f.SavedTabT.Enabled)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ReopensAStoredDesignWithoutRemarksAndScratchWorkAlone()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEC:60364")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "iec2" : f.EquipmentIDT.Text = "PDB" : f.RemarksT.Text = "Checked"
+                         f.SaveB.PerformClick()
+                         ' A stored design whose remarks are empty (null) in the project data.
+                         f.DesignIDT.Text = "iec3" : f.SaveB.PerformClick()
+                         eDTable.Select("[Design ID]='IEC3'")(0)("Remarks") = DBNull.Value
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "IEC3").Cells(0)
+                         f.OpenB.PerformClick()
+                         Assert.Equal("IEC3", f.DesignIDT.Text)
+                         Assert.Equal("", f.RemarksT.Text)
+                         ' Scratch work while the table holds stored designs: the file holds this design
+                         ' alone, the stored designs stay, and opening the file brings it back.
+                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDPECSIEC" & Date.Now.Ticks & ".eDx")
+                         eDAnswerFileDialog(eDScratch)
+                         f.ShortCircuitCurrentT.Value = 12 : Dim eDRows As Integer = eDTable.Rows.Count
+                         f.eDSaveProject.PerformClick()
+                         Assert.Equal(eDRows, eDTable.Rows.Count)
+                         Assert.Single(eDTable.Select("[Design ID]='IEC2'"))
+                         f.ShortCircuitCurrentT.Value = 20
+                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
+                         f.eDOpenProject.PerformClick()
+                         Assert.Equal(12.0, f.ShortCircuitCurrentT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RefusesOutOfRangeAndEmptyInputAndSavesCopiesReportsDeletes()
         eDOnUIThread(Sub()
                          Dim f = eDOpenCalculated()
