@@ -76,6 +76,39 @@ Public Class eDPECS_IEE1991FTests
     End Sub
 
     <Fact>
+    Public Sub ReopensAStoredDesignWithItsAreaAndScratchWorkAlone()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "iee2" : f.EquipmentIDT.Text = "PCC" : f.RemarksT.Text = "Checked"
+                         f.SaveB.PerformClick()
+                         ' Stored with empty (null) remarks, as a project's data may hold them.
+                         eDTable.Select("[Design ID]='IEE2'")(0)("Remarks") = DBNull.Value
+                         ' Another calculation (20 kA: 131.6 mm², one 25 x 6 of 150 mm²), then the stored one reopened.
+                         f.ShortCircuitCurrentT.Value = 20 : f.ResultB.PerformClick()
+                         Assert.Equal(150.0, f.PECAreaTT.Value, 6)
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "IEE2").Cells(0)
+                         f.OpenB.PerformClick()
+                         Assert.Equal("25x3MM", f.PECSizeTT.Text)
+                         Assert.Equal(75.0, f.PECAreaTT.Value, 6)
+                         Assert.Equal("", f.RemarksT.Text)
+                         ' Scratch work while the table holds stored designs: the file holds this design
+                         ' alone, the table is left as it was, and opening the file brings it back.
+                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDPECSIEE" & Date.Now.Ticks & ".eDx")
+                         eDAnswerFileDialog(eDScratch)
+                         f.ShortCircuitCurrentT.Value = 12 : Dim eDRows As Integer = eDTable.Rows.Count
+                         f.eDSaveProject.PerformClick()
+                         Assert.Equal(eDRows, eDTable.Rows.Count)
+                         f.ShortCircuitCurrentT.Value = 20
+                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
+                         f.eDOpenProject.PerformClick()
+                         Assert.Equal(12.0, f.ShortCircuitCurrentT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AFaultCurrentInHundredthsOfAKiloAmpereIsNotRounded()
         eDOnUIThread(Sub()
                          Dim f = CType(eDOpenTool("Protective Earthing Conductor Sizing IEE"), dradaRio.eDPECS_IEE1991F)
