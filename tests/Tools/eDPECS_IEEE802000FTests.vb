@@ -29,6 +29,39 @@ Public Class eDPECS_IEEE802000FTests
     End Sub
 
     <Fact>
+    Public Sub ReopensAStoredDesignWithItsAreaAndScratchWorkAlone()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "ieee2" : f.EquipmentIDT.Text = "GIS" : f.RemarksT.Text = "Checked"
+                         f.SaveB.PerformClick()
+                         ' Stored with empty (null) remarks, as a project's data may hold them.
+                         eDTable.Select("[Design ID]='IEEE2'")(0)("Remarks") = DBNull.Value
+                         ' Another calculation (40 kA: 159.7 mm², one 32 x 6 of 192 mm²), then the stored one reopened.
+                         f.SymmetricalSCCurrentT.Value = 40 : f.ResultB.PerformClick()
+                         Assert.Equal(192.0, f.PECAreaTT.Value, 6)
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "IEEE2").Cells(0)
+                         f.OpenB.PerformClick()
+                         Assert.Equal("25x6MM", f.PECSizeTT.Text)
+                         Assert.Equal(150.0, f.PECAreaTT.Value, 6)
+                         Assert.Equal("", f.RemarksT.Text)
+                         ' Scratch work while the table holds stored designs: the file holds this design
+                         ' alone, the table is left as it was, and opening the file brings it back.
+                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDPECSIEEE" & Date.Now.Ticks & ".eDx")
+                         eDAnswerFileDialog(eDScratch)
+                         f.SymmetricalSCCurrentT.Value = 12 : Dim eDRows As Integer = eDTable.Rows.Count
+                         f.eDSaveProject.PerformClick()
+                         Assert.Equal(eDRows, eDTable.Rows.Count)
+                         f.SymmetricalSCCurrentT.Value = 20
+                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
+                         f.eDOpenProject.PerformClick()
+                         Assert.Equal(12.0, f.SymmetricalSCCurrentT.Value, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RefusesEmptyInputAndSavesCopiesReportsDeletes()
         eDOnUIThread(Sub()
                          Dim f = eDOpenCalculated()
