@@ -29,6 +29,53 @@ Public Class eDPECS_IS3043FTests
     End Sub
 
     <Fact>
+    Public Sub TheLeastAreaAndAFallingTemperature()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         ' Same material as the phase conductor, above 35 mm²: half its section, 150 mm²,
+                         ' which one 25 x 6 strip meets exactly.
+                         f.eDPhaseConductorB.PerformClick()
+                         Assert.Equal("PEC Material = Phase Material", f.PhaseConductorConditionG.ValuesPrimary.Heading)
+                         f.PhaseConductorCossSectionT.Value = 300
+                         f.ResultB.PerformClick()
+                         Assert.Equal(150.0, f.PECAreaReqdTT.Value, 6)
+                         Assert.Equal("25x6MM", f.PECSizeTT.Text)
+                         Assert.Equal(1.0, f.PECQtyTT.Value, 6)
+                         ' A final temperature below the initial gives no k; Auto stops with a message.
+                         eDAnswerDialogs(eTaskDialogResult.Ok)
+                         f.InitialTemperatureT.Value = 200 : f.FinalTemperatureT.Value = 100
+                         f.ResultB.PerformClick()
+                         Assert.Contains(eDDialogTexts, Function(t) t.Contains("Final Temperature Must Be More Than Initial Temperature"))
+                         Assert.False(f.SavedTabT.Enabled)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheOperatingAreaSetsTheLimitsAndTheInsulation()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         ' Steel touching PVC-insulated cables (40 -> 160 °C): another non-hazardous area keeps
+                         ' the insulation to choose.
+                         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.MethodOfInstallationT, "Bare Conductor Touching other Insulated Cables")
+                         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.OperatingAreaT, "Non - Hazardous (Non Burial)")
+                         Assert.True(f.InsulatingMaterialT.Enabled)
+                         Assert.Equal(160.0, f.FinalTemperatureT.Value, 6)
+                         ' A hazardous area allows at most 200 °C: a higher final temperature is refused.
+                         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.OperatingAreaT, "Hazardous (Burial)")
+                         eDAnswerDialogs(eTaskDialogResult.Ok)
+                         f.FinalTemperatureT.Value = 250
+                         f.ResultB.PerformClick()
+                         Assert.Contains(eDDialogTexts, Function(t) t.Contains("Final Temperature Must Be Less Than 200 Deg Cen"))
+                         Assert.False(f.SavedTabT.Enabled)
+                         ' Back in a non-hazardous area, bare steel again allows 40 -> 500 °C.
+                         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.OperatingAreaT, "Non - Hazardous (Burial)")
+                         Assert.Equal(500.0, f.FinalTemperatureT.MaxValue, 6)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AnInsulatedConductorNotInACableIsSizedFromTheCableSizes()
         eDOnUIThread(Sub()
                          Dim f = CType(eDOpenTool("Protective Earthing Conductor Sizing IS:3043"), dradaRio.eDPECS_IS3043F)
