@@ -45,7 +45,7 @@ Partial Public Class eDBusbarSelectionF
             Try
             ' The report is built from CurrentRow. The selection check above only decides whether
             ' the report starts.
-            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Busbar Selection").Select("[Design ID]=" + "'" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Busbar Selection").Select("[Design ID]=" + "'" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
             ' With no matching row, the file keeps only the template content. The connection is
             ' still closed and the success message is still shown.
             If dradaRioRecordRow.Count > 0 Then
@@ -171,7 +171,7 @@ Partial Public Class eDBusbarSelectionF
             ' ID as text, so "D1" becomes "D1550".
             Randomize()
             Dim dradaRioIDRand As Integer = Fix((999 - 100 + 1) * Rnd()) + 100
-            Do While dradaRioProjectToolsDataSet.Tables("Busbar Selection").Select("[Design ID]=" + "'" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & dradaRioIDRand & "'").Length > 0
+            Do While dradaRioProjectToolsDataSet.Tables("Busbar Selection").Select("[Design ID]=" + "'" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & dradaRioIDRand & "'").Length > 0
                 dradaRioIDRand = Fix((999 - 100 + 1) * Rnd()) + 100
             Loop
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then
@@ -179,7 +179,7 @@ Partial Public Class eDBusbarSelectionF
                 ' the source row. The source is looked up only after the add, so it is still found
                 ' by its original Design ID.
                 dradaRioRecordRow = {dradaRioProjectToolsDataSet.Tables("Busbar Selection").Rows.Add}
-                dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Busbar Selection").Select("[Design ID]=" + "'" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")(0).ItemArray.ToArray
+                dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Busbar Selection").Select("[Design ID]=" + "'" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")(0).ItemArray.ToArray
                 ' The copied Design ID is overwritten here, so afterwards the old ID matches only
                 ' the original row and the copy is reachable by its new ID.
                 dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & dradaRioIDRand
@@ -200,7 +200,7 @@ Partial Public Class eDBusbarSelectionF
         ' Deletion needs exactly one selected row; any other count only shows the message below.
         If SavedDataGridT.SelectedRows.Count = 1 Then
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(8), "Delete Calculation?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Permanently Deletes Calculation", Nothing, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
-                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Busbar Selection").Select("[Design ID]=" + "'" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Busbar Selection").Select("[Design ID]=" + "'" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
                 ' The data row and the grid row are removed separately; both calls are needed to
                 ' keep the grid in step with the table.
                 dradaRioRecordRow(0).Delete()

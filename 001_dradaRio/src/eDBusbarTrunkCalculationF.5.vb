@@ -20,13 +20,13 @@ Partial Public Class eDBusbarTrunkCalculationF
                 Dim FoundRows As DataRow()
                 ' A calculation can span several rows with the same Design ID, so every matching
                 ' row is copied, not just the grid row.
-                FoundRows = dradaRioProjectToolsDataSet.Tables("Busbar Trunking Calculations").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+                FoundRows = dradaRioProjectToolsDataSet.Tables("Busbar Trunking Calculations").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
                 ' One random suffix from 100 to 999 is shared by every copied row, so all rows of
                 ' the copy stay grouped under one new Design ID. For example, Rnd() = 0.5 gives
                 ' 550, and ID "B1" becomes "B1550".
                 Randomize()
                 Dim ONum As Integer = Int(900 * Rnd() + 100)
-                Do While dradaRioProjectToolsDataSet.Tables("Busbar Trunking Calculations").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & ONum & "'").Length > 0
+                Do While dradaRioProjectToolsDataSet.Tables("Busbar Trunking Calculations").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & ONum & "'").Length > 0
                     ONum = Int(900 * Rnd() + 100)
                 Loop
                 ' Rows.Add() with no values appends a default row first. Its ItemArray is then
@@ -73,7 +73,7 @@ Partial Public Class eDBusbarTrunkCalculationF
                         False, "Permanently Deletes Calculation", Nothing, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
 
                 '// Delete Row 
-                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Busbar Trunking Calculations").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Busbar Trunking Calculations").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
 
                 '// Remove Calculation Rows 
                 For I As Integer = 0 To dradaRioRecordRow.Length - 1

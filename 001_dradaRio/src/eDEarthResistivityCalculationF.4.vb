@@ -22,7 +22,7 @@ Partial Public Class eDEarthResistivityCalculationF
             ' The grid is cleared first so rows from the calculation opened earlier are not mixed
             ' with the ones loaded now.
             DirectionDataGridIP.Rows.Clear()
-            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Earth Resistivity Measurement Method").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Earth Resistivity Measurement Method").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
             If dradaRioRecordRow.Count > 0 Then
                 For i = 0 To dradaRioRecordRow.Count - 1
                     eDOpenProjectParameters(dradaRioRecordRow(i))
@@ -73,7 +73,7 @@ Partial Public Class eDEarthResistivityCalculationF
                 Try
                 ' Project details and the average below come from the first matching row only, so
                 ' at least one row must match the selected design ID.
-                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Earth Resistivity Measurement Method").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Earth Resistivity Measurement Method").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
                 ' Project Details
                 dradaRioReportExcelCellWrite("SOIL RESISTIVITY", "A1", "Licensee : " & dradaRioLicenseeName)
                 dradaRioReportExcelCellWrite("SOIL RESISTIVITY", "A2", "Phone : " & dradaRioContactNo)
@@ -137,7 +137,7 @@ Partial Public Class eDEarthResistivityCalculationF
             ' Int(900 * 0.5 + 100) = 550. The number is drawn before the user confirms.
             Randomize()
             Copy = Int((999 - 100 + 1) * Rnd() + 100)
-            Do While dradaRioProjectToolsDataSet.Tables("Earth Resistivity Measurement Method").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & Copy & "'").Length > 0
+            Do While dradaRioProjectToolsDataSet.Tables("Earth Resistivity Measurement Method").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & Copy & "'").Length > 0
                 Copy = Int((999 - 100 + 1) * Rnd() + 100)
             Loop
 
@@ -145,7 +145,7 @@ Partial Public Class eDEarthResistivityCalculationF
                 ' The no-argument Add creates a row with default values and appends it. Its values
                 ' are then replaced by those of a row of the selected design ID, one copy a row
                 ' (distance), all under the same new ID.
-                For Each FoundRow In dradaRioProjectToolsDataSet.Tables("Earth Resistivity Measurement Method").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+                For Each FoundRow In dradaRioProjectToolsDataSet.Tables("Earth Resistivity Measurement Method").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
                     dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Earth Resistivity Measurement Method").Rows.Add()
                     dradaRioRecordRow(0).ItemArray = FoundRow.ItemArray.ToArray
                     ' & turns the number into a suffix: design ID "D1" with 550 becomes "D1550". The
@@ -171,7 +171,7 @@ Partial Public Class eDEarthResistivityCalculationF
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(8), "Delete Calculation?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Permanently Deletes Calculation", Nothing, MessageBoxIcon.Asterisk) = DialogResult.Yes Then
                 ' Here the design ID comes from SelectedRows(0); Open, Report and Copy read
                 ' CurrentRow.
-                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Earth Resistivity Measurement Method").Select("[Design ID]='" & SavedDataGridT.SelectedRows(0).Cells("DesignID").Value & "'")
+                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Earth Resistivity Measurement Method").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.SelectedRows(0).Cells("DesignID").Value).Replace("'", "''") & "'")
                 For i = 0 To dradaRioRecordRow.Length - 1
                     ' DataRow.Delete marks each row as deleted in the table instead of removing it
                     ' from the array being looped over, so the index loop stays valid.

@@ -41,7 +41,7 @@ Partial Public Class eDEarthingNetworkCalculationF
         ' One design is stored as several rows sharing a Design ID, one per buried or non-buried
         ' conductor entry. Header, soil, electrode and total fields are read from the first
         ' matching row only.
-        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Earthing Network Calculation").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Earthing Network Calculation").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
         dradaRioReportExcelCellWrite("ES", "A1", "Licensee : " & dradaRioLicenseeName)
         dradaRioReportExcelCellWrite("ES", "A2", "Phone : " & dradaRioContactNo)
         dradaRioReportExcelCellWrite("ES", "G2", "email : " & dradaRioEmailID)

@@ -12,13 +12,13 @@ Partial Public Class eDEarthingNetworkCalculationF
             ' Int((900 * Rnd()) + 100) gives a whole number from 100 to 999.
             Randomize()
             Dim eDDesignID As Integer = Int((900 * Rnd()) + 100) ' Create a Unique Design ID Here
-            Do While dradaRioProjectToolsDataSet.Tables("Earthing Network Calculation").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDDesignID & "'").Length > 0
+            Do While dradaRioProjectToolsDataSet.Tables("Earthing Network Calculation").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & eDDesignID & "'").Length > 0
                 eDDesignID = Int((900 * Rnd()) + 100)
             Loop
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Asterisk, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then
                 ' Every saved row of the design is copied: a blank row is added, filled with the source row's
                 ' values (ItemArray copies the Design ID too), then given the new Design ID.
-                For Each FoundRow In dradaRioProjectToolsDataSet.Tables("Earthing Network Calculation").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+                For Each FoundRow In dradaRioProjectToolsDataSet.Tables("Earthing Network Calculation").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
                     dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Earthing Network Calculation").Rows.Add
                     dradaRioRecordRow(0).ItemArray = FoundRow.ItemArray.ToArray
                     ' The random number is appended as text, so design 12 with 457 becomes "12457".
@@ -38,7 +38,7 @@ Partial Public Class eDEarthingNetworkCalculationF
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(8), "Delete Calculation?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Permanently Deletes Calculation", Nothing, MessageBoxIcon.Asterisk) = Windows.Forms.DialogResult.Yes Then
                 ' Select returns every row with this Design ID, so copies that share an ID are all
                 ' deleted together.
-                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Earthing Network Calculation").Select("[Design ID]='" & SavedDataGridT.SelectedRows(0).Cells("DesignID").Value & "'")
+                dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Earthing Network Calculation").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.SelectedRows(0).Cells("DesignID").Value).Replace("'", "''") & "'")
                 For i = 0 To dradaRioRecordRow.Length - 1
                     dradaRioRecordRow(i).Delete()
                 Next

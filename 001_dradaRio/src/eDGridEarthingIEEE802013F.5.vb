@@ -54,7 +54,7 @@ Partial Public Class eDGridEarthingIEEE802013F
         dradaRioReportXLSConnection.Open()
         Try
         ' If no saved row has this Design ID, the first dradaRioRecordRow(0) access below throws.
-        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Grid Earthing Design IEEE:80").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Grid Earthing Design IEEE:80").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
 
         'General Information of Design
         dradaRioReportExcelCellWrite("GE-IEEE80", "A1", "Licensee : " & dradaRioLicenseeName)
@@ -177,7 +177,7 @@ Partial Public Class eDGridEarthingIEEE802013F
         ' Int(450 + 100) = 550, and ID "D1" becomes "D1550".
         Randomize()
         Dim iRand As Integer = Int(((900) * Rnd()) + 100) '(upperbound - lowerbound + 1) * Rnd() + lowerbound
-        Do While dradaRioProjectToolsDataSet.Tables("Grid Earthing Design IEEE:80").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & iRand & "'").Length > 0
+        Do While dradaRioProjectToolsDataSet.Tables("Grid Earthing Design IEEE:80").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & iRand & "'").Length > 0
             iRand = Int(((900) * Rnd()) + 100)
         Loop
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False) <> DialogResult.Yes Then
@@ -186,7 +186,7 @@ Partial Public Class eDGridEarthingIEEE802013F
         dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Grid Earthing Design IEEE:80").Rows.Add()}
         ' The new row already exists but still has its default Design ID, so this Select still
         ' finds only the source row. ItemArray copies every column, Design ID included.
-        dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Grid Earthing Design IEEE:80").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")(0).ItemArray.ToArray
+        dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Grid Earthing Design IEEE:80").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")(0).ItemArray.ToArray
         ' This must come after the ItemArray copy, or the copy would bring back the source ID.
         dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & iRand
         eDProjectCalculationRetrieve()
@@ -203,7 +203,7 @@ Partial Public Class eDGridEarthingIEEE802013F
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(8), "Delete Calculation?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Permanently Deletes Calculation", Nothing, MessageBoxIcon.Information) <> DialogResult.Yes Then 'Delete Object Data
             Exit Sub
         End If
-        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Grid Earthing Design IEEE:80").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Grid Earthing Design IEEE:80").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
         ' Delete on a DataRow removes a row that was never saved. Any other row is only marked
         ' Deleted until changes are accepted or written back.
         dradaRioRecordRow(0).Delete()

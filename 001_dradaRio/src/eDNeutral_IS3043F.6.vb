@@ -14,7 +14,7 @@ Partial Public Class eDNeutral_IS3043F
         ' with 472 becomes "T1472".
         Randomize()
         Dim A As Integer = CInt(Int((900 * Rnd()) + 100))
-        Do While dradaRioProjectToolsDataSet.Tables("Neutral Earthing Conductor Sizing IS:3043").Select("[Design ID]=" & "'" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & A & "'").Length > 0
+        Do While dradaRioProjectToolsDataSet.Tables("Neutral Earthing Conductor Sizing IS:3043").Select("[Design ID]=" & "'" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & A & "'").Length > 0
             A = CInt(Int((900 * Rnd()) + 100))
         Loop
 
@@ -23,7 +23,7 @@ Partial Public Class eDNeutral_IS3043F
         dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Neutral Earthing Conductor Sizing IS:3043").Rows.Add()
         ' The new row takes every field from the first row matching the selected Design ID, and
         ' Select(...)(0) throws if none matches.
-        dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Neutral Earthing Conductor Sizing IS:3043").Select("[Design ID]=" & "'" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")(0).ItemArray.ToArray
+        dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Neutral Earthing Conductor Sizing IS:3043").Select("[Design ID]=" & "'" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")(0).ItemArray.ToArray
         ' The ID is replaced only after the copy, so the copy gets its own ID instead of keeping
         ' the source's.
         dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & A
@@ -44,7 +44,7 @@ Partial Public Class eDNeutral_IS3043F
 
         ElseIf dradaRioTaskDLG(dradaRioErrorMsgHeader(8), "Delete Calculation?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Permanently Deletes Calculation", Nothing, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
 
-            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Neutral Earthing Conductor Sizing IS:3043").Select("[Design ID]=" & "'" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+            dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Neutral Earthing Conductor Sizing IS:3043").Select("[Design ID]=" & "'" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
             ' ADO.NET Delete only marks a committed row as Deleted, but removes a newly added row
             ' outright.
             dradaRioRecordRow(0).Delete()

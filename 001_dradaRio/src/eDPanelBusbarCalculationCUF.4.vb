@@ -42,7 +42,7 @@ Partial Public Class eDPanelBusbarCalculationCUF
         Try
         ' Every later read uses element 0. If no row has this Design ID, the first such read
         ' throws.
-        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - CU").Select("[Design ID]='" & SavedDataGridT.CurrentRow.Cells("DesignID").Value & "'")
+        dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - CU").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
         dradaRioReportExcelCellWrite("BusbarCU", "A1", "Licensee : " & dradaRioLicenseeName)
         dradaRioReportExcelCellWrite("BusbarCU", "A2", "Phone : " & dradaRioContactNo)
         dradaRioReportExcelCellWrite("BusbarCU", "F2", "email : " & dradaRioEmailID)
