@@ -88,7 +88,11 @@ Partial Public Class eDPECS_BS74301991F
         If SavedDataGridT.SelectedRows.Count <> 1 Then Exit Sub
         ' Int(900 * Rnd() + 100) gives a whole number from 100 to 999, appended to the source ID
         ' as text. For example, ID "EQ-7" with 457 becomes "EQ-7457".
+        Randomize()
         Dim eDRandomNumber As Integer = Int(900 * Rnd() + 100)
+        Do While dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing BS:7430").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & eDRandomNumber & "'").Length > 0
+            eDRandomNumber = Int(900 * Rnd() + 100)
+        Loop
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, , "Yes", "No") = Windows.Forms.DialogResult.Yes Then
             'Add Record  Set 0
             dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing BS:7430").Rows.Add()

@@ -244,7 +244,11 @@ Partial Public Class eDPECS_IEC603645542011F
         If SavedDataGridT.SelectedRows.Count = 1 Then
             ' Rnd() is in [0, 1), so this gives an integer from 100 to 999. For example, Rnd() =
             ' 0.5 gives Int(900 * 0.5 + 100) = 550, and design "D1" is copied as "D1550".
+            Randomize()
             Dim myRandomNumber As Integer = Int((999 - 100 + 1) * Rnd() + 100)
+            Do While dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEC:60364").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & myRandomNumber & "'").Length > 0
+                myRandomNumber = Int((999 - 100 + 1) * Rnd() + 100)
+            Loop
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = DialogResult.Yes Then
                 ' The new row is added before the source lookup, and ItemArray copies every
                 ' column, Design ID included. The next line must therefore rename the copy, or two

@@ -266,7 +266,11 @@ x:          ''Auto Selection Calculation Complete Here .....
         If SavedDataGridT.SelectedRows.Count <> 1 Then Exit Sub
         ' Rnd() is in [0, 1), so the suffix is 100 to 999. Example: Rnd 0.5 gives 550, and ID "D1"
         ' becomes "D1550".
+        Randomize()
         Dim I As Integer = Int((900 * Rnd()) + 100)
+        Do While dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & I & "'").Length > 0
+            I = Int((900 * Rnd()) + 100)
+        Loop
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) <> DialogResult.Yes Then Exit Sub
         dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE").Rows.Add()
         ' The right side is evaluated before the new row is filled, so the Select finds only the

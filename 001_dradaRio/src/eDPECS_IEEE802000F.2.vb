@@ -116,7 +116,11 @@ Partial Public Class eDPECS_IEEE802000F
         If SavedDataGridT.SelectedRows.Count = 1 Then
             ' Rnd() is in [0,1), so 900*Rnd()+100 is in [100,1000) and Int gives 100–999. For
             ' example, Rnd()=0.5 gives 550.
+            Randomize()
             Dim Random As Integer = Int((999 - 100 + 1) * Rnd() + 100)
+            Do While dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & Random & "'").Length > 0
+                Random = Int((999 - 100 + 1) * Rnd() + 100)
+            Loop
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, Nothing) = Windows.Forms.DialogResult.Yes Then
                 dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80").Rows.Add
                 ' All values are copied first and the ID is replaced after. The other order would
