@@ -264,6 +264,7 @@ Partial Public Class eDBusbarSelectionF
         dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Busbar Selection").Select("[Design ID]='" & Replace(Convert.ToString(SavedDataGridT.CurrentRow.Cells.Item("DesignID").Value), "'", "''") & "'")
         ' If no stored row has that ID, the form keeps its current values.
         If dradaRioRecordRow.Count > 0 Then eDOpenProjectParameters(dradaRioRecordRow(0))
+        TextExtra = ""
         ' The view always switches to the first tab and both tabs are enabled, even when no row
         ' was loaded.
         eDTabControl.SelectedIndex = 0

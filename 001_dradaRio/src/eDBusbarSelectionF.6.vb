@@ -140,6 +140,7 @@ Partial Public Class eDBusbarSelectionF
 
         Call dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
 
+        TextExtra = ""
         eDTabControl.SelectedIndex = 0
 
         ResultsTabT.Enabled = True

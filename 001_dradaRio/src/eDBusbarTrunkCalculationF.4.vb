@@ -174,6 +174,7 @@ Partial Public Class eDBusbarTrunkCalculationF
         For eDRecordCount = 0 To dradaRioRecordRow.Count - 1
             eDOpenProjectParameters(dradaRioRecordRow(eDRecordCount))
         Next
+        TextExtra = ""
         ' The saved tab is enabled only after a design has been loaded.
         SavedTabT.Enabled = True
     End Sub

@@ -171,6 +171,7 @@ Partial Public Class eDBusbarTrunkCalculationF
                                 "NoRadioButton", "NoCommandButton", "NoCheckBox", _
                                 False, Nothing, Nothing, MessageBoxIcon.None)
 
+        Me.TextExtra = ""
         '// Select "Filter" Tab Page 
         eDTabControl.SelectedIndex = 0
 

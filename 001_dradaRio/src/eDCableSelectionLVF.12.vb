@@ -160,6 +160,7 @@ Partial Public Class eDCableSelectionLVF
             Exit Sub
         End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
+        Me.TextExtra = ""
         ' These steps run only after a successful load; every failure path exits above them.
         eDTabControl.SelectedIndex = 0
         ResultsTabT.Enabled = True

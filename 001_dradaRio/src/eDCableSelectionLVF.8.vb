@@ -81,6 +81,7 @@ Partial Public Class eDCableSelectionLVF
         ' If the ID is no longer in the table, nothing is loaded, but the tabs below are still
         ' switched and enabled.
         If dradaRioRecordRow.Count > 0 Then eDOpenProjectParameters(dradaRioRecordRow(0))
+        Me.TextExtra = ""
         eDTabControl.SelectedIndex = 0
         SavedTabT.Enabled = True
         ResultsTabT.Enabled = True

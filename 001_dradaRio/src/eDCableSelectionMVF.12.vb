@@ -386,6 +386,7 @@ Partial Public Class eDCableSelectionMVF
         End Try
 
         dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", Windows.Forms.MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, Windows.Forms.MessageBoxIcon.None) ' Function Message Box
+        Me.TextExtra = ""
         eDTabControl.SelectedIndex = 0 'Switching to Properties Tab
         ResultsTabT.Enabled = True 'Enabling Tab
     End Sub

@@ -51,6 +51,7 @@ Partial Public Class eDCableSelectionMVF
         ' With no matching row, nothing is loaded, yet the tabs below still switch and enable.
         If dradaRioRecordRow.Count > 0 Then eDOpenProjectParameters(dradaRioRecordRow(0))
 
+        TextExtra = ""
         eDTabControl.SelectedIndex = 0
         ResultsTabT.Enabled = True : SavedTabT.Enabled = True
 

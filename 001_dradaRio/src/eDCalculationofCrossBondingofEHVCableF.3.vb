@@ -61,6 +61,7 @@ Partial Public Class eDCalculationofCrossBondingofEHVCableF
             ' ID.
             dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Cross Bonding of EHV Cable IEC:60287").Select("[Design ID]=" & "'" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
             eDOpenProjectParameters(dradaRioRecordRow(0))
+            TextExtra = ""
             eDTabControl.SelectedIndex = 0
             ResultsTabT.Enabled = True
             SavedTabT.Enabled = True

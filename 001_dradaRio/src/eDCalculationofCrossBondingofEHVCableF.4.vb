@@ -196,6 +196,7 @@ Partial Public Class eDCalculationofCrossBondingofEHVCableF
         End Try
 
         dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Information, "Ok")
+        Me.TextExtra = ""
         ' After a project loads, the first tab is shown and the results tab is enabled.
         eDTabControl.SelectedIndex = 0
         ResultsTabT.Enabled = True

@@ -244,6 +244,7 @@ Partial Public Class eDCapacitorSizingF
             Next
         End If
 
+        Me.TextExtra = ""
         ' The first tab is shown after loading.
         eDTabControl.SelectedIndex = 0
         SavedTabT.Enabled = True

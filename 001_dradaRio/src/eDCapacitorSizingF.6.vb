@@ -231,6 +231,7 @@ Partial Public Class eDCapacitorSizingF
             If TempXMLDataReader IsNot Nothing Then TempXMLDataReader.Close()
         End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
+        Me.TextExtra = ""
         eDTabControl.SelectedIndex = 0
         ResultsTabT.Enabled = True
     End Sub

@@ -279,6 +279,7 @@ Partial Public Class eDCostCalculationF
                     eDOpenProjectParameters(dradaRioRecordRow(eDi))
                 Next
             End If
+            TextExtra = ""
             eDTabControl.SelectedIndex = 0
             SavedTabT.Enabled = True
         End If

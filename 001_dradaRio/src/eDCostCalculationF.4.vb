@@ -167,6 +167,7 @@ Partial Public Class eDCostCalculationF
         End Try
 
         dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Information, "Ok")
+        TextExtra = ""
         eDTabControl.SelectedIndex = 0
 
     End Sub

@@ -243,6 +243,7 @@ Partial Public Class eDDCCableSizingCalculationF
         ' When nothing matches, the fields keep their current values, but the tabs are still
         ' switched and enabled below.
         If dradaRioRecordRow.Count > 0 Then eDOpenProjectParameters(dradaRioRecordRow(0))
+        Me.TextExtra = ""
         ' Opening always returns to the first tab and makes both result tabs available.
         eDTabControl.SelectedIndex = 0
         ResultsTabT.Enabled = True

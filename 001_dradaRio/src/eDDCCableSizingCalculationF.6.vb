@@ -301,6 +301,7 @@ Partial Public Class eDDCCableSizingCalculationF
 
     dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
 
+    TextExtra = ""
     ' Only a successful open selects the first tab and enables the results tab.
     eDTabControl.SelectedIndex = 0
     ResultsTabT.Enabled = True

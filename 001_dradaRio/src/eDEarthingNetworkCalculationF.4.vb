@@ -286,6 +286,7 @@ Partial Public Class eDEarthingNetworkCalculationF
             eDOpenProjectParameters(dradaRioRecordRow(i))
 
         Next
+        Me.TextExtra = ""
         ' The view switches back to the first tab so the loaded design is visible.
         eDTabControl.SelectedIndex = 0
         SavedTabT.Enabled = True

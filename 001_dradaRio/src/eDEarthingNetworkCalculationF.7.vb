@@ -213,6 +213,7 @@ Partial Class eDEarthingNetworkCalculationF
             Exit Sub
         End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
+        Me.TextExtra = ""
         eDTabControl.SelectedIndex = 0
     End Sub
     Private Sub eDSaveProject_Click(sender As Object, e As EventArgs) Handles eDSaveProject.Click

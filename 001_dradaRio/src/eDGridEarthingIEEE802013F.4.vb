@@ -319,6 +319,7 @@ Partial Public Class eDGridEarthingIEEE802013F
             If dradaRioRecordRow.Count > 0 Then
                 eDOpenProjectParameters(dradaRioRecordRow(0))
             End If
+            TextExtra = ""
             ' These steps run even when no stored row matched. The form then keeps its present
             ' values but still switches tabs and enables the saved and results tabs.
             eDTabControl.SelectedIndex = 0

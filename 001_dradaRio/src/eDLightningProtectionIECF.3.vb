@@ -251,6 +251,7 @@ Partial Public Class eDLightningProtectionIECF
 
 
             End If
+            TextExtra = ""
             ' The form switches to the first tab and enables the results and saved tabs even when
             ' no stored row matched.
             eDTabControl.SelectedIndex = 0

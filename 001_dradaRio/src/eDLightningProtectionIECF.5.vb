@@ -79,6 +79,7 @@ Partial Public Class eDLightningProtectionIECF
         ' This is reached only when reading succeeded and the table name matched.
         dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
 
+        TextExtra = ""
         eDTabControl.SelectedIndex = 0
         ResultsTabT.Enabled = True
 

@@ -167,6 +167,7 @@ Partial Public Class eDLightningProtectionISF
         ' When no saved row has this ID, the inputs stay as they were, but the tabs below still
         ' switch.
         If dradaRioRecordRow.Count > 0 Then eDOpenProjectParameters(dradaRioRecordRow(0))
+        MyBase.TextExtra = ""
         ' Opening moves to the first tab and enables the saved and results tabs.
         eDTabControl.SelectedIndex = 0 : SavedTabT.Enabled = True : ResultsTabT.Enabled = True
     End Sub

@@ -256,6 +256,7 @@ Partial Public Class eDLightningProtectionISF
 
         dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
 
+        Me.TextExtra = ""
         ' After a successful load the view moves to the first tab and the results tab is enabled.
         Me.eDTabControl.SelectedIndex = 0
         Me.ResultsTabT.Enabled = True

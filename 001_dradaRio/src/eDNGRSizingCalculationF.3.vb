@@ -109,6 +109,7 @@ Partial Public Class eDNGRSizingCalculationF
         ' This runs the same handler as a user's device choice, so the form reacts to the Device
         ' value just loaded.
         DeviceT_SelectionChangeCommitted(sender, e)
+        Me.TextExtra = ""
         SavedTabT.Enabled = True
         ResultsTabT.Enabled = True
     End Sub
@@ -252,6 +253,7 @@ Partial Public Class eDNGRSizingCalculationF
             Exit Sub
         End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
+        Me.TextExtra = ""
         ' The form switches to the first tab so the loaded inputs are visible.
         Me.eDTabControl.SelectedIndex = 0
         Me.ResultsTabT.Enabled = True

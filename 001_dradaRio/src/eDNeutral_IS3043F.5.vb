@@ -215,6 +215,7 @@ Partial Public Class eDNeutral_IS3043F
         If dradaRioRecordRow.Count > 0 Then
             eDOpenProjectParameters(dradaRioRecordRow(0))
         End If
+        Me.TextExtra = ""
         eDTabControl.SelectedIndex = 0
         SavedTabT.Enabled = True
     End Sub

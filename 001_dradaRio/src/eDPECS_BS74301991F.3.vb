@@ -261,6 +261,7 @@ Partial Public Class eDPECS_BS74301991F
         If dradaRioRecordRow.Count > 0 Then
             eDOpenProjectParameters(dradaRioRecordRow(0))
         End If
+        TextExtra = ""
         ' Returns to the first tab to show the reopened inputs.
         eDTabControl.SelectedIndex = 0
         SavedTabT.Enabled = True

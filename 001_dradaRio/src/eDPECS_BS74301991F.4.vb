@@ -187,6 +187,7 @@ Partial Public Class eDPECS_BS74301991F
             If eDXmlReader IsNot Nothing Then eDXmlReader.Close()
         End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Information, "Ok")
+        TextExtra = ""
         ' After a successful load, the first tab is shown.
         eDTabControl.SelectedIndex = 0
     End Sub

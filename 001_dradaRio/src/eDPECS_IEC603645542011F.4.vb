@@ -168,6 +168,7 @@ Partial Public Class eDPECS_IEC603645542011F
         If dradaRioRecordRow.Count > 0 Then
             eDOpenProjectParameters(dradaRioRecordRow(0))
         End If
+        TextExtra = ""
         ' Switches to the editor tab, index 0.
         eDTabControl.SelectedIndex = 0 : SavedTabT.Enabled = True
 

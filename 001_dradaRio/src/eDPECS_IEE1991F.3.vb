@@ -196,6 +196,7 @@ x:          ''Auto Selection Calculation Complete Here .....
         End If
         dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("Designid").Value).Replace("'", "''") & "'")
         If dradaRioRecordRow.Count > 0 Then eDOpenProjectParameters(dradaRioRecordRow(0))
+        TextExtra = ""
         eDTabControl.SelectedIndex = 0
         Me.SavedTabT.Enabled = True
     End Sub

@@ -58,6 +58,7 @@ Partial Public Class eDPECS_IEE1991F
 
         dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
 
+        Me.TextExtra = ""
         eDTabControl.SelectedIndex = 0
 
     End Sub

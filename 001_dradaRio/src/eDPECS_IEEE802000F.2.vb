@@ -38,6 +38,7 @@ Partial Public Class eDPECS_IEEE802000F
             dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
             ' If no row matches, nothing is loaded, but the tab still switches.
             If dradaRioRecordRow.Count > 0 Then eDOpenProjectParameters(dradaRioRecordRow(0))
+            TextExtra = ""
             eDTabControl.SelectedIndex = 0
             SavedTabT.Enabled = True
             Exit Sub
@@ -171,6 +172,7 @@ Partial Public Class eDPECS_IEEE802000F
             Exit Sub
         End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, Nothing)
+        TextExtra = ""
         eDTabControl.SelectedIndex = 0
         Exit Sub
     End Sub

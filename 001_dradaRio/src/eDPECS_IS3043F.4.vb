@@ -241,6 +241,7 @@ CALCULATED:
         ' Appending "" turns an empty cell into an empty string before the quote escaping.
         dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IS:3043").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & "", "'", "''") & "'")
         If dradaRioRecordRow.Count > 0 Then eDOpenProjectParameters(dradaRioRecordRow(0))
+        TextExtra = ""
         ' Returns to the first tab so the loaded inputs and results are visible.
         eDTabControl.SelectedIndex = 0
         SavedTabT.Enabled = True

@@ -106,6 +106,7 @@ Partial Public Class eDPECS_IS3043F
             Return
         End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
+        TextExtra = ""
         eDTabControl.SelectedIndex = 0
     End Sub
 

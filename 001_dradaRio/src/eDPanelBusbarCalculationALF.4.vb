@@ -329,6 +329,7 @@ Partial Public Class eDPanelBusbarCalculationALF
                 eDOpenProjectParameters(dradaRioRecordRow(0))
             End If
 
+            Me.TextExtra = ""
             ' After an open, the view moves to the first tab and the saved and results tabs are
             ' enabled.
             eDTabControl.SelectedIndex = 0

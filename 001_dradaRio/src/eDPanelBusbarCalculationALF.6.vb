@@ -123,6 +123,7 @@ Partial Public Class eDPanelBusbarCalculationALF
         End If
         dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox",
                        False, Nothing, Nothing, MessageBoxIcon.None)
+        Me.TextExtra = ""
         ' This is reached only when the file loaded without error.
         eDTabControl.SelectedIndex = 0
         ResultsTabT.Enabled = True

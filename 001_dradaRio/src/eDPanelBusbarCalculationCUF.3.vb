@@ -332,6 +332,7 @@ Partial Public Class eDPanelBusbarCalculationCUF
             eDOpenProjectParameters(dradaRioRecordRow(0))
         End If
 
+        TextExtra = ""
         ' The form switches to the first tab and enables the saved and results tabs whether or not
         ' a row was loaded.
         eDTabControl.SelectedIndex = 0

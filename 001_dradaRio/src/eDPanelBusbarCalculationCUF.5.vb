@@ -72,6 +72,7 @@ Partial Public Class eDPanelBusbarCalculationCUF
             Exit Sub
         End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
+        TextExtra = ""
         eDTabControl.SelectedIndex = 0 : ResultsTabT.Enabled = True
 
     End Sub

@@ -130,6 +130,7 @@ Partial Public Class eDPanelBusbarSizingCalculationCBIPF
             If dradaRioRecordRow.Count > 0 Then
                 eDOpenProjectParameters(dradaRioRecordRow(0))
             End If
+            TextExtra = ""
             eDTabControl.SelectedIndex = 0
             SavedTabT.Enabled = True
             ResultsTabT.Enabled = True

@@ -19,6 +19,7 @@ Partial Public Class eDParallelOperationOfCablesF
             eDOpenProjectParameters(dradaRioRecordRow(0))
         End If
 
+        Me.TextExtra = ""
         ' After loading, the view switches to the first tab so the opened inputs are visible.
         eDTabControl.SelectedIndex = 0
         SavedTabT.Enabled = True

@@ -278,6 +278,7 @@ Public Class eDReactorSizingF
 
         dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Reactor Sizing").Select("[Design ID]='" & Replace(Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value), "'", "''") & "'")
         If dradaRioRecordRow.Count > 0 Then Call eDOpenProjectParameters(dradaRioRecordRow(0))
+        TextExtra = ""
         eDTabControl.SelectedIndex = 0
         ' Enabled only after the load. Setting the input values can fire the change handlers, and
         ' those disable this tab.
@@ -407,6 +408,7 @@ Public Class eDReactorSizingF
         End Try
 
         dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
+        TextExtra = ""
         eDTabControl.SelectedIndex = 0
     End Sub
 

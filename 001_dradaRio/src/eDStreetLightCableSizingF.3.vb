@@ -149,6 +149,7 @@ Partial Public Class eDStreetLightCableSizingF
         For eDRowCount = 0 To dradaRioRecordRow.Count - 1
             eDOpenProjectParameters(dradaRioRecordRow(eDRowCount))
         Next
+        TextExtra = ""
         ' Switches back to the first tab so the reopened inputs are shown.
         eDTabControl.SelectedIndex = 0
         SavedTabT.Enabled = True

@@ -349,6 +349,7 @@ Partial Public Class eDTransformerLossCapitalisationF
     For i = 0 To dradaRioRecordRow.Count - 1 Step 1
       eDOpenProjectParameters(dradaRioRecordRow(i))
     Next
+    Me.TextExtra = ""
     eDTabControl.SelectedIndex = 0
     SavedTabT.Enabled = True
   End Sub

@@ -287,6 +287,7 @@ Partial Public Class eDTransformerLossCapitalisationF
             Exit Sub
         End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
+        Me.TextExtra = ""
         ' After a successful open, the view returns to the first tab.
         eDTabControl.SelectedIndex = 0
     End Sub

@@ -93,6 +93,7 @@ Partial Public Class eDTransformerTappingsF
             For R = 0 To dradaRioRecordRow.Count - 1
                 eDOpenProjectParameters(dradaRioRecordRow(R))
             Next
+            TextExtra = ""
             eDTabControl.SelectedIndex = 0
             SavedTabT.Enabled = True
         Else
@@ -240,6 +241,7 @@ Partial Public Class eDTransformerTappingsF
             Exit Sub
         End Try
         dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!")
+        TextExtra = ""
         eDTabControl.SelectedIndex = 0
     End Sub
 

@@ -71,6 +71,7 @@ Partial Public Class eDWiringVoltageDropF
             If dradaRioRecordRow.Count > 0 Then
                 eDOpenProjectParameters(dradaRioRecordRow(0))
             End If
+            TextExtra = ""
             eDTabControl.SelectedIndex = 0
             SavedTabT.Enabled = True
         End If
@@ -300,6 +301,7 @@ Partial Public Class eDWiringVoltageDropF
         End Try
         ' This is reached only when the file held the expected table and its row was loaded.
         dradaRioTaskDLG(dradaRioErrorMsgHeader(11), "Project Calculation Opened Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
+        TextExtra = ""
         eDTabControl.SelectedIndex = 0
     End Sub
 
