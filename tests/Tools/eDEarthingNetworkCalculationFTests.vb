@@ -65,6 +65,8 @@ Public Class eDEarthingNetworkCalculationFTests
                          f.OpenB.PerformClick()
                          Assert.Equal("EN1", f.DesignIDT.Text)
                          Assert.Equal(25, eDFind(f, "SoilResistivityT").Value)
+                         ' Opened and not edited: closing has nothing to ask.
+                         Assert.Equal("", f.TextExtra)
                          ' The pipe was saved left out: one click includes it again and opens its inputs.
                          f.PipeIncludeCB.PerformClick()
                          Assert.True(eDFind(f, "PipeNoOfPitsT").Enabled)
