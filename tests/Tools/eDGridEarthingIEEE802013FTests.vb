@@ -63,6 +63,8 @@ Public Class eDGridEarthingIEEE802013FTests
                          f.OpenB.PerformClick()
                          Assert.Equal("GE1", f.DesignIDT.Text)
                          Assert.Equal(50, f.SoilResistivityT.Value)
+                         ' Opened and not edited: closing has nothing to ask.
+                         Assert.Equal("", f.TextExtra)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDGrid" & Guid.NewGuid().ToString("N") & ".xls")
                          eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
