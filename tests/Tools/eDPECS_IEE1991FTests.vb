@@ -93,6 +93,8 @@ Public Class eDPECS_IEE1991FTests
                          Assert.Equal("25x3MM", f.PECSizeTT.Text)
                          Assert.Equal(75.0, f.PECAreaTT.Value, 6)
                          Assert.Equal("", f.RemarksT.Text)
+                         ' Opened and not edited: closing has nothing to ask.
+                         Assert.Equal("", f.TextExtra)
                          ' Scratch work while the table holds stored designs: the file holds this design
                          ' alone, the table is left as it was, and opening the file brings it back.
                          Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDPECSIEE" & Date.Now.Ticks & ".eDx")
