@@ -46,6 +46,8 @@ Public Class eDPECS_IEEE802000FTests
                          Assert.Equal("25x6MM", f.PECSizeTT.Text)
                          Assert.Equal(150.0, f.PECAreaTT.Value, 6)
                          Assert.Equal("", f.RemarksT.Text)
+                         ' Opened and not edited: closing has nothing to ask.
+                         Assert.Equal("", f.TextExtra)
                          ' Scratch work while the table holds stored designs: the file holds this design
                          ' alone, the table is left as it was, and opening the file brings it back.
                          Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDPECSIEEE" & Date.Now.Ticks & ".eDx")
