@@ -4,6 +4,7 @@ Imports System.Reflection
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
 Imports DevComponents.DotNetBar
+Imports Xunit
 
 ''' <summary>
 ''' What the tests share: the program folder set back to the shipped data, this machine's licence
@@ -190,6 +191,24 @@ Public Module eDTestProgram
                                      Next
                                  End Sub
         eDTimer.Start()
+    End Sub
+
+    ''' <summary>Saves a tool's calculation to a new scratch-work file as the user does (its eDSaveProject clicked, a fresh temp path typed), checks that the named project table kept its rows, and gives the file read back (and its path).</summary>
+    Public Function eDSaveScratchWork(ByVal eDSaveProject As ComponentFactory.Krypton.Toolkit.ButtonSpecAny, Optional ByVal eDProjectTable As String = Nothing, Optional ByRef eDFile As String = Nothing) As DataSet
+        Dim eDTables As DataTableCollection = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables
+        Dim eDRows As Integer = If(eDProjectTable Is Nothing, 0, eDTables(eDProjectTable).Rows.Count)
+        eDFile = Path.Combine(Path.GetTempPath(), "eDScratch" & Guid.NewGuid().ToString("N") & ".eDx")
+        eDAnswerFileDialog(eDFile)
+        eDSaveProject.PerformClick()
+        If eDProjectTable IsNot Nothing Then Assert.Equal(eDRows, eDTables(eDProjectTable).Rows.Count)
+        Dim eDSaved As New DataSet : eDSaved.ReadXml(eDFile)
+        Return eDSaved
+    End Function
+
+    ''' <summary>Opens a scratch-work file into a tool as the user does: its eDOpenProject clicked, the open dialog answered with the file.</summary>
+    Public Sub eDOpenScratchWork(ByVal eDOpenProject As ComponentFactory.Krypton.Toolkit.ButtonSpecAny, ByVal eDFile As String)
+        eDAnswerFileDialog(eDFile, "dradaRio - Open", "Open")
+        eDOpenProject.PerformClick()
     End Sub
 
     ''' <summary>The button a user sees inside a window part that shows the given image (a button spec's face, a tab's icon).</summary>

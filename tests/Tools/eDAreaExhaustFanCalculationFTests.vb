@@ -48,22 +48,16 @@ Public Class eDAreaExhaustFanCalculationFTests
     Public Sub TheScratchFileHoldsTheCalculationAloneAndOpensItAgain()
         eDOnUIThread(Sub()
                          Dim f = eDOpenCalculated()
-                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Area Exhaust Fan Calculation")
                          eDAnswerDialogs(eTaskDialogResult.Yes)
                          ' One calculation stored in the project, then another saved as scratch work.
                          f.DesignIDT.Text = "ex2" : f.EquipmentIDT.Text = "Hall-2"
                          f.SaveB.PerformClick()
                          f.HeatLoadT.Value = 60 : f.ResultB.PerformClick()
-                         Dim eDRows As Integer = eDTable.Rows.Count
-                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDExhaustFan" & Date.Now.Ticks & ".eDx")
-                         eDAnswerFileDialog(eDScratch)
-                         f.eDSaveProject.PerformClick()
-                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Dim eDScratch As String = Nothing
+                         Dim eDSaved As DataSet = eDSaveScratchWork(f.eDSaveProject, "Area Exhaust Fan Calculation", eDScratch)
                          Assert.Single(eDSaved.Tables(0).Rows)
-                         Assert.Equal(eDRows, eDTable.Rows.Count)
                          f.HeatLoadT.Value = 70
-                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
-                         f.eDOpenProject.PerformClick()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal(60.0, f.HeatLoadT.Value, 6)
                          f.TextExtra = "" : f.Close()
                      End Sub)

@@ -148,19 +148,15 @@ Public Class eDBusbarSelectionFTests
         eDOnUIThread(Sub()
                          Dim f = eDOpenWithInput()
                          f.ResultB.PerformClick()
-                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Busbar Selection")
-                         Dim eDRows As Integer = eDTable.Rows.Count
                          eDAnswerDialogs(eTaskDialogResult.Ok)
-                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDBusbarSel" & Date.Now.Ticks)
-                         eDAnswerFileDialog(eDScratch & "a.eDx") : f.eDSaveProject.PerformClick()
-                         f.OperatingLoadT.Value = 400
-                         eDAnswerFileDialog(eDScratch & "b.eDx") : f.eDSaveProject.PerformClick()
                          ' each file holds its own save alone; the project's table is left as it was
-                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch & "b.eDx")
+                         eDSaveScratchWork(f.eDSaveProject, "Busbar Selection")
+                         f.OperatingLoadT.Value = 400
+                         Dim eDScratch As String = Nothing
+                         Dim eDSaved As DataSet = eDSaveScratchWork(f.eDSaveProject, "Busbar Selection", eDScratch)
                          Assert.Single(eDSaved.Tables(0).Rows)
-                         Assert.Equal(eDRows, eDTable.Rows.Count)
                          f.OperatingLoadT.Value = 300
-                         eDAnswerFileDialog(eDScratch & "b.eDx", "dradaRio - Open", "Open") : f.eDOpenProject.PerformClick()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal(400.0, f.OperatingLoadT.Value, 6)
                          f.TextExtra = "" : f.Close()
                      End Sub)

@@ -137,16 +137,12 @@ Public Class eDBusbarTrunkCalculationFTests
         eDOnUIThread(Sub()
                          Dim f = eDOpenWithLoads()
                          f.ResultB.PerformClick()
-                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Busbar Trunking Calculations")
-                         Dim eDRows As Integer = eDTable.Rows.Count
                          eDAnswerDialogs(eTaskDialogResult.Ok)
-                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDBusbarTrunk" & Date.Now.Ticks & ".eDx")
-                         eDAnswerFileDialog(eDScratch) : f.eDSaveProject.PerformClick()
                          ' the file holds this calculation's two tap-offs alone; the project's table is left as it was
-                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Dim eDScratch As String = Nothing
+                         Dim eDSaved As DataSet = eDSaveScratchWork(f.eDSaveProject, "Busbar Trunking Calculations", eDScratch)
                          Assert.Equal(2, eDSaved.Tables(0).Rows.Count)
-                         Assert.Equal(eDRows, eDTable.Rows.Count)
-                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open") : f.eDOpenProject.PerformClick()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal(2, f.LoadDataGridT.Rows.Count)
                          Assert.Equal(100.0, CDbl(f.LoadDataGridT.Rows(0).Cells("kWGT").Value), 6)
                          Assert.Equal(30.0, CDbl(f.LoadDataGridT.Rows(1).Cells("DistanceGT").Value), 6)

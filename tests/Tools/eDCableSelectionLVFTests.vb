@@ -164,22 +164,17 @@ Public Class eDCableSelectionLVFTests
         f.ResultB.PerformClick()
         eDSaveDesign(f, f.SaveB, "lv-scratch")
         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Cable Selection - LV System")
-        Dim eDRows As Integer = eDTable.Rows.Count
         ' Saved twice, the second time with 120 kW: that file holds the 120 kW calculation alone, and the project keeps its designs.
         Dim eDScratch As String = ""
+        Dim eDSaved As DataSet = Nothing
         For Each eDLoad In {100.0, 120.0}
-            eDScratch = Path.Combine(Path.GetTempPath(), "eDCableLV" & Guid.NewGuid().ToString("N") & ".eDx")
             f.OperatingLoadT.Value = eDLoad
-            eDAnswerFileDialog(eDScratch)
-            f.eDSaveProject.PerformClick()
+            eDSaved = eDSaveScratchWork(f.eDSaveProject, "Cable Selection - LV System", eDScratch)
         Next
-        Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
         Assert.Equal(120.0, CDbl(eDSaved.Tables(0).Rows.Cast(Of DataRow)().Single()("Operating  Load")))
-        Assert.Equal(eDRows, eDTable.Rows.Count)
         Assert.Equal(100.0, CDbl(eDTable.Select("[Design ID]='LV-SCRATCH'").Single()("Operating  Load")))
         f.OperatingLoadT.Value = 50
-        eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
-        f.eDOpenProject.PerformClick()
+        eDOpenScratchWork(f.eDOpenProject, eDScratch)
         Assert.Equal(120.0, f.OperatingLoadT.Value, 6)
         Assert.Contains(eDDialogTexts, Function(t) t.Contains("Project Calculation Opened Successfully"))
                      End Sub)

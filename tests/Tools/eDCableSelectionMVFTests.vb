@@ -151,22 +151,17 @@ Public Class eDCableSelectionMVFTests
         f.ResultB.PerformClick()
         eDCableSelectionLVFTests.eDSaveDesign(f, f.SaveB, "mv-scratch")
         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Cable Selection - MV System")
-        Dim eDRows As Integer = eDTable.Rows.Count
         ' Saved twice, the second time with 1200 kW: that file holds the 1200 kW calculation alone, and the project keeps its designs.
         Dim eDScratch As String = ""
+        Dim eDSaved As DataSet = Nothing
         For Each eDLoad In {1000.0, 1200.0}
-            eDScratch = Path.Combine(Path.GetTempPath(), "eDCableMV" & Guid.NewGuid().ToString("N") & ".eDx")
             f.OperatingLoadT.Value = eDLoad
-            eDAnswerFileDialog(eDScratch)
-            f.eDSaveProject.PerformClick()
+            eDSaved = eDSaveScratchWork(f.eDSaveProject, "Cable Selection - MV System", eDScratch)
         Next
-        Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
         Assert.Equal(1200.0, CDbl(eDSaved.Tables(0).Rows.Cast(Of DataRow)().Single()("Operating  Load")))
-        Assert.Equal(eDRows, eDTable.Rows.Count)
         Assert.Equal(1000.0, CDbl(eDTable.Select("[Design ID]='MV-SCRATCH'").Single()("Operating  Load")))
         f.OperatingLoadT.Value = 500
-        eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
-        f.eDOpenProject.PerformClick()
+        eDOpenScratchWork(f.eDOpenProject, eDScratch)
         Assert.Equal(1200.0, f.OperatingLoadT.Value, 6)
         Assert.Contains(eDDialogTexts, Function(t) t.Contains("Project Calculation Opened Successfully"))
                      End Sub)

@@ -107,20 +107,15 @@ Public Class eDCalculationofCrossBondingofEHVCableFTests
                          eDAnswerDialogs(eTaskDialogResult.Yes)
                          f.DesignIDT.Text = "ehv4" : f.EquipmentIDT.Text = "GIS Bay 4"
                          f.SaveB.PerformClick()
-                         Dim eDRows As Integer = eDTable.Rows.Count
                          f.DesignIDT.Text = "EHV5" : f.LoadCurrentT.Value = 800
                          f.ResultB.PerformClick()
-                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDCrossBonding" & Date.Now.Ticks & ".eDx")
-                         eDAnswerFileDialog(eDScratch)
-                         f.eDSaveProject.PerformClick()
                          ' the project's table is left as it was; the file holds this calculation alone
-                         Assert.Equal(eDRows, eDTable.Rows.Count)
+                         Dim eDScratch As String = Nothing
+                         Dim eDSaved As DataSet = eDSaveScratchWork(f.eDSaveProject, "Cross Bonding of EHV Cable IEC:60287", eDScratch)
                          Assert.Single(eDTable.Select("[Design ID]='EHV4'"))
-                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
                          Assert.Equal("EHV5", eDSaved.Tables(0).Rows.Cast(Of DataRow).Single()("Design ID"))
                          f.LoadCurrentT.Value = 1000
-                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
-                         f.eDOpenProject.PerformClick()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal(800.0, f.LoadCurrentT.Value)
                          f.TextExtra = "" : f.Close()
                      End Sub)

@@ -109,23 +109,17 @@ Public Class eDCapacitorSizingFTests
     Public Sub ScratchFileHoldsThisDesignsStagesAloneAndOpensBack()
         eDOnUIThread(Sub()
                          Dim f = eDOpenCalculated()
-                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Capacitor Sizing")
                          eDAnswerDialogs(eTaskDialogResult.Yes)
                          f.DesignIDT.Text = "apfc5" : f.EquipmentIDT.Text = "PCC-5"
                          f.SaveB.PerformClick()
                          f.BankRatingRVTT.Value = 25 : f.BankRatedVTT.Value = 480 : f.BankQuantityTT.Value = 1
                          f.AddDataBS.PerformClick() : f.AddDataBS.PerformClick()
-                         Dim eDRows As Integer = eDTable.Rows.Count
-                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDCapacitor" & Date.Now.Ticks & ".eDx")
-                         eDAnswerFileDialog(eDScratch)
-                         f.eDSaveProject.PerformClick()
                          ' the project's table is left as it was; the file holds this design's two stages alone
-                         Assert.Equal(eDRows, eDTable.Rows.Count)
-                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Dim eDScratch As String = Nothing
+                         Dim eDSaved As DataSet = eDSaveScratchWork(f.eDSaveProject, "Capacitor Sizing", eDScratch)
                          Assert.Equal(2, eDSaved.Tables(0).Rows.Count)
                          f.BankkVARGTTT.Rows.Clear()
-                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
-                         f.eDOpenProject.PerformClick()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal(2, f.BankkVARGTTT.Rows.Count)
                          f.TextExtra = "" : f.Close()
                      End Sub)

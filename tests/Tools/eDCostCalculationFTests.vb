@@ -72,11 +72,7 @@ Public Class eDCostCalculationFTests
                          f.DeleteB.PerformClick()
                          Assert.Empty(eDTable.Select("[Design ID]='EC1'"))
                          Assert.Single(eDTable.Select("[Design ID] LIKE 'EC1*'"))
-                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDCost" & Guid.NewGuid().ToString("N") & ".eDx")
-                         eDAnswerFileDialog(eDScratch)
-                         f.eDSaveProject.PerformClick()
-                         Dim eDSaved As New DataSet
-                         eDSaved.ReadXml(eDScratch)
+                         Dim eDSaved As DataSet = eDSaveScratchWork(f.eDSaveProject)
                          Assert.Equal("STRIP", eDSaved.Tables("Earthing Conductor Costing").Select("[Design ID]='EC1'").Single()("PEC Shape"))
                          f.TextExtra = "" : f.Close()
                      End Sub)
@@ -108,15 +104,9 @@ Public Class eDCostCalculationFTests
                          eDAnswerDialogs(eTaskDialogResult.Yes)
                          f.DesignIDT.Text = "ec3" : f.EquipmentIDT.Text = "EQ-3"
                          f.SaveB.PerformClick()
-                         Dim eDTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Earthing Conductor Costing")
-                         Dim eDRows As Integer = eDTable.Rows.Count
                          f.DesignIDT.Text = "EC4"
-                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDCost" & Guid.NewGuid().ToString("N") & ".eDx")
-                         eDAnswerFileDialog(eDScratch)
-                         f.eDSaveProject.PerformClick()
                          ' the project's table is left as it was; the file holds this calculation's two members alone
-                         Assert.Equal(eDRows, eDTable.Rows.Count)
-                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Dim eDSaved As DataSet = eDSaveScratchWork(f.eDSaveProject, "Earthing Conductor Costing")
                          Assert.Equal({"EC4", "EC4"}, eDSaved.Tables(0).Rows.Cast(Of DataRow).Select(Function(r) r("Design ID").ToString()))
                          f.TextExtra = "" : f.Close()
                      End Sub)

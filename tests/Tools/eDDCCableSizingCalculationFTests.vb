@@ -98,19 +98,14 @@ Public Class eDDCCableSizingCalculationFTests
                          eDAnswerDialogs(eTaskDialogResult.Yes)
                          f.DesignIDT.Text = "dc2" : f.EquipmentIDT.Text = "UPS DB 2"
                          f.SaveB.PerformClick()
-                         Dim eDRows As Integer = eDTable.Rows.Count
                          f.DesignIDT.Text = "DC3" : f.CableLengthT.Value = 60
-                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDDCCable" & Date.Now.Ticks & ".eDx")
-                         eDAnswerFileDialog(eDScratch)
-                         f.eDSaveProject.PerformClick()
                          ' the project's table is left as it was; the file holds this calculation alone
-                         Assert.Equal(eDRows, eDTable.Rows.Count)
+                         Dim eDScratch As String = Nothing
+                         Dim eDSaved As DataSet = eDSaveScratchWork(f.eDSaveProject, "DC Cable Sizing Calculation", eDScratch)
                          Assert.Single(eDTable.Select("[Design ID]='DC2'"))
-                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
                          Assert.Equal("DC3", eDSaved.Tables(0).Rows.Cast(Of DataRow).Single()("Design ID"))
                          f.CableLengthT.Value = 100
-                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
-                         f.eDOpenProject.PerformClick()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal(60.0, f.CableLengthT.Value)
                          f.TextExtra = "" : f.Close()
                      End Sub)

@@ -89,12 +89,10 @@ Public Class eDDGSetFoundationSizingFTests
                          f.SaveB.PerformClick()
                          f.FoundationWidthT.Value = 4.5
                          f.ResultB.PerformClick()
-                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDDGFoundation" & Guid.NewGuid().ToString("N") & ".eDx")
-                         eDAnswerFileDialog(eDScratch)
-                         f.eDSaveProject.PerformClick()
+                         Dim eDScratch As String = Nothing
+                         eDSaveScratchWork(f.eDSaveProject, , eDScratch)
                          f.FoundationWidthT.Value = 5
-                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
-                         f.eDOpenProject.PerformClick()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal(4.5, f.FoundationWidthT.Value)
                          Assert.Single(dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("DG Set Foundation Sizing").Select("[Design ID]='FD2'"))
                          f.TextExtra = "" : f.Close()

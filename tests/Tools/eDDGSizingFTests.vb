@@ -98,17 +98,11 @@ Public Class eDDGSizingFTests
                          f.SaveB.PerformClick()
                          f.DesignIDT.Text = "dg3"
                          f.SaveB.PerformClick()
-                         Dim eDStored As Integer = eDTable.Rows.Count
-                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDDGSizing" & Guid.NewGuid().ToString("N") & ".eDx")
-                         eDAnswerFileDialog(eDScratch)
-                         f.eDSaveProject.PerformClick()
-                         Assert.Equal(eDStored, eDTable.Rows.Count)
+                         Dim eDScratch As String = Nothing
+                         Dim eDSaved As DataSet = eDSaveScratchWork(f.eDSaveProject, "DG Set Sizing", eDScratch)
                          Assert.Single(eDTable.Select("[Design ID]='DG2'"))
-                         Dim eDSaved As New DataSet
-                         eDSaved.ReadXml(eDScratch)
                          Assert.Equal(f.LoadDataGT.Rows.Count, eDSaved.Tables("DG Set Sizing").Rows.Count)
-                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
-                         f.eDOpenProject.PerformClick()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal(1, f.LoadDataGT.Rows.Count)
                          Assert.Equal("Lighting", f.LoadDataGT.Rows(0).Cells("LoadNameGT").Value)
                          f.TextExtra = "" : f.Close()

@@ -121,16 +121,13 @@ Public Class eDEarthResistivityCalculationFTests
                          Assert.Equal(2, f.DirectionDataGridIP.Rows.Count)
                          ' scratch work: the file holds this calculation's two spacings alone, and the project's table is left as it was
                          f.DesignIDT.Text = "ER3"
-                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDSoil" & Guid.NewGuid().ToString("N") & ".eDx")
-                         eDAnswerFileDialog(eDScratch)
-                         f.eDSaveProject.PerformClick()
-                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Dim eDScratch As String = Nothing
+                         Dim eDSaved As DataSet = eDSaveScratchWork(f.eDSaveProject, , eDScratch)
                          Assert.Equal(2, eDSaved.Tables(0).Rows.Count)
                          Assert.Equal(2, eDTable.Select("[Design ID]='ER2'").Length)
                          Assert.Empty(eDTable.Select("[Design ID]='ER3'"))
                          f.DirectionDataGridIP.Rows.Clear()
-                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
-                         f.eDOpenProject.PerformClick()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal("ER3", f.DesignIDT.Text)
                          Assert.Equal(2, f.DirectionDataGridIP.Rows.Count)
                          Assert.Equal(125.134338, CDbl(f.DirectionDataGridIP.Rows(0).Cells("AvrgResistanceGT").Value), 5)

@@ -145,17 +145,14 @@ Public Class eDEarthingNetworkCalculationFTests
                          Dim eDTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Earthing Network Calculation")
                          Dim eDStored As Integer = eDTable.Select("[Design ID]='EN3'").Length
                          f.DesignIDT.Text = "EN4"
-                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDNetwork" & Guid.NewGuid().ToString("N") & ".eDx")
-                         eDAnswerFileDialog(eDScratch)
-                         f.eDSaveProject.PerformClick()
                          ' the file holds this calculation alone, and the project's table is left as it was
-                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Dim eDScratch As String = Nothing
+                         Dim eDSaved As DataSet = eDSaveScratchWork(f.eDSaveProject, , eDScratch)
                          Assert.All(eDSaved.Tables(0).Rows.Cast(Of DataRow)(), Sub(r) Assert.Equal("EN4", r("Design ID")))
                          Assert.Equal(eDStored, eDTable.Select("[Design ID]='EN3'").Length)
                          Assert.Empty(eDTable.Select("[Design ID]='EN4'"))
                          eDFind(f, "SoilResistivityT").Value = 60
-                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
-                         f.eDOpenProject.PerformClick()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal("EN4", f.DesignIDT.Text)
                          Assert.Equal(25, eDFind(f, "SoilResistivityT").Value)
                          f.TextExtra = "" : f.Close()

@@ -91,12 +91,10 @@ Public Class eDEquipmentFoundationSizingFTests
                          f.SaveB.PerformClick()
                          f.FoundationWidthT.Value = 2.8
                          f.ResultB.PerformClick()
-                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDEquipmentFoundation" & Guid.NewGuid().ToString("N") & ".eDx")
-                         eDAnswerFileDialog(eDScratch)
-                         f.eDSaveProject.PerformClick()
+                         Dim eDScratch As String = Nothing
+                         eDSaveScratchWork(f.eDSaveProject, , eDScratch)
                          f.FoundationWidthT.Value = 3.1
-                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
-                         f.eDOpenProject.PerformClick()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal(2.8, f.FoundationWidthT.Value)
                          Assert.Single(dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Equipment Foundation Sizing").Select("[Design ID]='EF2'"))
                          f.TextExtra = "" : f.Close()

@@ -91,17 +91,14 @@ Public Class eDGridEarthingIEEE802013FTests
                          f.SaveB.PerformClick()
                          Dim eDTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Grid Earthing Design IEEE:80")
                          f.DesignIDT.Text = "GE3"
-                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDGrid" & Guid.NewGuid().ToString("N") & ".eDx")
-                         eDAnswerFileDialog(eDScratch)
-                         f.eDSaveProject.PerformClick()
                          ' the file holds this calculation alone, and the project's table is left as it was
-                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Dim eDScratch As String = Nothing
+                         Dim eDSaved As DataSet = eDSaveScratchWork(f.eDSaveProject, , eDScratch)
                          Assert.Equal("GE3", eDSaved.Tables(0).Rows.Cast(Of DataRow)().Single()("Design ID"))
                          Assert.Single(eDTable.Select("[Design ID]='GE2'"))
                          Assert.Empty(eDTable.Select("[Design ID]='GE3'"))
                          f.SoilResistivityT.Value = 60
-                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
-                         f.eDOpenProject.PerformClick()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal("GE3", f.DesignIDT.Text)
                          Assert.Equal(50, f.SoilResistivityT.Value)
                          f.TextExtra = "" : f.Close()

@@ -131,16 +131,11 @@ Public Class eDLightningProtectionIECFTests
                          Assert.Equal("", f.RemarksT.Text)
                          ' Scratch work: this calculation saved to a file of its own, with the stored one still in the project.
                          f.L.Value = 50 : f.ResultB.PerformClick()
-                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDLPIEC" & Date.Now.Ticks & ".eDx")
-                         Dim eDRows As Integer = eDTable.Rows.Count
-                         eDAnswerFileDialog(eDScratch)
-                         f.eDSaveProject.PerformClick()
-                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Dim eDScratch As String = Nothing
+                         Dim eDSaved As DataSet = eDSaveScratchWork(f.eDSaveProject, "Lightning Protection Risk Assessment IEC:62305", eDScratch)
                          Assert.Single(eDSaved.Tables(0).Rows)
-                         Assert.Equal(eDRows, eDTable.Rows.Count)
                          f.L.Value = 40
-                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
-                         f.eDOpenProject.PerformClick()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal(50.0, f.L.Value)
                          Assert.Contains(eDDialogTexts, Function(t) t.Contains("Project Calculation Opened Successfully"))
                          eDTable.Select("[Design ID]='LPI2'")(0).Delete()

@@ -115,16 +115,11 @@ Public Class eDLightningProtectionISFTests
                          Assert.Equal("", f.RemarksT.Text)
                          ' Scratch work: this calculation saved to a file of its own, with the stored one still in the project.
                          f.BuildingHeightT.Value = 25 : f.ResultB.PerformClick()
-                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDLPIS" & Date.Now.Ticks & ".eDx")
-                         Dim eDRows As Integer = eDTable.Rows.Count
-                         eDAnswerFileDialog(eDScratch)
-                         f.eDSaveProject.PerformClick()
-                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Dim eDScratch As String = Nothing
+                         Dim eDSaved As DataSet = eDSaveScratchWork(f.eDSaveProject, "Lightning Protection Risk Assessment IS:2309", eDScratch)
                          Assert.Single(eDSaved.Tables(0).Rows)
-                         Assert.Equal(eDRows, eDTable.Rows.Count)
                          f.BuildingHeightT.Value = 20
-                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
-                         f.eDOpenProject.PerformClick()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal(25.0, f.BuildingHeightT.Value)
                          Assert.Contains(eDDialogTexts, Function(t) t.Contains("Project Calculation Opened Successfully"))
                          eDTable.Select("[Design ID]='LP2'")(0).Delete()

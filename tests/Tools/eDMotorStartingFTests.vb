@@ -111,12 +111,10 @@ Public Class eDMotorStartingFTests
                          f.SaveB.PerformClick()
                          f.TRkVAT.Value = 15000
                          f.ResultB.PerformClick()
-                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDMotor" & Guid.NewGuid().ToString("N") & ".eDx")
-                         eDAnswerFileDialog(eDScratch)
-                         f.eDSaveProject.PerformClick()
+                         Dim eDScratch As String = Nothing
+                         eDSaveScratchWork(f.eDSaveProject, , eDScratch)
                          f.TRkVAT.Value = 20000
-                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
-                         f.eDOpenProject.PerformClick()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal(15000, f.TRkVAT.Value)
                          Assert.Single(dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Large Motor Starting").Select("[Design ID]='MS2'"))
                          f.TextExtra = "" : f.Close()

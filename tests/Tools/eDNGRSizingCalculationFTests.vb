@@ -94,17 +94,14 @@ Public Class eDNGRSizingCalculationFTests
                          f.SaveB.PerformClick()
                          Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("NGR Sizing")
                          f.DesignIDT.Text = "NGR3"
-                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDNGR" & Date.Now.Ticks & ".eDx")
-                         eDAnswerFileDialog(eDScratch)
-                         f.eDSaveProject.PerformClick()
                          ' the file holds this calculation alone, and the project's table is left as it was
-                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Dim eDScratch As String = Nothing
+                         Dim eDSaved As DataSet = eDSaveScratchWork(f.eDSaveProject, , eDScratch)
                          Assert.Equal("NGR3", eDSaved.Tables(0).Rows.Cast(Of DataRow)().Single()("Design ID"))
                          Assert.Single(eDTable.Select("[Design ID]='NGR2'"))
                          Assert.Empty(eDTable.Select("[Design ID]='NGR3'"))
                          f.RatingT.Value = 1000
-                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
-                         f.eDOpenProject.PerformClick()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal("NGR3", f.DesignIDT.Text)
                          Assert.Equal(2000, f.RatingT.Value)
                          f.TextExtra = "" : f.Close()

@@ -104,18 +104,15 @@ Public Class eDNeutral_IS3043FTests
                          f.SaveB.PerformClick()
                          Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Neutral Earthing Conductor Sizing IS:3043")
                          f.DesignIDT.Text = "PEN3"
-                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDPEN" & Date.Now.Ticks & ".eDx")
-                         eDAnswerFileDialog(eDScratch)
-                         f.eDSaveProject.PerformClick()
                          ' the file holds this calculation alone, and the project's table is left as it was
-                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Dim eDScratch As String = Nothing
+                         Dim eDSaved As DataSet = eDSaveScratchWork(f.eDSaveProject, , eDScratch)
                          Assert.Equal("PEN3", eDSaved.Tables(0).Rows.Cast(Of DataRow)().Single()("Design ID"))
                          Assert.Single(eDTable.Select("[Design ID]='PEN2'"))
                          Assert.Empty(eDTable.Select("[Design ID]='PEN3'"))
                          Dim eDCurrent As Double = f.ShortCircuitCurrentT.Value
                          f.ShortCircuitCurrentT.Value = 20
-                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
-                         f.eDOpenProject.PerformClick()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal("PEN3", f.DesignIDT.Text)
                          Assert.Equal(eDCurrent, f.ShortCircuitCurrentT.Value, 6)
                          f.TextExtra = "" : f.Close()

@@ -79,15 +79,12 @@ Public Class eDPECS_IEC603645542011FTests
                          Assert.Equal("", f.RemarksT.Text)
                          ' Scratch work while the table holds stored designs: the file holds this design
                          ' alone, the stored designs stay, and opening the file brings it back.
-                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDPECSIEC" & Date.Now.Ticks & ".eDx")
-                         eDAnswerFileDialog(eDScratch)
-                         f.ShortCircuitCurrentT.Value = 12 : Dim eDRows As Integer = eDTable.Rows.Count
-                         f.eDSaveProject.PerformClick()
-                         Assert.Equal(eDRows, eDTable.Rows.Count)
+                         f.ShortCircuitCurrentT.Value = 12
+                         Dim eDScratch As String = Nothing
+                         eDSaveScratchWork(f.eDSaveProject, "Protective Earthing Conductor Sizing IEC:60364", eDScratch)
                          Assert.Single(eDTable.Select("[Design ID]='IEC2'"))
                          f.ShortCircuitCurrentT.Value = 20
-                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
-                         f.eDOpenProject.PerformClick()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal(12.0, f.ShortCircuitCurrentT.Value, 6)
                          f.TextExtra = "" : f.Close()
                      End Sub)

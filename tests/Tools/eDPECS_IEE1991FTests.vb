@@ -97,14 +97,11 @@ Public Class eDPECS_IEE1991FTests
                          Assert.Equal("", f.TextExtra)
                          ' Scratch work while the table holds stored designs: the file holds this design
                          ' alone, the table is left as it was, and opening the file brings it back.
-                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDPECSIEE" & Date.Now.Ticks & ".eDx")
-                         eDAnswerFileDialog(eDScratch)
-                         f.ShortCircuitCurrentT.Value = 12 : Dim eDRows As Integer = eDTable.Rows.Count
-                         f.eDSaveProject.PerformClick()
-                         Assert.Equal(eDRows, eDTable.Rows.Count)
+                         f.ShortCircuitCurrentT.Value = 12
+                         Dim eDScratch As String = Nothing
+                         eDSaveScratchWork(f.eDSaveProject, "Protective Earthing Conductor Sizing IEE", eDScratch)
                          f.ShortCircuitCurrentT.Value = 20
-                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
-                         f.eDOpenProject.PerformClick()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal(12.0, f.ShortCircuitCurrentT.Value, 6)
                          f.TextExtra = "" : f.Close()
                      End Sub)

@@ -123,17 +123,13 @@ Public Class eDPECS_IS3043FTests
                          f.DeleteB.PerformClick()
                          Assert.Equal(0, eDTable.Select("[Design ID]='IS1'").Length)
                          ' Scratch work: the calculation saved to a file of its own and opened from it again.
-                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDPECSIS" & Date.Now.Ticks & ".eDx")
-                         eDAnswerFileDialog(eDScratch)
-                         f.ShortCircuitCurrentT.Value = 12 : Dim eDRows As Integer = eDTable.Rows.Count
-                         f.eDSaveProject.PerformClick()
+                         f.ShortCircuitCurrentT.Value = 12
                          ' the file holds the saved design alone; the project's table is left as it was
-                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Dim eDScratch As String = Nothing
+                         Dim eDSaved As DataSet = eDSaveScratchWork(f.eDSaveProject, "Protective Earthing Conductor Sizing IS:3043", eDScratch)
                          Assert.Single(eDSaved.Tables(0).Rows)
-                         Assert.Equal(eDRows, eDTable.Rows.Count)
                          f.ShortCircuitCurrentT.Value = 20
-                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
-                         f.eDOpenProject.PerformClick()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal(12.0, f.ShortCircuitCurrentT.Value, 6)
                          Assert.Contains(eDDialogTexts, Function(t) t.Contains("Project Calculation Opened Successfully"))
                          f.TextExtra = "" : f.Close()

@@ -114,16 +114,12 @@ Public Class eDPanelBusbarSizingCalculationCBIPFTests
         eDOnUIThread(Sub()
                          Dim f = eDOpenWithInput()
                          f.ResultB.PerformClick()
-                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - CBIP")
-                         Dim eDRows As Integer = eDTable.Rows.Count
                          eDAnswerDialogs(eTaskDialogResult.Ok)
-                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDCBIP" & Date.Now.Ticks & ".eDx")
-                         eDAnswerFileDialog(eDScratch) : f.eDSaveProject.PerformClick()
-                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Dim eDScratch As String = Nothing
+                         Dim eDSaved As DataSet = eDSaveScratchWork(f.eDSaveProject, "Panel Busbar Sizing Calculations - CBIP", eDScratch)
                          Assert.Single(eDSaved.Tables(0).Rows)
-                         Assert.Equal(eDRows, eDTable.Rows.Count)
                          f.LoadT.Value = 200
-                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open") : f.eDOpenProject.PerformClick()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal(300.0, f.LoadT.Value, 6)
                          f.TextExtra = "" : f.Close()
                      End Sub)

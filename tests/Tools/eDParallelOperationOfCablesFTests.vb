@@ -98,22 +98,16 @@ Public Class eDParallelOperationOfCablesFTests
     Public Sub AScratchFileHoldsTheCalculationAloneAndOpensItAgain()
         eDOnUIThread(Sub()
                          Dim f = eDOpenCalculated()
-                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Parallel Operation Of Cables")
-                         Dim eDRows As Integer = eDTable.Rows.Count
                          ' Saved twice, the second time with 120 kW: that file holds the 120 kW calculation alone, and the project's table gets no row.
                          Dim eDScratch As String = ""
+                         Dim eDSaved As DataSet = Nothing
                          For Each eDValue In {100.0, 120.0}
-                             eDScratch = Path.Combine(Path.GetTempPath(), "eDParallel" & Guid.NewGuid().ToString("N") & ".eDx")
                              f.OperatingLoadT.Value = eDValue
-                             eDAnswerFileDialog(eDScratch)
-                             f.eDSaveProject.PerformClick()
+                             eDSaved = eDSaveScratchWork(f.eDSaveProject, "Parallel Operation Of Cables", eDScratch)
                          Next
-                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
                          Assert.Equal(120.0, CDbl(eDSaved.Tables(0).Rows.Cast(Of DataRow)().Single()("Operating  Load")))
-                         Assert.Equal(eDRows, eDTable.Rows.Count)
                          f.OperatingLoadT.Value = 50.0
-                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
-                         f.eDOpenProject.PerformClick()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal(120.0, f.OperatingLoadT.Value, 6)
                          Assert.Contains(eDDialogTexts, Function(t) t.Contains("Project Calculation Opened Successfully"))
                          f.TextExtra = "" : f.Close()

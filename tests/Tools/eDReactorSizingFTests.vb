@@ -63,23 +63,17 @@ Public Class eDReactorSizingFTests
     Public Sub ScratchFileHoldsThisCalculationAloneAndOpensBack()
         eDOnUIThread(Sub()
                          Dim f = eDOpenCalculated()
-                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Reactor Sizing")
                          eDAnswerDialogs(eTaskDialogResult.Yes)
                          f.DesignIDT.Text = "rx2" : f.EquipmentIDT.Text = "Bus-B"
                          f.SaveB.PerformClick()
-                         Dim eDRows As Integer = eDTable.Rows.Count
                          f.DesignIDT.Text = "RX3" : f.LoadCurrentT.Value = 400
                          f.ResultB.PerformClick()
-                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDReactor" & Date.Now.Ticks & ".eDx")
-                         eDAnswerFileDialog(eDScratch)
-                         f.eDSaveProject.PerformClick()
                          ' the project's table is left as it was; the file holds this calculation alone
-                         Assert.Equal(eDRows, eDTable.Rows.Count)
-                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Dim eDScratch As String = Nothing
+                         Dim eDSaved As DataSet = eDSaveScratchWork(f.eDSaveProject, "Reactor Sizing", eDScratch)
                          Assert.Equal("RX3", eDSaved.Tables(0).Rows.Cast(Of DataRow).Single()("Design ID"))
                          f.LoadCurrentT.Value = 600
-                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
-                         f.eDOpenProject.PerformClick()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal(400.0, f.LoadCurrentT.Value)
                          f.TextExtra = "" : f.Close()
                      End Sub)

@@ -84,23 +84,17 @@ Public Class eDStreetLightCableSizingFTests
     Public Sub AScratchFileHoldsTheCalculationAloneAndOpensItAgain()
         eDOnUIThread(Sub()
                          Dim f = eDOpenCalculated()
-                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Street Light Cable Selection")
-                         Dim eDRows As Integer = eDTable.Rows.Count
                          ' Saved twice, the second time with 100 W fittings: that file holds the 34 pole rows of that calculation alone, and the project's table gets no row.
                          Dim eDScratch As String = ""
+                         Dim eDSaved As DataSet = Nothing
                          For Each eDValue In {150.0, 100.0}
-                             eDScratch = Path.Combine(Path.GetTempPath(), "eDStreetLight" & Guid.NewGuid().ToString("N") & ".eDx")
                              f.FixtureWattT.Value = eDValue
-                             eDAnswerFileDialog(eDScratch)
-                             f.eDSaveProject.PerformClick()
+                             eDSaved = eDSaveScratchWork(f.eDSaveProject, "Street Light Cable Selection", eDScratch)
                          Next
-                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
                          Assert.Equal(34, eDSaved.Tables(0).Rows.Count)
                          Assert.All(eDSaved.Tables(0).Rows.Cast(Of DataRow)(), Sub(r) Assert.Equal(100.0, CDbl(r("Fitting Watts(i/p)"))))
-                         Assert.Equal(eDRows, eDTable.Rows.Count)
                          f.FixtureWattT.Value = 50.0
-                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
-                         f.eDOpenProject.PerformClick()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal(100.0, f.FixtureWattT.Value, 6)
                          Assert.Contains(eDDialogTexts, Function(t) t.Contains("Project Calculation Opened Successfully"))
                          f.TextExtra = "" : f.Close()

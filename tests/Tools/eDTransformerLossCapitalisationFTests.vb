@@ -95,16 +95,11 @@ Public Class eDTransformerLossCapitalisationFTests
                          f.OpenB.PerformClick()
                          Assert.Equal("", f.RemarksT.Text)
                          ' Scratch work: this calculation's offer saved to a file of its own, with the stored design still in the project.
-                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDTLC" & Date.Now.Ticks & ".eDx")
-                         Dim eDRows As Integer = eDTable.Rows.Count
-                         eDAnswerFileDialog(eDScratch)
-                         f.eDSaveProject.PerformClick()
-                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Dim eDScratch As String = Nothing
+                         Dim eDSaved As DataSet = eDSaveScratchWork(f.eDSaveProject, "Transformer Losses Capitalization", eDScratch)
                          Assert.Single(eDSaved.Tables(0).Rows)
-                         Assert.Equal(eDRows, eDTable.Rows.Count)
                          f.LoadDataGT.Rows.Clear() : f.TransformerRatingT.Value = 2000
-                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
-                         f.eDOpenProject.PerformClick()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal(1000.0, f.TransformerRatingT.Value)
                          Assert.Equal(1, f.LoadDataGT.Rows.Count)
                          eDTable.Select("[Design ID]='TLC2'")(0).Delete()

@@ -94,16 +94,11 @@ Public Class eDTransformerTappingsFTests
                          Assert.Equal(7, f.TrVGD.Rows.Count)
                          Assert.Equal("", f.RemarksT.Text)
                          ' Scratch work: this calculation's 7 taps saved to a file of their own, with the stored design still in the project.
-                         Dim eDScratch As String = Path.Combine(Path.GetTempPath(), "eDTap" & Date.Now.Ticks & ".eDx")
-                         Dim eDRows As Integer = eDTable.Rows.Count
-                         eDAnswerFileDialog(eDScratch)
-                         f.eDSaveProject.PerformClick()
-                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Dim eDScratch As String = Nothing
+                         Dim eDSaved As DataSet = eDSaveScratchWork(f.eDSaveProject, "Transformer Tapping", eDScratch)
                          Assert.Equal(7, eDSaved.Tables(0).Rows.Count)
-                         Assert.Equal(eDRows, eDTable.Rows.Count)
                          f.TrVGD.Rows.Clear() : f.TRkVARatingT.Value = 6000
-                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
-                         f.eDOpenProject.PerformClick()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal(5000.0, f.TRkVARatingT.Value)
                          Assert.Equal(7, f.TrVGD.Rows.Count)
                          For Each eDRow As DataRow In eDTable.Select("[Design ID]='TAP2'")

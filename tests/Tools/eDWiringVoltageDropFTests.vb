@@ -85,22 +85,16 @@ Public Class eDWiringVoltageDropFTests
     Public Sub AScratchFileHoldsTheCalculationAloneAndOpensItAgain()
         eDOnUIThread(Sub()
                          Dim f = eDOpenCalculated()
-                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Circuit Wiring Loading And Voltage Drop")
-                         Dim eDRows As Integer = eDTable.Rows.Count
                          ' Saved twice, the second time with 1200 W: that file holds the 1200 W calculation alone, and the project's table gets no row.
                          Dim eDScratch As String = ""
+                         Dim eDSaved As DataSet = Nothing
                          For Each eDValue In {1000.0, 1200.0}
-                             eDScratch = Path.Combine(Path.GetTempPath(), "eDWiring" & Guid.NewGuid().ToString("N") & ".eDx")
                              f.CircuitLoadT.Value = eDValue
-                             eDAnswerFileDialog(eDScratch)
-                             f.eDSaveProject.PerformClick()
+                             eDSaved = eDSaveScratchWork(f.eDSaveProject, "Circuit Wiring Loading And Voltage Drop", eDScratch)
                          Next
-                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
                          Assert.Equal(1200.0, CDbl(eDSaved.Tables(0).Rows.Cast(Of DataRow)().Single()("Circuit Load")))
-                         Assert.Equal(eDRows, eDTable.Rows.Count)
                          f.CircuitLoadT.Value = 500.0
-                         eDAnswerFileDialog(eDScratch, "dradaRio - Open", "Open")
-                         f.eDOpenProject.PerformClick()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal(1200.0, f.CircuitLoadT.Value, 6)
                          Assert.Contains(eDDialogTexts, Function(t) t.Contains("Project Calculation Opened Successfully"))
                          f.TextExtra = "" : f.Close()
