@@ -109,13 +109,6 @@ Partial Public Class eDCableSelectionLVF
                 eDSelectDataGrid.Columns.Item(j).DefaultCellStyle.ForeColor = Color.Gray
             Next
 
-            If eDSelectDataGrid.SelectedCells.Count > 0 Then
-                If eDSelectDataGrid.CurrentCell.ReadOnly = True Then
-                    eDSelectDataGrid.CurrentCell.Selected = False
-                    GFT.WatermarkText = ""
-                End If
-            End If
-
         Else
             TrefoilTouchingCB.Enabled = False
             HorizontalFormationCB.Enabled = True
@@ -133,15 +126,15 @@ Partial Public Class eDCableSelectionLVF
                 eDSelectDataGrid.Columns.Item(j).DefaultCellStyle.ForeColor = Color.Blue
             Next
 
-            ' If the current cell now lies in a locked column, it is deselected and the held
-            ' factor cleared, so OK cannot carry over a value from a disallowed arrangement.
-            If eDSelectDataGrid.SelectedCells.Count > 0 Then
-                If eDSelectDataGrid.CurrentCell.ReadOnly = True Then
-                    eDSelectDataGrid.CurrentCell.Selected = False
-                    GFT.WatermarkText = ""
-                End If
-            End If
+        End If
 
+        ' If the current cell now lies in a locked column, it is deselected and the held
+        ' factor cleared, so OK cannot carry over a value from a disallowed arrangement.
+        If eDSelectDataGrid.SelectedCells.Count > 0 Then
+            If eDSelectDataGrid.CurrentCell.ReadOnly = True Then
+                eDSelectDataGrid.CurrentCell.Selected = False
+                GFT.WatermarkText = ""
+            End If
         End If
 
 
