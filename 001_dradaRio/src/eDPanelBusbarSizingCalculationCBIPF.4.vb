@@ -193,21 +193,34 @@ Partial Public Class eDPanelBusbarSizingCalculationCBIPF
         ' Each name must match an item added in Load and an embedded resource; a missing resource
         ' gives a Nothing stream and the Bitmap constructor throws.
         If PanelFormTT.SelectedItem.ToString = "Form1" Then
-            eDImageView.Image = New Bitmap(Assembly.GetExecutingAssembly().GetManifestResourceStream("dradaRio.eDPanelBusbarForm1.jpg"))
+            eDSetPanelFormImage("dradaRio.eDPanelBusbarForm1.jpg")
         ElseIf PanelFormTT.SelectedItem.ToString = "Form2a" Then
-            eDImageView.Image = New Bitmap(Assembly.GetExecutingAssembly().GetManifestResourceStream("dradaRio.eDPanelBusbarForm2a.jpg"))
+            eDSetPanelFormImage("dradaRio.eDPanelBusbarForm2a.jpg")
         ElseIf PanelFormTT.SelectedItem.ToString = "Form2b" Then
-            eDImageView.Image = New Bitmap(Assembly.GetExecutingAssembly().GetManifestResourceStream("dradaRio.eDPanelBusbarForm2b.jpg"))
+            eDSetPanelFormImage("dradaRio.eDPanelBusbarForm2b.jpg")
         ElseIf PanelFormTT.SelectedItem.ToString = "Form3a" Then
-            eDImageView.Image = New Bitmap(Assembly.GetExecutingAssembly().GetManifestResourceStream("dradaRio.eDPanelBusbarForm3a.jpg"))
+            eDSetPanelFormImage("dradaRio.eDPanelBusbarForm3a.jpg")
         ElseIf PanelFormTT.SelectedItem.ToString = "Form3b" Then
-            eDImageView.Image = New Bitmap(Assembly.GetExecutingAssembly().GetManifestResourceStream("dradaRio.eDPanelBusbarForm3b.jpg"))
+            eDSetPanelFormImage("dradaRio.eDPanelBusbarForm3b.jpg")
         ElseIf PanelFormTT.SelectedItem.ToString = "Form4a" Then
-            eDImageView.Image = New Bitmap(Assembly.GetExecutingAssembly().GetManifestResourceStream("dradaRio.eDPanelBusbarForm4a.jpg"))
+            eDSetPanelFormImage("dradaRio.eDPanelBusbarForm4a.jpg")
         ElseIf PanelFormTT.SelectedItem.ToString = "Form4b" Then
-            eDImageView.Image = New Bitmap(Assembly.GetExecutingAssembly().GetManifestResourceStream("dradaRio.eDPanelBusbarForm4b.jpg"))
+            eDSetPanelFormImage("dradaRio.eDPanelBusbarForm4b.jpg")
         End If
 
+    End Sub
+
+    Private Sub eDSetPanelFormImage(ByVal resourceName As String)
+        Dim oldImage As Image = eDImageView.Image
+        Dim imageStream As System.IO.Stream = Assembly.GetExecutingAssembly().GetManifestResourceStream(resourceName)
+        Dim newImage As New Bitmap(imageStream)
+        newImage.Tag = imageStream
+        eDImageView.Image = newImage
+        If oldImage IsNot Nothing Then
+            Dim oldStream As System.IO.Stream = TryCast(oldImage.Tag, System.IO.Stream)
+            oldImage.Dispose()
+            If oldStream IsNot Nothing Then oldStream.Dispose()
+        End If
     End Sub
 
     ''' <summary>
