@@ -53,8 +53,8 @@ Partial Public Class eDPanelHeatLoadCalculationF
         eDRow.Item("Unit for Quantity") = DevicePowerLossCalculationGD.Rows(eDi).Cells("Unit for Quantity").Value
         eDRow.Item("Total Heat Dissipated (Watts)") = DevicePowerLossCalculationGD.Rows(eDi).Cells("Total Heat Dissipated (Watt)").Value
 
-        ' Requires a selected row in ExhaustFanGD, because SelectedRows(0) is indexed without a
-        ' check. The same fan is written into every device row.
+        ' Requires a selected row in ExhaustFanGD, which Save checks before it changes the table.
+        ' The same fan is written into every device row.
         eDRow.Item("Fan Size LxH(mmxmm) OR Dia (mm)") = ExhaustFanGD.SelectedRows(0).Cells("Fan Size LxH(mmxmm) OR Dia (mm)").Value
         eDRow.Item("Rated Flow (m³/h)") = ExhaustFanGD.SelectedRows(0).Cells("Rated Flow (m³/h)").Value
         eDRow.Item("Fan Shape") = ExhaustFanGD.SelectedRows(0).Cells("Fan Shape").Value
@@ -160,6 +160,13 @@ Partial Public Class eDPanelHeatLoadCalculationF
         If DevicePowerLossCalculationGD.Rows.Count <= 0 Then
 
             dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "No Data To Save !!!", MessageBoxIcon.Information)
+            Exit Sub
+
+        End If
+
+        If ExhaustFanGD.SelectedRows.Count <= 0 Then
+
+            dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Select Exhaust Fan To Save !!!", MessageBoxIcon.Exclamation)
             Exit Sub
 
         End If

@@ -107,6 +107,25 @@ Public Class eDPanelHeatLoadCalculationFTests
     End Sub
 
     <Fact>
+    Public Sub SavingOverADesignWithNoFanPickedKeepsTheStoredDesign()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithDevices()
+                         f.ResultB.PerformClick()
+                         f.ExhaustFanGD.CurrentCell = f.ExhaustFanGD.Rows(1).Cells("Fan Shape")
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Panel Heat Load Calculations")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "phl5" : f.PanelIDT.Text = "MCC-5"
+                         f.SaveB.PerformClick()
+                         ' The user unpicks the fan and saves over PHL5: Save asks for a fan and the stored design stays whole.
+                         f.ExhaustFanGD.ClearSelection()
+                         f.SaveB.PerformClick()
+                         Assert.Contains(eDDialogTexts, Function(t) t.Contains("Select Exhaust Fan To Save"))
+                         Assert.Equal("150x150", eDTable.Select("[Design ID]='PHL5'").Single()("Fan Size LxH(mmxmm) OR Dia (mm)"))
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RefusesEmptyInputAndSavesCopiesReportsDeletes()
         eDOnUIThread(Sub()
                          Dim f = eDOpenWithDevices()
