@@ -11,6 +11,8 @@ Partial Public Class eDShortCircuitCalculationF
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
 #Region "Declarations"
+    Private Shared ReadOnly eDDrawTextFont As New Font("Tahoma", 10, FontStyle.Regular)
+    Private Shared ReadOnly eDDrawTextSCFont As New Font("Tahoma", 10, FontStyle.Bold)
 
 #End Region
 
@@ -261,12 +263,12 @@ Partial Public Class eDShortCircuitCalculationF
     Private Sub eDDrawText(sender As Object, e As DrawTextEventArgs) Handles eDNID.DrawText, eDNType.DrawText, eDNRating.DrawText, eDNRatedVoltage.DrawText, eDNSystemVoltage.DrawText, eDNQty.DrawText, eDNLength.DrawText, eDNImpedanceOhm.DrawText, eDNImpedancePU.DrawText
         ' Data columns are drawn blue in regular weight. The short-circuit result columns below
         ' are drawn red and bold to set them apart.
-        e.Font = New Font("Tahoma", 10, FontStyle.Regular)
+        e.Font = eDDrawTextFont
         e.TextColor = Color.Blue
     End Sub
 
     Private Sub eDDrawTextSC(sender As Object, e As DrawTextEventArgs) Handles eDNSCMVA.DrawText, eDNSCkA.DrawText
-        e.Font = New Font("Tahoma", 10, FontStyle.Bold)
+        e.Font = eDDrawTextSCFont
         e.TextColor = Color.Red
     End Sub
 
