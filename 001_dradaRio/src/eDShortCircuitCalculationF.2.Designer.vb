@@ -512,7 +512,7 @@ Partial Class eDShortCircuitCalculationF
         eDHighlighter.SetHighlightOnFocus(Me.TotalSourceSCMVATT, True)
         Me.TotalSourceSCMVATT.Increment = 1.0R
         Me.TotalSourceSCMVATT.Location = New System.Drawing.Point(297, 118)
-        Me.TotalSourceSCMVATT.MaxValue = 1000.0R
+        Me.TotalSourceSCMVATT.MaxValue = 100000.0R
         Me.TotalSourceSCMVATT.MinValue = 0.001R
         Me.TotalSourceSCMVATT.Name = "TotalSourceSCMVATT"
         Me.TotalSourceSCMVATT.Size = New System.Drawing.Size(93, 22)
