@@ -162,6 +162,8 @@ Partial Public Class eDShortCircuitCalculationF
         ' Paints row numbers into the row headers of SourceDG.
         AddHandler SourceDG.RowPostPaint, AddressOf dradaRioGlobals.dradaRioDGVRowHeaderNo
 
+        ResumeLayout()
+
     End Sub
 
     ''' <summary>
