@@ -56,11 +56,12 @@ Partial Public Class eDShortCircuitCalculationF
                 dradaRioDataTableView = New DataView(dradaRioLibraryDataSet.Tables("Cable Data LV"))
                 ' Keeps library rows rated at or above the source voltage. For example, a 0.415
                 ' source gives "[Voltage Rating (kV)] >=0.415".
-                dradaRioDataTableView.RowFilter = "[Voltage Rating (kV)] >=" & eDCurrentElement.eDElementNominalSystemVoltage
+                dradaRioDataTableView.RowFilter = "[Voltage Rating (kV)] >=" & Convert.ToString(eDCurrentElement.eDElementNominalSystemVoltage, System.Globalization.CultureInfo.InvariantCulture)
                 ' For LV and MV cables, no match means the add is abandoned. Transformer, busbar
                 ' and EHV instead offer manual entry with an empty grid.
                 If Not dradaRioDataTableView.Count > 0 Then
                     dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Cable Voltage Rating Suitable To System Is Not Available In Library.", MessageBoxIcon.Question, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
+                    eDPopUpForm.ResumeLayout()
                     Exit Sub
                 End If
                 ' ToTable copies the filtered rows, so the grid is bound to a snapshot rather than
@@ -85,9 +86,10 @@ Partial Public Class eDShortCircuitCalculationF
             Case "MV Cable"
                 eDPopUpForm.Text += "Add MV Cable"
                 dradaRioDataTableView = New DataView(dradaRioLibraryDataSet.Tables("Cable Data MV"))
-                dradaRioDataTableView.RowFilter = "[Voltage Rating-Earthed (kV)] >=" & eDCurrentElement.eDElementNominalSystemVoltage
+                dradaRioDataTableView.RowFilter = "[Voltage Rating-Earthed (kV)] >=" & Convert.ToString(eDCurrentElement.eDElementNominalSystemVoltage, System.Globalization.CultureInfo.InvariantCulture)
                 If Not dradaRioDataTableView.Count > 0 Then
                     dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Cable Voltage Rating Suitable To System Is Not Available In Library.", MessageBoxIcon.Question, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
+                    eDPopUpForm.ResumeLayout()
                     Exit Sub
                 End If
                 eDDataTable = dradaRioDataTableView.ToTable
@@ -109,11 +111,12 @@ Partial Public Class eDShortCircuitCalculationF
                 dradaRioDataTableView = New DataView(dradaRioLibraryDataSet.Tables("Transformer Data Distribution"))
                 ' Transformers are matched on Voltage Class rather than on a voltage rating
                 ' column.
-                dradaRioDataTableView.RowFilter = "[Voltage Class] >=" & eDCurrentElement.eDElementNominalSystemVoltage
+                dradaRioDataTableView.RowFilter = "[Voltage Class] >=" & Convert.ToString(eDCurrentElement.eDElementNominalSystemVoltage, System.Globalization.CultureInfo.InvariantCulture)
                 If Not dradaRioDataTableView.Count > 0 Then
                     ' Only an explicit No aborts. Any other answer continues with the empty table
                     ' for manual entry.
                     If dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Transformer Voltage Rating Is Not Available In Library. Add Manually...???", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.No Then
+                        eDPopUpForm.ResumeLayout()
                         Exit Sub
                     End If
                 End If
@@ -135,9 +138,10 @@ Partial Public Class eDShortCircuitCalculationF
             Case "Busbar"
                 eDPopUpForm.Text += "Add Busbar"
                 dradaRioDataTableView = New DataView(dradaRioLibraryDataSet.Tables("Busbar Data"))
-                dradaRioDataTableView.RowFilter = "[Voltage Rating (kV)] >=" & eDCurrentElement.eDElementNominalSystemVoltage
+                dradaRioDataTableView.RowFilter = "[Voltage Rating (kV)] >=" & Convert.ToString(eDCurrentElement.eDElementNominalSystemVoltage, System.Globalization.CultureInfo.InvariantCulture)
                 If Not dradaRioDataTableView.Count > 0 Then
                     If dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Busbar Voltage Rating Suitable To System Is Not Available In Library. Add Manually...???", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.No Then
+                        eDPopUpForm.ResumeLayout()
                         Exit Sub
                     End If
                 End If
@@ -152,7 +156,7 @@ Partial Public Class eDShortCircuitCalculationF
                 If eDDataGridT.Rows.Count > 0 Then
                     eDDataGridT.Rows(0).Selected = True
                     PCPIDT.Value = CDbl(eDDataGridT.SelectedRows(0).Cells("PID").Value)
-                    PCRatingT.Text = eDDataGridT.SelectedRows(0).Cells("Current Rating (Amp)").Value & " mmxmm"
+                    PCRatingT.Text = eDDataGridT.SelectedRows(0).Cells("Current Rating (Amp)").Value & " A"
                     PCRatedVoltageT.Text = eDDataGridT.SelectedRows(0).Cells("Voltage Rating (kV)").Value
                     PCImpedanceOhmT.Value = CDbl(eDDataGridT.SelectedRows(0).Cells("Impedance (microOhm/Mtr)").Value)
                 End If
@@ -183,9 +187,10 @@ Partial Public Class eDShortCircuitCalculationF
                 dradaRioDataTableView = New DataView(dradaRioLibraryDataSet.Tables("Cable Data EHV"))
                 ' Also requires a non-negative impedance, so rows without a usable impedance value
                 ' are left out.
-                dradaRioDataTableView.RowFilter = "[Voltage Rating-Earthed (kV)] >=" & eDCurrentElement.eDElementNominalSystemVoltage & " And [Impedance (Ohm/km at XLPE-90°C)] >=0.0"
+                dradaRioDataTableView.RowFilter = "[Voltage Rating-Earthed (kV)] >=" & Convert.ToString(eDCurrentElement.eDElementNominalSystemVoltage, System.Globalization.CultureInfo.InvariantCulture) & " And [Impedance (Ohm/km at XLPE-90°C)] >=0.0"
                 If Not dradaRioDataTableView.Count > 0 Then
                     If dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Suitable Data Is Not Available In Library. Add Manually...???", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.No Then
+                        eDPopUpForm.ResumeLayout()
                         Exit Sub
                     End If
                 End If
