@@ -146,6 +146,7 @@ Partial Public Class eDStreetLightCableSizingF
         dradaRioRecordRow = (dradaRioProjectToolsDataSet.Tables("Street Light Cable Selection").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'"))
         ' Each stored row adds one pole row to the grid, so the poles come back in the table's row
         ' order for this design.
+        PoleDataGridTT.Rows.Clear()
         For eDRowCount = 0 To dradaRioRecordRow.Count - 1
             eDOpenProjectParameters(dradaRioRecordRow(eDRowCount))
         Next

@@ -66,6 +66,9 @@ Public Class eDStreetLightCableSizingFTests
                          f.CreateCopyB.PerformClick()
                          Assert.Equal(68, eDTable.Select("[Design ID] LIKE 'SL1%'").Length)
                          eDGrid.CurrentCell = eDGrid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "SL1").Cells(0)
+                         ' Opened over the calculation on screen, the design's 34 poles replace the grid's 34.
+                         f.OpenB.PerformClick()
+                         Assert.Equal(34, f.PoleDataGridTT.Rows.Count)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDStreetLight" & Date.Now.Ticks & ".xls")
                          eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
