@@ -357,7 +357,7 @@ Partial Class eDTransformerLossCapitalisationF
         Me.CapCostGT.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.None
         DataGridViewCellStyle25.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle25.Format = "#####0.###"
-        DataGridViewCellStyle25.NullValue = "######0.###"
+        DataGridViewCellStyle25.NullValue = ""
         Me.CapCostGT.DefaultCellStyle = DataGridViewCellStyle25
         Me.CapCostGT.HeaderText = "Capitalised Cost (Rs.)"
         Me.CapCostGT.Name = "CapCostGT"
