@@ -110,7 +110,12 @@ Partial Public Class eDTransformerSizingF
         eDCTV.Nodes.Clear()
         ' Panel labels are added as child controls of the tree, not as nodes, so they must be
         ' cleared separately or old labels stay on screen.
+        Dim eDOldControls(eDCTV.Controls.Count - 1) As Control
+        eDCTV.Controls.CopyTo(eDOldControls, 0)
         eDCTV.Controls.Clear()
+        For Each eDOldControl As Control In eDOldControls
+            If TypeOf eDOldControl Is Label Then eDOldControl.Dispose()
+        Next
         eDCTV.Nodes.Add(New eDControlTreeView.CTreeNode("Transformer", New eDDevicePanel("Transformer")))
         ' eDPanelT points at the root node's control; later panel code works through it.
         eDPanelT = eDCTV.Nodes(0).Control
