@@ -302,7 +302,7 @@ Partial Public Class eDTransformerSizingF
     Private Sub AddFeeder_Click(sender As Object, e As EventArgs) Handles AddFeeder.Click
 
         ' Feeders belong to panels only, never to the transformer.
-        If eDCTV.SelectedNodes.Count > 0 And eDCTV.SelectedNodes(0).Name <> "Transformer" Then
+        If eDCTV.SelectedNodes.Count > 0 AndAlso eDCTV.SelectedNodes(0).Name <> "Transformer" Then
             PanelNameT.Text = eDCTV.SelectedNodes(0).Name
             eDFlyoutFeeders.Close()
             eDFlyoutFeeder.Show()
