@@ -260,16 +260,16 @@ Partial Public Class eDWiringVoltageDropF
                 LoadCurrentTT.Value = dradaRioACCurrent("HP", CircuitLoadT.Value, Convert.ToDouble(PhaseT.Text), Convert.ToDouble(VoltageT.Text), PowerFactorT.Value)
         End Select
 
-        ' Only the load current before derating is compared with the rating here.
-        If LoadCurrentTT.Value > CurrentRatingT.Value Then
+        ' The load current after derating is compared with the rating here.
+        If LoadCurrentTT.Value / DeratedFactorT.Value > CurrentRatingT.Value Then
             Call dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Selected Wire Size Is Not Suitable For Load Current", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Select Proper Wire Size From Library", Nothing, MessageBoxIcon.Information)
             Exit Sub
         End If
 
         ' Dividing by a factor below 1 raises the current. For example, 10 A / 0.8 = 12.5 A.
         DeratedCurrentTT.Value = LoadCurrentTT.Value / DeratedFactorT.Value
-        ' This goes negative when the derated current exceeds the rating, because the check above
-        ' uses the load current before derating.
+        ' The check above ensures the derated current does not exceed the rating, so this is not
+        ' negative.
         ReserveCapaAmpTT.Value = CurrentRatingT.Value - DeratedCurrentTT.Value
         ' For example, with a 20 A rating and 12.5 A derated, the reserve is 100 − 62.5 = 37.5 %.
         ReserveCapaPerTT.Value = 100.0 - (DeratedCurrentTT.Value / CurrentRatingT.Value) * 100.0

@@ -42,6 +42,12 @@ Public Class eDWiringVoltageDropFTests
                          Assert.Equal(eDDrop * 100 / 230, f.PercentageVoltageDropTT.Value, 9)
                          Assert.Equal(230 * 0.03 / (2 * eDI * eDR * 0.85), f.MaxCktLengthTT.Value, 6)
                          Assert.True(f.SavedTabT.Enabled)
+                         ' 4000 W: 20.46 A is under the 24 A rating, but derated by 0.8 it is 25.6 A, over it.
+                         eDAnswerDialogs(eTaskDialogResult.Ok)
+                         f.CircuitLoadT.Value = 4000 : f.DeratedFactorT.Value = 0.8
+                         f.ResultB.PerformClick()
+                         Assert.Contains(eDDialogTexts, Function(t) t.Contains("Selected Wire Size Is Not Suitable For Load Current"))
+                         Assert.False(f.SavedTabT.Enabled)
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
