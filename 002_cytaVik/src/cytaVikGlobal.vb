@@ -27,6 +27,7 @@ Module cytaVikGlobal
     Public dradaRioCommand1 As New Command
     Public dradaRioCommand2 As New Command
     Public dradaRioCommand3 As New Command
+    Private dradaRioCommandHandlersAdded As Boolean = False
     '=========================================================================================================================================================
     Public Function dradaRioInstallHDDSrNo(eDDestinationPath As String) As String
         Dim eDeSerialNumber
@@ -116,9 +117,12 @@ Module cytaVikGlobal
         Dim dradaRioTaskD As New DevComponents.DotNetBar.TaskDialogInfo()
         dradaRioStyles = New DevComponents.DotNetBar.StyleManager()
 
-        AddHandler dradaRioCommand1.Executed, AddressOf dradaRioComm1_Executed
-        AddHandler dradaRioCommand2.Executed, AddressOf dradaRioComm2_Executed
-        AddHandler dradaRioCommand3.Executed, AddressOf dradaRioComm3_Executed
+        If Not dradaRioCommandHandlersAdded Then
+            AddHandler dradaRioCommand1.Executed, AddressOf dradaRioComm1_Executed
+            AddHandler dradaRioCommand2.Executed, AddressOf dradaRioComm2_Executed
+            AddHandler dradaRioCommand3.Executed, AddressOf dradaRioComm3_Executed
+            dradaRioCommandHandlersAdded = True
+        End If
 
         dradaRioTaskD.FormCloseEnabled = True
         dradaRioTaskD.TopMost = True
@@ -265,7 +269,7 @@ Module cytaVikGlobal
 
             ElseIf TypeOf eDCont Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
                 Dim eDCombo As DevComponents.DotNetBar.Controls.ComboBoxEx = CType(eDCont, DevComponents.DotNetBar.Controls.ComboBoxEx)
-                If eDCombo.ToString = "" Then
+                If eDCombo.Text = "" Then
                     dradaRioTaskDLG(eDMsgHeader, eDMsg, MessageBoxIcon.Error, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.Information)
                     Return False
                 End If
@@ -294,7 +298,7 @@ Module cytaVikGlobal
         Next
         dradaRioStreamWriter.Close()
         dradaRioStreamWriter = New StreamWriter(eDDestinationPath & "\\dradaRio.eDB.2")
-        For eCounter = 0 To System.Convert.ToInt64(dradaRioStreamReader.BaseStream.Length / 2) - 1
+        For eCounter = dradaRioStreamReader.BaseStream.Position To dradaRioStreamReader.BaseStream.Length - 1
             dradaRioStreamWriter.BaseStream.WriteByte(dradaRioStreamReader.BaseStream.ReadByte)
         Next
         dradaRioStreamWriter.Close()
@@ -364,7 +368,7 @@ Module cytaVikGlobal
         For Each eDKeyValue In Microsoft.Win32.Registry.ClassesRoot.GetSubKeyNames()
             If String.IsNullOrEmpty(eDKeyValue) Then
             ElseIf String.Compare(eDKeyValue, eDfileExtension, True) = 0 Then
-                If Microsoft.Win32.Registry.ClassesRoot.OpenSubKey(eDKeyValue).GetValue("").ToString.Length = 0 Then
+                If System.Convert.ToString(Microsoft.Win32.Registry.ClassesRoot.OpenSubKey(eDKeyValue).GetValue("")).Length = 0 Then
                     Exit For
                 ElseIf eDRegistryKey.Length = 0 Then
                     eDRegistryKey = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey(eDKeyValue).GetValue("").ToString
