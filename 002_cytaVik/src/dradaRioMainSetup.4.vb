@@ -86,7 +86,7 @@ Partial Public Class dradaRioMainSetup
         'Add Tools Sub Nodes
         For i = 0 To eDKToolsTree.Nodes.Count - 1
             For j = 0 To cytaVikGlobal.dradaRioDataTableContent.Rows.Count - 1
-                If (cytaVikGlobal.dradaRioDataTableContent.Rows(j).Item("ModuleName") = eDKToolsTree.Nodes(i).Text) Then
+                If (Not IsDBNull(cytaVikGlobal.dradaRioDataTableContent.Rows(j).Item("ModuleName")) AndAlso cytaVikGlobal.dradaRioDataTableContent.Rows(j).Item("ModuleName") = eDKToolsTree.Nodes(i).Text) Then
                     If (IsDBNull(cytaVikGlobal.dradaRioDataTableContent.Rows(j).Item("Tools")) = True) Then
                         ' This skips only the current row of the inner loop, not the module.
                         Continue For
