@@ -289,14 +289,14 @@ Partial Public Class eDBatterySizingBackUpF
         BackUpVAHTT.Value = MinInverterCapacityVATT.Value * BackupTimeRequiredT.Value 'Backup VAH
         ' The correction factor comes from the "Batttery Temperature" table. An exact TEMP match
         ' is used when exactly one row has it.
-        dradaRioRecordRow = dradaRioLibraryDataSet.Tables("Batttery Temperature").Select("[TEMP] =" & AmbPerOperTempT.Value)
+        dradaRioRecordRow = dradaRioLibraryDataSet.Tables("Batttery Temperature").Select("[TEMP] =" & AmbPerOperTempT.Value.ToString(System.Globalization.CultureInfo.InvariantCulture))
         If dradaRioRecordRow.Count = 1 Then
             TempCorrectionFactorTT.Value = dradaRioRecordRow(0).Item("CF")
         Else
             ' With no exact match, this takes the last row with a lower TEMP. That is the nearest
             ' lower temperature only if the table's rows are in ascending TEMP order. The table
             ' needs at least one row below the entered temperature, or the calculation stops.
-            dradaRioRecordRow = dradaRioLibraryDataSet.Tables("Batttery Temperature").Select("[TEMP] <" & AmbPerOperTempT.Value)
+            dradaRioRecordRow = dradaRioLibraryDataSet.Tables("Batttery Temperature").Select("[TEMP] <" & AmbPerOperTempT.Value.ToString(System.Globalization.CultureInfo.InvariantCulture))
             If dradaRioRecordRow.Count = 0 Then
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Temperature Below Table Range", MessageBoxIcon.Error, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry",
                                "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)

@@ -72,7 +72,7 @@ Partial Public Class eDBatterySizingSubstationF
                 ' The first row with at least the needed minutes supplies the factor. If the duty
                 ' time exceeds every library row, the run stops with the size still zero and the
                 ' tabs disabled.
-                dradaRioRecordRow = dradaRioLibraryDataSet.Tables("Battery kT Factors").Select("[Minutes]>=" & eDDutyTime(eDj))
+                dradaRioRecordRow = dradaRioLibraryDataSet.Tables("Battery kT Factors").Select("[Minutes]>=" & Convert.ToString(eDDutyTime(eDj), System.Globalization.CultureInfo.InvariantCulture))
 
                 If dradaRioRecordRow.Count <= 0 Then
                     dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "!!! Data Is Not Available In Library !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Update Library", Nothing, MessageBoxIcon.Information)
@@ -108,7 +108,7 @@ Partial Public Class eDBatterySizingSubstationF
         ' The random load is sized on its own at its own duration and added on top of the largest
         ' section.
         If RandomLoadCB.Checked = ButtonCheckState.Checked Then
-            dradaRioRecordRow = dradaRioLibraryDataSet.Tables("Battery kT Factors").Select("[Minutes]>=" & RandomDurationT.Value)
+            dradaRioRecordRow = dradaRioLibraryDataSet.Tables("Battery kT Factors").Select("[Minutes]>=" & RandomDurationT.Value.ToString(System.Globalization.CultureInfo.InvariantCulture))
 
             If dradaRioRecordRow.Count <= 0 Then
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "!!! Data Is Not Available In Library !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Update Library", Nothing, MessageBoxIcon.Information)
@@ -135,7 +135,7 @@ Partial Public Class eDBatterySizingSubstationF
         ' The first row at or above the room temperature gives the correction. Above the highest
         ' listed temperature, the last table row is used. Design, ageing and temperature factors
         ' multiply the total once, random load included.
-        dradaRioRecordRow = dradaRioLibraryDataSet.Tables("Batttery Temperature").Select("[TEMP]>=" & RoomTempT.Value)
+        dradaRioRecordRow = dradaRioLibraryDataSet.Tables("Batttery Temperature").Select("[TEMP]>=" & RoomTempT.Value.ToString(System.Globalization.CultureInfo.InvariantCulture))
 
         If dradaRioRecordRow.Count > 0 Then
             BatterySizeT.Value = (BatterySizeT.Value * DesignFactorT.Value * AgingFactorT.Value) * dradaRioRecordRow(0)("CF")

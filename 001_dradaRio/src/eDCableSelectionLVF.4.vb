@@ -161,7 +161,7 @@ Partial Public Class eDCableSelectionLVF
 
             ' The library withstand is compared with the fault current scaled by the square root
             ' of trip time, e.g. 50 kA with a 0.25 s trip time needs 25 kA.
-            eDDataTableView.RowFilter = "[Short Circuit Withstand Capacity (kA)] >=" & ActualSCCurrentTT.Value
+            eDDataTableView.RowFilter = "[Short Circuit Withstand Capacity (kA)] >=" & ActualSCCurrentTT.Value.ToString(System.Globalization.CultureInfo.InvariantCulture)
 
             If eDDataTableView.Count <= 0 Then
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(2), "Calculated Cable Short Circuit Withstand Capacity (kA) For Given " _
@@ -171,7 +171,7 @@ Partial Public Class eDCableSelectionLVF
 
             ' Operating voltage must be whole-number text, because ToInt32 throws on "415.5" and
             ' that lands in the Catch. The "/" gives a Double, so 415 V becomes 0.415 kV.
-            eDDataTableView.RowFilter = "[Voltage Rating (kV)] >=" & Convert.ToInt32(OperatingVoltageT.Text) / 1000
+            eDDataTableView.RowFilter = "[Voltage Rating (kV)] >=" & (Convert.ToInt32(OperatingVoltageT.Text) / 1000).ToString(System.Globalization.CultureInfo.InvariantCulture)
 
             If eDDataTableView.Count <= 0 Then
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(2), "Selected Cable Voltage Rating (kV) Is Not Available In Library", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Update Library", Nothing, MessageBoxIcon.Information)
@@ -190,12 +190,12 @@ Partial Public Class eDCableSelectionLVF
 
             If SupplierT.Text = "ALL" Then
                 eDDataTableView.RowFilter = "[Phase Conductor Material]='" & PhaseConductorT.Text & "' And [Insulation Type]='" & InsulationTypeT.Text & "' And [Cores]='" & CoreT.Text & "'And [Armour]='" & ArmourT.Text & "'And [Armour Type]='" & ArmourTypeT.Text & "'And " _
-                                  & "[Short Circuit Withstand Capacity (kA)]>=" & ActualSCCurrentTT.Value & "And [Voltage Rating (kV)] >=" & Convert.ToInt32(OperatingVoltageT.Text) / 1000 & "And [Phase Conductor Size (sq mm)] <=" & Convert.ToDouble(MaximumCableSizeT.Text) _
-                                  & "And [Phase Conductor Size (sq mm)] >=" & Convert.ToDouble(MinimumCableSizeT.Text)
+                                  & "[Short Circuit Withstand Capacity (kA)]>=" & ActualSCCurrentTT.Value.ToString(System.Globalization.CultureInfo.InvariantCulture) & "And [Voltage Rating (kV)] >=" & (Convert.ToInt32(OperatingVoltageT.Text) / 1000).ToString(System.Globalization.CultureInfo.InvariantCulture) & "And [Phase Conductor Size (sq mm)] <=" & Convert.ToDouble(MaximumCableSizeT.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) _
+                                  & "And [Phase Conductor Size (sq mm)] >=" & Convert.ToDouble(MinimumCableSizeT.Text).ToString(System.Globalization.CultureInfo.InvariantCulture)
             Else
                 eDDataTableView.RowFilter = "[Phase Conductor Material]='" & PhaseConductorT.Text & "' And [Insulation Type]='" & InsulationTypeT.Text & "' And [Cores]='" & CoreT.Text & "'And [Armour]='" & ArmourT.Text & "'And [Armour Type]='" & ArmourTypeT.Text & "'And " _
-                                 & "[Short Circuit Withstand Capacity (kA)]>=" & ActualSCCurrentTT.Value & "And [Voltage Rating (kV)] >=" & Convert.ToInt32(OperatingVoltageT.Text) / 1000 & "And [Phase Conductor Size (sq mm)] <=" & Convert.ToDouble(MaximumCableSizeT.Text) _
-                                 & "And [Phase Conductor Size (sq mm)] >=" & Convert.ToDouble(MinimumCableSizeT.Text) & "And [Supplier] ='" & SupplierT.Text & "'"
+                                 & "[Short Circuit Withstand Capacity (kA)]>=" & ActualSCCurrentTT.Value.ToString(System.Globalization.CultureInfo.InvariantCulture) & "And [Voltage Rating (kV)] >=" & (Convert.ToInt32(OperatingVoltageT.Text) / 1000).ToString(System.Globalization.CultureInfo.InvariantCulture) & "And [Phase Conductor Size (sq mm)] <=" & Convert.ToDouble(MaximumCableSizeT.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) _
+                                 & "And [Phase Conductor Size (sq mm)] >=" & Convert.ToDouble(MinimumCableSizeT.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & "And [Supplier] ='" & SupplierT.Text & "'"
             End If
 
             ' Sizes are sorted ascending, so row 0 and the first row that passes in each loop
@@ -517,7 +517,7 @@ NosLVAV:
                 ' factor, e.g. 80 A with a factor of 0.8 needs more than 100 A. The loop also
                 ' checks against the plain full-load current, and the ascending sort makes the
                 ' first match the smallest.
-                eDDataTableView.RowFilter = "[Device Name] ='" & SwitchGearT.Text & "' And [Current Rating (Amp)] > " & FullLoadCurrentTT.Value / SwitchGearDFT.Value
+                eDDataTableView.RowFilter = "[Device Name] ='" & SwitchGearT.Text & "' And [Current Rating (Amp)] > " & (FullLoadCurrentTT.Value / SwitchGearDFT.Value).ToString(System.Globalization.CultureInfo.InvariantCulture)
 
                 eDDataTableView.Sort = "[Current Rating (Amp)]"
 

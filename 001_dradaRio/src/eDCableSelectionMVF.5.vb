@@ -127,7 +127,7 @@ Partial Public Class eDCableSelectionMVF
          dradaRioTaskDLG(dradaRioErrorMsgHeader(2), "Selected Cable Armour Type Is Not Available In Library", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Update Library", Nothing, MessageBoxIcon.Information)
          Exit Sub
       End If
-      eDDataTableView.RowFilter = "[Short Circuit Withstand Capacity (kA)] >=" & ActualSCCurrentTT.Value
+      eDDataTableView.RowFilter = "[Short Circuit Withstand Capacity (kA)] >=" & ActualSCCurrentTT.Value.ToString(System.Globalization.CultureInfo.InvariantCulture)
       If eDDataTableView.Count <= 0 Then
          dradaRioTaskDLG(dradaRioErrorMsgHeader(2), "Calculated Cable Short Circuit Withstand Capacity (kA) For Given Pramaters Is Not Available In Library", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Update Library", Nothing, MessageBoxIcon.Information)
          Exit Sub
@@ -144,7 +144,7 @@ Partial Public Class eDCableSelectionMVF
       ' only rows rated 11. For any other SystemT text no combined filter is set, and the view
       ' keeps the last single-criterion filter.
       If SystemT.Text = "Earthed" Then
-         eDDataTableView.RowFilter = "[Voltage Rating-Earthed (kV)] =" & Convert.ToDouble(CDbl(OperatingVoltageT.Text) / 1000)
+         eDDataTableView.RowFilter = "[Voltage Rating-Earthed (kV)] =" & Convert.ToString(CDbl(OperatingVoltageT.Text) / 1000, System.Globalization.CultureInfo.InvariantCulture)
          If eDDataTableView.Count <= 0 Then
             dradaRioTaskDLG(dradaRioErrorMsgHeader(2), "Selected Cable Voltage Rating (kV) Is Not Available In Library", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Update Library", Nothing, MessageBoxIcon.Information)
             Exit Sub
@@ -152,20 +152,20 @@ Partial Public Class eDCableSelectionMVF
          If SupplierT.Text = "ALL" Then
             ' The size bounds appear only in this combined filter. An empty result is caught by
             ' the count check after sorting.
-            eDDataTableView.RowFilter = "[Phase Conductor Material] ='" & PhaseConductorT.Text & "' And [Insulation Type] = '" & InsulationTypeT.Text & "' And [Cores] = '" & CoreT.Text & "' And [Armour] = '" & ArmourT.Text & "' And [Armour Type] = '" & ArmourTypeT.Text & "' And [Short Circuit Withstand Capacity (kA)] >=" & ActualSCCurrentTT.Value & " And [Voltage Rating-Earthed (kV)] =" & Convert.ToDouble(CDbl(OperatingVoltageT.Text) / 1000) & " And [Phase Conductor Size (sq mm)] <=" & Convert.ToDouble(MaximumCableSizeT.Text) & " And [Phase Conductor Size (sq mm)] >=" & Convert.ToDouble(MinimumCableSizeT.Text)
+            eDDataTableView.RowFilter = "[Phase Conductor Material] ='" & PhaseConductorT.Text & "' And [Insulation Type] = '" & InsulationTypeT.Text & "' And [Cores] = '" & CoreT.Text & "' And [Armour] = '" & ArmourT.Text & "' And [Armour Type] = '" & ArmourTypeT.Text & "' And [Short Circuit Withstand Capacity (kA)] >=" & ActualSCCurrentTT.Value.ToString(System.Globalization.CultureInfo.InvariantCulture) & " And [Voltage Rating-Earthed (kV)] =" & Convert.ToString(CDbl(OperatingVoltageT.Text) / 1000, System.Globalization.CultureInfo.InvariantCulture) & " And [Phase Conductor Size (sq mm)] <=" & Convert.ToDouble(MaximumCableSizeT.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & " And [Phase Conductor Size (sq mm)] >=" & Convert.ToDouble(MinimumCableSizeT.Text).ToString(System.Globalization.CultureInfo.InvariantCulture)
          Else
-            eDDataTableView.RowFilter = "[Phase Conductor Material] ='" & PhaseConductorT.Text & "' And [Insulation Type] = '" & InsulationTypeT.Text & "' And [Cores] = '" & CoreT.Text & "' And [Armour] = '" & ArmourT.Text & "' And [Armour Type] = '" & ArmourTypeT.Text & "' And [Short Circuit Withstand Capacity (kA)] >=" & ActualSCCurrentTT.Value & " And [Voltage Rating-Earthed (kV)] =" & Convert.ToDouble(CDbl(OperatingVoltageT.Text) / 1000) & " And [Phase Conductor Size (sq mm)] <=" & Convert.ToDouble(MaximumCableSizeT.Text) & " And [Phase Conductor Size (sq mm)] >=" & Convert.ToDouble(MinimumCableSizeT.Text) & "And [Supplier] ='" & SupplierT.Text & "'"
+            eDDataTableView.RowFilter = "[Phase Conductor Material] ='" & PhaseConductorT.Text & "' And [Insulation Type] = '" & InsulationTypeT.Text & "' And [Cores] = '" & CoreT.Text & "' And [Armour] = '" & ArmourT.Text & "' And [Armour Type] = '" & ArmourTypeT.Text & "' And [Short Circuit Withstand Capacity (kA)] >=" & ActualSCCurrentTT.Value.ToString(System.Globalization.CultureInfo.InvariantCulture) & " And [Voltage Rating-Earthed (kV)] =" & Convert.ToString(CDbl(OperatingVoltageT.Text) / 1000, System.Globalization.CultureInfo.InvariantCulture) & " And [Phase Conductor Size (sq mm)] <=" & Convert.ToDouble(MaximumCableSizeT.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & " And [Phase Conductor Size (sq mm)] >=" & Convert.ToDouble(MinimumCableSizeT.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & "And [Supplier] ='" & SupplierT.Text & "'"
          End If
       ElseIf SystemT.Text = "UnEarthed" Then
-         eDDataTableView.RowFilter = "[Voltage Rating-Un Earthed (kV)] =" & Convert.ToDouble(CDbl(OperatingVoltageT.Text) / 1000)
+         eDDataTableView.RowFilter = "[Voltage Rating-Un Earthed (kV)] =" & Convert.ToString(CDbl(OperatingVoltageT.Text) / 1000, System.Globalization.CultureInfo.InvariantCulture)
          If eDDataTableView.Count <= 0 Then
             dradaRioTaskDLG(dradaRioErrorMsgHeader(2), "Selected Cable Voltage Rating (kV) Is Not Available In Library", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Update Library", Nothing, MessageBoxIcon.Information)
             Exit Sub
          End If
          If SupplierT.Text = "ALL" Then
-            eDDataTableView.RowFilter = "[Phase Conductor Material] ='" & PhaseConductorT.Text & "' And [Insulation Type] = '" & InsulationTypeT.Text & "'And [Cores] = '" & CoreT.Text & "' And [Armour] = '" & ArmourT.Text & "' And [Armour Type] = '" & ArmourTypeT.Text & "' And [Short Circuit Withstand Capacity (kA)] >=" & ActualSCCurrentTT.Value & "And [Voltage Rating-Un Earthed (kV)] =" & Convert.ToDouble(CDbl(OperatingVoltageT.Text) / 1000) & "And [Phase Conductor Size (sq mm)] <=" & Convert.ToDouble(MaximumCableSizeT.Text) & "And [Phase Conductor Size (sq mm)] >=" & Convert.ToDouble(MinimumCableSizeT.Text)
+            eDDataTableView.RowFilter = "[Phase Conductor Material] ='" & PhaseConductorT.Text & "' And [Insulation Type] = '" & InsulationTypeT.Text & "'And [Cores] = '" & CoreT.Text & "' And [Armour] = '" & ArmourT.Text & "' And [Armour Type] = '" & ArmourTypeT.Text & "' And [Short Circuit Withstand Capacity (kA)] >=" & ActualSCCurrentTT.Value.ToString(System.Globalization.CultureInfo.InvariantCulture) & "And [Voltage Rating-Un Earthed (kV)] =" & Convert.ToString(CDbl(OperatingVoltageT.Text) / 1000, System.Globalization.CultureInfo.InvariantCulture) & "And [Phase Conductor Size (sq mm)] <=" & Convert.ToDouble(MaximumCableSizeT.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & "And [Phase Conductor Size (sq mm)] >=" & Convert.ToDouble(MinimumCableSizeT.Text).ToString(System.Globalization.CultureInfo.InvariantCulture)
          Else
-            eDDataTableView.RowFilter = "[Phase Conductor Material] ='" & PhaseConductorT.Text & "' And [Insulation Type] = '" & InsulationTypeT.Text & "'And [Cores] = '" & CoreT.Text & "' And [Armour] = '" & ArmourT.Text & "' And [Armour Type] = '" & ArmourTypeT.Text & "' And [Short Circuit Withstand Capacity (kA)] >=" & ActualSCCurrentTT.Value & "And [Voltage Rating-Un Earthed (kV)] =" & Convert.ToDouble(CDbl(OperatingVoltageT.Text) / 1000) & "And [Phase Conductor Size (sq mm)] <=" & Convert.ToDouble(MaximumCableSizeT.Text) & "And [Phase Conductor Size (sq mm)] >=" & Convert.ToDouble(MinimumCableSizeT.Text) & "And [Supplier] ='" & SupplierT.Text & "'"
+            eDDataTableView.RowFilter = "[Phase Conductor Material] ='" & PhaseConductorT.Text & "' And [Insulation Type] = '" & InsulationTypeT.Text & "'And [Cores] = '" & CoreT.Text & "' And [Armour] = '" & ArmourT.Text & "' And [Armour Type] = '" & ArmourTypeT.Text & "' And [Short Circuit Withstand Capacity (kA)] >=" & ActualSCCurrentTT.Value.ToString(System.Globalization.CultureInfo.InvariantCulture) & "And [Voltage Rating-Un Earthed (kV)] =" & Convert.ToString(CDbl(OperatingVoltageT.Text) / 1000, System.Globalization.CultureInfo.InvariantCulture) & "And [Phase Conductor Size (sq mm)] <=" & Convert.ToDouble(MaximumCableSizeT.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & "And [Phase Conductor Size (sq mm)] >=" & Convert.ToDouble(MinimumCableSizeT.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & "And [Supplier] ='" & SupplierT.Text & "'"
          End If
       End If
       ' All the searches below depend on ascending size: the first row that passes is the smallest
@@ -393,7 +393,7 @@ Partial Public Class eDCableSelectionMVF
          ' The table is looked up by the device name, so each device table must carry the name
          ' shown in SwitchGearT. Example: 200 A with a factor of 0.8 keeps ratings above 250 A; of
          ' 250, 315 and 400 the loop below picks 315.
-         eDDataTableView.RowFilter = "[Device Name] ='" & SwitchGearT.Text & "' And [Current Rating (Amp)] > " & FullLoadCurrentTT.Value / SwitchGearDFT.Value
+         eDDataTableView.RowFilter = "[Device Name] ='" & SwitchGearT.Text & "' And [Current Rating (Amp)] > " & (FullLoadCurrentTT.Value / SwitchGearDFT.Value).ToString(System.Globalization.CultureInfo.InvariantCulture)
          eDDataTableView.Sort = "[Current Rating (Amp)]"
          For eDRecordNo = 0 To eDDataTableView.Count - 1
             If eDDataTableView(eDRecordNo)("Current Rating (Amp)") > FullLoadCurrentTT.Value Then

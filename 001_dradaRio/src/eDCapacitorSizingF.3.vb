@@ -225,7 +225,7 @@ Partial Public Class eDCapacitorSizingF
         CapacitorBankInputCurrentTT.Value = CapacitorBankRatingFinalTT.Value * 1000 * CapacitorInputChargingCurrentT.Value / (Math.Sqrt(3) * OperatingVoltageT.Value)
 
         ' Collecting Data From LIBRARY
-        dradaRioRecordRow = dradaRioDeviceLibraryDataSet.Tables(ProtectiveDeviceT.Text).Select("[Current Rating (Amp)]>=" & CapacitorBankInputCurrentTT.Value)
+        dradaRioRecordRow = dradaRioDeviceLibraryDataSet.Tables(ProtectiveDeviceT.Text).Select("[Current Rating (Amp)]>=" & CapacitorBankInputCurrentTT.Value.ToString(System.Globalization.CultureInfo.InvariantCulture))
 
         ' Select keeps library rows rated at or above the input current, and the first match in
         ' the table's default row order is used. That means the table order decides which device

@@ -161,7 +161,7 @@ Partial Public Class eDGridEarthingIEEE802013F
             eDDataTableView = New DataView(dradaRioGlobals.dradaRioLibraryDataSet.Tables("ES Earthing Data"))
             ' Keeps only sizes strictly larger than the corrosion-allowed area and of the chosen
             ' shape.
-            eDDataTableView.RowFilter = "[Cross Section Area (sq mm)] >" & CorrosionAllowanceTT.Value & "And [Conductor Shape]='" & GridConductorShapeT.Text & "'"
+            eDDataTableView.RowFilter = "[Cross Section Area (sq mm)] >" & CorrosionAllowanceTT.Value.ToString(System.Globalization.CultureInfo.InvariantCulture) & "And [Conductor Shape]='" & GridConductorShapeT.Text & "'"
             If Not eDDataTableView.Count > 0 Then
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(2), "Earthing Conductor Size Is Not Available In Library", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Me.GridConductorShapeT.Text, Nothing, MessageBoxIcon.Information)
                 Return
