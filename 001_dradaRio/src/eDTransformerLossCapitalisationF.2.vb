@@ -279,6 +279,7 @@ Partial Public Class eDTransformerLossCapitalisationF
     LoadDataGT.Rows(LoadDataGT.Rows.Count - 1).Cells("CULossGT").Value = eDRow("Cu Loss (kW)")
     LoadDataGT.Rows(LoadDataGT.Rows.Count - 1).Cells("AUXLossGT").Value = eDRow("Aux Loss (kW)")
     LoadDataGT.Rows(LoadDataGT.Rows.Count - 1).Cells("QuotedPriceGT").Value = eDRow("Quoted Price (Rs)")
+    LoadDataGT.Rows(LoadDataGT.Rows.Count - 1).Cells("CapCostGT").Value = eDRow("Capitalised Cost (Rs)")
     If IsNothing(eDRow("Remarks")) OrElse IsDBNull(eDRow("Remarks")) Then
       RemarksT.Text = ""
     Else

@@ -88,6 +88,7 @@ Public Class eDTransformerLossCapitalisationFTests
                          eDAnswerDialogs(eTaskDialogResult.Yes)
                          f.DesignIDT.Text = "tlc2" : f.EquipmentIDT.Text = "TR-2"
                          f.SaveB.PerformClick()
+                         Dim eDCost As Double = CDbl(f.LoadDataGT.Rows(0).Cells("CapCostGT").Value)
                          ' A stored row with no remarks (a database null) opens, and the remarks typed before are not kept.
                          eDTable.Select("[Design ID]='TLC2'")(0)("Remarks") = DBNull.Value
                          f.RemarksT.Text = "typed before"
@@ -98,6 +99,8 @@ Public Class eDTransformerLossCapitalisationFTests
                          Dim eDScratch As String = Nothing
                          Dim eDSaved As DataSet = eDSaveScratchWork(f.eDSaveProject, "Transformer Losses Capitalization", eDScratch)
                          Assert.Single(eDSaved.Tables(0).Rows)
+                         ' The opened offer keeps its stored capitalised cost, so saving again without Result writes it.
+                         Assert.Equal(eDCost, CDbl(eDSaved.Tables(0).Rows(0)("Capitalised Cost (Rs)")), 4)
                          f.LoadDataGT.Rows.Clear() : f.TransformerRatingT.Value = 2000
                          eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal(1000.0, f.TransformerRatingT.Value)
