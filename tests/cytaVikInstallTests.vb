@@ -123,6 +123,36 @@ Public Class cytaVikInstallTests
                      End Sub)
     End Sub
 
+    <Fact>
+    Public Sub AToolRowWithNoModuleNameIsLeftOutOfTheModuleTree()
+        eDOnUIThread(Sub()
+        Dim eDSetup As New cytaVik.dradaRioMainSetup()
+        Try
+            eDSetup.Show()
+            eDWait(300)
+            Dim eDRow As DataRow = cytaVik.cytaVikGlobal.dradaRioDataTable.NewRow()
+            eDRow("ModuleName") = DBNull.Value : eDRow("Tools") = "Tool Of No Module"
+            cytaVik.cytaVikGlobal.dradaRioDataTable.Rows.Add(eDRow)
+            eDSetupStep(eDSetup, "eDCreateToolsTree")
+            Assert.Equal(12, eDSetup.eDKToolsTree.Nodes.Count)
+            Assert.Equal(45, eDSetup.eDKToolsTree.Nodes.Cast(Of TreeNode)().Sum(Function(n) n.Nodes.Count))
+        Finally
+            eDSetup.Dispose()
+        End Try
+                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AnExtensionKeyWithNoDefaultValueCountsAsNotRegistered()
+        Dim eDExtension As String = ".eD" & Guid.NewGuid().ToString("N")
+        Microsoft.Win32.Registry.ClassesRoot.CreateSubKey(eDExtension).Close()
+        Try
+            Assert.Equal("", cytaVik.cytaVikGlobal.dradaRioFileExtensionRegistryCheck(eDExtension))
+        Finally
+            Microsoft.Win32.Registry.ClassesRoot.DeleteSubKeyTree(eDExtension)
+        End Try
+    End Sub
+
     ''' <summary>Runs a Private step of the setup form.</summary>
     Private Shared Function eDSetupStep(ByVal eDSetup As cytaVik.dradaRioMainSetup, ByVal eDName As String, ParamArray eDArguments() As Object) As Object
         Return GetType(cytaVik.dradaRioMainSetup).GetMethod(eDName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(eDSetup, eDArguments)
