@@ -328,4 +328,22 @@ Public Class dradaRioMainWindowTests
                          eDMain.eDToolsTextT.Text = ""
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub eDToolsTreeLeavesOutAToolRowWithNoModuleName()
+        eDOnUIThread(Sub()
+                         eDStartBehindLicence()
+                         Dim eDTools As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Project Master Table")
+                         Dim eDRow As DataRow = eDTools.Rows.Add()
+                         eDRow("Tools") = "Tool Of No Module"
+                         Try
+                             Dim eDToolsForm = dradaRio.My.MyProject.Forms.eDKProjectToolsF
+                             eDToolsForm.eDKToolsTree.Nodes.Clear()
+                             GetType(dradaRio.eDKProjectToolsF).GetMethod("eDCreateToolsTree", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(eDToolsForm, Nothing)
+                             Assert.Equal(45, eDToolsForm.eDKToolsTree.Nodes.Cast(Of TreeNode)().Sum(Function(n) n.Nodes.Count))
+                         Finally
+                             eDTools.Rows.Remove(eDRow)
+                         End Try
+                     End Sub)
+    End Sub
 End Class

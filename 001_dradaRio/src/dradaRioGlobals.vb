@@ -65,6 +65,7 @@ Module dradaRioGlobals
     Public dradaRioPositionX, dradaRioPositionY As Long
     Public dradaRioCommand1 As Command = New Command, dradaRioCommand2 As Command = New Command, dradaRioCommand3 As Command = New Command, dradaRioCommandCheckBox As Command = New Command
     Public dradaRioDragStart As Boolean = False
+    Private dradaRioCommandHandlersAdded As Boolean = False
     Public dradaRioProjectModified As Boolean = False
     Public dradaRioString As String = ""
     'Read Write File usage
@@ -518,10 +519,13 @@ Module dradaRioGlobals
         Dim eDMSGButton As eTaskDialogButton
         Dim eDDLGStyle As StyleManager = New StyleManager
 
-        AddHandler dradaRioCommand1.Executed, AddressOf dradaRioComm1_Executed
-        AddHandler dradaRioCommand2.Executed, AddressOf dradaRioComm2_Executed
-        AddHandler dradaRioCommand3.Executed, AddressOf dradaRioComm3_Executed
-        AddHandler dradaRioCommandCheckBox.Executed, AddressOf dradaRioCommandCheckBox_Executed
+        If Not dradaRioCommandHandlersAdded Then
+            AddHandler dradaRioCommand1.Executed, AddressOf dradaRioComm1_Executed
+            AddHandler dradaRioCommand2.Executed, AddressOf dradaRioComm2_Executed
+            AddHandler dradaRioCommand3.Executed, AddressOf dradaRioComm3_Executed
+            AddHandler dradaRioCommandCheckBox.Executed, AddressOf dradaRioCommandCheckBox_Executed
+            dradaRioCommandHandlersAdded = True
+        End If
         eDTaskDLG.CheckBoxCommand = dradaRioCommandCheckBox
         dradaRioCommandCheckBox.Checked = True
         eDTaskDLG.FormCloseEnabled = True 'Due to this ALT+F4 will enabled on the respective dialog box
@@ -678,7 +682,7 @@ Module dradaRioGlobals
                 End If
             ElseIf TypeOf eDControl Is ComboBoxEx Then
                 Dim eDComboEx As ComboBoxEx = CType(eDControl, ComboBoxEx)
-                If eDComboEx.ToString = "" Then
+                If eDComboEx.Text = "" Then
                     eDComboEx.Focus()
                     eDMainF.eDFlyOut.TargetControl = eDComboEx
                     eDMainF.eDFlyTextHeader.Text = eDMsgHeader + ": " + eDComboEx.WatermarkText
@@ -1250,7 +1254,7 @@ Module dradaRioGlobals
         Next
         dradaRioStreamWriter.Close()
         dradaRioStreamWriter = New StreamWriter(dradaRioDefaultProgramDir + "\\dradaRio.eDB.2")
-        For eDFileWriteCount = 0 To Convert.ToInt64(dradaRioStreamReader.BaseStream.Length / 2) - 1
+        For eDFileWriteCount = dradaRioStreamReader.BaseStream.Position To dradaRioStreamReader.BaseStream.Length - 1
             dradaRioStreamWriter.BaseStream.WriteByte(dradaRioStreamReader.BaseStream.ReadByte)
         Next
         dradaRioStreamWriter.Close()
@@ -1345,13 +1349,12 @@ Module dradaRioGlobals
     Public Sub dradaRioDGVRowHeaderNo(ByVal sender As Object, ByVal e As DataGridViewRowPostPaintEventArgs)
         Dim dgv As DataGridView = CType(sender, DataGridView)
         Dim eDIndex = (e.RowIndex + 1).ToString()
-        Dim rowHeaderFont As New Font("Tahoma", 8, FontStyle.Regular, GraphicsUnit.Point, 0)
-        Dim centerFormat As New StringFormat()
         Dim headerBounds As Rectangle = New Rectangle(e.RowBounds.Left, e.RowBounds.Top, dgv.RowHeadersWidth, e.RowBounds.Height)
-
-        centerFormat.Alignment = StringAlignment.Center
-        centerFormat.LineAlignment = StringAlignment.Center
-        e.Graphics.DrawString(eDIndex, rowHeaderFont, SystemBrushes.ControlText, headerBounds, centerFormat)
+        Using rowHeaderFont As New Font("Tahoma", 8, FontStyle.Regular, GraphicsUnit.Point, 0), centerFormat As New StringFormat()
+            centerFormat.Alignment = StringAlignment.Center
+            centerFormat.LineAlignment = StringAlignment.Center
+            e.Graphics.DrawString(eDIndex, rowHeaderFont, SystemBrushes.ControlText, headerBounds, centerFormat)
+        End Using
     End Sub
     Public Sub dradaRioDGVNoData(sender As Object, e As PaintEventArgs)
         If sender.Rows.Count = 0 Then
@@ -1398,7 +1401,7 @@ Module dradaRioGlobals
             If String.IsNullOrEmpty(KeyClass) Then
                 Continue For
             ElseIf String.Compare(KeyClass, "." + eDfileExtension, True) = 0 Then
-                If (Registry.ClassesRoot.OpenSubKey(KeyClass).GetValue("").ToString.Length) = 0 Then
+                If (Convert.ToString(Registry.ClassesRoot.OpenSubKey(KeyClass).GetValue("")).Length) = 0 Then
                     Exit For
                 End If
                 If eDRegCheck.Length = 0 Then

@@ -149,10 +149,10 @@ Partial Public Class eDHarmonicsKFactorF
         ' Both grids share this handler, which draws a 1-based row number in the row header.
         Dim Mygrid = TryCast(sender, DevComponents.DotNetBar.Controls.DataGridViewX)
         Dim rownum As String = (e.RowIndex + 1).ToString()
-        Dim font As New Font("Tahoma", 8, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Dim centerFormat As New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center}
         Dim headerBounds As Rectangle = New Rectangle(e.RowBounds.Left, e.RowBounds.Top, Mygrid.RowHeadersWidth, e.RowBounds.Height)
-        e.Graphics.DrawString(rownum, font, SystemBrushes.ControlText, headerBounds, centerFormat)
+        Using font As New Font("Tahoma", 8, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte)), centerFormat As New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center}
+            e.Graphics.DrawString(rownum, font, SystemBrushes.ControlText, headerBounds, centerFormat)
+        End Using
     End Sub
 
     Private Sub eDFormChangedEvents()

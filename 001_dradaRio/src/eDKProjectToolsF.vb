@@ -88,7 +88,7 @@ Public Class eDKProjectToolsF
         eDDataTable = dradaRioDataTableView.ToTable()
         For i = 0 To eDKToolsTree.Nodes.Count - 1
             For j = 0 To eDDataTable.Rows.Count - 1
-                If eDDataTable.Rows(j).Item("ModuleName") = eDKToolsTree.Nodes(i).Text Then
+                If Not IsDBNull(eDDataTable.Rows(j).Item("ModuleName")) AndAlso eDDataTable.Rows(j).Item("ModuleName") = eDKToolsTree.Nodes(i).Text Then
                     If IsDBNull(eDDataTable.Rows(j).Item("Tools")) = True Then Continue For
                     eDKToolsTree.Nodes(i).Nodes.Add(eDDataTable.Rows(j).Item("Tools"))
                 End If
