@@ -189,7 +189,7 @@ Partial Class eDPanelBusbarCalculationCUF
                     End If
                     ACResistanceTT.Value = DCResistanceTT.Value * X4
                     'Inductance Calculations
-                    PhaseXSectionTT.Value = PhaseXSectionTT.Value * 100
+                    PhaseXSectionTT.Value = PhaseXSectionTT.Value * 100 * IIf(BusbarInterleavingT.Text = "With Interleaving", 2, 1)
                     X5 = 1.26 * SpacingT.Value / (WidthPerPhaseT.Value + HeightPerPhaseT.Value)
                     X6 = WidthPerPhaseT.Value / HeightPerPhaseT.Value
                     If X6 <= 0.2 Then
