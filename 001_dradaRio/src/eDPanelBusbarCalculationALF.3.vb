@@ -252,9 +252,9 @@ Partial Public Class eDPanelBusbarCalculationALF
             ' This stays in Ohm per km like the DC step, the unit of the inductance it is combined
             ' with below, as in the CU form.
             ACResistanceTT.Value = DCResistanceTT.Value * Kpp
-            ' This converts back to mm². With interleaving it leaves half the original section,
-            ' and the short-circuit step at the end uses that value.
-            PhaseXSectionTT.Value = PhaseXSectionTT.Value * 100
+            ' This converts back to mm², the whole phase section again with interleaving; the
+            ' short-circuit step at the end uses that value.
+            PhaseXSectionTT.Value = PhaseXSectionTT.Value * 100 * IIf(BusbarInterleavingT.Text = "With Interleaving", 2, 1)
             '------------INDUCTANCE CALCULATION--------------'
             Dim SpacingPerphaseWidth As Double
             Dim HWRatio As Double
@@ -370,8 +370,7 @@ Partial Public Class eDPanelBusbarCalculationALF
             End If
             '--SHORTCIRCUIT CAPABILITY OF BUSBAR AFTER APPLICATION OF FAULT LEVEL CURRENT FOR FAULT DURATION-------------'
             Dim shortcircuitX As Double
-            ' 645.16 is mm² per square inch, and the fault duration is in seconds. This section is
-            ' half the phase total when interleaving is used.
+            ' 645.16 is mm² per square inch, and the fault duration is in seconds.
             shortcircuitX = (FaultLevelT.Value * 1000 * Math.Sqrt(CType(FaultDurationT.Text, Double))) / (140000 * (PhaseXSectionTT.Value / 645.16))
             ' The final temperature comes from 10 ^ (x²) x (ambient + 258) - 258. Zero fault
             ' current gives back the ambient temperature.

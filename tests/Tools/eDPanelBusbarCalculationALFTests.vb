@@ -34,6 +34,20 @@ Public Class eDPanelBusbarCalculationALFTests
     End Sub
 
     <Fact>
+    Public Sub WithInterleavingTheFaultHeatsTheWholePhaseSection()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenWithInput()
+                         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.BusbarInterleavingT, "With Interleaving")
+                         f.ResultB.PerformClick()
+                         ' 2 × 2 bars of 1000 mm² a phase = 4000 mm² (not the 2000 mm² of one half); 50 kA for 3 s from 40 °C:
+                         ' 10 ^ ((50000 × √3 / (140000 × 4000 / 645.16))²) × (40 + 258) − 258 = 46.91 °C (one half gives 68.61 °C).
+                         Assert.Equal(4000.0, f.PhaseXSectionTT.Value, 6)
+                         Assert.Equal(46.91, f.FinalTempRiseTT.Value, 2)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TheACResistanceIsInTheReactancesOhmPerKm()
         eDOnUIThread(Sub()
                          Dim f = eDOpenWithInput()
