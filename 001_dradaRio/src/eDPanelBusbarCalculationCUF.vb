@@ -50,7 +50,7 @@ Partial Public Class eDPanelBusbarCalculationCUF
 
         ' CopyToDataTable throws when Select returns no rows. The library must therefore hold rows
         ' that match this filter.
-        dradaRioGlobals.dradaRioRecordRow = dradaRioGlobals.dradaRioLibraryDataSet.Tables("Busbar Temperature DF").Select("[Conductor Material]='AL'")
+        dradaRioGlobals.dradaRioRecordRow = dradaRioGlobals.dradaRioLibraryDataSet.Tables("Busbar Temperature DF").Select("[Conductor Material]='CU'")
         dradaRioGlobals.dradaRioGetDistinctTableColumnData(AmbientTempT, dradaRioRecordRow.CopyToDataTable, "Ambient Temperature (°C)")
         ' The column name must match the library table exactly, spelling included.
         dradaRioGlobals.dradaRioGetDistinctTableColumnData(FinalTempT, dradaRioRecordRow.CopyToDataTable, "Bubar Final Temperature (°C)")
