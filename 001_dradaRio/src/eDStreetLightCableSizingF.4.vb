@@ -177,6 +177,7 @@ Partial Public Class eDStreetLightCableSizingF
                 Call dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
                 Exit Sub
             Else
+                PoleDataGridTT.Rows.Clear()
                 For nCount = 0 To (eDCalculationSet.Tables(0).Rows.Count - 1)
                     Call eDOpenProjectParameters(eDCalculationSet.Tables(0).Rows(nCount))
                 Next

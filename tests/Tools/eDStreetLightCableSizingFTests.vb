@@ -99,6 +99,8 @@ Public Class eDStreetLightCableSizingFTests
                          f.FixtureWattT.Value = 50.0
                          eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal(100.0, f.FixtureWattT.Value, 6)
+                         ' The file's 34 poles replace the 34 the calculation had shown.
+                         Assert.Equal(34, f.PoleDataGridTT.Rows.Count)
                          Assert.Contains(eDDialogTexts, Function(t) t.Contains("Project Calculation Opened Successfully"))
                          f.TextExtra = "" : f.Close()
                      End Sub)
