@@ -24,6 +24,9 @@ Partial Public Class eDStreetLightCableSizingF
                 ' Rnd() is in [0, 1), so this gives a whole number from 100 to 999 inclusive.
                 Randomize()
                 Dim eDesignID As Integer = Int((999 - 100 + 1) * Rnd() + 100)
+                Do While dradaRioProjectToolsDataSet.Tables("Street Light Cable Selection").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDesignID).Replace("'", "''") & "'").Length > 0
+                    eDesignID = Int((999 - 100 + 1) * Rnd() + 100)
+                Loop
 
                 ' A calculation can span several rows that share one Design ID, so every row with
                 ' that ID is copied.
