@@ -162,6 +162,9 @@ Partial Public Class eDWiringVoltageDropF
             ' example, Rnd = 0.5 gives 550.
             Randomize()
             Dim RandomNumber As Integer = Int((999 - 100 + 1) * Rnd() + 100) '100 to 999 Range
+            Do While dradaRioProjectToolsDataSet.Tables("Circuit Wiring Loading And Voltage Drop").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value & RandomNumber).Replace("'", "''") & "'").Length > 0
+                RandomNumber = Int((999 - 100 + 1) * Rnd() + 100)
+            Loop
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), _
                   "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, _
                 MessageBoxIcon.Information, _

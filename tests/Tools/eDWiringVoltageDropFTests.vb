@@ -88,6 +88,29 @@ Public Class eDWiringVoltageDropFTests
     End Sub
 
     <Fact>
+    Public Sub ACopyTakesAnIDNoStoredDesignHolds()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Circuit Wiring Loading And Voltage Drop")
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "ckt2" : f.EquipmentIDT.Text = "LDB-1 C4"
+                         f.SaveB.PerformClick()
+                         ' Designs CKT2100 to CKT2999 are stored but for CKT2555, so that is the one ID a copy of CKT2 can take.
+                         Dim eDStored As DataRow = eDTable.Select("[Design ID]='CKT2'")(0)
+                         For eDSuffix = 100 To 999
+                             If eDSuffix <> 555 Then eDTable.Rows.Add(eDStored.ItemArray)("Design ID") = "CKT2" & eDSuffix
+                         Next
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "CKT2").Cells(0)
+                         f.CreateCopyB.PerformClick()
+                         Assert.Equal(1, eDTable.Select("[Design ID]='CKT2555'").Length)
+                         For Each eDRow In eDTable.Select("[Design ID] LIKE 'CKT2%'")
+                             eDRow.Delete()
+                         Next
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AScratchFileHoldsTheCalculationAloneAndOpensItAgain()
         eDOnUIThread(Sub()
                          Dim f = eDOpenCalculated()
