@@ -229,6 +229,7 @@ Partial Public Class eDTransformerTappingsF
             ' Only the first table name is checked. It must match the table name that
             ' eDSaveProject writes.
             If eDOpenProjectDS.Tables(0).TableName = "Transformer Tapping" Then
+                TrVGD.Rows.Clear()
                 For r = 0 To eDOpenProjectDS.Tables(0).Rows.Count - 1
                     eDOpenProjectParameters(eDOpenProjectDS.Tables(0).Rows(r))
                 Next

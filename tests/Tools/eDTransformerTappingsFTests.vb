@@ -101,6 +101,9 @@ Public Class eDTransformerTappingsFTests
                          eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal(5000.0, f.TRkVARatingT.Value)
                          Assert.Equal(7, f.TrVGD.Rows.Count)
+                         ' Opened again over the 7 taps it shows, the file's 7 replace them.
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
+                         Assert.Equal(7, f.TrVGD.Rows.Count)
                          For Each eDRow As DataRow In eDTable.Select("[Design ID]='TAP2'")
                              eDRow.Delete()
                          Next
