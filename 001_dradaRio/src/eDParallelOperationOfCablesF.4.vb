@@ -184,7 +184,7 @@ Partial Public Class eDParallelOperationOfCablesF
         ' The operating voltage is entered in volts and divided by 1000 to compare with the
         ' catalogue's kV rating. For example, 415 becomes 0.415, which keeps cables rated at 0.415
         ' kV or more. Insulation, cores and conductor material must match exactly.
-        eDSelectDataGrid.LoadFilter("[Voltage Rating (kV)]>=" & CDbl(OperatingVoltageT.Text) / 1000 & "And [Insulation Type]='" & InsulationTypeT.Text & "' And [Cores]='" & CoreT.Text & "' And [Phase Conductor Material]='" & PhaseConductorT.Text & "'", Nothing)
+        eDSelectDataGrid.LoadFilter("[Voltage Rating (kV)]>=" & (CDbl(OperatingVoltageT.Text) / 1000).ToString(System.Globalization.CultureInfo.InvariantCulture) & "And [Insulation Type]='" & InsulationTypeT.Text & "' And [Cores]='" & CoreT.Text & "' And [Phase Conductor Material]='" & PhaseConductorT.Text & "'", Nothing)
         ' These columns are hidden because they are either filter criteria already fixed above or
         ' details not needed for picking a cable.
         eDSelectDataGrid.Columns("PID").Visible = False

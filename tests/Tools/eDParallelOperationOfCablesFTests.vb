@@ -54,6 +54,36 @@ Public Class eDParallelOperationOfCablesFTests
     End Sub
 
     <Fact>
+    Public Sub CablePickFiltersByVoltageUnderACommaDecimalCulture()
+        eDOnUIThread(Sub()
+                         Dim f = CType(eDOpenTool("Parallel Operation Of Cables"), dradaRio.eDParallelOperationOfCablesF)
+                         Dim eDCulture = Threading.Thread.CurrentThread.CurrentCulture
+                         Dim eDTimer As New Windows.Forms.Timer With {.Interval = 100}
+                         Dim eDRating As Double = -1
+                         AddHandler eDTimer.Tick, Sub()
+                                                      Dim eDPopUp = Application.OpenForms.OfType(Of dradaRio.eDPopUpF)().FirstOrDefault(Function(p) p.Visible)
+                                                      If eDPopUp Is Nothing Then Return
+                                                      eDTimer.Stop()
+                                                      f.eDSelectDataGrid.Rows(0).Selected = True
+                                                      eDRating = CDbl(f.eDSelectDataGrid.Rows(0).Cells("Voltage Rating (kV)").Value)
+                                                      eDPopUp.eDSelectB.PerformClick()
+                                                  End Sub
+                         ' 415 V under a culture that writes 0.415 as "0,415": the pick still lists cables of 0.415 kV or more.
+                         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+                         Try
+                             eDTimer.Start()
+                             f.SelectCable1BS.PerformClick()
+                         Finally
+                             eDTimer.Stop()
+                             Threading.Thread.CurrentThread.CurrentCulture = eDCulture
+                         End Try
+                         Assert.True(eDRating >= 0.415)
+                         Assert.True(f.CB1CablesizeT.Value > 0)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RefusesEmptyInputAndSavesCopiesReportsDeletes()
         eDOnUIThread(Sub()
                          Dim f = eDOpenCalculated()
