@@ -350,13 +350,15 @@ Partial Public Class eDPumpMotorSizingF
         Me.ShaftPowerTT.Value = Me.PumpPowerTT.Value / (Me.PumpEfficiencyT.Value / 100)
 
         'Motor Selected
-        Me.MotorRatingSelectedTT.MinValue = Me.ShaftPowerTT.Value
-        ' MinValue is set to the shaft power first, so the selected motor rating can never be set
-        ' below the computed shaft power. Upstream, hydraulic power is Q × H × ρ × 9.81 / 1000 in
+        Dim eDMotorRequired As Double = Me.ShaftPowerTT.Value / (Me.MotorEfficiencyT.Value / 100) * _
+                                        (1 + Me.SafetyFactorT.Value / 100)
+        Me.MotorRatingSelectedTT.MinValue = eDMotorRequired
+        ' MinValue is set to the required motor power first, so the selected motor rating can never
+        ' be set below it. Upstream, hydraulic power is Q × H × ρ × 9.81 / 1000 in
         ' kW, so 0.002 × 10.5 × 1000 × 9.81 / 1000 ≈ 0.206 kW. Shaft power divides by the pump
         ' efficiency percentage, so at 75 % it is 0.206 / 0.75 ≈ 0.275 kW. A zero efficiency
         ' divides by zero.
-        Me.MotorRatingSelectedTT.Value = Me.ShaftPowerTT.Value
+        Me.MotorRatingSelectedTT.Value = eDMotorRequired
 
         'Result Control Change
         ResultsTabT.Enabled = True : SavedTabT.Enabled = True

@@ -19,12 +19,13 @@ Public Class eDPumpMotorSizingFTests
         eDOnUIThread(Sub()
                          Dim f = eDOpenCalculated()
                          ' 60 m3 in 60 min = 0.016667 m3/s; equal diameters: no velocity head; head (3 + 30) x 1.10 = 36.3 m;
-                         ' hydraulic 0.016667 x 36.3 x 998 x 9.81/1000 = 5.9236 kW; shaft 5.9236/0.75 = 7.8981 kW.
+                         ' hydraulic 0.016667 x 36.3 x 998 x 9.81/1000 = 5.9236 kW; shaft 5.9236/0.75 = 7.8981 kW;
+                         ' motor at 90 % efficiency and 10 % margin 7.8981/0.90 x 1.10 = 9.6532 kW.
                          Assert.Equal(60 / 3600, f.FlowRateTT.Value, 9)
                          Assert.Equal(36.3, f.ActualTotalHeadTT.Value, 9)
                          Assert.Equal(60 / 3600 * 36.3 * 998 * 9.81 / 1000, f.PumpPowerTT.Value, 9)
                          Assert.Equal(60 / 3600 * 36.3 * 998 * 9.81 / 1000 / 0.75, f.ShaftPowerTT.Value, 9)
-                         Assert.Equal(f.ShaftPowerTT.Value, f.MotorRatingSelectedTT.Value, 9)
+                         Assert.Equal(60 / 3600 * 36.3 * 998 * 9.81 / 1000 / 0.75 / 0.9 * 1.1, f.MotorRatingSelectedTT.Value, 9)
                          Assert.True(f.SavedTabT.Enabled)
                          f.TextExtra = "" : f.Close()
                      End Sub)
@@ -51,7 +52,7 @@ Public Class eDPumpMotorSizingFTests
                          eDAnswerDialogs(eTaskDialogResult.Yes)
                          f.DesignIDT.Text = "pm1" : f.EquipmentIDT.Text = "P-101"
                          f.SaveB.PerformClick()
-                         Assert.Equal(f.ShaftPowerTT.Value, CDbl(eDTable.Select("[Design ID]='PM1'")(0)("Motor Rating Selected")), 9)
+                         Assert.Equal(f.MotorRatingSelectedTT.Value, CDbl(eDTable.Select("[Design ID]='PM1'")(0)("Motor Rating Selected")), 9)
                          Dim eDPick = Sub() f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "PM1").Cells(0)
                          eDPick()
                          f.CreateCopyB.PerformClick()
