@@ -360,7 +360,6 @@ Public Class eDReactorSizingF
             dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Reactor Sizing").Select("[Design ID]='" & Replace(Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value), "'", "''") & "'")(0).ItemArray.ToArray()
             dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & r
             Call eDProjectCalculationRetrieve()
-            TextExtra = ""
             Me.Tag = "Data Modified"
         End If
     End Sub

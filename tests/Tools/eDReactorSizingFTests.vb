@@ -60,6 +60,25 @@ Public Class eDReactorSizingFTests
     End Sub
 
     <Fact>
+    Public Sub CopyLeavesInputsEditedSinceTheSaveUnsaved()
+        eDOnUIThread(Sub()
+                         Dim f = eDOpenCalculated()
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "rx4" : f.EquipmentIDT.Text = "Bus-C"
+                         f.SaveB.PerformClick()
+                         ' 450 A is typed after the save and stored nowhere: a copy of RX4 leaves it unsaved, so closing asks first.
+                         f.LoadCurrentT.Value = 450
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "RX4").Cells(0)
+                         f.CreateCopyB.PerformClick()
+                         eDAnswerDialogs(eTaskDialogResult.No)
+                         f.Close()
+                         Assert.Contains(eDDialogTexts, Function(t) t.Contains("Close Calculation Window Without Saving?"))
+                         Assert.False(f.IsDisposed)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ScratchFileHoldsThisCalculationAloneAndOpensBack()
         eDOnUIThread(Sub()
                          Dim f = eDOpenCalculated()
