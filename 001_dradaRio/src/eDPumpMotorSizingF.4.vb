@@ -166,7 +166,6 @@ Partial Public Class eDPumpMotorSizingF
             ' The suffix is appended to the ID, e.g. "PM-01" with 550 gives "PM-01550".
             dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & RandomCopyNo
             eDProjectCalculationRetrieve()
-            TextExtra = ""
             Tag = "Data Modified"
         End If
     End Sub
