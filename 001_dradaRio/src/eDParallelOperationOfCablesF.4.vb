@@ -124,7 +124,6 @@ Partial Public Class eDParallelOperationOfCablesF
             ' The suffix is appended to the original ID, for example "A1" with 457 gives "A1457".
             dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDID            'Create Copy of RECORD
             eDProjectCalculationRetrieve()
-            Me.TextExtra = ""
             ' Copy and delete both set this marker so the form's data is flagged as modified.
             Me.Tag = "Data Modified"
         End If
