@@ -160,7 +160,6 @@ Partial Public Class eDRelaySettingCalculationF
         ' Appends the three-digit number to the source ID, e.g. RSC01 and 457 give RSC01457.
         dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & RndNmbr
         eDProjectCalculationRetrieve()
-        Me.TextExtra = ""
         Me.Tag = "Data Modified"
     End Sub
 
