@@ -43,26 +43,26 @@ Partial Public Class eDShortCircuitCalculationF
                     Case "LV Cable"
                         eDPopUpForm.Text &= "Change LV Cable"
                         dradaRioDataTableView = New DataView(dradaRioLibraryDataSet.Tables("Cable Data LV"))
-                        dradaRioDataTableView.RowFilter = "[Voltage Rating (kV)] >=" & eDElement.eDElementNominalSystemVoltage
+                        dradaRioDataTableView.RowFilter = "[Voltage Rating (kV)] >=" & Convert.ToString(eDElement.eDElementNominalSystemVoltage, System.Globalization.CultureInfo.InvariantCulture)
                     Case "MV Cable"
                         eDPopUpForm.Text &= "Change MV Cable"
                         dradaRioDataTableView = New DataView(dradaRioLibraryDataSet.Tables("Cable Data MV"))
-                        dradaRioDataTableView.RowFilter = "[Voltage Rating-Earthed (kV)] >=" & eDElement.eDElementNominalSystemVoltage
+                        dradaRioDataTableView.RowFilter = "[Voltage Rating-Earthed (kV)] >=" & Convert.ToString(eDElement.eDElementNominalSystemVoltage, System.Globalization.CultureInfo.InvariantCulture)
                     Case "Transformer"
                         eDPopUpForm.Text &= "Change Transformer Data"
                         dradaRioDataTableView = New DataView(dradaRioLibraryDataSet.Tables("Transformer Data Distribution"))
-                        dradaRioDataTableView.RowFilter = "[Voltage Class] >=" & eDElement.eDElementNominalSystemVoltage
+                        dradaRioDataTableView.RowFilter = "[Voltage Class] >=" & Convert.ToString(eDElement.eDElementNominalSystemVoltage, System.Globalization.CultureInfo.InvariantCulture)
                     Case "Busbar"
                         eDPopUpForm.Text &= "Change Busbar"
                         dradaRioDataTableView = New DataView(dradaRioLibraryDataSet.Tables("Busbar Data"))
-                        dradaRioDataTableView.RowFilter = "[Voltage Rating (kV)] >=" & eDElement.eDElementNominalSystemVoltage
+                        dradaRioDataTableView.RowFilter = "[Voltage Rating (kV)] >=" & Convert.ToString(eDElement.eDElementNominalSystemVoltage, System.Globalization.CultureInfo.InvariantCulture)
                     Case "Overhead Conductor"
                         eDPopUpForm.Text &= ("Change Overhead Conductor")
                         dradaRioDataTableView = New DataView(dradaRioLibraryDataSet.Tables("Overhead Line Conductor Data"))
                     Case "EHV Cable"
                         eDPopUpForm.Text &= "Change EHV Cable"
                         dradaRioDataTableView = New DataView(dradaRioLibraryDataSet.Tables("Cable Data EHV"))
-                        dradaRioDataTableView.RowFilter = "[Voltage Rating-Earthed (kV)] >=" & eDCurrentElement.eDElementNominalSystemVoltage & " And [Impedance (Ohm/km at XLPE-90°C)] >=0.0"
+                        dradaRioDataTableView.RowFilter = "[Voltage Rating-Earthed (kV)] >=" & Convert.ToString(eDCurrentElement.eDElementNominalSystemVoltage, System.Globalization.CultureInfo.InvariantCulture) & " And [Impedance (Ohm/km at XLPE-90°C)] >=0.0"
                 End Select
 
                 eDString = eDCurrentElement.eDElementType
