@@ -113,7 +113,7 @@ Partial Public Class eDShortCircuitCalculationF
 
             Case "Busbar"
 
-                eDClassRating = eDDataGridT.SelectedRows(0).Cells("Current Rating (Amp)").Value & " mmxmm"
+                eDClassRating = eDDataGridT.SelectedRows(0).Cells("Current Rating (Amp)").Value & " A"
                 eDClassRatedVoltage = eDDataGridT.SelectedRows(0).Cells("Voltage Rating (kV)").Value
                 ' Micro-ohm per metre × 0.001 is ohm per km, the unit the formula below takes.
                 eDClassImpOhm = eDDataGridT.SelectedRows(0).Cells("Impedance (microOhm/Mtr)").Value * 0.001
