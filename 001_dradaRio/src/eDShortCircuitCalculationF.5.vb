@@ -8,8 +8,9 @@ Partial Public Class eDShortCircuitCalculationF
             Dim eDFillListViewItem As New ListViewItem
             With eDFillListViewItem
                 .Text = dradaRioLibraryDataSet.Tables("Source Short Circut Level").Rows(eDI)("Highest Voltage for Equipment (kV)")
+                .Name = .Text
             End With
-            If eDTableDataView.Items.Contains(eDFillListViewItem) Then
+            If eDTableDataView.Items.ContainsKey(eDFillListViewItem.Name) Then
                 Continue For
             Else
                 eDTableDataView.Items.Add(eDFillListViewItem)
