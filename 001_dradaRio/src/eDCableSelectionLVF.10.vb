@@ -161,6 +161,9 @@ Partial Public Class eDCableSelectionLVF
                 ' becomes something like "DES457".
                 Randomize()
                 Dim eDNo As Integer = Int((999 - 100 + 1) * Rnd() + 100)
+                Do While dradaRioProjectToolsDataSet.Tables("Cable Selection - LV System").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDNo, "'", "''") & "'").Length > 0
+                    eDNo = Int((999 - 100 + 1) * Rnd() + 100)
+                Loop
                 If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = DialogResult.Yes Then
                     dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Cable Selection - LV System").Rows.Add()}
                     ' The empty row added above takes every column value of the selected

@@ -137,6 +137,9 @@ Partial Public Class eDCableSelectionMVF
         ' Int(900 * Rnd()) lies in 0..899, so the suffix is always 100..999.
         Randomize()
         Dim dradaRioRandomNo% = CInt(Int((900 * Rnd()) + 100))
+        Do While dradaRioProjectToolsDataSet.Tables("Cable Selection - MV System").Select("[Design ID]='" & (SavedDataGridT.CurrentRow.Cells("DesignID").Value.ToString & dradaRioRandomNo).Replace("'", "''") & "'").Length > 0
+            dradaRioRandomNo = CInt(Int((900 * Rnd()) + 100))
+        Loop
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then
             ' The new row is added empty first. The original's values are then copied into it as
             ' an array, and only the Design ID is replaced.

@@ -114,6 +114,9 @@ Partial Public Class eDParallelOperationOfCablesF
         ' to 999.
         Randomize()
         Dim eDID As Integer = Int((900 * Rnd()) + 100)                         'Generate 3 digit Random Number
+        Do While dradaRioProjectToolsDataSet.Tables("Parallel Operation Of Cables").Select("[Design ID]='" & (SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDID).Replace("'", "''") & "'").Length > 0
+            eDID = Int((900 * Rnd()) + 100)
+        Loop
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then
             ' The new row is added to the table first and filled in afterwards. The shared
             ' dradaRioRecordRow array is replaced by one that holds it.
