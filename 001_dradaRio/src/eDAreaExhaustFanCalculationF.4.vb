@@ -88,7 +88,6 @@ Partial Public Class eDAreaExhaustFanCalculationF
                 ' "AB550".
                 dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDNo
                 eDProjectCalculationRetrieve()
-                TextExtra = ""
                 ' Tag records that the saved-calculation table has changed.
                 Tag = "Data Modified"
             End If

@@ -258,7 +258,6 @@ Partial Public Class eDAssortedEarthingCalculationF
             dradaRioGlobals.dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDCopyFactor
 
             eDProjectCalculationRetrieve()
-            Me.TextExtra = ""
             Me.Tag = "Data Modified"
         Else
             Exit Sub

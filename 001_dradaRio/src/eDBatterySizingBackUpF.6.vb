@@ -41,7 +41,6 @@ Partial Public Class eDBatterySizingBackUpF
                 ' Reloads the saved grid so the new copy appears.
                 eDProjectCalculationRetrieve()
 
-                Me.TextExtra = ""
                 Me.Tag = "Data Modified"
             End If
         End If

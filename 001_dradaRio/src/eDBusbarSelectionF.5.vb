@@ -184,7 +184,6 @@ Partial Public Class eDBusbarSelectionF
                 ' the original row and the copy is reachable by its new ID.
                 dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & dradaRioIDRand
                 eDProjectCalculationRetrieve()
-                Me.TextExtra = ""  ' to Remove Project Tag
                 ' Tag carries the modified state of the form and is set after every change to the
                 ' Busbar Selection table.
                 Me.Tag = "Data Modified"

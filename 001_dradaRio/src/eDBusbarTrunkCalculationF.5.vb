@@ -48,7 +48,7 @@ Partial Public Class eDBusbarTrunkCalculationF
                 eDProjectCalculationRetrieve()
 
                 '// Update Change On MainForm If Not All Data Is Saved 
-                Me.TextExtra = "" : Me.Tag = "Data Modified"
+                Me.Tag = "Data Modified"
 
             End If
 

@@ -172,7 +172,6 @@ Partial Public Class eDCableSelectionLVF
                     dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Cable Selection - LV System").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & "", "'", "''") & "'")(0).ItemArray.ToArray
                     dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDNo
                     eDProjectCalculationRetrieve()
-                    TextExtra = ""
                     Tag = "Data Modified"
                 End If
             End If

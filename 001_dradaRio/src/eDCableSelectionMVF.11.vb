@@ -151,7 +151,6 @@ Partial Public Class eDCableSelectionMVF
 
             ' The grid is rebuilt so the new copy shows up in it.
             eDProjectCalculationRetrieve()
-            Me.TextExtra = ""
             Tag = "Data Modified"
         End If
     End Sub

@@ -161,7 +161,6 @@ Partial Public Class eDCalculationofCrossBondingofEHVCableF
                 dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDRandomNumber
                 ' The grid is rebuilt so the copy appears alongside the original.
                 Call eDProjectCalculationRetrieve()
-                TextExtra = ""
                 Me.Tag = "Data Modified"
             End If
         End If

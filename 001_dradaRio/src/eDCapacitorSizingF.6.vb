@@ -42,7 +42,6 @@ Partial Public Class eDCapacitorSizingF
             Next
             ' The saved grid is reloaded so the new copy appears in it.
             eDProjectCalculationRetrieve()
-            Me.TextExtra = ""
             Me.Tag = "Data Modified"
 
         End If

@@ -109,7 +109,6 @@ Partial Public Class eDCostCalculationF
             Next
 
             eDProjectCalculationRetrieve()
-            TextExtra = ""
             Tag = "Data Modified"
         End If
 

@@ -127,7 +127,6 @@ Partial Public Class eDDCCableSizingCalculationF
                 ' ID. For example, ID "DC-01" with suffix 457 becomes "DC-01457".
                 dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDTempNo
                 eDProjectCalculationRetrieve()
-                Me.TextExtra = ""
                 Me.Tag = "Data Modified"
             End If
         End If

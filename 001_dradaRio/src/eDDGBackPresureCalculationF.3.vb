@@ -95,7 +95,6 @@ Partial Public Class eDDGBackPresureCalculationF
                 ' the copy, or two rows would share it.
                 dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & DuplicateRecordNumber
                 eDProjectCalculationRetrieve()
-                TextExtra = ""
                 Tag = "Data Modified"
             End If
         End If

@@ -194,7 +194,6 @@ Partial Public Class eDDGCostManagerF
                 ' "DG01550".
                 dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDRdmNo
                 eDProjectCalculationRetrieve()
-                TextExtra = ""
                 Tag = "Data Modified"
             End If
         End If

@@ -99,7 +99,6 @@ Partial Public Class eDDGSetFoundationSizingF
             dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDRandom
 
             eDProjectCalculationRetrieve()
-            TextExtra = ""
             ' "Data Modified" in Tag is the flag this form sets after every copy, delete or save.
             Tag = "Data Modified"
         End If

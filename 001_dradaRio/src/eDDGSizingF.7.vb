@@ -140,7 +140,6 @@ Partial Public Class eDDGSizingF
                 Next
 
                 eDProjectCalculationRetrieve()
-                TextExtra = ""
                 Tag = "Data Modified"
             End If
         End If

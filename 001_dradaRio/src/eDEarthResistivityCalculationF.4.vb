@@ -153,7 +153,6 @@ Partial Public Class eDEarthResistivityCalculationF
                     dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & Copy
                 Next
                 eDProjectCalculationRetrieve()
-                Me.TextExtra = ""
                 ' Delete sets the same Tag value after a change.
                 Me.Tag = "Data Modified"
             End If

@@ -25,7 +25,6 @@ Partial Public Class eDEarthingNetworkCalculationF
                     dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDDesignID
                 Next
                 eDProjectCalculationRetrieve()
-                TextExtra = ""
                 ' Tag marks that the data set has changed since it was loaded.
                 Tag = "Data Modified"
             End If

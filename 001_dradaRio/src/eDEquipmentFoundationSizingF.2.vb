@@ -135,7 +135,6 @@ Partial Public Class eDEquipmentFoundationSizingF
         dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & Suffix
         Call eDProjectCalculationRetrieve()
 
-        Me.TextExtra = ""
         ' Marks the form as having changes not yet stored.
         Me.Tag = "Data Modified"
 

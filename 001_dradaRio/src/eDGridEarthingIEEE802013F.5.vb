@@ -190,7 +190,6 @@ Partial Public Class eDGridEarthingIEEE802013F
         ' This must come after the ItemArray copy, or the copy would bring back the source ID.
         dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & iRand
         eDProjectCalculationRetrieve()
-        TextExtra = ""
         ' The copy changes the dataset, so the form is tagged the same way as after a delete.
         Tag = "Data Modified"
     End Sub

@@ -284,7 +284,6 @@ Partial Public Class eDHarmonicsKFactorF
         Next
         eDProjectCalculationRetrieve()
 
-        TextExtra = ""
         Tag = "Data Modified"
     End Sub
 #End Region

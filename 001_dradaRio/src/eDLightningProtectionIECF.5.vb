@@ -26,7 +26,6 @@ Partial Public Class eDLightningProtectionIECF
                 ' or two rows would share one ID.
                 dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & dradaRioDuplicateID
                 eDProjectCalculationRetrieve()
-                TextExtra = ""
                 Tag = "Data Modified"
             End If
         End If

@@ -173,7 +173,6 @@ Partial Public Class eDLightningProtectionISF
 
                 eDProjectCalculationRetrieve()
 
-                Me.TextExtra = ""
                 Me.Tag = "Data Modified"
 
             End If

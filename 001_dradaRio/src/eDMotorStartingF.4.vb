@@ -32,7 +32,6 @@ Partial Public Class eDMotorStartingF
         dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDRandom
         ' The saved-calculations view is refreshed so the new copy is listed.
         eDProjectCalculationRetrieve()
-        TextExtra = ""
         Tag = "Data Modified"
     End Sub
     Private Sub DeleteB_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteB.Click

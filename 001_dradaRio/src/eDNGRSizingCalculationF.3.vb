@@ -208,7 +208,6 @@ Partial Public Class eDNGRSizingCalculationF
                     dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & RandomNo
                 End With
                 eDProjectCalculationRetrieve()
-                Me.TextExtra = ""
                 Me.Tag = "Data Modified"
             End If
         End If

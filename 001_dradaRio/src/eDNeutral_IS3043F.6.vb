@@ -30,7 +30,6 @@ Partial Public Class eDNeutral_IS3043F
 
         eDProjectCalculationRetrieve()
 
-        TextExtra = ""
         ' Sets the form's modified flag, matching delete and save.
         Tag = "Data Modified"
 

@@ -258,7 +258,7 @@ Partial Public Class eDPECS_IEC603645542011F
                 dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEC:60364").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & "", "'", "''") & "'")(0).ItemArray
                 dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & myRandomNumber
                 eDProjectCalculationRetrieve()
-                TextExtra = "" : Tag = "Data Modified"
+                Tag = "Data Modified"
             End If
         End If
     End Sub

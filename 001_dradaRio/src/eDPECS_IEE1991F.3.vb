@@ -280,7 +280,6 @@ x:          ''Auto Selection Calculation Complete Here .....
         dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")(0).ItemArray.ToArray
         dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & I
         eDProjectCalculationRetrieve()
-        TextExtra = ""
         Tag = "Data Modified"
     End Sub
 #End Region

@@ -130,7 +130,6 @@ Partial Public Class eDPECS_IEEE802000F
                 ' The suffix is appended to the text, e.g. "PEC1" with 550 becomes "PEC1550".
                 dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & Random
                 eDProjectCalculationRetrieve()
-                TextExtra = ""
                 Tag = "Data Modified"
             End If
         End If

@@ -21,7 +21,6 @@ Partial Public Class eDPECS_IS3043F
         dradaRioRecordRow(0).ItemArray = eDSource.ItemArray.ToArray
         dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & A
         eDProjectCalculationRetrieve()
-        TextExtra = ""
         Tag = "Data Modified"
     End Sub
 

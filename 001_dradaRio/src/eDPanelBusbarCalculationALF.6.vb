@@ -69,7 +69,6 @@ Partial Public Class eDPanelBusbarCalculationALF
                 dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDRandomization
                 eDProjectCalculationRetrieve()
 
-                Me.TextExtra = ""
                 Me.Tag = "Data Modified"
             End If
         End If

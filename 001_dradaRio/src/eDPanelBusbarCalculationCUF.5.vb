@@ -25,7 +25,6 @@ Partial Public Class eDPanelBusbarCalculationCUF
                 dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & CopyNumber
                 eDProjectCalculationRetrieve()
 
-                TextExtra = "" 'TextExtra Variable is Empty
                 Tag = "Data Modified"
             End If
         End If

@@ -238,7 +238,6 @@ Partial Public Class eDPanelBusbarSizingCalculationCBIPF
                 ' The grid is refreshed so the copy shows straight away, and no confirmation
                 ' message follows.
                 eDProjectCalculationRetrieve()
-                TextExtra = ""
                 Tag = "Data Modified"
             End If
         End If

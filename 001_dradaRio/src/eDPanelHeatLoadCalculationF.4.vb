@@ -160,7 +160,6 @@ Partial Public Class eDPanelHeatLoadCalculationF
                 dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDRandomNo
             Next
             eDProjectCalculationRetrieve()          ' Default Data Set to Controls  in Project Calculation Form
-            Me.TextExtra = ""
             Me.Tag = "Data Modified"
         End If
     End Sub

@@ -119,7 +119,6 @@ Partial Public Class eDShortCircuitCalculationF
 
         ' Reloads the grid so the copy appears.
         eDProjectCalculationRetrieve()
-        Me.TextExtra = ""
         Me.Tag = "Data Modified"
     End Sub
 

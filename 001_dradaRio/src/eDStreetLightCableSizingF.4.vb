@@ -41,7 +41,6 @@ Partial Public Class eDStreetLightCableSizingF
                 Next
                 ' The new rows are only in the data set until the saved grid is refilled here.
                 eDProjectCalculationRetrieve()
-                Me.TextExtra = ""
                 Me.Tag = "Data Modified"
             End If
         End If

@@ -102,7 +102,6 @@ Partial Public Class eDTransformerLossCapitalisationF
                     dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & CopyIndex
                 Next
                 Call eDProjectCalculationRetrieve()
-                Me.TextExtra = ""
                 ' Flags the form as having unsaved changes.
                 Me.Tag = "Data Modified"
             End If

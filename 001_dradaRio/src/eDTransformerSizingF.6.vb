@@ -148,7 +148,6 @@ Partial Public Class eDTransformerSizingF
                 Next
 
                 eDProjectCalculationRetrieve()
-                Me.TextExtra = ""
                 Me.Tag = "Data Modified"
 
             End If

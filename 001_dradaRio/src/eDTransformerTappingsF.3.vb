@@ -183,7 +183,6 @@ Partial Public Class eDTransformerTappingsF
                     dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & NNo
                 Next
                 eDProjectCalculationRetrieve()
-                TextExtra = ""
                 Tag = "Data Modified"
             Else
                 Exit Sub

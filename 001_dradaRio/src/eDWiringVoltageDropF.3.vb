@@ -180,7 +180,6 @@ Partial Public Class eDWiringVoltageDropF
                 ' "P-01550".
                 dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & RandomNumber
                 eDProjectCalculationRetrieve()
-                TextExtra = ""
                 Tag = "Data Modified"
             End If
         End If
