@@ -105,6 +105,7 @@ Partial Public Class eDBatterySizingBackUpF
             ' Only the first table's name is checked; WriteXml of the backup table names its
             ' elements "Battery Sizing-BackUp".
             If eDOpenProjectDataSet.Tables(0).TableName = "Battery Sizing-BackUp" Then
+                BatteryDataGridT.Rows.Clear()
 
                 For Y As Integer = 0 To eDOpenProjectDataSet.Tables(0).Rows.Count - 1
                     eDOpenProjectParameters(eDOpenProjectDataSet.Tables(0).Rows(Y))

@@ -212,6 +212,8 @@ Partial Public Class eDBatterySizingSubstationF
             ' The first table's name identifies a battery-sizing file, and each of its rows
             ' restores one set of parameters.
             If eDHoldData.Tables(0).TableName = "Battery Sizing-Substation" Then
+                DutyDataGrid.Rows.Clear()
+                BatteryDataGrid.Rows.Clear()
 
                 For i = 0 To eDHoldData.Tables(0).Rows.Count - 1
                     eDOpenProjectParameters(eDHoldData.Tables(0).Rows(i))

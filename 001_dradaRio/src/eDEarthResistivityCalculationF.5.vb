@@ -142,6 +142,7 @@ Partial Public Class eDEarthResistivityCalculationF
 			' A file counts as a project only if its first table has the name that
 			' eDSaveProject_Click writes.
 			If eDProjectSelectDLG.Tables(0).TableName = "Earth Resistivity Measurement Method" Then
+				DirectionDataGridIP.Rows.Clear()
 
 				For i As Integer = 0 To eDProjectSelectDLG.Tables(0).Rows.Count - 1
 					eDOpenProjectParameters(eDProjectSelectDLG.Tables(0).Rows(i))

@@ -201,6 +201,8 @@ Partial Class eDEarthingNetworkCalculationF
             ' Only the name of the first table is checked. Each of its rows is then applied in
             ' order.
             If eDTmpDS.Tables(0).TableName = "Earthing Network Calculation" Then
+                PECBGDataGrid.Rows.Clear()
+                PECNBDataGrid.Rows.Clear()
                 For k As Integer = 0 To eDTmpDS.Tables(0).Rows.Count - 1
                     eDOpenProjectParameters(eDTmpDS.Tables(0).Rows(k))
                 Next

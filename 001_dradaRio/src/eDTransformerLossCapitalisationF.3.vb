@@ -274,6 +274,7 @@ Partial Public Class eDTransformerLossCapitalisationF
             End Using
             ' Only the first table's name is checked to recognise a calculation file.
             If dradaRioProjectOpenDataSet.Tables(0).TableName = "Transformer Losses Capitalization" Then
+                LoadDataGT.Rows.Clear()
                 For i = 0 To dradaRioProjectOpenDataSet.Tables(0).Rows.Count - 1
                     Call eDOpenProjectParameters(dradaRioProjectOpenDataSet.Tables(0).Rows(i))
                 Next

@@ -105,6 +105,9 @@ Public Class eDTransformerLossCapitalisationFTests
                          eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal(1000.0, f.TransformerRatingT.Value)
                          Assert.Equal(1, f.LoadDataGT.Rows.Count)
+                         ' Opened again over the offer on screen, the file's offer replaces it.
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
+                         Assert.Equal(1, f.LoadDataGT.Rows.Count)
                          eDTable.Select("[Design ID]='TLC2'")(0).Delete()
                          f.TextExtra = "" : f.Close()
                      End Sub)
