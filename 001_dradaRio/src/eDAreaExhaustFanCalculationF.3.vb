@@ -273,7 +273,7 @@ ExhaustFanSelectionOK:
                 Return
             End If
         Else
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Area Exhaust Fan Calculation").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Area Exhaust Fan Calculation").Rows.Add()}
         End If
 
         eDSaveProjectParameters(dradaRioRecordRow(0))

@@ -81,7 +81,7 @@ Partial Public Class eDAreaExhaustFanCalculationF
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Asterisk, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then
                 ' The new row is added before the lookup. It still has no Design ID, so the lookup
                 ' returns the source row and copies all of its values.
-                dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Area Exhaust Fan Calculation").Rows.Add()
+                dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Area Exhaust Fan Calculation").Rows.Add()}
                 dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Area Exhaust Fan Calculation").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")(0).ItemArray.ToArray()
                 ' This must run after the ItemArray copy, which would otherwise overwrite the new
                 ' ID with the source's. The number is appended as text, so "AB" with 550 becomes
@@ -195,7 +195,7 @@ Partial Public Class eDAreaExhaustFanCalculationF
         ' A new row is added to an empty clone of the shared table and filled from the form, so
         ' WriteXml writes only that row and opening the file reads it back.
         Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Area Exhaust Fan Calculation").Clone()
-        dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
+        dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
         eDSaveProjectParameters(dradaRioRecordRow(0))
         eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         TextExtra = ""

@@ -127,7 +127,7 @@ Partial Public Class eDAssortedEarthingCalculationF
         Else
             ' Index 0 is assigned here, so dradaRioRecordRow must already hold at least one
             ' element.
-            dradaRioGlobals.dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Assorted Earthing Calculations IS:3043").Rows.Add
+            dradaRioGlobals.dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Assorted Earthing Calculations IS:3043").Rows.Add}
         End If
 
         eDSaveProjectParameters(dradaRioGlobals.dradaRioRecordRow(0))
@@ -251,7 +251,7 @@ Partial Public Class eDAssortedEarthingCalculationF
         Loop
 
         If dradaRioGlobals.dradaRioTaskDLG(dradaRioGlobals.dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then
-            dradaRioGlobals.dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Assorted Earthing Calculations IS:3043").Rows.Add
+            dradaRioGlobals.dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Assorted Earthing Calculations IS:3043").Rows.Add}
             ' Until the next line renames it, the copy carries the source row's Design ID, so two
             ' rows share that ID in between.
             dradaRioGlobals.dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Assorted Earthing Calculations IS:3043").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")(0).ItemArray.ToArray
@@ -333,7 +333,7 @@ Partial Public Class eDAssortedEarthingCalculationF
         ' The row goes into an empty clone of the shared table, so WriteXml writes only this
         ' calculation and nothing is added to the project data.
         Dim eDSaveTable As DataTable = dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Assorted Earthing Calculations IS:3043").Clone()
-        dradaRioGlobals.dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
+        dradaRioGlobals.dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
         eDSaveProjectParameters(dradaRioGlobals.dradaRioRecordRow(0))
 
         eDSaveTable.WriteXml(dradaRio.eDMainF.eDOpenDlg.Tag)

@@ -119,7 +119,7 @@ Partial Public Class eDBatterySizingBackUpF
         ' A design is saved as one record per load row. The project fields and results repeat on
         ' every record, and only the device columns differ.
         For eDDeviceIndex As Integer = 0 To BatteryDataGridT.Rows.Count - 1
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Battery Sizing-BackUp").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Battery Sizing-BackUp").Rows.Add()}
             eDSaveProjectParameters(dradaRioRecordRow(0), eDDeviceIndex)
         Next eDDeviceIndex
         TextExtra = ""

@@ -30,7 +30,7 @@ Partial Public Class eDBatterySizingBackUpF
                 Loop
                 For Each dradaRioRow As DataRow In dradaRioCopyRow
 
-                    dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Battery Sizing-BackUp").Rows.Add()
+                    dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Battery Sizing-BackUp").Rows.Add()}
                     ' This copies every column, including the old Design ID, so the ID must be
                     ' overwritten afterwards and not before.
                     dradaRioRecordRow(0).ItemArray = dradaRioRow.ItemArray.ToArray
@@ -165,7 +165,7 @@ Partial Public Class eDBatterySizingBackUpF
         Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Battery Sizing-BackUp").Clone()
         For Creationpoint As Integer = 0 To BatteryDataGridT.Rows.Count - 1
 
-            dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
+            dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
             eDSaveProjectParameters(dradaRioRecordRow(0), Creationpoint)
         Next
 

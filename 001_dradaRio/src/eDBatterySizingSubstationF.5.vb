@@ -52,7 +52,7 @@ Partial Public Class eDBatterySizingSubstationF
         ' example, 3 battery rows and 5 duty rows give 5 records, with indexes 0 to 4 passed to
         ' eDSaveProjectParameters.
         For i1 As Integer = 0 To Math.Max(BatteryDataGrid.Rows.Count, DutyDataGrid.Rows.Count) - 1
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Battery Sizing-Substation").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Battery Sizing-Substation").Rows.Add()}
             eDSaveProjectParameters(dradaRioRecordRow(0), i1)
         Next
         MyBase.TextExtra = ""
@@ -172,7 +172,7 @@ Partial Public Class eDBatterySizingSubstationF
             ' All copied rows share one copy number, so the copy stays one design under a single
             ' Design ID.
             For Each eDRow As DataRow In Rows
-                dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Battery Sizing-Substation").Rows.Add()
+                dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Battery Sizing-Substation").Rows.Add()}
                 ' Assigning ItemArray overwrites every field, including Design ID, so the new
                 ' Design ID has to be set after this line.
                 dradaRioRecordRow(0).ItemArray = eDRow.ItemArray.ToArray

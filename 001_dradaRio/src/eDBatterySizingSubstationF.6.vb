@@ -261,7 +261,7 @@ Partial Public Class eDBatterySizingSubstationF
         ' calculation and nothing is added to the project data.
         Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Battery Sizing-Substation").Clone()
         For eDRow = 0 To eDNoRows
-            dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
+            dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
             eDSaveProjectParameters(dradaRioRecordRow(0), eDRow)
         Next
 

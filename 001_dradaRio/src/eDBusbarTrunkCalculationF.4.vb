@@ -144,9 +144,9 @@ Partial Public Class eDBusbarTrunkCalculationF
         End If
         'save the main info
         For eDRecordCount = 0 To LoadDataGridT.Rows.Count - 1
-            ' The first slot of dradaRioRecordRow is reused to hold each new row before it is
-            ' filled. One stored row is written per load grid row.
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Busbar Trunking Calculations").Rows.Add()
+            ' Each new row is held in a one-element dradaRioRecordRow while it is filled. One
+            ' stored row is written per load grid row.
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Busbar Trunking Calculations").Rows.Add()}
             eDSaveProjectParameters(dradaRioRecordRow(0), eDRecordCount)
         Next
 

@@ -34,7 +34,7 @@ Partial Public Class eDBusbarTrunkCalculationF
                 For Each FoundRow In FoundRows
 
                     '// Save Project Parameters To Data Set 
-                    dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Busbar Trunking Calculations").Rows.Add()
+                    dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Busbar Trunking Calculations").Rows.Add()}
 
                     '// Update Row Array 
                     dradaRioRecordRow(0).ItemArray = FoundRow.ItemArray.ToArray()
@@ -214,7 +214,7 @@ Partial Public Class eDBusbarTrunkCalculationF
         For I As Integer = 0 To RowCount
 
             '// Save Project Parameters To Data Set 
-            dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
+            dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
 
             '// Save Project Title Block 
             eDSaveProjectParameters(dradaRioRecordRow(0), I)

@@ -40,7 +40,7 @@ Partial Public Class eDCalculationofCrossBondingofEHVCableF
                     dradaRioRecordRow = .Select("[Design ID]='" & DesignIDT.Text.Replace("'", "''") & "'")
                 Else : Exit Sub
                 End If
-            Else : dradaRioRecordRow(0) = .Rows.Add()
+            Else : dradaRioRecordRow = New DataRow() {.Rows.Add()}
             End If
         End With
         ' Both branches leave the target row in dradaRioRecordRow(0), so one call saves either a
@@ -156,7 +156,7 @@ Partial Public Class eDCalculationofCrossBondingofEHVCableF
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then
                 ' The new row is added first and then filled from the source row. The Design ID is
                 ' replaced last, because copying ItemArray also copies the original ID.
-                dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Cross Bonding of EHV Cable IEC:60287").Rows.Add()
+                dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Cross Bonding of EHV Cable IEC:60287").Rows.Add()}
                 dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Cross Bonding of EHV Cable IEC:60287").Select("[Design ID]=" & "'" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")(0).ItemArray.ToArray
                 dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDRandomNumber
                 ' The grid is rebuilt so the copy appears alongside the original.

@@ -220,7 +220,7 @@ Partial Public Class eDCalculationofCrossBondingofEHVCableF
         ' The row is added to an empty copy of the table, so the file holds only this calculation
         ' and the project table gets no extra row. Opening a project reads only Rows(0).
         Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Cross Bonding of EHV Cable IEC:60287").Clone()
-        dradaRioRecordRow(0) = eDSaveTable.Rows.Add
+        dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add}
         eDSaveProjectParameters(dradaRioRecordRow(0))
         eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag) ' Save DataSet as XML data
         Me.TextExtra = ""

@@ -198,14 +198,14 @@ Partial Public Class eDCapacitorSizingF
         If BankkVARGTTT.Rows.Count = 0 Then
             ' With no bank rows, one row is still written so the design's input and result fields
             ' are stored.
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Capacitor Sizing").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Capacitor Sizing").Rows.Add()}
             'Adds Data in Table
             eDSaveProjectParameters(dradaRioRecordRow(0), 0)
         Else
             ' One table row is written per bank grid row, with its grid index. Opening later finds
             ' several rows for this Design ID and rebuilds the grid from them.
             For eDi As Integer = 0 To BankkVARGTTT.Rows.Count - 1 Step 1
-                dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Capacitor Sizing").Rows.Add()
+                dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Capacitor Sizing").Rows.Add()}
                 'Adds Data in Table
                 eDSaveProjectParameters(dradaRioRecordRow(0), eDi)
             Next

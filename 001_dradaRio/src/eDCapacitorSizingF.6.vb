@@ -32,7 +32,7 @@ Partial Public Class eDCapacitorSizingF
                 TempID = Int(900 * Rnd() + 100)
             Loop While dradaRioProjectToolsDataSet.Tables("Capacitor Sizing").Select("[Design ID]='" & (Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value) & TempID).Replace("'", "''") & "'").Length > 0
             For Each DataRow In TempDataRow
-                dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Capacitor Sizing").Rows.Add()
+                dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Capacitor Sizing").Rows.Add()}
                 ' ItemArray copies every column, including the ID, so the ID must be overwritten
                 ' after this line and not before.
                 dradaRioRecordRow(0).ItemArray = DataRow.ItemArray
@@ -248,11 +248,11 @@ Partial Public Class eDCapacitorSizingF
         ' With no stages, one row is still saved so the form-level inputs are kept in the file.
         If BankkVARGTTT.Rows.Count = 0 Then
             ' New rows go into a copy of the "Capacitor Sizing" table layout, not the shared table.
-            dradaRioRecordRow(0) = TempTable.Rows.Add()
+            dradaRioRecordRow = New DataRow() {TempTable.Rows.Add()}
             eDSaveProjectParameters(dradaRioRecordRow(0), 0)
         Else
             For i = 0 To BankkVARGTTT.Rows.Count - 1
-                dradaRioRecordRow(0) = TempTable.Rows.Add()
+                dradaRioRecordRow = New DataRow() {TempTable.Rows.Add()}
                 eDSaveProjectParameters(dradaRioRecordRow(0), i)
             Next
         End If

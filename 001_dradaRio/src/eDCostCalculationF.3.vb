@@ -257,7 +257,7 @@ Partial Public Class eDCostCalculationF
         ' repeated on every row. With an empty grid no rows are added, so an overwrite leaves that
         ' Design ID with no rows.
         For eDi As Integer = 0 To eMemberDataGrid.Rows.Count - 1
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Earthing Conductor Costing").Rows.Add
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Earthing Conductor Costing").Rows.Add}
             eDSaveProjectParameters(dradaRioRecordRow(0), eDi)
         Next
         TextExtra = ""

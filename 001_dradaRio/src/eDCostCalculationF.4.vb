@@ -103,7 +103,7 @@ Partial Public Class eDCostCalculationF
             ' differs from the source.
             For Each FoundRow In dradaRioProjectToolsDataSet.Tables("Earthing Conductor Costing").Select("[Design ID]='" & _
                                          Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
-                dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Earthing Conductor Costing").Rows.Add()
+                dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Earthing Conductor Costing").Rows.Add()}
                 dradaRioRecordRow(0).ItemArray = FoundRow.ItemArray
                 dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & dradaRioKey
             Next
@@ -188,7 +188,7 @@ Partial Public Class eDCostCalculationF
         ' the project table gets no extra rows.
         Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Earthing Conductor Costing").Clone()
         For r = 0 To eMemberDataGrid.Rows.Count - 1
-            dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
+            dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
             eDSaveProjectParameters(dradaRioRecordRow(0), r)
         Next
 

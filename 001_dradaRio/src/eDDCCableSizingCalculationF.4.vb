@@ -212,7 +212,7 @@ Partial Public Class eDDCCableSizingCalculationF
 
             ' Rows.Add() with no arguments appends a row holding default values.
             ' eDSaveProjectParameters then fills that row in place through dradaRioRecordRow(0).
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("DC Cable Sizing Calculation").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("DC Cable Sizing Calculation").Rows.Add()}
         End If
 
         eDSaveProjectParameters(dradaRioRecordRow(0))

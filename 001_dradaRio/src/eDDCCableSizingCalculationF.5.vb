@@ -116,10 +116,8 @@ Partial Public Class eDDCCableSizingCalculationF
                 eDTempNo = Int((999 - 100 + 1) * Rnd() + 100)
             Loop While dradaRioProjectToolsDataSet.Tables("DC Cable Sizing Calculation").Select("[Design ID]='" & (Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value) & eDTempNo).Replace("'", "''") & "'").Length > 0
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No") = DialogResult.Yes Then
-                ' This writes into element 0 of the array left by the last Select, so that array
-                ' must already hold at least one element. Rows.Add() with no values appends a row
-                ' filled with column defaults.
-                dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("DC Cable Sizing Calculation").Rows.Add()
+                ' Rows.Add() with no values appends a row filled with column defaults.
+                dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("DC Cable Sizing Calculation").Rows.Add()}
                 ' The new row has no Design ID yet, so this Select finds the source row and not
                 ' the copy. ItemArray copies every field, including the source's Design ID.
                 dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("DC Cable Sizing Calculation").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")(0).ItemArray.ToArray

@@ -326,7 +326,7 @@ Partial Public Class eDDCCableSizingCalculationF
     ' The row is added to an empty copy of the project table, so WriteXml writes only the
     ' current calculation and the project table gets no extra row.
     Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("DC Cable Sizing Calculation").Clone()
-    dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
+    dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
     eDSaveProjectParameters(dradaRioRecordRow(0))
     eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
 

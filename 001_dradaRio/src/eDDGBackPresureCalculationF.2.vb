@@ -328,10 +328,8 @@ Partial Public Class eDDGBackPresureCalculationF
                 Exit Sub
             End If
         Else
-            ' This writes into element 0 of the shared dradaRioRecordRow array, so that array must
-            ' already hold at least one element. The new row is empty until
-            ' eDSaveProjectParameters fills it.
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("DG Set Exhaust Pipe Back Pressure").Rows.Add()
+            ' The new row is empty until eDSaveProjectParameters fills it.
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("DG Set Exhaust Pipe Back Pressure").Rows.Add()}
         End If
         Call eDSaveProjectParameters(dradaRioRecordRow(0))
 

@@ -87,9 +87,7 @@ Partial Public Class eDDGBackPresureCalculationF
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = DialogResult.Yes Then
                 ' The new row is added before the lookup. Its Design ID is still empty, so it
                 ' cannot match, and index 0 is the original record.
-                dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("DG Set Exhaust Pipe Back Pressure").Rows.Add()
-                ' Writing into slot 0 of the shared row array needs that array to already hold at
-                ' least one element.
+                dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("DG Set Exhaust Pipe Back Pressure").Rows.Add()}
                 dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("DG Set Exhaust Pipe Back Pressure").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & "", "'", "''") & "'")(0).ItemArray
                 ' ItemArray copies the original's Design ID too, so the ID must be replaced after
                 ' the copy, or two rows would share it.
@@ -158,7 +156,7 @@ Partial Public Class eDDGBackPresureCalculationF
         ' The form is saved as a row of a copy of the table's structure, so the shared table is
         ' left as it was.
         Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("DG Set Exhaust Pipe Back Pressure").Clone()
-        dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
+        dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
         eDSaveProjectParameters(dradaRioRecordRow(0))
         ' WriteXml writes only that row. Because no schema is written, opening the file infers
         ' every column as a string.

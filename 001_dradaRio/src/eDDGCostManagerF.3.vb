@@ -49,9 +49,7 @@ Partial Public Class eDDGCostManagerF
                 Exit Sub
             End If
         Else
-            ' This writes into element 0 of the existing dradaRioRecordRow array, so that array
-            ' must already hold at least one element.
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("DG Set Operating Cost Calculation").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("DG Set Operating Cost Calculation").Rows.Add()}
         End If
 
         ' On both paths, element 0 is the row to fill.
@@ -185,9 +183,8 @@ Partial Public Class eDDGCostManagerF
                 eDRdmNo = Int((999 - 100 + 1) * Rnd() + 100)
             Loop
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Asterisk, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then
-                ' The new row is added first and then filled from the source row, so element 0 of
-                ' dradaRioRecordRow must already exist.
-                dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("DG Set Operating Cost Calculation").Rows.Add()
+                ' The new row is added first and then filled from the source row.
+                dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("DG Set Operating Cost Calculation").Rows.Add()}
                 ' ItemArray returns a copy of the values, so the source row is not changed.
                 dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("DG Set Operating Cost Calculation").Select("[Design ID]='" & Replace(Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value), "'", "''") & "'")(0).ItemArray.ToArray
                 ' The random number is appended to the source ID, so copying "DG01" with 550 gives

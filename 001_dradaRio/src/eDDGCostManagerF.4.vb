@@ -18,7 +18,7 @@ Partial Public Class eDDGCostManagerF
         ' The row is added to a copy of the table's structure, so WriteXml writes only this
         ' calculation and the shared table is left as it was.
         Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("DG Set Operating Cost Calculation").Clone()
-        dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
+        dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
         eDSaveProjectParameters(dradaRioRecordRow(0))
         eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         Me.TextExtra = ""

@@ -239,7 +239,7 @@ Partial Public Class eDDGSetFoundationSizingF
                 Exit Sub
             End If
         Else
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("DG Set Foundation Sizing").Rows.Add
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("DG Set Foundation Sizing").Rows.Add}
         End If
         eDSaveProjectParameters(dradaRioRecordRow(0))
         ' Clears the "*" modified mark and tags the form as having changed data after saving.

@@ -90,7 +90,7 @@ Partial Public Class eDDGSetFoundationSizingF
         Loop
 
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("DG Set Foundation Sizing").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("DG Set Foundation Sizing").Rows.Add()}
             ' Adding the new row does not change the Select result, which still finds the source
             ' row. Its ItemArray copies every column, including Design ID.
             dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("DG Set Foundation Sizing").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & "", "'", "''") & "'")(0).ItemArray.ToArray()
@@ -165,7 +165,7 @@ Partial Public Class eDDGSetFoundationSizingF
         ' calculation and the shared table is left as it was. The open handler checks this table
         ' name and reads back the last row.
         Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("DG Set Foundation Sizing").Clone()
-        dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
+        dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
         eDSaveProjectParameters(dradaRioRecordRow(0))
         eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         TextExtra = ""

@@ -186,7 +186,7 @@ Partial Public Class eDDGSizingF
         For eDi = 0 To LoadDataGT.Rows.Count - 1
             ' Rows.Add puts the row into the table before its fields are filled, and the filling
             ' is done through dradaRioRecordRow(0).
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("DG Set Sizing").Rows.Add
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("DG Set Sizing").Rows.Add}
             eDSaveProjectParameters(dradaRioRecordRow(0), eDi)
         Next eDi
         TextExtra = ""

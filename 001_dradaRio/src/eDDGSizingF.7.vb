@@ -128,9 +128,9 @@ Partial Public Class eDDGSizingF
                     xID = Int((900 * Rnd()) + 100)
                 Loop
                 For Each xRow As DataRow In eDRecToCopy
-                    ' The first slot of the shared row array holds each new row while its values
-                    ' are filled in.
-                    dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("DG Set Sizing").Rows.Add()
+                    ' A one-element dradaRioRecordRow holds each new row while its values are filled
+                    ' in.
+                    dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("DG Set Sizing").Rows.Add()}
                     ' The whole ItemArray is copied first and the Design ID is overwritten after
                     ' it, so every other column matches the source row.
                     dradaRioRecordRow(0).ItemArray = xRow.ItemArray.ToArray

@@ -192,7 +192,7 @@ Partial Public Class eDDGSizingF
         For I00 As Int32 = 0 To LoadDataGT.Rows.Count - 1
             ' Each grid row gets a new row in the "DG Set Sizing" copy. eDSaveProjectParameters
             ' fills it using the grid index.
-            dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
+            dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
             eDSaveProjectParameters(dradaRioRecordRow(0), I00)
         Next I00
 

@@ -270,7 +270,7 @@ Partial Public Class eDEarthResistivityCalculationF
         ' Adds one new table row per input grid row, using the defaults from Rows.Add(), and then
         ' fills it in.
         For eDi = 0 To DirectionDataGridIP.Rows.Count - 1
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Earth Resistivity Measurement Method").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Earth Resistivity Measurement Method").Rows.Add()}
             eDSaveProjectParameters(dradaRioRecordRow(0), eDi)
         Next
 

@@ -146,7 +146,7 @@ Partial Public Class eDEarthResistivityCalculationF
                 ' are then replaced by those of a row of the selected design ID, one copy a row
                 ' (distance), all under the same new ID.
                 For Each FoundRow In dradaRioProjectToolsDataSet.Tables("Earth Resistivity Measurement Method").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
-                    dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Earth Resistivity Measurement Method").Rows.Add()
+                    dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Earth Resistivity Measurement Method").Rows.Add()}
                     dradaRioRecordRow(0).ItemArray = FoundRow.ItemArray.ToArray
                     ' & turns the number into a suffix: design ID "D1" with 550 becomes "D1550". The
                     ' copy then no longer shares the source ID.

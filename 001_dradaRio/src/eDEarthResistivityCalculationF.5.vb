@@ -183,7 +183,7 @@ Partial Public Class eDEarthResistivityCalculationF
 		Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Earth Resistivity Measurement Method").Clone()
 		For eDRowCount = 0 To DirectionDataGridIP.Rows.Count - 1
 			' Adds one table row per grid row and fills it from that grid row.
-			dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
+			dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
 			eDSaveProjectParameters(dradaRioRecordRow(0), eDRowCount)
 		Next
 		eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)

@@ -248,7 +248,7 @@ Partial Public Class eDEarthingNetworkCalculationF
 
             ' Rows.Add with no values appends a blank row and returns it, and
             ' eDSaveProjectParameters then fills it in.
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Earthing Network Calculation").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Earthing Network Calculation").Rows.Add()}
             eDSaveProjectParameters(dradaRioRecordRow(0), i)
 
         Next

@@ -19,7 +19,7 @@ Partial Public Class eDEarthingNetworkCalculationF
                 ' Every saved row of the design is copied: a blank row is added, filled with the source row's
                 ' values (ItemArray copies the Design ID too), then given the new Design ID.
                 For Each FoundRow In dradaRioProjectToolsDataSet.Tables("Earthing Network Calculation").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
-                    dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Earthing Network Calculation").Rows.Add
+                    dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Earthing Network Calculation").Rows.Add}
                     dradaRioRecordRow(0).ItemArray = FoundRow.ItemArray.ToArray
                     ' The random number is appended as text, so design 12 with 457 becomes "12457".
                     dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDDesignID

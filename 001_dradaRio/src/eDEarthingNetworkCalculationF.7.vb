@@ -233,7 +233,7 @@ Partial Class eDEarthingNetworkCalculationF
         ' the project's table is left as it was.
         Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Earthing Network Calculation").Clone()
         For i As Integer = 0 To Math.Max(PECNBDataGrid.Rows.Count, PECBGDataGrid.Rows.Count)
-            dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
+            dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
             eDSaveProjectParameters(dradaRioRecordRow(0), i)
         Next
         eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)

@@ -129,7 +129,7 @@ Partial Public Class eDEquipmentFoundationSizingF
 
         ' Rows.Add() with no arguments appends an empty row. Its Design ID is blank, so the Select
         ' on the next line still returns the original.
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Equipment Foundation Sizing").Rows.Add()
+        dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Equipment Foundation Sizing").Rows.Add()}
         ' The copy includes the original Design ID, which is replaced on the next line.
         dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Equipment Foundation Sizing").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & "", "'", "''") & "'")(0).ItemArray.ToArray
         dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & Suffix
@@ -207,7 +207,7 @@ Partial Public Class eDEquipmentFoundationSizingF
         ' The new row goes into a copy of the table's structure, so the shared table is left as it
         ' was.
         Dim eDSaveThisTable As DataTable = dradaRioProjectToolsDataSet.Tables("Equipment Foundation Sizing").Clone()
-        dradaRioRecordRow(0) = eDSaveThisTable.Rows.Add()
+        dradaRioRecordRow = New DataRow() {eDSaveThisTable.Rows.Add()}
         eDSaveProjectParameters(dradaRioRecordRow(0))
 
         ' WriteXml writes the whole copy, so the file holds only the new row.

@@ -381,7 +381,7 @@ Partial Public Class eDEquipmentFoundationSizingF
         Else
             ' A new ID appends a fresh row, which is then filled the same way as an overwritten
             ' one.
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Equipment Foundation Sizing").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Equipment Foundation Sizing").Rows.Add()}
         End If
         eDSaveProjectParameters(dradaRioRecordRow(0))
         ' Clearing the "*" marker lets the window close without the unsaved-changes prompt. "Data

@@ -124,7 +124,7 @@ Partial Public Class eDHarmonicsKFactorF
 
         'Save Design ID Details
         For I = 0 To IThDDataGridOutput.Rows.Count - 1
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Harmonics K Factor Calculations").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Harmonics K Factor Calculations").Rows.Add()}
             eDSaveProjectParameters(dradaRioRecordRow(0), I)
         Next
 
@@ -276,7 +276,7 @@ Partial Public Class eDHarmonicsKFactorF
             eDRandomNumber = Int((900 * Rnd()) + 100)
         Loop While dradaRioProjectToolsDataSet.Tables("Harmonics K Factor Calculations").Select("[Design ID]='" & (Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value) & eDRandomNumber).Replace("'", "''") & "'").Length > 0
         For Each eDExistingRecord_Current As DataRow In eDExistingRecord
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Harmonics K Factor Calculations").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Harmonics K Factor Calculations").Rows.Add()}
             ' Copies every column of the source row, then the Design ID is replaced so the copy
             ' forms a separate design.
             dradaRioRecordRow(0).ItemArray = eDExistingRecord_Current.ItemArray.ToArray

@@ -25,7 +25,7 @@ Partial Public Class eDHarmonicsKFactorF
         Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Harmonics K Factor Calculations").Clone()
         Dim iRowsCounter As Integer
         For iRowsCounter = 0 To iRows
-            dradaRioRecordRow(0) = eDSaveTable.Rows.Add
+            dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add}
             eDSaveProjectParameters(dradaRioRecordRow(0), iRowsCounter)
         Next
 

@@ -223,7 +223,7 @@ Partial Public Class eDLightningProtectionIECF
             End If
             ' Rows.Add() with no values appends a blank row first. eDSaveProjectParameters then
             ' fills it in place.
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Lightning Protection Risk Assessment IEC:62305").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Lightning Protection Risk Assessment IEC:62305").Rows.Add()}
             eDSaveProjectParameters(dradaRioRecordRow(0))
             TextExtra = ""
             Tag = "Data Modified"

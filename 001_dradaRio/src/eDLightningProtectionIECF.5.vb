@@ -17,7 +17,7 @@ Partial Public Class eDLightningProtectionIECF
             Loop
 
             If (dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Asterisk, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes) Then
-                dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Lightning Protection Risk Assessment IEC:62305").Rows.Add()
+                dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Lightning Protection Risk Assessment IEC:62305").Rows.Add()}
                 ' Doubling single quotes keeps an ID containing ' from ending the DataTable filter
                 ' string early. The new row is still empty at this point, so only the original row
                 ' matches.
@@ -98,7 +98,7 @@ Partial Public Class eDLightningProtectionIECF
 
 
         Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Lightning Protection Risk Assessment IEC:62305").Clone()
-        dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
+        dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
         eDSaveProjectParameters((dradaRioRecordRow(0)))
         ' WriteXml writes only the row just added to the copy of the table.
         eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)

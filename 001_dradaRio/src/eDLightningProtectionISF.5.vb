@@ -144,7 +144,7 @@ Partial Public Class eDLightningProtectionISF
         Else
             ' A new row with default values is appended and placed in slot 0. The same save call
             ' then handles both the new and the overwrite paths.
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Lightning Protection Risk Assessment IS:2309").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Lightning Protection Risk Assessment IS:2309").Rows.Add()}
         End If
         eDSaveProjectParameters(dradaRioRecordRow(0))
         MyBase.TextExtra = ""

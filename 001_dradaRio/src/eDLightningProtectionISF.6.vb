@@ -161,7 +161,7 @@ Partial Public Class eDLightningProtectionISF
 
                 ' Rows.Add with no values appends an empty row to the table; it is filled on the
                 ' next line.
-                dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Lightning Protection Risk Assessment IS:2309").Rows.Add()
+                dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Lightning Protection Risk Assessment IS:2309").Rows.Add()}
 
                 ' The new row is still blank when the Select runs, so the filter finds the source
                 ' row. The values must be copied before the Design ID is changed on the next line.
@@ -287,7 +287,7 @@ Partial Public Class eDLightningProtectionISF
         ' A new row is added to an empty copy of the shared table and filled from the current form
         ' values; the shared table itself is left as it was.
         Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Lightning Protection Risk Assessment IS:2309").Clone()
-        dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
+        dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
 
         eDSaveProjectParameters(dradaRioRecordRow(0))
 

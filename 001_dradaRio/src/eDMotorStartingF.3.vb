@@ -127,9 +127,7 @@ Partial Public Class eDMotorStartingF
                 dradaRioRecordRow = dradaRioProjectToolsDataSet.Tables("Large Motor Starting").Select("[Design ID]='" & DesignIDT.Text.Replace("'", "''") & "'")
             End If
         Else
-            ' This writes element 0 of dradaRioRecordRow, so the array must already exist with at
-            ' least one slot.
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Large Motor Starting").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Large Motor Starting").Rows.Add()}
         End If
         eDSaveProjectParameters(dradaRioRecordRow(0))
         Me.TextExtra = ""

@@ -24,7 +24,7 @@ Partial Public Class eDMotorStartingF
         Loop
         ' The dialog shows only Yes and No. Any answer other than Yes leaves the table unchanged.
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) <> Windows.Forms.DialogResult.Yes Then Exit Sub
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Large Motor Starting").Rows.Add()
+        dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Large Motor Starting").Rows.Add()}
         ' Single quotes are doubled so an ID containing one still works inside the Select filter
         ' literal. The copy takes every field of the source row, including its Design ID, which is
         ' replaced on the next line.
@@ -154,7 +154,7 @@ Partial Public Class eDMotorStartingF
         ' The new row goes into a copy of the table's structure, so the project's
         ' saved-calculation table is left as it was.
         Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Large Motor Starting").Clone()
-        dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
+        dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
         eDSaveProjectParameters(dradaRioRecordRow(0))
         ' The whole copy is written, so the file holds only this calculation.
         eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)

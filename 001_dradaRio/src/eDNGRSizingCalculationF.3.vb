@@ -87,7 +87,7 @@ Partial Public Class eDNGRSizingCalculationF
         Else
             ' A new row is added to the table first and then filled by the same routine used for
             ' overwrites.
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("NGR Sizing").Rows.Add
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("NGR Sizing").Rows.Add}
         End If
         eDSaveProjectParameters(dradaRioRecordRow(0))
         Me.TextExtra = ""
@@ -200,7 +200,7 @@ Partial Public Class eDNGRSizingCalculationF
             Loop While dradaRioProjectToolsDataSet.Tables("NGR Sizing").Select("[Design ID]='" & (Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value) & RandomNo).Replace("'", "''") & "'").Length > 0
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Asterisk, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = DialogResult.Yes Then
                 With dradaRioProjectToolsDataSet.Tables("NGR Sizing")
-                    dradaRioRecordRow(0) = .Rows.Add
+                    dradaRioRecordRow = New DataRow() {.Rows.Add}
                     ' The source row is looked up by the grid's Design ID and its whole ItemArray
                     ' is copied. Until the next line renames it, the copy carries the same Design
                     ' ID as the source.

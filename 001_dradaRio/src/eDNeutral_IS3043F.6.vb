@@ -20,7 +20,7 @@ Partial Public Class eDNeutral_IS3043F
 
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) <> Windows.Forms.DialogResult.Yes Then Return
 
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Neutral Earthing Conductor Sizing IS:3043").Rows.Add()
+        dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Neutral Earthing Conductor Sizing IS:3043").Rows.Add()}
         ' The new row takes every field from the first row matching the selected Design ID, and
         ' Select(...)(0) throws if none matches.
         dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Neutral Earthing Conductor Sizing IS:3043").Select("[Design ID]=" & "'" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")(0).ItemArray.ToArray
@@ -158,7 +158,7 @@ Partial Public Class eDNeutral_IS3043F
         ' The file gets a copy of the table's columns only, so it holds this calculation alone and
         ' the project's table is left as it was.
         Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Neutral Earthing Conductor Sizing IS:3043").Clone()
-        dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
+        dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
 
         eDSaveProjectParameters(dradaRioRecordRow(0))
         eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)

@@ -237,7 +237,7 @@ Partial Public Class eDPECS_BS74301991F
                 Exit Sub
             End If
         Else
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing BS:7430").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing BS:7430").Rows.Add()}
         End If
         eDSaveProjectParameters(dradaRioRecordRow(0))
         TextExtra = ""

@@ -95,7 +95,7 @@ Partial Public Class eDPECS_BS74301991F
         Loop
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, , "Yes", "No") = Windows.Forms.DialogResult.Yes Then
             'Add Record  Set 0
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing BS:7430").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing BS:7430").Rows.Add()}
             ' The new row is added first and then takes every column from the selected row,
             ' including its Design ID. The next line must overwrite that ID so the copy can be
             ' told apart from the original.
@@ -208,7 +208,7 @@ Partial Public Class eDPECS_BS74301991F
         ' The row goes into a copy of the table's layout, so the file holds this design alone and
         ' the project's table is left as it was. Opening a file loads its last row.
         Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing BS:7430").Clone()
-        dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
+        dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
         eDSaveProjectParameters(dradaRioRecordRow(0))
         eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         MyBase.TextExtra = ""

@@ -144,9 +144,7 @@ Partial Public Class eDPECS_IEC603645542011F
                 Exit Sub
             End If
         Else
-            ' This assigns into slot 0 of the shared dradaRioRecordRow array, so that array must
-            ' already hold at least one element.
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEC:60364").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEC:60364").Rows.Add()}
         End If
         eDSaveProjectParameters(dradaRioRecordRow(0))
         ' Save, copy and delete all set Tag to "Data Modified" after changing the table.
@@ -254,7 +252,7 @@ Partial Public Class eDPECS_IEC603645542011F
                 ' The new row is added before the source lookup, and ItemArray copies every
                 ' column, Design ID included. The next line must therefore rename the copy, or two
                 ' rows would share one Design ID.
-                dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEC:60364").Rows.Add()
+                dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEC:60364").Rows.Add()}
                 dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEC:60364").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & "", "'", "''") & "'")(0).ItemArray
                 dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & myRandomNumber
                 eDProjectCalculationRetrieve()

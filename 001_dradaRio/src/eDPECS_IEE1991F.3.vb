@@ -180,7 +180,7 @@ x:          ''Auto Selection Calculation Complete Here .....
             Else
                 Exit Sub
             End If
-        Else : dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE").Rows.Add()
+        Else : dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE").Rows.Add()}
         End If
         eDSaveProjectParameters(dradaRioRecordRow(0))
         TextExtra = ""
@@ -273,7 +273,7 @@ x:          ''Auto Selection Calculation Complete Here .....
             I = Int((900 * Rnd()) + 100)
         Loop
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) <> DialogResult.Yes Then Exit Sub
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE").Rows.Add()
+        dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE").Rows.Add()}
         ' The right side is evaluated before the new row is filled, so the Select finds only the
         ' source row. Copying the ItemArray also copies the source Design ID, which is why the
         ' rename must follow.

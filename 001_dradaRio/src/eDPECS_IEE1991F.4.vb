@@ -77,7 +77,7 @@ Partial Public Class eDPECS_IEE1991F
         ' The row goes into a copy of the table's layout, so the file holds this calculation alone
         ' and the project's table is left as it was.
         Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE").Clone()
-        dradaRioRecordRow(0) = eDSaveTable.Rows.Add
+        dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add}
         eDSaveProjectParameters(dradaRioRecordRow(0))
         eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         Me.TextExtra = ""

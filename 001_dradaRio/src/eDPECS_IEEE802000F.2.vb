@@ -20,7 +20,7 @@ Partial Public Class eDPECS_IEEE802000F
         Else
             ' A new row goes into slot 0 of the shared array, so the save call below treats both
             ' branches alike.
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80").Rows.Add()}
         End If
         eDSaveProjectParameters(dradaRioRecordRow(0))
         TextExtra = ""
@@ -123,7 +123,7 @@ Partial Public Class eDPECS_IEEE802000F
                 Random = Int((999 - 100 + 1) * Rnd() + 100)
             Loop
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, Nothing) = Windows.Forms.DialogResult.Yes Then
-                dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80").Rows.Add
+                dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80").Rows.Add}
                 ' All values are copied first and the ID is replaced after. The other order would
                 ' let the copied array overwrite the new ID.
                 dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")(0).ItemArray.ToArray
@@ -189,7 +189,7 @@ Partial Public Class eDPECS_IEEE802000F
         ' under the table name that eDOpenProject_Click checks on load, and the project's table is
         ' left as it was.
         Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80").Clone()
-        dradaRioRecordRow(0) = eDSaveTable.Rows.Add
+        dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add}
         eDSaveProjectParameters(dradaRioRecordRow(0))
         eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         TextExtra = ""

@@ -289,7 +289,7 @@ Partial Public Class eDPanelBusbarCalculationALF
 
             ' A new table row is added with default values and filled in place below. This relies
             ' on dradaRioRecordRow already having at least one slot.
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - AL").Rows.Add
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - AL").Rows.Add}
 
         End If
 

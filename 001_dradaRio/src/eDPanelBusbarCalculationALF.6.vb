@@ -59,7 +59,7 @@ Partial Public Class eDPanelBusbarCalculationALF
 
                 ' The blank row is added before the lookup. Its Design ID is still empty, so the
                 ' Select below matches only the original row.
-                dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - AL").Rows.Add()
+                dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - AL").Rows.Add()}
                 ' Doubling single quotes keeps an ID that contains ' valid inside the filter
                 ' string. The first match is taken, so a matching row must exist.
                 dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - AL").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")(0).ItemArray.ToArray

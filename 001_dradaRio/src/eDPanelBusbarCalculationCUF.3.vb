@@ -296,7 +296,7 @@ Partial Public Class eDPanelBusbarCalculationCUF
         Else
             ' Rows.Add() with no arguments appends a row holding column defaults. The next step
             ' fills it in.
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - CU").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - CU").Rows.Add()}
         End If
 
         ' Both branches end with element 0 of dradaRioRecordRow as the row to fill.

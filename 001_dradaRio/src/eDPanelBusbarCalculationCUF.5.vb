@@ -15,7 +15,7 @@ Partial Public Class eDPanelBusbarCalculationCUF
                 CopyNumber = Int(900 * Rnd() + 100)
             Loop
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = DialogResult.Yes Then
-                dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - CU").Rows.Add()
+                dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - CU").Rows.Add()}
                 ' Doubling single quotes escapes the ID for the Select filter expression.
                 ' Appending "" turns a Nothing cell into an empty string. The new row was added
                 ' first, so its blank ID is not matched and (0) finds the source row.

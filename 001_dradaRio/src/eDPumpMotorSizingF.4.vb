@@ -27,7 +27,7 @@ Partial Public Class eDPumpMotorSizingF
         Else
             ' Only a new empty row is added here; the next step fills every field, whichever
             ' branch ran.
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Pump Motor Sizing").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Pump Motor Sizing").Rows.Add()}
         End If
 
         eDSaveProjectParameters(dradaRioRecordRow(0))
@@ -157,7 +157,7 @@ Partial Public Class eDPumpMotorSizingF
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information,
                           "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) =
             DialogResult.Yes Then
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Pump Motor Sizing").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Pump Motor Sizing").Rows.Add()}
             ' The Select runs before the assignment, while the new row is still blank, so index 0
             ' is the source design. After the copy, both rows share one ID until the next line
             ' renames the copy.
@@ -240,7 +240,7 @@ Partial Public Class eDPumpMotorSizingF
         ' The new row goes into an empty clone of the project table, so WriteXml writes only this
         ' calculation and nothing is added to the project data.
         Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Pump Motor Sizing").Clone()
-        dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
+        dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
         eDSaveProjectParameters(dradaRioRecordRow(0))
         eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         TextExtra = ""

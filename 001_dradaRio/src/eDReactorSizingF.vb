@@ -258,7 +258,7 @@ Public Class eDReactorSizingF
                 Exit Sub
             End If
         Else
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Reactor Sizing").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Reactor Sizing").Rows.Add()}
         End If
 
         Call eDSaveProjectParameters(dradaRioRecordRow(0))
@@ -354,7 +354,7 @@ Public Class eDReactorSizingF
         Loop While dradaRioProjectToolsDataSet.Tables("Reactor Sizing").Select("[Design ID]='" & Replace(Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value) & r, "'", "''") & "'").Length > 0
 
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = DialogResult.Yes Then
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Reactor Sizing").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Reactor Sizing").Rows.Add()}
             ' The new row's Design ID is still unset at this point, so the lookup returns the
             ' source row and not the row just added.
             dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Reactor Sizing").Select("[Design ID]='" & Replace(Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value), "'", "''") & "'")(0).ItemArray.ToArray()
@@ -423,7 +423,7 @@ Public Class eDReactorSizingF
         ' The row is added to an empty copy of the table, so WriteXml writes only the current
         ' calculation and the project table gets no extra row.
         Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Reactor Sizing").Clone()
-        dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
+        dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
         Call eDSaveProjectParameters(dradaRioRecordRow(0))
 
         eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)

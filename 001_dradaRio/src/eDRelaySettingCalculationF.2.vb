@@ -55,7 +55,7 @@ Partial Public Class eDRelaySettingCalculationF
         Else
             ' Rows.Add() with no values appends a row of defaults that eDSaveProjectParameters
             ' then fills.
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Relay Setting Calculation").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Relay Setting Calculation").Rows.Add()}
         End If
         eDSaveProjectParameters(dradaRioRecordRow(0))
         Me.TextExtra = ""
@@ -155,7 +155,7 @@ Partial Public Class eDRelaySettingCalculationF
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Asterisk, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) <> DialogResult.Yes Then Exit Sub
         ' The new row is added before the source lookup; its Design ID is still empty, so the
         ' Select below returns only the source row.
-        dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Relay Setting Calculation").Rows.Add()
+        dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Relay Setting Calculation").Rows.Add()}
         dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Relay Setting Calculation").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")(0).ItemArray
         ' Appends the three-digit number to the source ID, e.g. RSC01 and 457 give RSC01457.
         dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & RndNmbr
@@ -221,7 +221,7 @@ Partial Public Class eDRelaySettingCalculationF
         ' Fills a new row in a copy of the table's structure; WriteXml below writes only this row
         ' and the shared table is left as it was.
         Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Relay Setting Calculation").Clone()
-        dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
+        dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
         eDSaveProjectParameters(dradaRioRecordRow(0))
         eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
         Me.TextExtra = ""

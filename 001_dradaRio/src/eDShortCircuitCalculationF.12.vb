@@ -269,7 +269,7 @@ Partial Public Class eDShortCircuitCalculationF
             ' This is set before the row is filled, so each record is written while this node's
             ' element is current.
             eDCurrentElement = CType(eDSLDTree.AllNodes(eDCount).Tag, eDElements)
-            dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
+            dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
             eDSaveProjectParameters(dradaRioRecordRow(0))
         Next
         ' There is one record per tree node, in AllNodes order, and Open replays the records in

@@ -176,7 +176,7 @@ Partial Public Class eDShortCircuitCalculationF
         ' because a parent's row must come before its children's rows.
         For eDCounter As Integer = 0 To eDSLDTree.AllNodes.Count - 1
             eDCurrentElement = eDSLDTree.AllNodes.ElementAtOrDefault(eDCounter).Tag
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Distribution Network Short Circuit Calculations").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Distribution Network Short Circuit Calculations").Rows.Add()}
             eDSaveProjectParameters(dradaRioRecordRow(0))
         Next eDCounter
 

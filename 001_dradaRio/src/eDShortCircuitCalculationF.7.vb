@@ -111,7 +111,7 @@ Partial Public Class eDShortCircuitCalculationF
             ID = Int((900 * Rnd()) + 100)
         Loop
         For Each eRow As DataRow In eRows
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Distribution Network Short Circuit " & "Calculations").Rows.Add
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Distribution Network Short Circuit " & "Calculations").Rows.Add}
             ' The Design ID must be set after the ItemArray copy, which overwrites every column.
             dradaRioRecordRow(0).ItemArray = eRow.ItemArray.ToArray
             dradaRioRecordRow(0).Item("Design ID") = Me.SavedDataGridT.CurrentRow.Cells("DesignID").Value & ID

@@ -326,7 +326,7 @@ Partial Public Class eDTransformerLossCapitalisationF
     End If
     'SaveA
     For k = 0 To LoadDataGT.Rows.Count - 1
-      dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Transformer Losses Capitalization").Rows.Add()
+      dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Transformer Losses Capitalization").Rows.Add()}
       eDSaveProjectParameters(dradaRioRecordRow(0), k)
     Next
     Me.TextExtra = ""

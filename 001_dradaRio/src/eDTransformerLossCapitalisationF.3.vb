@@ -96,7 +96,7 @@ Partial Public Class eDTransformerLossCapitalisationF
                 For Each dtCopyDesignRow As DataRow In dtCopyDesignRows
                     ' dradaRioRecordRow(0) is reused as a scratch slot for each new row. Its
                     ' earlier content is overwritten.
-                    dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Transformer Losses Capitalization").Rows.Add()
+                    dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Transformer Losses Capitalization").Rows.Add()}
                     ' The whole row is copied column by column before the Design ID is replaced.
                     dradaRioRecordRow(0).ItemArray = dtCopyDesignRow.ItemArray.ToArray
                     dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & CopyIndex

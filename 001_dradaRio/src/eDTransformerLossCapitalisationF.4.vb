@@ -54,7 +54,7 @@ Partial Public Class eDTransformerLossCapitalisationF
         ' grid row I. An empty grid adds none.
         Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Transformer Losses Capitalization").Clone()
         For I = 0 To LoadDataGT.Rows.Count - 1 Step 1
-            dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
+            dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
             eDSaveProjectParameters(dradaRioRecordRow(0), I)
         Next
 

@@ -76,7 +76,7 @@ Partial Public Class eDTransformerTappingsF
         For R = 0 To TrVGD.Rows.Count - 1
             ' dradaRioRecordRow(0) is used as a scratch slot for the new row, so dradaRioRecordRow
             ' must already hold at least one element. Each grid line R becomes its own table row.
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Transformer Tapping").Rows.Add
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Transformer Tapping").Rows.Add}
             eDSaveProjectParameters(dradaRioRecordRow(0), R)
         Next
         TextExtra = ""
@@ -174,7 +174,7 @@ Partial Public Class eDTransformerTappingsF
                     NNo = CInt(Int((900 * Rnd()) + 100))
                 Loop
                 For Each eDRow As DataRow In eDCopyRow
-                    dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Transformer Tapping").Rows.Add()
+                    dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Transformer Tapping").Rows.Add()}
                     ' ItemArray copies every column, including the old Design ID, which the next
                     ' line then replaces.
                     dradaRioRecordRow(0).ItemArray = eDRow.ItemArray.ToArray
@@ -257,7 +257,7 @@ Partial Public Class eDTransformerTappingsF
         End If
         Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Transformer Tapping").Clone()
         For R = 0 To TrVGD.Rows.Count - 1
-            dradaRioRecordRow(0) = eDSaveTable.Rows.Add
+            dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add}
             eDSaveProjectParameters(dradaRioRecordRow(0), R)
         Next
         ' Only the design on screen is written, from an empty copy of the shared table, so the
