@@ -245,6 +245,7 @@ Partial Public Class eDPanelHeatLoadCalculationF
     ''' The picture is chosen by exact item text; any other text keeps the current picture.
     ''' </summary>
     Private Sub PanelPositionT_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles PanelPositionT.SelectionChangeCommitted
+        Dim eDOldImage As Image = PB.Image
         If PanelPositionT.Text = "Accessible On All Sides" Then
             PB.Image = eDImageList.Images(0)
         ElseIf PanelPositionT.Text = "Placed Against A Wall" Then
@@ -260,6 +261,7 @@ Partial Public Class eDPanelHeatLoadCalculationF
         ElseIf PanelPositionT.Text = "Intermediate In A Row Of Enclosures Back Against The Wall With Top Part Covered" Then
             PB.Image = eDImageList.Images(6)
         End If
+        If eDOldImage IsNot Nothing AndAlso eDOldImage IsNot PB.Image Then eDOldImage.Dispose()
     End Sub
 
     Private Sub eDFormChangedEvents()
