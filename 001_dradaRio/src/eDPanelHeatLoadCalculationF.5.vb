@@ -193,6 +193,13 @@ Partial Public Class eDPanelHeatLoadCalculationF
 
     Private Sub eDSaveProject_Click(sender As Object, e As EventArgs) Handles eDSaveProject.Click
 
+        If ExhaustFanGD.SelectedRows.Count <= 0 Then
+
+            dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Select Exhaust Fan To Save !!!", MessageBoxIcon.Exclamation)
+            Exit Sub
+
+        End If
+
         If dradaRioOpenSaveDLG("*.eDx", "New", "dradaRio Project (Scratch Work) Files |", "dradaRio - Save Scratch Work Calculation") = "" Then
 
             Exit Sub

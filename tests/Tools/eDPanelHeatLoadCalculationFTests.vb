@@ -107,7 +107,7 @@ Public Class eDPanelHeatLoadCalculationFTests
     End Sub
 
     <Fact>
-    Public Sub SavingOverADesignWithNoFanPickedKeepsTheStoredDesign()
+    Public Sub SavingWithNoFanPickedKeepsTheStoredDesignAndScratchFile()
         eDOnUIThread(Sub()
                          Dim f = eDOpenWithDevices()
                          f.ResultB.PerformClick()
@@ -116,11 +116,17 @@ Public Class eDPanelHeatLoadCalculationFTests
                          eDAnswerDialogs(eTaskDialogResult.Yes)
                          f.DesignIDT.Text = "phl5" : f.PanelIDT.Text = "MCC-5"
                          f.SaveB.PerformClick()
-                         ' The user unpicks the fan and saves over PHL5: Save asks for a fan and the stored design stays whole.
+                         Dim eDScratch As String = Nothing
+                         eDSaveScratchWork(f.eDSaveProject, "Panel Heat Load Calculations", eDScratch)
+                         ' The user unpicks the fan and saves again: both saves ask for a fan, and the stored design and file stay whole.
                          f.ExhaustFanGD.ClearSelection()
+                         eDDialogTexts.Clear()
                          f.SaveB.PerformClick()
-                         Assert.Contains(eDDialogTexts, Function(t) t.Contains("Select Exhaust Fan To Save"))
+                         f.eDSaveProject.PerformClick()
+                         Assert.Equal(2, eDDialogTexts.Where(Function(t) t.Contains("Select Exhaust Fan To Save")).Count())
                          Assert.Equal("150x150", eDTable.Select("[Design ID]='PHL5'").Single()("Fan Size LxH(mmxmm) OR Dia (mm)"))
+                         Dim eDSaved As New DataSet : eDSaved.ReadXml(eDScratch)
+                         Assert.Equal("150x150", eDSaved.Tables(0).Rows(0)("Fan Size LxH(mmxmm) OR Dia (mm)"))
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
