@@ -211,7 +211,7 @@ Partial Public Class eDTransformerSizingF
 
         For x = eDCTV.Controls.Count - 1 To 0 Step -1
             If TypeOf eDCTV.Controls(x) Is Label Then
-                If Not eDNLS.Contains(eDCTV.Controls(x).Name) Then eDCTV.Controls.Remove(eDCTV.Controls(x))
+                If Not eDNLS.Contains(eDCTV.Controls(x).Name) Then eDCTV.Controls(x).Dispose()
             End If
         Next
 
