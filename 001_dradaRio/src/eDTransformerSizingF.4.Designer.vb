@@ -424,7 +424,7 @@ Partial Class eDTransformerSizingF
         Me.DGVLoadType.DataPropertyName = "Load Type"
         DataGridViewCellStyle59.BackColor = System.Drawing.Color.White
         DataGridViewCellStyle59.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        DataGridViewCellStyle59.ForeColor = System.Drawing.Color.White
+        DataGridViewCellStyle59.ForeColor = System.Drawing.Color.Blue
         Me.DGVLoadType.DefaultCellStyle = DataGridViewCellStyle59
         Me.DGVLoadType.HeaderText = "Load Type"
         Me.DGVLoadType.Name = "DGVLoadType"
@@ -444,7 +444,7 @@ Partial Class eDTransformerSizingF
         Me.DGVStarterType.DataPropertyName = "Starter Type"
         DataGridViewCellStyle60.BackColor = System.Drawing.Color.White
         DataGridViewCellStyle60.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        DataGridViewCellStyle60.ForeColor = System.Drawing.Color.White
+        DataGridViewCellStyle60.ForeColor = System.Drawing.Color.Blue
         Me.DGVStarterType.DefaultCellStyle = DataGridViewCellStyle60
         Me.DGVStarterType.HeaderText = "Starter Type"
         Me.DGVStarterType.Name = "DGVStarterType"
@@ -456,7 +456,7 @@ Partial Class eDTransformerSizingF
         Me.DGVLoadFactor.DataPropertyName = "Load Factor"
         DataGridViewCellStyle61.BackColor = System.Drawing.Color.White
         DataGridViewCellStyle61.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        DataGridViewCellStyle61.ForeColor = System.Drawing.Color.White
+        DataGridViewCellStyle61.ForeColor = System.Drawing.Color.Blue
         Me.DGVLoadFactor.DefaultCellStyle = DataGridViewCellStyle61
         Me.DGVLoadFactor.HeaderText = "Load Factor"
         Me.DGVLoadFactor.Name = "DGVLoadFactor"
@@ -469,7 +469,7 @@ Partial Class eDTransformerSizingF
         Me.DGVQuantity.DataPropertyName = "Quantity"
         DataGridViewCellStyle62.BackColor = System.Drawing.Color.White
         DataGridViewCellStyle62.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        DataGridViewCellStyle62.ForeColor = System.Drawing.Color.White
+        DataGridViewCellStyle62.ForeColor = System.Drawing.Color.Blue
         Me.DGVQuantity.DefaultCellStyle = DataGridViewCellStyle62
         Me.DGVQuantity.HeaderText = "Quantity"
         Me.DGVQuantity.Name = "DGVQuantity"
