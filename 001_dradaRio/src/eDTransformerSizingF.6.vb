@@ -130,6 +130,7 @@ Partial Public Class eDTransformerSizingF
                 Do While dradaRioProjectToolsDataSet.Tables("Transformer Sizing").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDNewDesignID).Replace("'", "''") & "'").Length > 0
                     eDNewDesignID = Int((999 - 100 + 1) * Rnd() + 100)
                 Loop
+                ReDim dradaRioRecordRow(0)
                 For Each r As DataRow In eDSelectedRows
                     dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Transformer Sizing").Rows.Add()
                     dradaRioRecordRow(0).ItemArray = r.ItemArray.ToArray()
