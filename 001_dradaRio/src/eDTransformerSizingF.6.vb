@@ -189,11 +189,6 @@ Partial Public Class eDTransformerSizingF
         Dim eDTable As DataTable
 
         eDDataset = New DataSet
-        ' eDCellNo serves here as a marker for which tables were found. It stays 0 if neither
-        ' table is in the file. Otherwise it ends at 1 or 2, depending on which of the two tables
-        ' comes later in the file. Save adds the panel table before the feeder table, so a file
-        ' written by this form ends at 2.
-        eDCellNo = 0
         If dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "" Then
             Exit Sub
         End If
@@ -205,17 +200,19 @@ Partial Public Class eDTransformerSizingF
 
                 eDDataset.ReadXml(eDScratchReader)
             End Using
+            If Not eDDataset.Tables.Contains("Transformer Sizing") Then
+                dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
+                Exit Sub
+            End If
             eDCreateNewDiagram()
             For Each eDTable In eDDataset.Tables
                 If eDTable.TableName = "Transformer Sizing" Then
                     eDPanelDataTable = New DataTable
                     eDPanelDataTable = eDTable.Copy
-                    eDCellNo = 1
                 End If
                 If eDTable.TableName = "Transformer Sizing - Feeder Data" Then
                     eDFeederDataTable = New DataTable
                     eDFeederDataTable = eDTable.Copy
-                    eDCellNo = 2
                 End If
             Next
 
@@ -248,11 +245,6 @@ Partial Public Class eDTransformerSizingF
                     eDCTV.Padding = New System.Windows.Forms.Padding(eDCTV.Padding.Left - ((eDMaxNodes / 2) * 100), 0, 50, 50)
                 End If
             Next
-
-            If eDCellNo < 2 Then
-                dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
-                Exit Sub
-            End If
         Catch ex As Exception
             dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
             Exit Sub
@@ -278,9 +270,7 @@ Partial Public Class eDTransformerSizingF
             File.Create(eDMainF.eDOpenDlg.Tag).Close()
         End If
 
-        ' Copies are added because a DataTable can belong to only one DataSet. This order, panel
-        ' table first and feeder table second, is what the table check in eDOpenProject_Click
-        ' expects.
+        ' Copies are added because a DataTable can belong to only one DataSet.
         eDDataset.Tables.Add(eDPanelDataTable.Copy)
         eDDataset.Tables.Add(eDFeederDataTable.Copy)
 
