@@ -125,4 +125,51 @@ Public Class eDTransformerSizingFTests
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ADesignWithoutFeedersAsksForAPanelAfterADeleteAndReopensAndCopies()
+        eDOnUIThread(Sub()
+                         Dim f = CType(eDOpenTool("Transformer Sizing"), dradaRio.eDTransformerSizingF)
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.eDNew.PerformClick()
+                         For Each eDName In {"MCC-1", "MCC-2"}
+                             f.eDCTV.Nodes(0).IsSelected = True
+                             f.eDKCMAddPanel.PerformClick()
+                             f.eDPanelName.Text = eDName
+                             f.eDAddPanel.PerformClick()
+                         Next
+                         ' Deleting the selected panel leaves no node selected: Add Feeder asks for one.
+                         f.eDCTV.Nodes(0).Nodes(1).IsSelected = True
+                         f.eDKCMDeletePanel.PerformClick()
+                         eDDialogTexts.Clear()
+                         f.AddFeeder.PerformClick()
+                         Assert.Contains(eDDialogTexts, Function(t) t.Contains("Select Panel To Add Feeder Details"))
+                         f.ResultB.PerformClick()
+                         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Transformer Sizing")
+                         f.DesignIDT.Text = "trs2" : f.TransformerIDT.Text = "TR-2"
+                         f.SaveB.PerformClick()
+                         Assert.Equal(2, eDTable.Select("[Design ID]='TRS2'").Length)
+                         ' Saved as scratch work without feeders (the file holds no feeder table), it opens again.
+                         Dim eDScratch As String = Nothing
+                         eDSaveScratchWork(f.eDSaveProject, "Transformer Sizing", eDScratch)
+                         f.eDNew.PerformClick()
+                         eDDialogTexts.Clear()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
+                         Assert.Contains(eDDialogTexts, Function(t) t.Contains("Project Calculation Opened Successfully"))
+                         Assert.Equal("MCC-1", f.eDCTV.Nodes(0).Nodes.Single().Name)
+                         ' Another tool's scratch file is refused and leaves the diagram as it was.
+                         Dim eDOther As New DataSet : eDOther.Tables.Add("Cable Sizing").Columns.Add("Design ID")
+                         eDOther.Tables(0).Rows.Add("CS1") : eDScratch = Path.ChangeExtension(eDScratch, ".other.eDx") : eDOther.WriteXml(eDScratch)
+                         eDDialogTexts.Clear()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
+                         Assert.Contains(eDDialogTexts, Function(t) t.Contains("Selected File Is Not dradaRio Calculation File"))
+                         Assert.Equal("MCC-1", f.eDCTV.Nodes(0).Nodes.Single().Name)
+                         ' Opened from the saved list, the design without feeders copies.
+                         f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "TRS2").Cells(0)
+                         f.OpenB.PerformClick()
+                         f.CreateCopyB.PerformClick()
+                         Assert.Equal(4, eDTable.Select("[Design ID] LIKE 'TRS2%'").Length)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
 End Class
