@@ -104,7 +104,7 @@ Partial Public Class eDPanelBusbarSizingCalculationCBIPF
             End If
         Else
             ' Has no existing design with this ID, so a new row is added to hold it.
-            dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - CBIP").Rows.Add()
+            dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - CBIP").Rows.Add()}
         End If
         eDSaveProjectParameters(dradaRioRecordRow(0))
         TextExtra = ""
@@ -237,7 +237,7 @@ Partial Public Class eDPanelBusbarSizingCalculationCBIPF
                 ' A blank row is added first, and the source row's values are then copied over it.
                 ' The Select below does not find this blank row, because its Design ID is still
                 ' empty.
-                dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - CBIP").Rows.Add()
+                dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - CBIP").Rows.Add()}
                 dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - CBIP").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")(0).ItemArray.ToArray()
                 ' The new ID is set after the ItemArray copy, because the copy would otherwise
                 ' write the source ID back into the row.

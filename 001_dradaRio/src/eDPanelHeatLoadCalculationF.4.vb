@@ -159,7 +159,7 @@ Partial Public Class eDPanelHeatLoadCalculationF
             ' Busbar Trunking tool. The Select runs once, before the blank rows are added, and
             ' Rows.Add places each new row in the table before its values are filled.
             For Each eDFoundRow As DataRow In dradaRioProjectToolsDataSet.Tables("Panel Heat Load Calculations").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")
-                dradaRioRecordRow(0) = dradaRioProjectToolsDataSet.Tables("Panel Heat Load Calculations").Rows.Add()
+                dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Panel Heat Load Calculations").Rows.Add()}
                 dradaRioRecordRow(0).ItemArray = eDFoundRow.ItemArray.ToArray    ' Retrieve Data from Datasets
                 ' The number is appended to the text of the old ID. For example, "P1" with 550 becomes
                 ' "P1550".

@@ -222,7 +222,7 @@ Partial Public Class eDPanelHeatLoadCalculationF
             ' this calculation and nothing is added to the project data.
             Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Panel Heat Load Calculations").Clone()
             For eDRowIndex = 0 To DevicePowerLossCalculationGD.Rows.Count - 1
-                dradaRioRecordRow(0) = eDSaveTable.Rows.Add()
+                dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
                 eDSaveProjectParameters(dradaRioRecordRow(0), eDRowIndex)
             Next
 
