@@ -1032,6 +1032,16 @@ Module dradaRioGlobals
             Return False
         End Try
     End Function
+    Public Function dradaRioReportFileDelete(ByVal eDFileName As String) As Boolean
+        ' A report still open in a spreadsheet program cannot be deleted: the user is asked to close it.
+        Try
+            File.Delete(eDFileName)
+            Return True
+        Catch ex As IOException
+            dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "File Is In Use. Close It And Try Again", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
+            Return False
+        End Try
+    End Function
     Public Sub dradaRioReportExcelCellWrite(ByVal eDSheetName As Object, ByVal eDCellRef As Object, ByVal eDValue As Object)
         If eDValue Is Nothing Or IsDBNull(eDValue) = True Then Exit Sub
         dradaRioDBCommand = New OleDbCommand("UPDATE [" + eDSheetName + "$" + eDCellRef + ":" + eDCellRef + "] SET F1=?", dradaRioReportXLSConnection)

@@ -20,7 +20,7 @@ Partial Public Class eDAreaExhaustFanCalculationF
             ' The report path always receives a fresh copy of the embedded template, so nothing
             ' from an earlier workbook at that path carries over.
             If IO.File.Exists(eDMainF.eDOpenDlg.Tag) Then
-                IO.File.Delete(eDMainF.eDOpenDlg.Tag)
+                If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
                 Threading.Thread.Sleep(500)
                 If (Not dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-Area Exhaust Fan Sizing.xls", eDMainF.eDOpenDlg.Tag)) Then Exit Sub
             Else

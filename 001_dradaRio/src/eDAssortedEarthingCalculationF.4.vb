@@ -168,7 +168,7 @@ Partial Public Class eDAssortedEarthingCalculationF
         ' An existing file at the chosen path is deleted so the embedded template is written
         ' fresh; if creating the file fails in either branch, the export stops.
         If IO.File.Exists(dradaRio.eDMainF.eDOpenDlg.Tag) Then
-            IO.File.Delete(dradaRio.eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(dradaRio.eDMainF.eDOpenDlg.Tag) Then Exit Sub
             Threading.Thread.Sleep(500)
             If Not dradaRioGlobals.dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-Assorted Earthing CalculationF.xls", dradaRio.eDMainF.eDOpenDlg.Tag) Then Exit Sub
         Else

@@ -157,7 +157,7 @@ Partial Public Class eDBatterySizingBackUpF
         ' An existing report file is replaced by a fresh copy of the bundled template, so cells
         ' from an earlier export never survive.
         If File.Exists(eDMainF.eDOpenDlg.Tag) Then
-            File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             Thread.Sleep(500)
             If Not dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-Battery Sizing-BackUp.xls", eDMainF.eDOpenDlg.Tag) Then Exit Sub
         Else

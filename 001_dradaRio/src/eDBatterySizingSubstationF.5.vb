@@ -100,7 +100,7 @@ Partial Public Class eDBatterySizingSubstationF
         ' This means every report starts from the embedded template, with nothing left over from
         ' an earlier one.
         If File.Exists(My.Forms.eDMainF.eDOpenDlg.Tag) = True Then
-            File.Delete(My.Forms.eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(My.Forms.eDMainF.eDOpenDlg.Tag) Then Exit Sub
             ' Waits half a second after the delete before writing the template to the same path.
             Thread.Sleep(500)
             If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-Battery Sizing-Substation.xls", My.Forms.eDMainF.eDOpenDlg.Tag) = False Then Exit Sub

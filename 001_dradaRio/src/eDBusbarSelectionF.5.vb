@@ -26,7 +26,7 @@ Partial Public Class eDBusbarSelectionF
             ' template. Every cell not written below therefore holds template content. If the
             ' template copy fails, no report is written.
             If IO.File.Exists(eDMainF.eDOpenDlg.Tag) Then
-                IO.File.Delete(eDMainF.eDOpenDlg.Tag)
+                If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
                 Thread.Sleep(500)
                 If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-BusbarSelection.xls", eDMainF.eDOpenDlg.Tag) = False Then
                     Exit Sub

@@ -194,7 +194,7 @@ Partial Public Class eDBusbarTrunkCalculationF
         ' always starts from an empty template, not a previously filled one.
         If File.Exists(eDMainF.eDOpenDlg.Tag) Then
             ' if exists delete and create a new file
-            File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             System.Threading.Thread.Sleep(500)
             If Not dradaRioCreateFileFromEmbeddedResource( _
                        "dradaRio.eD-Busbar Trunk Calculation.xls", eDMainF.eDOpenDlg.Tag) Then

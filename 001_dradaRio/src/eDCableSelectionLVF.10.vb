@@ -28,7 +28,7 @@ Partial Public Class eDCableSelectionLVF
             ' Either branch starts the report from a fresh template rather than writing into an
             ' older report.
             If File.Exists(eDMainF.eDOpenDlg.Tag) Then
-                File.Delete(eDMainF.eDOpenDlg.Tag)
+                If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
                 Thread.Sleep(500)
                 If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-CableSummary-LV.xls", eDMainF.eDOpenDlg.Tag) = False Then
                     Exit Sub

@@ -24,7 +24,7 @@ Partial Public Class eDCableSelectionLVF
         ' An existing file at the path is deleted first, so the report always starts from the
         ' embedded template rather than earlier contents.
         If File.Exists(eDMainF.eDOpenDlg.Tag) = True Then
-            File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             Threading.Thread.Sleep(500)
             If Not dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-CableLossCompare.xls", eDMainF.eDOpenDlg.Tag) Then Exit Sub
         Else

@@ -19,7 +19,7 @@ Partial Public Class eDCableSelectionLVF
             ' Only an explicit Yes replaces the existing report; any other answer leaves the file
             ' untouched and ends the export.
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Already Exists. Overwrite?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = System.Windows.Forms.DialogResult.Yes Then
-                System.IO.File.Delete(eDMainF.eDOpenDlg.Tag)
+                If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
                 Threading.Thread.Sleep(500)
                 ' If the template cannot be written out, the export stops before any workbook
                 ' connection is opened.

@@ -28,7 +28,7 @@ Partial Public Class eDCableSelectionLVF
                 ' An existing file at the target is removed so the report always starts from a
                 ' fresh template copy. Whatever that file held is lost, even if the copy below
                 ' then fails.
-                System.IO.File.Delete(eDMainF.eDOpenDlg.Tag)
+                If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
 
                 ' This pause runs on the UI thread, so the form stops responding for half a
                 ' second.

@@ -35,7 +35,7 @@ Partial Public Class eDCableSelectionMVF
                 ' An existing file at the chosen path is deleted and a fresh template copy
                 ' takes its place, so no cell values from an earlier export survive. The pause
                 ' separates the delete from writing the template to the same path.
-                File.Delete(eDMainF.eDOpenDlg.Tag)
+                If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
                 System.Threading.Thread.Sleep(500)
                 ' If the template copy fails, the export stops here, before any connection is
                 ' opened.

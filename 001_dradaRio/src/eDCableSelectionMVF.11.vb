@@ -20,7 +20,7 @@ Partial Public Class eDCableSelectionMVF
         ' report starts from the blank embedded workbook. If creating the file fails, the export
         ' stops with no report.
         If System.IO.File.Exists(eDMainF.eDOpenDlg.Tag) Then
-            System.IO.File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             Thread.Sleep(500)
             If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-CableSummary-MV.xls", eDMainF.eDOpenDlg.Tag) = False Then Exit Sub
         Else

@@ -148,7 +148,7 @@ Partial Public Class eDCableSelectionMVF
         If IO.File.Exists(eDMainF.eDOpenDlg.Tag) = True Then
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Report Already Exists. Overwrite?", Windows.Forms.MessageBoxIcon.Question, "NoOk", "Yes", "No",
                               "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, Windows.Forms.MessageBoxIcon.None) = System.Windows.Forms.DialogResult.Yes Then
-                IO.File.Delete(eDMainF.eDOpenDlg.Tag) ' File Is Deleted
+                If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub ' File Is Deleted
                 Threading.Thread.Sleep(500)
                 If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-CableDatasheet-MV.xls", eDMainF.eDOpenDlg.Tag) = False Then
                     Exit Sub

@@ -80,7 +80,7 @@ Partial Public Class eDCalculationofCrossBondingofEHVCableF
                 ' An existing file is deleted and rebuilt from the bundled template, so every
                 ' report starts from a clean sheet. The pause lets the deletion finish before the
                 ' same path is written again.
-                File.Delete(eDMainF.eDOpenDlg.Tag)
+                If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
                 Thread.Sleep(500)
                 If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-Cable Selection-EHV.xls", eDMainF.eDOpenDlg.Tag) = False Then Exit Sub
             Else

@@ -20,7 +20,7 @@ Partial Public Class eDCalculationofCrossBondingofEHVCableF
             ' from an earlier export remain. The pause comes before the template is recreated at
             ' the same path.
             If IO.File.Exists(eDMainF.eDOpenDlg.Tag) = True Then
-                IO.File.Delete(eDMainF.eDOpenDlg.Tag)
+                If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
                 Threading.Thread.Sleep(500)
                 If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-Cable Selection-EHV.xls", eDMainF.eDOpenDlg.Tag) = False Then
                     Return

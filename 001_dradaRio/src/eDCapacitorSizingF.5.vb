@@ -32,7 +32,7 @@ Partial Public Class eDCapacitorSizingF
             ' cells from an earlier export survive. The half-second pause sits between the delete
             ' and the re-creation.
             If IO.File.Exists(eDMainF.eDOpenDlg.Tag) Then
-                IO.File.Delete(eDMainF.eDOpenDlg.Tag)
+                If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
                 Threading.Thread.Sleep(500)
                 ' If the template cannot be written, the export stops here with no message from
                 ' this method.

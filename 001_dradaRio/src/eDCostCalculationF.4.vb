@@ -22,7 +22,7 @@ Partial Public Class eDCostCalculationF
         ' An existing file is removed so the report always starts from a fresh copy of the
         ' embedded template. If the copy fails, nothing is written.
         If File.Exists(eDMainF.eDOpenDlg.Tag) Then
-            File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             Thread.Sleep(500)
 
             If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-Cost Calculation.xls", eDMainF.eDOpenDlg.Tag) = False Then

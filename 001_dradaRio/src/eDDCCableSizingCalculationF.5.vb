@@ -24,7 +24,7 @@ Partial Public Class eDDCCableSizingCalculationF
         ' Both branches leave a fresh copy of the DC sizing template at the target path. If
         ' creating it returns False, the handler stops before any connection is opened.
         If IO.File.Exists(eDMainF.eDOpenDlg.Tag) Then
-            File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             Thread.Sleep(500)
             If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-Cable Selection-DC.xls", eDMainF.eDOpenDlg.Tag) = False Then Exit Sub
         Else
@@ -150,7 +150,7 @@ Partial Public Class eDDCCableSizingCalculationF
         eDReportFileName = dradaRioOpenSaveDLG("*.xls", "New", "dradaRio Report (Excel) Files|", "dradaRio - Save To Excel File")
         If eDReportFileName = Nothing Then Exit Sub
         If IO.File.Exists(eDMainF.eDOpenDlg.Tag) Then
-            File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             Thread.Sleep(500)
             If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-CableLossCompare-DC.xls", eDMainF.eDOpenDlg.Tag) = False Then Exit Sub
         Else

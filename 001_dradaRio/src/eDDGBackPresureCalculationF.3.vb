@@ -27,7 +27,7 @@ Partial Public Class eDDGBackPresureCalculationF
         ' eDMainF.eDOpenDlg.Tag, and the rest of the method relies on it.
         If dradaRioOpenSaveDLG("*.xls", "New", "dradaRio Report (Excel) Files|", "dradaRio - Save To Excel File") = "" Then Exit Sub
         If File.Exists(eDMainF.eDOpenDlg.Tag) Then
-            File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             Sleep(500)
             If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-DG Back Pressure.xls", eDMainF.eDOpenDlg.Tag) = False Then Exit Sub
         Else

@@ -89,7 +89,7 @@ Partial Public Class eDDGCostManagerF
         ' cells remain. The pause gives the delete time to finish before the same path is written
         ' again.
         If System.IO.File.Exists(eDMainF.eDOpenDlg.Tag) = True Then
-            System.IO.File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             Thread.Sleep(500)
             If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-DG Cost Manager.xls", eDMainF.eDOpenDlg.Tag) = False Then Exit Sub
         Else

@@ -19,7 +19,7 @@ Partial Public Class eDDGSetFoundationSizingF
         ' values from an earlier report stay in cells this handler does not write. A False result
         ' from the copy ends the handler before any connection is opened.
         If File.Exists(eDMainF.eDOpenDlg.Tag) Then
-            File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             Threading.Thread.Sleep(500)
             If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-DG foundation.xls", eDMainF.eDOpenDlg.Tag) = False Then
                 Exit Sub

@@ -21,7 +21,7 @@ Partial Public Class eDDGSizingF
         ' The template at this path is always recreated from the embedded resource, so no values
         ' from an earlier report remain in it.
         If File.Exists(eDMainF.eDOpenDlg.Tag) = True Then
-            File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             ' There is a half-second pause between deleting and recreating the same path.
             Thread.Sleep(500)
             ' If the template cannot be created, the handler stops before any connection is

@@ -52,7 +52,7 @@ Partial Public Class eDEarthResistivityCalculationF
                 ' again, so each report starts from the blank template. There is a half-second
                 ' pause between the delete and the new write to the same path.
                 If System.IO.File.Exists(eDMainF.eDOpenDlg.Tag) Then
-                    System.IO.File.Delete(eDMainF.eDOpenDlg.Tag)
+                    If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
                     Threading.Thread.Sleep(500)
                     ' If the template cannot be created, the export stops before the connection
                     ' opens.

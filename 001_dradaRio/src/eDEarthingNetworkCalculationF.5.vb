@@ -25,7 +25,7 @@ Partial Public Class eDEarthingNetworkCalculationF
         ' Any existing file at that path is replaced, so the report always starts from an unedited
         ' copy of the embedded template.
         If File.Exists(eDMainF.eDOpenDlg.Tag) Then
-            File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             ' Waits half a second after the delete before the template is written to the same
             ' path.
             Threading.Thread.Sleep(500)

@@ -48,7 +48,7 @@ Partial Public Class eDEquipmentFoundationSizingF
         ' an earlier report carries over. Creation failing ends the export before any connection
         ' is opened.
         If IO.File.Exists(eDMainF.eDOpenDlg.Tag) Then
-            File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             ' A half-second pause between the delete and recreating the file at the same path.
             Threading.Thread.Sleep(500)
             If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-Equipment Foundation.xls", eDMainF.eDOpenDlg.Tag) = False Then

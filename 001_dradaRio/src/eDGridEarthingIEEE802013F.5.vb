@@ -27,7 +27,7 @@ Partial Public Class eDGridEarthingIEEE802013F
         ' An existing file at the chosen path is deleted first, so every report is written into a
         ' fresh copy of the embedded template.
         If File.Exists(eDMainF.eDOpenDlg.Tag) Then
-            File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             ' This pauses briefly after the delete before the template is written again at the
             ' same path.
             Thread.Sleep(500)

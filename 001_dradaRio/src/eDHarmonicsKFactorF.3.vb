@@ -181,7 +181,7 @@ Partial Public Class eDHarmonicsKFactorF
         If dradaRioOpenSaveDLG("*.xls", "New", "dradaRio Report (Excel) Files|", "dradaRio - Save To Excel File") = "" Then Exit Sub
 
         If File.Exists(eDMainF.eDOpenDlg.Tag) Then
-            File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
 
             ' Pause between deleting the old file and recreating the same path from the template.
             Thread.Sleep(500)

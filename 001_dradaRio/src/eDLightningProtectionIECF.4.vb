@@ -35,7 +35,7 @@ Partial Public Class eDLightningProtectionIECF
         ' copy and never from an earlier report's cells. When a file already exists, the copy
         ' starts 500 ms after the delete.
         If IO.File.Exists(eDMainF.eDOpenDlg.Tag) Then
-            IO.File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             Thread.Sleep(500)
             ' A False result exits before any connection is opened.
             If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-Lightning Protection-IEC 62305 (PART-2).xls", eDMainF.eDOpenDlg.Tag) = False Then Exit Sub

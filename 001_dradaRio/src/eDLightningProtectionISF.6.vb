@@ -27,7 +27,8 @@ Partial Public Class eDLightningProtectionISF
         ' template, so no values from an earlier report stay in the cells.
         If System.IO.File.Exists(eDMainF.eDOpenDlg.Tag) Then
 
-            System.IO.File.Delete(eDMainF.eDOpenDlg.Tag) : Threading.Thread.Sleep(500)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
+            Threading.Thread.Sleep(500)
             If Not dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-Lightning Protection IS-2309.xls", eDMainF.eDOpenDlg.Tag) Then Exit Sub
 
         Else

@@ -119,7 +119,7 @@ Partial Public Class eDMainF
         ' An existing file at the target is removed before the embedded archive is written again.
         ' The success dialog appears only when creation reports True.
         If System.IO.File.Exists(eDOpenDlg.Tag) Then
-            System.IO.File.Delete(eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDOpenDlg.Tag) Then Exit Sub
             Thread.Sleep(500)
             If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-Reports.zip", eDOpenDlg.Tag) Then
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Sample Report Zip File Created Sucessfully !!!",

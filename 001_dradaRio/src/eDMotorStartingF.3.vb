@@ -170,7 +170,7 @@ Partial Public Class eDMotorStartingF
         ' An existing file is deleted and rebuilt from the embedded template, so every report
         ' starts from a blank layout.
         If System.IO.File.Exists(eDMainF.eDOpenDlg.Tag) Then
-            System.IO.File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             ' There is a short pause before the template is written back to the same path that was
             ' just deleted.
             Threading.Thread.Sleep(500)

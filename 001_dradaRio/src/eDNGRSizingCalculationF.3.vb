@@ -125,7 +125,7 @@ Partial Public Class eDNGRSizingCalculationF
             ' embedded template. The pause gives the deletion time to finish before the same path
             ' is written again.
             If File.Exists(eDMainF.eDOpenDlg.Tag) Then
-                File.Delete(eDMainF.eDOpenDlg.Tag)
+                If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
                 Threading.Thread.Sleep(500)
                 If Not dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-NGR.xls", eDMainF.eDOpenDlg.Tag) Then Exit Sub
             Else

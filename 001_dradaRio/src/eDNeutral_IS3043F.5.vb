@@ -236,7 +236,7 @@ Partial Public Class eDNeutral_IS3043F
         ' An existing file is deleted and replaced with a fresh copy of the embedded template.
         ' There is a half-second wait before the template is written back to the same path.
         If File.Exists(eDMainF.eDOpenDlg.Tag) = True Then
-            File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             Threading.Thread.Sleep(500)
             If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-PECS-IS-3043.xls", eDMainF.eDOpenDlg.Tag) = False Then
                 Exit Sub

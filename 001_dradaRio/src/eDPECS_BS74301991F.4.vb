@@ -20,7 +20,7 @@ Partial Public Class eDPECS_BS74301991F
         ' Any existing file at the chosen path is replaced with a fresh copy of the embedded
         ' template. If that copy fails, the report stops before any connection is opened.
         If System.IO.File.Exists(eDMainF.eDOpenDlg.Tag) = True Then
-            System.IO.File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             Threading.Thread.Sleep(500)
             If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-PECS-BS-7430-1991.xls", eDMainF.eDOpenDlg.Tag) = False Then Exit Sub
         Else
@@ -132,7 +132,7 @@ Partial Public Class eDPECS_BS74301991F
         ' The calculation sheet uses its own template, replaced in the same way as the report
         ' template.
         If System.IO.File.Exists(eDMainF.eDOpenDlg.Tag) = True Then
-            System.IO.File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             Threading.Thread.Sleep(500)
             If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-Special Calculation-BS7430-2011.xls", eDMainF.eDOpenDlg.Tag) = False Then Exit Sub
         Else

@@ -182,7 +182,7 @@ Partial Public Class eDPECS_IEC603645542011F
         ' An existing file at the chosen path is deleted and the template is written again, so
         ' each report starts from an unused template.
         If File.Exists(eDMainF.eDOpenDlg.Tag) Then
-            File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             ' Pause before the template is written back to the path that was just deleted.
             Threading.Thread.Sleep(500)
             If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-PECS-IEC-60364-5-54-2011.xls", eDMainF.eDOpenDlg.Tag) = False Then Exit Sub

@@ -211,7 +211,7 @@ x:          ''Auto Selection Calculation Complete Here .....
         ' The file is recreated from the embedded template, which supplies the sheet and layout
         ' the cell writes below target.
         If File.Exists(eDMainF.eDOpenDlg.Tag) Then
-            File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             Threading.Thread.Sleep(500)
             Dim resourceName = "dradaRio.eD-PECS-IEE-1991 & BS 7430-2015 & IEE Wiring Regulation.xls"
             If dradaRioCreateFileFromEmbeddedResource(resourceName, eDMainF.eDOpenDlg.Tag) = False Then Exit Sub

@@ -54,7 +54,7 @@ Partial Public Class eDPECS_IEEE802000F
             If System.IO.File.Exists(eDMainF.eDOpenDlg.Tag) Then
                 ' An existing report is deleted first, so the new file always starts from the
                 ' embedded template. There is a 500 ms pause between the delete and the recreate.
-                System.IO.File.Delete(eDMainF.eDOpenDlg.Tag)
+                If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
                 Call Threading.Thread.Sleep(500)
                 If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-PECS IEEE80.xls", eDMainF.eDOpenDlg.Tag) = False Then Exit Sub
             Else

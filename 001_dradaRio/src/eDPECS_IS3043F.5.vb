@@ -42,7 +42,7 @@ Partial Public Class eDPECS_IS3043F
         End If
         If dradaRioOpenSaveDLG("*.xls", "New", "dradaRio Report (Excel) Files|", "dradaRio - Save To Excel File") = "" Then Exit Sub
         If File.Exists(eDMainF.eDOpenDlg.Tag) Then
-            File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             Threading.Thread.Sleep(500)
         End If
         If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-PECS-IS-3043.xls", eDMainF.eDOpenDlg.Tag) = False Then Exit Sub

@@ -18,7 +18,7 @@ Partial Public Class eDPanelBusbarCalculationALF
         ' An existing file at the path is deleted and rewritten from the template, so no values
         ' from an earlier report carry over.
         If System.IO.File.Exists(CType(eDMainF.eDOpenDlg.Tag, String)) Then
-            System.IO.File.Delete(CType(eDMainF.eDOpenDlg.Tag, String))
+            If Not dradaRioReportFileDelete(CType(eDMainF.eDOpenDlg.Tag, String)) Then Exit Sub
             System.Threading.Thread.Sleep(500)
             ' If the template cannot be written, the method stops before any connection is opened.
             If Not dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-Panel Busbar Sizing-Aluminium.xls", CType(eDMainF.eDOpenDlg.Tag, String)) Then Exit Sub

@@ -22,7 +22,7 @@ Partial Public Class eDPanelBusbarCalculationCUF
         ' An existing file is deleted and rebuilt from the embedded template, so no cell values
         ' from an earlier report survive into this one.
         If IO.File.Exists(eDMainF.eDOpenDlg.Tag) Then
-            IO.File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             Threading.Thread.Sleep(500)
             If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-Panel Busbar Sizing-Copper.xls", eDMainF.eDOpenDlg.Tag) = False Then Exit Sub
         Else

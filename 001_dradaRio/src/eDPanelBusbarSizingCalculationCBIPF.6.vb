@@ -150,14 +150,7 @@ Partial Public Class eDPanelBusbarSizingCalculationCBIPF
         ' The template is always written fresh from the embedded resource, so an existing file at
         ' the chosen path is deleted and replaced rather than reused.
         If System.IO.File.Exists(eDMainF.eDOpenDlg.Tag) Then
-            Try
-                Call System.IO.File.Delete(eDMainF.eDOpenDlg.Tag)
-            Catch ex As System.IO.IOException
-                dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "File Is In Use. Close It And Try Again", MessageBoxIcon.Information,
-                               "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False,
-                               Nothing, Nothing, MessageBoxIcon.None)
-                Exit Sub
-            End Try
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             Threading.Thread.Sleep(500)
             If Not dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-Panel Busbar Sizing-CBIP.xls", eDMainF.eDOpenDlg.Tag) Then Exit Sub
         Else

@@ -32,13 +32,7 @@ Partial Public Class eDPanelHeatLoadCalculationF
         ' An existing file is deleted first so each report starts from a fresh copy of the
         ' template and no cells are left over from an earlier report.
         If File.Exists(CType(eDMainF.eDOpenDlg.Tag, String)) Then
-            Try
-                File.Delete(CType(eDMainF.eDOpenDlg.Tag, String))
-            Catch ex As IOException
-                dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "File Is In Use. Close It And Try Again", MessageBoxIcon.Asterisk, _
-                               "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
-                Exit Sub
-            End Try
+            If Not dradaRioReportFileDelete(CType(eDMainF.eDOpenDlg.Tag, String)) Then Exit Sub
             Threading.Thread.Sleep(500)
             ' If the template cannot be written, the method stops before any connection is opened.
             If Not dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-Panel Heat Load Calculation.xls", CType(eDMainF.eDOpenDlg.Tag, String)) Then Exit Sub

@@ -38,7 +38,7 @@ Partial Public Class eDParallelOperationOfCablesF
         ' Either way the report starts from a fresh copy of the embedded template, so no values
         ' from an earlier report remain.
         If File.Exists(CType(eDMainF.eDOpenDlg.Tag, String)) Then
-            File.Delete(CType(eDMainF.eDOpenDlg.Tag, String))
+            If Not dradaRioReportFileDelete(CType(eDMainF.eDOpenDlg.Tag, String)) Then Exit Sub
             ' This waits 500 ms between deleting the file and writing the template to the same
             ' path.
             Threading.Thread.Sleep(500)

@@ -73,7 +73,7 @@ Partial Public Class eDPumpMotorSizingF
         ' The report always starts from a fresh copy of the embedded template, replacing any file
         ' already at that path.
         If File.Exists(eDMainF.eDOpenDlg.Tag) Then
-            File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             System.Threading.Thread.Sleep(500)
             If Not dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-Pump Motor Sizing Calculation.xls", eDMainF.eDOpenDlg.Tag) Then Exit Sub
         Else

@@ -299,7 +299,7 @@ Public Class eDReactorSizingF
         ' From here on, eDOpenDlg.Tag is used as the report file path. Any existing file is
         ' replaced by a fresh copy of the embedded template.
         If IO.File.Exists(eDMainF.eDOpenDlg.Tag) = True Then
-            IO.File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             Threading.Thread.Sleep(500)
             If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-Reactor Sizing.xls", eDMainF.eDOpenDlg.Tag) = False Then Exit Sub
         Else

@@ -92,7 +92,7 @@ Partial Public Class eDRelaySettingCalculationF
         ' Any existing file is deleted and the embedded template written again, so each report
         ' starts from the unfilled template.
         If File.Exists(eDMainF.eDOpenDlg.Tag) Then
-            File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             ' Half-second pause between the delete and rewriting the template at the same path.
             Threading.Thread.Sleep(500)
             If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-Relay Setting Calculation.xls", eDMainF.eDOpenDlg.Tag) = False Then Exit Sub

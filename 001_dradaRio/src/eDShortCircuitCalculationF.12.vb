@@ -156,7 +156,7 @@ Partial Public Class eDShortCircuitCalculationF
         ' The report is always a fresh copy of the embedded template, so rows from an earlier
         ' report at the same path never remain.
         If IO.File.Exists(eDMainF.eDOpenDlg.Tag) Then
-            IO.File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             System.Threading.Thread.Sleep(500)
 
             If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-Short Circuit Calculation-Source.xls", CStr(eDMainF.eDOpenDlg.Tag)) = False Then

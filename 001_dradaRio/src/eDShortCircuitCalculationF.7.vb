@@ -27,7 +27,7 @@ Partial Public Class eDShortCircuitCalculationF
         ' An existing file at the path is deleted so the report always starts from a fresh
         ' template. The pause spaces the delete from the new write to the same path.
         If System.IO.File.Exists(eDMainF.eDOpenDlg.Tag) Then
-            File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             Thread.Sleep(500)
             ' If the template cannot be written, the export stops before any connection is opened.
             If Not dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-Short Circuit Calculation-Distribution " & "Network.xls", eDMainF.eDOpenDlg.Tag) Then Exit Sub

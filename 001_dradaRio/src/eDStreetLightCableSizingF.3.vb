@@ -170,7 +170,7 @@ Partial Public Class eDStreetLightCableSizingF
         ' starts from a blank template. There is a half-second pause between the delete and the
         ' new copy at the same path.
         If File.Exists(eDMainF.eDOpenDlg.Tag) Then
-            File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             System.Threading.Thread.Sleep(500)
             If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-Street Light cable sizing.xls", eDMainF.eDOpenDlg.Tag) = False Then Exit Sub
         Else

@@ -17,7 +17,7 @@ Partial Public Class eDTransformerLossCapitalisationF
             ' Any existing file at the target path is replaced by a fresh copy of the template, so
             ' cells from an earlier report are never left behind.
             If System.IO.File.Exists(eDMainF.eDOpenDlg.Tag) Then
-                System.IO.File.Delete(eDMainF.eDOpenDlg.Tag)
+                If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
                 System.Threading.Thread.Sleep(500)
                 If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-Transformer Loss Capitalisation.xls", eDMainF.eDOpenDlg.Tag) = False Then Exit Sub
             Else

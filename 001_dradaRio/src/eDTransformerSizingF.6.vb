@@ -37,7 +37,7 @@ Partial Public Class eDTransformerSizingF
             ' The report is always written into a fresh copy of the embedded template. Any file
             ' already at the chosen path is deleted first.
             If System.IO.File.Exists(eDMainF.eDOpenDlg.Tag) Then
-                File.Delete(eDMainF.eDOpenDlg.Tag)
+                If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
                 Threading.Thread.Sleep(500)
                 If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-Transformer Sizing.xls", eDMainF.eDOpenDlg.Tag) = False Then
                     Exit Sub

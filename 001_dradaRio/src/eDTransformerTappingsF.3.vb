@@ -107,7 +107,7 @@ Partial Public Class eDTransformerTappingsF
         If SavedDataGridT.SelectedRows.Count > 0 = False Then dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Select/Save Calculation To Initiate Report Creating Process") : Exit Sub
         If dradaRioOpenSaveDLG("*.xls", "New", "dradaRio Report (Excel) Files|", "dradaRio - Save To Excel File") = "" Then Exit Sub
         If File.Exists(eDMainF.eDOpenDlg.Tag) = True Then
-            System.IO.File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             Threading.Thread.Sleep(500)
             ' The report starts from a copy of the embedded template, which supplies the
             ' TransformerTapping sheet and its layout.

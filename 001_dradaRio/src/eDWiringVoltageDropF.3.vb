@@ -91,7 +91,7 @@ Partial Public Class eDWiringVoltageDropF
         ' Both branches recreate the report from the embedded template. An existing file is
         ' deleted first, with a 500 ms pause, so the report never reuses the old file's contents.
         If IO.File.Exists(eDMainF.eDOpenDlg.Tag) Then
-            IO.File.Delete(eDMainF.eDOpenDlg.Tag)
+            If Not dradaRioReportFileDelete(eDMainF.eDOpenDlg.Tag) Then Exit Sub
             Threading.Thread.Sleep(500)
             If dradaRioCreateFileFromEmbeddedResource("dradaRio.eD-Circuit Loading.xls", eDMainF.eDOpenDlg.Tag) Then
             Else : Exit Sub
