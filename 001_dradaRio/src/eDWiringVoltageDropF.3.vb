@@ -235,7 +235,7 @@ Partial Public Class eDWiringVoltageDropF
         eDWireDataGrid.LoadFilter("[Core]='" & CoreT.Text & "' And " & _
                                   "[Conductor Material]= '" & ConductorMaterialT.Text & "' And " & _
                                   "[Wire Size (sq mm)]= '" & WireSizeT.Text & "' And " & _
-                                  "[Voltage Rating (Volt)] >= " & VoltageT.Value, Nothing)
+                                  "[Voltage Rating (Volt)] >= " & VoltageT.Value.ToString(System.Globalization.CultureInfo.InvariantCulture), Nothing)
         If eDWireDataGrid.RowCount <= 0 Then
             dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Selected Wire Configuration Is Not Available In Library", _
                    MessageBoxIcon.Information, _
@@ -276,7 +276,7 @@ Partial Public Class eDWiringVoltageDropF
         eDWireDataGrid.LoadFilter("[Core]='" & CoreT.Text & "' And " & _
                                   "[Conductor Material]= '" & ConductorMaterialT.Text & "' And " & _
                                   "[Wire Size (sq mm)]= '" & WireSizeT.Text & "' And " & _
-                                  "[Voltage Rating (Volt)] >= " & VoltageT.Value, Nothing)
+                                  "[Voltage Rating (Volt)] >= " & VoltageT.Value.ToString(System.Globalization.CultureInfo.InvariantCulture), Nothing)
     End Sub
 
     Private Sub eDOpenProject_Click(sender As Object, e As EventArgs) Handles eDOpenProject.Click
