@@ -205,6 +205,17 @@ Public Module eDTestProgram
         Return eDSaved
     End Function
 
+    ''' <summary>Runs a step under a culture that writes decimals with a comma (de-DE), then puts the culture back.</summary>
+    Public Sub eDUnderCommaDecimalCulture(ByVal eDStep As Action)
+        Dim eDCulture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            eDStep()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = eDCulture
+        End Try
+    End Sub
+
     ''' <summary>Opens a scratch-work file into a tool as the user does: its eDOpenProject clicked, the open dialog answered with the file.</summary>
     Public Sub eDOpenScratchWork(ByVal eDOpenProject As ComponentFactory.Krypton.Toolkit.ButtonSpecAny, ByVal eDFile As String)
         eDAnswerFileDialog(eDFile, "dradaRio - Open", "Open")

@@ -42,19 +42,13 @@ Public Class eDCableSelectionLVFTests
 
     <Fact>
     Public Sub UnderACommaDecimalCultureTheLibraryFiltersStillSelectTheCable()
-        eDOnUIThread(Sub()
-        Dim eDCulture = Threading.Thread.CurrentThread.CurrentCulture
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
-        Try
-            Dim f = eDOpenWithOrdinaryInput(200)
-            f.ResultB.PerformClick()
-            ' 0.415 kV and the withstand current go into the filters with a point, not "0,415".
-            Assert.Empty(eDDialogTexts)
-            Assert.Equal("1 No. X 70 mm²", f.NoOfCablesSelectedTT.WatermarkText)
-        Finally
-            Threading.Thread.CurrentThread.CurrentCulture = eDCulture
-        End Try
-                     End Sub)
+        eDOnUIThread(Sub() eDUnderCommaDecimalCulture(Sub()
+        Dim f = eDOpenWithOrdinaryInput(200)
+        f.ResultB.PerformClick()
+        ' 0.415 kV and the withstand current go into the filters with a point, not "0,415".
+        Assert.Empty(eDDialogTexts)
+        Assert.Equal("1 No. X 70 mm²", f.NoOfCablesSelectedTT.WatermarkText)
+                                                      End Sub))
     End Sub
 
     <Fact>

@@ -57,7 +57,6 @@ Public Class eDParallelOperationOfCablesFTests
     Public Sub CablePickFiltersByVoltageUnderACommaDecimalCulture()
         eDOnUIThread(Sub()
                          Dim f = CType(eDOpenTool("Parallel Operation Of Cables"), dradaRio.eDParallelOperationOfCablesF)
-                         Dim eDCulture = Threading.Thread.CurrentThread.CurrentCulture
                          Dim eDTimer As New Windows.Forms.Timer With {.Interval = 100}
                          Dim eDRating As Double = -1
                          AddHandler eDTimer.Tick, Sub()
@@ -69,14 +68,9 @@ Public Class eDParallelOperationOfCablesFTests
                                                       eDPopUp.eDSelectB.PerformClick()
                                                   End Sub
                          ' 415 V under a culture that writes 0.415 as "0,415": the pick still lists cables of 0.415 kV or more.
-                         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
-                         Try
-                             eDTimer.Start()
-                             f.SelectCable1BS.PerformClick()
-                         Finally
-                             eDTimer.Stop()
-                             Threading.Thread.CurrentThread.CurrentCulture = eDCulture
-                         End Try
+                         eDTimer.Start()
+                         eDUnderCommaDecimalCulture(AddressOf f.SelectCable1BS.PerformClick)
+                         eDTimer.Stop()
                          Assert.True(eDRating >= 0.415)
                          Assert.True(f.CB1CablesizeT.Value > 0)
                          f.TextExtra = "" : f.Close()

@@ -190,29 +190,23 @@ Public Class eDShortCircuitCalculationFTests
 
     <Fact>
     Public Sub AddsAndChangesABusbarOnTheLowVoltageBusInACommaDecimalCulture()
-        eDOnUIThread(Sub()
-                         Dim eDCulture = Threading.Thread.CurrentThread.CurrentCulture
-                         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
-                         Try
-                             Dim f = CType(eDOpenTool("Distribution Network Short Circuit Calculations"), dradaRio.eDShortCircuitCalculationF)
-                             f.BaseMVAT.Value = 100 : f.SourceSCLevelT.Value = 500
-                             eDTree(f).SelectedNode = eDTree(f).AllNodes(0)
-                             eDAddElement(f, f.eDKAddTR, Function(r) CDbl(r.Cells("Rated Output (kVA)").Value) = 1000)
-                             ' The 0.433 kV bus reads "0,433" in this culture: the library is filtered by it on Add and on Change.
-                             eDTree(f).SelectedNode = eDTree(f).AllNodes(0).Children.Last()
-                             eDAddElement(f, f.eDKAddBusbar, Function(r) CDbl(r.Cells("Impedance (microOhm/Mtr)").Value) = 28.4)
-                             Dim eDBusbarNode = eDTree(f).AllNodes(0).Children.Last().Children.Last()
-                             Assert.Equal("1600 A", CType(eDBusbarNode.Tag, dradaRio.eDElements).eDElementRating)
-                             Assert.Equal(18.69, CType(eDBusbarNode.Tag, dradaRio.eDElements).eDElementMVAsc, 2)
-                             ' 22.1 µΩ/m × 10 m = 221 µΩ over 1874.89 µΩ: 0.1179 pu; 100 / (0.2 + 5 + 0.1179) = 18.80 MVA.
-                             eDTree(f).SelectedNode = eDBusbarNode
-                             eDAddElement(f, f.eDKChangeElement, Function(r) CDbl(r.Cells("Impedance (microOhm/Mtr)").Value) = 22.1)
-                             Assert.Equal("2000 A", CType(eDBusbarNode.Tag, dradaRio.eDElements).eDElementRating)
-                             Assert.Equal(18.8, CType(eDBusbarNode.Tag, dradaRio.eDElements).eDElementMVAsc, 2)
-                             f.TextExtra = "" : f.Close()
-                         Finally
-                             Threading.Thread.CurrentThread.CurrentCulture = eDCulture
-                         End Try
-                     End Sub)
+        eDOnUIThread(Sub() eDUnderCommaDecimalCulture(Sub()
+                         Dim f = CType(eDOpenTool("Distribution Network Short Circuit Calculations"), dradaRio.eDShortCircuitCalculationF)
+                         f.BaseMVAT.Value = 100 : f.SourceSCLevelT.Value = 500
+                         eDTree(f).SelectedNode = eDTree(f).AllNodes(0)
+                         eDAddElement(f, f.eDKAddTR, Function(r) CDbl(r.Cells("Rated Output (kVA)").Value) = 1000)
+                         ' The 0.433 kV bus reads "0,433" in this culture: the library is filtered by it on Add and on Change.
+                         eDTree(f).SelectedNode = eDTree(f).AllNodes(0).Children.Last()
+                         eDAddElement(f, f.eDKAddBusbar, Function(r) CDbl(r.Cells("Impedance (microOhm/Mtr)").Value) = 28.4)
+                         Dim eDBusbarNode = eDTree(f).AllNodes(0).Children.Last().Children.Last()
+                         Assert.Equal("1600 A", CType(eDBusbarNode.Tag, dradaRio.eDElements).eDElementRating)
+                         Assert.Equal(18.69, CType(eDBusbarNode.Tag, dradaRio.eDElements).eDElementMVAsc, 2)
+                         ' 22.1 µΩ/m × 10 m = 221 µΩ over 1874.89 µΩ: 0.1179 pu; 100 / (0.2 + 5 + 0.1179) = 18.80 MVA.
+                         eDTree(f).SelectedNode = eDBusbarNode
+                         eDAddElement(f, f.eDKChangeElement, Function(r) CDbl(r.Cells("Impedance (microOhm/Mtr)").Value) = 22.1)
+                         Assert.Equal("2000 A", CType(eDBusbarNode.Tag, dradaRio.eDElements).eDElementRating)
+                         Assert.Equal(18.8, CType(eDBusbarNode.Tag, dradaRio.eDElements).eDElementMVAsc, 2)
+                         f.TextExtra = "" : f.Close()
+                                                      End Sub))
     End Sub
 End Class
