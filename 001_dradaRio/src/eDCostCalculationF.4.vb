@@ -150,10 +150,13 @@ Partial Public Class eDCostCalculationF
                 dradaRioRootDataset.ReadXml(XmlReader)
             End Using
 
-            ' Only the first table's name is checked, and only its first row is loaded. A file
-            ' with no rows throws here and gets the same message as a wrong file.
+            ' Only the first table's name is checked. Each of its rows is one member, loaded in
+            ' place of the members on screen.
             If dradaRioRootDataset.Tables(0).TableName = "Earthing Conductor Costing" Then
-                eDOpenProjectParameters(dradaRioRootDataset.Tables(0).Rows(0))
+                eMemberDataGrid.Rows.Clear()
+                For eDi As Integer = 0 To dradaRioRootDataset.Tables(0).Rows.Count - 1
+                    eDOpenProjectParameters(dradaRioRootDataset.Tables(0).Rows(eDi))
+                Next
             Else
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Information, "Ok")
                 Exit Sub

@@ -106,8 +106,12 @@ Public Class eDCostCalculationFTests
                          f.SaveB.PerformClick()
                          f.DesignIDT.Text = "EC4"
                          ' the project's table is left as it was; the file holds this calculation's two members alone
-                         Dim eDSaved As DataSet = eDSaveScratchWork(f.eDSaveProject, "Earthing Conductor Costing")
+                         Dim eDScratch As String = Nothing
+                         Dim eDSaved As DataSet = eDSaveScratchWork(f.eDSaveProject, "Earthing Conductor Costing", eDScratch)
                          Assert.Equal({"EC4", "EC4"}, eDSaved.Tables(0).Rows.Cast(Of DataRow).Select(Function(r) r("Design ID").ToString()))
+                         ' opened over the two members on screen, the file's two members take their place
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
+                         Assert.Equal(2, f.eMemberDataGrid.Rows.Count)
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
