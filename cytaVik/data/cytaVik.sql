@@ -1,6 +1,6 @@
 -- cytaVik.eDB: the setup's module list (dradaRioMainSetup fills its module tree from it; a checked
 -- module is then permitted in the installed dradaRioProject.eDB by ModuleName). Built by
--- data.targets with the sqlite3 CLI. Same modules and tools as 001_dradaRio/data/dradaRioProject.sql.
+-- data.targets with the sqlite3 CLI. Same modules and tools as dradaRio/data/dradaRioProject.sql.
 CREATE TABLE [Project Master Table] (
     [PID] INTEGER PRIMARY KEY AUTOINCREMENT,
     [ID] LONG,
