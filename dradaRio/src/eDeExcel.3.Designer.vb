@@ -1,4 +1,0 @@
-Partial Class eDeExcel
-    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
-
-End Class
