@@ -17,7 +17,7 @@ Imports unvell.ReoGrid
 Partial Public Class eDPECS_BS74301991F
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
-    Private Sub eDPECS_IEC603645542011F_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub eDPECS_BS74301991F_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = "dradaRio - Protective Earthing Conductor Sizing (BS 7430:2011) (" & dradaRioProjectName & ")"
         'Show Save Tab if File is called from Tools
         If eDMainF.AccessibleName = "Tools ShortCut" Then
@@ -121,7 +121,7 @@ Partial Public Class eDPECS_BS74301991F
     ''' Tag tells the caller how the window closed. Declining the prompt cancels the close and
     ''' leaves "Wait for Saving"; without a pending "*", "Data Modified" becomes "Modified".
     ''' </summary>
-    Private Sub eDPECS_IEC603645542011F_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub eDPECS_BS74301991F_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Me.TextExtra = "*" Then
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(4), "Close Calculation Window Without Saving?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then
                 Me.Tag = "Close Without Saving"
