@@ -3,7 +3,7 @@ Imports Xunit
 Imports DevComponents.DotNetBar
 
 ''' <summary>
-''' The main window's jobs (issue 12), through its own handlers behind the licence: tools,
+''' The main window's jobs, through its own handlers behind the licence: tools,
 ''' libraries, settings, options, users, About, Exit, backup and the .eDTool registration.
 ''' </summary>
 Public Class dradaRioMainWindowTests

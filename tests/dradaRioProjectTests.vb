@@ -3,7 +3,7 @@ Imports DevComponents.DotNetBar
 Imports Xunit
 Imports dradaRio.dradaRioGlobals
 
-''' <summary>Projects in the main window (issue 11): new, open, save, save as, close, recent, upgrade and the command line.</summary>
+''' <summary>Projects in the main window: new, open, save, save as, close, recent, upgrade and the command line.</summary>
 Public Class dradaRioProjectTests
     Private Shared ReadOnly eDProgram As Reflection.Assembly = GetType(dradaRio.eDMainF).Assembly
 

@@ -3,7 +3,7 @@ Imports Xunit
 Imports DevComponents.DotNetBar
 
 ''' <summary>
-''' The start (issue 10): the licence refuses the shipped install; behind it, the sign-in and the
+''' The start: the licence refuses the shipped install; behind it, the sign-in and the
 ''' main window built from the project data.
 ''' </summary>
 Public Class dradaRioStartTests
