@@ -1,4 +1,0 @@
-Partial Class eDLightningProtectionIECF
-    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
-
-End Class
