@@ -6,8 +6,7 @@ Partial Public Class eDLightningProtectionIECF
     ''' The user can still overtype it, and both the option text and the value are saved.
     ''' </summary>
     Private Sub LT1T_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LT1T.SelectionChangeCommitted
-        Dim SelectedIndex As Integer = LT1T.SelectedIndex
-        Select Case SelectedIndex
+        Select Case LT1T.SelectedIndex
             Case 0
                 LT1.Value = 0.01
             Case 1
@@ -22,8 +21,7 @@ Partial Public Class eDLightningProtectionIECF
     ''' Indexes 0 and 1 map to the same value.
     ''' </summary>
     Private Sub LF1T_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LF1T.SelectionChangeCommitted
-        Dim SelectedIndex As Integer = LF1T.SelectedIndex
-        Select Case SelectedIndex
+        Select Case LF1T.SelectedIndex
             Case 0
                 LF1.Value = 0.1
             Case 1
@@ -39,8 +37,7 @@ Partial Public Class eDLightningProtectionIECF
     End Sub
 
     Private Sub LO1T_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LO1T.SelectionChangeCommitted
-        Dim SelectedIndex As Integer = LO1T.SelectedIndex
-        Select Case SelectedIndex
+        Select Case LO1T.SelectedIndex
             Case 0
                 LO1.Value = 0.1
             Case 1
@@ -55,8 +52,7 @@ Partial Public Class eDLightningProtectionIECF
     ''' Each step down the list lowers the value by a factor of ten.
     ''' </summary>
     Private Sub RTT_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RTT.SelectionChangeCommitted
-        Dim SelectedIndex As Integer = RTT.SelectedIndex
-        Select Case SelectedIndex
+        Select Case RTT.SelectedIndex
             Case 0
                 RT.Value = 0.01
             Case 1
@@ -70,8 +66,7 @@ Partial Public Class eDLightningProtectionIECF
     End Sub
 
     Private Sub RPT_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RPT.SelectionChangeCommitted
-        Dim SelectedIndex As Integer = RPT.SelectedIndex
-        Select Case SelectedIndex
+        Select Case RPT.SelectedIndex
             Case 0
                 RP.Value = 1.0
             Case 1
@@ -87,8 +82,7 @@ Partial Public Class eDLightningProtectionIECF
     ''' it RB and RV.
     ''' </summary>
     Private Sub RFT_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RFT.SelectionChangeCommitted
-        Dim SelectedIndex As Integer = RFT.SelectedIndex
-        Select Case SelectedIndex
+        Select Case RFT.SelectedIndex
             Case 0
                 RF.Value = 1.0
             Case 1
@@ -111,8 +105,7 @@ Partial Public Class eDLightningProtectionIECF
     ''' Indexes 2 and 3 map to the same value.
     ''' </summary>
     Private Sub HZT_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HZT.SelectionChangeCommitted
-        Dim SelectedIndex As Integer = HZT.SelectedIndex
-        Select Case SelectedIndex
+        Select Case HZT.SelectedIndex
             Case 0
                 HZ.Value = 1.0
             Case 1
@@ -128,8 +121,7 @@ Partial Public Class eDLightningProtectionIECF
     End Sub
 
     Private Sub LF2T_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LF2T.SelectionChangeCommitted
-        Dim SelectedIndex As Integer = LF2T.SelectedIndex
-        Select Case SelectedIndex
+        Select Case LF2T.SelectedIndex
             Case 0
                 LF2.Value = 0.1
             Case 1
@@ -139,8 +131,7 @@ Partial Public Class eDLightningProtectionIECF
     End Sub
 
     Private Sub LO2T_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LO2T.SelectionChangeCommitted
-        Dim SelectedIndex As Integer = LO2T.SelectedIndex
-        Select Case SelectedIndex
+        Select Case LO2T.SelectedIndex
             Case 0
                 LO2.Value = 0.01
             Case 1
@@ -150,8 +141,7 @@ Partial Public Class eDLightningProtectionIECF
     End Sub
 
     Private Sub LF3T_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LF3T.SelectionChangeCommitted
-        Dim SelectedIndex As Integer = LF3T.SelectedIndex
-        Select Case SelectedIndex
+        Select Case LF3T.SelectedIndex
             Case 0
                 LF3.Value = 1.0
             Case 1
@@ -161,8 +151,7 @@ Partial Public Class eDLightningProtectionIECF
     End Sub
 
     Private Sub LT4T_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LT4T.SelectionChangeCommitted
-        Dim SelectedIndex As Integer = LT4T.SelectedIndex
-        Select Case SelectedIndex
+        Select Case LT4T.SelectedIndex
             Case 0
                 LT4.Value = 0.01
             Case 1
@@ -174,8 +163,7 @@ Partial Public Class eDLightningProtectionIECF
     End Sub
 
     Private Sub LF4T_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LF4T.SelectionChangeCommitted
-        Dim SelectedIndex As Integer = LF4T.SelectedIndex
-        Select Case SelectedIndex
+        Select Case LF4T.SelectedIndex
             Case 0
                 LF4.Value = 1.0
             Case 1
@@ -189,8 +177,7 @@ Partial Public Class eDLightningProtectionIECF
     End Sub
 
     Private Sub LO4T_SelectionChangeCommitted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LO4T.SelectionChangeCommitted
-        Dim SelectedIndex As Integer = LO4T.SelectedIndex
-        Select Case SelectedIndex
+        Select Case LO4T.SelectedIndex
             Case 0
                 LO4.Value = 0.1
             Case 1
