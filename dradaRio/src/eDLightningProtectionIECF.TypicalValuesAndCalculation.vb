@@ -390,12 +390,8 @@ Partial Public Class eDLightningProtectionIECF
             D3ServiceTT.Value = eDInput_LO2 * eDInput_NZ / eDInput_NT
 
             ' CF5 carries D2 and CF7 carries D3 into the components below.
-            Dim CF3 As Double = D2ServiceTT.Value
             Dim CF5 As Double = D2ServiceTT.Value
-            Dim CF2 As Double = D3ServiceTT.Value
             Dim CF7 As Double = D3ServiceTT.Value
-            Dim CF8 As Double = D3ServiceTT.Value
-            Dim CF10 As Double = D3ServiceTT.Value
             'RB
             RBServiceTT.Value = NDTT.Value * eDInput_PB * CF5
             'RC
@@ -447,7 +443,6 @@ Partial Public Class eDLightningProtectionIECF
             ' The heritage category has only the RB and RV components.
             D2HeritageTT.Value = eDInput_RP * eDInput_RF * eDInput_LF3 * eDInput_NZ / eDInput_NT
 
-            Dim CF3 As Double = D2HeritageTT.Value
             Dim CF5 As Double = D2HeritageTT.Value
             'RB
             RBHeritageTT.Value = NDTT.Value * eDInput_PB * CF5
