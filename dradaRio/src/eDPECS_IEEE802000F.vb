@@ -135,7 +135,7 @@ Partial Public Class eDPECS_IEEE802000F
         End Select
     End Sub
 
-    Private Sub eDProtectedDeviceFlyOutCloseB_Click(sender As Object, e As EventArgs) Handles eDCorrosionFlyOutCloseB.Click
+    Private Sub eDCorrosionFlyOutCloseB_Click(sender As Object, e As EventArgs) Handles eDCorrosionFlyOutCloseB.Click
         eDCorrosionAllowanceFlyout.Close()
     End Sub
 
