@@ -286,13 +286,13 @@ Partial Public Class eDCableSelectionMVF
         Dim previousImage As Image = CableMVImageTTT.Image
 
         '=========================================================================== Selection of Cable Image
-        If CStr(CoreTTT.SelectedItem.ToString) = "1C" And CStr(PhaseConductorShapeTTT.SelectedItem.ToString) = "ROUND" Then
+        If CoreTTT.SelectedItem.ToString = "1C" And PhaseConductorShapeTTT.SelectedItem.ToString = "ROUND" Then
             CableMVImageTTT.Image = eDImageList.Images(0)
-        ElseIf CStr(CoreTTT.SelectedItem.ToString) = "1C" And CStr(PhaseConductorShapeTTT.SelectedItem.ToString) = "SECTORAL" Then
+        ElseIf CoreTTT.SelectedItem.ToString = "1C" And PhaseConductorShapeTTT.SelectedItem.ToString = "SECTORAL" Then
             CableMVImageTTT.Image = eDImageList.Images(1)
-        ElseIf CStr(CoreTTT.SelectedItem.ToString) = "3C" And CStr(PhaseConductorShapeTTT.SelectedItem.ToString) = "ROUND" Then
+        ElseIf CoreTTT.SelectedItem.ToString = "3C" And PhaseConductorShapeTTT.SelectedItem.ToString = "ROUND" Then
             CableMVImageTTT.Image = eDImageList.Images(2)
-        ElseIf CStr(CoreTTT.SelectedItem.ToString) = "3C" And CStr(PhaseConductorShapeTTT.SelectedItem.ToString) = "SECTORAL" Then
+        ElseIf CoreTTT.SelectedItem.ToString = "3C" And PhaseConductorShapeTTT.SelectedItem.ToString = "SECTORAL" Then
             CableMVImageTTT.Image = eDImageList.Images(3)
         End If
         If previousImage IsNot Nothing AndAlso previousImage IsNot CableMVImageTTT.Image Then

@@ -11,13 +11,13 @@ Partial Public Class eDDCCableSizingCalculationF
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
     Private Sub eDTabControl_SelectedTabChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles eDTabControl.SelectedPageChanged
-        If DirectCast(eDTabControl.SelectedPage, Control).Name = "RetrieveTabT" Then
+        If eDTabControl.SelectedPage.Name = "RetrieveTabT" Then
             ResultB.Visible = False
-        ElseIf DirectCast(eDTabControl.SelectedPage, Control).Name = "InputTabT" Then
+        ElseIf eDTabControl.SelectedPage.Name = "InputTabT" Then
             ResultB.Visible = True
-        ElseIf DirectCast(eDTabControl.SelectedPage, Control).Name = "ResultsTabT" Then
+        ElseIf eDTabControl.SelectedPage.Name = "ResultsTabT" Then
             ResultB.Visible = False
-        ElseIf DirectCast(eDTabControl.SelectedPage, Control).Name = "SavedTabT" Then
+        ElseIf eDTabControl.SelectedPage.Name = "SavedTabT" Then
             ResultB.Visible = False
         End If
     End Sub
