@@ -167,11 +167,9 @@ Partial Public Class eDDCCableSizingCalculationF
         ' The grid is cleared first so that refilling after each save does not append duplicate
         ' rows.
         SavedDataGridT.Rows.Clear()
-        Dim eDTableDataTable As DataTable = dradaRioProjectToolsDataSet.Tables("DC Cable Sizing Calculation")
-
         ' ToTable(True) keeps distinct rows only, so exact duplicate rows show once in the grid.
         ' Rows that differ in any column are still listed separately.
-        eDDataTable = eDTableDataTable.DefaultView.ToTable(True)
+        eDDataTable = dradaRioProjectToolsDataSet.Tables("DC Cable Sizing Calculation").DefaultView.ToTable(True)
         For i = 0 To eDDataTable.Rows.Count - 1 Step 1
             SavedDataGridT.Rows.Add()
             ' Row headers show a 1-based row number, e.g. the first design shows "1".
