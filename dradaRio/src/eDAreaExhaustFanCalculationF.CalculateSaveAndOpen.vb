@@ -63,17 +63,17 @@ Partial Public Class eDAreaExhaustFanCalculationF
     ''' are not tracked.
     ''' </summary>
     Private Sub eDFormChangedEvents()
-        For Each eDTextBoxControl As Control In dradaRioPopulateChildControlList(InputTabT)
-            If TypeOf eDTextBoxControl Is CheckBox Then
-                AddHandler DirectCast(eDTextBoxControl, CheckBox).CheckedChanged, AddressOf eDFromChanged
-            ElseIf TypeOf eDTextBoxControl Is RadioButton Then
-                AddHandler DirectCast(eDTextBoxControl, RadioButton).CheckedChanged, AddressOf eDFromChanged
-            ElseIf TypeOf eDTextBoxControl Is TextBox Then
-                AddHandler DirectCast(eDTextBoxControl, TextBox).TextChanged, AddressOf eDFromChanged
-            ElseIf TypeOf eDTextBoxControl Is DevComponents.Editors.DoubleInput Then
-                AddHandler DirectCast(eDTextBoxControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
-            ElseIf TypeOf eDTextBoxControl Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
-                AddHandler DirectCast(eDTextBoxControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+        For Each eDControl As Control In dradaRioPopulateChildControlList(InputTabT)
+            If TypeOf eDControl Is CheckBox Then
+                AddHandler DirectCast(eDControl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+            ElseIf TypeOf eDControl Is RadioButton Then
+                AddHandler DirectCast(eDControl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+            ElseIf TypeOf eDControl Is TextBox Then
+                AddHandler DirectCast(eDControl, TextBox).TextChanged, AddressOf eDFromChanged
+            ElseIf TypeOf eDControl Is DevComponents.Editors.DoubleInput Then
+                AddHandler DirectCast(eDControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
+            ElseIf TypeOf eDControl Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
+                AddHandler DirectCast(eDControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
             End If
         Next
     End Sub
