@@ -1,4 +1,0 @@
-Partial Class eDPanelBusbarCalculationCUF
-    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
-
-End Class
