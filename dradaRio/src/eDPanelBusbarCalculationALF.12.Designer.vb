@@ -1,4 +1,0 @@
-Partial Class eDPanelBusbarCalculationALF
-    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
-
-End Class
