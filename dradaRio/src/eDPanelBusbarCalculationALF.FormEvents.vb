@@ -5,7 +5,7 @@ Partial Public Class eDPanelBusbarCalculationALF
 #Enable Warning BC40000
     Public WithEvents eDImageType As DevComponents.DotNetBar.Controls.ComboBoxEx
 
-    Private Sub eDPanelBusbarCalculationRalreLixF_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub eDPanelBusbarCalculationALF_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = "dradaRio - Panel Busbar Calculation - AL BUSBAR ( " & dradaRioProjectName & " )"
         ' In Tools ShortCut mode saving is done through the save button instead of the saved and
         ' retrieve tabs.
@@ -125,7 +125,7 @@ Partial Public Class eDPanelBusbarCalculationALF
             Me.ResultB.Visible = False
         End If
     End Sub
-    Private Sub eDPanelBusbarCalculationRalreLixF_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub eDPanelBusbarCalculationALF_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         If Me.TextExtra = "*" Then
             Dim DR = dradaRioTaskDLG(dradaRioErrorMsgHeader(4), "Close Calculation Window Without Saving?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
             ' Only Yes closes; any other answer cancels the close and keeps the form open for

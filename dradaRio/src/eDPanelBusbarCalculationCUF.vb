@@ -5,7 +5,7 @@ Partial Public Class eDPanelBusbarCalculationCUF
 
     Public WithEvents eDImageType As DevComponents.DotNetBar.Controls.ComboBoxEx
 
-    Private Sub eDPanelBusbarCalculationRalreLixF_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub eDPanelBusbarCalculationCUF_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = "dradaRio - Panel Busbar Calculation - CU BUSBAR (" & dradaRioProjectName & ")"
 
         ' In shortcut mode the form saves directly, so the saved and retrieve tabs are hidden.
@@ -96,7 +96,7 @@ Partial Public Class eDPanelBusbarCalculationCUF
         If eDTabControl.SelectedPage.Name = "SavedTabT" Then ResultB.Visible = False
     End Sub
 
-    Private Sub eDPanelBusbarCalculationRalreLixF_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub eDPanelBusbarCalculationCUF_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' "*" in TextExtra means unsaved edits. Only a Yes answer lets the close go ahead. Tag
         ' records the outcome for whoever opened the form.
         If Me.TextExtra = "*" Then

@@ -51,7 +51,7 @@ Partial Public Class eDPanelBusbarSizingCalculationCBIPF
         End If
     End Sub
 
-    Private Sub BusbarSizeTT_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles BusbarSizeT.SelectionChangeCommitted
+    Private Sub BusbarSizeT_SelectionChangeCommitted(ByVal sender As Object, ByVal e As System.EventArgs) Handles BusbarSizeT.SelectionChangeCommitted
         ' The size lookup here ignores material and takes the first match. The manual calculation
         ' filters on both size and material.
         dradaRioRecordRow = eDDataTable.Select("[Size (mm x mm)]='" & BusbarSizeT.SelectedItem.ToString() & "'")

@@ -162,7 +162,7 @@ Partial Public Class eDPanelBusbarSizingCalculationCBIPF
         End If
     End Sub
 
-    Private Sub eDPanelPanelBusbarSizingF_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub eDPanelBusbarSizingCalculationCBIPF_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' With unsaved changes only an explicit Yes lets the form close; any other answer cancels
         ' the close.

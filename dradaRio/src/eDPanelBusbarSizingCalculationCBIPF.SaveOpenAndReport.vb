@@ -220,9 +220,9 @@ Partial Public Class eDPanelBusbarSizingCalculationCBIPF
             ' Rnd returns a value from 0 up to but not including 1, so this gives 100 to 999; for
             ' example Rnd = 0.5 gives 550, and design ID PB-01 becomes PB-01550.
             Randomize()
-            Dim eDRandomNumberString As Integer = CInt(Int(900 * Rnd() + 100))
-            Do While dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - CBIP").Select("[Design ID]='" & (Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value) & eDRandomNumberString).Replace("'", "''") & "'").Length > 0
-                eDRandomNumberString = CInt(Int(900 * Rnd() + 100))
+            Dim eDRandomNumber As Integer = CInt(Int(900 * Rnd() + 100))
+            Do While dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - CBIP").Select("[Design ID]='" & (Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value) & eDRandomNumber).Replace("'", "''") & "'").Length > 0
+                eDRandomNumber = CInt(Int(900 * Rnd() + 100))
             Loop
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information,
                               "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False,
@@ -234,7 +234,7 @@ Partial Public Class eDPanelBusbarSizingCalculationCBIPF
                 dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - CBIP").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")(0).ItemArray.ToArray()
                 ' The new ID is set after the ItemArray copy, because the copy would otherwise
                 ' write the source ID back into the row.
-                dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDRandomNumberString
+                dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDRandomNumber
                 ' The grid is refreshed so the copy shows straight away, and no confirmation
                 ' message follows.
                 eDProjectCalculationRetrieve()
