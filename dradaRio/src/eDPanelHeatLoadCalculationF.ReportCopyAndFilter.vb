@@ -109,7 +109,7 @@ Partial Public Class eDPanelHeatLoadCalculationF
             ' The device table starts at sheet row 11 and moves down one row per device. For
             ' example, the third device (i = 2) goes to row 13, with "3" in column H.
             eDCellNo = 11
-            For i As Integer = 0 To CInt(dradaRioRecordRow.Count) - 1
+            For i As Integer = 0 To dradaRioRecordRow.Count - 1
                 dradaRioReportExcelCellWrite("PANEL EXHAUST FAN", "H" & eDCellNo.ToString, (i + 1).ToString)
                 dradaRioReportExcelCellWrite("PANEL EXHAUST FAN", "I" & eDCellNo.ToString, dradaRioRecordRow(i).Item("Device Type"))
                 dradaRioReportExcelCellWrite("PANEL EXHAUST FAN", "J" & eDCellNo.ToString, dradaRioRecordRow(i).Item("Device Rating"))
@@ -180,7 +180,7 @@ Partial Public Class eDPanelHeatLoadCalculationF
             ' The loop runs over the array returned by Select, not over the table, so deleting
             ' rows does not shift the indexes still to visit. Every device row of this Design ID
             ' is deleted, not just one.
-            For i As Integer = 0 To CInt(dradaRioRecordRow.Length) - 1
+            For i As Integer = 0 To dradaRioRecordRow.Length - 1
                 dradaRioRecordRow(i).Delete()
             Next
             ' The grid row is removed directly, because the rows marked deleted above are not
