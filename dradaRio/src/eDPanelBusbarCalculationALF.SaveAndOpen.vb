@@ -232,11 +232,9 @@ Partial Public Class eDPanelBusbarCalculationALF
         ' The grid is cleared first because the rows below are addressed by index from 0.
         SavedDataGridT.Rows.Clear()
 
-        Dim LinkandLoadTable As System.Data.DataTable = dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - AL")
-
         ' Only the four listed columns are kept, with duplicate rows removed. An ID that is saved
         ' with differing project details appears once for each distinct combination.
-        eDDataTable = LinkandLoadTable.DefaultView.ToTable(True, "Design ID", "Project Name", "Revision No", "Revision Date")
+        eDDataTable = dradaRioProjectToolsDataSet.Tables("Panel Busbar Sizing Calculations - AL").DefaultView.ToTable(True, "Design ID", "Project Name", "Revision No", "Revision Date")
 
         For x = 0 To eDDataTable.Rows.Count - 1
 
@@ -249,8 +247,6 @@ Partial Public Class eDPanelBusbarCalculationALF
             SavedDataGridT.Rows(x).Cells("RevisionDate").Value = eDDataTable.Rows(x)("Revision Date")
 
         Next
-
-        LinkandLoadTable = Nothing
 
     End Sub
 #End Region

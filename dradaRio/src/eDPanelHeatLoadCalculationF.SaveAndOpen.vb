@@ -137,9 +137,7 @@ Partial Public Class eDPanelHeatLoadCalculationF
         ' For example, 5 stored rows with the same header values give one list row.
         eDDataTable = dradaRioProjectToolsDataSet.Tables("Panel Heat Load Calculations").DefaultView.ToTable(True, "Design ID", "Project Name", "Revision No", "Revision Date")
 
-        Dim eDRowct As Integer = eDDataTable.Rows.Count
-
-        For eDi = 0 To eDRowct - 1
+        For eDi = 0 To eDDataTable.Rows.Count - 1
 
             SavedDataGridT.Rows.Add()
             ' The header shows a 1-based number. The grid was cleared above, so index eDi is the
