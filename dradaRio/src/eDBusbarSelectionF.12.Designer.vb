@@ -1,4 +1,0 @@
-Partial Class eDBusbarSelectionF
-    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
-
-End Class
