@@ -1,4 +1,0 @@
-Partial Class eDCapacitorSizingF
-    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
-
-End Class
