@@ -71,16 +71,16 @@ Partial Public Class eDMotorStartingF
     End Sub
     Private Sub HTLTCableT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HTLTCableT.Click
         ' Unchecked means HT and checked means LT. The text follows the state left by the click.
-        If CType(HTLTCableT, Global.ComponentFactory.Krypton.Toolkit.ButtonSpecAny).Checked = Global.ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
-            CType(Me.HTLTCableT, Global.ComponentFactory.Krypton.Toolkit.ButtonSpec).Text = "HT"
+        If HTLTCableT.Checked = Global.ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
+            Me.HTLTCableT.Text = "HT"
         Else
-            CType(Me.HTLTCableT, Global.ComponentFactory.Krypton.Toolkit.ButtonSpec).Text = "LT"
+            Me.HTLTCableT.Text = "LT"
         End If
     End Sub
     Private Sub SelectCableB_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SelectCableB.Click
         ' The grid is bound again on each opening, so the HT or LT choice at that moment picks the
         ' MV or LV table.
-        If CType(HTLTCableT, Global.ComponentFactory.Krypton.Toolkit.ButtonSpecAny).Checked = Global.ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
+        If HTLTCableT.Checked = Global.ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
             dradaRioDataGridViewSetup(CableGrid, dradaRioLibraryDataSet.Tables("Cable Data MV"))
             dradaRioAddColumnName(CableGrid, eDCablePopUpF.eDColumnNameCM, "Cable Data MV")
         Else
@@ -96,7 +96,7 @@ Partial Public Class eDMotorStartingF
             CableReactT.Value = IIf(IsDBNull(.Cells("Reactance At PVC-70 °C XLPE-90 °C (Ohm/km)").Value), 0, .Cells("Reactance At PVC-70 °C XLPE-90 °C (Ohm/km)").Value)
             ' The MV and LV tables name their voltage and armour columns differently, so each
             ' branch reads its own columns.
-            If CType(HTLTCableT, Global.ComponentFactory.Krypton.Toolkit.ButtonSpecAny).Checked = Global.ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
+            If HTLTCableT.Checked = Global.ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
                 CablePHG.ValuesPrimary.Description = .Cells("Voltage Rating-Earthed (kV)").Value & "kV," & .Cells("Cores").Value & " x " & .Cells("Phase Conductor Size (sq mm)").Value & "mm²," & .Cells("Phase Conductor Material").Value & "(" & .Cells("Insulation Type").Value & ")" & "(" & .Cells("Armour").Value & ")"
             Else
                 CablePHG.ValuesPrimary.Description = .Cells("Voltage Rating (kV)").Value & "Volts," & .Cells("Cores").Value & " x " & .Cells("Phase Conductor Size (sq mm)").Value & "mm²," & .Cells("Phase Conductor Material").Value & "(" & .Cells("Insulation Type").Value & ")" & "(" & .Cells("ARMOUR").Value & ")"
@@ -106,7 +106,7 @@ Partial Public Class eDMotorStartingF
     End Sub
     Private Sub eDCableClearFilterB_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         CableGrid.ClearFilter(True, Nothing)
-        If CType(HTLTCableT, Global.ComponentFactory.Krypton.Toolkit.ButtonSpecAny).Checked = Global.ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
+        If HTLTCableT.Checked = Global.ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked Then
             dradaRioLibraryDataSet.Tables("Cable Data MV").DefaultView.RowFilter = ""
         Else
             dradaRioLibraryDataSet.Tables("Cable Data LV").DefaultView.RowFilter = ""

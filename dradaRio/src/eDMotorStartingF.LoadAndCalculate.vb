@@ -288,9 +288,9 @@ Partial Public Class eDMotorStartingF
         ' it is not, the voltage search is skipped and the results page opens with only the sizing
         ' verdict set by this pass.
         If Me.TRConnLoadTT.Value < Me.TRkVAT.Value Then
-            CType(Me.TrSizecheckTT, DevComponents.Editors.VisualControlBase).WatermarkText = "Transformer Rating is Adequate"
+            Me.TrSizecheckTT.WatermarkText = "Transformer Rating is Adequate"
         Else
-            CType(Me.TrSizecheckTT, DevComponents.Editors.VisualControlBase).WatermarkText = "Transformer Rating is Not Adequate"
+            Me.TrSizecheckTT.WatermarkText = "Transformer Rating is Not Adequate"
             GoTo eDShowResults
         End If
 
@@ -421,7 +421,7 @@ eDShowResults:
         eDRow.Item("Tr Connected load") = Me.TRConnLoadTT.Value
         eDRow.Item("Tr Impedance") = Me.TRImpOhmTT.Value
         eDRow.Item("Tr Busbar Rated Voltage/Ph") = Me.BusbarRatedVphTT.Value
-        eDRow.Item("TrSizecheckTT") = CType(Me.TrSizecheckTT, DevComponents.Editors.VisualControlBase).WatermarkText
+        eDRow.Item("TrSizecheckTT") = Me.TrSizecheckTT.WatermarkText
         eDRow.Item("Cable Resistance") = Me.CableResiTotalTT.Value
         eDRow.Item("Cable Reactance") = Me.CableReactTotalTT.Value
         eDRow.Item("Motor F L Current") = Me.MotorFLAmpTT.Value
