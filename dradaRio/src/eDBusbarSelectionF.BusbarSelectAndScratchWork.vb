@@ -167,9 +167,7 @@ Partial Public Class eDBusbarSelectionF
         ' The file holds only this calculation, written from an empty copy of the table; the
         ' project's own table gets no row.
         Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Busbar Selection").Clone()
-        Dim BusbarSaveRow As DataRow = eDSaveTable.Rows.Add()
-
-        Call eDSaveProjectParameters(BusbarSaveRow)
+        Call eDSaveProjectParameters(eDSaveTable.Rows.Add())
 
         eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
 

@@ -22,8 +22,7 @@ Partial Public Class eDCapacitorSizingF
         If SavedDataGridT.SelectedRows.Count > 0 Then
             ' An empty return means the dialog was cancelled. Every file operation below uses the
             ' path held in eDMainF.eDOpenDlg.Tag; the returned name is only tested for empty.
-            Dim dradaRioFileName As String = dradaRioOpenSaveDLG("*.xls", "New", "dradaRio Report (Excel) Files|", "dradaRio - Save To Excel File")
-            If dradaRioFileName = "" Then Exit Sub
+            If dradaRioOpenSaveDLG("*.xls", "New", "dradaRio Report (Excel) Files|", "dradaRio - Save To Excel File") = "" Then Exit Sub
             ' This returns every row sharing the Design ID, one per bank entry. Row 0 supplies the
             ' header, inputs, results and bank totals, and all rows feed the bank table. At least
             ' one row must match, because row 0 is read without a check.
