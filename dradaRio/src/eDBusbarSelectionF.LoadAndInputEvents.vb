@@ -220,7 +220,7 @@ Partial Public Class eDBusbarSelectionF
         End If
 
     End Sub
-    Private Sub eDBusbarTrunkCalculationF_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub eDBusbarSelectionF_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' A "*" in TextExtra means unsaved edits. Answering Yes lets the close go ahead; any other
         ' answer cancels the close. Tag records which way it went.

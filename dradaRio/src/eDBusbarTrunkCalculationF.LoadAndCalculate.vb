@@ -186,17 +186,17 @@ Partial Public Class eDBusbarTrunkCalculationF
     End Sub
 
     Private Sub eDFormChangedEvents()
-        For Each enmeratedObject As Control In dradaRioGlobals.dradaRioPopulateChildControlList(InputTabT)
-            If TypeOf enmeratedObject Is CheckBox Then
-                AddHandler CType(enmeratedObject, CheckBox).CheckedChanged, AddressOf eDFromChanged
-            ElseIf TypeOf enmeratedObject Is RadioButton Then
-                AddHandler CType(enmeratedObject, RadioButton).CheckedChanged, AddressOf eDFromChanged
-            ElseIf TypeOf enmeratedObject Is TextBox Then
-                AddHandler CType(enmeratedObject, TextBox).TextChanged, AddressOf eDFromChanged
-            ElseIf TypeOf enmeratedObject Is DevComponents.Editors.DoubleInput Then
-                AddHandler CType(enmeratedObject, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
-            ElseIf TypeOf enmeratedObject Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
-                AddHandler CType(enmeratedObject, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+        For Each eDControl As Control In dradaRioGlobals.dradaRioPopulateChildControlList(InputTabT)
+            If TypeOf eDControl Is CheckBox Then
+                AddHandler CType(eDControl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+            ElseIf TypeOf eDControl Is RadioButton Then
+                AddHandler CType(eDControl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+            ElseIf TypeOf eDControl Is TextBox Then
+                AddHandler CType(eDControl, TextBox).TextChanged, AddressOf eDFromChanged
+            ElseIf TypeOf eDControl Is DevComponents.Editors.DoubleInput Then
+                AddHandler CType(eDControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
+            ElseIf TypeOf eDControl Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
+                AddHandler CType(eDControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
             End If
         Next
     End Sub

@@ -57,7 +57,7 @@ Partial Public Class eDBusbarTrunkCalculationF
             End If
         End If
     End Sub
-    Private Sub ChangeLaodDataB_Click(sender As Object, e As EventArgs) Handles ChangeLoadB.Click
+    Private Sub ChangeLoadDataB_Click(sender As Object, e As EventArgs) Handles ChangeLoadB.Click
         ' A row must be selected here. Only the first selected row is changed.
         If LoadDataGridT.SelectedRows.Count <= 0 Then
             dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Select Load to Change", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
@@ -83,7 +83,7 @@ Partial Public Class eDBusbarTrunkCalculationF
 
 #Region "Busbar Selection"
     Private Sub eDSelectBusbarB_Click(sender As Object, e As EventArgs) Handles eDSelectBusbarB.Click
-        ' The description is filled in by PoleConfigurationSelected_Click_1. The busbar library
+        ' The description is filled in by PoleConfigurationSelected_Click. The busbar library
         ' cannot be opened until a pole configuration has been chosen.
         If IsDBNull(eDBusbarPoleConfigurationHG.ValuesPrimary.Description) = True Then
             dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Select Pole Configuretion First", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
@@ -236,7 +236,7 @@ Partial Public Class eDBusbarTrunkCalculationF
     ''' Clicking this button is the only shown place that commits the built pole text. The busbar
     ''' library is filtered on that text.
     ''' </summary>
-    Private Sub PoleConfigurationSelected_Click_1(sender As Object, e As EventArgs) Handles PoleConfigurationSelected.Click
+    Private Sub PoleConfigurationSelected_Click(sender As Object, e As EventArgs) Handles PoleConfigurationSelected.Click
         PoleConfigurationTT.WatermarkText = PoleConfigurationSelected.Text
         eDBusbarPoleConfigurationHG.ValuesPrimary.Description = PoleConfigurationTT.WatermarkText
         eDFlyoutPoleConfiguration.Close()
