@@ -1,4 +1,0 @@
-Partial Class eDDGSetFoundationSizingF
-    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
-
-End Class
