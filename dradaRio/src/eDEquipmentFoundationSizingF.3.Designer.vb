@@ -1,4 +1,0 @@
-Partial Class eDEquipmentFoundationSizingF
-    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
-
-End Class
