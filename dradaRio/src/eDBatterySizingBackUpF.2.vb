@@ -1,5 +1,0 @@
-Partial Public Class eDBatterySizingBackUpF
-    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
-
-
-End Class
