@@ -16,37 +16,37 @@ Partial Public Class eDBatterySizingSubstationF
             g.Clear(Color.White)
         End Using
 
-        Dim xx() As Double
-        Dim yy() As Double
+        Dim eDStackedCurrents() As Double
+        Dim eDEndMinutes() As Double
 
         ' Both arrays get one slot more than there are rows. That spare slot stays 0, so after
         ' sorting the last element is the largest value, or 0 when the grid is empty.
-        ReDim xx(BatteryDataGrid.Rows.Count)
-        ReDim yy(BatteryDataGrid.Rows.Count)
+        ReDim eDStackedCurrents(BatteryDataGrid.Rows.Count)
+        ReDim eDEndMinutes(BatteryDataGrid.Rows.Count)
 
-        For trn As Integer = 0 To BatteryDataGrid.Rows.Count - 1
-            xx(trn) = CType(BatteryDataGrid.Rows(trn).Cells("CurrentAmp").Value, Double)
-            For prv As Integer = 0 To trn - 1
-                If BatteryDataGrid.Rows(trn).Cells("FromMinute").Value < BatteryDataGrid.Rows(prv).Cells("ToMinute").Value Then
-                    xx(trn) = xx(trn) + CType(BatteryDataGrid.Rows(prv).Cells("CurrentAmp").Value, Double)
+        For eDRow As Integer = 0 To BatteryDataGrid.Rows.Count - 1
+            eDStackedCurrents(eDRow) = CType(BatteryDataGrid.Rows(eDRow).Cells("CurrentAmp").Value, Double)
+            For eDEarlierRow As Integer = 0 To eDRow - 1
+                If BatteryDataGrid.Rows(eDRow).Cells("FromMinute").Value < BatteryDataGrid.Rows(eDEarlierRow).Cells("ToMinute").Value Then
+                    eDStackedCurrents(eDRow) = eDStackedCurrents(eDRow) + CType(BatteryDataGrid.Rows(eDEarlierRow).Cells("CurrentAmp").Value, Double)
                 End If
             Next
-            yy(trn) = CType(BatteryDataGrid.Rows(trn).Cells("ToMinute").Value, Double)
+            eDEndMinutes(eDRow) = CType(BatteryDataGrid.Rows(eDRow).Cells("ToMinute").Value, Double)
         Next
 
-        Array.Sort(xx)
+        Array.Sort(eDStackedCurrents)
 
-        Array.Sort(yy)
+        Array.Sort(eDEndMinutes)
 
         ' The largest stacked current sets the Y (amps) scale, and the largest ToMinute sets the X
         ' (minutes) scale.
-        Dim eDMaxValueX As Double = xx(BatteryDataGrid.Rows.Count)
-        Dim eDMaxValueY As Double = yy(BatteryDataGrid.Rows.Count)
+        Dim eDMaxCurrent As Double = eDStackedCurrents(BatteryDataGrid.Rows.Count)
+        Dim eDMaxMinute As Double = eDEndMinutes(BatteryDataGrid.Rows.Count)
 
         'graphing starts here
-        YMaxScaleT.Value = (Math.Ceiling(Int(eDMaxValueX / 100)) + 1) * 100
+        YMaxScaleT.Value = (Math.Ceiling(Int(eDMaxCurrent / 100)) + 1) * 100
         ' Same rule in steps of 10 minutes: 47 gives 50, and 60 gives 70.
-        XMaxScaleT.Value = (Math.Ceiling(Int(eDMaxValueY / 10)) + 1) * 10
+        XMaxScaleT.Value = (Math.Ceiling(Int(eDMaxMinute / 10)) + 1) * 10
 
         XMinScaleT.Value = 0
         YMinScaleT.Value = 0
