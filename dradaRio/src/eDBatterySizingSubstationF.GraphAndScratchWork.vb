@@ -253,7 +253,7 @@ Partial Public Class eDBatterySizingSubstationF
 
         ' One record is written per row index up to the longer of the two grids, so
         ' eDSaveProjectParameters receives indexes past the end of the shorter grid.
-        eDNoRows = CType(Math.Max(BatteryDataGrid.Rows.Count, DutyDataGrid.Rows.Count) - 1, Integer)
+        eDNoRows = Math.Max(BatteryDataGrid.Rows.Count, DutyDataGrid.Rows.Count) - 1
 
         Dim eDRow As Integer
 
