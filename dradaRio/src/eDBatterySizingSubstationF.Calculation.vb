@@ -167,86 +167,85 @@ Partial Public Class eDBatterySizingSubstationF
 
         DutyDataGrid.Rows.Clear()
 
-        Dim eDFromMinuteI(BatteryDataGrid.Rows.Count) As Double
-        Dim eDToMinuteI(BatteryDataGrid.Rows.Count) As Double
+        Dim eDEndMinutes(BatteryDataGrid.Rows.Count) As Double
+        Dim eDStartMinutes(BatteryDataGrid.Rows.Count) As Double
 
-        Dim eDMaxTime, T As Integer
-        Dim eDPrevioustTime As Integer = 0
+        Dim eDMaxTime, eDFirstMinute As Integer
+        Dim eDPreviousAmp As Integer = 0
         Dim eDDurationTime As Integer = 0
         Dim eDLRatingStep As Integer = 1
 
         ' These arrays hold 51 entries, which caps the number of loads and of current steps.
-        Dim X(50) As String
-        Dim Y(50) As String
-        Dim Z(50) As Double
-        Dim W(50) As Double
-        Dim VStep As String = ""
+        Dim eDDutyLabels(50) As String
+        Dim eDStepDuties(50) As String
+        Dim eDStepAmps(50) As Double
+        Dim eDStepMinutes(50) As Double
+        Dim eDStepDuty As String = ""
 
-        Dim Vi As Integer = 0
+        Dim eDStepAmp As Integer = 0
 
         Dim eDi As Integer
         For eDi = 0 To BatteryDataGrid.Rows.Count - 1
 
-            ' Each array takes the other column's value: eDFromMinuteI gets ToMinute and
-            ' eDToMinuteI gets FromMinute. So eDMaxTime comes from the end minutes and T from the
-            ' start minutes.
-            eDFromMinuteI(eDi) = BatteryDataGrid.Rows(eDi).Cells("ToMinute").Value
-            eDToMinuteI(eDi) = BatteryDataGrid.Rows(eDi).Cells("FromMinute").Value
+            ' eDEndMinutes gets ToMinute and eDStartMinutes gets FromMinute. So eDMaxTime comes
+            ' from the end minutes and eDFirstMinute from the start minutes.
+            eDEndMinutes(eDi) = BatteryDataGrid.Rows(eDi).Cells("ToMinute").Value
+            eDStartMinutes(eDi) = BatteryDataGrid.Rows(eDi).Cells("FromMinute").Value
 
         Next
 
         ' Sorting by FromMinute numbers the DUTY labels in start order.
         BatteryDataGrid.Sort(BatteryDataGrid.Columns("FromMinute"), System.ComponentModel.ListSortDirection.Ascending)
 
-        Array.Sort(eDFromMinuteI)
-        eDMaxTime = eDFromMinuteI.Max
-        T = eDToMinuteI.Min
+        Array.Sort(eDEndMinutes)
+        eDMaxTime = eDEndMinutes.Max
+        eDFirstMinute = eDStartMinutes.Min
 
         For eDi = 0 To BatteryDataGrid.Rows.Count - 1
 
-            X(eDi) = "DUTY" & eDi + 1
-            Y(eDi) = ""
-            Z(eDi) = 0
-            W(eDi) = 0
+            eDDutyLabels(eDi) = "DUTY" & eDi + 1
+            eDStepDuties(eDi) = ""
+            eDStepAmps(eDi) = 0
+            eDStepMinutes(eDi) = 0
 
         Next
 
-        For eDi = T To eDMaxTime
+        For eDi = eDFirstMinute To eDMaxTime
 
-            VStep = ""
-            Vi = 0
+            eDStepDuty = ""
+            eDStepAmp = 0
 
             For eDj = 0 To BatteryDataGrid.Rows.Count - 1
                 ' A load counts toward minute eDi only when both eDi and eDi + 1 lie inside its
                 ' From–To range. So a load from 0 to 60 covers minutes 0 through 59, and its end
                 ' minute is left out.
                 If eDi >= BatteryDataGrid.Rows(eDj).Cells("FromMinute").Value And eDi <= BatteryDataGrid.Rows(eDj).Cells("ToMinute").Value And eDi + 1 >= BatteryDataGrid.Rows(eDj).Cells("FromMinute").Value And eDi + 1 <= BatteryDataGrid.Rows(eDj).Cells("ToMinute").Value Then
-                    VStep = VStep & X(eDj) & " + "
-                    ' Vi is an Integer, so fractional currents are rounded as they are added.
-                    Vi += BatteryDataGrid.Rows(eDj).Cells("CurrentAmp").Value
+                    eDStepDuty = eDStepDuty & eDDutyLabels(eDj) & " + "
+                    ' eDStepAmp is an Integer, so fractional currents are rounded as they are added.
+                    eDStepAmp += BatteryDataGrid.Rows(eDj).Cells("CurrentAmp").Value
                 End If
             Next
-            If VStep = Nothing Then
+            If eDStepDuty = Nothing Then
 
 
             Else
                 ' Drops the trailing "+ " left after the last label.
-                VStep = Microsoft.VisualBasic.Left(VStep, VStep.Length - 2)
+                eDStepDuty = Microsoft.VisualBasic.Left(eDStepDuty, eDStepDuty.Length - 2)
             End If
 
             eDDurationTime = eDDurationTime + 1
             ' A step is closed when the summed current changes. eDDurationTime then holds the
-            ' minutes of the step just ended, so each step's length lands in W one slot after its
-            ' own Y and Z. The minute after the latest end always sums to zero, which closes the
-            ' last load step.
-            If Vi <> eDPrevioustTime Then
+            ' minutes of the step just ended, so each step's length lands in eDStepMinutes one
+            ' slot after its own eDStepDuties and eDStepAmps. The minute after the latest end
+            ' always sums to zero, which closes the last load step.
+            If eDStepAmp <> eDPreviousAmp Then
 
-                Y(eDLRatingStep) = VStep
-                Z(eDLRatingStep) = Vi
-                W(eDLRatingStep) = eDDurationTime
+                eDStepDuties(eDLRatingStep) = eDStepDuty
+                eDStepAmps(eDLRatingStep) = eDStepAmp
+                eDStepMinutes(eDLRatingStep) = eDDurationTime
                 eDLRatingStep = eDLRatingStep + 1
 
-                eDPrevioustTime = Vi
+                eDPreviousAmp = eDStepAmp
                 eDDurationTime = 0
 
             End If
@@ -255,16 +254,16 @@ Partial Public Class eDBatterySizingSubstationF
         For eDi = 0 To eDLRatingStep - 1
             ' Minutes with no load have an empty label and are not listed. This covers the closing
             ' zero step and slot 0; an empty string equals Nothing here.
-            If Y(eDi) = Nothing Then Continue For
+            If eDStepDuties(eDi) = Nothing Then Continue For
             DutyDataGrid.Rows.Add()
 
             DutyDataGrid.Rows(DutyDataGrid.Rows.Count - 1).Cells("Srno").Value = DutyDataGrid.Rows.Count
-            DutyDataGrid.Rows(DutyDataGrid.Rows.Count - 1).Cells("DUTY").Value = Y(eDi)
-            DutyDataGrid.Rows(DutyDataGrid.Rows.Count - 1).Cells("AMP").Value = Z(eDi)
-            ' Because of that offset, the duration is read from W(eDi + 1). Example: 100 A over
-            ' 0–60 and 50 A over 60–90 give DUTY1 at 100 A for 60 minutes and DUTY2 at 50 A for 30
-            ' minutes.
-            DutyDataGrid.Rows(DutyDataGrid.Rows.Count - 1).Cells("DURATION").Value = W(eDi + 1)
+            DutyDataGrid.Rows(DutyDataGrid.Rows.Count - 1).Cells("DUTY").Value = eDStepDuties(eDi)
+            DutyDataGrid.Rows(DutyDataGrid.Rows.Count - 1).Cells("AMP").Value = eDStepAmps(eDi)
+            ' Because of that offset, the duration is read from eDStepMinutes(eDi + 1). Example:
+            ' 100 A over 0–60 and 50 A over 60–90 give DUTY1 at 100 A for 60 minutes and DUTY2
+            ' at 50 A for 30 minutes.
+            DutyDataGrid.Rows(DutyDataGrid.Rows.Count - 1).Cells("DURATION").Value = eDStepMinutes(eDi + 1)
         Next
 
     End Sub
