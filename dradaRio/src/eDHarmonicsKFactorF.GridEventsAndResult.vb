@@ -9,7 +9,7 @@ Partial Public Class eDHarmonicsKFactorF
         If e.KeyChar = ChrW(Keys.Escape) Then Me.Close()
     End Sub
 
-    Private Sub KFacotrRB_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles FactorKRB.CheckedChanged, KFactorRB.CheckedChanged
+    Private Sub KFactorRB_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles FactorKRB.CheckedChanged, KFactorRB.CheckedChanged
 
         ' The eddy loss inputs e and q are used only by Factor-K, so they are disabled for the
         ' K-factor method.
@@ -79,7 +79,7 @@ Partial Public Class eDHarmonicsKFactorF
 
     End Sub
 
-    Private Sub TypicalValuesB_Click(sender As Object, e As EventArgs) Handles SampleDataB.Click
+    Private Sub SampleDataB_Click(sender As Object, e As EventArgs) Handles SampleDataB.Click
 
         ' Clearing first means the fixed indices 0–5 below always point at the rows just added.
         IThDDataGridInput.Rows.Clear()

@@ -204,7 +204,7 @@ Partial Public Class eDShortCircuitCalculationF
         eDSLDDrg.Refresh()
     End Sub
 
-    Private Sub eDSLDPad_MouseWheel(sender As Object, e As MouseEventArgs) Handles eDSLDDrg.MouseWheel
+    Private Sub eDSLDDrg_MouseWheel(sender As Object, e As MouseEventArgs) Handles eDSLDDrg.MouseWheel
         ' Zoom moves in steps of 10, but the limits are checked before the step. From 45 (the
         ' viewer preset), zooming out stops at 5, and zooming in can reach 205.
         If e.Delta < 0 Then
@@ -239,7 +239,7 @@ Partial Public Class eDShortCircuitCalculationF
 #End Region
 
 #Region "Fault Data"
-    Private Sub SourceFaultlevelT_ButtonCustomClick(sender As Object, e As EventArgs) Handles SourceSCLevelT.ButtonCustomClick
+    Private Sub SourceSCLevelT_ButtonCustomClick(sender As Object, e As EventArgs) Handles SourceSCLevelT.ButtonCustomClick
         eDTableFlyout.Show(SourceSCLevelT)
     End Sub
 

@@ -85,7 +85,7 @@ Partial Public Class eDShortCircuitCalculationF
         End If
     End Sub
 
-    Private Sub CalculatePECNB_Click(sender As Object, e As EventArgs) Handles CalculateSourceB.Click
+    Private Sub CalculateSourceB_Click(sender As Object, e As EventArgs) Handles CalculateSourceB.Click
         Dim eDX As Double = 0, eDZTPU As Double = 0, eDZPU As Double = 0, eDZPrev As Double = 0
         eDX = CType(BasekVT.Text, Double) * CType(BasekVT.Text, Double) / BaseMVAT.Value
         If SourceDG.RowCount <= 0 Then Exit Sub

@@ -116,7 +116,7 @@ Partial Public Class eDTransformerLossCapitalisationF
     End If
   End Sub
 
-  Private Sub eDDGSizingF_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+  Private Sub eDTransformerLossCapitalisationF_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
     If Me.TextExtra = "*" Then 'Data Modified But Not Saved!!!
       If dradaRioTaskDLG(dradaRioErrorMsgHeader(4), "Close Calculation Window Without Saving?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = DialogResult.Yes Then
         Me.Tag = "Close Without Saving"

@@ -313,7 +313,7 @@ Partial Public Class eDTransformerSizingF
 
     End Sub
 
-    Private Sub eDKDeleteFeeder_Click(sender As Object, e As EventArgs) Handles eDKCMAddFeeder.Click
+    Private Sub eDKCMAddFeeder_Click(sender As Object, e As EventArgs) Handles eDKCMAddFeeder.Click
         AddFeeder_Click(sender, e)
     End Sub
 
@@ -383,7 +383,7 @@ Partial Public Class eDTransformerSizingF
 
     End Sub
 
-    Private Sub eDKCMDeleteFeeder_Click_1(sender As Object, e As EventArgs) Handles eDKCMDeleteFeeder.Click
+    Private Sub eDKCMDeleteFeeder_Click(sender As Object, e As EventArgs) Handles eDKCMDeleteFeeder.Click
         DeleteFeeder_Click(sender, e)
     End Sub
 
