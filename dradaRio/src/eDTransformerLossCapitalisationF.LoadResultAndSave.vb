@@ -158,17 +158,17 @@ Partial Public Class eDTransformerLossCapitalisationF
     ' Only controls inside InputTabT mark the form as changed, and only the control types listed
     ' here do so. For ComboBoxEx, SelectionChangeCommitted fires on user choices only, not when
     ' code sets the value.
-    For Each temp As Control In dradaRioPopulateChildControlList(Me.InputTabT)
-      If TypeOf temp Is CheckBox Then
-        AddHandler DirectCast(temp, CheckBox).CheckedChanged, AddressOf eDFromChanged
-      ElseIf TypeOf temp Is RadioButton Then
-        AddHandler DirectCast(temp, RadioButton).CheckedChanged, AddressOf eDFromChanged
-      ElseIf TypeOf temp Is TextBox Then
-        AddHandler DirectCast(temp, TextBox).TextChanged, AddressOf eDFromChanged
-      ElseIf TypeOf temp Is DevComponents.Editors.DoubleInput Then
-        AddHandler DirectCast(temp, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
-      ElseIf TypeOf temp Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
-        AddHandler DirectCast(temp, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+    For Each eDInputControl As Control In dradaRioPopulateChildControlList(Me.InputTabT)
+      If TypeOf eDInputControl Is CheckBox Then
+        AddHandler DirectCast(eDInputControl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+      ElseIf TypeOf eDInputControl Is RadioButton Then
+        AddHandler DirectCast(eDInputControl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+      ElseIf TypeOf eDInputControl Is TextBox Then
+        AddHandler DirectCast(eDInputControl, TextBox).TextChanged, AddressOf eDFromChanged
+      ElseIf TypeOf eDInputControl Is DevComponents.Editors.DoubleInput Then
+        AddHandler DirectCast(eDInputControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
+      ElseIf TypeOf eDInputControl Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
+        AddHandler DirectCast(eDInputControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
       End If
     Next
   End Sub
