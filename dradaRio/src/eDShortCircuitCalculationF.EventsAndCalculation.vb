@@ -194,8 +194,7 @@ Partial Public Class eDShortCircuitCalculationF
             ' written, either here or, for the source at index 0, by eDCalculate_Source_SC_Level.
             ' The loop therefore starts at 1 and depends on parents coming before their children
             ' in AllNodes.
-            Dim eDChildCount As Integer = eDSLDTree.AllNodes.Count - 1
-            For eDI As Integer = 1 To eDChildCount
+            For eDI As Integer = 1 To eDSLDTree.AllNodes.Count - 1
                 eDCurrentElement = eDSLDTree.AllNodes.ElementAtOrDefault(eDI).Tag
                 eDParentElement = eDCurrentElement.Parent
                 Select Case eDCurrentElement.eDElementType
