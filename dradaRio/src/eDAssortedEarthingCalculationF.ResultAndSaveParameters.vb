@@ -13,7 +13,7 @@ Partial Public Class eDAssortedEarthingCalculationF
 
     Private Sub ResultB_Click(sender As Object, e As EventArgs) Handles ResultB.Click
         'Formulae for Step and Touch Voltage
-        If CType(eDKInputTabs.SelectedPage, ComponentFactory.Krypton.Navigator.KryptonPage).Name = "StepAndTouchTabT" And StepAndTouchB.Checked = ButtonCheckState.Unchecked Then
+        If eDKInputTabs.SelectedPage.Name = "StepAndTouchTabT" And StepAndTouchB.Checked = ButtonCheckState.Unchecked Then
             ' Cell Data is Object and the arithmetic below is late-bound, so each input cell must
             ' hold a number.
             Dim Resistivity = eDCurrentWorkSheet.Cells("B10").Data
@@ -40,7 +40,7 @@ Partial Public Class eDAssortedEarthingCalculationF
             eDCurrentWorkSheet.Cells("B21").Data = If(mStepApplied1 > mTouchApplied1, "Touch Voltage Is Within Limits", "Touch Voltage Exceeds Limits")
             eDCurrentWorkSheet.Cells("B22").Data = If(mStepApplied2 > mStepApplied1, "Step Voltage Is Within Limits", "Step Voltage Exceeds Limits")
             'Formulae for Mesh Electrodes
-        ElseIf CType(eDKInputTabs.SelectedPage, ComponentFactory.Krypton.Navigator.KryptonPage).Name = "MeshElectrodesTabT" And MeshElectrodesB.Checked = ButtonCheckState.Unchecked Then
+        ElseIf eDKInputTabs.SelectedPage.Name = "MeshElectrodesTabT" And MeshElectrodesB.Checked = ButtonCheckState.Unchecked Then
             Dim FaultCurrent = eDCurrentWorkSheet.Cells("B10").Data
             Dim AreaOfGrid = eDCurrentWorkSheet.Cells("B11").Data
             Dim Resistivity = eDCurrentWorkSheet.Cells("B12").Data
@@ -66,7 +66,7 @@ Partial Public Class eDAssortedEarthingCalculationF
             Dim Ks = eDCurrentWorkSheet.Cells("B28").Data
             eDCurrentWorkSheet.Cells("B29").Data = VoltageToGroundPotential * ((1 + ((Ks * FaultCurrent) / (2 * PI * VoltageToGroundPotential * mCm))) / Cs)
             'Formulae for Structural Earthing
-        ElseIf CType(eDKInputTabs.SelectedPage, ComponentFactory.Krypton.Navigator.KryptonPage).Name = "StructureEarthingTabT" And StructureEarthingB.Checked = ButtonCheckState.Unchecked Then
+        ElseIf eDKInputTabs.SelectedPage.Name = "StructureEarthingTabT" And StructureEarthingB.Checked = ButtonCheckState.Unchecked Then
             Dim mPipeOuterDia = eDCurrentWorkSheet.Cells("B10").Data
             Dim mPipeInnerDia = eDCurrentWorkSheet.Cells("B11").Data
             Dim mLengthOfPipe = eDCurrentWorkSheet.Cells("B12").Data
@@ -91,7 +91,7 @@ Partial Public Class eDAssortedEarthingCalculationF
             Dim Ka = eDCurrentWorkSheet.Cells("B22").Data
             eDCurrentWorkSheet.Cells("B23").Data = mTouchOne * ((1 + Ka * Ra) / (mStructureFactor))
             'Formulae for Conducting Concrete
-        ElseIf CType(eDKInputTabs.SelectedPage, ComponentFactory.Krypton.Navigator.KryptonPage).Name = "ConductingConcreteTabT" And ConductingConcreteB.Checked = ButtonCheckState.Unchecked Then
+        ElseIf eDKInputTabs.SelectedPage.Name = "ConductingConcreteTabT" And ConductingConcreteB.Checked = ButtonCheckState.Unchecked Then
             Dim mConLength = eDCurrentWorkSheet.Cells("B10").Data
             Dim mConWidth = eDCurrentWorkSheet.Cells("B11").Data
             Dim DepthOfGrid = eDCurrentWorkSheet.Cells("B12").Data

@@ -175,7 +175,7 @@ Partial Class eDEarthingNetworkCalculationF
         For i As Integer = 0 To dradaRioLibraryDataSet.Tables("ES Earthing Data").Rows.Count - 1
             ' Only STRIP rows are searched. MeshQtyT, MeshWT and MeshTT change only on a match, so
             ' with no match the values from an earlier click are used.
-            If dradaRioLibraryDataSet.Tables("ES Earthing Data").Rows(i).Item("Conductor Shape") = "STRIP" And MeshSizeT.SelectedItem.ToString.ToString = dradaRioLibraryDataSet.Tables("ES Earthing Data").Rows(i).Item("Conductor Size") Then
+            If dradaRioLibraryDataSet.Tables("ES Earthing Data").Rows(i).Item("Conductor Shape") = "STRIP" And MeshSizeT.SelectedItem.ToString = dradaRioLibraryDataSet.Tables("ES Earthing Data").Rows(i).Item("Conductor Size") Then
                 MeshWT = dradaRioLibraryDataSet.Tables("ES Earthing Data").Rows(i).Item("Width Of Conductor (mm)")
                 MeshTT = dradaRioLibraryDataSet.Tables("ES Earthing Data").Rows(i).Item("Thickness Of Conductor (mm)")
                 MeshQtyT = MeshNoOfPitsT.Value

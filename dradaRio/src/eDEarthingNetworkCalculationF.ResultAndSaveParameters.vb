@@ -150,7 +150,7 @@ Partial Public Class eDEarthingNetworkCalculationF
 
             ' Matches the first STRIP row whose size equals the selected mesh size. SelectedItem
             ' is read even when mesh is not included, so a mesh size must be selected.
-            If (dradaRioLibraryDataSet.Tables("ES Earthing Data").Rows(i).Item("Conductor Shape") = "STRIP" And MeshSizeT.SelectedItem.ToString.ToString = dradaRioLibraryDataSet.Tables("ES Earthing Data").Rows(i).Item("Conductor Size")) Then
+            If (dradaRioLibraryDataSet.Tables("ES Earthing Data").Rows(i).Item("Conductor Shape") = "STRIP" And MeshSizeT.SelectedItem.ToString = dradaRioLibraryDataSet.Tables("ES Earthing Data").Rows(i).Item("Conductor Size")) Then
 
 
                 ' These fields are not reset on each click. If no row matches, the width,

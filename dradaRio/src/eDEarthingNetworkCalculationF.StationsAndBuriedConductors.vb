@@ -179,8 +179,8 @@ Partial Public Class eDEarthingNetworkCalculationF
         ' behind.
         If dradaRioInputValidityCheck(dradaRioErrorMsgHeader(3), "Null Paramter Is Not Allowed", {PECBGMaterialShapeT, PECBGMaterialT, PECBGBurriedLengthT, PECBGSizeT, PECBGNoOfConductorT, PECBGDepthOfBurialT}) = False Then Exit Sub
         PECBGDataGrid.Rows.Add()
-        PECBGDataGrid.Rows(PECBGDataGrid.Rows.Count - 1).Cells("PECBGMaterialShapeGT").Value = PECBGMaterialShapeT.SelectedItem.ToString.ToString
-        PECBGDataGrid.Rows(PECBGDataGrid.Rows.Count - 1).Cells("PECBGMaterialGT").Value = PECBGMaterialT.SelectedItem.ToString.ToString
+        PECBGDataGrid.Rows(PECBGDataGrid.Rows.Count - 1).Cells("PECBGMaterialShapeGT").Value = PECBGMaterialShapeT.SelectedItem.ToString
+        PECBGDataGrid.Rows(PECBGDataGrid.Rows.Count - 1).Cells("PECBGMaterialGT").Value = PECBGMaterialT.SelectedItem.ToString
         PECBGDataGrid.Rows(PECBGDataGrid.Rows.Count - 1).Cells("PECBGBuriedLengthGT").Value = PECBGBurriedLengthT.Value
         PECBGDataGrid.Rows(PECBGDataGrid.Rows.Count - 1).Cells("PECBGSizeGT").Value = PECBGSizeT.Text
         PECBGDataGrid.Rows(PECBGDataGrid.Rows.Count - 1).Cells("PECBGNoofConductorGT").Value = PECBGNoOfConductorT.Value
@@ -206,8 +206,8 @@ Partial Public Class eDEarthingNetworkCalculationF
         ' stays on it. So the new blank row sits at SelectedRows(0).Index - 1. For example, with
         ' row 3 selected, the insert puts the new row at 3 and the selection moves to 4.
         PECBGDataGrid.Rows.Insert(PECBGDataGrid.SelectedRows(0).Index, 1)
-        PECBGDataGrid.Rows(PECBGDataGrid.SelectedRows(0).Index - 1).Cells("PECBGMaterialShapeGT").Value = PECBGMaterialShapeT.SelectedItem.ToString.ToString
-        PECBGDataGrid.Rows(PECBGDataGrid.SelectedRows(0).Index - 1).Cells("PECBGMaterialGT").Value = PECBGMaterialT.SelectedItem.ToString.ToString
+        PECBGDataGrid.Rows(PECBGDataGrid.SelectedRows(0).Index - 1).Cells("PECBGMaterialShapeGT").Value = PECBGMaterialShapeT.SelectedItem.ToString
+        PECBGDataGrid.Rows(PECBGDataGrid.SelectedRows(0).Index - 1).Cells("PECBGMaterialGT").Value = PECBGMaterialT.SelectedItem.ToString
         PECBGDataGrid.Rows(PECBGDataGrid.SelectedRows(0).Index - 1).Cells("PECBGBuriedLengthGT").Value = PECBGBurriedLengthT.Value
         PECBGDataGrid.Rows(PECBGDataGrid.SelectedRows(0).Index - 1).Cells("PECBGSizeGT").Value = PECBGSizeT.Text
         PECBGDataGrid.Rows(PECBGDataGrid.SelectedRows(0).Index - 1).Cells("PECBGNoofConductorGT").Value = PECBGNoOfConductorT.Value
@@ -254,7 +254,7 @@ Partial Public Class eDEarthingNetworkCalculationF
         ' quantity fields keep whatever values they last held.
         If PECBGMaterialShapeT.Text = "STRIP" Then
             For i = 0 To dradaRioLibraryDataSet.Tables("ES Earthing Data").Rows.Count - 1
-                If dradaRioLibraryDataSet.Tables("ES Earthing Data").Rows(i).Item("Conductor Shape") = "STRIP" And PECBGSizeT.SelectedItem.ToString.ToString = dradaRioLibraryDataSet.Tables("ES Earthing Data").Rows(i).Item("Conductor Size") Then
+                If dradaRioLibraryDataSet.Tables("ES Earthing Data").Rows(i).Item("Conductor Shape") = "STRIP" And PECBGSizeT.SelectedItem.ToString = dradaRioLibraryDataSet.Tables("ES Earthing Data").Rows(i).Item("Conductor Size") Then
                     STRIPLT = PECBGBurriedLengthT.Value
                     STRIPWT = dradaRioLibraryDataSet.Tables("ES Earthing Data").Rows(i).Item("Width Of Conductor (mm)")
                     STRIPTT = dradaRioLibraryDataSet.Tables("ES Earthing Data").Rows(i).Item("Thickness Of Conductor (mm)")
@@ -271,7 +271,7 @@ Partial Public Class eDEarthingNetworkCalculationF
             PECBGDataGrid.Rows(eDRow).Cells("PECBGHeatDissipaAreaGT").Value = STRIPHDAT
         Else
             For i = 0 To dradaRioLibraryDataSet.Tables("ES Earthing Data").Rows.Count - 1
-                If PECBGSizeT.SelectedItem.ToString.ToString = dradaRioLibraryDataSet.Tables("ES Earthing Data").Rows(i).Item("Conductor Size") Then
+                If PECBGSizeT.SelectedItem.ToString = dradaRioLibraryDataSet.Tables("ES Earthing Data").Rows(i).Item("Conductor Size") Then
                     OCONDLT = PECBGBurriedLengthT.Value
                     OCONDAreaT = dradaRioLibraryDataSet.Tables("ES Earthing Data").Rows(i).Item("Cross Section Area (sq mm)")
                     OCONDQtyT = PECBGNoOfConductorT.Value

@@ -123,7 +123,7 @@ Partial Public Class eDGridEarthingIEEE802013F
     ''' calculation.
     ''' </summary>
     Private Sub eDFromChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If Not CType(ResultB, ButtonSpecAny).Visible Then CType(ResultB, ButtonSpecAny).Visible = True
+        If Not ResultB.Visible Then ResultB.Visible = True
         Me.TextExtra = "*"
         Me.ResultsTabT.Enabled = False
         Me.SavedTabT.Enabled = False
