@@ -84,8 +84,7 @@ Partial Public Class eDGridEarthingIEEE802013F
     Private Sub GridConductorShapeT_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles GridConductorShapeT.SelectionChangeCommitted
         ' If no row matches the shape, the size list keeps its previous items.
         dradaRioRecordRow = dradaRioLibraryDataSet.Tables("ES Earthing Data").Select("[Conductor Shape]='" & GridConductorShapeT.Text & "'")
-        Dim eDRecordCount As Integer = dradaRioRecordRow.Count
-        If eDRecordCount > 0 Then
+        If dradaRioRecordRow.Count > 0 Then
             SelectedConductorSizeT.Items.Clear()
             dradaRioGetDistinctTableColumnData(SelectedConductorSizeT, dradaRioRecordRow.CopyToDataTable, "Conductor size")
             SelectedConductorSizeT.SelectedIndex = 0
@@ -417,8 +416,7 @@ Partial Public Class eDGridEarthingIEEE802013F
     Private Sub MTypeT_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles MTypeT.SelectionChangeCommitted
         ' Only the first matching material row is used.
         dradaRioRecordRow = dradaRioLibraryDataSet.Tables("ES IEEE80 Material Constants").Select("[Earthing Conductor Material]='" & MTypeT.SelectedItem.ToString & "'")
-        Dim eDRecordCount As Integer = dradaRioRecordRow.Count
-        If eDRecordCount > 0 Then
+        If dradaRioRecordRow.Count > 0 Then
             MReferenceTemperatureT.Value = dradaRioRecordRow(0).Item("Reference temp (°C)")
             MResistivityT.Value = dradaRioRecordRow(0).Item("RAWr 20 Deg C (microOhm-cm)")
             MMAxMaterialTempT.Value = dradaRioRecordRow(0).Item("Fusing Temperature Tm (°C)")

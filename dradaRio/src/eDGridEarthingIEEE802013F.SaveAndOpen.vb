@@ -247,14 +247,11 @@ Partial Public Class eDGridEarthingIEEE802013F
         ' without clearing would duplicate the list.
         SavedDataGridT.Rows.Clear()
 
-        Dim eDDT = dradaRioProjectToolsDataSet.Tables("Grid Earthing Design IEEE:80")
         ' Passing True keeps only distinct combinations of these four columns. Two rows with the
         ' same Design ID but a different revision therefore both appear in the list.
-        eDDataTable = eDDT.DefaultView.ToTable(True, "Design ID", "Project Name", "Revision No", "Revision Date")
+        eDDataTable = dradaRioProjectToolsDataSet.Tables("Grid Earthing Design IEEE:80").DefaultView.ToTable(True, "Design ID", "Project Name", "Revision No", "Revision Date")
         ' With no saved designs this is -1, so the loop below adds nothing.
-        Dim NoRows As Integer = eDDataTable.Rows.Count - 1
-
-        For i As Integer = 0 To NoRows
+        For i As Integer = 0 To eDDataTable.Rows.Count - 1
             SavedDataGridT.Rows.Add()
             ' The row header shows a 1-based position, for example 1, 2, 3 for the first three
             ' designs.
