@@ -13,9 +13,9 @@ Partial Public Class eDNeutral_IS3043F
         ' Rnd() is in [0,1), so this yields a three-digit suffix from 100 to 999; Design ID "T1"
         ' with 472 becomes "T1472".
         Randomize()
-        Dim A As Integer = CInt(Int((900 * Rnd()) + 100))
-        Do While dradaRioProjectToolsDataSet.Tables("Neutral Earthing Conductor Sizing IS:3043").Select("[Design ID]=" & "'" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & A & "'").Length > 0
-            A = CInt(Int((900 * Rnd()) + 100))
+        Dim eDCopySuffix As Integer = CInt(Int((900 * Rnd()) + 100))
+        Do While dradaRioProjectToolsDataSet.Tables("Neutral Earthing Conductor Sizing IS:3043").Select("[Design ID]=" & "'" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & eDCopySuffix & "'").Length > 0
+            eDCopySuffix = CInt(Int((900 * Rnd()) + 100))
         Loop
 
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) <> Windows.Forms.DialogResult.Yes Then Return
@@ -26,7 +26,7 @@ Partial Public Class eDNeutral_IS3043F
         dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Neutral Earthing Conductor Sizing IS:3043").Select("[Design ID]=" & "'" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")(0).ItemArray.ToArray
         ' The ID is replaced only after the copy, so the copy gets its own ID instead of keeping
         ' the source's.
-        dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & A
+        dradaRioRecordRow(0).Item("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDCopySuffix
 
         eDProjectCalculationRetrieve()
 
