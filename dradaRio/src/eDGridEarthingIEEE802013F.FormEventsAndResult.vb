@@ -35,7 +35,7 @@ Partial Public Class eDGridEarthingIEEE802013F
     ''' TextExtra "*" marks unsaved edits. Tag tells the caller how the window closed, and
     ''' cancelling keeps the form open.
     ''' </summary>
-    Private Sub eDGridEarthingIEEE802000F_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub eDGridEarthingIEEE802013F_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Me.TextExtra = "*" Then
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(4), "Close Calculation Window Without Saving?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = Windows.Forms.DialogResult.Yes Then
                 Me.Tag = "Close Without Saving"
