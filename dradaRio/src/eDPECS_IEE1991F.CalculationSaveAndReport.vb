@@ -268,9 +268,9 @@ x:          ''Auto Selection Calculation Complete Here .....
         ' Rnd() is in [0, 1), so the suffix is 100 to 999. Example: Rnd 0.5 gives 550, and ID "D1"
         ' becomes "D1550".
         Randomize()
-        Dim CopyIDSuffix As Integer = Int((900 * Rnd()) + 100)
-        Do While dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & CopyIDSuffix & "'").Length > 0
-            CopyIDSuffix = Int((900 * Rnd()) + 100)
+        Dim eDCopySuffix As Integer = Int((900 * Rnd()) + 100)
+        Do While dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & eDCopySuffix & "'").Length > 0
+            eDCopySuffix = Int((900 * Rnd()) + 100)
         Loop
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) <> DialogResult.Yes Then Exit Sub
         dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE").Rows.Add()}
@@ -278,7 +278,7 @@ x:          ''Auto Selection Calculation Complete Here .....
         ' source row. Copying the ItemArray also copies the source Design ID, which is why the
         ' rename must follow.
         dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEE").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")(0).ItemArray.ToArray
-        dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & CopyIDSuffix
+        dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDCopySuffix
         eDProjectCalculationRetrieve()
         Tag = "Data Modified"
     End Sub

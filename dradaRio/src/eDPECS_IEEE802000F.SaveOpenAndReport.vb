@@ -118,9 +118,9 @@ Partial Public Class eDPECS_IEEE802000F
             ' Rnd() is in [0,1), so 900*Rnd()+100 is in [100,1000) and Int gives 100–999. For
             ' example, Rnd()=0.5 gives 550.
             Randomize()
-            Dim CopyIDSuffix As Integer = Int((999 - 100 + 1) * Rnd() + 100)
-            Do While dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & CopyIDSuffix & "'").Length > 0
-                CopyIDSuffix = Int((999 - 100 + 1) * Rnd() + 100)
+            Dim eDCopySuffix As Integer = Int((999 - 100 + 1) * Rnd() + 100)
+            Do While dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & eDCopySuffix & "'").Length > 0
+                eDCopySuffix = Int((999 - 100 + 1) * Rnd() + 100)
             Loop
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, Nothing) = Windows.Forms.DialogResult.Yes Then
                 dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80").Rows.Add}
@@ -128,7 +128,7 @@ Partial Public Class eDPECS_IEEE802000F
                 ' let the copied array overwrite the new ID.
                 dradaRioRecordRow(0).ItemArray = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IEEE:80").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & "'")(0).ItemArray.ToArray
                 ' The suffix is appended to the text, e.g. "PEC1" with 550 becomes "PEC1550".
-                dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & CopyIDSuffix
+                dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDCopySuffix
                 eDProjectCalculationRetrieve()
                 Tag = "Data Modified"
             End If
