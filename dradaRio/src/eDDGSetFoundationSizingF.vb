@@ -1,7 +1,7 @@
 Partial Public Class eDDGSetFoundationSizingF
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
-    Private Sub eDEquipmentFoundationSizeF_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub eDDGSetFoundationSizingF_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Text = "dradaRio - DG Set Foundation Sizing (" & dradaRioGlobals.dradaRioProjectName & ")"
 
@@ -147,7 +147,7 @@ Partial Public Class eDDGSetFoundationSizingF
     ''' for Saving" when the close is cancelled, otherwise "Modified" if Tag held "Data Modified" on
     ''' entry, else "Not Modified".
     ''' </summary>
-    Private Sub eDEquipmentFoundationSizingF_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub eDDGSetFoundationSizingF_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' A "*" in TextExtra marks unsaved changes in this window.
         If Me.TextExtra = "*" Then
             ' Only a Yes answer lets the window close; any other result, including dismissing the
