@@ -7,7 +7,7 @@ Imports dradaRio.dradaRioGlobals
 Partial Public Class eDEquipmentFoundationSizingF
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
-    Private Sub eDEquipmentFoundationSizeF_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub eDEquipmentFoundationSizingF_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = "dradaRio - Equipment Foundation Size (" & dradaRioProjectName & ")"
         ' When opened as a tools shortcut, the save and retrieve tabs are hidden and eDSaveProject
         ' is shown in their place.
