@@ -59,64 +59,64 @@ Partial Public Class eDCableSelectionLVF
             ' The header fields come from the first row of this table. At least one saved
             ' calculation must exist, because the only check is the grid selection test at the
             ' top.
-            Dim eDCanvasT As DataTable = dradaRioProjectToolsDataSet.Tables("Cable Selection - LV System")
+            Dim eDSourceTable As DataTable = dradaRioProjectToolsDataSet.Tables("Cable Selection - LV System")
 
             dradaRioReportExcelCellWrite("CableSummary-Technical", "A1", "Licensee : " & dradaRioLicenseeName)
             dradaRioReportExcelCellWrite("CableSummary-Technical", "A2", "Phone : " & dradaRioContactNo)
             dradaRioReportExcelCellWrite("CableSummary-Technical", "D2", "email : " & dradaRioEmailID)
-            dradaRioReportExcelCellWrite("CableSummary-Technical", "A3", "Project : " & eDCanvasT.Rows(0)("Project Name"))
-            dradaRioReportExcelCellWrite("CableSummary-Technical", "A5", "Design ID : " & eDCanvasT.Rows(0)("Design ID"))
-            dradaRioReportExcelCellWrite("CableSummary-Technical", "Q5", "Designed By : " & eDCanvasT.Rows(0)("Design By"))
-            dradaRioReportExcelCellWrite("CableSummary-Technical", "A6", "Revision No : " & eDCanvasT.Rows(0)("Revision No"))
-            dradaRioReportExcelCellWrite("CableSummary-Technical", "Q6", "Revision Date : " & eDCanvasT.Rows(0)("Revision Date"))
+            dradaRioReportExcelCellWrite("CableSummary-Technical", "A3", "Project : " & eDSourceTable.Rows(0)("Project Name"))
+            dradaRioReportExcelCellWrite("CableSummary-Technical", "A5", "Design ID : " & eDSourceTable.Rows(0)("Design ID"))
+            dradaRioReportExcelCellWrite("CableSummary-Technical", "Q5", "Designed By : " & eDSourceTable.Rows(0)("Design By"))
+            dradaRioReportExcelCellWrite("CableSummary-Technical", "A6", "Revision No : " & eDSourceTable.Rows(0)("Revision No"))
+            dradaRioReportExcelCellWrite("CableSummary-Technical", "Q6", "Revision Date : " & eDSourceTable.Rows(0)("Revision Date"))
 
             ' Rows 1 to 8 of the template hold the header, so data starts at row 9. Record index
             ' 2, for example, lands on row 11 and is numbered 3 in column A.
             eDCellNo = 9
             ' Every saved calculation in the table is exported, not only the row selected in the
             ' grid.
-            For eDRecordNo = 0 To eDCanvasT.Rows.Count - 1
+            For eDRecordNo = 0 To eDSourceTable.Rows.Count - 1
                 dradaRioReportExcelCellWrite("CableSummary-Technical", "A" & eDCellNo.ToString, CStr(eDRecordNo + 1))
-                dradaRioReportExcelCellWrite("CableSummary-Technical", "B" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("From Location"))
-                dradaRioReportExcelCellWrite("CableSummary-Technical", "C" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("To Location"))
-                dradaRioReportExcelCellWrite("CableSummary-Technical", "D" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("Cable Length"))
-                dradaRioReportExcelCellWrite("CableSummary-Technical", "E" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("Operating  Load"))
-                dradaRioReportExcelCellWrite("CableSummary-Technical", "F" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("Operating  Load Unit"))
-                dradaRioReportExcelCellWrite("CableSummary-Technical", "G" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("Operating Voltage"))
-                dradaRioReportExcelCellWrite("CableSummary-Technical", "H" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("Installation Method"))
-                dradaRioReportExcelCellWrite("CableSummary-Technical", "I" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("Selected DF"))
-                dradaRioReportExcelCellWrite("CableSummary-Technical", "J" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("Operating PF"))
+                dradaRioReportExcelCellWrite("CableSummary-Technical", "B" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("From Location"))
+                dradaRioReportExcelCellWrite("CableSummary-Technical", "C" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("To Location"))
+                dradaRioReportExcelCellWrite("CableSummary-Technical", "D" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("Cable Length"))
+                dradaRioReportExcelCellWrite("CableSummary-Technical", "E" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("Operating  Load"))
+                dradaRioReportExcelCellWrite("CableSummary-Technical", "F" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("Operating  Load Unit"))
+                dradaRioReportExcelCellWrite("CableSummary-Technical", "G" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("Operating Voltage"))
+                dradaRioReportExcelCellWrite("CableSummary-Technical", "H" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("Installation Method"))
+                dradaRioReportExcelCellWrite("CableSummary-Technical", "I" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("Selected DF"))
+                dradaRioReportExcelCellWrite("CableSummary-Technical", "J" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("Operating PF"))
                 ' Currents are rounded to 2 decimals, while voltage drop and actual short circuit
                 ' current use 3.
-                dradaRioReportExcelCellWrite("CableSummary-Technical", "K" & eDCellNo.ToString, Math.Round(eDCanvasT.Rows(eDRecordNo)("Resulting Full Load Current"), 2))
-                dradaRioReportExcelCellWrite("CableSummary-Technical", "L" & eDCellNo.ToString, Math.Round(eDCanvasT.Rows(eDRecordNo)("Resulting Over All Derated Current"), 2))
+                dradaRioReportExcelCellWrite("CableSummary-Technical", "K" & eDCellNo.ToString, Math.Round(eDSourceTable.Rows(eDRecordNo)("Resulting Full Load Current"), 2))
+                dradaRioReportExcelCellWrite("CableSummary-Technical", "L" & eDCellNo.ToString, Math.Round(eDSourceTable.Rows(eDRecordNo)("Resulting Over All Derated Current"), 2))
 
                 ' The rating written to column M matches the installation method. Any value other
                 ' than exactly "Ground", "Duct" or "Air" leaves column M blank for that row.
-                If eDCanvasT.Rows(eDRecordNo)("Installation Method") = "Ground" Then
-                    dradaRioReportExcelCellWrite("CableSummary-Technical", "M" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("Resulting Current Rating in Ground"))
-                ElseIf eDCanvasT.Rows(eDRecordNo)("Installation Method") = "Duct" Then
-                    dradaRioReportExcelCellWrite("CableSummary-Technical", "M" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("Resulting Current Rating in Duct"))
-                ElseIf eDCanvasT.Rows(eDRecordNo)("Installation Method") = "Air" Then
-                    dradaRioReportExcelCellWrite("CableSummary-Technical", "M" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("Resulting Current Rating in Air"))
+                If eDSourceTable.Rows(eDRecordNo)("Installation Method") = "Ground" Then
+                    dradaRioReportExcelCellWrite("CableSummary-Technical", "M" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("Resulting Current Rating in Ground"))
+                ElseIf eDSourceTable.Rows(eDRecordNo)("Installation Method") = "Duct" Then
+                    dradaRioReportExcelCellWrite("CableSummary-Technical", "M" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("Resulting Current Rating in Duct"))
+                ElseIf eDSourceTable.Rows(eDRecordNo)("Installation Method") = "Air" Then
+                    dradaRioReportExcelCellWrite("CableSummary-Technical", "M" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("Resulting Current Rating in Air"))
                 End If
 
-                dradaRioReportExcelCellWrite("CableSummary-Technical", "N" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("Nominal Voltage Drop Limit"))
-                dradaRioReportExcelCellWrite("CableSummary-Technical", "O" & eDCellNo.ToString, Math.Round(eDCanvasT.Rows(eDRecordNo)("Resulting Nominal Voltage Drop"), 3))
-                dradaRioReportExcelCellWrite("CableSummary-Technical", "P" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("Short Circuit Current"))
-                dradaRioReportExcelCellWrite("CableSummary-Technical", "Q" & eDCellNo.ToString, Math.Round(eDCanvasT.Rows(eDRecordNo)("Resulting Actual Short Circuit Current"), 3))
-                dradaRioReportExcelCellWrite("CableSummary-Technical", "R" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("Trip Time for Switchgear"))
+                dradaRioReportExcelCellWrite("CableSummary-Technical", "N" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("Nominal Voltage Drop Limit"))
+                dradaRioReportExcelCellWrite("CableSummary-Technical", "O" & eDCellNo.ToString, Math.Round(eDSourceTable.Rows(eDRecordNo)("Resulting Nominal Voltage Drop"), 3))
+                dradaRioReportExcelCellWrite("CableSummary-Technical", "P" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("Short Circuit Current"))
+                dradaRioReportExcelCellWrite("CableSummary-Technical", "Q" & eDCellNo.ToString, Math.Round(eDSourceTable.Rows(eDRecordNo)("Resulting Actual Short Circuit Current"), 3))
+                dradaRioReportExcelCellWrite("CableSummary-Technical", "R" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("Trip Time for Switchgear"))
                 ' For non-motor loads, columns S to Z are filled with placeholders, so no motor
                 ' column is left empty.
-                If eDCanvasT.Rows(eDRecordNo)("Motorised") = True Then
-                    dradaRioReportExcelCellWrite("CableSummary-Technical", "S" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("Motorised"))
-                    dradaRioReportExcelCellWrite("CableSummary-Technical", "T" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("Starter"))
-                    dradaRioReportExcelCellWrite("CableSummary-Technical", "U" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("Motor Efficiency"))
-                    dradaRioReportExcelCellWrite("CableSummary-Technical", "V" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("Load Factor"))
-                    dradaRioReportExcelCellWrite("CableSummary-Technical", "W" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("Starting PF"))
-                    dradaRioReportExcelCellWrite("CableSummary-Technical", "X" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("Inrush Current"))
-                    dradaRioReportExcelCellWrite("CableSummary-Technical", "Y" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("Starting Voltage Drop"))
-                    dradaRioReportExcelCellWrite("CableSummary-Technical", "Z" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("Resulting Starting Voltage Drop"))
+                If eDSourceTable.Rows(eDRecordNo)("Motorised") = True Then
+                    dradaRioReportExcelCellWrite("CableSummary-Technical", "S" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("Motorised"))
+                    dradaRioReportExcelCellWrite("CableSummary-Technical", "T" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("Starter"))
+                    dradaRioReportExcelCellWrite("CableSummary-Technical", "U" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("Motor Efficiency"))
+                    dradaRioReportExcelCellWrite("CableSummary-Technical", "V" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("Load Factor"))
+                    dradaRioReportExcelCellWrite("CableSummary-Technical", "W" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("Starting PF"))
+                    dradaRioReportExcelCellWrite("CableSummary-Technical", "X" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("Inrush Current"))
+                    dradaRioReportExcelCellWrite("CableSummary-Technical", "Y" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("Starting Voltage Drop"))
+                    dradaRioReportExcelCellWrite("CableSummary-Technical", "Z" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("Resulting Starting Voltage Drop"))
                 Else
                     dradaRioReportExcelCellWrite("CableSummary-Technical", "S" & eDCellNo.ToString, "Non-Motorised")
                     dradaRioReportExcelCellWrite("CableSummary-Technical", "T" & eDCellNo.ToString, "N.A.")
@@ -128,22 +128,22 @@ Partial Public Class eDCableSelectionLVF
                     dradaRioReportExcelCellWrite("CableSummary-Technical", "Z" & eDCellNo.ToString, "N.A.")
                 End If
                 ' The unit is appended as text, so these cells hold strings rather than numbers.
-                dradaRioReportExcelCellWrite("CableSummary-Technical", "AA" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("Resulting No of Cables (Selection)") & " No")
-                dradaRioReportExcelCellWrite("CableSummary-Technical", "AB" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("Cores"))
-                dradaRioReportExcelCellWrite("CableSummary-Technical", "AC" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("Resulting Cable Size (Selection)") & " mm²")
-                dradaRioReportExcelCellWrite("CableSummary-Technical", "AD" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("Phase Conductor Material"))
-                dradaRioReportExcelCellWrite("CableSummary-Technical", "AE" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("Insulation Type"))
-                dradaRioReportExcelCellWrite("CableSummary-Technical", "AF" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("Armour"))
-                dradaRioReportExcelCellWrite("CableSummary-Technical", "AG" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("System"))
+                dradaRioReportExcelCellWrite("CableSummary-Technical", "AA" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("Resulting No of Cables (Selection)") & " No")
+                dradaRioReportExcelCellWrite("CableSummary-Technical", "AB" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("Cores"))
+                dradaRioReportExcelCellWrite("CableSummary-Technical", "AC" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("Resulting Cable Size (Selection)") & " mm²")
+                dradaRioReportExcelCellWrite("CableSummary-Technical", "AD" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("Phase Conductor Material"))
+                dradaRioReportExcelCellWrite("CableSummary-Technical", "AE" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("Insulation Type"))
+                dradaRioReportExcelCellWrite("CableSummary-Technical", "AF" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("Armour"))
+                dradaRioReportExcelCellWrite("CableSummary-Technical", "AG" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("System"))
                 ' This builds a one-line cable description. For example, 2 cables, 4 cores and a
                 ' 95 size give "2No. 4X 95mm² ..." followed by material, insulation, armour, the
                 ' system in brackets and "Cable".
-                dradaRioReportExcelCellWrite("CableSummary-Technical", "AH" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("Resulting No of Cables (Selection)") & "No. " & eDCanvasT.Rows(eDRecordNo)("Cores") & "X " & eDCanvasT.Rows(eDRecordNo)("Resulting Cable Size (Selection)") & "mm² " & eDCanvasT.Rows(eDRecordNo)("Phase Conductor Material") & " " & eDCanvasT.Rows(eDRecordNo)("Insulation Type") & " " & eDCanvasT.Rows(eDRecordNo)("Armour") & "(" & eDCanvasT.Rows(eDRecordNo)("System") & ")" & "Cable")
-                dradaRioReportExcelCellWrite("CableSummary-Technical", "AI" & eDCellNo.ToString, eDCanvasT.Rows(eDRecordNo)("Remarks"))
+                dradaRioReportExcelCellWrite("CableSummary-Technical", "AH" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("Resulting No of Cables (Selection)") & "No. " & eDSourceTable.Rows(eDRecordNo)("Cores") & "X " & eDSourceTable.Rows(eDRecordNo)("Resulting Cable Size (Selection)") & "mm² " & eDSourceTable.Rows(eDRecordNo)("Phase Conductor Material") & " " & eDSourceTable.Rows(eDRecordNo)("Insulation Type") & " " & eDSourceTable.Rows(eDRecordNo)("Armour") & "(" & eDSourceTable.Rows(eDRecordNo)("System") & ")" & "Cable")
+                dradaRioReportExcelCellWrite("CableSummary-Technical", "AI" & eDCellNo.ToString, eDSourceTable.Rows(eDRecordNo)("Remarks"))
                 eDCellNo = eDCellNo + 1
             Next
 
-            eDCanvasT = Nothing
+            eDSourceTable = Nothing
             Finally
                 dradaRioReportXLSConnection.Close()
             End Try

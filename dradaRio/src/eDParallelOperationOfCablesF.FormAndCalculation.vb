@@ -147,7 +147,7 @@ Partial Public Class eDParallelOperationOfCablesF
 
 #Region "Form Close"
 
-    Private Sub eDCableSelectionLVF_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub eDParallelOperationOfCablesF_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
         ' "*" in TextExtra means unsaved work, and the user must confirm discarding it. Otherwise,
         ' Tag tells the caller whether any save happened while the window was open.
@@ -381,10 +381,10 @@ Partial Public Class eDParallelOperationOfCablesF
         ' The grid is cleared before rebuilding so repeated calls don't duplicate rows.
         SavedDataGridT.Rows.Clear()
         'Master Table for project data
-        Dim eDRow As DataTable = dradaRioProjectToolsDataSet.Tables("Parallel Operation Of Cables")
+        Dim eDSourceTable As DataTable = dradaRioProjectToolsDataSet.Tables("Parallel Operation Of Cables")
 
         'Filter out unique Saved project
-        eDDataTable = eDRow.DefaultView.ToTable(True, "Design ID", "Project Name", "Revision No", "Revision Date", "From Location", "To Location", "Phase Conductor Material", "Insulation Type")
+        eDDataTable = eDSourceTable.DefaultView.ToTable(True, "Design ID", "Project Name", "Revision No", "Revision Date", "From Location", "To Location", "Phase Conductor Material", "Insulation Type")
 
         'Add software data for retrieve grid
         For i As Integer = 0 To eDDataTable.Rows.Count - 1
@@ -403,7 +403,7 @@ Partial Public Class eDParallelOperationOfCablesF
 
         Next
 
-        eDRow = Nothing
+        eDSourceTable = Nothing
 
     End Sub
     ''' <summary>

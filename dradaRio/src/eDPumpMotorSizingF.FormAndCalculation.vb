@@ -11,7 +11,7 @@ Partial Public Class eDPumpMotorSizingF
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
     'Main Form Loading Events
-    Private Sub eDPumpMotorSizingCalculationF_Load(ByVal sender As System.Object, _
+    Private Sub eDPumpMotorSizingF_Load(ByVal sender As System.Object, _
                                                         ByVal e As System.EventArgs) Handles MyBase.Load
 
         'Form Name
@@ -167,7 +167,7 @@ Partial Public Class eDPumpMotorSizingF
     End Sub
 
     'Check Changes
-    Private Sub eDPumpMotorSizingCalculationF_FormClosing(ByVal sender As Object, _
+    Private Sub eDPumpMotorSizingF_FormClosing(ByVal sender As Object, _
                                                          ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' "*" means there are unsaved inputs or results. Answering No cancels the close and keeps

@@ -86,8 +86,8 @@ Partial Public Class eDWiringVoltageDropF
         End If
         ' An empty return means the dialog was cancelled. The chosen path is then read from
         ' eDMainF.eDOpenDlg.Tag, not from this return value.
-        Dim eDReportFolderPath As String = dradaRioOpenSaveDLG("*.xls", "New", "dradaRio Report (Excel) Files|", "dradaRio - Save To Excel File")
-        If eDReportFolderPath = "" Then Exit Sub
+        Dim eDReportFilePath As String = dradaRioOpenSaveDLG("*.xls", "New", "dradaRio Report (Excel) Files|", "dradaRio - Save To Excel File")
+        If eDReportFilePath = "" Then Exit Sub
         ' Both branches recreate the report from the embedded template. An existing file is
         ' deleted first, with a 500 ms pause, so the report never reuses the old file's contents.
         If IO.File.Exists(eDMainF.eDOpenDlg.Tag) Then
