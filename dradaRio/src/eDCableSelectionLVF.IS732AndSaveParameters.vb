@@ -46,10 +46,9 @@ Partial Public Class eDCableSelectionLVF
         ' reads TTIS1 together with the setting multiplier.
         ProtectiveSwitchgearRatingTTIS2.Value = ProtectiveSwitchgearRatingTTIS1.Value
 
-        Dim eDMethod As String = InstalationMethodT.Text
         ' Only the exact texts "Ground", "Duct" and "Air" match. Any other installation method
         ' leaves CurrentRatingTTIS1, and so CurrentRatingTTIS2, at the value from a previous run.
-        Select Case eDMethod
+        Select Case InstalationMethodT.Text
             Case "Ground"
 
                 CurrentRatingTTIS1.Value = CurrentRatingGroundTT.Value

@@ -207,8 +207,7 @@ Partial Public Class eDStreetLightCableSizingF
         SavedTabT.Enabled = False
         ResultsTabT.Enabled = False
 
-        Dim Grid01() As Control = {VoltDropForRoadLengthTT, VoltageT, SpanT, RoadLengthForVoltageDropTT, PreLoadT, PowerFactorT, FixtureWattT, FittingTypeT, ChockLossT}
-        If dradaRioInputValidityCheck(dradaRioErrorMsgHeader(3), "Null Paramter Is Not Allowed", Grid01) = False Then
+        If dradaRioInputValidityCheck(dradaRioErrorMsgHeader(3), "Null Paramter Is Not Allowed", New Control() {VoltDropForRoadLengthTT, VoltageT, SpanT, RoadLengthForVoltageDropTT, PreLoadT, PowerFactorT, FixtureWattT, FittingTypeT, ChockLossT}) = False Then
             Exit Sub
         End If
 
