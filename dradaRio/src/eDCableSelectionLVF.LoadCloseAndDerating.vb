@@ -203,7 +203,7 @@ Partial Public Class eDCableSelectionLVF
             eDFileStream = System.Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream("dradaRio.eD-CableLossCompare.xlsx")
             eDSpreadSheet.Load(eDFileStream, unvell.ReoGrid.IO.FileFormat.Excel2007)
             eDWorkSheet = eDSpreadSheet.CurrentWorksheet
-            eDWorkSheet.SetSettings(CType(196608L, unvell.ReoGrid.WorksheetSettings), False)
+            eDWorkSheet.SetSettings(unvell.ReoGrid.WorksheetSettings.View_ShowHeaders, False)
             eDWorkSheet.SetSettings(CType(393216L, unvell.ReoGrid.WorksheetSettings), False)
             eDWorkSheet.SetRows(28)
             eDWorkSheet.SetCols(7)
