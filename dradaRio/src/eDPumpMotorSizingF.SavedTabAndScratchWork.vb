@@ -67,8 +67,7 @@ Partial Public Class eDPumpMotorSizingF
 
         ' An empty return means the dialog was cancelled; the chosen path is then read from
         ' eDMainF.eDOpenDlg.Tag.
-        Dim ExcelFileToSave As String = dradaRioOpenSaveDLG("*.xls", "New", "dradaRio Report (Excel) Files|", "dradaRio - Save To Excel File")
-        If ExcelFileToSave = "" Then Exit Sub
+        If dradaRioOpenSaveDLG("*.xls", "New", "dradaRio Report (Excel) Files|", "dradaRio - Save To Excel File") = "" Then Exit Sub
 
         ' The report always starts from a fresh copy of the embedded template, replacing any file
         ' already at that path.
@@ -193,8 +192,7 @@ Partial Public Class eDPumpMotorSizingF
     ''' </summary>
     Private Sub eDOpenProject_Click(sender As Object, e As EventArgs) Handles eDOpenProject.Click
         Dim eDXMLDataSet As New DataSet
-        Dim XMLFile As String = dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation")
-        If XMLFile = "" Then Exit Sub
+        If dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "" Then Exit Sub
 
         Try
             Using XmlR As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)

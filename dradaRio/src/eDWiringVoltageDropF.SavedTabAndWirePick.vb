@@ -86,8 +86,7 @@ Partial Public Class eDWiringVoltageDropF
         End If
         ' An empty return means the dialog was cancelled. The chosen path is then read from
         ' eDMainF.eDOpenDlg.Tag, not from this return value.
-        Dim eDReportFilePath As String = dradaRioOpenSaveDLG("*.xls", "New", "dradaRio Report (Excel) Files|", "dradaRio - Save To Excel File")
-        If eDReportFilePath = "" Then Exit Sub
+        If dradaRioOpenSaveDLG("*.xls", "New", "dradaRio Report (Excel) Files|", "dradaRio - Save To Excel File") = "" Then Exit Sub
         ' Both branches recreate the report from the embedded template. An existing file is
         ' deleted first, with a 500 ms pause, so the report never reuses the old file's contents.
         If IO.File.Exists(eDMainF.eDOpenDlg.Tag) Then
@@ -281,8 +280,7 @@ Partial Public Class eDWiringVoltageDropF
 
     Private Sub eDOpenProject_Click(sender As Object, e As EventArgs) Handles eDOpenProject.Click
         Dim eDSavedData = New DataSet 'create a dataset
-        Dim eDOpenProjectPath As String = dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation")
-        If eDOpenProjectPath = "" Then Exit Sub
+        If dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "" Then Exit Sub
         Try
             Using eDXMLReader = New Xml.XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString) ' create an xmlreader 
             ' With no resolver, external DTDs and entities referenced by the file are not fetched.
