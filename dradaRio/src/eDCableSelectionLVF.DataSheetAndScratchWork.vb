@@ -133,24 +133,24 @@ Partial Public Class eDCableSelectionLVF
         eDCableDataFlyout.Close()
     End Sub
     Private Sub eDOpenProject_Click(sender As Object, e As EventArgs) Handles eDOpenProject.Click
-        Dim ProjectToolsDataSet As New DataSet
+        Dim eDScratchDataSet As New DataSet
 
         If dradaRioOpenSaveDLG("*.eDx", "Open", "dradaRio Project (Scratch Work) Files |", "dradaRio - Open Scratch Work Calculation") = "" Then Exit Sub
         Try
             ' The path was set by dradaRioOpenSaveDLG; an empty result already returned above.
-            Dim eDSchemeReader As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
+            Dim eDXMLReader As New XmlTextReader(eDMainF.eDOpenDlg.Tag.ToString)
             ' With no resolver, the reader does not fetch external DTDs or entities named in the
             ' file.
-            eDSchemeReader.XmlResolver = Nothing
+            eDXMLReader.XmlResolver = Nothing
             Try
-                ProjectToolsDataSet.ReadXml(eDSchemeReader)
+                eDScratchDataSet.ReadXml(eDXMLReader)
             Finally
-                eDSchemeReader.Close()
+                eDXMLReader.Close()
             End Try
             ' Only the first table is checked, and it must carry the table name that eDSaveProject
             ' writes. Only its first row is loaded.
-            If ProjectToolsDataSet.Tables(0).TableName = "Cable Selection - LV System" Then
-                eDOpenProjectParameters(ProjectToolsDataSet.Tables(0).Rows(0))
+            If eDScratchDataSet.Tables(0).TableName = "Cable Selection - LV System" Then
+                eDOpenProjectParameters(eDScratchDataSet.Tables(0).Rows(0))
             Else
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(6), "Selected File Is Not dradaRio Calculation File !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
                 Exit Sub
