@@ -65,20 +65,20 @@ Partial Public Class eDAreaExhaustFanCalculationF
     Private Sub eDFormChangedEvents()
         For Each eDControl As Control In dradaRioPopulateChildControlList(InputTabT)
             If TypeOf eDControl Is CheckBox Then
-                AddHandler DirectCast(eDControl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(eDControl, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDControl Is RadioButton Then
-                AddHandler DirectCast(eDControl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(eDControl, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDControl Is TextBox Then
-                AddHandler DirectCast(eDControl, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(eDControl, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDControl Is DevComponents.Editors.DoubleInput Then
-                AddHandler DirectCast(eDControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(eDControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDControl Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
-                AddHandler DirectCast(eDControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler DirectCast(eDControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
     End Sub
 
-    Private Sub eDFromChanged(sender As Object, e As EventArgs)
+    Private Sub eDFormChanged(sender As Object, e As EventArgs)
 
         ' Any edit on the input page marks the form unsaved and locks the Results and Saved tabs
         ' until Result is run again.

@@ -289,22 +289,22 @@ Partial Public Class eDAssortedEarthingCalculationF
 
         For Each eDPageTabI As Control In dradaRioPopulateChildControlList(InputTabT)
             If TypeOf (eDPageTabI) Is CheckBox Then
-                AddHandler DirectCast(eDPageTabI, CheckBox).CheckedChanged, AddressOf Me.eDFromChanged
+                AddHandler DirectCast(eDPageTabI, CheckBox).CheckedChanged, AddressOf Me.eDFormChanged
             ElseIf TypeOf (eDPageTabI) Is RadioButton Then
-                AddHandler DirectCast(eDPageTabI, RadioButton).CheckedChanged, AddressOf Me.eDFromChanged
+                AddHandler DirectCast(eDPageTabI, RadioButton).CheckedChanged, AddressOf Me.eDFormChanged
             ElseIf TypeOf (eDPageTabI) Is TextBox Then
-                AddHandler DirectCast(eDPageTabI, TextBox).TextChanged, AddressOf Me.eDFromChanged
+                AddHandler DirectCast(eDPageTabI, TextBox).TextChanged, AddressOf Me.eDFormChanged
             ElseIf TypeOf (eDPageTabI) Is DoubleInput Then
-                AddHandler DirectCast(eDPageTabI, DoubleInput).ValueChanged, AddressOf Me.eDFromChanged
+                AddHandler DirectCast(eDPageTabI, DoubleInput).ValueChanged, AddressOf Me.eDFormChanged
             ElseIf TypeOf (eDPageTabI) Is ComboBoxEx Then
                 ' SelectionChangeCommitted fires only on a user's choice, so setting an index from
                 ' code, such as RevisionNoT at load, does not count as a change.
-                AddHandler DirectCast(eDPageTabI, ComboBoxEx).SelectionChangeCommitted, AddressOf Me.eDFromChanged
+                AddHandler DirectCast(eDPageTabI, ComboBoxEx).SelectionChangeCommitted, AddressOf Me.eDFormChanged
             End If
         Next
     End Sub
 
-    Private Sub eDFromChanged(sender As Object, e As EventArgs)
+    Private Sub eDFormChanged(sender As Object, e As EventArgs)
 
         If ResultB.Visible = False Then ResultB.Visible = True
         TextExtra = "*"

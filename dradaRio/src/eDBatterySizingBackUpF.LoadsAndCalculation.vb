@@ -227,24 +227,24 @@ Partial Public Class eDBatterySizingBackUpF
 #Region "CALCULATION"
 
     Private Sub eDFormChangedEvents()
-        ' Hooks every input control under InputTabT to eDFromChanged. Calling this again would
+        ' Hooks every input control under InputTabT to eDFormChanged. Calling this again would
         ' attach the handler a second time.
         For Each eDControl As Control In dradaRioPopulateChildControlList(InputTabT)
             If TypeOf eDControl Is CheckBox Then
-                AddHandler CType(eDControl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(eDControl, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDControl Is RadioButton Then
-                AddHandler CType(eDControl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(eDControl, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDControl Is TextBox Then
-                AddHandler CType(eDControl, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler CType(eDControl, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDControl Is DevComponents.Editors.DoubleInput Then
-                AddHandler CType(eDControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler CType(eDControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDControl Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
-                AddHandler CType(eDControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler CType(eDControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
     End Sub
 
-    Private Sub eDFromChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub eDFormChanged(ByVal sender As Object, ByVal e As EventArgs)
         If ResultB.Visible = False Then
             ResultB.Visible = True
         End If

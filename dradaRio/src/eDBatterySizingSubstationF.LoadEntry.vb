@@ -34,7 +34,7 @@ Partial Public Class eDBatterySizingSubstationF
 
     Private Sub eDBatterySizingF_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
-        ' The "*" is set by eDFromChanged whenever an input changes, so it marks unsaved edits.
+        ' The "*" is set by eDFormChanged whenever an input changes, so it marks unsaved edits.
         If Me.TextExtra = "*" Then
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(4), "Close Calculation Window Without Saving?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = DialogResult.Yes Then
                 ' Tag carries the outcome of the close to whoever reads the form afterwards.
@@ -259,17 +259,17 @@ Partial Public Class eDBatterySizingSubstationF
 
         For Each EachControl In dradaRioPopulateChildControlList(Me.InputTabT)
             If TypeOf EachControl Is CheckBox Then
-                AddHandler CType(EachControl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(EachControl, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf (EachControl) Is RadioButton Then
-                AddHandler CType(EachControl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(EachControl, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf (EachControl) Is TextBox Then
-                AddHandler CType(EachControl, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler CType(EachControl, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf (EachControl) Is DevComponents.Editors.DoubleInput Then
-                AddHandler CType(EachControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler CType(EachControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf (EachControl) Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
                 ' SelectionChangeCommitted is raised only by a user selection, so setting the
                 ' combo box from code does not mark the form as changed.
-                AddHandler CType(EachControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler CType(EachControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
 
@@ -280,7 +280,7 @@ Partial Public Class eDBatterySizingSubstationF
     ''' the shown results stale, so the results and saved tabs stay disabled until they are enabled
     ''' again elsewhere.
     ''' </summary>
-    Private Sub eDFromChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub eDFormChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         ' The Result button is shown again in case another tab had hidden it.
         If Not (ResultB.Visible) Then
             ResultB.Visible = True

@@ -378,15 +378,15 @@ Partial Public Class eDBusbarSelectionF
 
         For Each eDControl As Control In dradaRioPopulateChildControlList(Me.InputTabT)
             If TypeOf (eDControl) Is CheckBox Then
-                AddHandler DirectCast(eDControl, CheckBox).CheckedChanged, AddressOf Me.eDFromChanged
+                AddHandler DirectCast(eDControl, CheckBox).CheckedChanged, AddressOf Me.eDFormChanged
             ElseIf TypeOf (eDControl) Is RadioButton Then
-                AddHandler DirectCast(eDControl, RadioButton).CheckedChanged, AddressOf Me.eDFromChanged
+                AddHandler DirectCast(eDControl, RadioButton).CheckedChanged, AddressOf Me.eDFormChanged
             ElseIf TypeOf (eDControl) Is TextBox Then
-                AddHandler DirectCast(eDControl, TextBox).TextChanged, AddressOf Me.eDFromChanged
+                AddHandler DirectCast(eDControl, TextBox).TextChanged, AddressOf Me.eDFormChanged
             ElseIf TypeOf (eDControl) Is DevComponents.Editors.DoubleInput Then
-                AddHandler DirectCast(eDControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf Me.eDFromChanged
+                AddHandler DirectCast(eDControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf Me.eDFormChanged
             ElseIf TypeOf (eDControl) Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
-                AddHandler DirectCast(eDControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf Me.eDFromChanged
+                AddHandler DirectCast(eDControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf Me.eDFormChanged
             End If
         Next
 
@@ -395,7 +395,7 @@ Partial Public Class eDBusbarSelectionF
     ''' Any input edit marks the form unsaved ("*" is what FormClosing checks). It also disables the
     ''' results and saved tabs, so output from earlier inputs cannot be viewed after a change.
     ''' </summary>
-    Private Sub eDFromChanged(sender As Object, e As System.EventArgs)
+    Private Sub eDFormChanged(sender As Object, e As System.EventArgs)
 
         If Me.ResultB.Visible = False Then
             Me.ResultB.Visible = True

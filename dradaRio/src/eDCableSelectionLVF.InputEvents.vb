@@ -198,23 +198,23 @@ Partial Public Class eDCableSelectionLVF
 
     ''' <summary>
     ''' Every input control on the input tab is wired to mark the results stale. AddHandler adds a
-    ''' new delegate on each call, so calling this more than once makes eDFromChanged run several
+    ''' new delegate on each call, so calling this more than once makes eDFormChanged run several
     ''' times per change. Control types not listed here never mark the results stale.
     ''' </summary>
     Private Sub eDFormChangedEvents()
         For Each ControlI As Control In dradaRioGlobals.dradaRioPopulateChildControlList(InputTabT)
             If TypeOf ControlI Is CheckBox Then
-                AddHandler DirectCast(ControlI, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(ControlI, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf ControlI Is RadioButton Then
-                AddHandler DirectCast(ControlI, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(ControlI, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf ControlI Is TextBox Then
-                AddHandler DirectCast(ControlI, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(ControlI, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf ControlI Is DoubleInput Then
-                AddHandler DirectCast(ControlI, DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(ControlI, DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf ControlI Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
                 ' Combo boxes use SelectionChangeCommitted, which fires only on user selection, so
                 ' text set in code, such as "NA", does not count as a change.
-                AddHandler DirectCast(ControlI, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler DirectCast(ControlI, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
     End Sub
@@ -222,7 +222,7 @@ Partial Public Class eDCableSelectionLVF
     ''' Marks the form dirty: an asterisk goes on the title, the result button is shown again, and
     ''' the results and saved tabs are locked until the next calculation.
     ''' </summary>
-    Private Sub eDFromChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub eDFormChanged(ByVal sender As Object, ByVal e As EventArgs)
         If Not (ResultB.Visible) Then
             ResultB.Visible = True
         End If

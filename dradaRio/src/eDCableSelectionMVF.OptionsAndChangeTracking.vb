@@ -13,7 +13,7 @@ Partial Public Class eDCableSelectionMVF
 
     ''' <summary>
     ''' The option buttons are not among the hooked controls, so each click handler locks the
-    ''' results and saved tabs itself. Unlike eDFromChanged, these handlers do not show ResultB or
+    ''' results and saved tabs itself. Unlike eDFormChanged, these handlers do not show ResultB or
     ''' set the edited mark.
     ''' </summary>
     Private Sub MotorisedCB_Click(sender As Object, e As EventArgs) Handles MotorisedCB.Click
@@ -87,24 +87,24 @@ Partial Public Class eDCableSelectionMVF
     Private Sub eDFormChangedEvents()
         ' Only CheckBox, RadioButton, TextBox, DoubleInput and ComboBoxEx controls under the input
         ' tab are hooked, so other control types never mark the form as edited. Each call adds the
-        ' handlers again, so calling this twice makes eDFromChanged run twice per change.
+        ' handlers again, so calling this twice makes eDFormChanged run twice per change.
         For Each Control As Control In dradaRioGlobals.dradaRioPopulateChildControlList(InputTabT)
             If TypeOf (Control) Is CheckBox Then
-                AddHandler DirectCast(Control, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(Control, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf (Control) Is RadioButton Then
-                AddHandler DirectCast(Control, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(Control, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf (Control) Is TextBox Then
-                AddHandler DirectCast(Control, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(Control, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf (Control) Is DoubleInput Then
-                AddHandler DirectCast(Control, DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(Control, DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf (Control) Is ComboBoxEx Then
                 ' SelectionChangeCommitted fires only when the user picks an item, so setting the
                 ' selection in code does not mark the form as edited.
-                AddHandler DirectCast(Control, ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler DirectCast(Control, ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
     End Sub
-    Private Sub eDFromChanged(sender As Object, e As EventArgs)
+    Private Sub eDFormChanged(sender As Object, e As EventArgs)
         If ResultB.Visible = False Then
             ResultB.Visible = True
         End If

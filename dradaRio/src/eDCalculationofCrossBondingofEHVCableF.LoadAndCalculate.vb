@@ -198,17 +198,17 @@ Partial Public Class eDCalculationofCrossBondingofEHVCableF
         ' values without raising the unsaved mark.
         For Each eDControl As Control In dradaRioPopulateChildControlList(Me.InputTabT)
             If TypeOf eDControl Is CheckBox Then
-                AddHandler CType(eDControl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(eDControl, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDControl Is RadioButton Then
-                AddHandler CType(eDControl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(eDControl, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDControl Is TextBox Then
-                AddHandler CType(eDControl, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler CType(eDControl, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDControl Is DevComponents.Editors.DoubleInput Then
-                AddHandler CType(eDControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler CType(eDControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDControl Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
                 ' SelectionChangeCommitted fires only on a user choice, so SelectedIndex
                 ' assignments made from code do not mark the form as changed.
-                AddHandler CType(eDControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler CType(eDControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
     End Sub
@@ -216,7 +216,7 @@ Partial Public Class eDCalculationofCrossBondingofEHVCableF
     ''' Any edit disables the results and save tabs, so results are never shown or saved against
     ''' inputs they were not computed from.
     ''' </summary>
-    Private Sub eDFromChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub eDFormChanged(ByVal sender As Object, ByVal e As EventArgs)
         If Me.ResultB.Visible = False Then Me.ResultB.Visible = True
         Me.TextExtra = "*"
         Me.ResultsTabT.Enabled = False

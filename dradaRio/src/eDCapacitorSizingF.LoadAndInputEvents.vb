@@ -195,7 +195,7 @@ Partial Public Class eDCapacitorSizingF
     Private Sub eDCapacitorSizingF_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Dim Replies As DialogResult
 
-        ' TextExtra "*" is the unsaved-changes flag set by eDFromChanged.
+        ' TextExtra "*" is the unsaved-changes flag set by eDFormChanged.
         If TextExtra = "*" Then
             Replies = dradaRioTaskDLG(dradaRioErrorMsgHeader(4), "Close Calculation Window Without Saving?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
             If Replies = DialogResult.Yes Then
@@ -289,17 +289,17 @@ Partial Public Class eDCapacitorSizingF
             ' Only these control types flag edits; other types are not watched. Each call adds
             ' another handler, so call this once per form.
             If TypeOf ctrl Is CheckBox Then
-                AddHandler DirectCast(ctrl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(ctrl, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf ctrl Is RadioButton Then
-                AddHandler DirectCast(ctrl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(ctrl, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf ctrl Is TextBox Then
-                AddHandler DirectCast(ctrl, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(ctrl, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf ctrl Is DoubleInput Then
-                AddHandler DirectCast(ctrl, DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(ctrl, DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf ctrl Is ComboBoxEx Then
                 ' Combos use SelectionChangeCommitted, so selections made in code never mark the
                 ' form as modified.
-                AddHandler DirectCast(ctrl, ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler DirectCast(ctrl, ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
     End Sub
@@ -308,7 +308,7 @@ Partial Public Class eDCapacitorSizingF
     ''' Any edit invalidates earlier results. The Results and Saved tabs stay disabled and the
     ''' calculate button is shown until results are produced again.
     ''' </summary>
-    Private Sub eDFromChanged(sender As Object, e As EventArgs)
+    Private Sub eDFormChanged(sender As Object, e As EventArgs)
         If ResultB.Visible = False Then ResultB.Visible = True
         TextExtra = "*"
         ResultsTabT.Enabled = False

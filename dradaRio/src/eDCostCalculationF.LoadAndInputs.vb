@@ -206,22 +206,22 @@ Partial Public Class eDCostCalculationF
         eDFormChangedControlList = dradaRioGlobals.dradaRioPopulateChildControlList(InputTabT)
         For Each eDFormChangedItem As Control In eDFormChangedControlList
             If TypeOf eDFormChangedItem Is CheckBox Then
-                AddHandler CType(eDFormChangedItem, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(eDFormChangedItem, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDFormChangedItem Is RadioButton Then
-                AddHandler CType(eDFormChangedItem, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(eDFormChangedItem, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDFormChangedItem Is TextBox Then
-                AddHandler CType(eDFormChangedItem, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler CType(eDFormChangedItem, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDFormChangedItem Is DoubleInput Then
-                AddHandler CType(eDFormChangedItem, DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler CType(eDFormChangedItem, DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDFormChangedItem Is ComboBoxEx Then
                 ' SelectionChangeCommitted fires only on user picks, so code that sets
                 ' SelectedIndex, such as the designation reset after a shape change, does not mark
                 ' the form changed.
-                AddHandler CType(eDFormChangedItem, ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler CType(eDFormChangedItem, ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
     End Sub
-    Private Sub eDFromChanged(sender As Object, e As EventArgs)
+    Private Sub eDFormChanged(sender As Object, e As EventArgs)
         ' Shows ResultB even on tabs where the tab change handler hides it.
         If ResultB.Visible = False Then
             ResultB.Visible = True

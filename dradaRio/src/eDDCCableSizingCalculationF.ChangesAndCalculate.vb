@@ -97,15 +97,15 @@ Partial Public Class eDDCCableSizingCalculationF
     Private Sub eDFormChangedEvents()
         For Each eDCtrl As Control In dradaRioGlobals.dradaRioPopulateChildControlList(Me.InputTabT)
             If TypeOf eDCtrl Is CheckBox Then
-                AddHandler DirectCast(eDCtrl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(eDCtrl, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDCtrl Is RadioButton Then
-                AddHandler DirectCast(eDCtrl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(eDCtrl, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDCtrl Is TextBox Then
-                AddHandler DirectCast(eDCtrl, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(eDCtrl, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDCtrl Is DoubleInput Then
-                AddHandler DirectCast(eDCtrl, DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(eDCtrl, DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDCtrl Is ComboBoxEx Then
-                AddHandler DirectCast(eDCtrl, ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler DirectCast(eDCtrl, ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
     End Sub
@@ -113,7 +113,7 @@ Partial Public Class eDDCCableSizingCalculationF
     ''' Any edit to an input marks the form unsaved and locks the Results and Saved tabs, so results
     ''' from earlier inputs cannot be viewed or saved.
     ''' </summary>
-    Private Sub eDFromChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub eDFormChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         If Not ResultB.Visible Then ResultB.Visible = True
         Me.TextExtra = "*"
         Me.ResultsTabT.Enabled = False

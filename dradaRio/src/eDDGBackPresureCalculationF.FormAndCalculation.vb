@@ -133,22 +133,22 @@ Partial Public Class eDDGBackPresureCalculationF
         'Change event handler depending on state of widget
         For Each ctrl As Control In dradaRioPopulateChildControlList(InputTabT)
             If TypeOf ctrl Is CheckBox Then
-                AddHandler CType(ctrl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(ctrl, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf ctrl Is RadioButton Then
-                AddHandler CType(ctrl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(ctrl, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf ctrl Is TextBox Then
-                AddHandler CType(ctrl, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler CType(ctrl, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf ctrl Is DevComponents.Editors.DoubleInput Then
-                AddHandler CType(ctrl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler CType(ctrl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf ctrl Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
-                AddHandler CType(ctrl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler CType(ctrl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
     End Sub
     ''' <summary>
     ''' Any edit invalidates the shown results. Saving stays disabled until Result is run again.
     ''' </summary>
-    Private Sub eDFromChanged(sender As Object, e As EventArgs)
+    Private Sub eDFormChanged(sender As Object, e As EventArgs)
 
         If ResultB.Visible = False Then
             ResultB.Visible = True

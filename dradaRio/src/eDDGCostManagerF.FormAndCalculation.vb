@@ -171,20 +171,20 @@ Partial Public Class eDDGCostManagerF
         ' fire on any set, including a project reload.
         For Each eDControl As Control In dradaRioGlobals.dradaRioPopulateChildControlList(InputTabT)
             If TypeOf eDControl Is CheckBox Then
-                AddHandler CType(eDControl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(eDControl, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDControl Is RadioButton Then
-                AddHandler CType(eDControl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(eDControl, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDControl Is TextBox Then
-                AddHandler CType(eDControl, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler CType(eDControl, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDControl Is DevComponents.Editors.DoubleInput Then
-                AddHandler CType(eDControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler CType(eDControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDControl Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
-                AddHandler CType(eDControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler CType(eDControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
     End Sub
 
-    Private Sub eDFromChanged(sender As Object, e As EventArgs)
+    Private Sub eDFormChanged(sender As Object, e As EventArgs)
         ' Any input edit makes the shown results stale, so the Results and Saved tabs stay
         ' disabled until the calculation is run again.
         If ResultB.Visible = False Then

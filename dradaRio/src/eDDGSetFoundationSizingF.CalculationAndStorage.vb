@@ -33,15 +33,15 @@ Partial Public Class eDDGSetFoundationSizingF
     Private Sub eDFormChangedEvents()
         For Each dradaRioCheck In dradaRioPopulateChildControlList(InputTabT)
             If TypeOf dradaRioCheck Is CheckBox Then
-                AddHandler DirectCast(dradaRioCheck, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(dradaRioCheck, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf dradaRioCheck Is RadioButton Then
-                AddHandler DirectCast(dradaRioCheck, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(dradaRioCheck, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf dradaRioCheck Is TextBox Then
-                AddHandler DirectCast(dradaRioCheck, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(dradaRioCheck, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf dradaRioCheck Is DevComponents.Editors.DoubleInput Then
-                AddHandler DirectCast(dradaRioCheck, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(dradaRioCheck, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf dradaRioCheck Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
-                AddHandler DirectCast(dradaRioCheck, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler DirectCast(dradaRioCheck, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
     End Sub
@@ -50,7 +50,7 @@ Partial Public Class eDDGSetFoundationSizingF
     ''' Any edit on the input page marks the form modified with "*". It also hides the results and
     ''' saved tabs until the results button is used again.
     ''' </summary>
-    Private Sub eDFromChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub eDFormChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         If Not ResultB.Visible Then ResultB.Visible = True
         Me.TextExtra = "*"
         ResultsTabT.Enabled = False
@@ -264,7 +264,7 @@ Partial Public Class eDDGSetFoundationSizingF
         End If
         Me.TextExtra = ""
         eDTabControl.SelectedIndex = 0
-        ' Setting input values above can raise eDFromChanged, which disables these tabs. They are
+        ' Setting input values above can raise eDFormChanged, which disables these tabs. They are
         ' re-enabled only after the load so the stored results stay reachable.
         SavedTabT.Enabled = True
         ResultsTabT.Enabled = True

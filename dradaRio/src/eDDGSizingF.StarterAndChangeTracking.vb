@@ -21,26 +21,26 @@ Partial Public Class eDDGSizingF
         End If
     End Sub
     ''' <summary>
-    ''' Each call adds handlers again, so calling it twice fires eDFromChanged twice per edit.
+    ''' Each call adds handlers again, so calling it twice fires eDFormChanged twice per edit.
     ''' Control types not listed here never mark the form changed.
     ''' </summary>
     Private Sub eDFormChangedEvents()
         For Each ctl As Control In dradaRioPopulateChildControlList(InputTabT)
             If TypeOf ctl Is CheckBox Then
-                AddHandler DirectCast(ctl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(ctl, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf ctl Is RadioButton Then
-                AddHandler DirectCast(ctl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(ctl, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf ctl Is TextBox Then
-                AddHandler ctl.TextChanged, AddressOf eDFromChanged
+                AddHandler ctl.TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf ctl Is DevComponents.Editors.DoubleInput Then
-                AddHandler DirectCast(ctl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(ctl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf ctl Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
                 ' SelectionChangeCommitted means a selection set from code does not flag a change.
-                AddHandler DirectCast(ctl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler DirectCast(ctl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
     End Sub
-    Private Sub eDFromChanged(sender As Object, e As EventArgs)
+    Private Sub eDFormChanged(sender As Object, e As EventArgs)
         If ResultB.Visible = False Then ResultB.Visible = True
         Me.TextExtra = "*"
         ' Nothing here re-enables the tab; it stays locked after any edit.

@@ -183,16 +183,16 @@ Partial Public Class eDEarthResistivityCalculationF
         ' Only the control types below get a handler. Any other input control inside InputTabT
         ' changes nothing. Continue For stops after the first type that matches.
         For Each Ctrl As System.Windows.Forms.Control In dradaRioPopulateChildControlList(InputTabT)
-            If TypeOf (Ctrl) Is System.Windows.Forms.CheckBox Then AddHandler DirectCast(Ctrl, System.Windows.Forms.CheckBox).CheckedChanged, AddressOf eDFromChanged : Continue For
-            If TypeOf (Ctrl) Is System.Windows.Forms.RadioButton Then AddHandler DirectCast(Ctrl, System.Windows.Forms.RadioButton).CheckedChanged, AddressOf eDFromChanged : Continue For
+            If TypeOf (Ctrl) Is System.Windows.Forms.CheckBox Then AddHandler DirectCast(Ctrl, System.Windows.Forms.CheckBox).CheckedChanged, AddressOf eDFormChanged : Continue For
+            If TypeOf (Ctrl) Is System.Windows.Forms.RadioButton Then AddHandler DirectCast(Ctrl, System.Windows.Forms.RadioButton).CheckedChanged, AddressOf eDFormChanged : Continue For
 
-            If TypeOf (Ctrl) Is System.Windows.Forms.TextBox Then AddHandler DirectCast(Ctrl, System.Windows.Forms.TextBox).TextChanged, AddressOf eDFromChanged : Continue For
+            If TypeOf (Ctrl) Is System.Windows.Forms.TextBox Then AddHandler DirectCast(Ctrl, System.Windows.Forms.TextBox).TextChanged, AddressOf eDFormChanged : Continue For
 
-            If TypeOf (Ctrl) Is DevComponents.Editors.DoubleInput Then AddHandler DirectCast(Ctrl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged : Continue For
+            If TypeOf (Ctrl) Is DevComponents.Editors.DoubleInput Then AddHandler DirectCast(Ctrl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFormChanged : Continue For
 
             ' SelectionChangeCommitted fires only on a user choice, not when SelectedIndex is set
             ' in code, so only user picks count as edits.
-            If TypeOf (Ctrl) Is DevComponents.DotNetBar.Controls.ComboBoxEx Then AddHandler DirectCast(Ctrl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged : Continue For
+            If TypeOf (Ctrl) Is DevComponents.DotNetBar.Controls.ComboBoxEx Then AddHandler DirectCast(Ctrl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged : Continue For
 
         Next
 
@@ -204,7 +204,7 @@ Partial Public Class eDEarthResistivityCalculationF
     ''' Any edit invalidates the shown results. Results and Saved stay disabled until the
     ''' calculation is run again.
     ''' </summary>
-    Private Sub eDFromChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub eDFormChanged(sender As System.Object, e As System.EventArgs)
         If ResultB.Visible = False Then ResultB.Visible = True
 
         Me.TextExtra = "*"

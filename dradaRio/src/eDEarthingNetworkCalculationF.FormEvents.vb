@@ -380,18 +380,18 @@ Partial Public Class eDEarthingNetworkCalculationF
         Dim Tblcontrol = dradaRioGlobals.dradaRioPopulateChildControlList(InputTabT)
         For Each Control As Control In Tblcontrol
             If TypeOf Control Is CheckBox Then
-                AddHandler DirectCast(Control, CheckBox).CheckedChanged, AddressOf Me.eDFromChanged
+                AddHandler DirectCast(Control, CheckBox).CheckedChanged, AddressOf Me.eDFormChanged
             ElseIf TypeOf Control Is RadioButton Then
-                AddHandler DirectCast(Control, RadioButton).CheckedChanged, AddressOf Me.eDFromChanged
+                AddHandler DirectCast(Control, RadioButton).CheckedChanged, AddressOf Me.eDFormChanged
             ElseIf TypeOf Control Is TextBox Then
-                AddHandler DirectCast(Control, TextBox).TextChanged, AddressOf Me.eDFromChanged
+                AddHandler DirectCast(Control, TextBox).TextChanged, AddressOf Me.eDFormChanged
             ElseIf TypeOf Control Is DevComponents.Editors.DoubleInput Then
-                AddHandler DirectCast(Control, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf Me.eDFromChanged
+                AddHandler DirectCast(Control, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf Me.eDFormChanged
             ElseIf TypeOf Control Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
                 ' Combo boxes report only SelectionChangeCommitted, which fires on user choice.
                 ' Setting SelectedIndex from code never marks the form as changed, but TextChanged
                 ' and ValueChanged also fire for changes made in code.
-                AddHandler DirectCast(Control, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf Me.eDFromChanged
+                AddHandler DirectCast(Control, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf Me.eDFormChanged
             End If
         Next
 
@@ -401,7 +401,7 @@ Partial Public Class eDEarthingNetworkCalculationF
     ''' Any watched edit shows the Result button, sets the asterisk that the closing check looks
     ''' for, and locks the Saved tab again.
     ''' </summary>
-    Private Sub eDFromChanged(sender As Object, e As EventArgs)
+    Private Sub eDFormChanged(sender As Object, e As EventArgs)
 
         If Not ResultB.Visible Then ResultB.Visible = True
         TextExtra = "*"

@@ -150,15 +150,15 @@ Partial Public Class eDEquipmentFoundationSizingF
     Private Sub eDFormChangedEvents()
         For Each eDChildControl As Control In dradaRioGlobals.dradaRioPopulateChildControlList(InputTabT)
             If TypeOf (eDChildControl) Is CheckBox Then
-                AddHandler CType(eDChildControl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(eDChildControl, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf (eDChildControl) Is RadioButton Then
-                AddHandler CType(eDChildControl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(eDChildControl, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf (eDChildControl) Is TextBox Then
-                AddHandler CType(eDChildControl, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler CType(eDChildControl, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf (eDChildControl) Is DevComponents.Editors.DoubleInput Then
-                AddHandler CType(eDChildControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler CType(eDChildControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf (eDChildControl) Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
-                AddHandler CType(eDChildControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler CType(eDChildControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
     End Sub
@@ -167,7 +167,7 @@ Partial Public Class eDEquipmentFoundationSizingF
     ''' Any edit to an input makes earlier results stale. The results and save tabs stay disabled
     ''' until Result is pressed again.
     ''' </summary>
-    Private Sub eDFromChanged(sender As Object, e As EventArgs)
+    Private Sub eDFormChanged(sender As Object, e As EventArgs)
         If ResultB.Visible = False Then ResultB.Visible = True
         Me.TextExtra = "*"
         ResultsTabT.Enabled = False

@@ -102,15 +102,15 @@ Partial Public Class eDGridEarthingIEEE802013F
         ' the handler again for each call.
         For Each eDCntrl In dradaRioGlobals.dradaRioPopulateChildControlList(InputTabT)
             If TypeOf eDCntrl Is CheckBox Then
-                AddHandler CType(eDCntrl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(eDCntrl, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDCntrl Is RadioButton Then
-                AddHandler CType(eDCntrl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(eDCntrl, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDCntrl Is TextBox Then
-                AddHandler CType(eDCntrl, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler CType(eDCntrl, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDCntrl Is DoubleInput Then
-                AddHandler CType(eDCntrl, DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler CType(eDCntrl, DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDCntrl Is ComboBoxEx Then
-                AddHandler CType(eDCntrl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler CType(eDCntrl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
 
         Next
@@ -121,7 +121,7 @@ Partial Public Class eDGridEarthingIEEE802013F
     ''' Any input change makes earlier results stale, so those tabs stay disabled until the next
     ''' calculation.
     ''' </summary>
-    Private Sub eDFromChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub eDFormChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If Not ResultB.Visible Then ResultB.Visible = True
         Me.TextExtra = "*"
         Me.ResultsTabT.Enabled = False

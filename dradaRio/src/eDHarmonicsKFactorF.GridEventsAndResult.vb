@@ -160,22 +160,22 @@ Partial Public Class eDHarmonicsKFactorF
         ' on the input tab are watched.
         For Each Ctrl As Control In dradaRioGlobals.dradaRioPopulateChildControlList(InputTabT)
             If TypeOf (Ctrl) Is CheckBox Then
-                AddHandler CType(Ctrl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(Ctrl, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf (Ctrl) Is RadioButton Then
-                AddHandler CType(Ctrl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(Ctrl, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf (Ctrl) Is TextBox Then
-                AddHandler CType(Ctrl, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler CType(Ctrl, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf (Ctrl) Is DevComponents.Editors.DoubleInput Then
-                AddHandler CType(Ctrl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler CType(Ctrl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf (Ctrl) Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
                 ' SelectionChangeCommitted fires only for selections the user commits. Setting
                 ' SelectedIndex in code, as the K rating step does, does not mark the form dirty.
-                AddHandler CType(Ctrl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler CType(Ctrl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
     End Sub
 
-    Private Sub eDFromChanged(sender As Object, e As EventArgs)
+    Private Sub eDFormChanged(sender As Object, e As EventArgs)
         ' After an edit, Result stays visible even if another tab is active.
         If ResultB.Visible = False Then
             ResultB.Visible = True

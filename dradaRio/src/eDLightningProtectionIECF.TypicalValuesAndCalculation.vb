@@ -193,24 +193,24 @@ Partial Public Class eDLightningProtectionIECF
     ''' <summary>
     ''' Only CheckBox, RadioButton, TextBox, DoubleInput and ComboBoxEx controls under InputTabT are
     ''' watched; edits to other control types do not invalidate results. Handlers are added on every
-    ''' call, so a second call makes eDFromChanged run twice per edit.
+    ''' call, so a second call makes eDFormChanged run twice per edit.
     ''' </summary>
     Private Sub eDFormChangedEvents()
         Dim eDCntrls As List(Of Control)
         eDCntrls = dradaRioPopulateChildControlList(InputTabT)
         For Each eDCntrl As Control In eDCntrls
             If TypeOf eDCntrl Is CheckBox Then
-                AddHandler DirectCast(eDCntrl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(eDCntrl, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDCntrl Is RadioButton Then
-                AddHandler DirectCast(eDCntrl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(eDCntrl, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDCntrl Is TextBox Then
-                AddHandler DirectCast(eDCntrl, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(eDCntrl, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDCntrl Is DevComponents.Editors.DoubleInput Then
-                AddHandler DirectCast(eDCntrl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(eDCntrl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDCntrl Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
                 ' ComboBoxEx changes are caught through SelectionChangeCommitted, the same event
                 ' the value-mapping handlers use.
-                AddHandler DirectCast(eDCntrl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler DirectCast(eDCntrl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
     End Sub
@@ -219,7 +219,7 @@ Partial Public Class eDLightningProtectionIECF
     ''' Any input edit hides the result and saved tabs so stale results cannot be viewed or saved
     ''' until ResultB is pressed again. It runs repeatedly without harm.
     ''' </summary>
-    Private Sub eDFromChanged(sender As Object, e As EventArgs)
+    Private Sub eDFormChanged(sender As Object, e As EventArgs)
         If ResultB.Visible = False Then ResultB.Visible = True
         ' The asterisk is appended to the form's title text as an unsaved-changes mark.
         TextExtra = "*"

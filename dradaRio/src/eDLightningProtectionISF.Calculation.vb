@@ -103,22 +103,22 @@ Partial Public Class eDLightningProtectionISF
 
     ''' <summary>
     ''' Each call adds one more subscription per control, so each change would then raise
-    ''' eDFromChanged once per call.
+    ''' eDFormChanged once per call.
     ''' </summary>
     Private Sub eDFormChangedEvents()
 
         For Each ctl As Control In dradaRioGlobals.dradaRioPopulateChildControlList(InputTabT)
 
             If TypeOf ctl Is CheckBox Then
-                AddHandler CType(ctl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(ctl, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf ctl Is RadioButton Then
-                AddHandler CType(ctl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(ctl, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf ctl Is TextBox Then
-                AddHandler CType(ctl, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler CType(ctl, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf ctl Is DoubleInput Then
-                AddHandler CType(ctl, DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler CType(ctl, DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf ctl Is ComboBoxEx Then
-                AddHandler CType(ctl, ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler CType(ctl, ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
 
             End If
         Next
@@ -126,13 +126,13 @@ Partial Public Class eDLightningProtectionISF
 
 #End Region
 
-#Region "dradaRio eDFromChanged - Changing Title Bar"
+#Region "dradaRio eDFormChanged - Changing Title Bar"
 
     ''' <summary>
     ''' Any input change locks the Results and Saved tabs, so figures from earlier inputs can't be
     ''' viewed or saved until ResultB is run again.
     ''' </summary>
-    Private Sub eDFromChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub eDFormChanged(ByVal sender As Object, ByVal e As System.EventArgs)
 
         If ResultB.Visible = False Then
             ResultB.Visible = True

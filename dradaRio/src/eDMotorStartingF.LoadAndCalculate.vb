@@ -212,15 +212,15 @@ Partial Public Class eDMotorStartingF
     Private Sub eDFormChangedEvents()
         For Each InputTabControl As Control In dradaRioGlobals.dradaRioPopulateChildControlList(Me.InputTabT)
             If TypeOf InputTabControl Is CheckBox Then
-                AddHandler CType(InputTabControl, CheckBox).CheckedChanged, AddressOf Me.eDFromChanged
+                AddHandler CType(InputTabControl, CheckBox).CheckedChanged, AddressOf Me.eDFormChanged
             ElseIf TypeOf InputTabControl Is RadioButton Then
-                AddHandler CType(InputTabControl, RadioButton).CheckedChanged, AddressOf Me.eDFromChanged
+                AddHandler CType(InputTabControl, RadioButton).CheckedChanged, AddressOf Me.eDFormChanged
             ElseIf TypeOf InputTabControl Is TextBox Then
-                AddHandler CType(InputTabControl, TextBox).TextChanged, AddressOf Me.eDFromChanged
+                AddHandler CType(InputTabControl, TextBox).TextChanged, AddressOf Me.eDFormChanged
             ElseIf TypeOf InputTabControl Is DevComponents.Editors.DoubleInput Then
-                AddHandler CType(InputTabControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf Me.eDFromChanged
+                AddHandler CType(InputTabControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf Me.eDFormChanged
             ElseIf TypeOf InputTabControl Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
-                AddHandler CType(InputTabControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf Me.eDFromChanged
+                AddHandler CType(InputTabControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf Me.eDFormChanged
             End If
         Next
     End Sub
@@ -228,7 +228,7 @@ Partial Public Class eDMotorStartingF
     ''' Any input change invalidates the last results. The results and saved pages stay disabled
     ''' until ResultB is pressed again.
     ''' </summary>
-    Private Sub eDFromChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub eDFormChanged(ByVal sender As Object, ByVal e As EventArgs)
         If Not Me.ResultB.Visible Then Me.ResultB.Visible = True
         MyBase.TextExtra = "*"
         Me.ResultsTabT.Enabled = False

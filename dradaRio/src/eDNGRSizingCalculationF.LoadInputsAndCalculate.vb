@@ -171,15 +171,15 @@ Partial Public Class eDNGRSizingCalculationF
     Private Sub eDFormChangedEvents()
         For Each ChildControl As Control In dradaRioGlobals.dradaRioPopulateChildControlList(InputTabT)
             If TypeOf ChildControl Is CheckBox Then
-                AddHandler CType(ChildControl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(ChildControl, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf ChildControl Is RadioButton Then
-                AddHandler CType(ChildControl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(ChildControl, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf ChildControl Is TextBox Then
-                AddHandler CType(ChildControl, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler CType(ChildControl, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf ChildControl Is DevComponents.Editors.DoubleInput Then
-                AddHandler CType(ChildControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler CType(ChildControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf ChildControl Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
-                AddHandler CType(ChildControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged '-- Added on 01-Dec-2013
+                AddHandler CType(ChildControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged '-- Added on 01-Dec-2013
             End If
         Next
     End Sub
@@ -187,7 +187,7 @@ Partial Public Class eDNGRSizingCalculationF
     ''' Any input edit makes earlier results stale. The Results and Saved tabs are disabled so stale
     ''' values cannot be viewed or saved until Result is pressed again.
     ''' </summary>
-    Private Sub eDFromChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub eDFormChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         If ResultB.Visible = False Then
             ResultB.Visible = True
         End If
@@ -252,7 +252,7 @@ Partial Public Class eDNGRSizingCalculationF
         ' -Because the change of text happen exactly after calculation so (other way) it should
         '  be existed on that place (not like other forms where this line exist after calling 
         '  eDFormChangedEvents()) to avoid invoking real time change when using the following 
-        '  header -> Private Sub eDFromChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        '  header -> Private Sub eDFormChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         ' -Replaced on 25-DEC-2013
         '-------------------------------------------------------------------------------------------
         TextExtra = "*"

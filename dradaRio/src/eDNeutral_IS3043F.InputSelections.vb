@@ -236,15 +236,15 @@ Partial Public Class eDNeutral_IS3043F
         For Each eDControl In dradaRioPopulateChildControlList(InputTabT)
             Select Case True
                 Case TypeOf eDControl Is CheckBox
-                    AddHandler CType(eDControl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                    AddHandler CType(eDControl, CheckBox).CheckedChanged, AddressOf eDFormChanged
                 Case TypeOf eDControl Is RadioButton
-                    AddHandler CType(eDControl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                    AddHandler CType(eDControl, RadioButton).CheckedChanged, AddressOf eDFormChanged
                 Case TypeOf eDControl Is TextBox
-                    AddHandler CType(eDControl, TextBox).TextChanged, AddressOf eDFromChanged
+                    AddHandler CType(eDControl, TextBox).TextChanged, AddressOf eDFormChanged
                 Case TypeOf eDControl Is DevComponents.Editors.DoubleInput
-                    AddHandler CType(eDControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
+                    AddHandler CType(eDControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFormChanged
                 Case TypeOf eDControl Is DevComponents.DotNetBar.Controls.ComboBoxEx
-                    AddHandler CType(eDControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                    AddHandler CType(eDControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End Select
         Next
     End Sub
@@ -253,7 +253,7 @@ Partial Public Class eDNeutral_IS3043F
     ''' Marks the work as unsaved: shows the result button, sets the asterisk, and blocks the saved
     ''' tab until the next save.
     ''' </summary>
-    Private Sub eDFromChanged(sender As Object, e As EventArgs)
+    Private Sub eDFormChanged(sender As Object, e As EventArgs)
         If Not ResultB.Visible Then ResultB.Visible = True
         TextExtra = "*"
         SavedTabT.Enabled = False

@@ -47,22 +47,22 @@ Partial Public Class eDPECS_BS74301991F
     End Sub
 
     ''' <summary>
-    ''' Hooks every input control on the input tab to eDFromChanged, so any user edit marks the form
+    ''' Hooks every input control on the input tab to eDFormChanged, so any user edit marks the form
     ''' as changed. Controls outside InputTabT are not watched. Calling this again attaches the
     ''' handler a second time, but the handler only sets values, so the result is the same.
     ''' </summary>
     Private Sub eDFormChangedEvents()
         For Each control As Control In dradaRioPopulateChildControlList(InputTabT)
             If TypeOf control Is CheckBox Then
-                AddHandler DirectCast(control, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(control, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf control Is RadioButton Then
-                AddHandler DirectCast(control, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(control, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf control Is TextBox Then
-                AddHandler DirectCast(control, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(control, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf control Is DevComponents.Editors.DoubleInput Then
-                AddHandler DirectCast(control, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(control, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf control Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
-                AddHandler DirectCast(control, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler DirectCast(control, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
     End Sub
@@ -72,7 +72,7 @@ Partial Public Class eDPECS_BS74301991F
     ''' only assigns a value, so running it on every keystroke has the same effect as running it
     ''' once.
     ''' </summary>
-    Private Sub eDFromChanged(sender As Object, e As EventArgs)
+    Private Sub eDFormChanged(sender As Object, e As EventArgs)
         If ResultB.Visible = False Then ResultB.Visible = True
         TextExtra = "*"
         SavedTabT.Enabled = False

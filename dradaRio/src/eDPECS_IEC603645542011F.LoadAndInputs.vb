@@ -403,25 +403,25 @@ Partial Public Class eDPECS_IEC603645542011F
         For Each eDControl As Control In dradaRioGlobals.dradaRioPopulateChildControlList(InputTabT)
 
             If TypeOf eDControl Is CheckBox Then
-                AddHandler CType(eDControl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(eDControl, CheckBox).CheckedChanged, AddressOf eDFormChanged
 
             ElseIf TypeOf eDControl Is RadioButton Then
-                AddHandler CType(eDControl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(eDControl, RadioButton).CheckedChanged, AddressOf eDFormChanged
 
             ElseIf TypeOf eDControl Is TextBox Then
-                AddHandler CType(eDControl, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler CType(eDControl, TextBox).TextChanged, AddressOf eDFormChanged
 
             ElseIf TypeOf eDControl Is DevComponents.Editors.DoubleInput Then
-                AddHandler CType(eDControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler CType(eDControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFormChanged
 
             ElseIf TypeOf eDControl Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
-                AddHandler CType(eDControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler CType(eDControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
 
             End If
 
         Next
     End Sub
-    Private Sub eDFromChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub eDFormChanged(ByVal sender As Object, ByVal e As System.EventArgs)
 
         ' Any edit brings the result button back even if a tab change had hidden it.
         If ResultB.Visible = False Then

@@ -231,22 +231,22 @@ Partial Public Class eDPECS_IEE1991F
         ' Only controls inside the input tab are watched for unsaved changes.
         For Each ctl As Control In dradaRioPopulateChildControlList(Me.InputTabT)
             If TypeOf ctl Is System.Windows.Forms.CheckBox Then
-                AddHandler CType(ctl, System.Windows.Forms.CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(ctl, System.Windows.Forms.CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf ctl Is System.Windows.Forms.RadioButton Then
-                AddHandler CType(ctl, System.Windows.Forms.RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(ctl, System.Windows.Forms.RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf ctl Is System.Windows.Forms.TextBox Then
-                AddHandler CType(ctl, System.Windows.Forms.TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler CType(ctl, System.Windows.Forms.TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf ctl Is DevComponents.Editors.DoubleInput Then
-                AddHandler CType(ctl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler CType(ctl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf ctl Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
                 ' Combo boxes report only user-committed selections, so refilling a list from
                 ' code, such as the size list, does not count as an edit.
-                AddHandler CType(ctl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler CType(ctl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
     End Sub
 
-    Private Sub eDFromChanged(sender As Object, e As EventArgs)
+    Private Sub eDFormChanged(sender As Object, e As EventArgs)
         'When some input is changed the Calculation Indicator is visible
         If Me.ResultB.Visible = False Then
             Me.ResultB.Visible = True

@@ -224,15 +224,15 @@ Partial Public Class eDPECS_IEEE802000F
         'Apply "Value Changed" event for any change in values of respective control
         For Each TempControl As Control In dradaRioGlobals.dradaRioPopulateChildControlList(InputTabT)
             If TypeOf TempControl Is CheckBox Then
-                AddHandler DirectCast(TempControl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(TempControl, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf TempControl Is RadioButton Then
-                AddHandler DirectCast(TempControl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(TempControl, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf TempControl Is TextBox Then
-                AddHandler DirectCast(TempControl, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(TempControl, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf TempControl Is DoubleInput Then
-                AddHandler DirectCast(TempControl, DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(TempControl, DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf TempControl Is ComboBoxEx Then
-                AddHandler DirectCast(TempControl, ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler DirectCast(TempControl, ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
 
@@ -242,7 +242,7 @@ Partial Public Class eDPECS_IEEE802000F
     ''' Any input change invalidates the last result. It shows the Result button again, marks the
     ''' form unsaved and blocks saving until the user recalculates.
     ''' </summary>
-    Private Sub eDFromChanged(sender As Object, e As EventArgs)
+    Private Sub eDFormChanged(sender As Object, e As EventArgs)
 
         If ResultB.Visible = False Then
             ResultB.Visible = True

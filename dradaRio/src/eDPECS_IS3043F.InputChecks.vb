@@ -66,24 +66,24 @@ Partial Public Class eDPECS_IS3043F
 
 #Region " Form Change Functions and Subroutine "
     ''' <summary>
-    ''' Subscribes every input control under InputTabT to eDFromChanged. Combo boxes use
+    ''' Subscribes every input control under InputTabT to eDFormChanged. Combo boxes use
     ''' SelectionChangeCommitted, which WinForms raises only for user changes. Setting SelectedIndex
     ''' in code, as the shape handler does for the size list, therefore does not mark the form
-    ''' changed. Each call adds another subscription, but eDFromChanged gives the same result
+    ''' changed. Each call adds another subscription, but eDFormChanged gives the same result
     ''' however many times it runs.
     ''' </summary>
     Private Sub eDFormChangedEvents()
         For Each eDCtrl As Control In dradaRioGlobals.dradaRioPopulateChildControlList(InputTabT)
             If TypeOf eDCtrl Is CheckBox Then
-                AddHandler DirectCast(eDCtrl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(eDCtrl, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDCtrl Is RadioButton Then
-                AddHandler DirectCast(eDCtrl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(eDCtrl, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDCtrl Is TextBox Then
-                AddHandler DirectCast(eDCtrl, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(eDCtrl, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDCtrl Is DevComponents.Editors.DoubleInput Then
-                AddHandler DirectCast(eDCtrl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(eDCtrl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDCtrl Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
-                AddHandler DirectCast(eDCtrl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler DirectCast(eDCtrl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
     End Sub
@@ -91,7 +91,7 @@ Partial Public Class eDPECS_IS3043F
     ''' Marks the form as having unsaved input: shows ResultB, puts "*" in TextExtra and disables
     ''' SavedTabT.
     ''' </summary>
-    Private Sub eDFromChanged(sender As Object, e As EventArgs)
+    Private Sub eDFormChanged(sender As Object, e As EventArgs)
         If Me.ResultB.Visible = False Then
             Me.ResultB.Visible = True
         End If

@@ -247,19 +247,19 @@ Partial Public Class eDPanelBusbarCalculationALF
             ' Only controls under InputTabT are hooked; edits elsewhere never set the unsaved
             ' marker.
             If TypeOf ctrl Is CheckBox Then
-                AddHandler CType(ctrl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(ctrl, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf ctrl Is RadioButton Then
-                AddHandler CType(ctrl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(ctrl, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf ctrl Is TextBox Then
-                AddHandler CType(ctrl, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler CType(ctrl, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf ctrl Is DevComponents.Editors.DoubleInput Then
-                AddHandler CType(ctrl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler CType(ctrl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf ctrl Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
-                AddHandler CType(ctrl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler CType(ctrl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
     End Sub
-    Private Sub eDFromChanged(sender As Object, e As EventArgs)
+    Private Sub eDFormChanged(sender As Object, e As EventArgs)
         If Me.ResultB.Visible = False Then Me.ResultB.Visible = True
         ' "*" is the unsaved marker that FormClosing checks; results and saved tabs are disabled
         ' so results from older inputs cannot be viewed or saved.

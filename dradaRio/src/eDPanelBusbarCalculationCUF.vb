@@ -207,29 +207,29 @@ Partial Public Class eDPanelBusbarCalculationCUF
 
     ''' <summary>
     ''' Each call adds another handler to every control. Calling it more than once would raise
-    ''' eDFromChanged repeatedly per edit.
+    ''' eDFormChanged repeatedly per edit.
     ''' </summary>
     Private Sub eDFormChangedEvents()
         For Each myControl As Control In dradaRioGlobals.dradaRioPopulateChildControlList(InputTabT)
             If TypeOf myControl Is CheckBox Then
-                AddHandler DirectCast(myControl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(myControl, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf myControl Is RadioButton Then
-                AddHandler DirectCast(myControl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(myControl, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf myControl Is TextBox Then
-                AddHandler DirectCast(myControl, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(myControl, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf myControl Is DevComponents.Editors.DoubleInput Then
-                AddHandler DirectCast(myControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(myControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf myControl Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
                 ' Combos are tracked through SelectionChangeCommitted, so the default indices set
                 ' in Load do not mark the form as changed.
-                AddHandler DirectCast(myControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler DirectCast(myControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
 
             End If
         Next
     End Sub
 
 
-    Private Sub eDFromChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub eDFormChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Any input edit makes earlier results stale. It shows the calculate button again and
         ' locks the results and saved tabs until the next calculation.
         If Not ResultB.Visible Then ResultB.Visible = True

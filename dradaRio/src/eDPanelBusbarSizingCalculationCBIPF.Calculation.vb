@@ -103,21 +103,21 @@ Partial Public Class eDPanelBusbarSizingCalculationCBIPF
     End Sub
 
     ''' <summary>
-    ''' Every input control on the input tab is routed to eDFromChanged, so any edit marks the form
+    ''' Every input control on the input tab is routed to eDFormChanged, so any edit marks the form
     ''' as changed.
     ''' </summary>
     Private Sub eDFormChangedEvents()
         For Each eDFormControl As Control In dradaRioPopulateChildControlList(InputTabT)
             If TypeOf eDFormControl Is CheckBox Then
-                AddHandler CType(eDFormControl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(eDFormControl, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDFormControl Is RadioButton Then
-                AddHandler CType(eDFormControl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(eDFormControl, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDFormControl Is TextBox Then
-                AddHandler CType(eDFormControl, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler CType(eDFormControl, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDFormControl Is DevComponents.Editors.DoubleInput Then
-                AddHandler CType(eDFormControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler CType(eDFormControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDFormControl Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
-                AddHandler CType(eDFormControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler CType(eDFormControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
     End Sub
@@ -126,7 +126,7 @@ Partial Public Class eDPanelBusbarSizingCalculationCBIPF
     ''' After any input edit, the Results and Saved tabs stay disabled until a calculation succeeds
     ''' again. This keeps stale results from being saved.
     ''' </summary>
-    Private Sub eDFromChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub eDFormChanged(sender As System.Object, e As System.EventArgs)
         If ResultB.Visible = False Then ResultB.Visible = True
         TextExtra = "*"
         ResultsTabT.Enabled = False

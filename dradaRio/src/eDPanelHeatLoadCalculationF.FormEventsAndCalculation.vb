@@ -268,15 +268,15 @@ Partial Public Class eDPanelHeatLoadCalculationF
         ' Only controls under the input page are watched, and only the five kinds below.
         For Each eDControl As Control In dradaRioGlobals.dradaRioPopulateChildControlList(InputTabT)
             If TypeOf eDControl Is CheckBox Then
-                AddHandler CType(eDControl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(eDControl, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDControl Is RadioButton Then
-                AddHandler CType(eDControl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(eDControl, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDControl Is TextBox Then
-                AddHandler CType(eDControl, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler CType(eDControl, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDControl Is DoubleInput Then
-                AddHandler CType(eDControl, DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler CType(eDControl, DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDControl Is ComboBoxEx Then
-                AddHandler CType(eDControl, ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler CType(eDControl, ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
     End Sub
@@ -285,7 +285,7 @@ Partial Public Class eDPanelHeatLoadCalculationF
     ''' Any edit on the input page marks the form unsaved and locks the results and saved tabs until
     ''' the next calculation.
     ''' </summary>
-    Private Sub eDFromChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub eDFormChanged(ByVal sender As Object, ByVal e As EventArgs)
         If ResultB.Visible = False Then
             ResultB.Visible = True
         End If

@@ -227,21 +227,21 @@ Partial Public Class eDParallelOperationOfCablesF
         Dim dradaRioInputTabCtrls As List(Of Control) = dradaRioGlobals.dradaRioPopulateChildControlList(InputTabT)
         For Each item As Control In dradaRioInputTabCtrls
             If TypeOf (item) Is CheckBox Then
-                AddHandler DirectCast(item, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(item, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf (item) Is RadioButton Then
-                AddHandler DirectCast(item, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(item, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf (item) Is TextBox Then
-                AddHandler DirectCast(item, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(item, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf (item) Is DevComponents.Editors.DoubleInput Then
-                AddHandler DirectCast(item, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(item, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf (item) Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
-                AddHandler DirectCast(item, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler DirectCast(item, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
 
     End Sub
 
-    Private Sub eDFromChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub eDFormChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         ' An edit made from another tab still brings back the result button.
         If ResultB.Visible = False Then ResultB.Visible = True
 
@@ -277,7 +277,7 @@ Partial Public Class eDParallelOperationOfCablesF
         CB2CableLoadingTT.Value = (CB2CurrentSharingAMPTT.Value / CB2RatedCurrentT.Value) * 100
 
         ' Saving is allowed only after a successful calculation. Any later edit locks it again
-        ' through eDFromChanged.
+        ' through eDFormChanged.
         SavedTabT.Enabled = True
 
         ' The result is not saved yet, so closing will ask for confirmation.

@@ -252,22 +252,22 @@ Partial Public Class eDPumpMotorSizingF
         ' as changed.
         For Each eDRControl In dradaRioGlobals.dradaRioPopulateChildControlList(Me.InputTabT)
             If TypeOf eDRControl Is CheckBox Then
-                AddHandler CType(eDRControl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(eDRControl, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDRControl Is RadioButton Then
-                AddHandler CType(eDRControl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(eDRControl, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDRControl Is TextBox Then
-                AddHandler CType(eDRControl, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler CType(eDRControl, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDRControl Is DevComponents.Editors.DoubleInput Then
-                AddHandler CType(eDRControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler CType(eDRControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDRControl Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
-                AddHandler CType(eDRControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler CType(eDRControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
 
     End Sub
 
     'Form Changed Processing
-    Private Sub eDFromChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub eDFormChanged(ByVal sender As Object, ByVal e As System.EventArgs)
 
         If ResultB.Visible = False Then ResultB.Visible = True
         ' The "*" marker is what FormClosing checks to ask about unsaved work.

@@ -68,7 +68,7 @@ Public Class eDReactorSizingF
 
         Me.Tag = ""
         Me.TextExtra = ""
-        ' Wired last so the default and project values assigned above do not fire eDFromChanged
+        ' Wired last so the default and project values assigned above do not fire eDFormChanged
         ' and mark the form as unsaved.
         Call eDFormChangedEvents()
         Me.Focus()
@@ -135,15 +135,15 @@ Public Class eDReactorSizingF
         Dim eDChildControlItem As Control
         For Each eDChildControlItem In dradaRioPopulateChildControlList(InputTabT)
             If TypeOf eDChildControlItem Is CheckBox Then
-                AddHandler DirectCast(eDChildControlItem, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(eDChildControlItem, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDChildControlItem Is RadioButton Then
-                AddHandler DirectCast(eDChildControlItem, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(eDChildControlItem, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDChildControlItem Is TextBox Then
-                AddHandler DirectCast(eDChildControlItem, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(eDChildControlItem, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDChildControlItem Is DoubleInput Then
-                AddHandler DirectCast(eDChildControlItem, DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(eDChildControlItem, DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDChildControlItem Is ComboBoxEx Then
-                AddHandler DirectCast(eDChildControlItem, ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler DirectCast(eDChildControlItem, ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
     End Sub
@@ -152,7 +152,7 @@ Public Class eDReactorSizingF
     ''' Any input edit makes the shown outputs stale. Saving stays disabled until ResultB
     ''' recalculates.
     ''' </summary>
-    Private Sub eDFromChanged(sender As Object, e As EventArgs)
+    Private Sub eDFormChanged(sender As Object, e As EventArgs)
         If ResultB.Visible = False Then ResultB.Visible = True
         TextExtra = "*"
         SavedTabT.Enabled = False

@@ -152,31 +152,31 @@ Partial Public Class eDRelaySettingCalculationF
         For Each Ctrl As Control In dradaRioPopulateChildControlList(Me.InputTabT)
             If TypeOf Ctrl Is CheckBox Then
                 With CType(Ctrl, CheckBox)
-                    AddHandler .CheckedChanged, AddressOf eDFromChanged
+                    AddHandler .CheckedChanged, AddressOf eDFormChanged
                 End With
             ElseIf TypeOf Ctrl Is RadioButton Then
                 With CType(Ctrl, RadioButton)
-                    AddHandler .CheckedChanged, AddressOf eDFromChanged
+                    AddHandler .CheckedChanged, AddressOf eDFormChanged
                 End With
             ElseIf TypeOf Ctrl Is TextBox Then
                 With CType(Ctrl, TextBox)
-                    AddHandler .TextChanged, AddressOf eDFromChanged
+                    AddHandler .TextChanged, AddressOf eDFormChanged
                 End With
             ElseIf TypeOf Ctrl Is DevComponents.Editors.DoubleInput Then
                 With CType(Ctrl, DevComponents.Editors.DoubleInput)
-                    AddHandler .ValueChanged, AddressOf eDFromChanged
+                    AddHandler .ValueChanged, AddressOf eDFormChanged
                 End With
             ElseIf TypeOf Ctrl Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
                 With CType(Ctrl, DevComponents.DotNetBar.Controls.ComboBoxEx)
                     ' SelectionChangeCommitted fires only on a user choice, so setting
                     ' SelectedIndex in code doesn't mark the form as modified.
-                    AddHandler .SelectionChangeCommitted, AddressOf eDFromChanged
+                    AddHandler .SelectionChangeCommitted, AddressOf eDFormChanged
                 End With
             End If
         Next
     End Sub
     ' Input Modification Function.
-    Private Sub eDFromChanged(ByVal sender As Object, e As EventArgs)
+    Private Sub eDFormChanged(ByVal sender As Object, e As EventArgs)
 
         ' Any input edit brings the calculate button back so the stale results can be
         ' recalculated.

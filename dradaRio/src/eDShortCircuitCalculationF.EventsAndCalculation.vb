@@ -37,7 +37,7 @@ Partial Public Class eDShortCircuitCalculationF
     End Sub
 
     Private Sub eDShortCircuitCalculationF_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' TextExtra "*" marks unsaved edits and is set by eDFromChanged and ResultB_Click.
+        ' TextExtra "*" marks unsaved edits and is set by eDFormChanged and ResultB_Click.
         ' Cancelling keeps the form open, and Tag records which way the close went.
         If Me.TextExtra = "*" Then
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(4), "Close Calculation Window Without Saving?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = DialogResult.Yes Then
@@ -113,17 +113,17 @@ Partial Public Class eDShortCircuitCalculationF
     Private Sub eDFormChangedEvents()
         For Each eDChangeCntrl As Control In dradaRioGlobals.dradaRioPopulateChildControlList(InputTabT)
             If TypeOf eDChangeCntrl Is CheckBox Then
-                AddHandler CType(eDChangeCntrl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(eDChangeCntrl, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDChangeCntrl Is RadioButton Then
-                AddHandler CType(eDChangeCntrl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(eDChangeCntrl, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDChangeCntrl Is TextBox Then
                 ' Text and numeric inputs flag a change on Validated, after focus leaves them.
                 ' Combo boxes flag a change only on a committed user selection.
-                AddHandler CType(eDChangeCntrl, TextBox).Validated, AddressOf eDFromChanged
+                AddHandler CType(eDChangeCntrl, TextBox).Validated, AddressOf eDFormChanged
             ElseIf TypeOf eDChangeCntrl Is DevComponents.Editors.DoubleInput Then
-                AddHandler CType(eDChangeCntrl, DevComponents.Editors.DoubleInput).Validated, AddressOf eDFromChanged
+                AddHandler CType(eDChangeCntrl, DevComponents.Editors.DoubleInput).Validated, AddressOf eDFormChanged
             ElseIf TypeOf eDChangeCntrl Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
-                AddHandler CType(eDChangeCntrl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler CType(eDChangeCntrl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
     End Sub
@@ -131,7 +131,7 @@ Partial Public Class eDShortCircuitCalculationF
     ''' <summary>
     ''' Any edit marks the form as unsaved and locks the result tabs until Result is run again.
     ''' </summary>
-    Private Sub eDFromChanged(sender As Object, e As EventArgs)
+    Private Sub eDFormChanged(sender As Object, e As EventArgs)
         If Not ResultB.Visible Then ResultB.Visible = True
         Me.TextExtra = "*"
         ResultsTabT.Enabled = False

@@ -176,15 +176,15 @@ Partial Public Class eDStreetLightCableSizingF
     Private Sub eDFormChangedEvents()
         For Each c As Control In dradaRioPopulateChildControlList(InputTabT)
             If TypeOf c Is CheckBox Then
-                AddHandler CType(c, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(c, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf c Is RadioButton Then
-                AddHandler CType(c, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(c, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf c Is TextBox Then
-                AddHandler CType(c, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler CType(c, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf c Is DevComponents.Editors.DoubleInput Then
-                AddHandler CType(c, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler CType(c, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf c Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
-                AddHandler CType(c, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler CType(c, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
     End Sub
@@ -193,7 +193,7 @@ Partial Public Class eDStreetLightCableSizingF
     ''' Any input change disables the Results and Saved tabs, so results that no longer match the
     ''' inputs cannot be viewed or saved until recalculated.
     ''' </summary>
-    Private Sub eDFromChanged(sender As Object, e As EventArgs)
+    Private Sub eDFormChanged(sender As Object, e As EventArgs)
         If ResultB.Visible = False Then
             ResultB.Visible = True
         End If

@@ -160,21 +160,21 @@ Partial Public Class eDTransformerLossCapitalisationF
     ' code sets the value.
     For Each eDInputControl As Control In dradaRioPopulateChildControlList(Me.InputTabT)
       If TypeOf eDInputControl Is CheckBox Then
-        AddHandler DirectCast(eDInputControl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+        AddHandler DirectCast(eDInputControl, CheckBox).CheckedChanged, AddressOf eDFormChanged
       ElseIf TypeOf eDInputControl Is RadioButton Then
-        AddHandler DirectCast(eDInputControl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+        AddHandler DirectCast(eDInputControl, RadioButton).CheckedChanged, AddressOf eDFormChanged
       ElseIf TypeOf eDInputControl Is TextBox Then
-        AddHandler DirectCast(eDInputControl, TextBox).TextChanged, AddressOf eDFromChanged
+        AddHandler DirectCast(eDInputControl, TextBox).TextChanged, AddressOf eDFormChanged
       ElseIf TypeOf eDInputControl Is DevComponents.Editors.DoubleInput Then
-        AddHandler DirectCast(eDInputControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
+        AddHandler DirectCast(eDInputControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFormChanged
       ElseIf TypeOf eDInputControl Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
-        AddHandler DirectCast(eDInputControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+        AddHandler DirectCast(eDInputControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
       End If
     Next
   End Sub
 
   'Form Changed Events
-  Private Sub eDFromChanged(ByVal sender As Object, ByVal e As EventArgs)
+  Private Sub eDFormChanged(ByVal sender As Object, ByVal e As EventArgs)
     If Me.ResultB.Visible = False Then
       Me.ResultB.Visible = True
     End If

@@ -64,7 +64,7 @@ Partial Public Class eDTransformerSizingF
     End Sub
 
     ''' <summary>
-    ''' Hooks every input under InputTabT to eDFromChanged. Text and numeric inputs use Validated,
+    ''' Hooks every input under InputTabT to eDFormChanged. Text and numeric inputs use Validated,
     ''' so they fire when focus leaves, not on each keystroke. Combos use SelectionChangeCommitted,
     ''' so values set from code do not mark the form changed.
     ''' </summary>
@@ -72,15 +72,15 @@ Partial Public Class eDTransformerSizingF
 
         For Each eDFFC As Control In dradaRioPopulateChildControlList(InputTabT)
             If TypeOf eDFFC Is CheckBox Then
-                AddHandler CType(eDFFC, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(eDFFC, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDFFC Is RadioButton Then
-                AddHandler CType(eDFFC, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(eDFFC, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDFFC Is TextBox Then
-                AddHandler CType(eDFFC, TextBox).Validated, AddressOf eDFromChanged
+                AddHandler CType(eDFFC, TextBox).Validated, AddressOf eDFormChanged
             ElseIf TypeOf eDFFC Is DevComponents.Editors.DoubleInput Then
-                AddHandler CType(eDFFC, DevComponents.Editors.DoubleInput).Validated, AddressOf eDFromChanged
+                AddHandler CType(eDFFC, DevComponents.Editors.DoubleInput).Validated, AddressOf eDFormChanged
             ElseIf TypeOf eDFFC Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
-                AddHandler CType(eDFFC, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler CType(eDFFC, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
 
@@ -90,7 +90,7 @@ Partial Public Class eDTransformerSizingF
     ''' Any committed edit marks the results stale: the Results and Saved tabs stay disabled until
     ''' ResultB_Click recomputes and re-enables them.
     ''' </summary>
-    Private Sub eDFromChanged(sender As Object, e As EventArgs)
+    Private Sub eDFormChanged(sender As Object, e As EventArgs)
         If Not ResultB.Visible Then ResultB.Visible = True
         TextExtra = "*"
         ResultsTabT.Enabled = False

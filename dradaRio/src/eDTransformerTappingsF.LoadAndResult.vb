@@ -124,22 +124,22 @@ Partial Public Class eDTransformerTappingsF
         Dim eDAllControls As List(Of Control) = dradaRioGlobals.dradaRioPopulateChildControlList(InputTabT)
         For Each eDAllControl As Control In eDAllControls
             If TypeOf eDAllControl Is CheckBox Then
-                AddHandler CType(eDAllControl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(eDAllControl, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDAllControl Is RadioButton Then
-                AddHandler CType(eDAllControl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler CType(eDAllControl, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDAllControl Is TextBox Then
-                AddHandler CType(eDAllControl, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler CType(eDAllControl, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDAllControl Is DoubleInput Then
-                AddHandler CType(eDAllControl, NumericInputBase).ValueChanged, AddressOf eDFromChanged
+                AddHandler CType(eDAllControl, NumericInputBase).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDAllControl Is ComboBoxEx Then
                 ' SelectionChangeCommitted is raised only by user selection. The programmatic
                 ' SelectedIndex settings at load therefore do not mark the form changed.
-                AddHandler CType(eDAllControl, ComboBox).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler CType(eDAllControl, ComboBox).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
     End Sub
 
-    Private Sub eDFromChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub eDFormChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         If ResultB.Visible = False Then
             ResultB.Visible = True
         End If

@@ -196,24 +196,24 @@ Partial Public Class eDWiringVoltageDropF
 
     ''' <summary>
     ''' Handlers are added on every call, so this must run only once per form or each change would
-    ''' fire eDFromChanged repeatedly.
+    ''' fire eDFormChanged repeatedly.
     ''' </summary>
     Private Sub eDFormChangedEvents()
         'Property Change Detect
         For Each eDReturnControl As Control In dradaRioPopulateChildControlList(InputTabT)
             If TypeOf eDReturnControl Is CheckBox Then
-                AddHandler DirectCast(eDReturnControl, CheckBox).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(eDReturnControl, CheckBox).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDReturnControl Is RadioButton Then
-                AddHandler DirectCast(eDReturnControl, RadioButton).CheckedChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(eDReturnControl, RadioButton).CheckedChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDReturnControl Is TextBox Then
-                AddHandler DirectCast(eDReturnControl, TextBox).TextChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(eDReturnControl, TextBox).TextChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDReturnControl Is DevComponents.Editors.DoubleInput Then
-                AddHandler DirectCast(eDReturnControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFromChanged
+                AddHandler DirectCast(eDReturnControl, DevComponents.Editors.DoubleInput).ValueChanged, AddressOf eDFormChanged
             ElseIf TypeOf eDReturnControl Is DevComponents.DotNetBar.Controls.ComboBoxEx Then
                 ' SelectionChangeCommitted fires only on user picks, so the SelectedIndex
                 ' assignments in Load and PhaseT_SelectedIndexChanged do not mark the form as
                 ' changed.
-                AddHandler DirectCast(eDReturnControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFromChanged
+                AddHandler DirectCast(eDReturnControl, DevComponents.DotNetBar.Controls.ComboBoxEx).SelectionChangeCommitted, AddressOf eDFormChanged
             End If
         Next
     End Sub
@@ -221,7 +221,7 @@ Partial Public Class eDWiringVoltageDropF
     ''' Any edit to an input invalidates the shown results, so saving stays blocked until Result is
     ''' run again.
     ''' </summary>
-    Private Sub eDFromChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub eDFormChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If ResultB.Visible = False Then
             ResultB.Visible = True
         End If
