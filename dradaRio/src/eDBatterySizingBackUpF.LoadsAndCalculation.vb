@@ -14,7 +14,7 @@ Imports Newtonsoft.Json
 Partial Public Class eDBatterySizingBackUpF
     Inherits KryptonForm
 
-    Private Sub eDBatterySizingF_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub eDBatterySizingBackUpF_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' Closing is cancelled unless the user confirms. Tag records the outcome for whoever
         ' opened the form.
         If TextExtra = "*" Then

@@ -7,7 +7,7 @@ Partial Public Class eDBatterySizingSubstationF
     ''' Sets up the form from the main form's settings: window title, tab visibility and labels,
     ''' input defaults and tooltip state.
     ''' </summary>
-    Private Sub eDBatterySizingF_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub eDBatterySizingSubstationF_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = "dradaRio - Battery Sizing-Substation (" + dradaRioProjectName + ")"
 
         ' In "Tools ShortCut" mode the Saved and Retrieve tabs are hidden and the form's own

@@ -32,7 +32,7 @@ Partial Public Class eDBatterySizingSubstationF
         End If
     End Sub
 
-    Private Sub eDBatterySizingF_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub eDBatterySizingSubstationF_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' The "*" is set by eDFormChanged whenever an input changes, so it marks unsaved edits.
         If Me.TextExtra = "*" Then

@@ -5,7 +5,7 @@ Imports System.Math
 Partial Public Class eDBusbarTrunkCalculationF
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
-    Private Sub eD_Busbar_Trunk_CalculationF_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub eDBusbarTrunkCalculationF_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Text = "dradaRio - Busbar Trunk Calculation ( " + dradaRioGlobals.dradaRioProjectName + " )"
         ' When the form is opened from the tools shortcut, the save button replaces the saved and

@@ -15,7 +15,7 @@ Partial Public Class eDDCCableSizingCalculationF
     Private WithEvents CurrentRatingSurfaceTT As DevComponents.Editors.DoubleInput
     Private WithEvents ConductorSizeTT As DevComponents.Editors.DoubleInput
 
-    Private Sub eDDCCableSizingCalculation_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub eDDCCableSizingCalculationF_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Text = "dradaRio - DC Cable Sizing Calculation (" & dradaRioProjectName & ")"
 

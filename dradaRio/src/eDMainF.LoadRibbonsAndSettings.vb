@@ -19,7 +19,7 @@ Partial Public Class eDMainF
 #End Region
 
 #Region "Form Main Events"
-    Private Sub eDMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub eDMainF_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Stop the form drawing during initialisation
         Me.SuspendLayout()
         eDProcessTimer.Start()
@@ -302,7 +302,7 @@ Partial Public Class eDMainF
         eDSpentTime.Text = "Time : " & (TimeOfDay.ToLongTimeString)
     End Sub
 
-    Private Sub eDKMainF_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub eDMainF_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim eDCloseResponse = eDExitF.ShowDialog()
 
         If eDCloseResponse = Windows.Forms.DialogResult.Cancel Then
@@ -315,7 +315,7 @@ Partial Public Class eDMainF
 
     End Sub
 
-    Private Sub eDKMainF_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub eDMainF_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         eDNIconTray.Visible = False
     End Sub
 #End Region

@@ -4,7 +4,7 @@ Imports DevComponents.DotNetBar
 Partial Public Class eDMotorStartingF
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
-    Private Sub eDLargeMotorStartingF_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub eDMotorStartingF_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = "dradaRio - Large Motor Starting Voltage Drop Calculation" + " (" + dradaRioProjectName + ")"
 
         ' In "Tools ShortCut" mode the saved and retrieve pages are hidden and the save button is
@@ -174,7 +174,7 @@ Partial Public Class eDMotorStartingF
     ''' (close cancelled), "Modified" or "Not Modified". TextExtra "*" marks unsaved input or
     ''' results.
     ''' </summary>
-    Private Sub eDLargeMotorStartingF_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub eDMotorStartingF_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
         If MyBase.TextExtra = "*" Then
             If dradaRioTaskDLG(dradaRioErrorMsgHeader(4), "Close Calculation Window Without Saving?", MessageBoxIcon.Question, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) = DialogResult.Yes Then
