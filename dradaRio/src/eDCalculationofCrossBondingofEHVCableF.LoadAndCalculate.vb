@@ -167,7 +167,7 @@ Partial Public Class eDCalculationofCrossBondingofEHVCableF
             eDFileStream = Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream("dradaRio.eD-Cable Selection-EHV.xlsx")
             Me.eDSpreadSheet.Load(eDFileStream, unvell.ReoGrid.IO.FileFormat.Excel2007)
             eDWorkSheet = Me.eDSpreadSheet.CurrentWorksheet
-            eDWorkSheet.SetSettings(CType(196608L, unvell.ReoGrid.WorksheetSettings), False)
+            eDWorkSheet.SetSettings(unvell.ReoGrid.WorksheetSettings.View_ShowHeaders, False)
             eDWorkSheet.SetSettings(CType(393216L, unvell.ReoGrid.WorksheetSettings), False)
             eDWorkSheet.SetRows(50)
             eDWorkSheet.SetCols(5)

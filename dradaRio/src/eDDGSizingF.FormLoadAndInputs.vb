@@ -166,7 +166,7 @@ Partial Public Class eDDGSizingF
             eDFileStream = Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream("dradaRio.eD-DG Set Sizing.xlsx")
             eDSpreadSheet.Load(eDFileStream, unvell.ReoGrid.IO.FileFormat.Excel2007)
             eDWorkSheet = eDSpreadSheet.CurrentWorksheet
-            eDWorkSheet.SetSettings(CType(196608L, WorksheetSettings), False)
+            eDWorkSheet.SetSettings(WorksheetSettings.View_ShowHeaders, False)
             eDWorkSheet.SetSettings(CType(393216L, WorksheetSettings), False)
             ' 101 rows by 12 columns gives a header row plus 100 load rows over columns A to L.
             ' This matches the loop bounds in eDSelectB_Click.

@@ -162,7 +162,7 @@ Partial Public Class eDPECS_BS74301991F
             eDSpreadSheet.Load(eDFileStream, unvell.ReoGrid.IO.FileFormat.Excel2007)
             eDWorkSheet = eDSpreadSheet.CurrentWorksheet
 
-            eDWorkSheet.SetSettings(CType(196608L, WorksheetSettings), False)
+            eDWorkSheet.SetSettings(WorksheetSettings.View_ShowHeaders, False)
             eDWorkSheet.SetSettings(CType(393216L, WorksheetSettings), False)
 
             ' Trims the sheet to 16 rows by 6 columns; HideRows(0, 7) hides the first seven rows.
