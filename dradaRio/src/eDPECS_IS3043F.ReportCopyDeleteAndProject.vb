@@ -11,15 +11,15 @@ Partial Public Class eDPECS_IS3043F
     Private Sub CreateCopyB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreateCopyB.Click
         If SavedDataGridT.SelectedRows.Count <> 1 Then Return
         Randomize()
-        Dim A As Integer = CInt(Int((900 * Rnd()) + 100))
-        Do While dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IS:3043").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & A & "'").Length > 0
-            A = CInt(Int((900 * Rnd()) + 100))
+        Dim eDCopySuffix As Integer = CInt(Int((900 * Rnd()) + 100))
+        Do While dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IS:3043").Select("[Design ID]='" & Convert.ToString(SavedDataGridT.CurrentRow.Cells("DesignID").Value).Replace("'", "''") & eDCopySuffix & "'").Length > 0
+            eDCopySuffix = CInt(Int((900 * Rnd()) + 100))
         Loop
         If dradaRioTaskDLG(dradaRioErrorMsgHeader(9), "Do you Want To  Create Copy of Design ID:" & SavedDataGridT.CurrentRow.Cells("DesignID").Value, MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None) <> Windows.Forms.DialogResult.Yes Then Return
         Dim eDSource As DataRow = dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IS:3043").Select("[Design ID]='" & Replace(SavedDataGridT.CurrentRow.Cells("DesignID").Value & "", "'", "''") & "'")(0)
         dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Protective Earthing Conductor Sizing IS:3043").Rows.Add()}
         dradaRioRecordRow(0).ItemArray = eDSource.ItemArray.ToArray
-        dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & A
+        dradaRioRecordRow(0)("Design ID") = SavedDataGridT.CurrentRow.Cells("DesignID").Value & eDCopySuffix
         eDProjectCalculationRetrieve()
         Tag = "Data Modified"
     End Sub
