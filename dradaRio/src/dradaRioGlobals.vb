@@ -915,11 +915,11 @@ Module dradaRioGlobals
         eDDistinctTable.AcceptChanges()
         If eDDistinctTable.Rows.Count > 0 Then
             If eDDistinctTable.Columns(0).DataType.ToString = "System.Double" Then
-                CType(eDCombo, ComboBox).FormatString = "0000.0"
+                eDCombo.FormatString = "0000.0"
                 eDCombo.Sorted = True
                 eDCombo.Items.AddRange((From eDx In eDDistinctTable.Rows.OfType(Of DataRow)() Select eDx(0)).ToArray)
                 eDCombo.Sorted = False
-                CType(eDCombo, ComboBox).FormatString = "###0.#"
+                eDCombo.FormatString = "###0.#"
             Else
                 eDCombo.Items.AddRange((From eDx In eDDistinctTable.Rows.OfType(Of DataRow)() Select eDx(0)).ToArray)
             End If

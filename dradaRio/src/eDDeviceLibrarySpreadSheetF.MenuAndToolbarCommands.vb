@@ -23,7 +23,7 @@ Partial Public Class eDDeviceLibrarySpreadSheetF
                 ' stay unset when the table has no rows.
                 eDWorkSheet.ColumnHeaders.Item(j).Text = eDDataTable.Columns(j).ColumnName
 
-                eDWorkSheet(CInt(i), CInt(j)) = eDDataTable.Rows(i)(j)
+                eDWorkSheet(i, j) = eDDataTable.Rows(i)(j)
             Next
 
         Next

@@ -470,7 +470,7 @@ Partial Public Class eDMainF
     ''' SelectedPage must not be Nothing. eDOpenProject calls this when a read or compare fails.
     ''' </summary>
     Private Sub eDCloseProjectScene()
-        CType(eDKNPowerCalculator.SelectedPage, Control).Controls.Add(eDACDCPowerCalculatorF.eDKNPowerCalculator)
+        eDKNPowerCalculator.SelectedPage.Controls.Add(eDACDCPowerCalculatorF.eDKNPowerCalculator)
         eDKRGBProjectSave.Enabled = False
         eDKRGBSaveAs.Enabled = False
         eDKRGBClose.Enabled = False

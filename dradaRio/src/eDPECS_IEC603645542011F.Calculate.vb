@@ -335,7 +335,7 @@ Partial Public Class eDPECS_IEC603645542011F
             ' Sorting by area makes the first qualifying row the smallest size that fits at the
             ' current quantity.
             eDDataTableView.Sort = "[Cross Section Area (sq mm)]"
-            If Double.IsNaN(CDbl(PECAreaReqdTT.Value)) OrElse Double.IsInfinity(CDbl(PECAreaReqdTT.Value)) Then
+            If Double.IsNaN(PECAreaReqdTT.Value) OrElse Double.IsInfinity(PECAreaReqdTT.Value) Then
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Final Temperature Must Be More Than Initial Temperature", MessageBoxIcon.Asterisk, "Ok", "NoYes", "NoNo", _
                                          "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Information : Important Parameter For Calculation", Nothing, MessageBoxIcon.Asterisk)
                 Exit Sub

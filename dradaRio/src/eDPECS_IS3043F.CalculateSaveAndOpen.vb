@@ -78,7 +78,7 @@ Partial Public Class eDPECS_IS3043F
         Else
             ' Manual mode needs a size selected in the list. If no library row matches, the count
             ' and area keep their previous values.
-            dradaRioRecordRow = dradaRioLibraryDataSet.Tables("ES Earthing Data").Select("[Conductor Size]='" & CStr(PECSizeTT.SelectedItem.ToString) & "' AND [Conductor Shape]='" & PECShapeT.Text & "'")
+            dradaRioRecordRow = dradaRioLibraryDataSet.Tables("ES Earthing Data").Select("[Conductor Size]='" & PECSizeTT.SelectedItem.ToString & "' AND [Conductor Shape]='" & PECShapeT.Text & "'")
             If dradaRioRecordRow.Count > 0 Then
                 ' Ceiling rounds the count up, so 84.1 / 50 = 1.68 gives 2 conductors and an area
                 ' of 100.
