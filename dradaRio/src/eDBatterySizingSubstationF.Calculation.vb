@@ -171,7 +171,7 @@ Partial Public Class eDBatterySizingSubstationF
         Dim eDStartMinutes(BatteryDataGrid.Rows.Count) As Double
 
         Dim eDMaxTime, eDFirstMinute As Integer
-        Dim eDPreviousAmp As Integer = 0
+        Dim eDPreviousAmp As Double = 0
         Dim eDDurationTime As Integer = 0
         Dim eDLRatingStep As Integer = 1
 
@@ -182,7 +182,7 @@ Partial Public Class eDBatterySizingSubstationF
         Dim eDStepMinutes(50) As Double
         Dim eDStepDuty As String = ""
 
-        Dim eDStepAmp As Integer = 0
+        Dim eDStepAmp As Double = 0
 
         Dim eDi As Integer
         For eDi = 0 To BatteryDataGrid.Rows.Count - 1
@@ -221,7 +221,6 @@ Partial Public Class eDBatterySizingSubstationF
                 ' minute is left out.
                 If eDi >= BatteryDataGrid.Rows(eDj).Cells("FromMinute").Value And eDi <= BatteryDataGrid.Rows(eDj).Cells("ToMinute").Value And eDi + 1 >= BatteryDataGrid.Rows(eDj).Cells("FromMinute").Value And eDi + 1 <= BatteryDataGrid.Rows(eDj).Cells("ToMinute").Value Then
                     eDStepDuty = eDStepDuty & eDDutyLabels(eDj) & " + "
-                    ' eDStepAmp is an Integer, so fractional currents are rounded as they are added.
                     eDStepAmp += BatteryDataGrid.Rows(eDj).Cells("CurrentAmp").Value
                 End If
             Next

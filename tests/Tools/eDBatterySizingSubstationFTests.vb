@@ -101,14 +101,15 @@ Public Class eDBatterySizingSubstationFTests
                          Dim f = CType(eDOpenTool("Battery Sizing-Substation"), dradaRio.eDBatterySizingSubstationF)
                          f.BLCapacityT.Value = 100 : f.BLFromT.Value = 0 : f.BLToT.Value = 120
                          f.eDBaseLoadAddB.PerformClick()
-                         f.NLLoadIDT.Text = "Pump" : f.NLCurrentT.Value = 60 : f.NLFromT.Value = 1 : f.NLToT.Value = 60
+                         f.NLLoadIDT.Text = "Pump" : f.NLCurrentT.Value = 60.5 : f.NLFromT.Value = 1 : f.NLToT.Value = 60
                          f.eDNewLoadAddB.PerformClick()
                          f.EndofCellVoltT.SelectedIndex = 1 : f.DesignFactorT.Value = 1.1 : f.AgingFactorT.Value = 1.25 : f.RoomTempT.Value = 15.6
                          f.ResultB.PerformClick()
-                         ' Duty 100 A 1 min, 160 A 59 min, 100 A 60 min; to 1.75 V: S1 = 100 × 0.60 = 60; S2 = 100 × kT(60) 1.85 + 60 × 1.85 = 296;
-                         ' S3 = 100 × kT(120) 2.90 + 60 × 2.90 − 60 × 1.85 = 353. No random load: 353 × 1.1 × 1.25 × CF(15.6 °C) 1.11 = 538.77 Ah.
+                         ' Duty 100 A 1 min, 160.5 A 59 min, 100 A 60 min; to 1.75 V: S1 = 100 × 0.60 = 60; S2 = 100 × kT(60) 1.85 + 60.5 × 1.85 = 296.925;
+                         ' S3 = 100 × kT(120) 2.90 + 60.5 × 2.90 − 60.5 × 1.85 = 353.525. No random load: 353.525 × 1.1 × 1.25 × CF(15.6 °C) 1.11 = 539.57 Ah.
+                         Assert.Equal(160.5, CDbl(f.DutyDataGrid.Rows(1).Cells("AMP").Value), 6)
                          Assert.False(f.RandomCapacityT.Enabled)
-                         Assert.Equal(538.76625, f.BatterySizeT.Value, 6)
+                         Assert.Equal(539.56753125, f.BatterySizeT.Value, 6)
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
