@@ -38,7 +38,7 @@ Partial Public Class eDAssortedEarthingCalculationF
             Dim mStepApplied1 = eDCurrentWorkSheet.Cells("B19").Data
             Dim mStepApplied2 = eDCurrentWorkSheet.Cells("B20").Data
             eDCurrentWorkSheet.Cells("B21").Data = If(mStepApplied1 > mTouchApplied1, "Touch Voltage Is Within Limits", "Touch Voltage Exceeds Limits")
-            eDCurrentWorkSheet.Cells("B22").Data = If(mStepApplied2 > mStepApplied1, "Step Voltage Is Within Limits", "Step Voltage Exceeds Limits")
+            eDCurrentWorkSheet.Cells("B22").Data = If(mStepApplied2 > mTouchApplied2, "Step Voltage Is Within Limits", "Step Voltage Exceeds Limits")
             'Formulae for Mesh Electrodes
         ElseIf eDKInputTabs.SelectedPage.Name = "MeshElectrodesTabT" And MeshElectrodesB.Checked = ButtonCheckState.Unchecked Then
             Dim FaultCurrent = eDCurrentWorkSheet.Cells("B10").Data

@@ -30,6 +30,11 @@ Public Class eDAssortedEarthingCalculationFTests
                          Assert.Equal(35.032, CDbl(eDWork.Cells("B17").Data), 9)
                          Assert.Equal(0.232 * 18001, CDbl(eDWork.Cells("B20").Data), 9)
                          Assert.Equal("Touch Voltage Is Within Limits", eDWork.Cells("B21").Data)
+                         Assert.Equal("Step Voltage Is Within Limits", eDWork.Cells("B22").Data)
+                         ' a surface layer no more resistive than the soil: step 0.232 x (1 + 6 x 100) both ways
+                         eDWork = eDSheet(f, 0, "B14", 100.0)
+                         Assert.Equal("Touch Voltage Exceeds Limits", eDWork.Cells("B21").Data)
+                         Assert.Equal("Step Voltage Exceeds Limits", eDWork.Cells("B22").Data)
                          eDWork = eDSheet(f, 1, "B10", 1000.0, "B11", 100.0, "B12", 100.0, "B13", 0.05, "B14", 0.5, "B17", 0.5, "B26", 50.0, "B27", 4.0)
                          ' (1/3)(2(ln(8x100/0.05) - 1) - 1) + 2 x 100 x 0.5; (1000 / 200 pi) ln(100 / (1.27 x 100 x 0.05)); Ks of Cs 4 is 5.46
                          Assert.Equal(105.453563, CDbl(eDWork.Cells("B18").Data), 5)
