@@ -331,12 +331,13 @@ Partial Public Class eDAssortedEarthingCalculationF
         End If
 
         ' The row goes into an empty clone of the shared table, so WriteXml writes only this
-        ' calculation and nothing is added to the project data.
+        ' calculation and nothing is added to the project data. The schema goes with it, so the
+        ' columns the row leaves empty are still there for the open to read.
         Dim eDSaveTable As DataTable = dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Assorted Earthing Calculations IS:3043").Clone()
         dradaRioGlobals.dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
         eDSaveProjectParameters(dradaRioGlobals.dradaRioRecordRow(0))
 
-        eDSaveTable.WriteXml(dradaRio.eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(dradaRio.eDMainF.eDOpenDlg.Tag, XmlWriteMode.WriteSchema)
 
         Me.TextExtra = ""
         Me.Tag = "Data Modified"

@@ -85,6 +85,11 @@ Public Class eDAssortedEarthingCalculationFTests
                          Assert.Equal(8.558969, CDbl(eDRow("4B15")), 5)
                          Assert.Equal("Touch Voltage Is Within Limits", eDRow("1B21"))
                          Assert.False(CBool(eDRow("MeshElectrodesSelect")))
+                         ' a scratch file of this calculation opens back into the form
+                         Dim eDScratch As String = Nothing
+                         eDSaveScratchWork(f.eDSaveProject, "Assorted Earthing Calculations IS:3043", eDScratch)
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
+                         Assert.Equal(10.0, CDbl(f.eDSpreadSheet.Worksheets(4).Cells("B10").Data))
                          eDSelectSaved(f.SavedDataGridT, "AE1")
                          f.DesignIDT.Text = ""
                          f.eDSpreadSheet.Worksheets(4).Cells("B10").Data = 1.0
