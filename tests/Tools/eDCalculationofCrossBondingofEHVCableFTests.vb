@@ -107,16 +107,17 @@ Public Class eDCalculationofCrossBondingofEHVCableFTests
                          eDAnswerDialogs(eTaskDialogResult.Yes)
                          f.DesignIDT.Text = "ehv4" : f.EquipmentIDT.Text = "GIS Bay 4"
                          f.SaveB.PerformClick()
-                         f.DesignIDT.Text = "EHV5" : f.LoadCurrentT.Value = 800
+                         f.DesignIDT.Text = "EHV5" : f.LoadCurrentT.Value = 800 : f.BondingAtT.Value = 40
                          f.ResultB.PerformClick()
                          ' the project's table is left as it was; the file holds this calculation alone
                          Dim eDScratch As String = Nothing
                          Dim eDSaved As DataSet = eDSaveScratchWork(f.eDSaveProject, "Cross Bonding of EHV Cable IEC:60287", eDScratch)
                          Assert.Single(eDTable.Select("[Design ID]='EHV4'"))
                          Assert.Equal("EHV5", eDSaved.Tables(0).Rows.Cast(Of DataRow).Single()("Design ID"))
-                         f.LoadCurrentT.Value = 1000
+                         f.LoadCurrentT.Value = 1000 : f.BondingAtUnitT.Text = "Mtr"
                          eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal(800.0, f.LoadCurrentT.Value)
+                         Assert.Equal(40.0, f.BondingAtT.Value)
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
