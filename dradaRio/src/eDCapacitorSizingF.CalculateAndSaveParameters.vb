@@ -89,8 +89,9 @@ Partial Public Class eDCapacitorSizingF
 
                     ' Rounds up to the next RoundedToT step after the ceiling. For example, 47.3
                     ' kVAR becomes 48, and with a step of 25, 48 Mod 25 = 23, so 48 + 2 = 50 kVAR.
+                    ' A rating already on a step, such as 50, stays as it is.
                     CapacitorBankRatingBankTT.Value = CapacitorBankRatingBankTT.Value +
-                        (RoundedToT.Value - (CapacitorBankRatingBankTT.Value Mod RoundedToT.Value))
+                        ((RoundedToT.Value - (CapacitorBankRatingBankTT.Value Mod RoundedToT.Value)) Mod RoundedToT.Value)
 
                 Else
 
@@ -123,7 +124,7 @@ Partial Public Class eDCapacitorSizingF
 
                     ' Same rounding to the RoundedToT step as in the Demand Load branch.
                     CapacitorBankRatingBankTT.Value = CapacitorBankRatingBankTT.Value +
-                        (RoundedToT.Value - (CapacitorBankRatingBankTT.Value Mod RoundedToT.Value))
+                        ((RoundedToT.Value - (CapacitorBankRatingBankTT.Value Mod RoundedToT.Value)) Mod RoundedToT.Value)
 
 
                 Else
@@ -151,7 +152,7 @@ Partial Public Class eDCapacitorSizingF
 
                 ' Same rounding to the RoundedToT step as in the other schemes.
                 CapacitorBankRatingBankTT.Value = CapacitorBankRatingBankTT.Value +
-                    (RoundedToT.Value - (CapacitorBankRatingBankTT.Value Mod RoundedToT.Value))
+                    ((RoundedToT.Value - (CapacitorBankRatingBankTT.Value Mod RoundedToT.Value)) Mod RoundedToT.Value)
 
         End Select
 

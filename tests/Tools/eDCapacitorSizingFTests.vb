@@ -32,6 +32,10 @@ Public Class eDCapacitorSizingFTests
                          Assert.Equal(eDCurrent, f.CapacitorBankInputCurrentTT.Value, 6)
                          Assert.Equal(160.0, f.SwitchgearRatingTT.Value, 6)
                          Assert.Equal(Math.Sqrt(2) * Math.Sqrt(15000 * eDCurrent), f.InrushCurrentTT.Value, 6)
+                         ' 43 kVAR is already a step of 1 and stays 43.
+                         f.RoundedToT.Value = 1
+                         f.ResultB.PerformClick()
+                         Assert.Equal(43.0, f.CapacitorBankRatingBankTT.Value, 6)
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
