@@ -199,7 +199,7 @@ Partial Public Class eDCapacitorSizingF
 
                 ' Minimum Harmonics Order
 
-                HarmonicsOrderTT.Value = Math.Ceiling(ResonanceFrequencyTT.Value / 50)
+                HarmonicsOrderTT.Value = Math.Ceiling(ResonanceFrequencyTT.Value / OperatingFrequencyT.Value)
 
                 ' Adjusted Capacitor Rating at Rated Voltage
 

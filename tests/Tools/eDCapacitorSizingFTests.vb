@@ -32,10 +32,11 @@ Public Class eDCapacitorSizingFTests
                          Assert.Equal(eDCurrent, f.CapacitorBankInputCurrentTT.Value, 6)
                          Assert.Equal(160.0, f.SwitchgearRatingTT.Value, 6)
                          Assert.Equal(Math.Sqrt(2) * Math.Sqrt(15000 * eDCurrent), f.InrushCurrentTT.Value, 6)
-                         ' 43 kVAR is already a step of 1 and stays 43.
-                         f.RoundedToT.Value = 1
+                         ' 43 kVAR is already a step of 1 and stays 43; at 60 Hz the resonance 60 × √(100/7) = 227 Hz is order 4 of 60 Hz.
+                         f.RoundedToT.Value = 1 : f.OperatingFrequencyT.Value = 60
                          f.ResultB.PerformClick()
                          Assert.Equal(43.0, f.CapacitorBankRatingBankTT.Value, 6)
+                         Assert.Equal(4.0, f.HarmonicsOrderTT.Value, 6)
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
