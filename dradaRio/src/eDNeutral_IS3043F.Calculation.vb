@@ -4,9 +4,9 @@ Partial Public Class eDNeutral_IS3043F
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
     ''' <summary>
-    ''' Applies the temperature limits for the chosen area, installation method and material. In
-    ''' non-hazardous areas the first violated limit stops the calculation. Combinations not listed
-    ''' here pass without any limit check.
+    ''' Applies the temperature limits for the chosen area, installation method and material. The
+    ''' first violated limit stops the calculation. Combinations not listed here pass without any
+    ''' limit check.
     ''' </summary>
     Private Function eDInputValidityCheckF() As Boolean
         ' A null short-circuit current, clearing time or temperature ends validation before any
@@ -19,8 +19,8 @@ Partial Public Class eDNeutral_IS3043F
         ' Hazardous areas use their own temperature window (40–200 °C) for every installation
         ' method. The per-method limits below apply only outside hazardous areas.
         If OperatingAreaT.SelectedItem.ToString = "Hazardous (Burial)" Or OperatingAreaT.SelectedItem.ToString = "Hazardous (Non Burial)" Then
-            If FinalTemperatureT.Value > 200 Then dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Final Temperature Must Be Less Than 200 Deg Cen", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Information : Important Parameter For Calculation", Nothing, MessageBoxIcon.Information)
-            If InitialTemperatureT.Value < 40 Then dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Initial Temperature Must Be More Than 40 Deg Cen", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Information : Important Parameter For Calculation", Nothing, MessageBoxIcon.Information)
+            If FinalTemperatureT.Value > 200 Then dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Final Temperature Must Be Less Than 200 Deg Cen", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Information : Important Parameter For Calculation", Nothing, MessageBoxIcon.Information) : Return False
+            If InitialTemperatureT.Value < 40 Then dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Initial Temperature Must Be More Than 40 Deg Cen", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Information : Important Parameter For Calculation", Nothing, MessageBoxIcon.Information) : Return False
         Else
             ' Bare conductors are limited by the conductor material: AL 325 °C, CU 395 °C, STEEL
             ' 500 °C final, with a 40 °C initial floor.

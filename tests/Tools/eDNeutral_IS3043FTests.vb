@@ -91,6 +91,12 @@ Public Class eDNeutral_IS3043FTests
                          eDWait(300)
                          Assert.Contains(eDDialogTexts, Function(t) t.Contains("Final Temperature Must Be More Than Initial Temperature"))
                          Assert.False(f.SavedTabT.Enabled)
+                         ' A hazardous area keeps the final temperature at 200 °C at most: 325 °C is refused.
+                         f.FinalTemperatureT.Value = 325 : f.OperatingAreaT.SelectedIndex = 2
+                         f.ResultB.PerformClick()
+                         eDWait(300)
+                         Assert.Contains(eDDialogTexts, Function(t) t.Contains("Final Temperature Must Be Less Than 200 Deg Cen"))
+                         Assert.False(f.SavedTabT.Enabled)
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
