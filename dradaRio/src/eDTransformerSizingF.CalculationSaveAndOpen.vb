@@ -136,6 +136,8 @@ Partial Public Class eDTransformerSizingF
         RevisionNoT.Text = eDRow("Revision No")
         RevisionDateT.Text = eDRow("Revision Date")
         DesignByT.Text = eDRow("Design By")
+        TransformerIDT.Text = eDRow("Equipment ID")
+        RemarksT.Text = eDRow("Remarks")
     End Sub
     Private Sub SaveB_Click(sender As Object, e As EventArgs) Handles SaveB.Click
         If dradaRioInputValidityCheck(dradaRioErrorMsgHeader(3), "Enter Valid Project Details",

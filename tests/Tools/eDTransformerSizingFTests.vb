@@ -105,15 +105,18 @@ Public Class eDTransformerSizingFTests
                          Dim f = eDOpenCalculated()
                          Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Transformer Sizing")
                          eDAnswerDialogs(eTaskDialogResult.Yes)
-                         f.DesignIDT.Text = "o'neil-1" : f.TransformerIDT.Text = "TR-1"
+                         f.DesignIDT.Text = "o'neil-1" : f.TransformerIDT.Text = "TR-1" : f.RemarksT.Text = "Main"
                          f.SaveB.PerformClick()
                          Assert.Equal(2, eDTable.Select("[Design ID]='O''NEIL-1'").Length)
                          ' Saved again under the same ID, the design overwrites its rows.
                          f.SaveB.PerformClick()
                          Assert.Equal(2, eDTable.Select("[Design ID]='O''NEIL-1'").Length)
                          f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "O'NEIL-1").Cells(0)
+                         f.TransformerIDT.Text = "" : f.RemarksT.Text = ""
                          f.OpenB.PerformClick()
                          Assert.Equal("MCC-1", f.eDCTV.Nodes(0).Nodes(0).Name)
+                         Assert.Equal("TR-1", f.TransformerIDT.Text)
+                         Assert.Equal("Main", f.RemarksT.Text)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDTRSizing" & Date.Now.Ticks & ".xls")
                          eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
