@@ -237,7 +237,7 @@ Partial Public Class eDHarmonicsKFactorF
                 RMSCurrentT.Value = Math.Sqrt(RMSCurrentT.Value)
 
                 SumL1 = 0
-                For i = 0 To IThDDataGridInput.Rows.Count - 1
+                For i = 0 To IThDDataGridInput.Rows.Count - 2
                     IThDDataGridOutput.Rows(i).Cells("InByISquare").Value = (IThDDataGridOutput.Rows(i).Cells("InByI1").Value / RMSCurrentT.Value) ^ 2
                     IThDDataGridOutput.Rows(i).Cells("C1").Value = IThDDataGridInput.Rows(i).Cells("HOrderGD").Value ^ EddyQ.Text
                     ' The fundamental row contributes zero to the sum, so only harmonic orders

@@ -123,7 +123,7 @@ Partial Public Class eDHarmonicsKFactorF
         End If
 
         'Save Design ID Details
-        For I = 0 To IThDDataGridOutput.Rows.Count - 1
+        For I = 0 To IThDDataGridOutput.Rows.Count - 2
             dradaRioRecordRow = New DataRow() {dradaRioProjectToolsDataSet.Tables("Harmonics K Factor Calculations").Rows.Add()}
             eDSaveProjectParameters(dradaRioRecordRow(0), I)
         Next

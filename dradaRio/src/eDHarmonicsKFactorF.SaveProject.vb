@@ -17,8 +17,9 @@ Partial Public Class eDHarmonicsKFactorF
             File.Create(eDMainF.eDOpenDlg.Tag).Close()
         End If
 
-        ' Upper bound is the last grid index; an empty grid gives -1, so the loop is skipped.
-        Dim iRows As Integer = Me.IThDDataGridOutput.Rows.Count - 1
+        ' Upper bound is the last row before the grid's empty new-entry row; an empty grid gives
+        ' -1, so the loop is skipped.
+        Dim iRows As Integer = Me.IThDDataGridOutput.Rows.Count - 2
 
         ' The rows go into a copy of the table's structure, so the file holds only this
         ' calculation and the shared table is left as it was.

@@ -55,9 +55,12 @@ Public Class eDHarmonicsKFactorFTests
                          f.DesignIDT.Text = "kf1" : f.EquipmentIDT.Text = "TR-1"
                          f.SaveB.PerformClick()
                          Dim eDSaved = eDTable.Select("[Design ID]='KF1'")
-                         Assert.True(eDSaved.Length >= 6)
+                         ' One row per harmonic, in the project table as in a scratch file; the design opens again.
+                         Assert.Equal(6, eDSaved.Length)
+                         Assert.Equal(6, eDSaveScratchWork(f.eDSaveProject).Tables(0).Rows.Count)
                          Assert.Equal("K-13", eDSaved(0)("Selected K Rated"))
                          f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "KF1").Cells(0)
+                         f.OpenB.PerformClick()
                          f.CreateCopyB.PerformClick()
                          Assert.Equal(2 * eDSaved.Length, eDTable.Select("[Design ID] LIKE 'KF1%'").Length)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDKFactor" & Date.Now.Ticks & ".xls")
