@@ -197,7 +197,8 @@ Partial Public Class eDShortCircuitCalculationF
     Private Sub eDCalculateCustomDataB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles eDCalculateCustomDataB.Click
 
         '-----------------------------------Check for Empty Inputs-----------------------------------------------'
-        If PCRatingT.Text = "" Or PCQtyT.Text = "" Or PCLengthT.Value <= 0.0# Or PCImpedanceOhmT.Value <= 0.0# Then
+        ' A transformer is checked on its own PTR fields, every other type on the PC fields.
+        If If(eDString = "Transformer", PTRRatingT.Value <= 0.0# Or PTRQtyT.Text = "" Or PTRSecondaryVoltageT.Value <= 0.0# Or PTRImpedanceOhmT.Value <= 0.0#, PCRatingT.Text = "" Or PCQtyT.Text = "" Or PCLengthT.Value <= 0.0# Or PCImpedanceOhmT.Value <= 0.0#) Then
             dradaRioGlobals.dradaRioTaskDLG(dradaRioGlobals.dradaRioErrorMsgHeader(3), "Incomplete Data!!", MessageBoxIcon.Stop, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Enter All Details", Nothing, MessageBoxIcon.Stop)
             ' -99 is the PID written whenever results come from user input instead of a library
             ' row.

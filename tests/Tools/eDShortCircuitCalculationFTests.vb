@@ -145,6 +145,44 @@ Public Class eDShortCircuitCalculationFTests
     End Sub
 
     <Fact>
+    Public Sub ATransformerTypedInIsCheckedAndCalculatedOnItsOwnFields()
+        eDOnUIThread(Sub()
+                         Dim f = CType(eDOpenTool("Distribution Network Short Circuit Calculations"), dradaRio.eDShortCircuitCalculationF)
+                         f.BaseMVAT.Value = 100 : f.SourceSCLevelT.Value = 500
+                         eDTree(f).SelectedNode = eDTree(f).AllNodes(0)
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         Dim eDRefused As Boolean
+                         Dim eDTimer As New Windows.Forms.Timer With {.Interval = 100}
+                         AddHandler eDTimer.Tick, Sub()
+                                                      If Not Application.OpenForms.OfType(Of dradaRio.eDPopUpF)().Any(Function(p) p.Visible) Then Return
+                                                      eDTimer.Stop()
+                                                      ' The pop-up's strip: Calculate (custom) is its second button, Add its fourth.
+                                                      Dim eDStrip = f.eDKPAddChange.Controls.OfType(Of FlowLayoutPanel)().First()
+                                                      ' With the transformer's rating left empty, Calculate refuses.
+                                                      f.PTRRatingT.Text = ""
+                                                      CType(eDStrip.Controls(1), Button).PerformClick()
+                                                      eDRefused = eDDialogTexts.Any(Function(t) t.Contains("Incomplete Data"))
+                                                      eDDialogTexts.Clear()
+                                                      ' Only the transformer's fields filled (1000 kVA, 5 %, 0.433 kV); the cable's, hidden here, empty.
+                                                      f.PCRatingT.Text = ""
+                                                      f.PTRRatingT.Value = 1000 : f.PTRImpedanceOhmT.Value = 5 : f.PTRSecondaryVoltageT.Value = 0.433
+                                                      CType(eDStrip.Controls(1), Button).PerformClick()
+                                                      CType(eDStrip.Controls(3), Button).PerformClick()
+                                                      ' A refused Add leaves the pop-up open: the user closes it.
+                                                      Application.OpenForms.OfType(Of dradaRio.eDPopUpF)().FirstOrDefault(Function(p) p.Visible)?.Close()
+                                                  End Sub
+                         eDTimer.Start()
+                         f.eDKAddTR.PerformClick()
+                         Assert.True(eDRefused)
+                         Assert.DoesNotContain(eDDialogTexts, Function(t) t.Contains("Incomplete Data"))
+                         Dim eDTransformer = CType(eDTree(f).AllNodes(0).Children.Last().Tag, dradaRio.eDElements)
+                         Assert.Equal(-99.0, eDTransformer.eDElementPID)
+                         Assert.Equal(Math.Round(100 / 5.2, 2), eDTransformer.eDElementMVAsc)
+                         f.TextExtra = "" : f.Close()
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EachBranchElementAddsItsLibraryImpedanceInSeries()
         eDOnUIThread(Sub()
                          Dim f = CType(eDOpenTool("Distribution Network Short Circuit Calculations"), dradaRio.eDShortCircuitCalculationF)
