@@ -30,6 +30,9 @@ Public Class cytaVikInstallTests
             Assert.Contains(eDDialogTexts, Function(t) t.Contains("License Information Retrieval Error"))
             Assert.True(File.Exists(eDFolder & "/dradaRio/dradaRio.exe"))
             Assert.False(File.Exists(eDFolder & "/dradaRio/cytaVik.eDZ"))
+            ' Every user may add files to the program folder, but only their owner may remove or replace them (sticky bit).
+            Dim eDMode As Process = Process.Start(New ProcessStartInfo("stat", "-c %a """ & eDFolder & "/dradaRio""") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Assert.Equal("1777", eDMode.StandardOutput.ReadToEnd().Trim())
             ' Behind the registration: the licensee, options and tool permissions.
             Assert.True(CBool(eDSetupStep(eDSetup, "eDLicenseInformation")))
             Assert.False(File.Exists(eDFolder & "/dradaRio/dradaRio.eDB"))

@@ -342,16 +342,17 @@ Module cytaVikGlobal
             Dim ePdinfo As New DirectoryInfo(eDFolderLocation)
             Dim eDsecurity As DirectorySecurity = ePdinfo.GetAccessControl()
             eDsecurity.AddAccessRule(New FileSystemAccessRule(New System.Security.Principal.SecurityIdentifier(System.Security.Principal.WellKnownSidType.WorldSid, Nothing), _
-                        FileSystemRights.FullControl, InheritanceFlags.ContainerInherit Or InheritanceFlags.ObjectInherit, _
+                        FileSystemRights.Modify, InheritanceFlags.ContainerInherit Or InheritanceFlags.ObjectInherit, _
                         PropagationFlags.NoPropagateInherit, AccessControlType.Allow))
             ePdinfo.SetAccessControl(eDsecurity)
             Return True
         Catch ex As PlatformNotSupportedException
-            ' Mono on Unix keeps no Windows access lists: everyone gets full access through the
-            ' folder's mode bits instead.
+            ' Mono on Unix keeps no Windows access lists: everyone gets access through the
+            ' folder's mode bits instead, and its sticky bit lets only a file's owner remove or
+            ' replace it.
             Try
                 Dim eDUnixFolder As New Mono.Unix.UnixDirectoryInfo(eDFolderLocation.Replace("\"c, IO.Path.DirectorySeparatorChar))
-                eDUnixFolder.FileAccessPermissions = Mono.Unix.FileAccessPermissions.AllPermissions
+                eDUnixFolder.Protection = Mono.Unix.Native.FilePermissions.ACCESSPERMS Or Mono.Unix.Native.FilePermissions.S_ISVTX
                 Return True
             Catch eDUnixEx As Exception
                 Return False
