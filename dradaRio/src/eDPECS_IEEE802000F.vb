@@ -270,9 +270,10 @@ Partial Public Class eDPECS_IEEE802000F
         PECAreaReqdTT.Value = 0
 
         ' The design current is the symmetrical fault current scaled by both the diversion and
-        ' decrement factors. Every later figure derives from it.
+        ' decrement factors, and the sizing derives from it. The asymmetrical current is the
+        ' fault current scaled by the decrement factor alone (IEEE 80: IF = Df x If).
         DesignSCCurrentTT.Value = (SymmetricalSCCurrentT.Value * SCCurrentDiversionFactorT.Value * SCCurrentDecrementFactorT.Value)
-        AsymmetricalSCCurrentT.Value = (DesignSCCurrentTT.Value * SCCurrentDecrementFactorT.Value)
+        AsymmetricalSCCurrentT.Value = (SymmetricalSCCurrentT.Value * SCCurrentDecrementFactorT.Value)
 
         ' IEEE 80 conductor sizing: area = current / sqrt((TCAP·10^-4 / (tc·αr·ρr)) ·
         ' ln((K0+Tm)/(K0+Ta))). With TCAP 3.4, tc 1, αr 0.00381, ρr 1.78, K0 242, Tm 1084 and Ta

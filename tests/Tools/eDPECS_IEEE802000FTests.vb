@@ -24,6 +24,13 @@ Public Class eDPECS_IEEE802000FTests
                          Assert.Equal("25x6MM", f.PECSizeTT.Text)
                          Assert.Equal(1.0, f.PECQtyTT.Value, 6)
                          Assert.Equal(150.0, f.PECAreaTT.Value, 6)
+                         ' IEEE 80 asymmetrical current IF = Df x If = 1.2 x 25 = 30 kA; the diversion factor
+                         ' takes no part in it, only in the design current Sf x Df x If = 18 kA.
+                         f.SCCurrentDiversionFactorT.Value = 0.6 : f.SCCurrentDecrementFactorT.Value = 1.2
+                         f.ResultB.PerformClick()
+                         Assert.Equal(18.0, f.DesignSCCurrentTT.Value, 6)
+                         Assert.Equal(30.0, f.AsymmetricalSCCurrentT.Value, 6)
+                         f.SCCurrentDiversionFactorT.Value = 1 : f.SCCurrentDecrementFactorT.Value = 1
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
