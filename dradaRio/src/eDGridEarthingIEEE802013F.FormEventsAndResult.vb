@@ -336,7 +336,7 @@ Partial Public Class eDGridEarthingIEEE802013F
             ' Depth is entered in mm, e.g. 500 mm gives Kh = sqrt(1.5) = 1.225.
             KhTT.Value = Math.Sqrt(1 + GridConductorDepthT.Value / 1000 / (HOTT.Value))
             KmTT.Value = 1 / (2 * Math.PI) * (Math.Log((GridConductorSpacingTT.Value ^ 2) / (16 * (GridConductorDepthT.Value / 1000) * ConductorEquDia) + ((GridConductorSpacingTT.Value + 2 * (GridConductorDepthT.Value / 1000)) ^ 2) / (8 * GridConductorSpacingTT.Value * ConductorEquDia) - GridConductorDepthT.Value / 1000 / (4 * ConductorEquDia)) + (kii / KhTT.Value) * Math.Log(8 / (Math.PI * (2 * N - 1))))
-            KsTT.Value = 1 / Math.PI * (1 / (2 * (GridConductorDepthT.Value / 1000)) + 1 / (GridConductorSpacingTT.Value + GridConductorDepthT.Value / 1000) + (1 - 0.5 ^ (NoOfEarthingStationT.Value - 2)) / GridConductorSpacingTT.Value)
+            KsTT.Value = 1 / Math.PI * (1 / (2 * (GridConductorDepthT.Value / 1000)) + 1 / (GridConductorSpacingTT.Value + GridConductorDepthT.Value / 1000) + (1 - 0.5 ^ (N - 2)) / GridConductorSpacingTT.Value)
             '****************************************************************
             'Touch voltage calculation
             If GroundRodSelectionT.Text = "Ground Rod At Corners & Perimeter" Then

@@ -24,7 +24,8 @@ Public Class eDGridEarthingIEEE802013FTests
                          Assert.Equal(0.331108, f.GridResistanceT.Value, 5)
                          Assert.Equal(734.749217, f.TouchTolerableVoltageT.Value, 5)
                          Assert.Equal(1296.219526, f.TouchVoltageT.Value, 4)
-                         Assert.Equal(1258.907346, f.StepVoltageT.Value, 4)
+                         ' Ks = 1/pi (1/2h + 1/(D + h) + (1 - 0.5^(n - 2))/D) with the geometric factor n = na nb = 15.7915
+                         Assert.Equal(1258.892695, f.StepVoltageT.Value, 4)
                          ' mesh voltage above the tolerable touch voltage: the tool says so
                          Assert.Contains(eDDialogTexts, Function(t) t.Contains("Design Couldn't Set"))
                          ' risers: 10 pedestals x 1.5 m x 2 = 30 m of 20 x 3 strip; 60 sq mm x 8.15 g/cm3 = 0.489 kg/m
