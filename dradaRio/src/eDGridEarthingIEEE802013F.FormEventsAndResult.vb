@@ -19,14 +19,14 @@ Partial Public Class eDGridEarthingIEEE802013F
     Private Sub AutoCondSpacingB_CheckedChanged(sender As Object, e As EventArgs) Handles AutoCondSpacingB.CheckedChanged, ManualCondSpacingB.CheckedChanged
         If AutoCondSpacingB.Checked = True Then
             Me.OConductorSpacingT.Enabled = False
-            Me.OIterationDistanceStartT.Enabled = False
-            Me.OIterationStepT.Enabled = False
+            Me.OIterationDistanceStartT.Enabled = True
+            Me.OIterationStepT.Enabled = True
         End If
 
         If ManualCondSpacingB.Checked = True Then
             Me.OConductorSpacingT.Enabled = True
-            Me.OIterationDistanceStartT.Enabled = True
-            Me.OIterationStepT.Enabled = True
+            Me.OIterationDistanceStartT.Enabled = False
+            Me.OIterationStepT.Enabled = False
         End If
 
     End Sub

@@ -15,6 +15,9 @@ Public Class eDGridEarthingIEEE802013FTests
                          Dim f = eDOpen()
                          Assert.Equal("", String.Join("|", eDDialogTexts))
                          f.ManualCondSpacingB.Checked = True
+                         ' manual spacing takes the entered spacing; the iteration start and step are automatic's
+                         Assert.True(f.OConductorSpacingT.Enabled)
+                         Assert.False(f.OIterationDistanceStartT.Enabled Or f.OIterationStepT.Enabled)
                          f.OConductorSpacingT.Value = 5
                          f.ResultB.PerformClick()
                          ' IEEE 80 with zinc-coated steel: 40 kA / sqrt(TCAP 1e-4 / (tc ar rr) ln((K0 + Tm) / (K0 + Ta))) = 601.085 sq mm; rod 32 mm (804.2)
@@ -44,6 +47,9 @@ Public Class eDGridEarthingIEEE802013FTests
     Public Sub AutomaticSpacingSavesReportsCopiesDeletesAndAnEmptyInputIsRefused()
         eDOnUIThread(Sub()
                          Dim f = eDOpen()
+                         ' automatic spacing, as the tool opens: its iteration start and step are the inputs
+                         Assert.True(f.OIterationDistanceStartT.Enabled And f.OIterationStepT.Enabled)
+                         Assert.False(f.OConductorSpacingT.Enabled)
                          f.SoilResistivityT.Text = ""
                          f.ResultB.PerformClick()
                          Assert.Equal("Null Paramter Is Not Allowed", dradaRio.My.MyProject.Forms.eDMainF.eDFlyTextBody.Text)
