@@ -67,8 +67,8 @@ Partial Public Class eDGridEarthingIEEE802013F
         ' The step and touch-tolerable columns are paired with controls here in the same way that
         ' eDOpenProjectParameters reads them back. Changing the pairing on one side only would
         ' load existing saved designs into different controls.
-        eDRow("Step Voltage") = TouchTolerableVoltageTT.Value
-        eDRow("Touch Tolerable Voltage") = StepVoltageTT.Value
+        eDRow("Step Voltage") = StepVoltageTT.Value
+        eDRow("Touch Tolerable Voltage") = TouchTolerableVoltageTT.Value
         eDRow("StepTolerable Voltage") = StepTolerableVoltageTT.Value
 
         ' Shape and size are kept in the watermark text, and reopening restores them to the
@@ -172,8 +172,8 @@ Partial Public Class eDGridEarthingIEEE802013F
         MTCAPT.Value = eDRow("Thermal Capacity (TCAP)")
 
         TouchVoltageTT.Value = eDRow("Touch Voltage")
-        TouchTolerableVoltageTT.Value = eDRow("Step Voltage")
-        StepVoltageTT.Value = eDRow("Touch Tolerable Voltage")
+        TouchTolerableVoltageTT.Value = eDRow("Touch Tolerable Voltage")
+        StepVoltageTT.Value = eDRow("Step Voltage")
         StepTolerableVoltageTT.Value = eDRow("StepTolerable Voltage")
 
         GridConductorShapeTT.WatermarkText = eDRow("Grid Conductor Shape")
@@ -224,8 +224,8 @@ Partial Public Class eDGridEarthingIEEE802013F
         ' The summary controls are filled from the TT controls set above, so this block has to
         ' stay after them.
         TouchVoltageT.Value = TouchVoltageTT.Value
-        StepVoltageT.Value = TouchTolerableVoltageTT.Value
-        TouchTolerableVoltageT.Value = StepVoltageTT.Value
+        StepVoltageT.Value = StepVoltageTT.Value
+        TouchTolerableVoltageT.Value = TouchTolerableVoltageTT.Value
         StepTolerableVoltageT.Value = StepTolerableVoltageTT.Value
 
         GridResistanceT.Value = GridResistanceTT.Value

@@ -60,6 +60,7 @@ Public Class eDGridEarthingIEEE802013FTests
                          Assert.DoesNotContain(eDDialogTexts, Function(t) t.Contains("Design Couldn't Set"))
                          Assert.True(f.TouchVoltageT.Value < f.TouchTolerableVoltageT.Value AndAlso f.StepVoltageT.Value < f.StepTolerableVoltageT.Value)
                          Dim eDSpacing As Double = f.GridConductorSpacingT.Value
+                         Dim eDStep As Double = f.StepVoltageT.Value
                          f.DesignIDT.Text = "ge1" : f.EquipmentIDT.Text = "SS-1"
                          f.SaveB.PerformClick()
                          Dim eDTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Grid Earthing Design IEEE:80")
@@ -70,6 +71,8 @@ Public Class eDGridEarthingIEEE802013FTests
                          f.OpenB.PerformClick()
                          Assert.Equal("GE1", f.DesignIDT.Text)
                          Assert.Equal(50, f.SoilResistivityT.Value)
+                         ' the step voltage comes back as the step voltage, not the tolerable touch voltage
+                         Assert.Equal(eDStep, f.StepVoltageT.Value, 9)
                          ' Opened and not edited: closing has nothing to ask.
                          Assert.Equal("", f.TextExtra)
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDGrid" & Guid.NewGuid().ToString("N") & ".xls")
@@ -77,6 +80,7 @@ Public Class eDGridEarthingIEEE802013FTests
                          f.ReportB.PerformClick()
                          Dim eDSheet = eDReportSheet(eDFile, "GE-IEEE80")
                          Assert.Equal(eDSpacing, CDbl(eDSheet.GetRow(42).GetCell(4).ToString()), 9)
+                         Assert.Equal(eDStep, CDbl(eDSheet.GetRow(116).GetCell(4).ToString()), 4)
                          Assert.Equal("Design ID : GE1", eDSheet.GetRow(4).GetCell(0).ToString())
                          eDAnswerDialogs(eTaskDialogResult.Yes)
                          f.CreateCopyB.PerformClick()
