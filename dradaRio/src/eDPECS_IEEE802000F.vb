@@ -433,6 +433,8 @@ itemfound:
         TCAPT.Value = eDRow.Item("TCAP Thermal Capacity")
         CorrosionAllowanceT.Value = eDRow.Item("Corrosion Allowance")
         PECShapeT.Text = eDRow.Item("PEC Shape")
+        DesignSCCurrentTT.Value = eDRow.Item("Design SC Current")
+        PECAreaReqdTT.Value = eDRow.Item("Conductor Area Req")
         PECSizeTT.Text = eDRow.Item("PEC Size")
         PECQtyTT.Value = eDRow.Item("Quentity")
         PECAreaTT.Value = eDRow.Item("Cross Section Area")

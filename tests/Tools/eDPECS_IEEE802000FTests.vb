@@ -50,6 +50,8 @@ Public Class eDPECS_IEEE802000FTests
                          Assert.Equal(192.0, f.PECAreaTT.Value, 6)
                          f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "IEEE2").Cells(0)
                          f.OpenB.PerformClick()
+                         ' the stored design's own required area, not the 40 kA one left on the form
+                         Assert.Equal(99.84, f.PECAreaReqdTT.Value, 2)
                          Assert.Equal("25x6MM", f.PECSizeTT.Text)
                          Assert.Equal(150.0, f.PECAreaTT.Value, 6)
                          Assert.Equal("", f.RemarksT.Text)
