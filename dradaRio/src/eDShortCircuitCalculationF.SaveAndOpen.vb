@@ -27,6 +27,7 @@ Partial Public Class eDShortCircuitCalculationF
         RevisionDateT.Text = eDRow("Revision Date")
         DesignByT.Text = eDRow("Design By")
         NetworkIDT.Text = eDRow("Network ID")
+        RemarksT.Text = eDRow("Remarks")
 
         BaseMVAT.Value = eDRow("Base MVA")
         BasekVT.Text = eDRow("Base Voltage")

@@ -76,7 +76,7 @@ Public Class eDShortCircuitCalculationFTests
                          Dim eDNodes = eDAdded(f)
                          Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Distribution Network Short Circuit Calculations")
                          eDAnswerDialogs(eTaskDialogResult.Yes)
-                         f.DesignIDT.Text = "sc1" : f.NetworkIDT.Text = "NET-1"
+                         f.DesignIDT.Text = "sc1" : f.NetworkIDT.Text = "NET-1" : f.RemarksT.Text = "Ring main"
                          f.SaveB.PerformClick()
                          ' One row per element of the network, each naming its parent.
                          Dim eDSaved = eDTable.Select("[Design ID]='SC1'")
@@ -98,8 +98,10 @@ Public Class eDShortCircuitCalculationFTests
                              Assert.Equal(eDNodes(2).eDElementMVAsc, CDbl(eDSheet.GetRow(eDRow).GetCell(10).ToString), 4)
                          End Using
                          ' Opened back, the network is rebuilt from the saved rows, each element under its parent.
+                         f.RemarksT.Text = ""
                          f.OpenB.PerformClick()
                          Assert.Equal(eDSaved.Length, eDTree(f).AllNodes.Count)
+                         Assert.Equal("Ring main", f.RemarksT.Text)
                          Dim eDCableNode = eDTree(f).AllNodes.First(Function(n) CType(n.Tag, dradaRio.eDElements).eDElementName = eDNodes(2).eDElementName)
                          Assert.Equal(eDNodes(1).eDElementName, CType(eDCableNode.Parent.Tag, dradaRio.eDElements).eDElementName)
                          f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("DesignID").Value = "SC1").Cells(0)
