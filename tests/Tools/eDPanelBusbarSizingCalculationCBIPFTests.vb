@@ -51,6 +51,13 @@ Public Class eDPanelBusbarSizingCalculationCBIPFTests
                          Assert.Equal(4000.0, f.BBAreaT.Value, 6)
                          Assert.Equal(0.9, f.K2TT.Value, 6)
                          Assert.Equal(1978.29, f.BBCurrentRatingActualTT.Value, 6)
+                         ' 2900 A is past every three-bar choice (3 × 200 × 10 painted: 6430 A × 0.51 × 0.87 = 2853 A). Four bars are tried,
+                         ' past the bars with no four-bar rating: 4 × 160 × 10, 6400 mm² (2.37 %), K2 0.87: 6739 A × 0.51 × 0.87 = 2990.09 A.
+                         f.LoadT.Value = 2900
+                         f.ResultB.PerformClick()
+                         Assert.Equal("160 x 10", f.BusbarSizeT.Text)
+                         Assert.Equal("4", f.NoofBBT.Text)
+                         Assert.Equal(6739 * 0.51 * 0.87, f.BBCurrentRatingActualTT.Value, 6)
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
