@@ -273,7 +273,7 @@ Partial Public Class eDPanelBusbarSizingCalculationCBIPF
         dradaRioGetDistinctTableColumnData(AmbientTempT, dradaRioRecordRow.CopyToDataTable, "Ambient Temperature (°C)")
         AmbientTempT.SelectedIndex = 0
 
-        dradaRioRecordRow = dradaRioLibraryDataSet.Tables("Busbar Temperature DF").Select("[Ambient Temperature (°C)] =" & AmbientTempT.SelectedItem.ToString & "And [Bubar Final Temperature (°C)]=" & FinalTempT.SelectedItem.ToString)
+        dradaRioRecordRow = dradaRioLibraryDataSet.Tables("Busbar Temperature DF").Select("[Ambient Temperature (°C)] =" & AmbientTempT.SelectedItem.ToString & "And [Bubar Final Temperature (°C)]=" & FinalTempT.SelectedItem.ToString & "And [Conductor Material]='" & MaterialT.SelectedItem.ToString & "'")
 
         ' Only the first matching row is used; with no match the previous derating factor stays
         ' shown.

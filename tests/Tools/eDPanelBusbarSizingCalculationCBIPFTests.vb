@@ -41,7 +41,13 @@ Public Class eDPanelBusbarSizingCalculationCBIPFTests
     Public Sub AutoTakesTheAreaOfEveryBarForTheEnclosureFactor()
         eDOnUIThread(Sub()
                          Dim f = eDOpenWithInput()
-                         eDPick(f.MaterialT, "CU") : eDPick(f.FinalTempT, "65") : eDPick(f.AmbientTempT, "55") : eDPick(f.InstallationMethodT, "Indoor With Good Ventilated")
+                         ' With copper's factors apart from aluminium's in the library, picking copper shows copper's (25 → 65 °C).
+                         Dim eDCopper As DataRow = dradaRio.dradaRioGlobals.dradaRioLibraryDataSet.Tables("Busbar Temperature DF").Select("[Conductor Material]='CU' And [Ambient Temperature (°C)]=25 And [Bubar Final Temperature (°C)]=65")(0)
+                         eDCopper("Derating Factor") = 1.15
+                         eDPick(f.MaterialT, "CU")
+                         eDCopper.RejectChanges()
+                         Assert.Equal(1.15, f.AmbientTempDFT.Value, 6)
+                         eDPick(f.FinalTempT, "65") : eDPick(f.AmbientTempT, "55") : eDPick(f.InstallationMethodT, "Indoor With Good Ventilated")
                          f.LoadT.Value = 1700 : f.BBCHeightT.Value = 600 : f.BBCDepthT.Value = 450
                          f.ResultB.PerformClick()
                          ' K1 (CU, 55 → 65 °C) 0.51; no single bar passes. 2 × 160 × 10: 3200 mm² of 600 × 450 mm = 1.19 %, K2 0.9:
