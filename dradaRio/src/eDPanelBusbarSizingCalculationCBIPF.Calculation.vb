@@ -257,7 +257,7 @@ Partial Public Class eDPanelBusbarSizingCalculationCBIPF
 ' Reached only through the GoTo statements above, carrying the count and the row values of the
 ' passing entry.
 Selected:
-        NoofBBT.Text = NoofBB
+        NoofBBT.Text = NoofBBInterleaved
         NoofBBTT.Text = NoofBBT.Text
         BBAreaT.Value = BBArea
         ' Current density is the derated rating divided by the total area used in the search.

@@ -33,6 +33,12 @@ Public Class eDPanelBusbarSizingCalculationCBIPFTests
                          Assert.Equal("1", f.NoofBBT.Text)
                          Assert.Equal(441 * 0.89 * 0.85, f.BBCurrentRatingActualTT.Value, 6)
                          Assert.Equal(441 * 0.89 * 0.85 / 300, f.CurrentDensityTT.Value, 6)
+                         ' Interleaved, each half of 3400 A: no pair passes (2 × 200 × 10 painted, 3.33 %, K2 0.73: 2533 A × 0.89 × 0.73 =
+                         ' 1645.7 A < 1700 A); 4 × 200 × 10, 8000 mm² (6.67 %), K2 0.66: 3319 A × 0.89 × 0.66 = 1949.58 A, four bars a phase.
+                         eDPick(f.BusbarInterleavingT, "With Interleaving") : f.LoadT.Value = 3400
+                         f.ResultB.PerformClick()
+                         Assert.Equal("200 x 10", f.BusbarSizeT.Text)
+                         Assert.Equal("4", f.NoofBBT.Text)
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
