@@ -297,7 +297,7 @@ Selected:
         BusbarChamberAreaTT.Value = BBCHeightT.Value * BBCDepthT.Value
 
 
-        BBAreaT.Value = dradaRioRecordRow(0).Item("Area (sq mm)")
+        BBAreaT.Value = Val(NoofBBT.Text) * dradaRioRecordRow(0).Item("Area (sq mm)")
         BusbarSizeT.Text = dradaRioRecordRow(0).Item("Size (mm x mm)")
         BBWidthT.Value = dradaRioRecordRow(0).Item("Width (mm)")
         BBThicknessT.Value = dradaRioRecordRow(0).Item("Thickness (mm)")

@@ -91,6 +91,10 @@ Public Class eDPanelBusbarSizingCalculationCBIPFTests
                          eDPick(f.BusbarSizeT, "40 x 10")
                          f.ResultB.PerformClick()
                          Assert.Equal(551 * 0.89 * 0.85, f.BBCurrentRatingActualTT.Value, 6)
+                         ' Two 200 × 10 bars take 4000 mm² of the 400 × 300 mm chamber (3.33 %), K2 0.73, as automatic selection reckons them.
+                         eDPick(f.BusbarSizeT, "200 x 10") : eDPick(f.NoofBBT, "2")
+                         f.ResultB.PerformClick()
+                         Assert.Equal(3319 * 0.89 * 0.73, f.BBCurrentRatingActualTT.Value, 6)
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
