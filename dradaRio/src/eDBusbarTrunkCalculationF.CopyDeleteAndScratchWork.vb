@@ -222,7 +222,7 @@ Partial Public Class eDBusbarTrunkCalculationF
         Next 'Rows 
 
         '// Write External Calculation File 
-        eDSaveTable.WriteXml(My.Forms.eDMainF.eDOpenDlg.Tag, True)
+        eDSaveTable.WriteXml(My.Forms.eDMainF.eDOpenDlg.Tag, XmlWriteMode.WriteSchema, True)
 
         '// Update Change On MainForm If Not All Data Is Saved 
         Me.TextExtra = "" : Me.Tag = "Data Modified"

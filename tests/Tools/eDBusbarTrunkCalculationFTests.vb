@@ -136,10 +136,15 @@ Public Class eDBusbarTrunkCalculationFTests
     Public Sub ScratchWorkHoldsEveryTapOffAloneAndOpensThemIntoAnEmptiedGrid()
         eDOnUIThread(Sub()
                          Dim f = eDOpenWithLoads()
-                         f.ResultB.PerformClick()
                          eDAnswerDialogs(eTaskDialogResult.Ok)
-                         ' the file holds this calculation's two tap-offs alone; the project's table is left as it was
+                         ' tap-offs saved before Result (their amps and drops still empty) open back too
                          Dim eDScratch As String = Nothing
+                         eDSaveScratchWork(f.eDSaveProject, "Busbar Trunking Calculations", eDScratch)
+                         f.LoadDataGridT.Rows.Clear()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
+                         Assert.Equal(2, f.LoadDataGridT.Rows.Count)
+                         f.ResultB.PerformClick()
+                         ' the file holds this calculation's two tap-offs alone; the project's table is left as it was
                          Dim eDSaved As DataSet = eDSaveScratchWork(f.eDSaveProject, "Busbar Trunking Calculations", eDScratch)
                          Assert.Equal(2, eDSaved.Tables(0).Rows.Count)
                          eDOpenScratchWork(f.eDOpenProject, eDScratch)
