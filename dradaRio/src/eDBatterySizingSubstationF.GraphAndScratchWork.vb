@@ -265,7 +265,7 @@ Partial Public Class eDBatterySizingSubstationF
             eDSaveProjectParameters(dradaRioRecordRow(0), eDRow)
         Next
 
-        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag, XmlWriteMode.WriteSchema)
 
         TextExtra = ""
         Tag = "Data Modified"

@@ -68,6 +68,12 @@ Public Class eDBatterySizingSubstationFTests
                          Assert.Equal(80.0, CDbl(f.BatteryDataGrid.Rows(1).Cells("CurrentAmp").Value), 6)
                          Assert.Equal("Breaker trip", f.BatteryDataGrid.Rows(2).Cells("LoadID").Value)
                          Assert.Equal(400.0, CDbl(f.BatteryDataGrid.Rows(2).Cells("CurrentAmp").Value), 6)
+                         ' saved as scratch work before Result (no duty cycle yet), the loads open back
+                         eDAnswerDialogs(eTaskDialogResult.Ok)
+                         Dim eDScratch As String = Nothing
+                         eDSaveScratchWork(f.eDSaveProject, "Battery Sizing-Substation", eDScratch)
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
+                         Assert.Equal(3, f.BatteryDataGrid.Rows.Count)
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
