@@ -182,7 +182,7 @@ Partial Public Class eDCableSelectionLVF
         Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Cable Selection - LV System").Clone()
         dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()}
         eDSaveProjectParameters(dradaRioRecordRow(0))
-        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag, XmlWriteMode.WriteSchema)
         Me.TextExtra = ""
         Me.Tag = "Data Modified"
         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)

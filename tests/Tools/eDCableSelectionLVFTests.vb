@@ -171,12 +171,19 @@ Public Class eDCableSelectionLVFTests
     <Fact>
     Public Sub AScratchFileHoldsTheCalculationAloneAndOpensItAgain()
         eDOnUIThread(Sub()
+        ' the tool's window opened anew, inputs entered and saved before Result (no cable chosen yet): the scratch file opens back too
+        Dim eDOld = CType(eDOpenTool("Cable Selection - LV System"), dradaRio.eDCableSelectionLVF)
+        eDOld.TextExtra = "" : eDOld.Close()
         Dim f = eDOpenWithOrdinaryInput(200)
+        eDAnswerDialogs(eTaskDialogResult.Ok)
+        Dim eDScratch As String = ""
+        eDSaveScratchWork(f.eDSaveProject, "Cable Selection - LV System", eDScratch)
+        eDOpenScratchWork(f.eDOpenProject, eDScratch)
+        Assert.Contains(eDDialogTexts, Function(t) t.Contains("Project Calculation Opened Successfully"))
         f.ResultB.PerformClick()
         eDSaveDesign(f, f.SaveB, "lv-scratch")
         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Cable Selection - LV System")
         ' Saved twice, the second time with 120 kW: that file holds the 120 kW calculation alone, and the project keeps its designs.
-        Dim eDScratch As String = ""
         Dim eDSaved As DataSet = Nothing
         For Each eDLoad In {100.0, 120.0}
             f.OperatingLoadT.Value = eDLoad
