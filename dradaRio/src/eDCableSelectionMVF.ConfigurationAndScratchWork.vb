@@ -410,7 +410,7 @@ Partial Public Class eDCableSelectionMVF
         Dim eDSaveTable As DataTable = dradaRioProjectToolsDataSet.Tables("Cable Selection - MV System").Clone() ' An empty copy of the table, so the file holds only this calculation
         dradaRioRecordRow = New DataRow() {eDSaveTable.Rows.Add()} ' Creates a New Row in the copy for Writing
         eDSaveProjectParameters(dradaRioRecordRow(0))
-        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag) ' Writes the Table to the XML File
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag, XmlWriteMode.WriteSchema) ' Writes the Table to the XML File
         Me.TextExtra = ""
         Me.Tag = "Data Modified"
         dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Project Calculation Saved Successfully !!!", Windows.Forms.MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, Windows.Forms.MessageBoxIcon.None) ' Function Message Box

@@ -147,12 +147,19 @@ Public Class eDCableSelectionMVFTests
     <Fact>
     Public Sub AScratchFileHoldsTheCalculationAloneAndOpensItAgain()
         eDOnUIThread(Sub()
+        ' the tool's window opened anew, inputs entered and saved before Result (no cable chosen yet): the scratch file opens back too
+        Dim eDOld = CType(eDOpenTool("Cable Selection - MV System"), dradaRio.eDCableSelectionMVF)
+        eDOld.TextExtra = "" : eDOld.Close()
         Dim f = eDOpenWithOrdinaryInput()
+        eDAnswerDialogs(eTaskDialogResult.Ok)
+        Dim eDScratch As String = ""
+        eDSaveScratchWork(f.eDSaveProject, "Cable Selection - MV System", eDScratch)
+        eDOpenScratchWork(f.eDOpenProject, eDScratch)
+        Assert.Contains(eDDialogTexts, Function(t) t.Contains("Project Calculation Opened Successfully"))
         f.ResultB.PerformClick()
         eDCableSelectionLVFTests.eDSaveDesign(f, f.SaveB, "mv-scratch")
         Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Cable Selection - MV System")
         ' Saved twice, the second time with 1200 kW: that file holds the 1200 kW calculation alone, and the project keeps its designs.
-        Dim eDScratch As String = ""
         Dim eDSaved As DataSet = Nothing
         For Each eDLoad In {1000.0, 1200.0}
             f.OperatingLoadT.Value = eDLoad
