@@ -4,13 +4,13 @@ Imports NPOI.HSSF.UserModel
 Imports Xunit
 
 Public Class eDDGSizingFTests
-    Private Shared Function eDOpenCalculated() As dradaRio.eDDGSizingF
+    Private Shared Function eDOpenCalculated(Optional ByVal eDResult As Boolean = True) As dradaRio.eDDGSizingF
         Dim f = CType(eDOpenTool("DG Set Sizing"), dradaRio.eDDGSizingF)
         f.DutyT.SelectedIndex = 0 : f.OperatingVoltageT.SelectedIndex = 0 : f.TempratureT.SelectedIndex = 2 : f.AltitudeT.SelectedIndex = 0 : f.EncloserT.SelectedIndex = 0
         f.LoadNameExpT.Text = "Lighting" : f.LoadTypeExpT.SelectedIndex = 2 : f.RatingExpT.Value = 20 : f.UnitExpT.SelectedIndex = 0
         f.FullLoadPFExpT.Value = 0.9 : f.QuantityExpT.Value = 1 : f.LoadFactorExpT.Value = 100 : f.AllowedVoltageExpT.Value = 10
         f.AddLoadB.PerformClick()
-        f.ResultB.PerformClick()
+        If eDResult Then f.ResultB.PerformClick()
         Return f
     End Function
 
@@ -91,14 +91,19 @@ Public Class eDDGSizingFTests
     <Fact>
     Public Sub AScratchSaveHoldsOnlyTheCurrentLoadsAndKeepsTheStoredCalculations()
         eDOnUIThread(Sub()
-                         Dim f = eDOpenCalculated()
+                         Dim f = eDOpenCalculated(False)
                          Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("DG Set Sizing")
                          eDAnswerDialogs(eTaskDialogResult.Yes)
+                         ' a load saved before Result (its kVA, current and dips still empty) opens back too
+                         Dim eDScratch As String = Nothing
+                         eDSaveScratchWork(f.eDSaveProject, "DG Set Sizing", eDScratch)
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
+                         Assert.Contains(eDDialogTexts, Function(t) t.Contains("Project Calculation Opened Successfully"))
+                         f.ResultB.PerformClick()
                          f.DesignIDT.Text = "dg2" : f.EquipmentIDT.Text = "DG-2"
                          f.SaveB.PerformClick()
                          f.DesignIDT.Text = "dg3"
                          f.SaveB.PerformClick()
-                         Dim eDScratch As String = Nothing
                          Dim eDSaved As DataSet = eDSaveScratchWork(f.eDSaveProject, "DG Set Sizing", eDScratch)
                          Assert.Single(eDTable.Select("[Design ID]='DG2'"))
                          Assert.Equal(f.LoadDataGT.Rows.Count, eDSaved.Tables("DG Set Sizing").Rows.Count)
