@@ -59,7 +59,7 @@ Partial Public Class eDTransformerLossCapitalisationF
         Next
 
         ' WriteXml writes only the rows added above.
-        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag)
+        eDSaveTable.WriteXml(eDMainF.eDOpenDlg.Tag, XmlWriteMode.WriteSchema)
         TextExtra = ""
         Tag = "Data Modified"
 

@@ -5,7 +5,7 @@ Imports Xunit
 
 Public Class eDTransformerLossCapitalisationFTests
     ''' <summary>1000 kVA, 8760 h/year for 25 years at 5 per kWh, 10 % interest, 60 % load factor; one offer picked from the library in the pop-up.</summary>
-    Private Shared Function eDOpenCalculated() As dradaRio.eDTransformerLossCapitalisationF
+    Private Shared Function eDOpenCalculated(Optional ByVal eDResult As Boolean = True) As dradaRio.eDTransformerLossCapitalisationF
         Dim f = CType(eDOpenTool("Transformer Losses Capitalization"), dradaRio.eDTransformerLossCapitalisationF)
         f.TransformerRatingT.Value = 1000 : f.OperatingHourPerYearT.Value = 8760 : f.ExpectedLifeT.Value = 25
         f.UnitRateT.Value = 5 : f.RateofinterestT.Value = 10 : f.LoadFactorT.Value = 60
@@ -22,7 +22,7 @@ Public Class eDTransformerLossCapitalisationFTests
                                  End Sub
         eDTimer.Start()
         f.AddDataBS.PerformClick()
-        f.ResultB.PerformClick()
+        If eDResult Then f.ResultB.PerformClick()
         Return f
     End Function
 
@@ -83,9 +83,15 @@ Public Class eDTransformerLossCapitalisationFTests
     <Fact>
     Public Sub AStoredCalculationWithoutRemarksOpensAndScratchWorkHoldsThisCalculationAlone()
         eDOnUIThread(Sub()
-                         Dim f = eDOpenCalculated()
+                         Dim f = eDOpenCalculated(False)
                          Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Transformer Losses Capitalization")
                          eDAnswerDialogs(eTaskDialogResult.Yes)
+                         ' an offer saved before Result (its capitalised cost still empty) opens back too
+                         Dim eDScratch As String = Nothing
+                         eDSaveScratchWork(f.eDSaveProject, "Transformer Losses Capitalization", eDScratch)
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
+                         Assert.Contains(eDDialogTexts, Function(t) t.Contains("Project Calculation Opened Successfully"))
+                         f.ResultB.PerformClick()
                          f.DesignIDT.Text = "tlc2" : f.EquipmentIDT.Text = "TR-2"
                          f.SaveB.PerformClick()
                          Dim eDCost As Double = CDbl(f.LoadDataGT.Rows(0).Cells("CapCostGT").Value)
@@ -96,7 +102,6 @@ Public Class eDTransformerLossCapitalisationFTests
                          f.OpenB.PerformClick()
                          Assert.Equal("", f.RemarksT.Text)
                          ' Scratch work: this calculation's offer saved to a file of its own, with the stored design still in the project.
-                         Dim eDScratch As String = Nothing
                          Dim eDSaved As DataSet = eDSaveScratchWork(f.eDSaveProject, "Transformer Losses Capitalization", eDScratch)
                          Assert.Single(eDSaved.Tables(0).Rows)
                          ' The opened offer keeps its stored capitalised cost, so saving again without Result writes it.
