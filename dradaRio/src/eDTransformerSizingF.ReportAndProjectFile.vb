@@ -274,7 +274,7 @@ Partial Public Class eDTransformerSizingF
         eDDataset.Tables.Add(eDPanelDataTable.Copy)
         eDDataset.Tables.Add(eDFeederDataTable.Copy)
 
-        eDDataset.WriteXml(eDMainF.eDOpenDlg.Tag)
+        eDDataset.WriteXml(eDMainF.eDOpenDlg.Tag, XmlWriteMode.WriteSchema)
 
         Me.TextExtra = ""
         Me.Tag = "Data Modified"

@@ -147,13 +147,17 @@ Public Class eDTransformerSizingFTests
                          eDDialogTexts.Clear()
                          f.AddFeeder.PerformClick()
                          Assert.Contains(eDDialogTexts, Function(t) t.Contains("Select Panel To Add Feeder Details"))
+                         ' Saved as scratch work before Result, the diagram opens again and calculates.
+                         Dim eDScratch As String = Nothing
+                         eDSaveScratchWork(f.eDSaveProject, "Transformer Sizing", eDScratch)
+                         f.eDNew.PerformClick()
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          f.ResultB.PerformClick()
                          Dim eDTable As DataTable = dradaRio.dradaRioGlobals.dradaRioProjectToolsDataSet.Tables("Transformer Sizing")
                          f.DesignIDT.Text = "trs2" : f.TransformerIDT.Text = "TR-2"
                          f.SaveB.PerformClick()
                          Assert.Equal(2, eDTable.Select("[Design ID]='TRS2'").Length)
-                         ' Saved as scratch work without feeders (the file holds no feeder table), it opens again.
-                         Dim eDScratch As String = Nothing
+                         ' Saved as scratch work without feeders (the file's feeder table holds no rows), it opens again.
                          eDSaveScratchWork(f.eDSaveProject, "Transformer Sizing", eDScratch)
                          f.eDNew.PerformClick()
                          eDDialogTexts.Clear()
