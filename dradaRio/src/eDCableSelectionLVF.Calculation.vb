@@ -58,7 +58,7 @@ Partial Public Class eDCableSelectionLVF
         End If
 
         If HarmonicsCB.Checked = ButtonCheckState.Unchecked Then
-            If CoreT.Text = "3" And PhaseT.Text = "3" Then
+            If CoreT.Text = "3C" And PhaseT.Text = "3" Then
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Three Core Cables Are Not Suitable To Harmonics Loads", MessageBoxIcon.Warning, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Information : Neutral Conductor Required For Neutral Current", Nothing, MessageBoxIcon.Information)
                 Exit Sub
             Else

@@ -37,6 +37,13 @@ Public Class eDCableSelectionLVFTests
         ' Harmonics are off as the tool opens (THD input locked): one click turns them on and opens the input.
         f.HarmonicsCB.PerformClick()
         Assert.True(eDFind(f, "ThirdHarmonicPT").Enabled)
+        ' The 3C cable on three phase has no neutral core for the third harmonic current: refused, even at 10 %.
+        eDFind(f, "ThirdHarmonicPT").Value = 10
+        f.ResultB.PerformClick()
+        Assert.Contains(eDDialogTexts, Function(t) t.Contains("Three Core Cables Are Not Suitable To Harmonics Loads"))
+        Assert.False(f.ResultsTabT.Enabled)
+        f.HarmonicsCB.PerformClick()
+        eDFind(f, "ThirdHarmonicPT").Value = 1
                      End Sub)
     End Sub
 
