@@ -24,9 +24,7 @@ Partial Public Class eDCableSelectionMVF
         eDRow.Item("To Location") = ToLocationT.Text
         eDRow.Item("Insulation Type") = InsulationTypeT.Text
         eDRow.Item("Cores") = CoreT.Text
-        ' "Screneed" and "Phase Conductor Material" both take PhaseConductorT.Text, so the two
-        ' columns always hold the same value.
-        eDRow.Item("Screneed") = PhaseConductorT.Text
+        eDRow.Item("Screneed") = ScreneedT.Text
         eDRow.Item("Phase Conductor Material") = PhaseConductorT.Text
         eDRow.Item("System") = SystemT.Text
         eDRow.Item("Armour") = ArmourT.Text

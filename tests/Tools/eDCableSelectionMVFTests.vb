@@ -166,6 +166,8 @@ Public Class eDCableSelectionMVFTests
             eDSaved = eDSaveScratchWork(f.eDSaveProject, "Cable Selection - MV System", eDScratch)
         Next
         Assert.Equal(1200.0, CDbl(eDSaved.Tables(0).Rows.Cast(Of DataRow)().Single()("Operating  Load")))
+        ' The screened choice (the library's cables are all SCREENED) is what the file keeps, not the conductor's AL.
+        Assert.Equal("SCREENED", eDSaved.Tables(0).Rows(0)("Screneed"))
         Assert.Equal(1000.0, CDbl(eDTable.Select("[Design ID]='MV-SCRATCH'").Single()("Operating  Load")))
         f.OperatingLoadT.Value = 500
         eDOpenScratchWork(f.eDOpenProject, eDScratch)
@@ -183,15 +185,20 @@ Public Class eDCableSelectionMVFTests
         Dim eDRow As DataRow = dradaRio.dradaRioGlobals.dradaRioDataTableRead("Cable Selection - MV System", dradaRio.dradaRioGlobals.dradaRioProjectMDBConnection).Select("[Design ID]='MV-SAVE'").Single()
         Assert.Equal(35.0, CDbl(eDRow("Resulting Cable Size (Selection)")))
         Assert.Equal(Date.Today.ToShortDateString(), eDRow("Revision Date"))
+        ' The screened choice is saved as chosen, and opened, shown and reported again (B13), not the conductor's AL.
+        Assert.Equal("SCREENED", eDRow("Screneed"))
         ' The switchgear and motor options are off as the tool opens (unchecked buttons, inputs locked): so saved, and so opened again.
         Assert.False(CBool(eDRow("Switchgear")) Or CBool(eDRow("Motorised")))
         f.SwitchgearCB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked
         f.SavedDataGridT.CurrentCell = eDCableSelectionLVFTests.eDGridRow(f.SavedDataGridT, "MV-SAVE").Cells("DesignID")
         f.OpenB.PerformClick()
         Assert.Equal(ComponentFactory.Krypton.Toolkit.ButtonCheckState.Unchecked, f.SwitchgearCB.Checked)
+        Assert.Equal("SCREENED", f.ScreneedT.Text)
+        Assert.Equal("SCREENED", CType(f.Controls.Find("ScreenedUnscreenedTT", True)(0), DevComponents.Editors.DoubleInput).WatermarkText)
         Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDCableMV" & Guid.NewGuid().ToString("N") & ".xls")
         Dim eDReports As New List(Of Tuple(Of Action, String, String, String)) From {
             Tuple.Create(Of Action, String, String, String)(Sub() f.eDKReportPresentation.PerformClick(), "CableSizingMV", "B30", "Not Applicable"),
+            Tuple.Create(Of Action, String, String, String)(Sub() f.eDKReportPresentation.PerformClick(), "CableSizingMV", "B13", "SCREENED"),
             Tuple.Create(Of Action, String, String, String)(Sub() f.eDKReportSummary.PerformClick(), "CableSummary-Technical", "Z9", "35 mm²"),
             Tuple.Create(Of Action, String, String, String)(Sub() f.ExportToDataSheetB.PerformClick(), "MVDataSheet", "A5", "Designed By")}
         For Each eDReport In eDReports
