@@ -102,10 +102,10 @@ Partial Public Class eDPECS_IS3043F
 
 #Region " Input Data Validity Checkup Subroutines "
     ''' <summary>
-    ''' Returns False when the null check fails or when a temperature limit for the chosen
-    ''' installation method and material or insulation is exceeded. Checks stop at the first failing
-    ''' limit, so at most one limit message is shown per call. Initial temperature is checked before
-    ''' final.
+    ''' Returns False when the null check fails, when a needed corrosion allowance is zero, or when
+    ''' a temperature limit for the chosen installation method and material or insulation is
+    ''' exceeded. Checks stop at the first failing limit, so at most one limit message is shown per
+    ''' call. Initial temperature is checked before final.
     ''' </summary>
     Private Function eDInputValidityCheckF() As Boolean
 
@@ -116,6 +116,7 @@ Partial Public Class eDPECS_IS3043F
             ' A checked corrosion button with an allowance of zero counts as a missing allowance.
             If Me.eDCorrosionProtectionB.Checked = ComponentFactory.Krypton.Toolkit.ButtonCheckState.Checked And Me.CorrosionAllowanceT.Value <= 0 Then
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "Enter Corrosion Allowance", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Information : Important Parameter For Calculation", Nothing, MessageBoxIcon.Information)
+                Return False
             End If
             ' Both hazardous areas share one upper limit of 200 and one lower limit of 40,
             ' whatever the material, insulation or method.

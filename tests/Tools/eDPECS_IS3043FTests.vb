@@ -24,6 +24,12 @@ Public Class eDPECS_IS3043FTests
                          Assert.Equal(10000 / f.PECAreaReqdTT.Value, f.CurrentDensityTT.Value, 6)
                          Assert.Equal("25x6MM", f.PECSizeTT.Text)
                          Assert.Equal(150.0, f.PECAreaTT.Value, 6)
+                         ' Not protected against corrosion with no allowance: refused, no result to save.
+                         eDAnswerDialogs(eTaskDialogResult.Ok)
+                         f.CorrosionAllowanceT.Value = 0
+                         f.ResultB.PerformClick()
+                         Assert.Contains(eDDialogTexts, Function(t) t.Contains("Enter Corrosion Allowance"))
+                         Assert.False(f.SavedTabT.Enabled)
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
