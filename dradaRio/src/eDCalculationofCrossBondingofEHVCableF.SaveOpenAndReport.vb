@@ -90,7 +90,10 @@ Partial Public Class eDCalculationofCrossBondingofEHVCableF
             ' from dradaRioCommandCheckBox.
             dradaRioTaskDLG("Report Options", "Print Index Page Alongwith Calculation ?" & vbCrLf & " ", MessageBoxIcon.Question, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "0", "Export Index Page", True, "Select -> Export Report With/Without Index Page", "", MessageBoxIcon.Information)
             If dradaRioCommandCheckBox.Checked = False Then dradaRioExcelInterOp(eDMainF.eDOpenDlg.Tag, 1)
-            dradaRioExcelInterOp(eDMainF.eDOpenDlg.Tag, 1)
+            ' The template holds Index, CableSizingEHV and CrossBonding. The CableSizingEHV sheet,
+            ' which this report leaves empty, is second while the index page stays, first once it
+            ' is gone.
+            dradaRioExcelInterOp(eDMainF.eDOpenDlg.Tag, If(dradaRioCommandCheckBox.Checked, 2, 1))
             ' The Jet 4.0 provider with Excel 8.0 reads and writes the .xls format only, and it
             ' needs a 32-bit process. HDR=NO keeps row 1 as data, so cells can be addressed as
             ' plain A1 references.

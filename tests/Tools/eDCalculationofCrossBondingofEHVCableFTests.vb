@@ -67,9 +67,12 @@ Public Class eDCalculationofCrossBondingofEHVCableFTests
                          eDAnswerFileDialog(eDFile)
                          f.ReportB.PerformClick()
                          Using eDStream As New FileStream(eDFile, FileMode.Open, FileAccess.Read)
-                             Dim eDSheet = New HSSFWorkbook(eDStream).GetSheet("CrossBonding")
+                             Dim eDBook As New HSSFWorkbook(eDStream)
+                             Dim eDSheet = eDBook.GetSheet("CrossBonding")
                              Assert.Equal("Equipment ID : GIS Bay 2", eDSheet.GetRow(5).GetCell(0).StringCellValue)
                              Assert.Equal("66", eDSheet.GetRow(9).GetCell(1).ToString)
+                             ' Export Index Page was left ticked: the index page stays, and the cable sizing sheet this report leaves empty goes.
+                             Assert.Equal({"Index", "CrossBonding"}, Enumerable.Range(0, eDBook.NumberOfSheets).Select(Function(i) eDBook.GetSheetName(i)).ToArray())
                          End Using
                          f.DeleteB.PerformClick()
                          Assert.Equal(0, eDTable.Select("[Design ID]='EHV1'").Length)
