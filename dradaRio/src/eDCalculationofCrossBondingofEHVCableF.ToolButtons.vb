@@ -41,8 +41,9 @@ Partial Public Class eDCalculationofCrossBondingofEHVCableF
         End If
 
         ' This runs whether or not worksheets were added. Both interop steps finish before the OLE
-        ' DB connection opens the file.
-        dradaRioExcelInterOp(eDMainF.eDOpenDlg.Tag, 2) 'Delete Extra Worksheets
+        ' DB connection opens the file. The unused CrossBonding sheet is third while the index page
+        ' stays, second once it is gone.
+        dradaRioExcelInterOp(eDMainF.eDOpenDlg.Tag, If(dradaRioCommandCheckBox.Checked, 3, 2)) 'Delete Extra Worksheets
 
 
         ' Jet 4.0 with Excel 8.0 targets the .xls format and loads only into a 32-bit process.

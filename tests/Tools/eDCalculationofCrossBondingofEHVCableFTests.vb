@@ -74,6 +74,16 @@ Public Class eDCalculationofCrossBondingofEHVCableFTests
                              ' Export Index Page was left ticked: the index page stays, and the cable sizing sheet this report leaves empty goes.
                              Assert.Equal({"Index", "CrossBonding"}, Enumerable.Range(0, eDBook.NumberOfSheets).Select(Function(i) eDBook.GetSheetName(i)).ToArray())
                          End Using
+                         ' The on-screen cable sizing sheet, a value typed in, exports with its index page too, the cross bonding sheet dropped.
+                         f.eDSpreadSheet.CurrentWorksheet.Cells("B11").Data = "66"
+                         Dim eDExport As String = Path.Combine(Path.GetTempPath(), "eDCableSizingEHV" & Date.Now.Ticks & ".xls")
+                         eDAnswerFileDialog(eDExport)
+                         f.ExportExcelB.PerformClick()
+                         Using eDStream As New FileStream(eDExport, FileMode.Open, FileAccess.Read)
+                             Dim eDBook As New HSSFWorkbook(eDStream)
+                             Assert.Equal({"Index", "CableSizingEHV"}, Enumerable.Range(0, eDBook.NumberOfSheets).Select(Function(i) eDBook.GetSheetName(i)).ToArray())
+                             Assert.Equal("66", eDBook.GetSheet("CableSizingEHV").GetRow(10).GetCell(1).ToString)
+                         End Using
                          f.DeleteB.PerformClick()
                          Assert.Equal(0, eDTable.Select("[Design ID]='EHV1'").Length)
                          f.TextExtra = "" : f.Close()
