@@ -535,6 +535,8 @@ Partial Public Class eDLightningProtectionIECF
                 CLI.Value = 0.3
             Case 4
                 CLI.Value = 0.1
+            Case 5
+                CLI.Value = 0
             Case 6
                 CLI.Value = 0
             Case 7

@@ -37,6 +37,11 @@ Public Class eDLightningProtectionIECFTests
                          Assert.Equal("STRUCTURE IS PROTECTED", f.CONCLUSIONLifeTT.Text)
                          Assert.Equal("N.A.", f.CONCLUSIONServiceTT.Text)
                          Assert.True(f.SavedTabT.Enabled)
+                         ' A shielded buried line whose shield is bonded to the equipment's bonding bar: CLI 0 (IEC 62305-2 Table B.4), so PZ = 0.001 × 1 × 0.
+                         eDLightningProtectionISFTests.eDCommit(f.CLIT, f.CLIT.Items(5).ToString)
+                         Assert.Equal(0.0, f.CLI.Value)
+                         f.ResultB.PerformClick()
+                         Assert.Equal(0.0, f.PZTT.Value)
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
