@@ -57,9 +57,9 @@ Partial Public Class eDBusbarSelectionF
 
             FinalTempT.SelectedIndex = 0
 
-            ' Only the first row matching this ambient and final temperature pair is used. If none
+            ' Only the first row matching this material, ambient and final temperature is used. If none
             ' match, the derating factor keeps its previous value.
-            dradaRioRecordRow = dradaRioLibraryDataSet.Tables("Busbar Temperature DF").Select("[Ambient Temperature (°C)] =" & AmbientTempT.SelectedItem.ToString & "And [Bubar Final Temperature (°C)]=" & FinalTempT.SelectedItem.ToString)
+            dradaRioRecordRow = dradaRioLibraryDataSet.Tables("Busbar Temperature DF").Select("[Ambient Temperature (°C)] =" & AmbientTempT.SelectedItem.ToString & "And [Bubar Final Temperature (°C)]=" & FinalTempT.SelectedItem.ToString & "And [Conductor Material]='" & PhaseConductorMaterialT.Text & "'")
             If dradaRioRecordRow.Count > 0 Then DeratingFactorT.Value = dradaRioRecordRow(0).Item("Derating Factor")
 
             ' The popup is hidden only after a successful pick; with an empty grid it stays open.

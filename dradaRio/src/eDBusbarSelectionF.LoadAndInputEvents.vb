@@ -267,7 +267,7 @@ Partial Public Class eDBusbarSelectionF
         If Me.AmbientTempT.SelectedItem = Nothing Or Me.FinalTempT.SelectedItem = Nothing Then
             Exit Sub
         Else
-            dradaRioRecordRow = dradaRioLibraryDataSet.Tables("Busbar Temperature DF").Select("[Ambient Temperature (°C)] =" & Me.AmbientTempT.SelectedItem & "And [Bubar Final Temperature (°C)]=" & Me.FinalTempT.SelectedItem)
+            dradaRioRecordRow = dradaRioLibraryDataSet.Tables("Busbar Temperature DF").Select("[Ambient Temperature (°C)] =" & Me.AmbientTempT.SelectedItem & "And [Bubar Final Temperature (°C)]=" & Me.FinalTempT.SelectedItem & "And [Conductor Material]='" & Me.PhaseConductorMaterialT.Text & "'")
 
             ' Only the first matching row is used. With no match, the previous derating factor
             ' stays in place.

@@ -23,7 +23,14 @@ Public Class eDBusbarSelectionFTests
     Public Sub CalculatePicksTheFirstTrunkingAboveTheDeratedCurrent()
         eDOnUIThread(Sub()
                          Dim f = eDOpenWithInput()
+                         ' With copper's factors apart from aluminium's in the library, copper picked with 35 → 85 °C shows copper's.
+                         Dim eDTemperatureDF As DataTable = dradaRio.dradaRioGlobals.dradaRioLibraryDataSet.Tables("Busbar Temperature DF")
+                         Dim eDCopper As DataRow = eDTemperatureDF.Select("[Conductor Material]='CU' And [Ambient Temperature (°C)]=35 And [Bubar Final Temperature (°C)]=85")(0)
+                         eDCopper("Derating Factor") = 1.3
                          eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.AmbientTempT, "35")
+                         eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.FinalTempT, "85")
+                         Assert.Equal(1.3, f.DeratingFactorT.Value, 6)
+                         eDCopper.RejectChanges()
                          eDPanelBusbarSizingCalculationCBIPFTests.eDPick(f.FinalTempT, "85")
                          f.OperatingLoadT.Value = 400 : f.OperatingPFT.Value = 0.85
                          f.ResultB.PerformClick()
@@ -34,6 +41,22 @@ Public Class eDBusbarSelectionFTests
                          Assert.Equal(eDI / 1.37, f.OverallDeratedCurrentTT.Value, 6)
                          Assert.Equal(630.0, f.CurrentRatingTT.Value, 6)
                          Assert.Equal(0.7495, f.NominalVoltageDropTT.Value, 4)
+                         ' A copper trunking picked in the library pop-up sets copper's 30 → 65 °C factor.
+                         eDCopper = eDTemperatureDF.Select("[Conductor Material]='CU' And [Ambient Temperature (°C)]=30 And [Bubar Final Temperature (°C)]=65")(0)
+                         eDCopper("Derating Factor") = 1.12
+                         Dim eDTimer As New Windows.Forms.Timer With {.Interval = 100}
+                         AddHandler eDTimer.Tick, Sub()
+                                                      Dim eDPopUp = Application.OpenForms.OfType(Of dradaRio.eDPopUpF)().FirstOrDefault(Function(p) p.Visible)
+                                                      If eDPopUp Is Nothing Then Return
+                                                      eDTimer.Stop()
+                                                      f.eDSelectBusbarDGT.CurrentCell = f.eDSelectBusbarDGT.Rows(0).Cells("Supplier")
+                                                      eDPopUp.eDSelectB.PerformClick()
+                                                  End Sub
+                         eDTimer.Start()
+                         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.BusbarConfigurationsG, {EventArgs.Empty})
+                         eDCopper.RejectChanges()
+                         Assert.Equal("30", f.AmbientTempT.Text)
+                         Assert.Equal(1.12, f.DeratingFactorT.Value, 6)
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
