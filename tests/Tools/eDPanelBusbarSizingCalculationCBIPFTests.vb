@@ -94,6 +94,8 @@ Public Class eDPanelBusbarSizingCalculationCBIPFTests
                          ' Two 200 × 10 bars take 4000 mm² of the 400 × 300 mm chamber (3.33 %), K2 0.73, as automatic selection reckons them.
                          eDPick(f.BusbarSizeT, "200 x 10") : eDPick(f.NoofBBT, "2")
                          f.ResultB.PerformClick()
+                         ' The current density is that rating over both bars' 4000 mm²: 2156.35 A / 4000 mm² = 0.539 A/mm².
+                         Assert.Equal(3319 * 0.89 * 0.73 / 4000, f.CurrentDensityTT.Value, 6)
                          Assert.Equal(3319 * 0.89 * 0.73, f.BBCurrentRatingActualTT.Value, 6)
                          f.TextExtra = "" : f.Close()
                      End Sub)
