@@ -330,8 +330,9 @@ Partial Public Class eDGridEarthingIEEE802013F
             '****************************************************************
             'Mesh voltage calculation 
             KiTT.Value = 0.644 + 0.148 * N
-            ' Kii depends only on n. h0 is fixed at 1 m below for Kh.
-            kii = 1 / ((2 * N) ^ (2 / N))
+            ' Kii is 1 with ground rods at the corners and perimeter, otherwise it depends only on
+            ' n. h0 is fixed at 1 m below for Kh.
+            kii = If(GroundRodSelectionT.Text = "Ground Rod At Corners & Perimeter", 1, 1 / ((2 * N) ^ (2 / N)))
             HOTT.Value = 1
             ' Depth is entered in mm, e.g. 500 mm gives Kh = sqrt(1.5) = 1.225.
             KhTT.Value = Math.Sqrt(1 + GridConductorDepthT.Value / 1000 / (HOTT.Value))
