@@ -266,7 +266,9 @@ Partial Public Class eDGridEarthingIEEE802013F
 
             '****************************************************************
             'Total conductor length of grid 
-            ConductorLengthTT.Value = LengthWiseConductorTT.Value * GridWidthT.Value + WidthWiseConductorTT.Value * GridLengthT.Value + (GridLengthT.Value + GridWidthT.Value) * 2
+            ' The counts above are meshes, so each side has one inner conductor fewer besides the
+            ' perimeter, e.g. 70 m x 70 m at 7 m gives 9 x 70 + 9 x 70 + 280 = 1540 m.
+            ConductorLengthTT.Value = (LengthWiseConductorTT.Value - 1) * GridWidthT.Value + (WidthWiseConductorTT.Value - 1) * GridLengthT.Value + (GridLengthT.Value + GridWidthT.Value) * 2
 
             '****************************************************************
             'Total length of earth rod if used 

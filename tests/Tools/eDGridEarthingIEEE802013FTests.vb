@@ -23,22 +23,24 @@ Public Class eDGridEarthingIEEE802013FTests
                          ' IEEE 80 with zinc-coated steel: 40 kA / sqrt(TCAP 1e-4 / (tc ar rr) ln((K0 + Tm) / (K0 + Ta))) = 601.085 sq mm; rod 32 mm (804.2)
                          Assert.Equal(601.085073, f.ConductorAreaReqdTT.Value, 5)
                          Assert.Equal(804.2, f.GridConductorAreaTT.Value, 9)
-                         ' Rg = 50 (1/LT + 1/sqrt(20A) (1 + 1/(1 + h sqrt(20/A)))), LT = 21 x 50 + 10 x 100 + 300 + 40 x 3
-                         Assert.Equal(0.331108, f.GridResistanceT.Value, 5)
+                         ' 20 x 10 meshes of 5 m: 19 inner conductors of 50 m, 9 of 100 m and the 300 m perimeter
+                         Assert.Equal(2150, f.ConductorLengthTT.Value, 9)
+                         ' Rg = 50 (1/LT + 1/sqrt(20A) (1 + 1/(1 + h sqrt(20/A)))), LT = 19 x 50 + 9 x 100 + 300 + 40 x 3
+                         Assert.Equal(0.332474, f.GridResistanceT.Value, 5)
                          Assert.Equal(734.749217, f.TouchTolerableVoltageT.Value, 5)
-                         ' rods at corners and perimeter (as the tool opens): Kii = 1, Km = 0.430535, n = 15.7915, Ki = 2.981149;
-                         ' Em = 50 Km Ki 40000 / (2300 + (1.55 + 1.22 x 3 / sqrt(100^2 + 50^2)) x 120)
-                         Assert.Equal(0.430535, f.KmTT.Value, 6)
-                         Assert.Equal(1030.943599, f.TouchVoltageT.Value, 4)
-                         ' Ks = 1/pi (1/2h + 1/(D + h) + (1 - 0.5^(n - 2))/D) with the geometric factor n = na nb = 15.7915
-                         Assert.Equal(1258.892695, f.StepVoltageT.Value, 4)
+                         ' rods at corners and perimeter (as the tool opens): Kii = 1, Km = 0.439308, n = 14.7617, Ki = 2.828726;
+                         ' Em = 50 Km Ki 40000 / (2150 + (1.55 + 1.22 x 3 / sqrt(100^2 + 50^2)) x 120)
+                         Assert.Equal(0.439308, f.KmTT.Value, 6)
+                         Assert.Equal(1062.153091, f.TouchVoltageT.Value, 4)
+                         ' Ks = 1/pi (1/2h + 1/(D + h) + (1 - 0.5^(n - 2))/D) with the geometric factor n = na nb = 14.7617
+                         Assert.Equal(1272.892539, f.StepVoltageT.Value, 4)
                          ' mesh voltage above the tolerable touch voltage: the tool says so
                          Assert.Contains(eDDialogTexts, Function(t) t.Contains("Design Couldn't Set"))
-                         ' no rods at corners and perimeter: Kii = 1 / (2n)^(2/n) = 0.645794, Km = 0.541317, Em = 50 Km Ki 40000 / (2300 + 120)
+                         ' no rods at corners and perimeter: Kii = 1 / (2n)^(2/n) = 0.632140, Km = 0.551133, Em = 50 Km Ki 40000 / (2150 + 120)
                          f.GroundRodSelectionT.SelectedIndex = 1
                          f.ResultB.PerformClick()
-                         Assert.Equal(0.541317, f.KmTT.Value, 6)
-                         Assert.Equal(1333.675088, f.TouchVoltageT.Value, 4)
+                         Assert.Equal(0.551133, f.KmTT.Value, 6)
+                         Assert.Equal(1373.573178, f.TouchVoltageT.Value, 4)
                          ' risers: 10 pedestals x 1.5 m x 2 = 30 m of 20 x 3 strip; 60 sq mm x 8.15 g/cm3 = 0.489 kg/m
                          eDFind(f, "NoofPedestalsT").Value = 10 : eDFind(f, "AvgPedestalHeightT").Value = 1.5
                          f.eDRiserCalculationFlyOut.Show()
