@@ -214,6 +214,18 @@ Public Class dradaRioMainWindowTests
                          Using eDArchive = IO.Compression.ZipFile.OpenRead(eDZip)
                              Assert.Contains(eDArchive.Entries, Function(z) z.Name = "eD-Reactor Sizing.xls")
                          End Using
+                         ' A backup made after the backup folder is changed is the one a restore at start takes.
+                         Dim eDNewBackUp As String = eDBackUp & "New"
+                         Directory.CreateDirectory(eDNewBackUp)
+                         dradaRio.dradaRioGlobals.dradaRioDefaultBackUpDir = eDNewBackUp
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         eDMain.eDKRGBCreateBackup.PerformClick()
+                         File.WriteAllText(Path.Combine(eDNewBackUp, "dradaRioDeviceLibrary.bak"), "latest")
+                         dradaRio.dradaRioGlobals.dradaRioRetrieveBackUpBeforeRun()
+                         Assert.Equal(eDNewBackUp, dradaRio.dradaRioGlobals.dradaRioDefaultBackUpDir)
+                         Assert.Equal("latest", File.ReadAllText(Path.Combine(eDProgramDir(), "dradaRioDeviceLibrary.eDB")))
+                         File.Copy(Path.Combine(eDProgramDir(), "shipped", "dradaRioDeviceLibrary.eDB"), Path.Combine(eDProgramDir(), "dradaRioDeviceLibrary.eDB"), True)
+                         Directory.Delete(eDNewBackUp, True)
                          Directory.Delete(eDBackUp, True)
                      End Sub)
     End Sub

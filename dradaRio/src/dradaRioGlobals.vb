@@ -807,7 +807,9 @@ Module dradaRioGlobals
         If File.Exists(dradaRioDefaultProgramDir + "\dradaRio.eDT") Then
             'Read the path from the backup path file
             Using sr As StreamReader = New StreamReader(dradaRioDefaultProgramDir + "\dradaRio.eDT")
-                dradaRioDefaultBackUpDir = sr.ReadLine ' Reads the 1st line from the text file 
+                Do
+                    dradaRioDefaultBackUpDir = sr.ReadLine ' Reads to the last line: each backup appends its folder, the latest last
+                Loop Until sr.EndOfStream
             End Using
             If dradaRioDefaultBackUpDir = "" Then
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(1), "BackUp Data Is Not Available", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Contact Software Administrator", Nothing, MessageBoxIcon.Information)
