@@ -226,6 +226,15 @@ Public Class dradaRioMainWindowTests
                          Assert.Equal("latest", File.ReadAllText(Path.Combine(eDProgramDir(), "dradaRioDeviceLibrary.eDB")))
                          File.Copy(Path.Combine(eDProgramDir(), "shipped", "dradaRioDeviceLibrary.eDB"), Path.Combine(eDProgramDir(), "dradaRioDeviceLibrary.eDB"), True)
                          Directory.Delete(eDNewBackUp, True)
+                         ' A backup or restore whose folder is missing says it failed, and not that it succeeded.
+                         dradaRio.dradaRioGlobals.dradaRioDefaultBackUpDir = eDNewBackUp & "Missing"
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         eDMain.eDKRGBCreateBackup.PerformClick()
+                         eDMain.eDKRGBRestoreBackup.PerformClick()
+                         Assert.Contains("Error Creating BackUp", String.Join("", eDDialogTexts))
+                         Assert.Contains("Error In Restoration Process", String.Join("", eDDialogTexts))
+                         Assert.DoesNotContain("BackUp Created at", String.Join("", eDDialogTexts))
+                         Assert.DoesNotContain("Restored Successfully From", String.Join("", eDDialogTexts))
                          Directory.Delete(eDBackUp, True)
                      End Sub)
     End Sub

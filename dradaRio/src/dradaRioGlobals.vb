@@ -782,6 +782,7 @@ Module dradaRioGlobals
                     File.Copy(My.Application.Info.DirectoryPath + "\dradaRioProject.eDB", dradaRioDefaultBackUpDir + "\dradaRioProject.bak", True)
                 Catch ex As Exception
                     dradaRioTaskDLG(dradaRioErrorMsgHeader(1), "Error Creating BackUp", MessageBoxIcon.Information, "NoOk", "Yes", "No", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Check Directory Setting / Contact Administrator", Nothing, MessageBoxIcon.Information)
+                    Exit Sub
                 End Try
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "BackUp Created at " + dradaRioDefaultBackUpDir, MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.Information)
             End If
@@ -797,6 +798,7 @@ Module dradaRioGlobals
                 File.Copy(dradaRioDefaultBackUpDir + "\dradaRioProject.bak", My.Application.Info.DirectoryPath + "\dradaRioProject.eDB", True)
             Catch ex As Exception
                 dradaRioTaskDLG(dradaRioErrorMsgHeader(1), "Error In Restoration Process", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, "Check Directory Setting / Files / Contact Administrator", Nothing, MessageBoxIcon.Information)
+                Exit Sub
             End Try
             dradaRioTaskDLG(dradaRioErrorMsgHeader(7), "Restored Successfully From" + dradaRioDefaultBackUpDir, MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.Information)
         End If
