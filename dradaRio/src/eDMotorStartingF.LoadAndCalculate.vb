@@ -309,7 +309,7 @@ Partial Public Class eDMotorStartingF
                                                               Me.MotorFLAmpTT.Value * eDVoltagei * (Me.CableReactTotalTT.Value + Me.TotalImpOhmTT.Value) /
                                                               (Me.BusbarRatedVphTT.Value * 1000) +
                                                               Me.TotalImpOhmTT.Value * (Me.TRBaseLoadFLAmpTT.Value -
-                                                             (Me.TRBaseLoadT.Value / (Math.Sqrt(3) * Me.MotorRatedVT.Value * Me.MotorFLPFT.Value)))) ^ 2))) / 1000
+                                                             (Me.TRBaseLoadT.Value / (Math.Sqrt(3) * Me.MotorRatedVT.Value * Me.TRBaseLoadPFT.Value)))) ^ 2))) / 1000
             ' Busbar phase voltage needed to hold the terminal at this step. Starting current is
             ' the inrush multiple times full-load amps, scaled by step voltage over rated phase
             ' voltage, so it falls in proportion to terminal voltage. Its drop across cable

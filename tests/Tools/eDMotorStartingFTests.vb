@@ -47,6 +47,13 @@ Public Class eDMotorStartingFTests
                          Assert.Equal(100 - eDV / eDVph * 100, f.MotorTVDPhPTT.Value, 9)
                          Assert.Equal(eDV * eDF / 1000, f.BusbarVoltPhTT.Value, 9)
                          Assert.True(f.BusbarVoltPhPTT.Value > 90)
+                         ' By hand: Ifl = 1622 / (1.732 × 3.3 × 0.85 × 0.95) = 351.43 A; the search stops at 1671 V (87.70 %, busbar 90.02 %),
+                         ' so the starting current is 6 × 351.43 × 1671 / 1905.26 = 1849.30 A. Source + transformer 0.09801 ohm.
+                         ' Base load at its own PF: 5658 / (1.732 × 3.3 × 0.9) = 1099.88 A, at 90 % voltage 1222.09 A, a rise of 122.21 A.
+                         ' Before start: √((1671 × 0.85 + 1849.30 × 0.0195)² + (1671 × 0.52678 + 1849.30 × (0.0138 + 0.09801) + 0.09801 × 122.21)²)
+                         ' = √(1456.41² + 1099.00²) = 1824.54 V (with the motor's PF 0.85 for the base load the rise is 57.51 A, giving 1820.73 V).
+                         Assert.Equal(1671, f.MotorTVoltPhTT.Value * 1000, 6)
+                         Assert.Equal(1.824538, f.BusbarVBeforeMotorStartTT.Value, 6)
                          Assert.Equal(1, f.eDTabControl.SelectedIndex)
                          f.TextExtra = "" : f.Close()
                      End Sub)
