@@ -112,6 +112,8 @@ Public Class eDCostCalculationFTests
                          ' opened over the two members on screen, the file's two members take their place
                          eDOpenScratchWork(f.eDOpenProject, eDScratch)
                          Assert.Equal(2, f.eMemberDataGrid.Rows.Count)
+                         ' the file is let go once read, so another program can open it to write
+                         Using eDWriter As New FileStream(eDScratch, FileMode.Open, FileAccess.ReadWrite, FileShare.None) : End Using
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
