@@ -58,6 +58,13 @@ Public Class eDDGBackPresureCalculationFTests
                          eDPick()
                          f.DeleteB.PerformClick()
                          Assert.Equal(0, eDTable.Select("[Design ID]='BP1'").Length)
+                         ' Saved to a scratch file and opened back over another pipe length; the file is let go once read, so another program can open it to write.
+                         Dim eDScratch As String = Nothing
+                         eDSaveScratchWork(f.eDSaveProject, "DG Set Exhaust Pipe Back Pressure", eDScratch)
+                         f.PipeLengthT.Value = 12
+                         eDOpenScratchWork(f.eDOpenProject, eDScratch)
+                         Assert.Equal(10, f.PipeLengthT.Value)
+                         Using eDWriter As New FileStream(eDScratch, FileMode.Open, FileAccess.ReadWrite, FileShare.None) : End Using
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
