@@ -38,6 +38,7 @@ Partial Public Class eDCapacitorSizingF
         CapacitorVoltageRatingRequiredTT.Value = 0
         CapaRatingAtRatedVoltageTT.Value = 0
         CapacitorBankRatingDeTunedTT.Value = 0
+        SwitchgearRatingTT.Value = 0
 
 
         ' Only 50 and 60 Hz are accepted, and any other value stops the run before sizing begins.

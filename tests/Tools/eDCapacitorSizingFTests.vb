@@ -37,6 +37,12 @@ Public Class eDCapacitorSizingFTests
                          f.ResultB.PerformClick()
                          Assert.Equal(43.0, f.CapacitorBankRatingBankTT.Value, 6)
                          Assert.Equal(4.0, f.HarmonicsOrderTT.Value, 6)
+                         ' 2000 kW: 843 kVAR, detuned 843 × (480/415)² = 1127.8 kVAR, 1127.8 × 1.5 / (√3 × 0.415) = 2353 A, above the largest MCCB (1600 A): no rating, not the 125 A of the run before.
+                         eDAnswerDialogs(eTaskDialogResult.Ok)
+                         f.AvgDemandForLoadT.Value = 2000
+                         f.ResultB.PerformClick()
+                         Assert.Contains("Data Is Not Available In Library", String.Join("", eDDialogTexts))
+                         Assert.Equal(0.0, f.SwitchgearRatingTT.Value)
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
