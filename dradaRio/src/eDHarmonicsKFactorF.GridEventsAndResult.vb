@@ -199,7 +199,7 @@ Partial Public Class eDHarmonicsKFactorF
         Dim Omm As Integer = 1
         Dim SumL1 As Double
 
-        If IThDDataGridInput.RowCount <= 0 Then
+        If IThDDataGridInput.RowCount <= 1 Then
             dradaRioTaskDLG(dradaRioErrorMsgHeader(3), "No Data To Calculate", MessageBoxIcon.Information, "Ok", "NoYes", "NoNo", "NoCancel", "NoClose", "NoRetry", "NoRadioButton", "NoCommandButton", "NoCheckBox", False, Nothing, Nothing, MessageBoxIcon.None)
         Else
             IThDDataGridOutput.Rows.Clear()

@@ -22,6 +22,11 @@ Public Class eDHarmonicsKFactorFTests
                          Assert.Equal(Math.Sqrt(2.187625), f.RMSCurrentT.Value, 6)
                          Assert.Equal(25.406625 / 2.187625, f.KT.Value, 6)
                          Assert.Equal("K-13", f.SelectedKRatingT.Text)
+                         ' A grid holding only its new-entry row has nothing to calculate: Result says so.
+                         f.IThDDataGridInput.Rows.Clear()
+                         eDAnswerDialogs(eTaskDialogResult.Ok)
+                         f.ResultB.PerformClick()
+                         Assert.Contains("No Data To Calculate", String.Join("", eDDialogTexts))
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
