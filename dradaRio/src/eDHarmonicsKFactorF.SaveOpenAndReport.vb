@@ -31,6 +31,10 @@ Partial Public Class eDHarmonicsKFactorF
             KFactorRB.Checked = True
 
             SelectedKRatingT.Text = eDRow.Item("Selected K Rated")
+            DeratedToT.Visible = False
+            SelectedKRatingT.Visible = True
+            IThDDataGridOutput.Columns(6).HeaderText = "In/I"
+            IThDDataGridOutput.Columns(7).HeaderText = "(In/I)^2*n^2"
 
             FactorKRB.Checked = False
 
@@ -41,12 +45,16 @@ Partial Public Class eDHarmonicsKFactorF
             FactorKRB.Checked = True
 
             DeratedToT.Value = eDRow.Item("Selected K Rated")
+            DeratedToT.Visible = True
+            SelectedKRatingT.Visible = False
+            IThDDataGridOutput.Columns(6).HeaderText = "n^q"
+            IThDDataGridOutput.Columns(7).HeaderText = "n^q*(In/I1)^2"
 
             KFactorRB.Checked = False
 
             L1.Text = "RMS Current"
-            L2.Text = "K Rated"
-            L3.Text = "Selected K Rated"
+            L2.Text = "Factor K"
+            L3.Text = "Derated To (%)"
         End If
 
         EddyQ.Text = eDRow.Item("Eddy Current Loss Exponent (q)")

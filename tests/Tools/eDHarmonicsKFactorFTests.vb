@@ -47,6 +47,23 @@ Public Class eDHarmonicsKFactorFTests
                          For i = 0 To 5
                              Assert.Equal(eDExpected(i), CDbl(f.IThDDataGridOutput.Rows(i).Cells("InByISquare").Value), 5)
                          Next
+                         ' Saved, then a K-factor Result, then opened again: the Factor-K design shows its own labels and derated value.
+                         Dim eDDerated As Double = f.DeratedToT.Value
+                         eDAnswerDialogs(eTaskDialogResult.Yes)
+                         f.DesignIDT.Text = "kf2" : f.EquipmentIDT.Text = "TR-2"
+                         f.SaveB.PerformClick()
+                         f.KFactorRB.Checked = True
+                         f.ResultB.PerformClick()
+                         eDSelectSaved(f.SavedDataGridT, "KF2")
+                         f.OpenB.PerformClick()
+                         f.eDTabControl.SelectedIndex = 1
+                         Assert.Equal("Factor K", f.L2.Text)
+                         Assert.Equal("Derated To (%)", f.L3.Text)
+                         Assert.True(f.DeratedToT.Visible)
+                         Assert.False(f.SelectedKRatingT.Visible)
+                         Assert.Equal("n^q", f.IThDDataGridOutput.Columns(6).HeaderText)
+                         Assert.Equal(eDDerated, f.DeratedToT.Value, 6)
+                         f.DeleteB.PerformClick()
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
