@@ -118,8 +118,11 @@ Partial Public Class eDPanelHeatLoadCalculationF
         NoOfFansRequiredT.Value = eDRow.Item("No Of Fans Required")
 
         ' ImportRow copies values by column name into the device table, so each stored row becomes
-        ' one device row there. Columns the device table does not have are dropped.
+        ' one device row there. Columns the device table does not have are dropped, so the two
+        ' stored "(Watts)" columns are copied into the device table's "(Watt)" columns by hand.
         eDDeviceDataTable.ImportRow(eDRow)
+        eDDeviceDataTable.Rows(eDDeviceDataTable.Rows.Count - 1).Item("Power Loss / Phase (Watt)") = eDRow.Item("Power Loss / Phase (Watts)")
+        eDDeviceDataTable.Rows(eDDeviceDataTable.Rows.Count - 1).Item("Total Heat Dissipated (Watt)") = eDRow.Item("Total Heat Dissipated (Watts)")
 
         If IsDBNull(eDRow.Item("Remarks")) Then
             RemarksT.Text = ""

@@ -78,6 +78,8 @@ Public Class eDPanelHeatLoadCalculationFTests
                          f.SavedDataGridT.CurrentCell = f.SavedDataGridT.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("DesignID").Value) Like "PHL3?*").Cells("DesignID")
                          f.OpenB.PerformClick()
                          Assert.Equal(3, f.DevicePowerLossCalculationGD.Rows.Count)
+                         ' Each copied device keeps its heat: 450, 90 and 45 W.
+                         Assert.Equal({450.0, 90.0, 45.0}, f.DevicePowerLossCalculationGD.Rows.Cast(Of DataGridViewRow).Select(Function(r) CDbl(r.Cells("Total Heat Dissipated (Watt)").Value)))
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
@@ -102,6 +104,11 @@ Public Class eDPanelHeatLoadCalculationFTests
                          eDClickOnScreen(eDShownButton(f, f.OpenB.Image))
                          Assert.Equal(1, f.DevicePowerLossCalculationGD.Rows.Count)
                          Assert.Equal(450.0, f.TotalPowerDissipatedInsidePanelT.Value, 6)
+                         ' The reopened device row keeps its heat, and a quantity edited in it retotals: 4 × 15 W × 3 phases.
+                         Assert.Equal(450.0, CDbl(f.DevicePowerLossCalculationGD.Rows(0).Cells("Total Heat Dissipated (Watt)").Value), 6)
+                         f.DevicePowerLossCalculationGD.CurrentCell = f.DevicePowerLossCalculationGD.Rows(0).Cells("Quantity")
+                         f.DevicePowerLossCalculationGD.CurrentCell.Value = 4
+                         Assert.Equal(180.0, f.TotalPowerDissipatedInsidePanelT.Value, 6)
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
