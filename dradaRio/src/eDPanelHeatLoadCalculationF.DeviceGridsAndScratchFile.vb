@@ -78,13 +78,13 @@ Partial Public Class eDPanelHeatLoadCalculationF
     Private Sub DevicePowerLossGrid_UserDeletedRow(sender As Object, e As DataGridViewRowEventArgs) Handles DevicePowerLossCalculationGD.UserDeletedRow
 
         ' AcceptChanges drops the row the user deleted from the table. Row counts and the loop
-        ' below then see only the remaining rows.
+        ' below then see only the remaining rows. The Delete button calls this too, and the
+        ' total goes to 0 when the last device is gone.
         eDDeviceDataTable.AcceptChanges()
         DevicePowerLossCalculationGD.Refresh()
+        TotalPowerDissipatedInsidePanelT.Value = 0
 
         If (eDDeviceDataTable.Rows.Count > 0) Then
-
-            TotalPowerDissipatedInsidePanelT.Value = 0
 
             For eDDeviceIndex = 0 To eDDeviceDataTable.Rows.Count - 1
                 TotalPowerDissipatedInsidePanelT.Value += DevicePowerLossCalculationGD.Rows(eDDeviceIndex).Cells("Total Heat Dissipated (Watt)").Value
@@ -96,7 +96,14 @@ Partial Public Class eDPanelHeatLoadCalculationF
 
     Private Sub eDDeleteB_Click(sender As Object, e As EventArgs) Handles eDDeleteB.Click
 
-        If (DevicePowerLossCalculationGD.Rows.Count > 0) Then DevicePowerLossCalculationGD.Rows.RemoveAt(DevicePowerLossCalculationGD.CurrentRow.Index)
+        If (DevicePowerLossCalculationGD.Rows.Count > 0) Then
+
+            ' The device is deleted from the bound table. A removal made in code raises no
+            ' UserDeletedRow, so its handler is called here to drop the row and total again.
+            CType(DevicePowerLossCalculationGD.CurrentRow.DataBoundItem, DataRowView).Delete()
+            DevicePowerLossGrid_UserDeletedRow(DevicePowerLossCalculationGD, Nothing)
+
+        End If
 
     End Sub
 

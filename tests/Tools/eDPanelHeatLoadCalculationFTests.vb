@@ -44,6 +44,16 @@ Public Class eDPanelHeatLoadCalculationFTests
                          f.ResultB.PerformClick()
                          Assert.Equal(3.1 * (900 - 5.5 * 5.712 * 10) / 10, f.AirflowrateRequiredMtrTT.Value, 6)
                          Assert.Equal(2.0, f.NoOfFansRequiredT.Value, 6)
+                         ' The first ten deleted with the Delete button: 450 W again and one fan; the last one deleted: 0 W.
+                         f.DevicePowerLossCalculationGD.CurrentCell = f.DevicePowerLossCalculationGD.Rows(0).Cells("Quantity")
+                         f.eDDeleteB.PerformClick()
+                         Assert.Equal(1, f.DevicePowerLossCalculationGD.Rows.Count)
+                         Assert.Equal(450.0, f.TotalPowerDissipatedInsidePanelT.Value, 6)
+                         f.ResultB.PerformClick()
+                         Assert.Equal(1.0, f.NoOfFansRequiredT.Value, 6)
+                         f.eDDeleteB.PerformClick()
+                         Assert.Equal(0, f.DevicePowerLossCalculationGD.Rows.Count)
+                         Assert.Equal(0.0, f.TotalPowerDissipatedInsidePanelT.Value, 6)
                          f.TextExtra = "" : f.Close()
                      End Sub)
     End Sub
