@@ -113,9 +113,9 @@ Partial Public Class eDPanelHeatLoadCalculationF
 
             ' Fans needed is the required airflow divided by the selected fan's rated flow,
             ' rounded up. For example, 950 m³/h with a 400 m³/h fan gives 2.375, so 3 fans. The
-            ' grid's selected row index is used directly as the library table row index, so both
-            ' must list rows in the same order.
-            NoOfFansRequiredT.Text = Math.Ceiling(AirflowrateRequiredMtrTT.Value / dradaRioLibraryDataSet.Tables("Exhaust Fan Data").Rows(ExhaustFanGD.SelectedRows(0).Index).Item("Rated Flow (m³/h)"))
+            ' flow is read from the selected grid row itself, so a sorted or filtered fan list
+            ' still gives the picked fan's flow.
+            NoOfFansRequiredT.Text = Math.Ceiling(AirflowrateRequiredMtrTT.Value / ExhaustFanGD.SelectedRows(0).Cells("Rated Flow (m³/h)").Value)
 
         End If
 

@@ -44,6 +44,14 @@ Public Class eDPanelHeatLoadCalculationFTests
                          f.ResultB.PerformClick()
                          Assert.Equal(3.1 * (900 - 5.5 * 5.712 * 10) / 10, f.AirflowrateRequiredMtrTT.Value, 6)
                          Assert.Equal(2.0, f.NoOfFansRequiredT.Value, 6)
+                         ' The fan list sorted by rated flow, largest first, as a click on its header does: 181.61 m³/h over the 20000 m³/h fan at the top, one fan.
+                         f.ExhaustFanGD.Sort(f.ExhaustFanGD.Columns("Rated Flow (m³/h)"), System.ComponentModel.ListSortDirection.Descending)
+                         f.ExhaustFanGD.CurrentCell = f.ExhaustFanGD.Rows(0).Cells("Fan Shape")
+                         Dim eDFansOfTheTopFan As Double = f.NoOfFansRequiredT.Value
+                         ' The library's own order back, and the 105 m³/h fan picked again.
+                         CType(f.ExhaustFanGD.DataSource, BindingSource).RemoveSort()
+                         f.ExhaustFanGD.CurrentCell = f.ExhaustFanGD.Rows(1).Cells("Fan Shape")
+                         Assert.Equal(1.0, eDFansOfTheTopFan, 6)
                          ' The first ten deleted with the Delete button: 450 W again and one fan; the last one deleted: 0 W.
                          f.DevicePowerLossCalculationGD.CurrentCell = f.DevicePowerLossCalculationGD.Rows(0).Cells("Quantity")
                          f.eDDeleteB.PerformClick()
