@@ -67,9 +67,9 @@ Partial Public Class eDPanelHeatLoadCalculationF
 
         If (DeviceHeatLoadGD.SelectedRows.Count > 0) Then
 
-            ' This uses the grid row index as the library table row index, so it relies on both
-            ' having the same row order.
-            QuantityUnitT.Text = dradaRioLibraryDataSet.Tables("Device Heat Load Data").Rows(DeviceHeatLoadGD.SelectedRows(0).Index).Item("Unit for Quantity")
+            ' The unit is read from the selected grid row itself, so a sorted or filtered device
+            ' list still shows the picked device's unit.
+            QuantityUnitT.Text = DeviceHeatLoadGD.SelectedRows(0).Cells("Unit for Quantity").Value
 
         End If
 
