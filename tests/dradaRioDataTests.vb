@@ -46,6 +46,32 @@ Public Class dradaRioDataTests
     End Sub
 
     <Fact>
+    Public Sub TheLibraryReaderReadsTheConfiguredFolderAndLeavesTheDatabasesFree()
+        eDOnUIThread(Sub()
+                         eDFreshInstall()
+                         ' The library folder set in Options, away from the program folder.
+                         Dim eDLibraryDir As String = Path.Combine(Path.GetTempPath(), "eDLibrary" & Guid.NewGuid().ToString("N"))
+                         Directory.CreateDirectory(eDLibraryDir)
+                         File.Copy(Path.Combine(eDProgramDir(), "shipped", "dradaRioLibrary.eDB"), Path.Combine(eDLibraryDir, "dradaRioLibrary.eDB"))
+                         Dim eDOldConnection = dradaRioLibraryMDBConnection
+                         Dim eDOldLibrary As DataSet = dradaRioLibraryDataSet
+                         Try
+                             dradaRioDefaultProgramDir = eDProgramDir()
+                             dradaRioLibraryMDBConnection = eDConnection(eDProgram, eDLibraryDir & "\dradaRioLibrary.eDB")
+                             dradaRioLibraryReader()
+                             Assert.NotNull(dradaRioLibraryDataSet.Tables("Busbar Enclosure DF"))
+                             ' Neither the program folder's file nor the one read is held: a backup can copy them at once.
+                             File.Open(Path.Combine(eDProgramDir(), "dradaRioLibrary.eDB"), FileMode.Open, FileAccess.ReadWrite, FileShare.None).Dispose()
+                             File.Open(Path.Combine(eDLibraryDir, "dradaRioLibrary.eDB"), FileMode.Open, FileAccess.ReadWrite, FileShare.None).Dispose()
+                         Finally
+                             dradaRioLibraryMDBConnection = eDOldConnection
+                             dradaRioLibraryDataSet = eDOldLibrary
+                             Directory.Delete(eDLibraryDir, True)
+                         End Try
+                     End Sub)
+    End Sub
+
+    <Fact>
     Public Sub StoreSavesAddedAndChangedRowsOfATable()
         eDOnUIThread(Sub()
                          Dim eDFile As String = Path.Combine(Path.GetTempPath(), "eDStore" & Guid.NewGuid().ToString("N") & ".eDB")

@@ -826,17 +826,17 @@ Module dradaRioGlobals
     End Sub
     Public Sub dradaRioProjectToolsReader()
         dradaRioDataSetRead(dradaRioProjectMDBConnection, "eDProjectTemp.eD", dradaRioProjectToolsDataSet, False)
-        File.Open(dradaRioDefaultProgramDir + "\dradaRioProject.eDB", FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+        File.Open(dradaRioProjectMDBConnection.DataSource, FileMode.Open, FileAccess.ReadWrite, FileShare.None).Close()
         dradaRioProjectToolsTablesLoaded = True
     End Sub
     Public Sub dradaRioLibraryReader()
         dradaRioDataSetRead(dradaRioLibraryMDBConnection, "eDLibraryTemp.eD", dradaRioLibraryDataSet, False)
-        File.Open(dradaRioDefaultProgramDir + "\dradaRioLibrary.eDB", FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+        File.Open(dradaRioLibraryMDBConnection.DataSource, FileMode.Open, FileAccess.ReadWrite, FileShare.None).Close()
         dradaRioLibraryTablesLoaded = True
     End Sub
     Public Sub dradaRioDeviceLibraryReader()
         dradaRioDataSetRead(dradaRioDeviceLibraryMDBConnection, "eDDeviceLibraryTemp.eD", dradaRioDeviceLibraryDataSet, False)
-        File.Open(dradaRioDefaultProgramDir + "\dradaRioDeviceLibrary.eDB", FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+        File.Open(dradaRioDeviceLibraryMDBConnection.DataSource, FileMode.Open, FileAccess.ReadWrite, FileShare.None).Close()
         dradaRioDeviceLibraryTablesLoaded = True
     End Sub
     Public Function dradaRioDataTableRead(ByVal eDTableName As String, ByVal eDConnection As OleDbConnection) As DataTable
