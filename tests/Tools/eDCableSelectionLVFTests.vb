@@ -168,6 +168,10 @@ Public Class eDCableSelectionLVFTests
             Dim eDCurrent As Double = 100000 / (Math.Sqrt(3) * 415 * 0.8)
             Assert.Equal(eDCurrent * 1.2, f.NeutralCurrentTT.Value, 6)
             Assert.Equal(eDCurrent * 1.2 / 0.86, f.FullLoadCurrentTT.Value, 6)
+            ' Above 45 % the neutral's 3 × 50 % = 150 % of the phase current sizes the cable as it is.
+            eDFind(f, "ThirdHarmonicPT").Value = 50
+            f.ResultB.PerformClick()
+            Assert.Equal(eDCurrent * 1.5, f.FullLoadCurrentTT.Value, 6)
         Finally
             f.HarmonicsCB.PerformClick()
             eDFind(f, "ThirdHarmonicPT").Value = 1 : f.CoreT.Text = "3C"
